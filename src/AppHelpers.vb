@@ -1,0 +1,1306 @@
+Imports System.Drawing.Drawing2D
+Imports System.Globalization
+Imports System.IO
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Security.Cryptography
+Imports System.Text
+Imports System.Xml
+
+Module AppHelpers
+
+    Public Culture As CultureInfo
+
+    Public FileTypeNames As String()
+
+    Public FileSizeNames As String()
+
+    Public PageNames As String()
+
+    Public SiteNames As String()
+
+    Public CategoryNames As String()
+
+    Public TagNames As String()
+
+    Public SessionStart As DateTime
+
+    Public SessionEnd As DateTime
+
+    Public RetryCount As Integer
+
+    'info
+
+    Public Title As String = ResourceStrings.DecodeString(-1519602965)
+
+    Public PrimaryLabel As String = ResourceStrings.DecodeString(-1519608568)
+
+    Public SecondaryLabel As String = ResourceStrings.DecodeString(-1519608568)
+
+    Public DefaultNote As String = ResourceStrings.DecodeString(-1519608568)
+
+
+    'text colors, fonts etc
+
+    Public RegularFont As Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0F, FontStyle.Regular)
+
+    Public StrikeoutFont As Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0F, FontStyle.Strikeout)
+
+
+    Public NormalBackColor As Color = Color.White
+
+    Public SelectedBackColor As Color = Color.LightBlue
+
+    Public TextColor As Color = Color.Black
+
+    Public DisabledColor As Color = Color.Gray
+
+
+    Public ShowAlerts As Boolean = False
+
+    Public AutoSave As Boolean = True
+
+    Public ForceUpdate As Boolean = False
+
+    Public IsDirty As Boolean = False
+
+    'update
+    Public UpdateUrl As String = String.Empty
+
+    Public TotalBytes As Long = 1
+
+    Public ProcessedBytes As Long = 1
+
+    Public PageSize As Integer = 1
+
+    Public PageIndex As Integer = 1
+
+    Public LatestVersion As Version = Nothing
+
+    Public IsUpdateAvailable As Boolean = False
+
+    Public IsVerbose As Boolean = False
+
+    Public IsBusy As Boolean = False
+
+    Public IsInitialized As Boolean = False
+
+    Public IsCancelled As Boolean = False
+
+    Public IsLoaded As Boolean = False
+
+    Public LastError As String = String.Empty
+
+
+    'application paths
+
+    Public AppDataFolder As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + ResourceStrings.DecodeString(-1519610488)
+
+    Public DataFilePath As String = String.Format(ResourceStrings.DecodeString(-1519584324), AppDataFolder, ResourceStrings.DecodeString(-1519584304))
+
+    'generic variables
+    Public EmptyBytes As Byte() = New Byte() {0, 0}
+
+    Public DefaultName As String = ResourceStrings.DecodeString(-1519598684)
+
+    Public PendingText As String = String.Empty
+
+    Public SchemaVersion As Integer = 1
+
+
+    'database variables
+    Public AppDataSet As DataSet = New DataSet(ResourceStrings.DecodeString(-1519584315))
+
+    Public ProfileTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519587307))
+
+    Public ActiveTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519599024))
+
+    Public ExcludedTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598313))
+
+    Public RuleTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598645))
+
+    Public MappingTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598598))
+
+    Public SettingsTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519609405))
+
+    Public ExtensionTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519612968))
+
+    'temp storage
+
+    Public FileTable As New DataTable
+
+    Public ArchiveTable As New DataTable
+
+    Public HistoryTable As New DataTable
+
+    Public EmptyDataSet As New DataSet
+
+    Public Sub AppendLog(ByVal me_tit As String, ByVal me_tx As StringBuilder)
+
+        Try
+
+            If AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = False Then
+
+                Exit Sub
+            End If
+
+            Dim lo_path As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
+
+            If System.IO.File.Exists(lo_path) = False Then
+                Try
+                    System.IO.File.Create(lo_path).Close()
+                Catch ex As Exception
+
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
+
+                    System.IO.File.Create(lo_path).Close()
+                End Try
+
+            End If
+
+            me_tx.Insert(0, Now() + ResourceStrings.DecodeString(-1519584273) + me_tit + ResourceStrings.DecodeString(-1519608998))
+
+            me_tx.Append(ResourceStrings.DecodeString(-1519584715))
+
+
+            System.IO.File.AppendAllText(lo_path, me_tx.ToString())
+
+        Catch ex As Exception
+
+
+        End Try
+
+    End Sub
+
+    Public Sub AppendLog(ByVal me_tit As String, ByVal me_tx As String)
+
+        Try
+
+            If AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = False Then
+
+                Exit Sub
+            End If
+
+            Dim lo_path As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
+
+            If System.IO.File.Exists(lo_path) = False Then
+                Try
+                    System.IO.File.Create(lo_path).Close()
+                Catch ex As Exception
+
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
+
+                    System.IO.File.Create(AppDataFolder + ResourceStrings.DecodeString(-1519584266)).Close()
+                End Try
+
+            End If
+
+            me_tx = ResourceStrings.DecodeString(-1519584685) + me_tx
+
+            me_tx = Now() + ResourceStrings.DecodeString(-1519608998) + me_tx
+
+            me_tx = me_tit + ResourceStrings.DecodeString(-1519608998) + me_tx
+
+            me_tx = String.Format(ResourceStrings.DecodeString(-1519584641), me_tx, ResourceStrings.DecodeString(-1519608998))
+
+            System.IO.File.AppendAllText(lo_path, me_tx.ToString())
+
+        Catch ex As Exception
+
+
+        End Try
+
+    End Sub
+
+    'resize image
+    Public Function ResizeImage(ByVal imgToResize As Bitmap, ByVal fw As Integer, ByVal fh As Integer) As Bitmap
+
+        Try
+
+            Dim crops As New Bitmap(fw, fh, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+
+            Dim sc_ima As Double = CDbl(imgToResize.Width) / CDbl(imgToResize.Height)
+
+            Dim sc_crops As Double = CDbl(crops.Width) / CDbl(crops.Height)
+
+            Dim tar_x As Integer = 0
+            Dim tar_y As Integer = 0
+            Dim tar_w As Integer = crops.Width
+            Dim tar_h As Integer = crops.Height
+
+            If (sc_crops = sc_ima) Then
+            ElseIf (sc_crops > sc_ima) Then
+
+                tar_w = System.Convert.ToInt32(Math.Floor(sc_ima * tar_h))
+                tar_x = System.Convert.ToInt32(Math.Floor(CDbl(crops.Width - tar_w) / 2))
+            Else
+
+                tar_h = System.Convert.ToInt32(Math.Floor((1 / sc_ima * tar_w)))
+                tar_y = System.Convert.ToInt32(Math.Floor(CDbl(crops.Height - tar_h) / 2))
+            End If
+
+            Using g As Graphics = Graphics.FromImage(crops)
+
+                With g
+                    .CompositingQuality = CompositingQuality.HighQuality
+                    .InterpolationMode = InterpolationMode.HighQualityBicubic
+                    .PixelOffsetMode = PixelOffsetMode.HighQuality
+                    .SmoothingMode = SmoothingMode.AntiAlias
+                    .CompositingMode = CompositingMode.SourceOver
+
+                    .DrawImage(imgToResize, tar_x, tar_y, tar_w, tar_h)
+                End With
+            End Using
+
+            Return crops
+
+
+        Catch ex As Exception
+
+            Return Nothing
+
+        End Try
+
+    End Function
+
+    ' check for update
+    Public Function CheckForUpdate() As Boolean
+
+        Dim tempPath As String = String.Empty
+
+        Dim xmlz = New XmlTextReader(ResourceStrings.DecodeString(-1519584627))
+
+        Try
+
+            Try
+
+                xmlz.MoveToContent()
+
+            Catch ex As Exception
+
+                Throw New Exception(MessageText.ho())
+
+            End Try
+
+            Dim currentProperty As String = String.Empty
+
+            If xmlz.NodeType = XmlNodeType.Element _
+                AndAlso xmlz.Name = ResourceStrings.DecodeString(-1519584568) Then
+
+                Do While xmlz.Read()
+                    If xmlz.NodeType = XmlNodeType.Element Then
+                        currentProperty = xmlz.Name
+                    ElseIf xmlz.NodeType = XmlNodeType.Text AndAlso xmlz.HasValue Then
+
+                        Select Case currentProperty
+                            Case ResourceStrings.DecodeString(-1519584532)
+                                LatestVersion = New Version(xmlz.Value)
+
+                            Case ResourceStrings.DecodeString(-1519585006)
+                                tempPath = xmlz.Value
+
+                            Case ResourceStrings.DecodeString(-1519585020)
+                                UpdateUrl = xmlz.Value
+
+                            Case ResourceStrings.DecodeString(-1519584971)
+                                AppConstants._reportFileName = xmlz.Value
+
+                        End Select
+                    End If
+                Loop
+            End If
+
+            Dim av As System.Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
+
+            If av.CompareTo(LatestVersion) < 0 Then
+
+                Return True
+            Else
+
+                Return False
+            End If
+
+        Catch ex As Exception
+
+            Return False
+
+        Finally
+
+            If xmlz IsNot Nothing Then
+                xmlz.Close()
+            End If
+
+        End Try
+
+    End Function
+
+    Public Function ParseFieldValue(ByVal nametoextract As String, ByVal work As Integer) As String
+
+        Try
+
+            Dim temp As Integer = InStr(nametoextract, ResourceStrings.DecodeString(-1519584986), CompareMethod.Binary)
+
+            temp = temp + 2
+
+            Dim dsrGetName As String = String.Empty
+
+            If work = 1 Then
+
+                dsrGetName = (Trim(Mid(nametoextract, temp, Len(nametoextract) - temp + 1)))
+            Else
+
+                dsrGetName = (Trim(Mid(nametoextract, 1, temp - 3)))
+            End If
+
+            Return dsrGetName
+
+        Catch ex As Exception
+
+            Return String.Empty
+
+        End Try
+
+    End Function
+
+    'restore, backup and data reset
+    Public Sub LoadActionRows()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Clear()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(0, 1, AppConstants.FolderPairs.ScanRootPairs(0), AppConstants.FolderPairs.ScanRootPairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.ExcludePairs(0), AppConstants.FolderPairs.ExcludePairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.RecyclePairs(0), AppConstants.FolderPairs.RecyclePairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.SystemPairs(0), AppConstants.FolderPairs.SystemPairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.HiddenPairs(0), AppConstants.FolderPairs.HiddenPairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.TempPairs(0), AppConstants.FolderPairs.TempPairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.MusicPairs(0), AppConstants.FolderPairs.MusicPairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.ImagePairs(0), AppConstants.FolderPairs.ImagePairs(1))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.VideoPairs(0), AppConstants.FolderPairs.VideoPairs(1))
+
+    End Sub
+
+    Public Sub CreateTables()
+
+        Dim desc As Array
+
+        Dim i As Integer
+
+        Try
+
+            RuleTable.Columns.Add(ResourceStrings.DecodeString(-1519584983), GetType(String))
+
+            MappingTable.Columns.Add(ResourceStrings.DecodeString(-1519584953), GetType(String))
+
+            ExtensionTable.Columns.Add(ResourceStrings.DecodeString(-1519584899), GetType(String))
+
+            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+
+            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+
+            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+
+            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+
+            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+
+            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+
+            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+
+            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+
+            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+
+            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+
+            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+
+            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+
+
+            desc = [Enum].GetNames(GetType(AppConstants.ProgSettings))
+
+            For i = 0 To desc.Length - 1
+
+                SettingsTable.Columns.Add(desc(i).ToString(), GetType(Boolean))
+
+            Next
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519584917), GetType(String))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519584872), GetType(String))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519584887), GetType(String))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519602753), GetType(Integer))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612801), GetType(Integer))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612777), GetType(Integer))
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519602727), GetType(String))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519602727)).DefaultValue = AppDataFolder + ResourceStrings.DecodeString(-1519584860)
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598227), GetType(Integer))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598227)).DefaultValue = 0
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598180), GetType(Integer))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598180)).DefaultValue = 0
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598195), GetType(String))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598195)).DefaultValue = ResourceStrings.DecodeString(-1519584815)
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598152), GetType(String))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598152)).DefaultValue = ResourceStrings.DecodeString(-1519584815)
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598123), GetType(System.DateTime))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598123)).DefaultValue = DateTime.Today
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519598140), GetType(System.DateTime))
+
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519598140)).DefaultValue = DateTime.Today
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612889), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612889)).DefaultValue = FontToString(RegularFont)
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612882), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612882)).DefaultValue = FontToString(StrikeoutFont)
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612847), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612847)).DefaultValue = NormalBackColor.ToArgb().ToString()
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612840), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612840)).DefaultValue = SelectedBackColor.ToArgb().ToString()
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612861), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612861)).DefaultValue = TextColor.ToArgb().ToString()
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519612811), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519612811)).DefaultValue = DisabledColor.ToArgb().ToString()
+
+            SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519602742), GetType(String))
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519602742)).DefaultValue = DefaultNote
+
+
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609726), GetType(Boolean))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609491), GetType(Integer))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607971), GetType(Long))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609677), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607998), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607948), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609612), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609449), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607964), GetType(DateTime))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607918), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607922), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607899), GetType(DateTime))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609389), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607843), GetType(Long))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607870), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607818), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607835), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519607831), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608296), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608310), GetType(Byte()))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608287), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608234), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608252), GetType(String))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519584808), GetType(Integer))
+            FileTable.Columns.Add(ResourceStrings.DecodeString(-1519594283), GetType(String))
+            FileTable.TableName = ResourceStrings.DecodeString(-1519587044)
+
+            ArchiveTable.Columns.Add(ResourceStrings.DecodeString(-1519609726), GetType(Boolean))
+            ArchiveTable.Columns.Add(ResourceStrings.DecodeString(-1519609471), GetType(String))
+            ArchiveTable.Columns.Add(ResourceStrings.DecodeString(-1519609421), GetType(Integer))
+            ArchiveTable.Columns.Add(ResourceStrings.DecodeString(-1519584777), GetType(String))
+
+            HistoryTable.Columns.Add(ResourceStrings.DecodeString(-1519609726), GetType(Boolean))
+            HistoryTable.Columns.Add(ResourceStrings.DecodeString(-1519609389), GetType(String))
+            HistoryTable.Columns.Add(ResourceStrings.DecodeString(-1519609421), GetType(Integer))
+            HistoryTable.Columns.Add(ResourceStrings.DecodeString(-1519584777), GetType(String))
+
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519587307)) = False Then
+                AppDataSet.Tables.Add(ProfileTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519599024)) = False Then
+                AppDataSet.Tables.Add(ActiveTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598313)) = False Then
+                AppDataSet.Tables.Add(ExcludedTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598645)) = False Then
+                AppDataSet.Tables.Add(RuleTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598598)) = False Then
+                AppDataSet.Tables.Add(MappingTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519609405)) = False Then
+                AppDataSet.Tables.Add(SettingsTable)
+            End If
+
+            If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519612968)) = False Then
+                AppDataSet.Tables.Add(ExtensionTable)
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Public Sub SplitActionRows(ByVal requested_files As Boolean, ByVal requested_folders As Boolean)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Clear()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows.Clear()
+
+        For Each r As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows
+
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Add(r.ItemArray)
+
+            If r.Item(ResourceStrings.DecodeString(-1519597831)).ToString().Contains(ResourceStrings.DecodeString(-1519610951)) Then
+
+            Else
+
+                AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows.Add(r.ItemArray)
+            End If
+
+        Next
+
+    End Sub
+
+    Public Sub SyncSettingsColumns()
+
+        Dim sel_sett As Integer = 0
+
+        Dim st_fol_in_sel As Boolean = True
+
+        Try
+
+            Dim def_value As DataColumnCollection = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns
+
+            For Each pro_co_co_din As DataColumn In SettingsTable.Columns
+
+                If def_value.Contains(pro_co_co_din.ColumnName) = False Then
+
+                    sel_sett = System.Enum.Parse(GetType(AppConstants.ProgSettings), pro_co_co_din.ColumnName.ToString())
+
+                    If sel_sett = 0 Then
+
+                        st_fol_in_sel = False
+
+                    End If
+
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(pro_co_co_din.ColumnName, pro_co_co_din.DataType)
+
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(pro_co_co_din.ColumnName) = st_fol_in_sel
+
+                End If
+
+            Next
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Public Sub SaveSettingsRow()
+
+        Dim desc As Array = [Enum].GetNames(GetType(AppConstants.ProgSettings))
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows.Clear()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows.Add(0)
+
+        Dim r As String
+
+        Dim columnproperty As Boolean
+
+        For i As Integer = 0 To desc.Length - 1
+
+            r = System.Enum.Parse(GetType(AppConstants.ProgSettings), desc(i).ToString())
+
+            If r = 0.0 Then
+
+                columnproperty = False
+            Else
+
+                columnproperty = True
+
+            End If
+
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(desc(i)) = columnproperty
+
+        Next
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = AppConstants._configFolderName
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519585257)) = 1
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = 85
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = 65.0
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584860)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598227)) = 0
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598180)) = 0
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598195)) = ResourceStrings.DecodeString(-1519584815)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598152)) = ResourceStrings.DecodeString(-1519584815)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598123)) = DateTime.Today
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519598140)) = DateTime.Today
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612889)) = FontToString(RegularFont)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612882)) = FontToString(StrikeoutFont)
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612847)) = NormalBackColor.ToArgb().ToString()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612840)) = SelectedBackColor.ToArgb().ToString()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612861)) = TextColor.ToArgb().ToString()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612811)) = DisabledColor.ToArgb().ToString()
+
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = DefaultNote
+
+    End Sub
+
+    'search
+    Public Function FindActionValue(ByVal desc As String) As String
+
+        Try
+
+            Dim par = String.Empty
+
+            For Each settin As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+
+                par = UCase(settin(3))
+
+                If par.ToString().Contains(UCase(desc)) Then
+                    Return CStr(settin(2))
+                End If
+
+            Next
+
+            Return ResourceStrings.DecodeString(-1519585280)
+
+        Catch ex As Exception
+
+            Return String.Empty
+
+        End Try
+
+
+    End Function
+
+    'restore configuration
+    Public Sub ReloadAll(ByVal bool_contr_post_vers_sel As Boolean)
+
+        Dim tab As DataTable
+
+        For Each tab In AppDataSet.Tables
+
+            tab.Rows.Clear()
+
+        Next
+
+        LoadActionRows()
+
+        Dim r_dir As DataRow
+
+        For Each r_dir In AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows
+
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Add(r_dir.ItemArray)
+
+            If r_dir(ResourceStrings.DecodeString(-1519597831)).ToString().Contains(ResourceStrings.DecodeString(-1519610951)) Then
+
+            Else
+
+                AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows.Add(r_dir.ItemArray)
+            End If
+
+        Next
+
+        SaveSettingsRow()
+
+        Dim s_t As String
+
+        For Each s_t In AppConstants._specialFolderPaths
+
+            If s_t.Length > 0 Then
+
+                AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(s_t.ToString())
+
+            End If
+
+        Next
+
+        If bool_contr_post_vers_sel = True Then
+            Try
+
+                If My.Computer.FileSystem.FileExists(DataFilePath) Then My.Computer.FileSystem.DeleteFile(DataFilePath)
+
+                SaveDataSet(AppDataSet, DataFilePath)
+
+            Catch ex As Exception
+
+            End Try
+
+        End If
+
+
+    End Sub
+
+    'app. database file
+    Public Function LoadDataFile(ByVal filePath As String, ByVal bo_del_table_rows As Boolean) As Boolean
+
+        Try
+
+            If My.Computer.FileSystem.FileExists(filePath) = False Then
+
+                ReloadAll(True)
+
+                Return True
+
+            End If
+
+            If bo_del_table_rows = False Then
+
+                For Each t As DataTable In AppDataSet.Tables
+
+                    t.Rows.Clear()
+
+                Next
+
+            End If
+
+            For Each t As Object In AppDataSet.Tables
+
+                t.Clear()
+
+            Next
+
+            AppDataSet = LoadDataSet(filePath)
+
+            For Each t As Object In AppDataSet.Tables
+
+                t.EndInit()
+
+            Next
+
+            Return True
+
+        Catch ex As Exception
+
+            Return False
+
+        End Try
+
+    End Function
+
+
+    'computes greatest common divisor of two ints
+    Public Function Gcd(ByVal a As Integer, ByVal b As Integer) As Integer
+
+        Dim temp As Integer
+        While (b <> 0)
+            temp = a Mod b
+            a = b
+            b = temp
+        End While
+        Return a
+
+    End Function
+
+    Public Function SumFileSizes() As Object
+
+        Dim s_files_rows As Object
+
+        Try
+            Dim tota As Long = 0
+
+            For Each s_files_rows In FileTable.Rows
+                tota = tota + Val(s_files_rows(ResourceStrings.DecodeString(-1519607971)))
+            Next
+
+            Return tota
+        Catch ex As Exception
+            Return 0
+        End Try
+
+    End Function
+
+    Public Sub CopyStream(ByVal source As Stream, ByVal target As Stream)
+
+        Try
+
+            Dim buffer As Byte() = New Byte(8192) {}
+
+            source.Position = 0
+
+            Do
+                Dim read As Integer = source.Read(buffer, 0, buffer.Length)
+
+                If read = 0 Then
+                    Exit Do
+                End If
+
+                target.Write(buffer, 0, read)
+            Loop
+
+            target.Position = 0
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Public Function ComputeFileMd5(ByVal filePath As String) As String
+
+        Try
+
+            Using md5 As New MD5CryptoServiceProvider()
+
+                Using fs As New FileStream(filePath, FileMode.Open, FileAccess.Read, FileShare.Read, 65536)
+
+                    md5.ComputeHash(fs)
+
+                    fs.Close()
+
+                    Dim hash As Byte() = md5.Hash
+
+                    Dim sb As New StringBuilder()
+
+                    For Each b As Byte In hash
+                        sb.Append(String.Format(ResourceStrings.DecodeString(-1519585198), b))
+                    Next
+
+                    Dim result As String = sb.ToString()
+
+                    Return result
+
+                End Using
+
+            End Using
+
+        Catch ex As Exception
+
+            Return Nothing
+
+        End Try
+
+    End Function
+
+    Public Function ReadStreamBytes(ByVal input As Stream) As Byte()
+
+        Dim result As Byte()
+
+        Using ms As New MemoryStream()
+
+            input.CopyTo(ms)
+
+            result = ms.ToArray()
+
+        End Using
+
+        Return result
+
+    End Function
+
+    Public Function ComputeStreamMd5(ByVal input As Stream) As String
+
+        Try
+
+            input.Position = 0
+
+            Dim md5 As New MD5CryptoServiceProvider()
+
+            md5.ComputeHash(input)
+
+            Dim hash As Byte() = md5.Hash
+
+            Dim sb As New StringBuilder()
+
+            For Each b As Byte In hash
+                sb.Append(String.Format(ResourceStrings.DecodeString(-1519585198), b))
+            Next
+
+            Dim result As String = sb.ToString()
+
+            Return result
+
+        Catch ex As Exception
+
+            Return CStr(0)
+
+        End Try
+
+    End Function
+
+    Public Function DetectFileCategory(ByVal filePath As String) As String
+
+        Try
+
+            Dim fi As New FileInfo(filePath)
+
+            If fi.Extension.ToString() = String.Empty Then
+                Return CStr(8)
+            End If
+
+            If UCase(AppConstants.FolderPairs.TempPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(2)
+            End If
+
+            If UCase(AppConstants.FolderPairs.HiddenPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(0)
+            End If
+
+            If UCase(AppConstants.FolderPairs.MusicPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(1)
+            End If
+
+            If UCase(AppConstants.FolderPairs.RecyclePairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(4)
+            End If
+
+            If UCase(AppConstants.FolderPairs.ImagePairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(6)
+            End If
+
+            If UCase(AppConstants.FolderPairs.SystemPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(3)
+            End If
+
+            If UCase(AppConstants.FolderPairs.VideoPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+                Return CStr(7)
+            End If
+
+            Return CStr(8)
+
+        Catch ex As Exception
+
+            Return CStr(8)
+
+        End Try
+
+    End Function
+
+    Public Function ParseFileSizeEnum(ByVal name As String) As Integer
+
+        Dim result As Integer = CInt(System.Enum.Parse(GetType(AppConstants.EnumFileSizes), name))
+
+        Return result
+
+    End Function
+
+    Public Function FormatFileSize(ByVal size As Long) As String
+
+        Try
+
+            Dim result As String = String.Empty
+
+            If size / 1024 / 1024 > 1024 Then
+                result = Math.Round(size / 1024 / 1024 / 1024, 2).ToString() + ResourceStrings.DecodeString(-1519585215)
+                Return result
+            End If
+
+            If size / 1024 > 1024 Then
+                result = Math.Round(size / 1024 / 1024, 2).ToString() + ResourceStrings.DecodeString(-1519585206)
+                Return result
+            End If
+
+            If size > 1024 Then
+                result = Math.Round(size / 1024, 2).ToString() + ResourceStrings.DecodeString(-1519585153)
+            Else
+                result = CStr(size) + ResourceStrings.DecodeString(-1519585184)
+            End If
+
+            Return result
+
+        Catch ex As Exception
+
+            Return ResourceStrings.DecodeString(-1519585130)
+
+        End Try
+
+    End Function
+
+    Public Function FilesAreIdentical(ByVal file1 As String, ByVal file2 As String) As Boolean
+
+        Dim result As Boolean = False
+
+        Dim b1 As Integer
+        Dim b2 As Integer
+
+        With My.Computer.FileSystem
+
+            If .GetFileInfo(file1).Length = .GetFileInfo(file2).Length Then
+
+                Using fs1 As New FileStream(file1, FileMode.Open, FileAccess.Read)
+
+                    Using fs2 As New FileStream(file2, FileMode.Open, FileAccess.Read)
+
+                        b1 = fs1.ReadByte()
+                        b2 = fs2.ReadByte()
+
+                        While b1 >= 0 AndAlso b2 >= 0
+
+                            If b1 <> b2 Then
+                                result = False
+                                Exit While
+                            End If
+
+                            result = True
+
+                            b1 = fs1.ReadByte()
+                            b2 = fs2.ReadByte()
+
+                        End While
+
+                    End Using
+
+                End Using
+
+            End If
+
+        End With
+
+        Return result
+
+    End Function
+
+    Public Function BytesEqual(ByVal first As Byte(), ByVal second As Byte()) As Boolean
+
+        Try
+
+            If first Is second Then
+                Return True
+            End If
+
+            If first Is Nothing OrElse second Is Nothing Then
+                Return False
+            End If
+
+            If first.Length <> second.Length Then
+                Return False
+            End If
+
+            For i As Integer = 0 To first.Length - 1
+                If first(i) <> second(i) Then
+                    Return False
+                End If
+            Next
+
+            Return True
+
+        Catch ex As Exception
+
+            Return False
+
+        End Try
+
+    End Function
+
+    Public Function SortTable(ByVal table As DataTable, ByVal column As String, ByVal direction As String) As DataTable
+
+        table.DefaultView.Sort = System.Convert.ToString(column + System.Convert.ToString(ResourceStrings.DecodeString(-1519611129))) + direction
+
+        table = table.DefaultView.ToTable()
+
+        Return table
+
+    End Function
+
+    Private Function SerializeDataSet(ByVal data_set_import As DataSet) As Byte()
+
+        Dim Data() As Byte = Nothing
+
+        Using mStream As New MemoryStream
+
+            Dim binFormatter As New BinaryFormatter()
+            data_set_import.RemotingFormat = System.Data.SerializationFormat.Binary
+
+            binFormatter.Serialize(mStream, data_set_import)
+
+            Data = mStream.ToArray
+
+        End Using
+
+        Return Data
+
+    End Function
+
+    Public Sub SaveDataSet(ByVal data_set_import As DataSet, ByVal path As String)
+
+        File.WriteAllBytes(path, SerializeDataSet(data_set_import))
+
+    End Sub
+
+    Public Function LoadDataSet(ByVal filePath As String) As DataSet
+
+        Try
+
+            Dim bnFormt As BinaryFormatter
+            Dim buffer As Object
+
+            Dim fs As New FileStream(filePath, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+
+            Dim ms As New MemoryStream
+
+            ms.SetLength(fs.Length)
+
+            fs.Read(ms.GetBuffer, 0, CInt(Fix(fs.Length)))
+
+            fs.Close()
+
+            bnFormt = New BinaryFormatter
+
+            buffer = bnFormt.Deserialize(ms)
+
+            Return CType(buffer, DataSet)
+
+        Catch ex As Exception
+
+            Throw ex
+
+        End Try
+
+    End Function
+
+    Public Function FindRowIndex(ByVal table As DataTable, ByVal srchColu As String, ByVal srchTerm As String) As Integer
+
+        Dim i_Row As Integer
+
+        Try
+            'search the row index by the term we search
+            For i_Row = 0 To table.Rows.Count - 1
+                If String.Compare(table.Rows(i_Row)(srchColu).ToString(), srchTerm, True) = 0 Then
+                    Return i_Row
+                End If
+            Next
+            Return -1
+        Catch ex As Exception
+            Return -1
+        End Try
+    End Function
+
+    Public Function VerifySignature(ByVal Data As String, ByVal SignedKey As String) As Boolean
+
+        Try
+
+            Dim byteConver As New System.Text.ASCIIEncoding()
+            Dim OriginalData As Byte() = byteConver.GetBytes(Data)
+            Dim PBKeyParams As RSAParameters
+            Dim PBKey As RSACryptoServiceProvider
+            Dim signedBytes As Byte() = Convert.FromBase64String(SignedKey)
+            PBKey = New RSACryptoServiceProvider()
+            PBKey.FromXmlString(ResourceStrings.DecodeString(-1519585148))
+            PBKeyParams = PBKey.ExportParameters(False)
+            PBKey.ImportParameters(PBKeyParams)
+
+            Return PBKey.VerifyData(OriginalData, CryptoConfig.MapNameToOID(ResourceStrings.DecodeString(-1519583710)), signedBytes)
+
+        Catch exception_obj As CryptographicException
+            Console.WriteLine(exception_obj.Message)
+            Return False
+        End Try
+    End Function
+
+    Public Function FontToString(ByVal font_object As Font) As String
+
+        Try
+
+            Dim fontinfo As FontConverter = New FontConverter()
+
+            Dim strList As String = fontinfo.ConvertToString(font_object)
+
+            Return strList
+
+        Catch ex As Exception
+
+            Return ResourceStrings.DecodeString(-1519583663)
+
+        End Try
+
+    End Function
+
+    Public Function StringToFont(ByVal string_al As String) As Font
+
+        Try
+
+            Dim fontinfo As FontConverter = New FontConverter()
+            Dim fontNew As Font = TryCast(fontinfo.ConvertFromString(string_al), Font)
+
+            Return fontNew
+
+        Catch ex As Exception
+
+            Return New Font(ResourceStrings.DecodeString(-1519608572), 9.0F)
+        End Try
+
+    End Function
+
+    Public Function IsInternetAvailable() As Boolean
+
+        Try
+
+            Using my_cl As New System.Net.WebClient()
+
+                Using my_cl.OpenRead(ResourceStrings.DecodeString(-1519583679))
+                    Return True
+                End Using
+
+            End Using
+
+        Catch
+            Return False
+
+        End Try
+
+    End Function
+
+    Public Sub SetGroupForeColor(ByVal GroupBox_1 As GroupBox, ByVal ColorDlg As Color)
+
+        GroupBox_1.ForeColor = ColorDlg
+
+        Dim ctrlz As Control
+
+        For Each ctrlz In GroupBox_1.Controls
+
+            ctrlz.ForeColor = Color.Black
+        Next
+
+    End Sub
+
+End Module

@@ -1,0 +1,994 @@
+Imports System.Text
+Imports Microsoft.WindowsAPICodePack.Dialogs
+Imports Microsoft.WindowsAPICodePack.Taskbar
+
+''' <summary>
+''' Action window that works on the main form's grid and on AppHelpers.FileTable. Every action reads
+''' row 0 of the settings table, so that row must exist before any button is used.
+''' </summary>
+Public Class Frm_ActionCenter
+
+    Public Sub New()
+        ' This call is required by the designer.
+        InitializeComponent()
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    'Remove the rows that have no duplicate from the list
+    Private Sub RemoveNonDuplicateRows()
+        Dim GroupCount As Integer = 1
+        If Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount < 1 Then Exit Sub
+        ' A single row cannot have a duplicate, so it is removed outright.
+        If Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount = 1 Then
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(0)
+            Exit Sub
+        End If
+
+        ' Walks from the bottom up so RemoveAt only shifts rows already visited. GroupCount is the
+        ' length of the run of equal values ending at RowIndex. When the row above differs and
+        ' that run is 1, RowIndex has no partner and is removed. Rows must already be sorted so
+        ' that equal values sit next to each other. Example: A, A, B, C, C loses only B.
+        For RowIndex = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 To 0 Step -1
+            If RowIndex = 0 Then Exit For
+            If Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(RowIndex).Cells(Col_NotUniqueValues).Value <>
+                Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(RowIndex - 1).Cells(Col_NotUniqueValues).Value Then
+                If GroupCount = 1 Then Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(RowIndex)
+                GroupCount = 1
+            Else
+                GroupCount += 1
+            End If
+        Next
+        ' Row 0 is never the current row in the loop. GroupCount still being 1 here means row 1
+        ' differed from it, so row 0 stands alone.
+        If GroupCount = 1 Then Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(0)
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds ArchiveTable from FileTable as one row per distinct value with a count, then sorts
+    ''' it. Clearing first keeps counts from piling onto the previous run. Example: values x, y, x
+    ''' give x = 2 and y = 1.
+    ''' </summary>
+    Private Sub UpdateArchiveCounts()
+        Dim CellValue As String
+        Dim RowIndex As Integer = 0
+        CellValue = String.Empty
+        AppHelpers.ArchiveTable.Rows.Clear()
+        For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
+            CellValue = CStr(AppHelpers.FileTable.Rows(FileIdex)(ResourceStrings.DecodeString(-1519609449)))
+            ' The first row is added without a lookup because the table is empty.
+            If AppHelpers.ArchiveTable.Rows.Count < 1 Then
+                AppHelpers.ArchiveTable.Rows.Add(False, CellValue, 1)
+            Else
+                RowIndex = AppHelpers.FindRowIndex(AppHelpers.ArchiveTable, ResourceStrings.DecodeString(-1519609471), CellValue)
+                If RowIndex = -1 Then
+                    AppHelpers.ArchiveTable.Rows.Add(False, CellValue, 1)
+                Else
+                    AppHelpers.ArchiveTable.Rows(RowIndex)(ResourceStrings.DecodeString(-1519609421)) += 1
+                End If
+            End If
+        Next
+        AppHelpers.ArchiveTable = AppHelpers.SortTable(AppHelpers.ArchiveTable, ResourceStrings.DecodeString(-1519609471), ResourceStrings.DecodeString(-1519609431))
+    End Sub
+
+    ''' <summary>
+    ''' Same tally as UpdateArchiveCounts, done for HistoryTable.
+    ''' </summary>
+    Private Sub UpdateHistoryCounts()
+        Dim RowIndex As Integer = 0
+        Dim CellValue As String = String.Empty
+        AppHelpers.HistoryTable.Rows.Clear()
+        For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
+            CellValue = CStr(AppHelpers.FileTable.Rows(FileIdex)(ResourceStrings.DecodeString(-1519609389)))
+            If AppHelpers.HistoryTable.Rows.Count < 1 Then
+                AppHelpers.HistoryTable.Rows.Add(False, CellValue, 1)
+            Else
+                RowIndex = AppHelpers.FindRowIndex(AppHelpers.HistoryTable, ResourceStrings.DecodeString(-1519609389), CellValue)
+                If RowIndex = -1 Then
+                    AppHelpers.HistoryTable.Rows.Add(False, CellValue, 1)
+                Else
+                    AppHelpers.HistoryTable.Rows(RowIndex)(ResourceStrings.DecodeString(-1519609421)) += 1
+                End If
+            End If
+        Next
+        AppHelpers.HistoryTable = AppHelpers.SortTable(AppHelpers.HistoryTable, ResourceStrings.DecodeString(-1519609389), ResourceStrings.DecodeString(-1519609431))
+    End Sub
+
+    Public Sub DeleteEmptyFolders(ByVal Path As String)
+        ' Reads the saved setting, not the checkbox on this form. Callers test the checkbox
+        ' separately.
+        If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_DeleteEmptyFolders) = False Then Exit Sub
+
+        Dim SubFolderPaths() As String
+        Dim EachSubFolderPath As String
+        ' Retrieve the information of the folder you want to delete
+        Dim objFolder As IO.DirectoryInfo
+        ' objFolder is used only for the System attribute check. Exceptions from listing or
+        ' deleting are not caught here and reach the caller.
+        objFolder = My.Computer.FileSystem.GetDirectoryInfo(Path)
+
+        ' Loop through each subfolders to delete other empty folders
+        SubFolderPaths = IO.Directory.GetDirectories(Path)
+        ' Recurses into children first, so a folder holding only empty subfolders is itself empty
+        ' by the time it is checked. It is removed in the same pass.
+        For Each EachSubFolderPath In SubFolderPaths
+            DeleteEmptyFolders(EachSubFolderPath)
+        Next
+
+        ' Find out if the current folder is empty
+        If IO.Directory.GetFiles(Path).Length + IO.Directory.GetDirectories(Path).Length = 0 Then
+            ' If the value of the “Skip Deleting System Files” setting = false,
+            ' just delete each empty folder
+            If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = False Then
+                ' With the setting off, the System attribute is ignored.
+                IO.Directory.Delete(Path)
+                Exit Sub
+            End If
+
+            ' If not system folder, just delete it
+            If (objFolder.Attributes And IO.FileAttributes.System) <> IO.FileAttributes.System Then
+                IO.Directory.Delete(Path)
+            End If
+
+        End If
+    End Sub
+
+    Private Sub FileMove_Skip(ByVal DestinationFolder As String)
+        Dim DestinationPath As String
+        Dim NewBackupFileNamePath As String
+        Dim ExistFile As String
+        Dim FileObject As IO.FileInfo
+        Dim FilesCount As Integer = 0
+        Dim ActionSuccessCount As Integer = 0
+        Dim ActionFailedCount As Integer = 0
+        Dim DisCount As Integer = 0
+        Dim sbWriteLog As New System.Text.StringBuilder
+        Dim PcviousFile As String = String.Empty
+        Dim CurrentFolder As String = String.Empty
+        Dim DeleteFolderOnProgress As Boolean = False
+        Try
+            DestinationPath = DestinationFolder
+            ' Exit Sub inside the Try still runs the Finally. This exit and a No answer below both
+            ' append a log with zero counts.
+            If DestinationPath.Length < 2 Then Exit Sub
+
+            If Not IO.Directory.Exists(DestinationPath) Then
+                Select Case MsgBox(MsgBox_FolderDoesNotExist, vbYesNo + vbCritical + vbQuestion)
+                    Case vbNo : Exit Sub
+                End Select
+                Try
+                    IO.Directory.CreateDirectory(DestinationPath)
+                Catch ex As Exception
+                    MsgBox(MsgBox_UnableToCreatePath, MsgBoxStyle.Critical)
+                    BackupFolderBox.Focus()
+                    Exit Sub
+                End Try
+            End If
+
+            sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
+            ' Hidden while rows are removed. It is made visible again after the loop and in the
+            ' Catch.
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+
+            ' Unlicensed runs stop after ten successful moves. Licensed runs use the row count,
+            ' which the loop never exceeds.
+            If LicenseManager._isLicensed Then
+                FilesCount = AppHelpers.FileTable.Rows.Count
+            Else : FilesCount = 10
+            End If
+
+            For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
+                DestinationPath = DestinationFolder
+                DeleteFolderOnProgress = False
+
+                If AppHelpers.FileTable.Rows(FileIdex)(Col_SelecetedToDelete) = False Then Continue For
+
+                ExistFile = AppHelpers.FileTable.Rows(FileIdex)(Col_Full_Path).ToString
+                FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+
+                CurrentFolder = FileObject.DirectoryName
+                FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+
+                'check ignore system file
+                If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
+                    FileObject.Attributes = IO.FileAttributes.System Then
+                    Continue For
+                End If
+
+                ' Marks the first file seen from each new source folder, except on the last row,
+                ' for an empty-folder pass after its move.
+                If PcviousFile <> CurrentFolder And FileIdex <> AppHelpers.FileTable.Rows.Count - 1 Then
+                    DeleteFolderOnProgress = True
+                End If
+                PcviousFile = CurrentFolder
+                ' Counts files attempted, before the move. DisCount counts only the moves that
+                ' succeeded.
+                ActionSuccessCount += 1
+
+                If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
+                    CurrentFolder = FileObject.DirectoryName
+                    ' Drops the first three characters, the drive root, and rebuilds the rest
+                    ' under the backup folder. C:\Data\Dups gives Data\Dups, so the file lands in
+                    ' D:\Backup\Data\Dups. Assumes a three-character root such as C:\. A file at a
+                    ' drive root gives an empty part.
+                    CurrentFolder = Mid(CurrentFolder, 4, Len(CurrentFolder) - 3)
+                    DestinationPath &= "\" & CurrentFolder
+
+                    If Not IO.Directory.Exists(DestinationPath) Then IO.Directory.CreateDirectory(DestinationPath)
+                End If
+                NewBackupFileNamePath = DestinationPath & "\" & AppHelpers.FileTable.Rows(FileIdex)(Col_FileName).ToString
+
+                Try
+                    IO.File.Move(ExistFile, NewBackupFileNamePath)
+                    DisCount += 1
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                    AppHelpers.FileTable.Rows.RemoveAt(FileIdex)
+                    FilesCount -= 1
+                    If FilesCount <= 0 Then Exit For
+                Catch ex As Exception
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                    ActionFailedCount += 1
+                End Try
+
+                ' PcviousFile already holds this file's own source folder, so the pass runs on the
+                ' folder just moved out of.
+                If DeleteFolderOnProgress Then DeleteEmptyFolders(PcviousFile)
+
+            Next
+            'Remove non-duplicated
+            If RemoveNonDuplicatesCheck.Checked Then
+                AddNewExpressionCol(Col_NotUniqueValues)
+                AppHelpers.FileTable = GetOnlyDuplicatRecords_CompareCol(AppHelpers.FileTable)
+            End If
+
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+
+            If DisCount > 0 Then
+                If Not LicenseManager._isLicensed Then
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, Space_Heder_Log, DisCount, DisCount), MsgBoxStyle.Information)
+                    Frm_Register.ShowDialog()
+                Else : MsgBox(String.Format(MessageText.MsgActionSuccessAlertFree, DisCount), MsgBoxStyle.Information)
+                End If
+                ' Recalculate the counts
+                UpdateHistoryCounts()
+                UpdateArchiveCounts()
+                ' Return still runs the Finally, so the log is written on every path out of the
+                ' Try.
+                Return
+            Else : MsgBox(MessageText.MsgAlert_NoFileToMove, MsgBoxStyle.Exclamation)
+            End If
+
+        Catch Ex As Exception
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            MsgBox(Err.Description)
+
+        Finally
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
+
+            AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
+        End Try
+
+    End Sub
+    Private Sub FileMove_Remaining(ByVal DestinationFolder As String)
+        Dim DestinationPath As String
+        Dim NewBackupFileNamePath As String
+        Dim ExistFile As String
+        Dim FileObject As IO.FileInfo
+        Dim FilesCount As Integer = 0
+        Dim ActionSuccessCount As Integer = 0
+        Dim ActionFailedCount As Integer = 0
+        Dim DisCount As Integer = 0
+        Dim sbWriteLog As New System.Text.StringBuilder
+        Dim PcviousFile As String = String.Empty
+        Dim CurrentFolder As String = String.Empty
+        Dim DeleteFolderOnProgress As Boolean = False
+        Try
+            DestinationPath = DestinationFolder
+            If DestinationPath.Length < 2 Then Exit Sub
+
+            If Not IO.Directory.Exists(DestinationPath) Then
+                Select Case MsgBox(MsgBox_FolderDoesNotExist, vbYesNo + vbCritical + vbQuestion)
+                    Case vbNo : Exit Sub
+                End Select
+                Try
+                    IO.Directory.CreateDirectory(DestinationPath)
+                Catch ex As Exception
+                    MsgBox(MsgBox_UnableToCreatePath, MsgBoxStyle.Critical)
+                    BackupFolderBox.Focus()
+                    Exit Sub
+                End Try
+            End If
+
+            sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+
+            If LicenseManager._isLicensed Then
+                FilesCount = AppHelpers.FileTable.Rows.Count
+            Else : FilesCount = 10
+            End If
+
+            ActionProgressBar.Visible = True
+            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
+                DestinationPath = DestinationFolder
+                DeleteFolderOnProgress = False
+                ' Percent of rows passed, e.g. row 50 of 200 gives 25. The last index keeps it
+                ' below 100.
+                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+
+                ' EditedFormattedValue reflects a checkbox still in edit mode. Upper-casing makes
+                ' the comparison independent of case.
+                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    ExistFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+                    CurrentFolder = FileObject.DirectoryName
+                    FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+
+                    ' Exclude System Files
+                    If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
+                        (FileObject.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
+                        Continue For
+                    End If
+
+                    If PcviousFile <> CurrentFolder And FileIdex <> Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 Then
+                        DeleteFolderOnProgress = True
+                    End If
+                    PcviousFile = CurrentFolder
+                    ActionSuccessCount += 1
+
+                    If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
+                        CurrentFolder = FileObject.DirectoryName
+                        CurrentFolder = Mid(CurrentFolder, 4, Len(CurrentFolder) - 3)
+                        DestinationPath &= "\" & CurrentFolder
+
+                        If Not IO.Directory.Exists(DestinationPath) Then
+                            IO.Directory.CreateDirectory(DestinationPath)
+                        End If
+                    End If
+                    NewBackupFileNamePath = DestinationPath & "\" & Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value
+
+                    Try
+                        IO.File.Move(ExistFile, NewBackupFileNamePath)
+                        DisCount += 1
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                        ' Uses the grid row index on FileTable, so the grid must list FileTable
+                        ' rows in the same order.
+                        AppHelpers.FileTable.Rows.RemoveAt(FileIdex)
+                        FilesCount -= 1
+                        If FilesCount <= 0 Then Exit For
+                    Catch ex As Exception
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        ActionFailedCount += 1
+                    End Try
+                End If
+
+                If DeleteFolderOnProgress Then DeleteEmptyFolders(PcviousFile)
+            Next
+            'Remove non-duplicated
+            If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
+
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            ActionProgressBar.Visible = False
+
+            If DisCount > 0 Then
+                If Not LicenseManager._isLicensed Then
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, Space_Heder_Log, DisCount, DisCount), MsgBoxStyle.Information)
+                    Frm_Register.ShowDialog()
+                Else : MsgBox(String.Format(MessageText.MsgActionSuccessAlertFree, DisCount), MsgBoxStyle.Information)
+                End If
+                ' Recalculate the counts
+                UpdateHistoryCounts()
+                UpdateArchiveCounts()
+                Return
+            Else : MsgBox(MessageText.MsgAlert_NoFileToMove, MsgBoxStyle.Exclamation)
+            End If
+
+        Catch ex As Exception
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            MsgBox(Err.Description)
+        Finally
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
+            AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
+        End Try
+
+    End Sub
+    Private Sub FileCopy_Skip(ByVal DestinationFolder As String)
+
+        Dim strDestinationFolder As String
+        Dim strSourceFileName As String
+        Dim strTempDestinationFolder As String
+        Dim FileObject As IO.FileInfo
+        Dim CopiedCount As Integer = 0
+        Dim ActionSuccessCount As Integer = 0
+        Dim ActionFailedCount As Integer = 0
+
+        Dim sbWriteLog As New System.Text.StringBuilder
+        Dim PcviousFile As String = String.Empty
+        Try
+            strDestinationFolder = DestinationFolder
+
+            If Not IO.Directory.Exists(strDestinationFolder) Then
+                Select Case MsgBox(MsgBox_FolderDoesNotExist, vbYesNo + vbCritical + vbQuestion)
+                    Case vbNo : Exit Sub
+                End Select
+                Try
+                    IO.Directory.CreateDirectory(strDestinationFolder)
+                Catch ex As Exception
+                    MsgBox(MsgBox_UnableToCreatePath, MsgBoxStyle.Critical)
+                    BackupFolderBox.Focus()
+                    Exit Sub
+                End Try
+            End If
+
+            For FileIdex = 0 To (AppHelpers.FileTable.Rows.Count - 1)
+
+                strDestinationFolder = DestinationFolder
+                If AppHelpers.FileTable.Rows(FileIdex)(Col_SelecetedToDelete) = False Then Continue For
+
+                strSourceFileName = AppHelpers.FileTable.Rows(FileIdex)(Col_Full_Path).ToString
+                ' CopiedCount counts selected files. ActionSuccessCount counts the copies that
+                ' succeeded.
+                CopiedCount += 1
+                If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
+                    FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
+                    PcviousFile = FileObject.DirectoryName
+                    PcviousFile = Mid(PcviousFile, 4, Len(PcviousFile) - 3)
+                    strDestinationFolder &= "\" & PcviousFile
+                    If Not IO.Directory.Exists(strDestinationFolder) Then
+                        IO.Directory.CreateDirectory(strDestinationFolder)
+                    End If
+
+                End If
+                strTempDestinationFolder = strDestinationFolder & "\" & AppHelpers.FileTable.Rows(FileIdex)(Col_FileName).ToString
+
+                Try
+                    ' Copies without overwrite. An existing file of that name throws, and the file
+                    ' is logged and counted as failed. Copies have no licence cap.
+                    IO.File.Copy(strSourceFileName, strTempDestinationFolder)
+                    ActionSuccessCount += 1
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+
+                Catch ex As Exception
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                    ActionFailedCount += 1
+
+                End Try
+
+            Next
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            If ActionSuccessCount + ActionFailedCount > 0 Then
+
+                If ActionFailedCount > 0 Then
+                    MsgBox(String.Format(MessageText.MsgFile_FailedToCopySucceedFiled_CountOfSkippedItem,
+                                         ActionSuccessCount, Space_Heder_Log, ActionFailedCount, Space_Heder_Log, Space_Heder_Log), MsgBoxStyle.Information)
+
+                Else : MsgBox(String.Format(MessageText.MsgFile_SucceedToCopyCountOfFiles, ActionSuccessCount), MsgBoxStyle.Information)
+                End If
+
+            Else : MsgBox(MessageText.MsgFile_NoFileCopied, MsgBoxStyle.Exclamation)
+            End If
+
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        Finally
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, CopiedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
+            AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
+        End Try
+
+    End Sub
+    Private Sub FileCopy_Remaining(ByVal DestinationFolder As String)
+
+        Dim strDestinationFolder As String
+        Dim strSourceFileName As String
+        Dim strTempDestinationFolder As String
+        Dim FileObject As IO.FileInfo
+        Dim CopiedCount As Integer = 0
+        Dim ActionSuccessCount As Integer = 0
+        Dim ActionFailedCount As Integer = 0
+
+        Dim sbWriteLog As New System.Text.StringBuilder
+        Dim PcviousFile As String = String.Empty
+        Try
+            strDestinationFolder = DestinationFolder
+
+            If Not IO.Directory.Exists(strDestinationFolder) Then
+                Select Case MsgBox(MsgBox_FolderDoesNotExist, _
+                            vbYesNo + vbCritical + vbQuestion)
+
+                    Case vbNo : Exit Sub
+                End Select
+                Try
+
+                    IO.Directory.CreateDirectory(strDestinationFolder)
+                Catch ex As Exception
+                    MsgBox(MsgBox_UnableToCreatePath, MsgBoxStyle.Critical)
+                    BackupFolderBox.Focus()
+                    Exit Sub
+
+                End Try
+            End If
+
+
+            ActionProgressBar.Visible = True
+            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
+
+                strDestinationFolder = DestinationFolder
+                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+
+                    strSourceFileName = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    CopiedCount += 1
+                    If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
+                        FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
+                        PcviousFile = FileObject.DirectoryName
+                        PcviousFile = Mid(PcviousFile, 4, Len(PcviousFile) - 3)
+                        strDestinationFolder &= "\" & PcviousFile
+                        If Not IO.Directory.Exists(strDestinationFolder) Then
+                            IO.Directory.CreateDirectory(strDestinationFolder)
+
+                        End If
+                    End If
+
+                    strTempDestinationFolder = strDestinationFolder & "\" & Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value
+                    Try
+                        IO.File.Copy(strSourceFileName, strTempDestinationFolder)
+                        ActionSuccessCount += 1
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+
+                    Catch ex As Exception
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        ActionFailedCount += 1
+                    End Try
+                End If
+
+            Next
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            ActionProgressBar.Visible = False
+            If ActionSuccessCount + ActionFailedCount > 0 Then
+
+                If ActionFailedCount > 0 Then
+                    MsgBox(String.Format(MessageText.MsgFile_FailedToCopySucceedFiled_CountOfSkippedItem,
+                                         ActionSuccessCount, Space_Heder_Log, ActionFailedCount, Space_Heder_Log, Space_Heder_Log), MsgBoxStyle.Information)
+
+                Else : MsgBox(String.Format(MessageText.MsgFile_SucceedToCopyCountOfFiles, ActionSuccessCount), MsgBoxStyle.Information)
+                End If
+            Else : MsgBox(MessageText.MsgFile_NoFileCopied, MsgBoxStyle.Exclamation)
+            End If
+
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        Finally
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, CopiedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
+            AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
+        End Try
+
+    End Sub
+    Private Sub FileChecker(ByVal CallID As Integer)
+        ' CallID 2 deletes permanently, 1 sends to the recycle bin, and 3 does nothing.
+        If CallID = 3 Then Exit Sub
+
+        Dim sbError As New System.Text.StringBuilder
+        Dim disComplete As Integer = 10
+        Dim strMsg As String = String.Empty
+        Dim ExistFullePath As String
+        Dim FilObje As IO.FileInfo
+        Dim PcviousFile As String = String.Empty
+        Dim CurrentFolder As String = String.Empty
+        Dim deletFiles_Count As Integer = 0
+        Dim ForExecption_Count As Integer = 0
+        Dim DeleteFolders_IfNotPreseved As Boolean = False
+        Dim TotalFiles_Count As Integer = 0
+
+        If CallID = 2 Then
+            strMsg = MessageText.MsgBox_DeletePermanently
+
+            sbError.Append(MessageText.Streaming_PeplesText_DeletePermanently & Space_Heder_Log)
+        Else
+            strMsg = MessageText.MsgBox_MoveToRecycleBin
+
+            sbError.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & Space_Heder_Log)
+        End If
+        ' This exit comes before the Try, so a No answer writes no log.
+        If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MessageText.MsgBoxTitle_Invalid) = MsgBoxResult.No Then Exit Sub
+
+
+        ' Unlicensed runs stop after ten deletions.
+        If LicenseManager._isLicensed Then
+            disComplete = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount
+        Else : disComplete = 10
+        End If
+        Try
+
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+            ActionProgressBar.Visible = True
+
+            ' Runs bottom-up so removing a grid row does not shift rows still to be visited.
+            For FileIdex = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 To 0 Step -1
+                ' Counts up as the index falls. With 200 rows, index 199 gives 0.5, shown as 0,
+                ' and index 0 gives 100.
+                ActionProgressBar.Value = 100 - (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+
+                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+
+                    ExistFullePath = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    FilObje = My.Computer.FileSystem.GetFileInfo(ExistFullePath)
+                    ' Counted before the system-file check, so skipped system files are included
+                    ' in the logged total.
+                    TotalFiles_Count += 1
+
+                    ' Skip system files when the setting asks for it
+                    If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
+                        (FilObje.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
+                        Continue For
+                    End If
+
+                    CurrentFolder = FilObje.DirectoryName
+                    If PcviousFile <> CurrentFolder And FileIdex <> Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 Then
+                        DeleteFolders_IfNotPreseved = True
+                    End If
+                    PcviousFile = CurrentFolder
+
+                    Try
+                        If CallID = 2 Then
+                            ' With OnlyErrorDialogs the shell shows its own error dialogs. A
+                            ' failure or a cancel there raises an exception, which is handled
+                            ' below as a failed delete.
+                            My.Computer.FileSystem.DeleteFile(ExistFullePath, FileIO.UIOption.OnlyErrorDialogs, _
+                                                              Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                        Else
+                            My.Computer.FileSystem.DeleteFile(ExistFullePath, FileIO.UIOption.OnlyErrorDialogs, _
+                                                              Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                        End If
+                        sbError.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFullePath, Space_Heder_Log))
+
+                        deletFiles_Count += 1
+                        ' The row is removed only after the file is gone, so failed deletes stay
+                        ' listed.
+                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(FileIdex)
+                        disComplete -= 1
+                        If disComplete <= 0 Then Exit For
+                    Catch ex As Exception
+                        ForExecption_Count += 1
+                        sbError.Append(String.Format(MessageText.MsgErr_DeletFile, ExistFullePath, Space_Heder_Log))
+                        sbError.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+
+                    End Try
+                    'Delete Empty Subfolders
+                    If DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
+                End If
+
+            Next
+
+            If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
+
+            ' Rebinds the grid to FileTable after the pass.
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.DataSource = AppHelpers.FileTable
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            ActionProgressBar.Visible = False
+
+            If deletFiles_Count > 0 Then
+                If Not LicenseManager._isLicensed Then
+                    ' The cap of ten is passed as the allowed count.
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_DeleteSuccess, Space_Heder_Log, deletFiles_Count, 10), MsgBoxStyle.Information)
+                    Frm_Register.ShowDialog()
+                    ' After an unlicensed run the tabs are disabled, so no further action can
+                    ' start from this window.
+                    MainTabControl.Enabled = False
+                Else : MsgBox(String.Format(MessageText.MsgDeleteSuccessAlertFree, deletFiles_Count), MsgBoxStyle.Information)
+
+                End If
+                ' Recalculate the counts
+                UpdateHistoryCounts()
+                UpdateArchiveCounts()
+            Else : MsgBox(MessageText.MsgAlert_DuplicatedFilesNotProperlyRemoved, MsgBoxStyle.Exclamation)
+
+            End If
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        Finally
+
+            sbError.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, TotalFiles_Count, Space_Heder_Log))
+            sbError.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, Space_Heder_Log))
+            sbError.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ForExecption_Count, Space_Heder_Log))
+
+            AppHelpers.AppendLog(MessageText.Common_Del_LogFilePath, sbError)
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Returns a new table holding only the rows whose expression-column value occurs more than
+    ''' once, each with a group number and its group size.
+    ''' </summary>
+    Public Function GetOnlyDuplicatRecords_CompareCol(ByVal dt As DataTable) As DataTable
+        Dim ResultTable As DataTable
+        Dim FilterExpr As String
+        Dim DistinctTable As DataTable
+        Dim FoundRows() As DataRow
+        Dim RowIndex As Long
+        Dim GroupNumber As Integer
+        Dim FirstGroup As Integer
+        Dim NewTable As DataTable
+        Dim Col As DataColumn
+        Dim Row As DataRow
+        Try
+            ' Takes the distinct values of the column that AddNewExpressionCol adds, so that
+            ' method must run first. Without the column, ToTable throws and the outer Catch
+            ' empties FileTable.
+            DistinctTable = dt.DefaultView.ToTable(True, ResourceStrings.DecodeString(-1519608063))
+            RowIndex = 0
+            FirstGroup = 1
+            NewTable = New DataTable
+            For Each Col In dt.Columns
+                NewTable.Columns.Add(Col.ColumnName.ToString, Col.DataType)
+            Next
+            FilterExpr = String.Empty
+            GroupNumber = 0
+            For RowIndex = 0 To DistinctTable.Rows.Count - 1
+                ' Single quotes in the value are doubled so the filter stays a valid string
+                ' literal, e.g. O'Neil becomes O''Neil.
+                FilterExpr = ResourceStrings.DecodeString(-1519608003) &
+                    DistinctTable.Rows(CInt(RowIndex))(ResourceStrings.DecodeString(-1519608063)).ToString.Replace("'", "''") &
+                    ResourceStrings.DecodeString(-1519607979)
+                ' A failure for one value drops only that group, and the loop goes on.
+                Try
+                    FoundRows = dt.Select(FilterExpr)
+                    ' Only values with two or more rows are kept. GroupNumber numbers the kept
+                    ' groups 1, 2, 3 in distinct-value order, so groups are renumbered after rows
+                    ' are removed.
+                    If dt IsNot Nothing AndAlso FoundRows.Length > 1 Then
+                        GroupNumber += 1
+                        For Each Row In FoundRows
+                            ' Values are added by position, so their order must match dt's column
+                            ' order, which NewTable copies. The last value is the size of the
+                            ' group.
+                            NewTable.Rows.Add(Row(Col_SelecetedToDelete),
+                                              GroupNumber,
+                                              Row(ResourceStrings.DecodeString(-1519607971)),
+                                              Row(Col_Full_Path),
+                                              Row(ResourceStrings.DecodeString(-1519607998)),
+                                              Row(ResourceStrings.DecodeString(-1519607948)),
+                                              Row(Col_FileName),
+                                              Row(ResourceStrings.DecodeString(-1519609449)),
+                                              Row(ResourceStrings.DecodeString(-1519607964)),
+                                              Row(Col_SuffixCol),
+                                              Row(Col_FileName_With_Prefix_Suffix),
+                                              Row(ResourceStrings.DecodeString(-1519607899)),
+                                              Row(ResourceStrings.DecodeString(-1519609389)),
+                                              Row(ResourceStrings.DecodeString(-1519607843)),
+                                              Row(ResourceStrings.DecodeString(-1519607870)),
+                                              Row(ResourceStrings.DecodeString(-1519607818)),
+                                              Row(ResourceStrings.DecodeString(-1519607835)),
+                                              Row(ResourceStrings.DecodeString(-1519607831)),
+                                              Row(ResourceStrings.DecodeString(-1519608296)),
+                                              Row(ResourceStrings.DecodeString(-1519608310)),
+                                              Row(ResourceStrings.DecodeString(-1519608287)),
+                                              Row(ResourceStrings.DecodeString(-1519608234)),
+                                              Row(ResourceStrings.DecodeString(-1519608252)),
+                                              FoundRows.Length)
+                        Next
+                    End If
+                Catch ex As Exception
+                End Try
+            Next
+            DistinctTable.Dispose()
+            ResultTable = NewTable
+        Catch ex As Exception
+            ' On any other failure FileTable itself is cleared and returned, so the grid ends up
+            ' empty rather than partly filtered.
+            AppHelpers.FileTable.Clear()
+            ResultTable = AppHelpers.FileTable
+        End Try
+        Return ResultTable
+    End Function
+
+    Public Sub AddNewExpressionCol(ByVal Expr As String)
+        Try
+            ' Removes the first column whose name starts with the expression column's name before
+            ' adding it again, so repeated calls do not collide on the name. Exit For is needed
+            ' because the collection cannot change while For Each walks it.
+            For Each Col As DataColumn In AppHelpers.FileTable.Columns
+                If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
+                    AppHelpers.FileTable.Columns.Remove(Col.ColumnName)
+                    Exit For
+                End If
+            Next
+            ' A computed column: DataColumn.Expression derives its value from Expr for every row.
+            ' Errors such as an invalid expression are swallowed and may leave the column absent.
+            AppHelpers.FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608063), GetType(String), Expr)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    'Rename the selected files with the prefix and suffix
+    Private Sub RenameSelectedFiles()
+        Dim ActionFailedCount As Integer = 0
+        Dim RenamedFile As String
+        Dim ExistFile As String
+        Dim ActionSuccessCount As Integer = 0
+        Dim sbWriteLog As New System.Text.StringBuilder
+        Dim PathFile As String = String.Empty
+        Dim FileObject As IO.FileInfo
+        Dim SelectedCount As Integer = 0
+        Try
+            ' Prefix and suffix come from the values loaded in loadSettnigs, not from the text
+            ' boxes. Only both being empty stops the rename.
+            If Len(AppConstants._configFolderName & AppConstants._dailyLogPrefix) < 1 Then
+                MsgBox(MessageText.MsgBox_EnterPrefixOrSuffix, MsgBoxStyle.Information)
+                Exit Sub
+            End If
+
+            ActionProgressBar.Visible = True
+            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
+                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+
+                ' A row whose check cell holds DBNull is skipped before its formatted value is
+                ' read.
+                If Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
+                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    SelectedCount += 1
+                    ExistFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    RenamedFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value
+                    FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+                    PathFile = FileObject.DirectoryName
+                    FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
+
+                    ' Exclude System Files
+                    If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
+                        (FileObject.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
+                        Continue For
+                    End If
+
+                    ' The new name is the prefix, separator, name, separator and suffix, then the
+                    ' value of Col_SuffixCol. RenameFile takes a name only, so the file stays in
+                    ' the same folder.
+                    RenamedFile = AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix &
+                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SuffixCol).Value
+                    Try
+                        My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
+
+                        ActionSuccessCount += 1
+
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessRenameFile, ExistFile, RenamedFile, Space_Heder_Log))
+                    Catch ex As Exception
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedRenameFile, ExistFile, RenamedFile, Space_Heder_Log))
+                        ActionFailedCount += 1
+                    End Try
+
+                    ' The full path is rebuilt from the folder read before renaming.
+                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
+
+                    'Adjust the new name
+                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value =
+                        AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
+                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value &
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
+
+                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value =
+                        AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
+                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value &
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
+
+                    ' Tints the row so renamed rows stand out.
+                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).DefaultCellStyle.BackColor = Color.MistyRose
+                End If
+            Next
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            ActionProgressBar.Visible = False
+
+            If ActionSuccessCount > 0 Then
+                MsgBox(MessageText.MsgFile_Move_SucceedToMoveCountOfFiles &
+                       ActionSuccessCount & MessageText.MsgFile_Move_UnSelectedFileWasNotMoved, MsgBoxStyle.Information)
+            Else : MsgBox(MessageText.MsgFile_Move_NoFileMoved, MsgBoxStyle.Exclamation)
+            End If
+
+        Catch ex As Exception
+            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        Finally
+
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSelectedItem, SelectedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfRenamed, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedRename, ActionFailedCount, Space_Heder_Log))
+            AppHelpers.AppendLog(MessageText.Common_MoveFilesLogFilePath, sbWriteLog)
+
+        End Try
+
+    End Sub
+
+    Private Sub Btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton2.Click
+        Me.Close()
+        ' Dispose follows Close because a form shown with ShowDialog is only hidden by Close.
+        Me.Dispose()
+    End Sub
+
+    Private Sub Btn_OK_Delete_Click(sender As Object, e As EventArgs) Handles DeleteOkButton.Click
+        If PermanentDeleteRadio.Checked = True Then
+            ' 2 deletes permanently and 1 uses the recycle bin; see FileChecker.
+            FileChecker(2)
+        Else
+            FileChecker(1)
+        End If
+    End Sub
+
+    Private Sub Btn_RenameFiles_Click(sender As Object, e As EventArgs) Handles RenameFilesButton.Click
+        RenameSelectedFiles()
+    End Sub
+
+    Private Sub Frm_AC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        loadSettnigs()
+        FilesInfoLabel.Text = MsgFileCounter_Prefix & Frm_MainForm.TxBox_TotalFiles_TotalGroups.Text & MsgFileCounter_And &
+            Frm_MainForm.TxBox_Dupllicated_TotalGroups.Text & ResourceStrings.DecodeString(-1519608132)
+    End Sub
+
+    Private Sub loadSettnigs()
+        ' A failure reading any setting stops the rest. Later controls keep their designer
+        ' defaults, such as the recycle bin option.
+        Try
+            DeleteEmptyFoldersCheck.Checked = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_DeleteEmptyFolders)
+
+            ' True selects the recycle bin and false selects permanent delete.
+            If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_EnableRadomFileDelete) = True Then
+                RecycleBinRadio.Checked = True
+            Else : PermanentDeleteRadio.Checked = True
+            End If
+
+            MaintainFolderStructureCheck.Checked = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur)
+            AppConstants._configFolderName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenamePrefix)
+            PrefixBox.Text = AppConstants._configFolderName
+            AppConstants._dailyLogPrefix = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenameSuffix)
+            SuffixBox2.Text = AppConstants._dailyLogPrefix
+            AppConstants._configFileName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_BackupDestinationFolder)
+            BackupFolderBox.Text = AppConstants._configFileName
+        Catch ex As Exception : End Try
+    End Sub
+
+    Private Sub Btn_Move_Click(sender As Object, e As EventArgs) Handles MoveButton2.Click
+        ' Uses the text box path as typed, not the saved setting.
+        FileMove_Remaining(BackupFolderBox.Text)
+    End Sub
+
+    Private Sub Btn_Copy_Click(sender As Object, e As EventArgs) Handles CopyButton2.Click
+        FileCopy_Remaining(BackupFolderBox.Text)
+    End Sub
+
+    Private Sub Btn_Browes_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
+        ' Create a new dialog, set the folder browsing ability
+        If TaskbarManager.IsPlatformSupported Then
+            Using dialogWinOpen As New CommonOpenFileDialog
+                dialogWinOpen.IsFolderPicker = True
+                dialogWinOpen.Multiselect = False
+                ' Only existing folders are accepted. Cancelling keeps the current text.
+                dialogWinOpen.EnsurePathExists = True
+                dialogWinOpen.InitialDirectory = BackupFolderBox.Text
+                If dialogWinOpen.ShowDialog() = CommonFileDialogResult.Ok Then
+                    BackupFolderBox.Text = dialogWinOpen.FileName
+                End If
+            End Using
+        Else
+            Using fd As New FolderBrowserDialog
+                fd.SelectedPath = BackupFolderBox.Text
+
+                If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    BackupFolderBox.Text = fd.SelectedPath
+                End If
+            End Using
+        End If
+    End Sub
+End Class

@@ -1,0 +1,463 @@
+Imports System.IO
+
+Partial Public Class Frm_AppSettings
+    Inherits System.Windows.Forms.Form
+
+    'Colors and fonts
+
+    ''' <summary>
+    ''' Colours the group box that matches the checked scan-type radio button. If none of the three
+    ''' is checked, the colours stay as they were.
+    ''' </summary>
+    Private Sub ApplyTabHighlight()
+
+        If Rb_AllFilesScan.Checked Then
+
+            GroupBox8.BackColor = Color.AliceBlue
+            GroupBox10.BackColor = Color.White
+            GroupBox9.BackColor = Color.White
+        End If
+
+        If Rb_AudioFiles.Checked Then
+
+            GroupBox8.BackColor = Color.White
+            GroupBox10.BackColor = Color.AliceBlue
+            GroupBox9.BackColor = Color.White
+        End If
+
+        If Rb_ImageFiles.Checked Then
+
+            GroupBox8.BackColor = Color.White
+            GroupBox10.BackColor = Color.White
+            GroupBox9.BackColor = Color.AliceBlue
+        End If
+
+
+    End Sub
+
+    Private Sub OnOkClicked(ByVal sender As Object, ByVal e As EventArgs)
+        ' Saves only when the tracker reports a difference from the baseline taken at load. The
+        ' refresh flag is raised only after a real save.
+        If _settingsData.HasPendingChanges() Then
+            SaveSettingsToTable()
+            SearchSettings.PrRefreshUIsettings = True
+            Me.Close()
+        Else
+            Me.Close()
+        End If
+
+
+    End Sub
+
+    Private Sub OnExitClicked(ByVal sender As Object, ByVal e As EventArgs)
+
+        If _settingsData.HasPendingChanges() Then
+
+            ' Answering No leaves the form open with the edits intact.
+            If (MsgBox(MessageText.Lang_DiscardChangesConfirm, MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, MessageText.Lang_ConfirmationMSG) = MsgBoxResult.Yes) Then
+
+                Me.Close()
+            End If
+        Else
+            Me.Close()
+        End If
+
+
+    End Sub
+
+    Private Sub OnClearListClicked(ByVal sender As Object, ByVal e As EventArgs)
+
+        If MsgBox(MessageText.Lang_Setting_ClearListsMSG, MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MessageText.Lang_ClearListsTitle) = MsgBoxResult.Yes Then
+
+            ' Clears only the list box. The table the list was loaded from is not touched here.
+            ListBox1.Items.Clear()
+
+        End If
+    End Sub
+
+    Private Sub OnRemoveSelectedClicked(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' With nothing selected, no confirmation is shown. Remove(SelectedItem) takes out just the
+        ' first selected entry, even when several are selected.
+        If ListBox1.SelectedItems.Count < 1 Then
+            Exit Sub
+        End If
+
+        Try
+            If MsgBox(MessageText.Lang_ConfirmDeleteListItemMSG, MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MessageText.Lang_WarningText) = MsgBoxResult.Yes Then
+
+                ListBox1.Items.Remove(ListBox1.SelectedItem)
+                ListBox1.Refresh()
+
+            End If
+        Catch ex As Exception
+            Exit Sub
+        End Try
+
+    End Sub
+
+    Private Sub OnPresetTabChanged(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Reset-all applies every page's defaults, then falls through to the Select below, which
+        ' applies the current page's defaults a second time. Answering No exits before that
+        ' Select, so the current page is not reset either.
+        If Chk_ResetAllPages.Checked = True Then
+
+            If MsgBox(ResourceStrings.DecodeString(-1519611915), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then
+                Exit Sub
+            End If
+
+            ' Refills the list from AppConstants._specialFolderPaths, not from the saved table
+            ' that LoadSettingsFromTable reads.
+            LoadFileList()
+            ApplyPresetTwo()
+            ApplyPresetThree()
+            ApplyPresetOne()
+            ResetUiDefaults()
+            ApplyPresetFour()
+
+        End If
+
+
+        ' Matches on the TabPage Name, not its caption. A page whose Name matches no Case is
+        ' silently left unchanged, because there is no Case Else.
+        Dim PgName As String = MainTabControl.SelectedTab.Name
+
+        Select Case PgName
+
+            Case ResourceStrings.DecodeString(-1519612968)
+
+                LoadFileList()
+
+            Case ResourceStrings.DecodeString(-1519608442)
+
+                ApplyPresetTwo()
+                ApplyPresetThree()
+
+            Case ResourceStrings.DecodeString(-1519614509)
+
+                ApplyPresetOne()
+
+            Case ResourceStrings.DecodeString(-1519613560)
+
+                ResetUiDefaults()
+
+            Case ResourceStrings.DecodeString(-1519615602)
+
+                ApplyPresetFour()
+
+
+        End Select
+    End Sub
+
+    Private Sub ResetUiDefaults()
+
+        PrimaryColor = AppHelpers.NormalBackColor
+        SecondaryColor = AppHelpers.SelectedBackColor
+        PrimaryFont = AppHelpers.RegularFont
+        SecondaryFont = AppHelpers.StrikeoutFont
+
+        PrimaryForeColor = AppHelpers.TextColor
+        SecondaryForeColor = AppHelpers.DisabledColor
+
+        ' Marks the font and colour values as changed, separately from the control tracker.
+        UiChanged = True
+
+        ApplyFontsAndColors()
+        RefreshRowStyles()
+
+    End Sub
+
+    Private Sub ApplyPresetOne()
+
+        CheckBox4.Checked = True
+        CheckBox10.Checked = True
+        CheckBox9.Checked = True
+        CheckBox8.Checked = False
+
+    End Sub
+
+    Private Sub ApplyPresetTwo()
+
+        CheckBox1.Checked = True
+        CheckBox2.Checked = True
+        CheckBox3.Checked = True
+        CheckBox5.Checked = True
+        CheckBox6.Checked = True
+        CheckBox7.Checked = True
+
+    End Sub
+
+    Private Sub ApplyPresetThree()
+
+        CheckBox12.Checked = False
+        CheckBox18.Checked = True
+        CheckBox19.Checked = True
+        CheckBox14.Checked = False
+        CheckBox16.Checked = False
+        CheckBox15.Checked = True
+        CheckBox13.Checked = True
+
+    End Sub
+
+    Private Sub ApplyPresetFour()
+
+        Rb_AllFilesScan.Checked = True
+        CheckBox22.Checked = False
+        CheckBox20.Checked = True
+        CheckBox23.Checked = False
+        CheckBox21.Checked = False
+        CheckBox27.Checked = True
+        CheckBox26.Checked = False
+        CheckBox25.Checked = False
+        CheckBox24.Checked = False
+        RadioButton2.Checked = True
+        RadioButton1.Checked = False
+        Chk_ByAlbum.Checked = True
+        CheckBox28.Checked = False
+        Chk_ByArtist.Checked = True
+        Chk_MusicFileName.Checked = False
+
+        ' NumericUpDown.Value throws ArgumentOutOfRangeException if 85 is outside the control's
+        ' Minimum to Maximum range.
+        NumericUpDown1.Value = 85
+
+    End Sub
+
+    Private Sub LoadFileList()
+
+        Try
+
+            ' Cleared first so a repeated reset does not duplicate entries. If an exception occurs
+            ' partway through, the list is left partly filled and no error is shown.
+            ListBox1.Items.Clear()
+
+            For Each TypeX As String In AppConstants._specialFolderPaths
+                ' Empty entries are skipped.
+                If TypeX.Length > 0 Then
+                    ListBox1.Items.Add(TypeX.ToString)
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub OnHelpRequested(ByVal sender As Object, ByVal m As HelpEventArgs) Handles Me.HelpRequested
+
+        ' F1 on the form starts the process target returned by DecodeString. An exception from
+        ' Process.Start is not caught here.
+        Dim Pr As New Process
+        Pr.StartInfo.FileName = ResourceStrings.DecodeString(-1519612358)
+        Pr.Start()
+
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+
+        ' Loads values into the controls before the tracker is created. Otherwise every loaded
+        ' value would count as a pending change.
+        LoadSettingsFromTable()
+
+        For Each x As TabPage In MainTabControl.TabPages
+            x.BackColor = Color.White
+
+        Next
+
+        ' Cleared first so the four sample rows are never duplicated. The rows are added before
+        ' ApplyFontsAndColors, which ends with RefreshRowStyles. Reordering these steps would run
+        ' that call on an empty grid.
+        DataGridView1.Rows.Clear()
+        DataGridView1.Rows.Add(False, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612307), ResourceStrings.DecodeString(-1519612271))
+        DataGridView1.Rows.Add(True, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612283), ResourceStrings.DecodeString(-1519612271))
+        DataGridView1.Rows.Add(False, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612239), ResourceStrings.DecodeString(-1519612251))
+        DataGridView1.Rows.Add(True, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612247), ResourceStrings.DecodeString(-1519612251))
+
+        ApplyFontsAndColors()
+
+        ' The tracker is created and committed only after all loading and styling is done. This
+        ' makes the current control state the baseline that HasPendingChanges compares against.
+        ' Any control change made before this point is therefore not reported as a change.
+        _settingsData = New FormTracker(Me)
+        _settingsData.CommitChanges()
+        ApplyTabHighlight()
+
+        If AppHelpers.ShowAlerts Then
+
+            ' Index 1 is the second tab, so the form assumes at least two tab pages exist.
+            MainTabControl.SelectedIndex = 1
+
+        End If
+
+
+    End Sub
+
+    Private Sub ApplyFontsAndColors()
+        Label7.Font = PrimaryFont
+        Label7.ForeColor = PrimaryForeColor
+        Label6.Font = SecondaryFont
+        Label6.ForeColor = SecondaryForeColor
+        Button10.BackColor = PrimaryColor
+        Button11.BackColor = SecondaryColor
+
+
+        ' RefreshRowStyles runs after the label and button values above are set.
+        RefreshRowStyles()
+
+    End Sub
+
+    ''' <summary>
+    ''' Every value comes from row 0 of one table. The whole body sits in a single Try with an empty
+    ''' Catch. A missing table, an empty table, a DBNull or a failed conversion stops loading at
+    ''' that column. Every control after it keeps its designer value, and no message is shown.
+    ''' </summary>
+    Private Sub LoadSettingsFromTable()
+
+        Try
+
+            CheckBox12.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612195)))
+            CheckBox18.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612213)))
+            CheckBox19.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612189)))
+
+            CheckBox9.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612643)))
+            CheckBox8.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609347)))
+            CheckBox10.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608149)))
+
+            CheckBox2.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)))
+            CheckBox7.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612584)))
+
+            CheckBox13.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612558)))
+            CheckBox14.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612566)))
+            CheckBox16.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612536)))
+            CheckBox4.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609834)))
+            CheckBox15.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)))
+
+            CheckBox1.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)))
+            CheckBox6.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)))
+            CheckBox3.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612910)))
+            CheckBox5.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)))
+            CheckBox11.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609684)))
+
+
+            PrimaryFont = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
+            SecondaryFont = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
+
+            ' Color.FromArgb(Int32) reads alpha from the high byte. For example, -1 (&HFFFFFFFF)
+            ' is opaque white, while a stored 0 gives fully transparent black.
+            PrimaryColor = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612847))))
+            SecondaryColor = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612840))))
+
+            PrimaryForeColor = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861))))
+            SecondaryForeColor = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811))))
+
+            ' Assigning a value outside the control's Minimum to Maximum range throws. Through the
+            ' outer Catch, that abandons the rest of the load.
+            NumericUpDown1.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801)))
+
+            Num_Similar_FilesR.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612777)))
+
+            CheckBox22.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)))
+            CheckBox23.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)))
+            CheckBox20.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)))
+            CheckBox21.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)))
+
+            Chk_ByAlbum.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612686)))
+            CheckBox28.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612701)))
+            Chk_ByArtist.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602928)))
+            Chk_MusicFileName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602944)))
+
+            RadioButton2.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)))
+            RadioButton1.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602858)))
+
+            CheckBox27.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)))
+            CheckBox25.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602817)))
+            CheckBox26.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602838)))
+            CheckBox24.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)))
+
+            ' Only the stored values 1, 2 and 3 are handled. Any other value leaves the three
+            ' radio buttons as they were, and ApplyTabHighlight then changes nothing.
+            Select Case AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753))
+
+                Case 1
+
+                    Rb_AllFilesScan.Checked = True
+                    Rb_AudioFiles.Checked = False
+                    Rb_ImageFiles.Checked = False
+
+                Case 2
+
+                    Rb_AllFilesScan.Checked = False
+                    Rb_AudioFiles.Checked = True
+                    Rb_ImageFiles.Checked = False
+
+
+                Case 3
+
+                    Rb_AllFilesScan.Checked = False
+                    Rb_AudioFiles.Checked = False
+                    Rb_ImageFiles.Checked = True
+
+            End Select
+
+            CheckBox17.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)))
+
+            TextBox6.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)))
+
+            ' A missing file at this path is created empty. Dispose releases the handle that
+            ' File.Create leaves open. An empty path also fails File.Exists, then throws in
+            ' File.Create, and ends up in the Catch.
+            If File.Exists(TextBox6.Text) = False Then
+
+                Try
+                    File.Create(TextBox6.Text).Dispose()
+                Catch ex As Exception
+                    ' When the file cannot be created, the option is switched off and the path is
+                    ' cleared. This happens both in the control and in the in-memory table row, so
+                    ' the table is changed during load without OK being pressed.
+                    CheckBox17.Checked = False
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)) = False
+
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)) = String.Empty
+                    TextBox6.Text = String.Empty
+
+                End Try
+
+
+            End If
+
+            ' The AppConstants fields take the stored values as soon as the dialog loads, whether
+            ' or not the user later presses OK.
+            AppConstants._configFolderName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608117)))
+            TextBox5.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608117)))
+
+            AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608072)))
+            TextBox4.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608072)))
+
+            AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608087)))
+            TextBox3.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608087)))
+
+            'display items for search in box
+
+            ListBox1.Items.Clear()
+
+            ' Only the first column of each row in the locations table is shown, converted with
+            ' ToString.
+            For i As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
+                ListBox1.Items.Add(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(i).Item(0).ToString)
+            Next
+
+            ' These four boxes are enabled only when RadioButton2 is unchecked. This is evaluated
+            ' here at load only.
+            Chk_ByAlbum.Enabled = Not RadioButton2.Checked
+            Chk_ByArtist.Enabled = Not RadioButton2.Checked
+            CheckBox28.Enabled = Not RadioButton2.Checked
+            Chk_MusicFileName.Enabled = Not RadioButton2.Checked
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+End Class

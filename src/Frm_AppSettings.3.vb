@@ -1,0 +1,447 @@
+Partial Public Class Frm_AppSettings
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Writes every option into row 0 of the settings table, so that row must already exist. Any
+    ''' exception ends the whole save silently at the failing step, and the columns written before
+    ''' it keep their new values.
+    ''' </summary>
+    Private Sub SaveSettingsToTable()
+        Try
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612195)) = CheckBox12.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = CheckBox18.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = CheckBox19.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612643)) = CheckBox9.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = CheckBox8.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608149)) = CheckBox10.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612636)) = CheckBox2.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612584)) = CheckBox7.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = CheckBox13.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = CheckBox14.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612536)) = CheckBox16.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609834)) = CheckBox4.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = CheckBox15.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612475)) = CheckBox1.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612430)) = CheckBox6.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612910)) = CheckBox3.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612919)) = CheckBox5.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609684)) = CheckBox11.Checked
+            ' This value comes from AppHelpers, not from a control on this form.
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = CheckBox22.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = CheckBox23.Checked
+            ' This column is reset to False on every save, whatever its previous value.
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602689)) = False
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = CheckBox20.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = CheckBox21.Checked
+            ' These four are saved from Checked even while SetOptionsEnabled has them disabled.
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = GetByAlbumCheck.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = CheckBox28.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = GetByArtistCheck.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = CheckBox29.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = RadioButton2.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602858)) = RadioButton1.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602877)) = CheckBox27.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602817)) = CheckBox25.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602838)) = CheckBox26.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = CheckBox24.Checked
+
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = GetSimilarFilesNumeric.Value
+
+
+            ' Scan type code: 1 is all files, 2 is audio and 3 is image. Image is tested last, so
+            ' it wins if both radios report checked.
+            Dim n As Integer = 1
+            If GetAudioFilesRadio.Checked Then n = 2
+            If GetImageFilesRadio.Checked Then n = 3
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602753)) = n
+
+
+            If CheckBox27.Checked Then
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
+            End If
+
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = GetSimilarFilesNumeric.Value
+
+            ' Colours are stored as signed ARGB integers in text form. For example, opaque red is
+            ' &HFFFF0000, which is stored as "-65536".
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612847)) = PrimaryColor.ToArgb.ToString
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612840)) = SecondaryColor.ToArgb.ToString
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612889)) = AppHelpers.FontToString(PrimaryFont)
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612882)) = AppHelpers.FontToString(SecondaryFont)
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612861)) = PrimaryForeColor.ToArgb.ToString
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612811)) = SecondaryForeColor.ToArgb.ToString
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = CheckBox17.Checked
+
+            ' The log path is stored only if the file exists or can be created empty here. If
+            ' creation fails, the option written just above from CheckBox17 is overwritten with
+            ' False and the path is stored as empty.
+            If IO.File.Exists(TextBox6.Text) = False Then
+                Try
+                    IO.File.Create(TextBox6.Text).Close()
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = TextBox6.Text
+
+                Catch ex As Exception
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = False
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = String.Empty
+
+                    Exit Try
+                End Try
+            Else
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = TextBox6.Text
+            End If
+
+            ' The AppConstants fields are updated alongside the table, so code that reads them
+            ' sees the new values without reloading the table.
+            AppConstants._configFolderName = Me.TextBox5.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608117)) = Me.TextBox5.Text
+            AppConstants._dailyLogPrefix = Me.TextBox2.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608072)) = AppConstants._dailyLogPrefix
+
+            AppConstants._configFileName = Me.TextBox3.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608087)) = AppConstants._configFileName
+
+            ' The folder table is rebuilt from ListBox1 in display order. An empty list leaves it
+            ' with no rows. Each row gets the item text as its first value.
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Clear()
+            For i As Integer = 0 To Me.ListBox1.Items.Count - 1
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(Me.ListBox1.Items(i).ToString)
+            Next
+
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A folder is added only on OK. Cancel or any exception leaves the list unchanged.
+    ''' </summary>
+    Private Sub AddFolderToList(sender As System.Object, e As System.EventArgs)
+        Try
+
+            Dim fd As New System.Windows.Forms.FolderBrowserDialog
+
+            fd.RootFolder = System.Environment.SpecialFolder.Desktop
+            fd.SelectedPath = ResourceStrings.DecodeString(-1519602711)
+            fd.Description = MessageText.lf()
+
+            If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Me.ListBox1.Items.Add(fd.SelectedPath)
+
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub BrowseOutputFolder(sender As System.Object, e As System.EventArgs)
+
+        Dim FD As New FolderBrowserDialog
+        If FD.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            TextBox3.Text = FD.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A missing output folder is created only if the user says Yes. Answering No, or a failed
+    ''' create, clears the text box, so it never keeps a path to a folder that does not exist.
+    ''' </summary>
+    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs)
+        If Not IO.Directory.Exists(TextBox3.Text) Then
+            If MsgBox(MessageText.ja(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
+                Try
+                    IO.Directory.CreateDirectory(TextBox3.Text)
+                Catch ex As Exception
+                    TextBox3.Text = String.Empty
+
+                    Exit Try
+                End Try
+            Else
+                TextBox3.Text = String.Empty
+
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Backspace (character code 8) always passes so text can still be deleted. Any character found
+    ''' in _charBuffer is swallowed by setting Handled.
+    ''' </summary>
+    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+        Try
+            If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
+                Exit Sub
+            End If
+
+            For Each elem In AppConstants._charBuffer
+                If e.KeyChar = elem Then
+                    e.Handled = True
+                    Exit Try
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SuppressExcludedKeyPressAlt(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+        Try
+            If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
+                Exit Sub
+            End If
+
+            For Each elem In AppConstants._charBuffer
+                If e.KeyChar = elem Then
+                    e.Handled = True
+                    Exit Try
+                End If
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub BrowseSaveFile(sender As System.Object, e As System.EventArgs)
+        Dim FD As New System.Windows.Forms.SaveFileDialog
+        FD.Filter = MessageText.mh()
+        If FD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox6.Text = FD.FileName
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The file is created empty first so the shell has something to open. UseShellExecute opens it
+    ''' with the application associated with its extension.
+    ''' </summary>
+    Private Sub OpenSettingsFile(sender As System.Object, e As System.EventArgs)
+
+        Dim LogFilepath As String = TextBox6.Text
+        If IO.File.Exists(LogFilepath) = False Then IO.File.Create(LogFilepath).Close()
+
+        Try
+
+            Dim NextProc As New Diagnostics.ProcessStartInfo
+            With NextProc
+
+                .FileName = LogFilepath
+                .UseShellExecute = True
+
+            End With
+
+            Process.Start(NextProc)
+        Catch ex As Exception
+            ' Only a failure to launch reaches this message. The shell error text is shown,
+            ' followed by the stored suffix.
+            MsgBox(Err.Description & ResourceStrings.DecodeString(-1519608998), MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    Private Sub ChoosePrimaryFont(sender As System.Object, e As System.EventArgs)
+
+        Dim Fd As New FontDialog
+        Fd.ShowColor = True
+        Fd.Font = PrimaryFont
+        Fd.Color = PrimaryForeColor
+        ' Anything other than Cancel accepts the pick, including the colour, because ShowColor is
+        ' on.
+        If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+            PrimaryFont = Fd.Font
+            PrimaryForeColor = Fd.Color
+            Label7.Text = MessageText.gp()
+            Label7.Font = PrimaryFont
+            Label7.ForeColor = PrimaryForeColor
+            RefreshRowStyles()
+            UiChanged = True
+            ' The font and colour are held in fields, not in an input control, so the tracker is
+            ' flagged dirty by hand.
+            _settingsData.SetForceDirty(True)
+        End If
+    End Sub
+
+    Private Sub ChooseSecondaryFont(sender As System.Object, e As System.EventArgs)
+        Dim Fd As New FontDialog
+        Fd.ShowColor = True
+        Fd.Font = SecondaryFont
+        Fd.Color = SecondaryForeColor
+
+        If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+            SecondaryFont = Fd.Font
+            SecondaryForeColor = Fd.Color
+            Label6.Text = MessageText.gp()
+            Label6.Font = SecondaryFont
+            Label6.ForeColor = SecondaryForeColor
+            UiChanged = True
+            RefreshRowStyles()
+            _settingsData.SetForceDirty(True)
+        End If
+    End Sub
+
+    Private Sub ChoosePrimaryColor(sender As System.Object, e As System.EventArgs)
+
+        Dim fd As New ColorDialog
+        ' The button's back colour is the visible swatch of the current colour, so the dialog
+        ' starts from it and writes the pick back to it.
+        fd.Color = Button10.BackColor
+        If fd.ShowDialog <> DialogResult.Cancel Then
+            Button10.BackColor = fd.Color
+
+            PrimaryColor = fd.Color
+            UiChanged = True
+            RefreshRowStyles()
+            _settingsData.SetForceDirty(True)
+        End If
+    End Sub
+
+    Private Sub ChooseSecondaryColor(sender As System.Object, e As System.EventArgs)
+        Dim fd As New ColorDialog
+        fd.Color = Button11.BackColor
+        If fd.ShowDialog <> DialogResult.Cancel Then
+            Button11.BackColor = fd.Color
+            SecondaryColor = fd.Color
+            UiChanged = True
+            RefreshRowStyles()
+            _settingsData.SetForceDirty(True)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Bands the result grid. Row 0 gets PrimaryColor, and the colour flips each time the numeric
+    ''' group value differs from the previous row's, so rows of one group share a colour. For
+    ''' example, values 1,1,2,2,3 give Primary, Primary, Secondary, Secondary, Primary. On an empty
+    ''' grid Rows(0) throws, the Catch swallows it, and nothing is styled.
+    ''' </summary>
+    Private Sub RefreshRowStyles()
+        Try
+            Dim col As Color = PrimaryColor
+            DataGridView1.Rows(0).DefaultCellStyle.BackColor = col
+            DataGridView1.Rows(0).DefaultCellStyle.BackColor = col
+            For i = 0 To DataGridView1.Rows.Count - 1
+
+                ' The last row has no successor to compare with, so it only gets the font step
+                ' below.
+                If i < DataGridView1.Rows.Count - 1 Then
+
+                    ' Val returns 0 for text that does not start with a number, so such rows count
+                    ' as one group with value 0.
+                    Dim test1 As Double = Val(DataGridView1.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+                    Dim test2 As Double = Val(DataGridView1.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+
+                    If test1 <> test2 Then
+                        If col = PrimaryColor Then
+                            col = SecondaryColor
+                        Else
+                            col = PrimaryColor
+                        End If
+                    End If
+
+                    DataGridView1.Rows(i + 1).DefaultCellStyle.BackColor = col
+                End If
+
+                ' EditedFormattedValue also reflects an edit that has not been committed yet. Only
+                ' the cell text is upper-cased, so the match ignores the case of the cell.
+                Dim eeee As String = Convert.ToString(DataGridView1.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+
+                If UCase(eeee) = ResourceStrings.DecodeString(-1519608036) Then
+                    DataGridView1.Rows(i).DefaultCellStyle.Font = SecondaryFont
+                    DataGridView1.Rows(i).DefaultCellStyle.ForeColor = SecondaryForeColor
+
+                Else
+                    DataGridView1.Rows(i).DefaultCellStyle.Font = PrimaryFont
+                    DataGridView1.Rows(i).DefaultCellStyle.ForeColor = PrimaryForeColor
+                End If
+            Next
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub OnPlaceholderEvent(sender As System.Object, e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' The checked radio is drawn blue and an unchecked one black, then the tab highlight is
+    ''' reapplied to match.
+    ''' </summary>
+    Private Sub UpdatePrimaryCheckColor(sender As System.Object, e As System.EventArgs)
+        If GetAllFilesScanRadio.Checked Then
+            GetAllFilesScanRadio.ForeColor = Color.Blue
+        Else
+            GetAllFilesScanRadio.ForeColor = Color.Black
+        End If
+        ApplyTabHighlight()
+    End Sub
+
+    Private Sub UpdateSecondaryCheckColor(sender As System.Object, e As System.EventArgs)
+        If GetAudioFilesRadio.Checked Then
+            GetAudioFilesRadio.ForeColor = Color.Blue
+        Else
+            GetAudioFilesRadio.ForeColor = Color.Black
+        End If
+        ApplyTabHighlight()
+    End Sub
+
+    Private Sub UpdateTertiaryCheckColor(sender As System.Object, e As System.EventArgs)
+        If GetImageFilesRadio.Checked Then
+            GetImageFilesRadio.ForeColor = Color.Blue
+        Else
+            GetImageFilesRadio.ForeColor = Color.Black
+        End If
+        ApplyTabHighlight()
+    End Sub
+
+    ''' <summary>
+    ''' Checking RadioButton2 disables the album, artist and two related options. Otherwise they are
+    ''' enabled.
+    ''' </summary>
+    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs)
+        GetByAlbumCheck.Enabled = Not RadioButton2.Checked
+        GetByArtistCheck.Enabled = Not RadioButton2.Checked
+        CheckBox28.Enabled = Not RadioButton2.Checked
+        CheckBox29.Enabled = Not RadioButton2.Checked
+    End Sub
+
+    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs)
+        GetByAlbumCheck.Enabled = Not RadioButton2.Checked
+        GetByArtistCheck.Enabled = Not RadioButton2.Checked
+        CheckBox28.Enabled = Not RadioButton2.Checked
+        CheckBox29.Enabled = Not RadioButton2.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Only Yes commits. No and Cancel both leave without saving. With no pending changes, only an
+    ''' information message is shown.
+    ''' </summary>
+    Private Sub PromptSaveOnClose(sender As System.Object, e As System.EventArgs)
+        If _settingsData.HasPendingChanges() Then
+            If MessageBox.Show(ResourceStrings.DecodeString(-1519603181), ResourceStrings.DecodeString(-1519603154), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                _settingsData.CommitChanges()
+
+                MessageBox.Show(ResourceStrings.DecodeString(-1519603110), ResourceStrings.DecodeString(-1519603072), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        Else
+            MessageBox.Show(ResourceStrings.DecodeString(-1519603020), ResourceStrings.DecodeString(-1519602945), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+
+    End Sub
+#Region "ListEntry"
+    Partial Public NotInheritable Class ListEntry
+        Private _displayName As String
+
+        Private _tag As Object
+
+        ''' <summary>
+        ''' A ListBox without a DisplayMember shows ToString, so items appear by their display name.
+        ''' </summary>
+        Public Overrides Function ToString() As String
+            Return DisplayName
+        End Function
+
+    End Class
+#End Region
+
+End Class

@@ -1,0 +1,793 @@
+Imports Microsoft.VisualBasic.FileIO
+Imports Microsoft.WindowsAPICodePack.Shell
+Imports Microsoft.WindowsAPICodePack.Shell.PropertySystem
+Imports System.IO
+Imports System.Security.Cryptography
+Imports System.Drawing.Imaging
+Imports taglib = TagLib
+Imports Permissions
+
+Partial Public Class Frm_DupFinder
+    Inherits Form
+
+#Region "Find Duplicate Folders"
+
+    ''' <summary>
+    ''' Builds the folders to scan from the include folders, plus their subfolders when the setting
+    ''' is on. Folders matching the table are left out, and exclude folders and their subfolders are
+    ''' removed. Returns a one-column table, or Nothing on failure or cancel.
+    ''' </summary>
+    Public Function UniqueFolderList_NewVer(ByVal inList As String(),
+                                            ByVal exList As String(),
+                                            ByVal bgw As System.ComponentModel.BackgroundWorker) As DataTable
+        Try
+
+            Dim subFolderArray As New List(Of String)
+            Dim subFolderToRemoveArray As New List(Of String)
+            Dim FolderExistsInIncludeList As Boolean = False
+            Dim dtAskedList As New DataTable
+            dtAskedList.Columns.Add(ResourceStrings.DecodeString(-1519598497))
+
+            ' The loop starts at Length - 2, so the last element of inList is never read, and a
+            ' one-element list yields no folders. Walking backwards also reverses the order in
+            ' which folders reach subFolderArray.
+            For i As Integer = inList.Length - 2 To 0 Step -1
+                Dim vFolder As String = inList(i)
+                FolderExistsInIncludeList = False
+
+                For j As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
+
+                    ' This is a case-insensitive prefix match under AppHelpers.Culture. An entry
+                    ' "C:\Data" also skips "C:\Data\Old" and "C:\Database". One matching row is
+                    ' enough, so row order does not matter.
+                    If vFolder.StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
+                        FolderExistsInIncludeList = True
+                        Exit For
+                    End If
+                Next
+
+                ' When this setting is True, a folder is also skipped if its upper-cased path
+                ' contains the decoded text. Contains is case-sensitive, so that text can only
+                ' match if it is upper case.
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True AndAlso UCase(vFolder).Contains(ResourceStrings.DecodeString(-1519598514)) Then
+                    FolderExistsInIncludeList = True
+                End If
+
+                If Not FolderExistsInIncludeList Then
+
+                    subFolderArray.Add(vFolder)
+
+                End If
+
+            Next
+
+            ' A For bound is evaluated once, at loop start. Entries appended to subFolderArray
+            ' during the loop are therefore not walked by this loop.
+            For i As Integer = 0 To subFolderArray.Count - 1
+                Dim vFolder As String = subFolderArray(i)
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)) = True Then
+                    Try
+                        ' A True result ends the whole method with Nothing, which
+                        ' PrepareFolderScan treats as a cancelled scan. An exception on one folder
+                        ' is swallowed so the remaining folders are still read.
+                        If ReadAllSubFolders(vFolder, subFolderArray, bgw, False) = True Then
+                            Return Nothing
+                        End If
+                    Catch ex As Exception
+                    End Try
+                End If
+            Next
+
+            ' As with inList, the last element of exList is never read. Each exclude folder is
+            ' added before its subfolders, so the folder itself is removed even when subfolder
+            ' reading is off.
+            For i As Integer = 0 To exList.Length - 2 Step 1
+                Dim vFolder As String = exList(i)
+
+                subFolderToRemoveArray.Add(vFolder)
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)) = True Then
+                    Try
+                        If ReadAllSubFolders(vFolder, subFolderToRemoveArray, bgw, True) = True Then
+                            Return Nothing
+                        End If
+                    Catch ex As Exception
+                    End Try
+                End If
+            Next
+
+            ' Except returns distinct items and compares by exact, case-sensitive string equality,
+            ' unlike the prefix checks. Duplicate folders from overlapping include entries
+            ' collapse here.
+            Dim removeItems = subFolderArray.Except(subFolderToRemoveArray)
+
+            ' removeItems is a deferred query, so LongCount and each removeItems(i) run Except
+            ' again from the start. The table check is repeated because subfolders added by
+            ' ReadAllSubFolders were never tested against it.
+            For i As Long = 0 To removeItems.LongCount - 1
+
+                FolderExistsInIncludeList = False
+                For j As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
+
+                    If removeItems(i).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
+                        FolderExistsInIncludeList = True
+                        Exit For
+                    End If
+                Next
+
+                If Not FolderExistsInIncludeList Then
+                    dtAskedList.Rows.Add(removeItems(i))
+                End If
+            Next
+
+            ' ToTable with True keeps one row per distinct value of the column.
+            Return dtAskedList.DefaultView.ToTable(True, ResourceStrings.DecodeString(-1519598497))
+        Catch ex As Exception
+            ' Any failure returns Nothing, the same value as a cancel, so the caller cannot tell
+            ' the two apart.
+            Return Nothing
+        End Try
+    End Function
+
+#End Region
+
+#Region "Control Panel"
+
+    ''' <summary>
+    ''' Locks or unlocks the form around a scan. With newStatus False, browse and start are hidden
+    ''' and OpenFolderButton is shown; True does the reverse.
+    ''' </summary>
+    Private Sub SetControlsEnabled(ByVal newStatus As Boolean)
+
+        Try
+            Me.MainTabControl.Enabled = newStatus
+
+            Me.ResultTabControl.Enabled = newStatus
+            Me.ProgressPanel.Enabled = newStatus
+            Me.BrowseButton.Visible = newStatus
+
+            ' BrowseButton stays enabled in both states; only its visibility follows newStatus.
+            Me.BrowseButton.Enabled = True
+            Me.GetRadioAll.Enabled = newStatus
+
+            Me.GetRadioSelected.Enabled = newStatus
+            Me.StartScanButton.Visible = newStatus
+            Me.OpenFolderButton.Visible = Not newStatus
+
+            ' RefreshOptionControls runs last so it applies on top of these settings. Any error
+            ' here is ignored.
+            RefreshOptionControls()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Format Result Datatable"
+
+    Private Sub FillFirstResultTable(ByVal bindGrid As Boolean)
+        Try
+            AppHelpers.ArchiveTable.Rows.Clear()
+
+            ' Rows are grouped by GetHashValue, and each group becomes one summary row with its
+            ' key, an integer and a formatted size. The leading False leaves every group
+            ' unchecked.
+            Dim groups As IEnumerable(Of StateTriple(Of String, Integer, Long))
+            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetHashValue),
+                                                                 New Func(Of DataRow, DataRow)(AddressOf PassThroughRow),
+                                                                 New Func(Of String, IEnumerable(Of DataRow), Pair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateKeyGroup)) _
+                                                        .Select(New Func(Of Pair(Of String, IEnumerable(Of DataRow)), StateTriple(Of String, Integer, Long))(AddressOf SummarizeHashGroup))
+
+            For Each item As StateTriple(Of String, Integer, Long) In groups
+                AppHelpers.ArchiveTable.Rows.Add(False, item.GetFirst(), item.GetSecond(), AppHelpers.FormatFileSize(item.GetThird()))
+            Next
+
+            ' SortTable's result replaces AppHelpers.ArchiveTable, so grids bound to the old table
+            ' do not see the sorted rows until rebound. BindDetailGrid runs only when bindGrid is
+            ' True.
+            AppHelpers.ArchiveTable = AppHelpers.SortTable(AppHelpers.ArchiveTable, ResourceStrings.DecodeString(-1519609471), ResourceStrings.DecodeString(-1519609431))
+
+            If bindGrid Then
+                BindDetailGrid()
+            End If
+
+        Catch ex As Exception
+            ' Errors here are shown to the user; FillSecondResultTable swallows them instead.
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+
+    Private Sub FillSecondResultTable(ByVal bindGrid As Boolean)
+        Try
+            AppHelpers.HistoryTable.Rows.Clear()
+
+            Dim groups As IEnumerable(Of TupleTriple(Of String, Integer, Long))
+            ' This has the same shape as FillFirstResultTable, but rows are grouped by GetRowPath
+            ' into HistoryTable.
+            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetRowPath),
+                                                                 New Func(Of DataRow, DataRow)(AddressOf PassThroughDataRow),
+                                                                 New Func(Of String, IEnumerable(Of DataRow), EquatablePair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateTextGroup)) _
+                                                        .Select(New Func(Of EquatablePair(Of String, IEnumerable(Of DataRow)), TupleTriple(Of String, Integer, Long))(AddressOf SummarizeTextGroup))
+
+            For Each item As TupleTriple(Of String, Integer, Long) In groups
+                AppHelpers.HistoryTable.Rows.Add(False, item.GetFirst(), item.GetSecond(), AppHelpers.FormatFileSize(item.GetThird()))
+            Next
+
+            AppHelpers.HistoryTable = AppHelpers.SortTable(AppHelpers.HistoryTable, ResourceStrings.DecodeString(-1519609389), ResourceStrings.DecodeString(-1519609431))
+
+            If bindGrid Then
+                BindResultsGrid()
+            End If
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Collects the folder list, then reads every folder's files into FileTable. It sets e.Cancel
+    ''' and returns early on failure or cancel.
+    ''' </summary>
+    Private Sub PrepareFolderScan(ByVal e As System.ComponentModel.DoWorkEventArgs, ByVal fileMasks() As String)
+
+        Dim ReadyList As New DataTable
+        ' IsCanceled is reset here, so a cancel set before the scan starts is discarded.
+        IsCanceled = False
+        VProcessInProgress = True
+        '--------------Read All Allow FolderList  ---------------------------
+        _CurAction = ResourceStrings.DecodeString(-1519598469)
+        ' _CurAction is set before ReportProgress so the progress handler can show the new action
+        ' text.
+        ScanWorker.ReportProgress(666)
+
+        ReadyList = Me.UniqueFolderList_NewVer(AppHelpers.CategoryNames, AppHelpers.TagNames, ScanWorker)
+        ' Nothing from the folder list means a failure or a cancel while reading subfolders; both
+        ' end the scan with e.Cancel.
+        If ReadyList Is Nothing Or IsCanceled Then
+            e.Cancel = True
+            Return
+        End If
+
+        _CurDir = String.Empty
+        ScanWorker.ReportProgress(999)
+        '-----------------loop on every unique folder -------------------
+        AppHelpers.FileTable.Rows.Clear()
+        ' FileTable has just been cleared, after the folder list was built, so rows from an
+        ' earlier scan are gone before files are read.
+        _CurAction = ResourceStrings.DecodeString(-1519598435)
+        ScanWorker.ReportProgress(666)
+
+        Dim count_file As Integer
+        For R As Integer = 0 To ReadyList.Rows.Count - 1
+
+            Try
+                ' GetFiles without a pattern counts only top-level files and ignores fileMasks. A
+                ' folder that cannot be listed counts as 0. The count feeds the progress total
+                ' only.
+                count_file = IO.Directory.GetFiles(ReadyList.Rows(R).Item(0).ToString()).Count
+            Catch ex As Exception
+                count_file = 0
+            End Try
+
+            ' vv_TotalFiles is only added to here and is never reset in this method.
+            vv_TotalFiles += count_file
+            ScanWorker.ReportProgress(999)
+            ' In a single-line If, everything after Then belongs to it. So e.Cancel is set and the
+            ' method returns only when IsCanceled is True; otherwise the loop moves on to the next
+            ' folder.
+            ReadFolderFilesList(ReadyList.Rows(R).Item(0).ToString(), fileMasks, 1) : If IsCanceled Then e.Cancel = True : Return
+        Next
+
+        ' This counts the rows ReadFolderFilesList added, so it can be lower than vv_TotalFiles
+        ' when masks filter files out.
+        vv_TotalScannedFiles = AppHelpers.FileTable.Rows.Count
+
+        ReadyList.Dispose()
+
+        _CurDir = String.Empty
+
+        ScanWorker.ReportProgress(999)
+
+    End Sub
+
+#Region "Start Worker_DoWork"
+
+    ''' <summary>
+    ''' DoWork handler for file scans. It collects files, then runs the search chosen by
+    ''' vf_ScanType.
+    ''' </summary>
+    Private Sub RunFileScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+
+        Dim Mask_Query As New List(Of String)
+
+        ScanWorker.ReportProgress(555)
+
+        PrepareFolderScan(e, AppHelpers.FileSizeNames)
+
+        ScanWorker.ReportProgress(444)
+
+        ' A vf_ScanType value that matches no Case runs no search, and FileTable keeps every
+        ' collected row.
+        Select Case vf_ScanType
+
+            Case 1
+                _CurAction = ResourceStrings.DecodeString(-1519598416)
+                ScanWorker.ReportProgress(666)
+                Mask_Query.Add(ResourceStrings.DecodeString(-1519607971))
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607971))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Case 2 differs from case 3 only by passing False to FindDuplicateRows.
+            Case 2
+                _CurAction = ResourceStrings.DecodeString(-1519598376)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, False)
+
+            Case 3
+                _CurAction = ResourceStrings.DecodeString(-1519598366)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 4
+                _CurAction = ResourceStrings.DecodeString(-1519596739)
+                ScanWorker.ReportProgress(666)
+
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607922))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 5
+                _CurAction = ResourceStrings.DecodeString(-1519596731)
+                ScanWorker.ReportProgress(666)
+
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596694))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 6
+
+                _CurAction = ResourceStrings.DecodeString(-1519596624)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Cases 6 and 7 run identical steps, as do 10 and 11, and 14 and 15.
+            Case 7
+                _CurAction = ResourceStrings.DecodeString(-1519596624)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Case 8 only shows a message; FileTable is left unfiltered.
+            Case 8
+                MsgBox(ResourceStrings.DecodeString(-1519596565), MsgBoxStyle.Critical)
+
+            Case 9
+                _CurAction = ResourceStrings.DecodeString(-1519596985)
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596912))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 10
+                _CurAction = ResourceStrings.DecodeString(-1519596865)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 11
+                _CurAction = ResourceStrings.DecodeString(-1519596865)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 12
+
+                _CurAction = ResourceStrings.DecodeString(-1519597294)
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 13
+                _CurAction = ResourceStrings.DecodeString(-1519597200)
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597174))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 14
+
+                _CurAction = ResourceStrings.DecodeString(-1519597106)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 15
+                _CurAction = ResourceStrings.DecodeString(-1519597106)
+                ScanWorker.ReportProgress(666)
+                If CalcCrc() Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+        End Select
+
+        ' This is checked after the Select, so a cancel during any search skips the column
+        ' cleanup.
+        If IsCanceled Then e.Cancel = True : Exit Sub
+
+        '==================== Remove Mark of Groups that dosnt meet criteria================================================
+        For Each Col As DataColumn In AppHelpers.FileTable.Columns
+
+            ' Exit For is required here. Removing a column from Columns while For Each is walking
+            ' it breaks the enumeration, so only the first column whose name starts with this
+            ' prefix is removed.
+            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+        Next
+        '=================================================================================================================================================
+    End Sub
+
+    Private Sub RunMusicScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+
+        ScanWorker.ReportProgress(555)
+
+        PrepareFolderScan(e, AppHelpers.PageNames)
+
+        ScanWorker.ReportProgress(444)
+
+        ' Cases are not in numeric order; only the value of vm_ScanType decides the branch.
+        Select Case vm_ScanType
+
+            Case 1
+
+                _CurAction = MessageText.MusicSearchText1()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607870))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 4
+                _CurAction = MessageText.MusicSearchText4()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 2
+
+                _CurAction = MessageText.MusicSearchText2()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607835))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 8
+                _CurAction = MessageText.MusicSearchText8()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 3
+
+                _CurAction = MessageText.MusicSearchText3()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597501))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 5
+                _CurAction = MessageText.MusicSearchText5()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597467))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 6
+                _CurAction = MessageText.MusicSearchText6()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597410))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 7
+
+                _CurAction = MessageText.MusicSearchText7()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597389))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 9
+                _CurAction = MessageText.MusicSearchText9()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519597350))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 10
+                _CurAction = MessageText.MusicSearchText10()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595747))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 11
+                _CurAction = MessageText.MusicSearchText11()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595692))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Two expression columns are added, and both are in place before FindDuplicateRows
+            ' runs.
+            Case 12
+                _CurAction = MessageText.MusicSearchText12()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595619))
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 13
+                _CurAction = MessageText.MusicSearchText13()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595561))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 14
+                _CurAction = MessageText.MusicSearchText14()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596001))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 15
+                _CurAction = MessageText.MusicSearchText15()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595961))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Case 99 hashes audio with CalcMusicCrc and uses the same expression column as file
+            ' cases 2 and 3.
+            Case 99
+
+                _CurAction = MessageText.MusicHashSearchText()
+                ScanWorker.ReportProgress(666)
+                If CalcMusicCrc(ScanWorker) Then e.Cancel = True
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+        End Select
+
+        If IsCanceled Then e.Cancel = True : Exit Sub
+
+        '==================== Remove Mark of Groups that dosnt meet criteria================================================
+        For Each Col As DataColumn In AppHelpers.FileTable.Columns
+
+            ' Exit For is required because the column is removed from the collection being
+            ' enumerated. Only the first matching column goes.
+            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+        Next
+        '=================================================================================================================================================
+    End Sub
+
+    Private Sub RunImageScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+
+        ScanWorker.ReportProgress(555)
+
+        PrepareFolderScan(e, AppHelpers.SiteNames)
+
+        ScanWorker.ReportProgress(444)
+
+        ' Signature cases check IsCanceled right after GetImagesSignatur, so a cancel there skips
+        ' the later steps.
+        Select Case vi_ScanType
+
+            ' Case 1 runs GetDuplicateImageNew with no narrowing step before it.
+            Case 1
+
+                _CurAction = MessageText.SignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SimilarImageSearchText()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageNew(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 2
+                _CurAction = MessageText.AspectRatioCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.AspectRatioSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 4
+                _CurAction = MessageText.ResolutionCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.ResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            ' Case 8 compares file names one by one with FileNamesSimilarityRatio instead of an
+            ' expression column.
+            Case 8
+                _CurAction = ResourceStrings.DecodeString(-1519595843)
+
+                ScanWorker.ReportProgress(666)
+                AppHelpers.FileTable = GetDuplicateFileNameOneByOne(AppHelpers.FileTable, FileNamesSimilarityRatio, ScanWorker, ResourceStrings.DecodeString(-1519609612))
+
+            ' FileTable is narrowed by the expression column first, and the one-by-one comparison
+            ' runs after that. Cases 5, 7, 9, 11, 13 and 15 follow the same order.
+            Case 3
+
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureAspectRatioSearchText()
+
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 5
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 6
+
+                _CurAction = MessageText.AspectResolutionCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.AspectResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 7
+
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureAspectResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText2()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 9
+
+                _CurAction = MessageText.SignatureFileNameCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureFileNameSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519609612))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageFileNameCompareText()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 10
+                _CurAction = MessageText.SizeCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.SizeSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 11
+
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureSizeSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 12
+
+                _CurAction = MessageText.ResolutionCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.SameResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 13
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureSameResolutionSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText2()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+            Case 14
+                _CurAction = MessageText.AspectRatioOnlyCalcText()
+                ScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(ScanWorker)
+
+                _CurAction = MessageText.SameAspectRatioSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+            Case 15
+
+                _CurAction = MessageText.ImageSignatureCalcText()
+                ScanWorker.ReportProgress(666)
+                GetImagesSignatur(ScanWorker)
+                If IsCanceled Then e.Cancel = True : Exit Sub
+
+                _CurAction = MessageText.SignatureSameAspectRatioSearchText()
+                ScanWorker.ReportProgress(666)
+                AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
+                AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
+
+                _CurAction = MessageText.SimilarImageCompareText2()
+                ScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+
+        End Select
+
+        If IsCanceled Then e.Cancel = True : Exit Sub
+
+        '==================== Remove Mark of Groups that dosnt meet criteria================================================
+
+        For Each Col As DataColumn In AppHelpers.FileTable.Columns
+
+            ' Exit For is required because the column is removed from the collection being
+            ' enumerated. Only the first matching column goes.
+            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+
+        Next
+
+        '=================================================================================================================================================
+
+    End Sub
+
+#End Region
+
+End Class

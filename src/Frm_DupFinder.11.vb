@@ -1,0 +1,572 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Threading
+Imports System.Drawing.Drawing2D
+Imports Microsoft.WindowsAPICodePack.Taskbar
+Partial Public Class Frm_DupFinder
+    Inherits Form
+
+    Private Sub UpdateProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+        Try
+            ' Values up to 100 are percentages. Larger values are codes that switch UI state
+            ' instead of moving the bar.
+            If e.ProgressPercentage <= 100 Then
+                Me.GetFilterLabel().Text = "Please wait... Hashing " & _CurDir
+
+                ' The filter label above is refreshed on every report, but the taskbar and
+                ' progress bar are only touched when the percentage actually changes.
+                If VprogressValue = e.ProgressPercentage Then Exit Sub
+                VprogressValue = e.ProgressPercentage
+                If TaskbarManager.IsPlatformSupported Then
+                    TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Normal)
+                    TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100)
+                End If
+
+                GetProgressTracker().SetProgressNoAnimation(e.ProgressPercentage)
+            Else
+                ' 666 shows _CurAction, 999 and 888 refresh the summary (999 also shows _CurDir),
+                ' and 444 and 555 switch the tracker state and show or hide the hash and
+                ' chart-title labels. Any other code above 100 is ignored.
+                Select Case e.ProgressPercentage
+                    Case 666
+                        ElapsedLabel().Text = _CurAction
+                    Case 999
+                        RefreshSummaryLabels(False, False)
+                        GetFilterLabel().Text = _CurDir
+                    Case 888
+                        RefreshSummaryLabels(False, False)
+                    Case 444
+                        GetProgressTracker().SetState(2)
+                        HashLabel().Visible = True
+                        ChartTitleLabel().Visible = True
+                    Case 555
+                        GetProgressTracker().SetState(1)
+                        HashLabel().Visible = False
+                        ChartTitleLabel().Visible = False
+                End Select
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub OnWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        Try
+            ' The in-progress flag is cleared before anything else, so it is already false when
+            ' the cancel and error branches exit early.
+            VProcessInProgress = False
+
+            StatusLabel22().Text = String.Empty
+            HashLabel().Visible = False
+            ChartTitleLabel().Visible = False
+
+            SetControlsEnabled(True)
+            ProgressTimer().Stop()
+            ScanStopwatch.Stop()
+
+            ' Cancellation is checked before Error, so a cancelled run always takes this branch
+            ' and exits, whatever Error holds.
+            If e.Cancelled Then
+                FileTable.Rows.Clear()
+                If TaskbarManager.IsPlatformSupported Then
+                    TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Cancel, ImageResources.ProcessCanceled)
+                    TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress)
+                End If
+                ElapsedLabel().Text = "Canceled"
+                ElapsedLabel().ForeColor = Color.DarkOrange
+                SaveHtmlReport(ImageResources.ProcessCanceled)
+                RefreshChartWithLabels(True)
+                Exit Sub
+            End If
+
+            If e.Error IsNot Nothing Then
+                FileTable.Rows.Clear()
+                MsgBox(ImageResources.ErrorMessage, MsgBoxStyle.Critical)
+                If TaskbarManager.IsPlatformSupported Then
+                    TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Error48, "Error")
+                    TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Error)
+                End If
+                ElapsedLabel().Text = "Error"
+                ElapsedLabel().ForeColor = Color.Red
+                SaveHtmlReport(ResourceStrings.DecodeString(-1519596150))
+                RefreshChartWithLabels(True)
+                Exit Sub
+            End If
+
+            ElapsedLabel().Text = "Gathering Data...1/13"
+            ElapsedLabel().ForeColor = Color.Green
+            RefreshControl(ElapsedLabel())
+            Me.GetFilterLabel().Text = String.Empty
+            Me.GetProgressTracker().SetProgressNoAnimation(100)
+            If FileTable IsNot Nothing Then
+                ' Walks backwards because RemoveAt shifts every later row down one index, so a
+                ' forward loop would skip the row after each removal.
+                For q As Integer = FileTable.Rows.Count - 1 To 0 Step -1
+                    If FileTable.Rows.Item(q).Item(ResourceStrings.DecodeString(-1519609491)).ToString = "Key" Then FileTable.Rows.RemoveAt(q)
+                Next
+                UpdateSummary()
+            End If
+
+            ElapsedLabel().Text = "Gathering Data...2/13"
+            RefreshControl(ElapsedLabel())
+            ' The chart is refreshed here only in the mode where PageSize is 1.
+            If PageSize = 1 Then
+                RefreshChartWithLabels(False)
+            End If
+
+            ElapsedLabel().Text = "Gathering Data...3/13"
+            RefreshControl(ElapsedLabel())
+            If TaskbarManager.IsPlatformSupported Then
+                TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress)
+                TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Ok48, ImageResources.DoneText)
+            End If
+
+            ' Cleared only on the success path. The cancel and error branches exit before reaching
+            ' this line.
+            IsCanceled = False
+
+            ElapsedLabel().Text = "Gathering Data...4/13"
+            RefreshControl(ElapsedLabel())
+            ResetFilterSelection()
+
+            ElapsedLabel().Text = "Gathering Data...5/13"
+            RefreshControl(ElapsedLabel())
+            MarkOriginalByModified()
+            FillFirstResultTable(True)
+            FillSecondResultTable(True)
+
+            ElapsedLabel().Text = "Gathering Data...6/13"
+            RefreshControl(ElapsedLabel())
+            RecalculateSelection()
+
+            ElapsedLabel().Text = "Gathering Data...7/13"
+            RefreshControl(ElapsedLabel())
+            RefreshSummaryLabels(True, False)
+            SaveHtmlReport(ImageResources.ResultsReady)
+
+            ' A minimized window is brought back maximized so the finished results are visible.
+            If Me.WindowState = FormWindowState.Minimized Then
+                Me.WindowState = FormWindowState.Maximized
+            End If
+
+            ElapsedLabel().Text = "Displaying Results...11/13"
+            ElapsedLabel().ForeColor = Color.Green
+            RefreshControl(ElapsedLabel())
+
+        Catch ex As Exception
+            ' Any failure in the result steps is shown to the user with the error text. The steps
+            ' after the failing one are not run.
+            MsgBox(Err.Description & "!", MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub StartWorker(ByVal e As BackgroundWorker, ByVal n As Boolean)
+        Try
+            ' RunWorkerAsync throws if the worker is already running, so a busy worker is left
+            ' alone. The gate is still set below, which releases a waiting worker either way.
+            If Not e.IsBusy() Then
+                If Not n Then StatusLabel22().Text = "Searching files... please wait..."
+                e.RunWorkerAsync()
+            End If
+            _pauseGate.Set()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub ResetPauseGate()
+        ' Once reset, any thread waiting on the gate blocks until StartWorker or ConfirmCancelWork
+        ' sets it again.
+        _pauseGate.Reset()
+    End Sub
+
+    Private Sub ConfirmCancelWork(ByVal e As BackgroundWorker)
+        If e.IsBusy Then
+            If MsgBox("Cancel Process Operation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, ImageResources.AppTitle) = MsgBoxResult.No Then Exit Sub
+            ' IsBusy is checked again because the worker can finish while the modal question is
+            ' open, and CancelAsync needs a running worker.
+            If e.IsBusy Then
+                ElapsedLabel().Text = ImageResources.CancellingText
+                e.CancelAsync()
+                ' CancelAsync only raises a flag. Setting the gate also releases any thread
+                ' blocked on it.
+                _pauseGate.Set()
+            End If
+        End If
+    End Sub
+
+    Private Sub ApplyScanMode()
+        Try
+            Dim vstring As String = String.Empty
+            Dim myFont As New Drawing.Font("Segoe UI", 9, Drawing.FontStyle.Italic)
+            Dim myFontBold As New Drawing.Font("Segoe UI", 11, Drawing.FontStyle.Regular)
+            Dim vForeColor As Color = Color.MediumBlue
+
+            ' All three buttons are reset to the plain style first, so only the checked one ends
+            ' up bold.
+            ByDateRadio().Font = myFont
+            ByNameRadio().Font = myFont
+            ThirdModeRadio().Font = myFont
+
+            ByDateRadio().ForeColor = Color.DarkSlateGray
+            ByNameRadio().ForeColor = Color.DarkSlateGray
+            ThirdModeRadio().ForeColor = Color.DarkSlateGray
+
+            ByDateRadio().FlatAppearance.BorderSize = 1
+            ByNameRadio().FlatAppearance.BorderSize = 1
+            ThirdModeRadio().FlatAppearance.BorderSize = 1
+
+            ' Only this mode enables Start and the exclude box. The other two modes disable both.
+            If ByNameRadio().Checked Then
+                PageSize = 1
+                ' Builds a space-separated list of every Log value whose isLog is True. The list
+                ' ends with a trailing space.
+                For Each _row In AppDataSet.Tables("1logs").Rows
+                    If _row("isLog") = True Then vstring = vstring & _row("Log") & " "
+                Next
+                ExcludeTextBox().Text = vstring
+                ExcludeTextBox().Enabled = True
+
+                StartButton().Enabled = True
+
+                ByNameRadio().Font = myFontBold
+                ByNameRadio().ForeColor = vForeColor
+                ByNameRadio().FlatAppearance.BorderSize = 2
+            End If
+
+            If ByDateRadio().Checked Then
+                PageSize = 2
+                ExcludeTextBox().Text = UCase(_supportUrl)
+                ExcludeTextBox().Enabled = False
+                StartButton().Enabled = False
+
+                ByDateRadio().Font = myFontBold
+                ByDateRadio().ForeColor = vForeColor
+                ByDateRadio().FlatAppearance.BorderSize = 2
+            End If
+
+            If ThirdModeRadio().Checked Then
+                PageSize = 3
+                ExcludeTextBox().Text = UCase(_updateUrl)
+                ExcludeTextBox().Enabled = False
+                StartButton().Enabled = False
+
+                ThirdModeRadio().Font = myFontBold
+                ThirdModeRadio().ForeColor = vForeColor
+                ThirdModeRadio().FlatAppearance.BorderSize = 2
+            End If
+
+            ' While the form is loading, the mode is applied to the controls but not written back.
+            ' Otherwise the values set during load would overwrite the stored mode.
+            If IsLoading Then Exit Sub
+
+            ' Assumes the settings table has a row 0. Any failure here is swallowed by the empty
+            ' Catch.
+            AppDataSet.Tables("1showfilesasthumb").Rows(0).Item("val") = PageSize
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub ShowHelp(ByVal sender As Object, ByVal hlpevent As HelpEventArgs) Handles Me.HelpRequested
+        Try
+            Dim helpProcess As New Process()
+            helpProcess.StartInfo.FileName = ResourceStrings.DecodeString(-1519596313)
+            helpProcess.Start()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim args As String()
+        Try
+            ' Drawing of the four panels stays suspended until the settings are loaded, so
+            ' intermediate layouts are not painted.
+            DrawingSuspender.SuspendDrawing(GetMouseCanvas())
+            DrawingSuspender.SuspendDrawing(ResultsPanel())
+            DrawingSuspender.SuspendDrawing(OptionsPanel())
+            DrawingSuspender.SuspendDrawing(FilterPanel())
+            Me.ControlBox = False
+            Me.MinimizeBox = False
+            Me.MaximizeBox = False
+            Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+            ' A borderless form is limited to the screen's working area, minus one pixel in
+            ' height.
+            Me.MaximumSize = New Size(My.Computer.Screen.WorkingArea.Size.Width, My.Computer.Screen.WorkingArea.Size.Height - 1)
+            GetPieChartPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            ProgressLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            SaveButton().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            GetThumbCanvas().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            GetHashEngine().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            GetCancelButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            GetScanButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            GetSelectAllButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ExcludeTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            SearchTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            ScanProgress().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            HashProgress().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            HelpLinkLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            PreviewPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            If AppDataSet.Tables("1showfilesasthumb").Rows(0)(ResourceStrings.DecodeString(-1519612566)) = True Then
+                Me.WindowState = FormWindowState.Maximized
+                GetSaveButton().BackgroundImage = ImageResources.RestoreImage
+            Else
+                Me.WindowState = FormWindowState.Normal
+                GetSaveButton().BackgroundImage = ImageResources.MaximizeImage
+            End If
+            args = Environment.GetCommandLineArgs()
+            VersionLabel().Text = My.Application.Info.Version.ToString()
+            ' Decimal.MaxValue removes the upper limit on both size inputs.
+            MinSizeUpDown().Maximum = Decimal.MaxValue
+            MaxSizeUpDown().Maximum = Decimal.MaxValue
+            HashAlgorithmComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
+            SizeUnitComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
+            BuildSelectedSummary()
+            RefreshOptionControls()
+            UpdateStatusText()
+            LoadSettingsIntoControls()
+            DrawingSuspender.ResumeDrawing(GetMouseCanvas())
+            DrawingSuspender.ResumeDrawing(ResultsPanel())
+            DrawingSuspender.ResumeDrawing(OptionsPanel())
+            DrawingSuspender.ResumeDrawing(FilterPanel())
+            ' args(0) is the program's own path, so Length > 1 means at least one real argument
+            ' was passed. Only arguments that are existing directories are added, and duplicates
+            ' are kept.
+            If args IsNot Nothing AndAlso args.Length > 1 Then
+                GetDropTarget().Items.Clear()
+                GetDropZone().Items.Clear()
+                For Each arg As String In args
+                    If Directory.Exists(arg.ToString()) Then
+                        GetDropZone().Items.Add(arg.ToString())
+                    End If
+                Next
+            End If
+            UpdateEmptyHint()
+            ' Cleared last, so ApplyScanMode calls made during load do not persist the mode.
+            IsLoading = False
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub ShowEntryDialog(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            ' Both entry handlers show the same dialog. The SchemaVersion value set first (1 here,
+            ' 0 for edit) is the only difference between them.
+            SchemaVersion = 1
+            My.Forms.Frm_Entry.ShowDialog()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub ShowEntryEditDialog(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            SchemaVersion = 0
+            My.Forms.Frm_Entry.ShowDialog()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub OnSortChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            IsInitialized = ScanProgress().GetChecked()
+            UpdateStatusText()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            IsCancelled = HashProgress().GetChecked()
+            ' The picker dates are copied into the session range only while the filter is switched
+            ' on.
+            If IsCancelled Then
+                SessionStart = ToDatePicker().Value
+                SessionEnd = FromDatePicker().Value
+            End If
+            UpdateStatusText()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            Dim StartInfo As New ProcessStartInfo()
+            With StartInfo
+                ' With UseShellExecute, the file opens in the application Windows associates with
+                ' it. An empty or missing path raises an error that is shown in a message box.
+                .FileName = FileToOpen
+                .UseShellExecute = True
+            End With
+            Process.Start(StartInfo)
+        Catch ex As Exception
+            MsgBox(Err.Description & "!", MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub DrawTabItem(ByVal sender As Object, _
+     ByVal e As System.Windows.Forms.DrawItemEventArgs)
+
+        Dim myFillBrush As Brush
+        Dim myFont As Font
+        Dim myTextbrush As Brush
+        ' The selected tab gets a bold font and a gradient fill. Other tabs get the plain control
+        ' colour.
+        If e.Index = ResultTabControl().SelectedIndex Then
+            myFont = New Font(e.Font, FontStyle.Bold)
+            myFillBrush = New Drawing2D.LinearGradientBrush(e.Bounds, System.Drawing.SystemColors.Control, SystemColors.Control, LinearGradientMode.BackwardDiagonal)
+            myFillBrush = New Drawing2D.LinearGradientBrush(e.Bounds, Color.LightYellow, Color.LightSeaGreen, LinearGradientMode.BackwardDiagonal)
+            myTextbrush = System.Drawing.Brushes.Black
+        Else
+            myFont = e.Font
+            myFillBrush = New SolidBrush(System.Drawing.SystemColors.Control)
+            myTextbrush = New SolidBrush(System.Drawing.Color.Black)
+        End If
+
+        Dim vString As String = ResultTabControl().TabPages(e.Index).Text
+        ' Create a StringFormat object for formatting text.
+        Dim sf As New StringFormat()
+
+        ' Fill the background.
+        e.Graphics.FillRectangle(myFillBrush, e.Bounds)
+
+        Dim rect As Drawing.Rectangle = e.Bounds
+        ' The tab text is drawn 4 pixels below the top of the tab, with the height reduced by the
+        ' same amount.
+        rect = New Drawing.Rectangle(rect.X, rect.Y + 4, rect.Width, rect.Height - 4)
+        e.Graphics.DrawString(vString, myFont, _
+                       myTextbrush, rect, sf)
+    End Sub
+
+    Private Sub OnMinSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SessionStart = ToDatePicker().Value
+    End Sub
+
+    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SessionEnd = FromDatePicker().Value
+    End Sub
+
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+        TickCount += 1
+        Dim vSec As Single = ScanStopwatch.ElapsedMilliseconds / 1000.0F
+        Dim vActualProgressPercent As Integer
+        Dim vPercentToGo As Single
+        Dim vTsPercent2Go As TimeSpan
+        Dim vTsSecond As TimeSpan = TimeSpan.FromSeconds(vSec)
+        vActualProgressPercent = CInt(GetProgressTracker().GetProgress())
+        If vActualProgressPercent > 0 Then
+            ' Remaining time is elapsed divided by percent done, times percent left. For example,
+            ' 30 s at 25% gives 30 / 25 * 75 = 90 s. At 0% there is no estimate, which avoids
+            ' dividing by zero.
+            vPercentToGo = ((vSec / vActualProgressPercent) * (100 - vActualProgressPercent))
+            vTsPercent2Go = TimeSpan.FromSeconds(vPercentToGo)
+            ' The estimate is rewritten only every 15th tick, or once progress reaches 100, so it
+            ' changes less often than the elapsed clock.
+            If TickCount Mod 15 = 0 Or vActualProgressPercent = 100 Then HashLabel().Text = vTsPercent2Go.ToString("mm\:ss\:ff")
+        End If
+
+        ' The "mm" format shows only the minutes component. A run of 1 h 5 min therefore shows as
+        ' 05, not 65.
+        ChartLegendLabel().Text = vTsSecond.ToString("mm\:ss\:ff")
+
+    End Sub
+
+    Private Sub OnRadioOneChanged(ByVal sender As Object, ByVal e As EventArgs)
+        OnModeRadioChanged(sender, 1)
+    End Sub
+
+    Private Sub OnRadioTwoChanged(ByVal sender As Object, ByVal e As EventArgs)
+        OnModeRadioChanged(sender, 2)
+    End Sub
+
+    Private Sub OnRadioZeroChanged(ByVal sender As Object, ByVal e As EventArgs)
+        OnModeRadioChanged(sender, 0)
+    End Sub
+
+    Private Sub OnOptionAChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyHighlightStyle(GetRadioAll(), GetRadioAll().Checked)
+    End Sub
+
+    Private Sub RefreshOptionA(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyPlainStyle(GetRadioAll(), GetRadioAll().Checked)
+    End Sub
+
+    Private Sub OnOptionBChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyHighlightStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
+    End Sub
+
+    Private Sub RefreshOptionB(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyPlainStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
+    End Sub
+
+    Private Sub OnOptionCChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyHighlightStyle(GetRadioSelected(), GetRadioSelected().Checked)
+    End Sub
+
+    Private Sub RefreshOptionC(ByVal sender As Object, ByVal e As EventArgs)
+        ApplyPlainStyle(GetRadioSelected(), GetRadioSelected().Checked)
+    End Sub
+
+    Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Try
+            ' Only clicks in the checkbox column (index 0) trigger a recount.
+            If e.ColumnIndex = 0 Then RecalculateSelection()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RestoreRowSelection(ByVal sender As Object, ByVal e As EventArgs)
+        ' Selection is not restored while the duplicates or selected view is active.
+        If GetRadioDuplicates().Checked Or GetRadioSelected().Checked Then Exit Sub
+
+        Try
+            ' ResetRow is a one-shot flag. It reselects CurrRowIndex once, clears itself, and
+            ' skips the preview update for that event.
+            If Me.ResetRow Then
+                Me.GetExclusionGrid().Rows(Me.CurrRowIndex).Selected = True
+                Me.ResetRow = False
+                Exit Sub
+            End If
+            UpdateFilePreview()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub OpenFileWithInfo(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            Dim StartInfo As New ProcessStartInfo()
+            With StartInfo
+                .FileName = FileToOpen
+                .UseShellExecute = True
+            End With
+            Process.Start(StartInfo)
+        Catch ex As Exception
+            MsgBox(Err.Description & "!", MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    Private Sub OnSpaceToggleKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        Try
+            ' Keys.Space is 32, the same as Asc(" "), so this reacts to the space bar only.
+            If Asc(e.KeyChar) = Keys.Space Then
+                ' If the grid has no current row, this throws and the empty Catch silently ends
+                ' the handler.
+                Dim rowIndex As Integer = Me.GetExclusionGrid().CurrentRow.Index
+
+                If Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                RecalculateSelection()
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+End Class

@@ -1,0 +1,766 @@
+Partial Public Class Frm_DupFinder
+    Inherits Form
+
+#Region "Declarations"
+#End Region
+
+#Region "Context Menu Event"
+
+#Region "Result ListBox Context Menu Event"
+
+    ''' <summary>
+    ''' All exceptions are swallowed, so a failed delete or key press shows nothing to the user.
+    ''' </summary>
+    Private Sub HandleKeyDown(ByVal e As Object, ByVal m As KeyEventArgs)
+
+        Dim row As DataGridViewRow
+
+        Try
+            ' Key code 46 is Delete, and it only acts when at least one row is selected. Each
+            ' selected row adds its path and its grid index to the table.
+            If m.KeyCode = 46 Then
+                If GetExclusionGrid().SelectedRows.Count = 0 Then
+
+                    MsgBox(MessageText.fv(), MsgBoxStyle.Information)
+
+                    Exit Sub
+
+                End If
+
+                Using G_Table As New DataTable
+
+                    G_Table.Columns.Add(ResourceStrings.DecodeString(-1519609677), GetType(String))
+                    G_Table.Columns.Add(ResourceStrings.DecodeString(-1519586477), GetType(Integer))
+
+                    For Each row In GetExclusionGrid().SelectedRows
+
+                        G_Table.Rows.Add(row.Cells(ResourceStrings.DecodeString(-1519609677)).Value, row.Index)
+
+                    Next
+
+                    My.Forms.Frm_DeleteFiles.ShowDialog()
+
+                End Using
+            End If
+
+            ' Key code 13 is Enter. Suppressing the key press keeps the grid from moving to the
+            ' next row.
+            If m.KeyCode = 13 Then
+                m.SuppressKeyPress = True
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub HandleMouseClick(ByVal e As Object, ByVal m As MouseEventArgs)
+    End Sub
+
+    Private Sub OpenSelectedFile(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            FileToOpen = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+
+            ' The program name and an argument prefix come from resource strings, and the file
+            ' path is appended to that prefix.
+            System.Diagnostics.Process.Start(ResourceStrings.DecodeString(-1519586484), ResourceStrings.DecodeString(-1519586439) & FileToOpen)
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub UpdateMenuItemText(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim SelectedPaneIndex As Integer = 0
+            Dim FileLocation As String = String.Empty
+
+            ' Tab 0 reads the location from the exclusion grid and tab 2 from the file grid. Any
+            ' other tab leaves FileLocation empty.
+            If ResultTabControl.SelectedIndex = 0 Then
+
+                SelectedPaneIndex = GetExclusionGrid().CurrentRow.Index
+                FileLocation = GetExclusionGrid().Rows(SelectedPaneIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+
+            End If
+
+            If ResultTabControl.SelectedIndex = 2 Then
+
+                SelectedPaneIndex = GetFileGrid().CurrentRow.Index
+                FileLocation = GetFileGrid().Rows(SelectedPaneIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
+
+            End If
+
+            ' The text is appended to the existing menu text rather than replacing it.
+            MenuItem3.Text &= ResourceStrings.DecodeString(-1519586450) & FileLocation & ResourceStrings.DecodeString(-1519597871)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
+
+            ' The grid's current row index is also used as the FileTable row index, so the two
+            ' must list rows in the same order. Rows whose flag is DBNull are left alone and
+            ' nothing is recalculated.
+            If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = True
+                RecalculateSelection()
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
+
+            If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = False
+                RecalculateSelection()
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SelectAllMarked(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToPairs(True)
+    End Sub
+
+    Private Sub DeselectAllMarked(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToPairs(False)
+    End Sub
+
+    Private Sub CheckAllRows(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToTables(True, False)
+    End Sub
+
+    Private Sub UncheckAllRows(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToTables(False, False)
+    End Sub
+
+    Private Sub CheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToTables(True, True)
+    End Sub
+
+    Private Sub UncheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs)
+        ApplyGridSelectionToTables(False, True)
+    End Sub
+
+    Private Sub RemoveCurrentRow(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            ' The row is removed from the grid only, not from FileTable.
+            GetExclusionGrid().Rows.RemoveAt(CurrentItem)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+
+    End Sub
+
+    Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim FileKey As String
+            ' This reads a different column from the one MoveRowToSecondGroup and CopyRowToGroup
+            ' use as their key.
+            FileKey = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519607918))
+
+            RemoveEqualRowsByKey(FileKey)
+            ' Both result tables are refilled after removing rows, so both grids show the change.
+            FillFirstResultTable(True)
+            FillSecondResultTable(True)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+
+    End Sub
+
+    Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
+
+            RemoveEqualRows(FileKey)
+            FillFirstResultTable(True)
+            FillSecondResultTable(True)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+    End Sub
+
+    Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
+
+            RemoveContainingRows(FileKey)
+            FillFirstResultTable(True)
+            FillSecondResultTable(True)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+    End Sub
+
+    Private Sub ClearSelectionState(ByVal e As Object, ByVal m As EventArgs)
+        ' This clears the selection state by removing edited matching rows.
+        RemoveEditedMatchingRows()
+    End Sub
+
+    Private Sub OpenFileInShell(ByVal e As Object, ByVal m As EventArgs)
+
+        Try
+            Dim myProcessInfo As New ProcessStartInfo
+
+            With myProcessInfo
+                ' This opens whatever FileToOpen was last set to by an open or a rename.
+                ' UseShellExecute starts it with its associated program.
+                .FileName = FileToOpen
+                .UseShellExecute = True
+            End With
+
+            System.Diagnostics.Process.Start(myProcessInfo)
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+#End Region
+
+#Region "ResultListBox Column Event"
+
+    Private Sub SortByHeaderClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+
+        Try
+            ' The column name is compared without regard to case. Only that one column toggles the
+            ' sort.
+            If UCase(GetExclusionGrid().Columns(m.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
+
+                ' SizeDortDirection alternates between 0 and 1. The first click applies the first
+                ' sort string, the next click applies the other, and so on.
+                If SizeDortDirection = 0 Then
+                    AppHelpers.FileTable.DefaultView.Sort = ResourceStrings.DecodeString(-1519586415)
+                    SizeDortDirection = 1
+                Else
+                    AppHelpers.FileTable.DefaultView.Sort = ResourceStrings.DecodeString(-1519586430)
+                    SizeDortDirection = 0
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "DataGridView Event"
+
+    Private Sub BeginRenameCell(ByVal e As Object, ByVal m As System.EventArgs)
+
+        Try
+
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            ' FileToOpen must hold the full path before editing starts, because CommitRename reads
+            ' the old name from it and renames that file.
+            FileToOpen = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = False
+            ' The cell is editable only for this edit, and CommitRename exits early while it is
+            ' read-only, so an edit not started here is never applied as a rename. The light green
+            ' back colour shows which cell is being edited.
+            GetExclusionGrid().CurrentCell = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612))
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = Color.FromArgb(204, 255, 204)
+            GetExclusionGrid().BeginEdit(False)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub CommitRename(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        Try
+
+            If GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True Then
+                Exit Sub
+            End If
+
+            Dim OldFileName As String
+
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            ' CurrRowIndex and ResetRow are set before the unchanged-name check, so they are set
+            ' even when no rename happens.
+            CurrRowIndex = CurrentItem
+            ResetRow = True
+
+            Dim NewFileName As Object = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
+            OldFileName = My.Computer.FileSystem.GetFileInfo(FileToOpen).Name
+
+            ' The cell goes back to read-only with its normal colour before the name comparison,
+            ' so an unchanged name also leaves the cell locked.
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
+
+            If NewFileName = OldFileName Then
+                Exit Sub
+            End If
+
+            Try
+                ' RenameFile takes a bare file name, not a path. A new name with a folder part or
+                ' invalid characters throws and lands in the handler below.
+                My.Computer.FileSystem.RenameFile(FileToOpen, NewFileName)
+                ' The path cell is rebuilt from the folder cell, a separator and the new name, so
+                ' later opens and renames use the renamed file.
+                GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609449)).Value & ResourceStrings.DecodeString(-1519609652) & GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
+            Catch renameError As Exception
+
+                MsgBox(Err.Description, MsgBoxStyle.Critical)
+                ' When the rename fails, the typed name is replaced by the old one, so the grid
+                ' still shows the file as it is on disk.
+                GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value = OldFileName
+
+            End Try
+
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
+            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub AttachKeyPressFilter(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+
+        ' Swallowing Enter inside the editing control keeps it from beeping when an edit is
+        ' confirmed.
+        AddHandler m.Control.KeyPress, AddressOf SuppressEnterBeep
+    End Sub
+
+    Private Sub SuppressEnterBeep(ByVal e As Object, ByVal m As System.Windows.Forms.KeyPressEventArgs)
+        ' Keys.Enter is 13, which is the character code of a carriage return, so this comparison
+        ' matches the Enter key press.
+        If Asc(m.KeyChar) = Keys.Enter Then
+            m.Handled = True
+        End If
+    End Sub
+
+    Private Sub SelectCellOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+
+        If m.Button = MouseButtons.Right Then
+            ' Setting the current cell on a right-click means the context menu handlers, which
+            ' read CurrentRow, act on the row that was clicked.
+            GetDuplicateGrid().CurrentCell = GetDuplicateGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
+            GetDuplicateGrid().Rows(m.RowIndex).Selected = True
+            GetDuplicateGrid().Focus()
+        End If
+
+    End Sub
+
+    Private Sub ToggleCheckOnSpace(ByVal e As Object, ByVal m As KeyPressEventArgs)
+
+        Try
+            If Asc(m.KeyChar) = Keys.Space Then
+
+                Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
+
+                If Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                    GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                End If
+
+                ' EditedFormattedValue gives the checkbox state as it is being edited, before the
+                ' change is committed to the cell.
+                If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+
+                    ' Checking and unchecking both go through ApplyGridSelectionToTables with
+                    ' False, unlike the reset menu variants.
+                    ApplyGridSelectionToTables(True, False)
+
+                Else
+
+                    ApplyGridSelectionToTables(False, False)
+
+                End If
+
+            End If
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub ShowOptionsIfAllowed(ByVal e As Object, ByVal m As System.EventArgs)
+        ' The registration dialog opens only when the licence flag is false; otherwise nothing
+        ' happens.
+        If Not LicenseManager._isLicensed Then
+            My.Forms.Frm_Register.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub SelectRowOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+
+        If m.Button = MouseButtons.Right Then
+            GetFileGrid().CurrentCell = GetFileGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
+            GetFileGrid().Rows(m.RowIndex).Selected = True
+            GetFileGrid().Focus()
+        End If
+
+    End Sub
+
+    Private Sub ToggleCheckOnSpaceAlt(ByVal e As Object, ByVal m As KeyPressEventArgs)
+
+        Try
+            If Asc(m.KeyChar) = Keys.Space Then
+
+                Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
+
+                If Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                    GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub ResetFilterAndReload(ByVal e As Object, ByVal m As System.EventArgs)
+        ' Passing 0 resets or inverts the selection before the totals are recalculated.
+        ResetOrInvertSelection(0)
+        RecalculateSelection()
+    End Sub
+
+    Private Sub ToggleCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        Try
+            If m.ColumnIndex = 0 Then
+
+                Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
+
+                If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+
+                    ApplyGridSelectionToTables(True, False)
+
+                Else
+
+                    ApplyGridSelectionToTables(False, False)
+
+                End If
+
+            End If
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub ToggleSecondCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        If m.ColumnIndex = 0 Then
+
+            Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
+
+            ' This grid passes the check state to ApplyGridSelectionToPairs, not to
+            ' ApplyGridSelectionToTables.
+            If UCase(Convert.ToString(GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+
+                ApplyGridSelectionToPairs(True)
+
+            Else
+
+                ApplyGridSelectionToPairs(False)
+
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub ShowContextMenu(ByVal e As Object, ByVal m As MouseEventArgs)
+
+        If m.Button = MouseButtons.Right Then
+            ' Both grids share ResultsContextMenu2. Every item is first made visible, then the
+            ' items that do not apply to this grid are hidden.
+            ResultsContextMenu2.Show(Cursor.Position)
+            MakeMenuItemsVisible(ResultsContextMenu2.Items)
+            MenuItem18.Visible = False
+            MenuItem19.Visible = False
+            MenuItem2.Visible = False
+            MenuItem3.Visible = False
+            MenuItem7.Visible = False
+            MenuItem8.Visible = False
+            MenuItem12.Visible = False
+            MenuItem13.Visible = False
+            ' Unlike the second grid's menu, MenuItem15 stays visible here and gets localised
+            ' text.
+            MenuItem15.Text = Localization.GetString(458, ResourceStrings.DecodeString(-1519586370))
+            MenuItem23.Visible = False
+            MenuItem22.Visible = False
+            ToolbarSeparator6.Visible = False
+            ToolbarSeparator7.Visible = False
+            ToolbarSeparator11.Visible = False
+            ToolbarSeparator12.Visible = False
+            ToolbarSeparator15.Visible = False
+            ToolbarSeparator16.Visible = False
+        End If
+
+    End Sub
+
+    Private Sub ShowSecondContextMenu(ByVal e As Object, ByVal m As MouseEventArgs)
+
+        If m.Button = MouseButtons.Right Then
+            ResultsContextMenu2.Show(Cursor.Position)
+            MakeMenuItemsVisible(ResultsContextMenu2.Items)
+            MenuItem18.Visible = False
+            MenuItem19.Visible = False
+            MenuItem2.Visible = False
+            MenuItem4.Visible = False
+            MenuItem5.Visible = False
+            MenuItem7.Visible = False
+            MenuItem9.Visible = False
+            MenuItem10.Visible = False
+            MenuItem12.Visible = False
+            MenuItem14.Visible = False
+            MenuItem16.Visible = False
+            MenuItem23.Visible = False
+            MenuItem22.Visible = False
+            MenuItem15.Visible = False
+            ToolbarSeparator6.Visible = False
+            ToolbarSeparator7.Visible = False
+            ToolbarSeparator10.Visible = False
+            ToolbarSeparator12.Visible = False
+            ToolbarSeparator13.Visible = False
+            ToolbarSeparator15.Visible = False
+            ToolbarSeparator16.Visible = False
+        End If
+
+    End Sub
+
+    Private Sub HandleNoOpClick(ByVal e As Object, ByVal m As System.EventArgs)
+    End Sub
+
+    Private Sub ApplyFilterForName(ByVal e As Object, ByVal m As System.EventArgs)
+
+        Try
+            Dim CellValue As String
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            CellValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+
+            ' Every FileTable row whose value in this column equals the current cell's value is
+            ' marked; the remove variant passes False.
+            MarkRowsMatchingValue(AppHelpers.FileTable, CellValue, ResourceStrings.DecodeString(-1519609491), True, False)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+
+    End Sub
+
+    Private Sub RemoveFilterForName(ByVal e As Object, ByVal m As System.EventArgs)
+
+        Try
+            Dim CellValue As String
+            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            CellValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+
+            MarkRowsMatchingValue(AppHelpers.FileTable, CellValue, ResourceStrings.DecodeString(-1519609491), False, False)
+            RecalculateSelection()
+        Catch ex As Exception
+
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+
+        End Try
+
+    End Sub
+
+    Private Sub ApplyTheme(ByVal e As Object, ByVal m As System.EventArgs)
+        PreviewHost.RefreshPreview(GetPreviewPanel())
+    End Sub
+
+#End Region
+
+#Region "Form Event"
+
+    ''' <summary>
+    ''' This handles Shown, so it runs once after the form is first displayed, not at Load.
+    ''' </summary>
+    Private Sub OnFormLoad2(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.Shown
+
+        Try
+
+            ' The status text depends only on the licence flag; the flag is not changed here.
+            If Not LicenseManager._isLicensed Then
+
+                StatusLabel.Text = MessageText.jb()
+
+            Else
+
+                StatusLabel.Text = MessageText.ks()
+
+            End If
+
+            ' PrvRadioButtons must already exist before Shown fires. The buttons are added in the
+            ' order selected, all, duplicates.
+            PrvRadioButtons.Add(GetRadioSelected())
+            PrvRadioButtons.Add(GetRadioAll())
+            PrvRadioButtons.Add(GetRadioDuplicates())
+
+            CheckModeOption(AppHelpers.PageSize)
+
+            AppHelpers.WriteLog(ResourceStrings.DecodeString(-1519610545), ResourceStrings.DecodeString(-1519586392))
+
+            LoadFolderCombo()
+
+            ' Invalid file name and path characters are gathered into one list, which may hold the
+            ' same character twice.
+            AppConstants._charBuffer.AddRange(IO.Path.GetInvalidFileNameChars())
+            AppConstants._charBuffer.AddRange(IO.Path.GetInvalidPathChars())
+
+            set_CulturInfo()
+
+            ' Only the first row of the settings table is read. If that table is empty, this
+            ' throws and the error is shown as critical.
+            If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = True Then
+                StartWorker(CheckNewVersionWorker, True)
+            End If
+
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+
+    End Sub
+
+    Private Sub OnTimerNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.ResizeBegin
+
+    End Sub
+
+    Private Sub OnSplitterNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.ResizeEnd
+
+    End Sub
+
+#End Region
+
+    Private Sub OnTabChangedNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.Resize
+
+    End Sub
+
+    Private Sub RefreshResults(ByVal e As Object, ByVal m As System.EventArgs)
+        BrowseAndAddFolders()
+    End Sub
+
+    Private Sub ClearResults(ByVal e As Object, ByVal m As System.EventArgs)
+
+        Try
+
+            ' Each list is cleared together with its backing table, so the view and the data stay
+            ' in step.
+            If MainTabControl.SelectedIndex = 0 Then
+
+                GetDropZone().Items.Clear()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Clear()
+                GetDropZone().Refresh()
+
+            Else
+
+                GetDropTarget().Items.Clear()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Clear()
+                GetDropTarget().Refresh()
+
+            End If
+
+            UpdateEmptyHint()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+#Region "DragEvent"
+
+    Private Sub HandleFileDrop(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs)
+
+        Try
+            ' A drop with no file list leaves droppedFiles as Nothing. The loop then throws and
+            ' the error is shown.
+            Dim droppedFiles() As String = m.Data.GetData(DataFormats.FileDrop)
+
+            ' Only dropped paths that are existing folders are kept, and plain files are ignored.
+            ' Folders always go into the drop zone, whichever tab is open.
+            For Each Str As String In droppedFiles.Where(AddressOf IsExistingFolder)
+
+                Dim ExistFound = False
+                For Each lvitem As ListViewItem In GetDropZone().Items
+
+                    ' The duplicate check is an exact, case-sensitive text match, so the same
+                    ' folder written with different case is added twice.
+                    If lvitem.Text = Str.ToString Then
+                        ExistFound = True
+                    End If
+
+                Next
+
+                If Not ExistFound Then GetDropZone().Items.Add(Str.ToString)
+
+            Next
+
+            UpdateEmptyHint()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+
+    End Sub
+
+    Private Shared Sub HandleDragEnter(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs)
+
+        Try
+            ' Without setting an effect here, Windows Forms refuses the drop and HandleFileDrop
+            ' never runs.
+            If m.Data.GetDataPresent(DataFormats.FileDrop, False) Then m.Effect = DragDropEffects.All
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,174 @@
+Imports System.ComponentModel
+Imports System.Text
+Imports DataTable = System.Data.DataTable
+
+Partial Public Class Frm_DupFinder
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Colours each row from the one above it: row 0 takes the odd colour, and each row passes its
+    ''' colour on to the next row, flipping it where the group changes. Any error here is silently
+    ''' dropped so painting carries on.
+    ''' </summary>
+    Private Sub OnResultRowPrePaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs)
+        Try
+
+            Dim currentColor As Color
+            Dim oddcolor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612847))))
+            Dim evencolor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612840))))
+            Dim currRow As DataGridViewRow
+            Dim nextRow As DataGridViewRow
+
+            Dim dg_Font As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
+            Dim dg_Font_checked As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
+            Dim dg_fcolor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861))))
+            Dim dg_fcolor_checked As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811))))
+
+            currRow = New DataGridViewRow
+            nextRow = New DataGridViewRow
+
+            ' Row 0 has no row above it, so it seeds the alternation with the odd colour.
+            If e.RowIndex = 0 Then
+                currRow = GetExclusionGrid.Rows(e.RowIndex)
+                currRow.DefaultCellStyle.BackColor = oddcolor
+            End If
+
+            ' Every row but the last also colours the row below it. The last row has no next row,
+            ' so only its font and text colour are set.
+            If e.RowIndex < GetExclusionGrid.RowCount - 1 Then
+                currRow = GetExclusionGrid.Rows(e.RowIndex)
+                nextRow = GetExclusionGrid.Rows(e.RowIndex + 1)
+
+                currentColor = currRow.DefaultCellStyle.BackColor
+
+                ' The group value is compared as an integer, and the colour flips only when it
+                ' changes. For example, group values 1, 1, 2, 2 give odd, odd, even, even.
+                If CInt(currRow.Cells(ResourceStrings.DecodeString(-1519609491)).Value) <> CInt(nextRow.Cells(ResourceStrings.DecodeString(-1519609491)).Value) Then
+                    If currentColor = oddcolor Then
+                        currentColor = evencolor
+                    Else
+                        currentColor = oddcolor
+                    End If
+                End If
+
+                nextRow.DefaultCellStyle.BackColor = currentColor
+
+                ' EditedFormattedValue is read so that a tick still being edited already changes
+                ' the row's style.
+                If UCase(Convert.ToString(currRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    currRow.DefaultCellStyle.Font = dg_Font_checked
+                    currRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                Else
+                    currRow.DefaultCellStyle.Font = dg_Font
+                    currRow.DefaultCellStyle.ForeColor = dg_fcolor
+                End If
+
+                If UCase(Convert.ToString(nextRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    nextRow.DefaultCellStyle.Font = dg_Font_checked
+                    nextRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                Else
+                    nextRow.DefaultCellStyle.Font = dg_Font
+                    nextRow.DefaultCellStyle.ForeColor = dg_fcolor
+                End If
+
+            Else
+                currRow = GetExclusionGrid.Rows(e.RowIndex)
+                If UCase(Convert.ToString(currRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    currRow.DefaultCellStyle.Font = dg_Font_checked
+                    currRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                Else
+                    currRow.DefaultCellStyle.Font = dg_Font
+                    currRow.DefaultCellStyle.ForeColor = dg_fcolor
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' On a right-click, the clicked row becomes the current, selected row and its path is kept in
+    ''' FileToOpen for the menu actions. A header click gives a row index of -1, which throws and is
+    ''' swallowed.
+    ''' </summary>
+    Private Sub OnResultCellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
+        Try
+
+            If e.Button = MouseButtons.Right Then
+                GetExclusionGrid.CurrentCell = GetExclusionGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                GetExclusionGrid.Rows(e.RowIndex).Selected = True
+                FileToOpen = CType(GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609677)).Value, String)
+                GetExclusionGrid.Focus()
+                Try
+                    ' If the row's values cannot be read into the menu text, every item falls back
+                    ' to its default label.
+                    Dim currRow As Integer = e.RowIndex
+                    Dim ts_file As String = GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                    MenuItem3.Text = MessageText.MenuItem3Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem8.Text = MessageText.MenuItem8Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem13.Text = MessageText.MenuItem13Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                Catch ex As Exception
+                    MenuItem3.Text = MessageText.MenuItem3Default()
+                    MenuItem8.Text = MessageText.MenuItem8Default()
+                    MenuItem13.Text = MessageText.MenuItem13Default()
+                    MenuItem18.Text = MessageText.MenuItem18Default()
+                    MenuItem19.Text = MessageText.MenuItem19Default()
+                End Try
+                ResultsContextMenu2.Show(Cursor.Position)
+                MakeMenuItemsVisible(ResultsContextMenu2.Items)
+                MenuItem15.Text = Localization.GetString(180, ResourceStrings.DecodeString(-1519602072))
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs off the UI thread, so it only sets a flag. The form is shown in the completed handler,
+    ''' and the flag is never reset here.
+    ''' </summary>
+    Private Sub OnVersionCheckDoWork(ByVal sender As Object, _
+                                     ByVal e As System.ComponentModel.DoWorkEventArgs)
+        If AppHelpers.CheckForUpdate Then NewVersionFound = True
+    End Sub
+
+    Private Sub OnVersionCheckCompleted(ByVal sender As Object, _
+                                        ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If NewVersionFound Then
+            MyProjectHelper.GetForms.FORMS_NewVersionAvailable.ShowDialog()
+            MyProjectHelper.GetForms.FORMS_NewVersionAvailable.Focus()
+        End If
+
+    End Sub
+
+    Private Sub OnFilterTextChanged(ByVal sender As System.Object, _
+                                    ByVal e As System.EventArgs)
+        ' The selected file may no longer be listed once the filter changes, so its path and
+        ' preview are cleared first.
+        FileToOpen = String.Empty
+        GetHoverLabel.Text = String.Empty
+        GetThumbnail.Visible = False
+        GetPreviewPanel.Visible = False
+        GetDetailsBox.Visible = False
+        Try
+            ' Combo text containing this token clears the filter and shows every row.
+            If UCase(GetFolderCombo.Text).Contains(ResourceStrings.DecodeString(-1519586610)) Then
+                AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
+            Else
+                AppHelpers.FileTable.DefaultView.RowFilter = FormatMessage(GetFolderCombo.Text)
+            End If
+            ' Disk usage is recomputed only after the new filter is in place.
+            vv_DuplicateDiskUsage = AppHelpers.FormatFileSize(CLng(SumRowValues()))
+
+            RecalculateSelection()
+
+        Catch ex As Exception
+            ' A filter expression the DataView cannot parse throws and is reported here.
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,499 @@
+Imports System.ComponentModel
+Imports System.Threading
+
+Partial Public Class Frm_DupFinder
+    Inherits Form
+
+
+#Region "DuplicationCalculation Part"
+
+
+    Private Function FindDuplicateRows(ByVal dv As DataTable, ByVal bgw As Boolean) As DataTable
+        ' Group the duplicates to get count and all key fields
+        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) CStr(p("md5"))).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+
+        vv_DuplicateFiles = 0
+        vv_DuplicateGroups = 0
+        vv_DuplicateCount = 0
+
+
+        'New data table to hold the output of the group by
+        Using tempDt As New DataTable()
+            Try
+                AppHelpers.ArchiveTable.Rows.Clear()
+
+                For Each column As DataColumn In dv.Columns
+                    tempDt.Columns.Add(column.ColumnName.ToString, column.DataType)
+                Next
+
+                Dim SrchCriterea As String = String.Empty
+                Dim mygroup_id As Integer = 0
+                For i As Integer = 0 To popdups.Count - 1
+                    _pauseGate.WaitOne()
+                    If bwCalcMD5.CancellationPending Then
+                        IsCanceled = True
+                        AppHelpers.FileTable.Clear()
+                        Return AppHelpers.FileTable
+                    End If
+
+                    ' Example: with 4 keys, i = 0 reports 25 and the last key reports 100.
+                    Dim percentage As Integer = CInt((i + 1) / popdups.Count * 100)
+                    bwCalcMD5.ReportProgress(percentage)
+
+                    ' In VB, comparing a String with Nothing also matches an empty string, so
+                    ' blank MD5 values never form a group.
+                    If Not popdups(i) = Nothing Then
+                        If Not popdups(i).ToString = "System.Collections.Generic.Dictionary`2+KeyCollection[System.String,System.Collections.Generic.List`1[System.String]]" Then
+
+                            ' A key containing an apostrophe makes Select throw, and the inner
+                            ' Catch then skips only that group.
+                            SrchCriterea = "[MD5] = '" + popdups(i).ToString() + "'"
+                            Try
+                                Dim sr() As DataRow = dv.Select(SrchCriterea)
+                                If Not dv Is Nothing Then
+
+                                    mygroup_id += 1
+
+                                    For Each aRow As DataRow In sr
+                                        ' Values are positional, so they must follow tempDt's
+                                        ' column order, which is copied from dv. is_selected
+                                        ' starts False, the group id follows it, and sr.Length
+                                        ' records the group size.
+                                        tempDt.Rows.Add(False, mygroup_id, aRow("FilePath"), aRow("FullPath"), aRow("crc32"), aRow("Ext"), aRow("MD5"), aRow("FileSize"), aRow("FileCreated"), aRow("FileAccessed"), aRow("FileName"), aRow("FileModified"), aRow("FileSizeKB"), aRow("FileReadOnly"), aRow("FileAttributes"), aRow("length"), aRow("Del_Reason"), aRow("ModifiedYear"), aRow("ModifiedMonth"), aRow("PHash"), aRow("ModifiedDate"), aRow("IsDirectory"), aRow("IsExplorable"), sr.Length, aRow("ProbableDupGroup_ID"))
+                                    Next
+                                    vv_DuplicateGroups = mygroup_id
+                                    bwCalcMD5.ReportProgress(888)
+                                End If
+                            Catch ex1 As Exception
+                            End Try
+                        End If
+
+                    End If
+                Next
+                Return tempDt
+            Catch exx As Exception
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                AppHelpers.FileTable.Clear()
+                Return AppHelpers.FileTable
+            End Try
+        End Using
+    End Function
+
+    Private Function BuildRowKey(ByVal aRow As DataRow, ByVal FieldsList As List(Of String), ByVal DuplType As Integer, ByVal fldType As Integer) As String
+        Try
+            Select Case DuplType
+                Case 1
+                    aRow("crc32") = AppHelpers.ComputeFileMd5(aRow("FullPath"))
+                Case 2
+                    aRow("crc32") = CalcFileMusicCrc(aRow("FullPath"))
+                Case 3
+                    aRow("PHash") = ImageHelper.GetThumbnailBytes(aRow("FullPath"), 30, aRow)
+            End Select
+            ' Only one to four key fields are joined; with more fields, SrchKey keeps whatever it
+            ' held before. Example: values 4096 and jpg give 4096_jpg.
+            Select Case FieldsList.Count
+                Case 1
+                    aRow("SrchKey") = aRow(FieldsList(0))
+                Case 2
+                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1))
+                Case 3
+                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2))
+                Case 4
+                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2)) & "_" & aRow(FieldsList(3))
+            End Select
+            ' fldType 1 compares MD5 values and any other value compares file names. The result
+            ' feeds the Dice check only when fldType > 0.
+            If fldType = 1 Then
+                Return aRow("MD5")
+            Else
+                Return aRow("FileName")
+            End If
+        Catch canex As Exception
+            ' Every failing row returns this same text, so such rows compare as fully similar to
+            ' one another in the Dice check.
+            Return "Error getting Crc_32"
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Consumes dv. Each pass takes row 0 as the pivot and moves every matching row, then the
+    ''' pivot, into bsd under group number myOffset. If nothing matched, the pivot is dropped. The
+    ''' loop ends with at most one row left, and that row is never grouped.
+    ''' </summary>
+    Private Function GroupSimilarRows(ByVal dv As DataTable,
+                            ByVal FieldsList As List(Of String),
+                            ByVal DuplType As Integer,
+                            ByVal fldType As Integer) As DataTable
+
+
+        Using bsd As New DataTable
+
+            Dim myOffset As Integer = 1
+
+            Dim nbrOfRecords As Integer = dv.Rows.Count
+            Dim myCurCount As Integer = 0
+            Dim CurMd5Str, OldMd5Str As String
+            Try
+                For Each column As DataColumn In dv.Columns
+                    bsd.Columns.Add(column.ColumnName.ToString, column.DataType)
+                Next
+
+
+                While dv.Rows.Count > 1
+                    _pauseGate.WaitOne()
+                    If bwCalcMD5.CancellationPending Then
+                        IsCanceled = True
+                        ' Unlike the other scans, cancellation here returns Nothing, so callers
+                        ' must test for it.
+                        Return Nothing
+                    End If
+
+                    myCurCount = dv.Rows.Count
+                    ' Example: 200 rows with 150 left reports 25. The While condition keeps this
+                    ' from running on a table with fewer than two rows, so nbrOfRecords is never
+                    ' zero here.
+                    Dim percentage As Integer = CInt((nbrOfRecords - myCurCount) / nbrOfRecords * 100)
+                    bwCalcMD5.ReportProgress(percentage)
+
+                    Dim isduplicated As Boolean
+
+                    isduplicated = False
+                    OldMd5Str = BuildRowKey(dv.Rows(0), FieldsList, DuplType, fldType)
+
+
+                    ' Scans backwards and stops at 1, so RemoveAt(i) only shifts rows already
+                    ' visited and never touches the pivot at index 0.
+                    For i As Integer = dv.Rows.Count - 1 To 1 Step -1
+                        _pauseGate.WaitOne()
+                        If bwCalcMD5.CancellationPending Then
+                            IsCanceled = True
+                            Return Nothing
+                        End If
+
+
+                        ' BuildRowKey runs again on every pass a row survives, so for DuplType 1
+                        ' to 3 each file is read repeatedly. The work grows roughly with the
+                        ' square of the row count.
+                        CurMd5Str = BuildRowKey(dv.Rows(i), FieldsList, DuplType, fldType)
+
+                        If dv.Rows(0)("SrchKey") = dv.Rows(i)("SrchKey") Then
+                            If fldType > 0 Then
+                                If SimilarityCalculator.DiceSimilarity(OldMd5Str, CurMd5Str) >= FileNamesSimilarityRatio Then
+                                    isduplicated = True
+                                    dv.Rows(i)("DuplGroup_count") = myOffset
+                                    bsd.ImportRow(dv.Rows(i))
+                                    ' ImportRow has already copied the row into bsd, so removing
+                                    ' it from dv leaves the copy intact.
+                                    dv.Rows.RemoveAt(i)
+                                    vv_DuplicateFiles += 1
+                                End If
+                            Else
+                                isduplicated = True
+                                dv.Rows(i)("DuplGroup_count") = myOffset
+                                bsd.ImportRow(dv.Rows(i))
+                                dv.Rows.RemoveAt(i)
+                                vv_DuplicateFiles += 1
+
+                            End If
+                            bwCalcMD5.ReportProgress(888)
+                        End If
+                    Next
+                    dv.AcceptChanges()
+
+                    If isduplicated Then
+                        dv.Rows(0)("DuplGroup_count") = myOffset
+                        bsd.ImportRow(dv.Rows(0))
+                        dv.Rows.RemoveAt(0)
+
+                        ' The last group number assigned equals the number of groups found so far.
+                        vv_DuplicateGroups = myOffset
+                        myOffset += 1
+                        bwCalcMD5.ReportProgress(888)
+                    Else
+                        dv.Rows.RemoveAt(0)
+
+                    End If
+                    dv.AcceptChanges()
+
+                End While
+                dv.Rows.Clear()
+                ' bsd is disposed when the Using block ends, so a copy is returned. The caller's
+                ' own table has been emptied by Rows.Clear and no longer holds the input rows.
+                dv = bsd.Copy
+
+                Return dv
+            Catch ex As Exception
+                Return dv
+            End Try
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Files of a unique size cannot have a duplicate, so this prefilter drops them before any file
+    ''' is hashed. Only the first 13 columns are filled and the rest take their column defaults.
+    ''' </summary>
+    Public Function GetOnlyDuplicatRecords_BySize(ByVal dt As DataTable) As DataTable
+        Dim popdups As List(Of Long) = dt.AsEnumerable().Select(Function(p) CLng(p("FileSize"))).GroupBy(Function(s) s).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+
+        Using tempDt As New DataTable()
+            Try
+                For Each column As DataColumn In dt.Columns
+                    tempDt.Columns.Add(column.ToString, column.DataType)
+                Next
+
+                Dim SrchCriterea As String = String.Empty
+                For i As Long = 0 To popdups.Count - 1
+                    _pauseGate.WaitOne()
+                    If bwCalcMD5.CancellationPending Then
+                        IsCanceled = True
+                        AppHelpers.FileTable.Clear()
+                        Return AppHelpers.FileTable
+                    End If
+
+                    SrchCriterea = "[FileSize] = '" + popdups(CInt(i)).ToString() + "'"
+                    Try
+                        Dim sr() As DataRow = dt.Select(SrchCriterea)
+                        ' The sr.Length > 1 check repeats the grouping test, so a size matched by
+                        ' only one row adds nothing.
+                        If dt IsNot Nothing AndAlso sr.Length > 1 Then
+                            For Each aRow As DataRow In sr
+                                tempDt.Rows.Add(False, 0, aRow("FilePath"), aRow("FullPath"), aRow("crc32"), aRow("Ext"), aRow("MD5"), aRow("FileSize"), aRow("FileCreated"), aRow("FileAccessed"), aRow("FileName"), aRow("FileModified"), aRow("FileSizeKB"))
+                            Next
+                        End If
+                    Catch ex1 As Exception
+                    End Try
+                Next
+                Return tempDt
+            Catch exx As Exception
+                AppHelpers.FileTable.Clear()
+                Return AppHelpers.FileTable
+            End Try
+        End Using
+    End Function
+
+    Public Sub AddNewExpressionCol(ByVal expr As String)
+        'check if SrchKey column alread exist
+        Try
+            For Each c As DataColumn In AppHelpers.FileTable.Columns
+                ' Exit For is needed because removing a column from the collection being
+                ' enumerated would make the next iteration throw.
+                If c.ColumnName.ToString.StartsWith("SrchKey") Then
+                    AppHelpers.FileTable.Columns.Remove(c.ColumnName)
+                    Exit For
+                End If
+            Next
+            ' An invalid expression is swallowed here, which leaves the table without any SrchKey
+            ' column.
+            AppHelpers.FileTable.Columns.Add("SrchKey", GetType(String), expr)
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Returns True when cancelled or on error, and False on success. The MD5 is stored in the
+    ''' crc32 column.
+    ''' </summary>
+    Public Function CalcCrc() As Boolean
+        Try
+            _CurAction = "Calculating Crc_32"
+
+            bwCalcMD5.ReportProgress(666)
+            AppHelpers.FileTable = GetOnlyDuplicatRecords_BySize(AppHelpers.FileTable)
+            If IsCanceled Then
+                Return True
+            End If
+            Dim percentage As Integer
+
+            For j As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
+                _pauseGate.WaitOne()
+                If bwCalcMD5.CancellationPending Then
+                    Return True
+                End If
+
+                ' Example: with 10 rows, j = 4 reports 50.
+                percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
+                _CurDir = AppHelpers.FileTable.Rows(j)("FullPath")
+                bwCalcMD5.ReportProgress(percentage)
+
+                AppHelpers.FileTable.Rows(j)("crc32") = AppHelpers.ComputeFileMd5(AppHelpers.FileTable.Rows(j)("FullPath"))
+
+            Next
+            percentage = 100
+            bwCalcMD5.ReportProgress(percentage)
+
+            Return False
+        Catch ex As Exception
+            Return True
+        End Try
+    End Function
+
+
+    Public Function CalcCrcOneRecord(ByVal fName As String) As String
+        Try
+            Dim t As String = AppHelpers.ComputeFileMd5(fName)
+            Return t
+        Catch ex As Exception
+            Return "Error getting Crc_32"
+        End Try
+    End Function
+
+
+    ''' <summary>
+    ''' Returns True when cancelled or on error, and False after all rows. A row whose music
+    ''' checksum fails keeps its old crc32 value and the scan goes on.
+    ''' </summary>
+    Public Function CalcMusicCrc(ByVal bgw As BackgroundWorker) As Boolean
+        Try
+            Dim percentage As Integer = 1
+            If IsCanceled Then
+                Return True
+            End If
+            For j As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
+                _pauseGate.WaitOne()
+                If bgw.CancellationPending Then
+                    Return True
+                End If
+
+                _CurDir = AppHelpers.FileTable.Rows(j)("FullPath")
+                percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
+
+                bgw.ReportProgress(percentage)
+
+                Try
+                    AppHelpers.FileTable.Rows(j)("crc32") = CalcFileMusicCrc(AppHelpers.FileTable.Rows(j)("FullPath"))
+                Catch ex As Exception
+                End Try
+            Next
+            Return False
+        Catch ex As Exception
+            Return True
+        End Try
+
+    End Function
+
+    Private Sub RefreshControl(ByVal ctr As Control)
+        ctr.Invalidate()
+        ctr.Update()
+        ctr.Refresh()
+        ' Pumps pending messages, so other event handlers may run before this returns.
+        My.Application.DoEvents()
+    End Sub
+
+#End Region
+
+
+    Private Sub ResetState()
+        LoadThresholdSettings()
+        UpdateStatusLabels()
+    End Sub
+
+    Private Sub UpdateSummary()
+        Try
+            ' Replaces the count built during grouping with the number of rows now in FileTable.
+            vv_DuplicateFiles = AppHelpers.FileTable.Rows.Count
+            vv_DuplicateDiskUsage = AppHelpers.FormatFileSize(AppHelpers.SumFileSizes())
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub MakeMenuItemsVisible(ByVal menuitmColl As ToolStripItemCollection)
+        Try
+
+            For i As Integer = 0 To menuitmColl.Count - 1 Step 1
+                menuitmColl.Item(i).Visible = True
+                Dim ctrl As ToolStripItem = menuitmColl.Item(i)
+                If TypeOf ctrl Is ToolStripDropDownItem Then
+                    Dim item As ToolStripDropDownItem = TryCast(ctrl, ToolStripDropDownItem)
+                    If item.DropDownItems IsNot Nothing Then
+                        MakeMenuItemsVisible(item.DropDownItems)
+                    End If
+                End If
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+
+    Private Shared Sub MarkOriginalByCreated()
+        Dim myCurrentGrupID As Integer
+        Dim myFirstGrupID As Integer
+        Dim MyDate1 As Date = Date.Parse("1900-01-01")
+
+        Try
+            For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
+                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated"))
+                myCurrentGrupID = AppHelpers.FileTable.Rows(i)("DuplGroup_ID")
+                myFirstGrupID = i
+                ' Rows of one DuplGroup_ID must be contiguous, because the inner loop walks the
+                ' whole run by advancing i itself.
+                While AppHelpers.FileTable.Rows(i)("DuplGroup_ID") = myCurrentGrupID
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) = MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = True
+                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    End If
+
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) < MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = True
+                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    End If
+
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) > MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = False
+                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = True
+                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated"))
+                        myFirstGrupID = i
+                    End If
+                    i += 1
+                    If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                End While
+                ' Undoes the For step, since the inner loop has already moved i to the next
+                ' group's first row. Example: for a group in rows 0 to 2, the While exits with i =
+                ' 3, i -= 1 gives 2, and Next brings it back to 3.
+                i -= 1
+            Next
+        Catch ex As Exception
+            MessageBox.Show("Error: " + Err.Description, "Database Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub MarkOriginalByModified()
+        Dim myFirstGrupID As Integer = 0
+        Dim MyDate1 As Date = Date.Parse("1900-01-01")
+        Dim myCurrentGrupID As Integer = 0
+
+        Try
+            For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
+                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified"))
+                myCurrentGrupID = AppHelpers.FileTable.Rows(i)("DuplGroup_ID")
+                myFirstGrupID = i
+                ' Same contiguous-group walk and step correction as in MarkOriginalByCreated,
+                ' comparing FileModified instead.
+                While AppHelpers.FileTable.Rows(i)("DuplGroup_ID") = myCurrentGrupID
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) = MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = True
+                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    End If
+
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) < MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = True
+                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    End If
+
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) > MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)("is_selected") = False
+                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = True
+                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified"))
+                        myFirstGrupID = i
+                    End If
+                    i += 1
+                    If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                End While
+                i -= 1
+            Next
+        Catch ex As Exception
+            MessageBox.Show("Error: " + Err.Description, "Database Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+End Class

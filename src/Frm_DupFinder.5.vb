@@ -1,0 +1,516 @@
+Imports Microsoft.VisualBasic.CompilerServices
+
+Partial Public Class Frm_DupFinder
+    Inherits System.Windows.Forms.Form
+
+
+#Region "Marking selected items"
+    ''' <summary>
+    ''' Walks groups of rows that share the group-number column; a group's rows must sit next to
+    ''' each other, since a group split apart is handled as separate groups. Within each group the
+    ''' row with the earliest date ends unmarked and every later-dated row ends marked. Example with
+    ''' dates 5, 3, 7: the marks end as True, False, True.
+    ''' </summary>
+    Private Sub MarkNewestRowsByFirstDate()
+        Dim vpc As Integer
+        Dim vpeggv As Integer = 0
+        ' Overwritten at the start of every group, so this starting value never takes part in a
+        ' comparison.
+        Dim vval1 As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
+        Dim dblstNum As Integer = 0
+
+        Try
+            For vpc = 0 To AppHelpers.FileTable.Rows.Count - 1
+                ' The first row of a group sets the starting minimum date and the group number
+                ' that the inner loop follows.
+                vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964)))
+                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457))
+                vpeggv = vpc
+                ' vpc is advanced inside this loop, so the enclosing For sees the index where the
+                ' next group starts.
+                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457)) = dblstNum
+                    ' When a date ties the current minimum, the later row takes the mark and the
+                    ' row held in vpeggv is unmarked.
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) = vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        If vpeggv <> vpc Then
+                            AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        End If
+
+                    End If
+                    ' A new minimum moves the "keep" row: the row that held the old minimum is
+                    ' marked and this row is unmarked.
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) < vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) 'to get minimum date
+                        vpeggv = vpc
+                    End If
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) > vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                    End If
+                    vpc = vpc + 1
+                    ' Leaving here keeps the While test from indexing one row past the end of the
+                    ' table.
+                    If vpc > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                End While
+                ' Steps back one row because Next adds one again; without this the first row of
+                ' every following group would be skipped.
+                vpc = vpc - 1
+            Next
+        Catch ex As Exception
+            ' A date that fails to parse stops the pass here, and the marks already changed in
+            ' earlier groups stay as they are.
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Same pass as MarkNewestRowsByFirstDate, but it reads the second date column. Changes to one
+    ''' method usually belong in both.
+    ''' </summary>
+    Private Sub MarkNewestRowsBySecondDate()
+        Dim vpc As Integer
+        Dim vpeggv As Integer = 0
+        Dim vval1 As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
+        Dim dblstNum As Integer = 0
+
+        Try
+            For vpc = 0 To AppHelpers.FileTable.Rows.Count - 1
+                vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899)))
+                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457))
+                vpeggv = vpc
+                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457)) = dblstNum
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) = vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        If vpeggv <> vpc Then
+                            AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        End If
+
+                    End If
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) < vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) 'to get minimum date
+                        vpeggv = vpc
+                    End If
+                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) > vval1 Then
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                    End If
+                    vpc = vpc + 1
+                    If vpc > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                End While
+                vpc = vpc - 1
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' vvvv = 0 clears the mark column in all three tables. Any other value inverts the marks in
+    ''' FileTable only.
+    ''' </summary>
+    Private Sub ResetOrInvertSelection(ByVal vvvv As Integer)
+        Dim vpp As Integer
+        Dim vpp1 As Integer
+        Dim vpp2 As Integer
+        Try
+            If vvvv = 0 Then
+                For vpp = 0 To AppHelpers.FileTable.Rows.Count - 1
+                    AppHelpers.FileTable.Rows(vpp).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                Next
+                For vpp1 = 0 To AppHelpers.HistoryTable.Rows.Count - 1
+                    AppHelpers.HistoryTable.Rows(vpp1).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                Next
+                For vpp2 = 0 To AppHelpers.ArchiveTable.Rows.Count - 1
+                    AppHelpers.ArchiveTable.Rows(vpp2).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                Next
+            Else
+                Dim kkk As Integer
+
+                For kkk = 0 To AppHelpers.FileTable.Rows.Count - 1
+                    ' Rows with a DBNull mark are skipped so that Not is never applied to DBNull;
+                    ' they stay DBNull.
+                    If AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
+                        AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726)) = Not AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726))
+                    End If
+                Next
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' lnoop is the mark value written to matching rows. vlnop selects a substring match (True) or
+    ''' an exact match (False).
+    ''' </summary>
+    Private Sub ApplyGridSelectionToTables(ByVal lnoop As Boolean, ByVal vlnop As Boolean)
+        Try
+
+            Dim vv As Integer = 0
+            Dim vgral As String = String.Empty
+
+            ' The key column depends on which result tab is open. On any other tab vgral stays
+            ' empty.
+            If ResultTabControl.SelectedIndex = 0 Then
+                vv = GetExclusionGrid.CurrentRow.Index
+                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
+            End If
+
+
+            If ResultTabControl.SelectedIndex = 1 Then
+                vv = GetDuplicateGrid.CurrentRow.Index
+                vgral = GetDuplicateGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
+            End If
+            ' The same value is matched against a different column in each table. With an empty
+            ' vgral and a substring match, every row with a non-null mark matches, because every
+            ' string contains the empty string.
+            MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519609449), lnoop, vlnop)
+            MarkRowsMatchingValue(AppHelpers.ArchiveTable, vgral, ResourceStrings.DecodeString(-1519609471), lnoop, vlnop)
+            ' Runs after both tables are updated, so the recalculation sees the combined marks.
+            RecalculateSelection()
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Always uses an exact match. Tab 0 matches two columns of the current row in two tables; tab
+    ''' 2 matches one column in both tables.
+    ''' </summary>
+    Private Sub ApplyGridSelectionToPairs(ByVal vlnop As Boolean)
+        Try
+            Dim vv As Integer = 0
+            Dim vgral As String = String.Empty
+
+            If ResultTabControl.SelectedIndex = 0 Then
+                ' CurrentRow is Nothing when the grid has no current row. The exception that
+                ' follows ends up in the message box below.
+                vv = GetExclusionGrid.CurrentRow.Index
+                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519607918)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519607918), vlnop, False)
+                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.HistoryTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
+            End If
+            If ResultTabControl.SelectedIndex = 2 Then
+                vv = GetFileGrid.CurrentRow.Index
+                vgral = GetFileGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.HistoryTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
+                MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
+            End If
+            RecalculateSelection()
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The search value is upper-cased once. Each row's column value then goes through a
+    ''' Microsoft.VisualBasic.Strings function that is looked up by name at run time. Only rows
+    ''' whose mark is not DBNull are compared or changed.
+    ''' </summary>
+    Private Sub MarkRowsMatchingValue(ByVal vdt As DataTable, ByVal vfname As String, ByVal colInd As String, ByVal lnoop As Boolean, ByVal equalval As Boolean)
+        Dim pc As String
+        Dim vdelx As Integer
+
+        Try
+            vfname = UCase(vfname)
+
+            pc = String.Empty
+            For vdelx = 0 To vdt.Rows.Count - 1
+                If vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
+
+                    Dim vrow As DataRow = vdt.Rows(vdelx)
+                    Dim vargs As Object() = New Object() {vrow(colInd)}
+                    Dim vcopyBack As Boolean() = New Boolean() {True}
+                    ' The call is late-bound, so a wrong name or an argument of the wrong type
+                    ' fails at run time, not at compile time.
+                    Dim vresult As Object = NewLateBinding.LateGet(Nothing, GetType(Strings), ResourceStrings.DecodeString(-1519592637), vargs, Nothing, Nothing, vcopyBack)
+                    If vcopyBack(0) Then
+                        ' When the copy-back flag is still set after the call, the argument is
+                        ' written back into the row's own column. That assignment changes the row
+                        ' and raises the table's change events.
+                        vrow(colInd) = vargs(0)
+                    End If
+                    pc = CStr(vresult)
+                    If equalval = False Then
+                        If pc = vfname Then
+                            vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) = lnoop
+                        End If
+                    Else
+                        ' A substring match: an empty search value matches every row checked here.
+                        If pc.Contains(vfname) Then
+                            vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) = lnoop
+                        End If
+                    End If
+
+                End If
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519592955) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+
+#End Region
+#Region "Choose new culture"
+    Public Sub set_CulturInfo()
+        ' The CultureInfo constructor throws for an unknown culture name. There is no handler
+        ' here, so the exception reaches the caller.
+        AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+    End Sub
+#End Region
+#Region "Starting Scan"
+
+    ''' <summary>
+    ''' Each scan mode adds up four option flags from row 0 of the settings table as 1, 2, 4 and 8
+    ''' and picks a label for the total. For example, only the second and fourth flags set gives 2 +
+    ''' 8 = 10. Totals with no Case, such as 0, leave GetElapsedLabel with its previous text. A
+    ''' PageSize other than 1, 2 or 3 leaves both labels unchanged.
+    ''' </summary>
+    Private Sub UpdateStatusLabels()
+        Dim vmode As String = String.Empty
+        Dim newmark As Integer = 0
+        Select Case AppHelpers.PageSize
+            Case 1
+                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519592918)
+                ' Row 0 of the settings table must exist; there is no handler in this method.
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)) = True Then
+                    newmark = newmark + 1
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)) = True Then
+                    newmark = newmark + 2
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)) = True Then
+                    newmark = newmark + 4
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)) = True Then
+                    newmark = newmark + 8
+                End If
+                Select Case newmark
+                    Case 1
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592870)
+                    Case 2
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592844)
+                    Case 10
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592862)
+                    Case 6
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592822)
+                    Case 14
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592757)
+                    Case 4
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593193)
+                    Case 12
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593180)
+                    Case 3
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593135)
+                    Case 11
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593098)
+                    Case 7
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593081)
+                    Case 15
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592997)
+                    Case 9
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592979)
+                    Case 5
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593461)
+                    Case 13
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593403)
+                End Select
+            Case 3
+                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519593372)
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)) = True Then
+                    newmark = newmark + 1
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602838)) = True Then
+                    newmark = newmark + 2
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602817)) = True Then
+                    newmark = newmark + 4
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)) = True Then
+                    newmark = newmark + 8
+                End If
+                ' Every odd total (first flag set) also appends ImageSimilarityRatio, so StartScan
+                ' must set that field before calling this method.
+                Select Case newmark
+                    Case 4
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593316)
+                    Case 12
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593333)
+                    Case 14
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593260)
+                    Case 15
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593243)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 13
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591603)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 8
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591528)
+                    Case 2
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591542)
+                    Case 6
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591513)
+                    Case 10
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591485)
+                    Case 1
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591454)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 5
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591931)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 9
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591889)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 3
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591820)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 7
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591780)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                    Case 11
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591766)
+                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                End Select
+            Case 2
+                'audio attributes
+                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519591705)
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612686)) = True Then
+                    newmark = newmark + 1
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612701)) = True Then
+                    newmark = newmark + 2
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602928)) = True Then
+                    newmark = newmark + 4
+                End If
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602944)) = True Then
+                    newmark = newmark + 8
+                End If
+                ' This fifth flag replaces the total with 99, whatever the other four flags are.
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)) = True Then
+                    newmark = 99
+                End If
+                Select Case newmark
+                    Case 1
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592164)
+                    Case 5
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592183)
+                    Case 9
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592145)
+                    Case 3
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592125)
+                    Case 7
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592090)
+                    Case 15
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592051)
+                    Case 13
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591978)
+                    Case 12
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591950)
+                    Case 14
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592431)
+                    Case 4
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592387)
+                    Case 2
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592407)
+                    Case 8
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591528)
+                    Case 11
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592358)
+                    Case 6
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592345)
+                    Case 10
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592315)
+                    Case 99
+                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592263)
+
+                End Select
+        End Select
+        ' Lists the active filters. If none of the four checks adds text, the fallback string is
+        ' shown.
+        vmode = String.Empty
+        If ScanProgress.IsChecked() Then
+            vmode &= ResourceStrings.DecodeString(-1519592246)
+        End If
+        If HashProgress.IsChecked() Then
+            vmode &= ResourceStrings.DecodeString(-1519598817)
+        End If
+        If Not ExcludeTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) Then
+            vmode &= ResourceStrings.DecodeString(-1519598816)
+        End If
+        If SearchTextBox.Text.Length > 1 Then
+            vmode &= ResourceStrings.DecodeString(-1519598736)
+        End If
+        If vmode.Length > 1 Then
+            GetWastedLabel.Text = vmode
+        Else
+            GetWastedLabel.Text = ResourceStrings.DecodeString(-1519598718)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Order matters. The tables, counters and labels are reset first. The two ratios are then read
+    ''' before UpdateStatusLabels, which shows ImageSimilarityRatio, and before the scan routine
+    ''' runs.
+    ''' </summary>
+    Private Sub StartScan()
+        ShellDriveHelper.ResolveDriveRoot()
+        GetProgressTracker.SetStat(0.0F)
+        ElapsedLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
+        ' An empty exclude box is given a default value before scanning starts.
+        If ExcludeTextBox.Text.Length < 1 Then
+            ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519598684)
+        End If
+        ' Results from the previous scan are dropped and the view filter is cleared, so the new
+        ' rows are not hidden by an old filter.
+        AppHelpers.FileTable.Rows.Clear()
+
+        AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
+        GetFolderCombo.Text = ResourceStrings.DecodeString(-1519592918)
+
+        ProgressLabel.Visible = False
+        SaveButton.Visible = False
+        TimInterv = 0
+        VprogressValue = 0
+
+        ElapsedLabel.Text = ResourceStrings.DecodeString(-1519598679)
+        GetFilterLabel.Text = String.Empty
+        GetFilterLabel.Visible = True
+        ElapsedLabel.Visible = True
+        LabelScanSub.Text = ResourceStrings.DecodeString(-1519598652)
+
+        RefreshChartWithLabels(True)
+        VProcessInProgress = True
+        vv_TotalScannedFiles = 0
+        vv_DuplicateGroups = 0
+        vv_TotalFiles = 0
+        vv_TotalScannedFiles = 0
+        vv_DuplicateCount = 0
+        RefreshSummaryLabels(True, True)
+        NormalizeRangeInputs()
+        AppHelpers.PageIndex = AppHelpers.PageSize 'assign current status to a diff variable. dont work on this. use passstatus for all scanning operations
+        ' Both ratios come from row 0 of the settings table; a missing row or column throws here
+        ' with no handler.
+        ImageSimilarityRatio = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801))
+        ' The stored value is divided by 100 to get a fraction, for example 85 becomes 0.85.
+        FileNamesSimilarityRatio = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612777)) / 100
+
+        UpdateStatusLabels()
+        ' 1 runs the file scan, 2 the music scan and 3 the image scan. Any other value starts no
+        ' scan, but the state above has still been reset.
+        Select Case AppHelpers.PageSize
+            Case 1
+                RunFileScan()
+            Case 2
+                RunMusicScan()
+            Case 3
+                RunImageScan()
+        End Select
+        ' Cleared only after the selected scan routine returns.
+        FileToOpen = String.Empty
+    End Sub
+#End Region
+
+End Class

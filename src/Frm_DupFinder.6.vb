@@ -1,0 +1,716 @@
+Imports Microsoft.WindowsAPICodePack.Dialogs
+Imports Microsoft.WindowsAPICodePack.Taskbar
+
+Partial Public Class Frm_DupFinder
+    Inherits System.Windows.Forms.Form
+
+
+    ' Process in progress flag
+
+
+    ' Statistics counters
+
+#Region " Add Folders to List - Sub "
+
+    ''' <summary>
+    ''' Add selected folders to the active list
+    ''' </summary>
+
+    Private Sub BrowseAndAddFolders()
+
+        Try
+            ' The multi-folder picker is used only when the Code Pack reports platform support.
+            ' Otherwise the classic dialog is shown, and it returns a single folder.
+            If TaskbarManager.IsPlatformSupported Then
+                Using ofd As CommonOpenFileDialog = New CommonOpenFileDialog()
+                    ofd.IsFolderPicker = True
+                    ofd.Multiselect = True
+                    ofd.EnsurePathExists = True
+
+
+                    If ofd.ShowDialog() = CommonFileDialogResult.Ok Then
+                        ' Every chosen folder goes to the list of the active tab: GetDropZone on
+                        ' tab 0, GetDropTarget on any other tab.
+                        For Each fileName In ofd.FileNames
+
+                            If MainTabControl.SelectedIndex = 0 Then
+                                Dim w_found As Boolean = False
+                                ' A folder counts as already listed only when its whole path text
+                                ' matches, ignoring case.
+                                For Each r_item As ListViewItem In GetDropZone.Items
+                                    If UCase(r_item.Text) = UCase(fileName) Then
+                                        w_found = True
+                                    End If
+                                Next
+
+                                ' The list item and the data table row are added together, so both
+                                ' hold the same folders.
+                                If Not w_found Then
+                                    ' Add item
+                                    GetDropZone.Items.Add(fileName)
+
+                                    ' Save into data table
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(fileName)
+
+                                End If
+
+                            Else
+                                Dim w_found As Boolean = False
+                                For Each r_item As ListViewItem In GetDropTarget.Items
+                                    If UCase(r_item.Text) = UCase(fileName) Then
+                                        w_found = True
+                                    End If
+                                Next
+
+                                If Not w_found Then
+                                    ' Add item
+                                    GetDropTarget.Items.Add(fileName)
+
+                                    ' Save into data table
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(fileName)
+
+                                End If
+
+                            End If
+
+
+                        Next
+
+                    End If
+                End Using
+
+
+            Else
+
+
+                Using FolderDlg As New System.Windows.Forms.FolderBrowserDialog
+                    With FolderDlg
+                        If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
+
+                            If MainTabControl.SelectedIndex = 0 Then
+                                Dim w_found As Boolean = False
+                                For Each r_item As ListViewItem In GetDropZone.Items
+                                    If UCase(r_item.Text) = UCase(.SelectedPath) Then
+                                        w_found = True
+                                    End If
+                                Next
+
+                                If Not w_found Then
+                                    ' Add item
+                                    GetDropZone.Items.Add(.SelectedPath)
+
+                                    ' Save into data table
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(.SelectedPath)
+
+                                End If
+
+                            Else
+                                Dim w_found As Boolean = False
+                                For Each r_item As ListViewItem In GetDropTarget.Items
+                                    If UCase(r_item.Text) = UCase(.SelectedPath) Then
+                                        w_found = True
+                                    End If
+                                Next
+
+                                If Not w_found Then
+                                    ' Add item
+                                    GetDropTarget.Items.Add(.SelectedPath)
+
+                                    ' Save into data table
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(.SelectedPath)
+
+                                End If
+
+                            End If
+
+
+                        End If
+                    End With
+                End Using
+
+            End If
+
+            ' This runs after either dialog, even when it was cancelled, so the hint always
+            ' matches the list.
+            UpdateEmptyHint()
+
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region " Chart Display - Space per Search Folder - Sub "
+
+    ''' <summary>
+    ''' Chart Display - Space per Search Folder
+    ''' </summary>
+
+    Private Sub RefreshChart(ByVal xbool As Boolean)
+
+        Try
+            DuplicatesChart.Titles.Clear()
+
+            Dim aSeries As DataVisualization.Charting.Series = DuplicatesChart.Series(0)
+
+
+            ' Passing True only empties the chart, with titles already removed, and skips all
+            ' computation.
+            If xbool = True Then
+                aSeries.Points.Clear()
+
+                Exit Sub
+            End If
+
+            aSeries.Points.Clear()
+
+
+            Dim EmtyIndex As Integer = 0
+
+            ' An empty filter makes Compute aggregate over every FileTable row. That total is the
+            ' denominator for every slice percentage below.
+            Dim tobj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
+            Dim decCapacity As Long = Val(tobj.ToString)
+            Dim pval As String = String.Empty
+            ' The first slice comes from a fixed filter. The loop below adds one slice per folder
+            ' row, each filtered by that folder's name.
+            Dim minObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
+
+            ' Compute returns DBNull when no row matches the filter. The slice is then skipped and
+            ' EmtyIndex is not advanced, so it keeps pointing at the next point to be added.
+            If minObj IsNot DBNull.Value Then
+                ' The share is rounded to two places, with halves going away from zero. For
+                ' example, 1 of 3 gives 33.33 and 12.345 gives 12.35.
+                Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
+                pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+
+
+                aSeries.Points.Add(CDbl(minObj.ToString))
+
+                ' Points were cleared above, so EmtyIndex always equals the index of the point
+                ' just added.
+                aSeries.Points(EmtyIndex).AxisLabel = pval
+                aSeries.Points(EmtyIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & pval & ResourceStrings.DecodeString(-1519599063))
+                EmtyIndex += 1
+
+            End If
+
+            For Each drInner As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+                minObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
+                If minObj IsNot DBNull.Value Then
+
+                    Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
+                    pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+
+                    aSeries.Points.Add(CDbl(minObj.ToString))
+                    aSeries.Points(EmtyIndex).AxisLabel = pval
+                    aSeries.Points(EmtyIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & pval & ResourceStrings.DecodeString(-1519599063)
+                    EmtyIndex += 1
+
+                End If
+
+            Next
+
+
+        Catch ex As Exception
+
+            System.Windows.Forms.MessageBox.Show(ResourceStrings.DecodeString(-1519598947) & Err.Description, ResourceStrings.DecodeString(-1519610545), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+
+    ' Chart Display - Space per Search Folder with point labels
+    Private Sub RefreshChartWithLabels(ByVal xbool As Boolean)
+        Try
+
+
+            DuplicatesChart.Titles.Clear()
+
+            Dim aSeries As DataVisualization.Charting.Series = DuplicatesChart.Series(0)
+
+
+            If xbool = True Then
+                aSeries.Points.Clear()
+                Exit Sub
+            End If
+
+            aSeries.Points.Clear()
+
+            Dim EmtyIndex As Integer = 0
+            Dim tobj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
+            Dim decCapacity As Long = Val(tobj.ToString)
+
+            Dim pval As String = String.Empty
+            Dim minObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
+
+            If minObj IsNot DBNull.Value Then
+                Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
+                pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+
+
+                aSeries.Points.Add(CDbl(minObj.ToString))
+
+                ' Unlike RefreshChart, this version shows the percentage as the point label and
+                ' puts the folder name on the axis.
+                aSeries.Points(EmtyIndex).AxisLabel = ResourceStrings.DecodeString(-1519598918)
+                aSeries.Points(EmtyIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & pval & ResourceStrings.DecodeString(-1519599063))
+                aSeries.Points(EmtyIndex).Label = pval
+                EmtyIndex += 1
+
+            End If
+
+
+            For Each drInner As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+                minObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
+                If minObj IsNot DBNull.Value Then
+
+                    Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
+                    pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+
+                    aSeries.Points.Add(CDbl(minObj.ToString))
+
+                    aSeries.Points(EmtyIndex).AxisLabel = drInner.Item(ResourceStrings.DecodeString(-1519598982))
+                    aSeries.Points(EmtyIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & pval & ResourceStrings.DecodeString(-1519599063)
+                    aSeries.Points(EmtyIndex).Label = pval
+                    EmtyIndex += 1
+
+
+                End If
+
+            Next
+
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519598947) & Err.Description, ResourceStrings.DecodeString(-1519610545), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region "MAXIMISE FORM - SUB"
+
+    Private Sub ToggleWindowState()
+
+
+        ' Layout is suspended so the state change and the image swap are laid out once together.
+        Me.SuspendLayout()
+
+        If WindowState = FormWindowState.Maximized Then
+            WindowState = FormWindowState.Normal
+            ' The button image reflects the state just set: maximize01 for normal, maximize02 for
+            ' maximized.
+            GetSaveButton.BackgroundImage = ImageResources.maximize01
+        Else
+            WindowState = FormWindowState.Maximized
+            GetSaveButton.BackgroundImage = ImageResources.maximize02
+        End If
+
+        Me.ResumeLayout()
+
+    End Sub
+
+#End Region
+
+#Region " Check Option by Index - Sub "
+
+    ''' <summary>
+    ''' Check the option that matches the given index
+    ''' </summary>
+    ''' <param name="tmi">Option index</param>
+    Private Sub CheckModeOption(ByVal tmi As Integer)
+        Try
+            ' Only 1, 2 and 3 select an option. Any other index leaves the current choice
+            ' unchanged.
+            Select Case tmi
+
+                Case 1
+                    ByNameRadio.Checked = True
+                Case 3
+                    To_MoveCopy.Checked = True
+                Case 2
+                    ByDateRadio.Checked = True
+            End Select
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region " Change Status Text - Sub "
+
+    ''' <summary>
+    ''' Change Status Text
+    ''' </summary>
+    Private Sub UpdateStatusText()
+        Try
+            Dim w_btn_caption As String = String.Empty
+
+            If ScanProgress.IsChecked Then
+                w_btn_caption = ResourceStrings.DecodeString(-1519598930)
+            End If
+
+            If HashProgress.IsChecked Then
+                ' A caption longer than one character already holds a part, so the next part is
+                ' appended instead of replacing it.
+                If w_btn_caption.Length > 1 Then
+                    w_btn_caption += ResourceStrings.DecodeString(-1519598906)
+                Else
+                    w_btn_caption = ResourceStrings.DecodeString(-1519598855)
+                End If
+            End If
+
+            If SearchTextBox.Text.Length > 0 Then
+                If w_btn_caption.Length > 1 Then
+                    w_btn_caption += ResourceStrings.DecodeString(-1519599338)
+                Else
+                    w_btn_caption = ResourceStrings.DecodeString(-1519599306)
+                End If
+            Else
+                If ByNameRadio.Checked = True Then
+
+
+                    ' When the exclusion box holds either of these two values, the name filter is
+                    ' not reported as active.
+                    If ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519610951) Or ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519598684) Then
+
+                    Else
+                        If w_btn_caption.Length > 1 Then
+                            w_btn_caption += ResourceStrings.DecodeString(-1519599338)
+                        Else
+                            w_btn_caption = ResourceStrings.DecodeString(-1519599275)
+                        End If
+
+                    End If
+
+                End If
+            End If
+
+            ' An empty caption means no filter is active, so the default text and the logo are
+            ' shown instead.
+            If w_btn_caption.Length > 1 Then
+                StatusLabel2.Text = String.Format(ResourceStrings.DecodeString(-1519599286), ResourceStrings.DecodeString(-1519608998), w_btn_caption)
+                StatusLabel2.ForeColor = Drawing.Color.RosyBrown
+                LogoPictureBox.Visible = False
+
+
+            Else
+                w_btn_caption = ResourceStrings.DecodeString(-1519599254)
+                StatusLabel2.Text = w_btn_caption
+                StatusLabel2.ForeColor = Drawing.Color.SteelBlue
+                LogoPictureBox.Visible = True
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+
+#End Region
+
+#Region " Reset Some Statistics Text Counts on textboxes - Sub "
+
+    ''' <summary>
+    ''' Reset Some Statistics Text Counts on textboxes
+    ''' </summary>
+
+    Private Sub RefreshSummaryLabels(ByVal xreset As Boolean, ByVal updated As Boolean)
+
+        ' When updated is True, every counter label is reset to zero and nothing is computed.
+        If updated Then
+
+            FilesFoundLabel.Text = 0
+            DuplicatesLabel.Text = 0
+
+            LBL_Duplicates.Text = 0
+            CountLabel.Text = 0
+
+            InfoLabel.Text = 0
+            lbl_StatsDuplicates.Text = 0
+
+            lbl_SelectedFiles.Text = 0
+
+
+            GetCountLabel.Text = ResourceStrings.DecodeString(-1519599113)
+
+        Else
+            Try
+
+                Dim lUnique As Long = FileTable.Rows.Count
+
+                ' Each group keeps one file, so the extra copies are the rows minus the groups.
+                ' Ten rows in three groups give 7.
+                Dim lDupes As Long = lUnique - vv_DuplicateGroups
+                Dim lSelSize As String = FormatFileSize(vv_TotalSelctedSize)
+
+                ' While a scan runs, the running counters are shown. Afterwards the duplicate
+                ' count is derived from the rows and groups.
+                If VProcessInProgress Then
+                    FilesFoundLabel.Text = vv_TotalFiles
+                    DuplicatesLabel.Text = vv_TotalScannedFiles
+
+                    LBL_Duplicates.Text = vv_DuplicateGroups
+                    CountLabel.Text = vv_DuplicateCount
+
+                    InfoLabel.Text = lSelSize
+
+
+                Else
+
+                    FilesFoundLabel.Text = vv_TotalFiles
+                    DuplicatesLabel.Text = vv_TotalScannedFiles
+
+                    LBL_Duplicates.Text = vv_DuplicateGroups
+                    CountLabel.Text = lDupes
+
+                End If
+
+                InfoLabel.Text = lSelSize
+                lbl_SelectedFiles.Text = 0
+
+                GetCountLabel.Text = lSelSize
+
+                GetSizeLabel.Text = vv_TotalScannedFiles
+                lbl_StatsDuplicates.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & lDupes)
+
+                ' Other errors are enabled or displayed here
+                If Not VProcessInProgress Then
+
+                    ProgressLabel.Visible = True
+
+                    If vv_TotalFiles = 0 Then
+                        ProgressLabel.Text = ResourceStrings.DecodeString(-1519599134)
+                    Else
+                        If vv_TotalScannedFiles = 0 Then
+
+                            If Not HashProgress.IsChecked And Not ScanProgress.IsChecked Then
+
+                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519599459)
+                            Else
+
+                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597804)
+                            End If
+
+                        Else
+                            ' A result with no duplicates explains which active filters may have
+                            ' caused it. Otherwise the save button is shown and the message label
+                            ' is hidden.
+                            If lDupes = 0 Then
+
+                                Dim tcs As String = String.Empty
+
+                                If HashProgress.IsChecked Or ScanProgress.IsChecked Then
+                                    tcs = ResourceStrings.DecodeString(-1519597781)
+                                End If
+
+                                If ByNameRadio.Checked = False Then
+
+                                    If tcs.Length > 1 Then
+                                        tcs += ResourceStrings.DecodeString(-1519597750)
+                                    Else
+                                        tcs = ResourceStrings.DecodeString(-1519597676)
+                                    End If
+
+
+                                End If
+
+                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597660) & tcs
+
+                            Else
+                                SaveButton.Visible = True
+                                ProgressLabel.Visible = False
+                            End If
+                        End If
+
+                    End If
+
+                End If
+
+            Catch ex As Exception
+
+            End Try
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region " Calculate Information on Selected Items - Sub "
+
+    ''' <summary>
+    ''' Calculate Information on Selected Items
+    ''' </summary>
+
+    Private Sub RecalculateSelection()
+        Dim Vchk As String = String.Empty
+        Dim vgp As Boolean = False
+
+        Dim gCount As Integer = 1
+
+        Dim xkk As Font
+        Dim Nxkk As Font
+        Dim xCol As Color
+        Dim NxCol As Color
+        Try
+
+            ' The totals are rebuilt from scratch on each call rather than adjusted.
+            vv_TotalSelectedCount = 0
+            vv_TotalSelctedSize = 0
+
+            ' The settings table must have a first row. Otherwise the exception is swallowed and
+            ' the labels below keep their old text.
+            xkk = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
+            Nxkk = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
+
+            xCol = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861)))
+            NxCol = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811)))
+
+
+            ' gCount starts at 1 and goes up each time the group value changes between
+            ' neighbouring rows, so the count is only right when rows of one group sit together.
+            ' Group values 5,5,7,7,7 give 2 groups and 3 extra copies.
+            For i As Integer = 0 To GetExclusionGrid.Rows.Count - 1
+
+                ' EditedFormattedValue is read so that a tick still being edited in the cell is
+                ' already counted.
+                Vchk = Convert.ToString(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+
+                If (UCase(Vchk) = ResourceStrings.DecodeString(-1519608036)) Then
+                    vgp = True
+                Else
+                    vgp = False
+                End If
+
+                If i < GetExclusionGrid.Rows.Count - 1 AndAlso Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value) <> Val(GetExclusionGrid.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value) Then
+
+                    gCount += 1
+
+                End If
+
+                If vgp = True Then
+
+                    vv_TotalSelectedCount += 1
+                    ' Val turns a missing or non-numeric size cell into 0, so such a row adds
+                    ' nothing.
+                    vv_TotalSelctedSize = (vv_TotalSelctedSize + Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value))
+
+                End If
+
+            Next
+
+            ' An empty grid would otherwise report the starting value of 1 group.
+            If GetExclusionGrid.RowCount = 0 Then
+                gCount = 0
+            End If
+
+            lbl_SelectedFiles.Text = vv_TotalSelectedCount
+            GetCountLabel.Text = FormatFileSize(vv_TotalSelctedSize)
+            lbl_StatsDuplicates.Text = gCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - gCount)
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region " Show Hint When List Is Empty - Sub "
+
+    ''' <summary>
+    ''' Show the hint panel when the active list is empty
+    ''' </summary>
+    Private Sub UpdateEmptyHint()
+
+        Try
+            If MainTabControl.SelectedIndex = 0 Then
+
+                ' The hint panel is shown only while the active tab's list has no items.
+                If GetDropZone.Items.Count > 0 Then
+                    PreviewPanel.Visible = False
+                Else
+                    PreviewPanel.Visible = True
+                End If
+
+            Else
+
+                If GetDropTarget.Items.Count > 0 Then
+                    PreviewPanel.Visible = False
+                Else
+                    PreviewPanel.Visible = True
+                End If
+
+            End If
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region " Check Size and Date Ranges - Sub "
+
+    ''' <summary>
+    ''' Check Size and Date Ranges
+    ''' </summary>
+    Private Sub NormalizeRangeInputs()
+        Try
+
+            ' Sizes are only put in order while the size filter toggle is checked. Dates follow
+            ' the same rule with their own toggle.
+            If ScanProgress.IsChecked Then
+                ' Each size is the spinner value times the multiplier returned for its unit text,
+                ' so 3 times 1024 is 3072. A product above Int32.MaxValue throws
+                ' OverflowException, which is caught below, and then no swap happens.
+                Dim FromFileSize As Integer = System.Convert.ToInt32(NUD_From.Value * ParseFileSizeEnum(HashAlgorithmComboBox.Text))
+
+                Dim ToFileSize As Integer = System.Convert.ToInt32(MinSizeUpDown.Value * ParseFileSizeEnum(CB_To.Text))
+
+                Dim ConvTxt As String = String.Empty
+                Dim ConvNum As Integer = 0
+                ' Swap the sizes when the first is greater
+                If FromFileSize > ToFileSize Then
+
+                    ' The number and the unit text are swapped together so that each bound keeps
+                    ' its own unit. Convert.ToInt32 rounds a fractional spinner value to the
+                    ' nearest even integer.
+                    ConvNum = System.Convert.ToInt32(NUD_From.Value)
+                    NUD_From.Value = MinSizeUpDown.Value
+                    MinSizeUpDown.Value = ConvNum
+
+                    ConvTxt = HashAlgorithmComboBox.Text
+                    HashAlgorithmComboBox.Text = CB_To.Text
+                    CB_To.Text = ConvTxt
+
+                End If
+            End If
+
+            If HashProgress.IsChecked Then
+                ' The dates are swapped when To is later, so afterwards FromDatePicker is never
+                ' earlier than ToDatePicker.
+                If ToDatePicker.Value > FromDatePicker.Value Then
+                    Dim tDate As Date = ToDatePicker.Value
+                    ToDatePicker.Value = FromDatePicker.Value
+                    FromDatePicker.Value = tDate
+                End If
+            End If
+
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,537 @@
+Imports System.IO
+Imports Microsoft.WindowsAPICodePack.Shell
+Imports Microsoft.WindowsAPICodePack.Taskbar
+
+Partial Public Class Frm_DupFinder
+    Inherits System.Windows.Forms.Form
+
+    'var def
+
+    'Frm Duplicates: counters
+    'Frm Dup Stats
+
+    Private Sub BindResultsGrid()
+        Try
+            ' Clearing DataSource first forces the grid to rebuild its columns, even when the same
+            ' table is bound again.
+            GetFileGrid().DataSource = Nothing
+            GetFileGrid().DataSource = AppHelpers.HistoryTable
+            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609389)).Width = 400
+            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
+
+            ' Every column is locked first. The one editable column is unlocked only after the
+            ' loop, otherwise the loop would lock it again.
+            For index = 0 To GetFileGrid().Columns.Count - 1
+                GetFileGrid().Columns(index).ReadOnly = True
+            Next
+
+            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
+            GetFileGrid().Refresh()
+
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.DecodeString(-1519597981) + Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+    Private Sub ShowIconFallbackPreview()
+        Try
+            ' The first attempt asks for a 256x256 shell thumbnail. The icon fallback below is
+            ' used only when that entry point does not exist on this system.
+            Me.GetThumbnail().Image = ShellIcons.GetThumbnail(FileToOpen, 256, 256)
+            Me.GetThumbnail().Visible = True
+            Me.GetThumbnail().Dock = DockStyle.Fill
+            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+        Catch ex4 As System.EntryPointNotFoundException
+            ' Not supported - use the associated icon
+            Me.GetThumbnail().Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
+            Me.GetThumbnail().Visible = True
+            Me.GetThumbnail().Dock = DockStyle.Fill
+            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+        Catch ex4 As Exception
+            'show an error image here.
+            Me.GetThumbnail().Image = MessageText.GetErrorImage()
+            Me.GetThumbnail().Visible = True
+            Me.GetThumbnail().Dock = DockStyle.Fill
+            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+        End Try
+
+    End Sub
+    Private Sub StyleGroupRows(ByVal e As DataGridView)
+        Try
+
+            'datagridview special column
+            Dim SelectionStatus As String = String.Empty
+            ' Both fonts are created once and shared by every row instead of being built per row.
+            Dim fntUnderLine As New System.Drawing.Font(e.Font, System.Drawing.FontStyle.Italic Or System.Drawing.FontStyle.Underline)
+            Dim fntRegular As New System.Drawing.Font(e.Font, System.Drawing.FontStyle.Regular)
+
+            For index = 0 To e.Rows.Count - 1
+                ' EditedFormattedValue includes a checkbox change the user has not committed yet,
+                ' so styling follows the click at once.
+                SelectionStatus = Convert.ToString(e.Rows(index).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                If UCase(SelectionStatus) = ResourceStrings.DecodeString(-1519608036) Then
+                    e.Rows(index).DefaultCellStyle.Font = fntUnderLine
+                    e.Rows(index).DefaultCellStyle.ForeColor = Color.FromArgb(0, 0, 102)
+                Else
+                    e.Rows(index).DefaultCellStyle.Font = fntRegular
+                    e.Rows(index).DefaultCellStyle.ForeColor = Color.Black
+                End If
+            Next
+        Catch ex As Exception
+            ' this generic exception encountred on datagridview events
+        End Try
+
+    End Sub
+    Private Sub UpdateFilePreview()
+        Try
+            If GetExclusionGrid().Rows.Count = 0 Then Exit Sub
+            ' No preview is built while previewing is switched off, even when a row is selected.
+            If PreviewState = False Then Exit Sub
+            Dim SelectedRowindex As Integer = GetExclusionGrid().CurrentRow.Index
+            FileToOpen = GetExclusionGrid().Rows(SelectedRowindex).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+            ' An empty path cell leaves the previous preview in place.
+            If FileToOpen.Length = 0 Then Exit Sub
+
+
+            Dim TagFileKind As AppConstants.PreviewKind = Nothing
+            TagFileKind = AppHelpers.DetectFileCategory(FileToOpen)
+
+            Dim finfo As New IO.FileInfo(FileToOpen)
+            Me.GetHoverLabel().Text = FileToOpen & ResourceStrings.DecodeString(-1519597890) & AppHelpers.FormatFileSize(finfo.Length) & ResourceStrings.DecodeString(-1519597871)
+
+            ' All three preview surfaces are hidden before one of them is shown, so only the
+            ' current file's preview stays visible.
+            GetThumbnail().Visible = False
+            Me.GetDetailsBox().Visible = False
+            Me.GetPreviewPanel().Visible = False
+
+            Select Case TagFileKind
+                Case AppConstants.PreviewKind.Graphic
+
+                    Dim fs As System.IO.FileStream
+                    Try
+
+
+                        fs = New System.IO.FileStream(FileToOpen, FileMode.Open, FileAccess.Read)
+
+                        ' The last four characters, uppercased, choose the Icon loader over the
+                        ' general bitmap decoder. A name shorter than 4 characters throws here and
+                        ' falls back to the icon preview.
+                        If ResourceStrings.DecodeString(-1519597861) = UCase(FileToOpen.Substring(FileToOpen.Length - 4)) Then
+
+
+                            Dim icn As Icon = New Icon(fs)
+                            Dim bmp As Image = icn.ToBitmap()
+                            GetThumbnail().Image = bmp
+
+                        Else
+                            GetThumbnail().Image = Bitmap.FromStream(fs)
+
+                        End If
+                        fs.Close()
+                        GetThumbnail().Visible = True
+                        GetThumbnail().Dock = DockStyle.Fill
+                        GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+
+                        fs.Dispose()
+
+                    Catch ex As Exception
+                        ShowIconFallbackPreview()
+                    End Try
+                Case AppConstants.PreviewKind.TextFile
+                    Try
+                        GetDetailsBox().Text = File.ReadAllText(FileToOpen)
+                        GetDetailsBox().Visible = True
+                        GetDetailsBox().Dock = DockStyle.Fill
+                    Catch ex As Exception
+                        ShowIconFallbackPreview()
+                    End Try
+                Case AppConstants.PreviewKind.Video
+
+                    Try
+                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+
+                            ' This check gates the shell thumbnail. Without it, only the
+                            ' associated icon is shown.
+                            If TaskbarManager.IsPlatformSupported Then
+                                Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
+                                    GetThumbnail().Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    GetThumbnail().Visible = True
+                                    GetThumbnail().Dock = DockStyle.Fill
+                                    GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+                                End Using
+                            Else
+                                ShowIconFallbackPreview()
+                            End If
+
+                        Else
+                            GetPreviewPanel().Dock = DockStyle.Fill
+                            GetPreviewPanel().Visible = True
+                        End If
+
+                    Catch ex As Exception
+                    End Try
+                Case AppConstants.PreviewKind.Unknown
+
+                    Try
+                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                            'Try to show a preview if available
+
+                            If TaskbarManager.IsPlatformSupported Then
+                                Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
+                                    GetThumbnail().Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    GetThumbnail().Visible = True
+                                    GetThumbnail().Dock = DockStyle.Fill
+                                    GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+                                End Using
+                            Else
+                                ShowIconFallbackPreview()
+                            End If
+
+                        Else
+                            GetPreviewPanel().Dock = DockStyle.Fill
+                            GetPreviewPanel().Visible = True
+                        End If
+
+                    Catch ex As Exception
+                    End Try
+                Case AppConstants.PreviewKind.Music
+
+                    Try
+                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                            ShowIconFallbackPreview()
+                        Else
+                            GetPreviewPanel().Dock = DockStyle.Fill
+                            GetPreviewPanel().Visible = True
+                        End If
+
+                    Catch ex As Exception
+                    End Try
+                Case Else
+                    Try
+                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                            ShowIconFallbackPreview()
+                        Else
+                            GetPreviewPanel().Dock = DockStyle.Fill
+                            GetPreviewPanel().Visible = True
+                        End If
+
+                    Catch ex As Exception
+                        'Nothing
+                    End Try
+
+            End Select
+
+        Catch ex As Exception
+            GetThumbnail().Image = MessageText.GetErrorImage()
+            GetThumbnail().Visible = True
+            ' Unlike the other paths, the error image is not docked to fill the panel.
+            GetThumbnail().Dock = DockStyle.None
+            GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Private Sub BuildSelectedSummary()
+        Dim OutputList As String = String.Empty
+
+        Try
+
+            For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+                ' Only rows whose flag column is True are listed. Each entry is followed by the
+                ' separator, so the text ends with one.
+                If dr(ResourceStrings.DecodeString(-1519597876)) = True Then
+                    OutputList = OutputList + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
+
+                End If
+
+            Next
+
+            ExcludeTextBox().Text = OutputList
+            ' The buffer is reset so the search list does not repeat the exclude entries.
+            OutputList = String.Empty
+
+            For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows
+                If dr(ResourceStrings.DecodeString(-1519597876)) = True Then
+                    OutputList = OutputList + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
+
+                End If
+
+            Next
+
+            SearchTextBox().Text = OutputList
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+    Private Sub LoadThresholdSettings()
+        Try
+            AppHelpers.PageSize = CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)))
+            CheckModeOption(AppHelpers.PageSize)
+
+            'program settings 
+            ImageSimilarityRatio = CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801)))
+            ' ApplyScanMode runs only after both PageSize and ImageSimilarityRatio have been read.
+            ApplyScanMode()
+
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Private Sub LoadSettingsIntoControls()
+
+        Try
+
+            GetDropZone().Items.Clear()
+            GetDropTarget().Items.Clear()
+
+            For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows
+                ' Only the first column of each row is used as the item text.
+                If Not GetDropZone().Items.ContainsKey(dr(0).ToString) Then
+                    GetDropZone().Items.Add(dr(0).ToString)
+                End If
+            Next
+
+            For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows
+                If Not GetDropTarget().Items.ContainsKey(dr(0).ToString) Then
+                    GetDropTarget().Items.Add(dr(0).ToString)
+                End If
+            Next
+
+            ' Threshold settings load before the remaining controls, so the mode and similarity
+            ' ratio are in place before the scan options change.
+            LoadThresholdSettings()
+
+            ' Every setting comes from row 0 of the settings table. If a read fails, the controls
+            ' already set keep their new values and the rest keep their old ones.
+            ScanProgress().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)))
+            HashProgress().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)))
+            AllFilesRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255))
+            ExactMatchRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262))
+
+            SizeLimitUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227))
+            MinSizeUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180))
+            HashAlgorithmComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195))
+            SizeUnitComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
+            ToDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123))
+            FromDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140))
+            AppHelpers.PrimaryLabel = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742))
+
+        Catch ex As Exception
+            MsgBox(ResourceStrings.DecodeString(-1519598091) + Err.Description, MsgBoxStyle.Critical)
+        End Try
+
+    End Sub
+    Private Sub ShowPendingText()
+        Try
+            ' With schema version 1, a cached path of 2 characters or fewer leaves the exclude box
+            ' unchanged. The other branch always overwrites the search box, even with an empty
+            ' value.
+            If AppHelpers.SchemaVersion = 1 Then
+                If Len(CachedPath) > 2 Then
+                    ExcludeTextBox().Text = CachedPath
+                End If
+            Else
+                SearchTextBox().Text = CachedPath
+            End If
+            UpdateStatusText()
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+    Private Sub ResetFilterSelection()
+        Try
+
+
+            BindResultGrid()
+
+            ' After rebinding, the view returns to the first tab.
+            ResultTabControl().SelectedIndex = 0
+
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Function ParseExtensionFilters(ByVal ext1 As String, ByVal ExclList As String, ByVal chkinitialmode As String()) As Boolean
+        Dim incl_final As String
+
+        Try
+
+
+            ext1 = UCase(ext1)   'filename ext to check
+            ExclList = UCase(ExclList)
+
+            ' IsDirty is written on every call, so a previous True never carries over to a later
+            ' check.
+            If ext1.Contains(ResourceStrings.DecodeString(-1519610951)) And AppHelpers.PageSize = 1 Then
+                AppHelpers.IsDirty = True
+            Else
+                AppHelpers.IsDirty = False
+            End If
+            ' Replace runs until the token no longer occurs at all, covering any occurrences a
+            ' single pass leaves behind or creates.
+            While (ext1.Contains(ResourceStrings.DecodeString(-1519598573)))
+                ext1 = ext1.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
+            End While
+            ' The exclusion list is normalised the same way, so that entries compare equal to the
+            ' extension entries.
+            While (ExclList.Contains(ResourceStrings.DecodeString(-1519598573)))
+                ExclList = ExclList.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
+            End While
+            ' A list shorter than 3 characters is treated as empty and replaced by the default
+            ' list.
+            If (ext1).Length < 3 Then ext1 = ResourceStrings.DecodeString(-1519598684)
+
+            If ext1.Last <> ResourceStrings.DecodeString(-1519597841) Then
+                ext1 = ext1 + ResourceStrings.DecodeString(-1519597841)
+            End If
+
+            'split items to array
+            If ExclList.Length > 2 Then
+                If ExclList.Last <> ResourceStrings.DecodeString(-1519597841) Then
+                    ExclList = ExclList + ResourceStrings.DecodeString(-1519597841)
+                End If
+
+                AppHelpers.FileTypeNames = ExclList.Split(";"c)
+
+            Else
+                AppHelpers.FileTypeNames = {String.Empty}
+
+            End If
+
+            incl_final = String.Empty
+
+            Dim exclude_is_present As Boolean = False
+            chkinitialmode = ext1.Split(";"c)
+
+            If ExclList.Length > 2 Then
+                For Each s As String In chkinitialmode
+
+                    'search excludes list
+                    exclude_is_present = False
+                    For Each m As String In AppHelpers.FileTypeNames
+                        ' Both sides were uppercased above, so this exact match ignores case.
+                        If s = m Then
+                            exclude_is_present = True
+                        End If
+                    Next
+                    'if it is not present in the exclusion list, include it
+                    If exclude_is_present = False Then
+                        incl_final = incl_final + s + ResourceStrings.DecodeString(-1519597841)
+                    End If
+
+                Next
+
+                ' A result shorter than 4 characters means no usable extension is left after
+                ' exclusions. The scan is refused with a message.
+                If (incl_final.Length < 4) Then
+                    MsgBox(MessageText.GetNoExtensionsMessage(), MsgBoxStyle.Exclamation)
+                    Return False
+                End If
+
+                chkinitialmode = incl_final.Split(";"c)
+            End If
+
+            ' True is also returned when there are no exclusions, leaving the extension list
+            ' unfiltered.
+            Return True
+
+
+        Catch ex As Exception
+            ' Any parsing error reports failure rather than letting a scan start with a partial
+            ' filter.
+            Return False
+        End Try
+
+    End Function
+    Private Sub ResetScanState()
+        Try
+
+            ' The size value is multiplied by the unit factor for the chosen text. For example, 5
+            ' with a factor of 1024 gives 5120 bytes.
+            AppHelpers.TotalBytes = SizeLimitUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
+            AppHelpers.ProcessedBytes = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(SizeUnitComboBox().Text)
+
+            ' The grid is unbound before FileTable is cleared, so the grid does not react to rows
+            ' being removed.
+            GetExclusionGrid().DataSource = Nothing
+
+            'Reset scan variables
+            If AppHelpers.FileTable IsNot Nothing Then
+                ' FileTable is Nothing before the first scan, and clearing is skipped in that
+                ' case.
+                AppHelpers.FileTable.Clear()
+            End If
+
+            TimeCounter = 0
+            ' A string counter is set to 0 here, so it holds "0", not an empty string.
+            vv_DuplicateDiskUsage = 0
+            vv_DuplicateFiles = 0
+            vv_SelectedFilesCount = 0
+            vv_SelectedFilesSize = 0
+            vv_TotalFiles = 0
+            vv_dupFiles = 0
+            vv_DuplicateFiles = 0
+            vv_DuplicateGroups = 0
+            vv_TotalScannedFiles = 0
+            vv_TotalSelctedSize = 0
+            vv_TotalSelectedCount = 0
+
+            Me.GetThumbnail().Visible = False
+            Me.GetHoverLabel().Text = String.Empty
+
+            Me.ChartLegendLabel().Text = ResourceStrings.DecodeString(-1519594988)
+
+            'update the form text
+            Me.Text = ResourceStrings.DecodeString(-1519610545) + MessageText.GetTitleSuffix()
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+    Public Sub DeleteEmptyFolders(ByVal Path As String)
+        Dim file As String
+        Dim Folder As System.IO.DirectoryInfo
+
+        Try
+
+            ' The setting is read again at every level of the recursion. When it is off, nothing
+            ' is deleted at any depth.
+            If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = False Then Exit Sub
+            Folder = My.Computer.FileSystem.GetDirectoryInfo(Path)
+            Dim dirs() As String = System.IO.Directory.GetDirectories(Path)
+
+            For Each file In dirs
+                ' Children are handled first, so a folder emptied by deleting its subfolders is
+                ' then seen as empty and removed in the same pass.
+                DeleteEmptyFolders(file)
+            Next
+
+            ' The folder is listed again after the recursion, because child deletions may have
+            ' changed its contents.
+            If IO.Directory.GetFiles(Path).Length + IO.Directory.GetDirectories(Path).Length = 0 Then
+
+                ' When this setting is False, any empty folder is removed. Otherwise only folders
+                ' without the System attribute are removed.
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609834)) = False Then
+                    IO.Directory.Delete(Path)
+
+                Else
+
+                    'delete all dirs except system
+                    If (Folder.Attributes And FileAttributes.System) <> FileAttributes.System Then
+                        IO.Directory.Delete(Path)
+                    End If
+
+                End If
+
+            End If
+        Catch ex As Exception
+            ' An error here stops only this folder. The parent's loop goes on with its other
+            ' subfolders, so one locked folder can raise several message boxes.
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End Try
+
+    End Sub
+
+End Class

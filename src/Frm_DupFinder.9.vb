@@ -1,0 +1,788 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Threading
+
+Partial Public Class Frm_DupFinder
+    Inherits Form
+
+#Region "Global Vars"
+
+    Public Sub SaveSettings(filNameToSave As String) 'sub save setting
+        Try
+
+            ' Nothing is written unless this setting is True.
+            If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)) = True Then
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)) = ScanProgress.GetValue()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)) = HashProgress.GetValue()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255)) = AllFilesRadio.Checked
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262)) = ExactMatchRadio.Checked
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227)) = MatchRatioUpDown.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180)) = MinSizeUpDown.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195)) = HashAlgorithmComboBox.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = SizeUnitComboBox.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123)) = ToDatePicker.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140)) = FromDatePicker.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = AppHelpers.PageSize
+
+                ' The old file is removed first, so the saved file holds only the current values.
+                If My.Computer.FileSystem.FileExists(filNameToSave) Then My.Computer.FileSystem.DeleteFile(filNameToSave)
+                AppHelpers.SaveDataSet(AppHelpers.AppDataSet, filNameToSave)
+            End If
+
+        Catch ex As Exception
+            ' Any exception, from the table lookups to the write, shows this same message.
+            MsgBox(MessageText.MissingFile(), MsgBoxStyle.Information)
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region "Read File and get informations"
+
+    '
+    'Read and get files properties of the selected folder
+    '
+
+    Public Sub ReadFolderFilesList(ByVal path As String,
+                                    ByVal patern() As String,
+                                    ByVal scanType As Integer)
+        Dim folder As New System.IO.DirectoryInfo(path) 'strore folder informations
+        Dim mSize As String 'mp3 size
+        Dim fileFormat As String = String.Empty 'format of the file like jpg,pdf,mp3...
+        Dim fl As FileInfo() 'founded files in the current folder to be readed
+        Dim PatternExt As String = String.Empty 'the scanning patern
+
+        mSize = String.Empty
+        If Trim(path) = String.Empty Then Exit Sub
+        Dim tagFile As TagLib.File 'to create file of tagLib
+        Try
+            For Each pat As String In patern 'loop the patern arry
+                If pat = String.Empty Then Continue For
+                PatternExt = pat.Replace(ResourceStrings.DecodeString(-1519598566), String.Empty)
+
+                ' If the folder cannot be listed, GetFiles throws and the outer Catch ends this
+                ' folder silently. Rows added for earlier patterns stay.
+                fl = folder.GetFiles(pat, System.IO.SearchOption.TopDirectoryOnly) 'get the list files of current folder according to the patern
+
+                'Loop in the readed files
+                If Not fl Is Nothing Then 'if there is no files founded then skip the folder
+                    For Each fls As FileInfo In fl 'loop in the founded files
+                        'select specific file if cutom option is selected (Read only Specific extension in one folder )
+                        If pat <> ResourceStrings.DecodeString(-1519610951) Then
+                            ' GetFiles with a three-character extension pattern also returns
+                            ' longer extensions, so the exact extension is compared again,
+                            ' ignoring case. The one pattern tested above is exempt.
+                            If fls.Extension.ToLower <> PatternExt.ToLower Then Continue For
+                        End If
+                        ' Cancellation is checked only after the gate lets the thread through. A
+                        ' paused scan must be resumed before a cancel takes effect. The same order
+                        ' is used in every loop below.
+                        _pauseGate.WaitOne() 'for pausing 
+
+                        If BGW_FolderFileList.CancellationPending = True Then
+                            'First set the cancel property to true
+                            IsCanceled = True
+                            Exit Sub ' cancel the loop. 
+                        End If
+
+                        'skip system files
+                        If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)) = True Then
+                            If (fls.Attributes And FileAttributes.System) = FileAttributes.System Then Continue For
+                        End If
+
+                        'skip empty files 
+                        If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)) = True Then
+                            If fls.Length = 0 Then Continue For
+                        End If
+
+                        'skip temporary files 
+                        If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)) = True Then
+                            If (fls.Attributes And FileAttributes.Temporary) = FileAttributes.Temporary Or UCase(fls.Extension) = ResourceStrings.DecodeString(-1519598590) Then Continue For
+                        End If
+
+                        'skip hidden files
+                        If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612584)) = True Then
+                            If (fls.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
+                        End If
+
+                        'skip files modified In unwilling period
+                        If AppHelpers.IsCancelled Then
+                            If ExactMatchRadio.Checked Then
+                                ' With ExactMatchRadio checked the creation date is tested, and
+                                ' with AllFilesRadio the last-write date. Both bounds are
+                                ' inclusive and compared by whole day.
+                                If Date.Parse(fls.CreationTime).Date < AppHelpers.SessionStart Then
+                                    Continue For
+                                End If
+                                If Date.Parse(fls.CreationTime).Date > AppHelpers.SessionEnd Then
+                                    Continue For
+                                End If
+                            End If
+
+                            If AllFilesRadio.Checked Then
+                                If Date.Parse(fls.LastWriteTime).Date < AppHelpers.SessionStart Then
+                                    Continue For
+                                End If
+                                If Date.Parse(fls.LastWriteTime).Date > AppHelpers.SessionEnd Then
+                                    Continue For
+                                End If
+                            End If
+                        End If
+
+                        'skip files has length not within the period
+                        If AppHelpers.IsInitialized Then
+                            ' Both bounds are inclusive. Example: with TotalBytes 1024 and
+                            ' ProcessedBytes 2048, a file of 1024 bytes is kept and one of 2049
+                            ' bytes is skipped.
+                            If fls.Length < AppHelpers.TotalBytes OrElse fls.Length > AppHelpers.ProcessedBytes Then Continue For
+                        End If
+
+                        'skip unwilling extension file
+                        If AppHelpers.IsDirty Then
+                            Dim file_skip As Boolean = False
+                            Dim flSkip_Ext As String
+                            For Each flSkip_Ext In AppHelpers.FileTypeNames
+                                ' Each entry is stripped and upper-cased the same way as the file
+                                ' extension, so the match ignores case.
+                                flSkip_Ext = UCase(Replace(flSkip_Ext, ResourceStrings.DecodeString(-1519598566), String.Empty, 1, , CompareMethod.Binary))
+                                If UCase(fls.Extension) = flSkip_Ext Then
+                                    file_skip = True
+                                    Exit For
+                                End If
+                            Next
+
+                            If file_skip Then
+                                Continue For
+                            End If
+                        End If
+
+                        fileFormat = AppHelpers.FindActionValue(fls.Extension) 'separate line
+                        Dim flNameWithoutExt As String = System.IO.Path.GetFileNameWithoutExtension(fls.Name) 'separate line
+                        Dim TotarWidth As Integer = 0
+
+                        'save fiel into Table 
+                        Try
+                            ' The positional values must follow the column order of FileTable.
+                            ' Cases 1 and 3 add identical rows, and only case 2 fills the tag and
+                            ' audio columns.
+                            Select Case scanType
+                                Case 1
+                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
+                                                   fls.Length,
+                                                   fls.FullName,
+                                                   ResourceStrings.DecodeString(-1519598537),
+                                                   AppHelpers.FormatFileSize(fls.Length), 'MBSize
+                                                   fls.Name,
+                                                   fls.DirectoryName,
+                                                   fls.CreationTime,
+                                                   fls.Extension,
+                                                   flNameWithoutExt,
+                                                   fls.LastWriteTime,
+                                                   fileFormat,
+                                                   0,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   AppHelpers.EmptyBytes,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   0)
+
+                                Case 2
+                                    ' If TagLib cannot read the file, the inner Catch skips it
+                                    ' without adding a row, but _CurDir is still updated.
+                                    tagFile = TagLib.File.Create(fls.FullName)
+                                    ' TimeSpan.Minutes is the minutes part only (0–59), and the
+                                    ' hours part is not shown.
+                                    mSize = String.Format(ResourceStrings.DecodeString(-1519594329), Format(tagFile.Properties.Duration.Minutes, ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
+
+                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
+                                                    fls.Length,
+                                                    fls.FullName,
+                                                   ResourceStrings.DecodeString(-1519598537),
+                                                    AppHelpers.FormatFileSize(fls.Length), 'MBSize
+                                                   fls.Name,
+                                                   fls.DirectoryName,
+                                                   fls.CreationTime,
+                                                   fls.Extension,
+                                                   flNameWithoutExt,
+                                                   fls.LastWriteTime,
+                                                   fileFormat,
+                                                   0,
+                                                   tagFile.Tag.Album,
+                                                   tagFile.Tag.FirstAlbumArtist,
+                                                   tagFile.Tag.Title,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   AppHelpers.EmptyBytes,
+                                                   mSize,
+                                                   tagFile.Properties.AudioBitrate,
+                                                   tagFile.Properties.AudioSampleRate,
+                                                   0)
+
+                                Case 3
+                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
+                                                   fls.Length,
+                                                   fls.FullName,
+                                                   ResourceStrings.DecodeString(-1519598537),
+                                                   AppHelpers.FormatFileSize(fls.Length), 'MBSize
+                                                   fls.Name,
+                                                   fls.DirectoryName,
+                                                   fls.CreationTime,
+                                                   fls.Extension,
+                                                   flNameWithoutExt,
+                                                   fls.LastWriteTime,
+                                                   fileFormat,
+                                                   0,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   AppHelpers.EmptyBytes,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   String.Empty,
+                                                   0)
+                            End Select
+
+                        Catch ex As Exception
+
+                        End Try
+
+                        _CurDir = fls.FullName
+                    Next 'for each
+
+                    ' Reported once per pattern, after all its files. 999 is passed in place of a
+                    ' percentage, and _CurDir carries the path.
+                    BGW_FolderFileList.ReportProgress(999)
+                End If
+            Next 'end of for each in pattern
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Function ReadAllSubFolders(flder As String, fldrLst As List(Of String), bgw As BackgroundWorker, Optional exc As Boolean = False) As Boolean
+        Try
+            Dim SkipFolder As Boolean = False
+            If IsCanceled Then  'on cancel
+                ' True is returned only on cancel.
+                Return True
+            End If
+
+            Dim subFolder As String() = Directory.GetDirectories(flder)
+            ' Every direct subfolder is listed, including those skipped below. Exclusion only
+            ' stops the descent into them.
+            fldrLst.AddRange(subFolder)
+
+            For Each sFold As String In subFolder ' loop in the sub folders
+
+                SkipFolder = False
+                _pauseGate.WaitOne() 'for pausing 
+
+                If bgw.CancellationPending = True Then
+                    IsCanceled = True
+                    Return True
+                End If
+
+
+                'for exc folders
+                For iR As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
+                    ' This is a case-insensitive prefix match, so an entry "C:\Data" also excludes
+                    ' "C:\Data2".
+                    If sFold.StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(iR).Item(0).ToString, True, AppHelpers.Culture) _
+                    Then
+                        SkipFolder = True
+                        Exit For
+                    End If
+                Next
+
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True Then
+                    If ShellDriveHelper.StartsWithDriveRoot(sFold) = True Then
+                        SkipFolder = True
+                    End If
+                End If
+
+                If SkipFolder = False Then 'Folder Is Not existed in excluded list
+                    If exc Then 'do not progress 
+                    Else
+                        _CurDir = sFold
+                        bgw.ReportProgress(999)
+                    End If
+
+                    ' The recursive call omits exc, so deeper levels always report progress. Its
+                    ' result is ignored, but IsCanceled, checked on entry, stops further descent
+                    ' after a cancel.
+                    ReadAllSubFolders(sFold, fldrLst, bgw)
+                End If
+            Next
+
+            Return False
+        Catch ex As Exception
+            ' An error here, such as a folder that cannot be listed, ends only this folder. The
+            ' caller's loop goes on with the next sibling.
+            Return False 'false to break loop
+        End Try
+
+    End Function
+
+#End Region
+
+#Region "images sub compare"
+
+    '   GetDuplByByte
+    'Loop between all files and get duplicate According to identical file content
+    '
+    Public Function GetDuplByByte_NewUpdate() As Boolean 'new GetDuplByByte_NewUpdate
+        Dim GroupIndex As Integer = 0
+        Dim FirstIndex As Integer = 0
+        Dim IsDuplicated As Boolean = False
+        Dim CurrentIndex As Integer = 0
+        Dim SC_Status_DataCash As Integer = 1
+        Dim Percent_ As Integer = 0
+        Try
+
+            If AppHelpers.FileTable.Columns.Contains(ResourceStrings.DecodeString(-1519598559)) = False Then
+                AppHelpers.FileTable.Columns.Add(ResourceStrings.DecodeString(-1519598559), GetType(Integer))
+            End If
+
+            'Loop between respond records
+
+            For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
+                _pauseGate.WaitOne() 'for pausing 
+                'On cancel
+                If BGW_FolderFileList.CancellationPending = True Then
+                    ' Cancel returns True, and both normal completion and an error return False.
+                    ' The table is left as it was at that point, with the temporary column still
+                    ' present.
+                    Return True
+                End If
+
+                ' Example: at i = 49 of 200 rows, CInt(50 / 200 * 100) = 25.
+                Percent_ = CInt(((i + 1) / AppHelpers.FileTable.Rows.Count) * 100)
+                BGW_FolderFileList.ReportProgress(Percent_)
+
+                ' Rows are compared only within a contiguous run sharing the same key value in
+                ' this column, so the table must already be sorted by it. FirstIndex marks where
+                ' the current run starts.
+                If GroupIndex <> AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)) Then
+                    FirstIndex = i
+                End If
+
+                CurrentIndex = FirstIndex
+
+                'if group index not defined yet
+                If AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519598559)) Is System.DBNull.Value Then
+                    GroupIndex = CInt(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)))
+                    ' The run ends at the first row with a different key. The bounds check at the
+                    ' end of the loop body stops CurrentIndex before it indexes past the last row.
+                    Do While AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519592457)) = GroupIndex
+                        If CurrentIndex <> i Then 'to avoid chwck on the current element 
+                            ' A row that already has a group number is not compared again, so each
+                            ' file joins at most one group.
+                            If AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519598559)) Is System.DBNull.Value Then  'if is not duplicated yet
+
+                                Try
+                                    If AppHelpers.FilesAreIdentical(CStr(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))), CStr(AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519609677)))) Then 'Compare file 1 by file 2
+                                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519598559)) = SC_Status_DataCash 'set group number idex 
+                                        AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519598559)) = SC_Status_DataCash 'set group number idex 
+                                        IsDuplicated = True 'set dupliccation status to true
+                                    End If
+                                Catch ex As Exception
+                                End Try
+                            End If
+                        End If
+
+                        CurrentIndex = CurrentIndex + 1
+                        If CurrentIndex > AppHelpers.FileTable.Rows.Count - 1 Then Exit Do
+                    Loop
+                End If
+
+                'Pass to orher duplication
+                If IsDuplicated Then
+                    'increment file inex
+                    SC_Status_DataCash = SC_Status_DataCash + 1
+                    IsDuplicated = False
+                End If
+            Next
+
+            ' The loop walks backwards so that RemoveAt(j) only shifts rows that have already been
+            ' visited.
+            For j As Integer = AppHelpers.FileTable.Rows.Count - 1 To 0 Step -1
+                If AppHelpers.FileTable.Rows(j).Item(ResourceStrings.DecodeString(-1519598559)) Is System.DBNull.Value = False Then 'Duplicate status
+                    AppHelpers.FileTable.Rows(j).Item(ResourceStrings.DecodeString(-1519609491)) = AppHelpers.FileTable.Rows(j).Item(ResourceStrings.DecodeString(-1519598559)) 'Duilpcat3 group number
+
+                Else
+                    AppHelpers.FileTable.Rows.RemoveAt(j) 'remove file with no duplicatiuon
+                End If
+            Next
+
+            AppHelpers.FileTable.AcceptChanges()
+            ' The temporary column is added at the start and dropped here. The group numbers
+            ' survive in the copied column.
+            AppHelpers.FileTable.Columns.Remove(ResourceStrings.DecodeString(-1519598559))
+            Return False
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    Public Sub GetImagesSignatur(bgw As BackgroundWorker)
+        Dim Percent_ As Integer = 1
+        Dim TBLRowCount As Integer = AppHelpers.FileTable.Rows.Count
+        Try
+            For I As Integer = 0 To TBLRowCount - 1
+                _CurDir = AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519609677))
+                Percent_ = CInt(((I + 1) / TBLRowCount) * 100)
+                bgw.ReportProgress(Percent_)
+                _pauseGate.WaitOne()  'for pausing 
+                If bgw.CancellationPending = True Then
+                    IsCanceled = True
+                    Exit For
+                End If
+                ' Keep the 30 in step with the 30 passed to ComputeDifferencePercent and
+                ' AreSimilar.
+                AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519608310)) = ImageHelper.GetThumbnailBytes(CStr(AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519609677))), 30, I)
+            Next
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Get duplicate list according to picture taken form view
+    ''' </summary>
+    Public Sub GetDuplicateImageOneByOne(ByVal matchRatio As Integer, bgw As BackgroundWorker)
+        Dim dup As Boolean = False
+        Dim duplicatedIndex As Integer = 1
+        Dim Thumbbyte As Byte() = New Byte(899) {}
+        Dim ThumbbytAltor As Byte() = New Byte(899) {}
+        Dim TotalCount As Integer = AppHelpers.FileTable.Rows.Count
+        Dim TBLRowCount As Integer = 1
+        ' Example: matchRatio 90 gives a mismatch limit of 10, so a difference of up to 10 counts
+        ' as a match.
+        Dim R_misMatchRatio As Integer = 100 - matchRatio
+        Dim Percent_ As Integer
+        Dim TBLClone As New System.Data.DataTable
+
+        Try
+            For Each dc As DataColumn In AppHelpers.FileTable.Columns
+                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            Next
+
+            ' Row 0 is the pivot on each pass. The loop stops when at most one row is left,
+            ' because a lone row has nothing to match and is dropped by the Clear below.
+            Do While AppHelpers.FileTable.Rows.Count > 1
+
+                TBLRowCount = AppHelpers.FileTable.Rows.Count
+                ' Example: with TotalCount 200 and 150 rows left, the progress is 25. With no rows
+                ' the loop is never entered, so there is no division by zero.
+                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
+                bgw.ReportProgress(Percent_)
+
+                dup = False
+                Thumbbyte = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
+
+                ' The loop walks backwards so that RemoveAt(i) does not shift rows not yet
+                ' compared.
+                For i As Integer = AppHelpers.FileTable.Rows.Count - 1 To 1 Step -1
+                    _pauseGate.WaitOne() 'for pausing 
+
+                    'On cancel
+                    If bgw.CancellationPending = True Then
+                        'First set the cancel property to true
+                        IsCanceled = True
+                        ' On cancel, FileTable keeps only the rows not yet moved to the clone, and
+                        ' the clone is disposed in Finally.
+                        Exit Sub ' cancel the loop. 
+                    End If
+
+                    ThumbbytAltor = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
+                    ' Each row is matched against the pivot only, not transitively. If A matches B
+                    ' and B matches C while A does not match C, C goes to another group or none.
+                    If ImageHelper.ComputeDifferencePercent(Thumbbyte, ThumbbytAltor, 30, 1) <= R_misMatchRatio Then
+                        dup = True
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                        TBLClone.ImportRow(AppHelpers.FileTable.Rows(i))
+                        AppHelpers.FileTable.Rows.RemoveAt(i)
+                    End If
+                Next
+
+                ' The pivot is moved with its group only if something matched it. Otherwise it is
+                ' discarded.
+                If dup Then
+                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                    TBLClone.ImportRow(AppHelpers.FileTable.Rows(0))
+                    AppHelpers.FileTable.Rows.RemoveAt(0)
+                    vv_DuplicateGroups = duplicatedIndex
+                    duplicatedIndex = duplicatedIndex + 1
+                Else
+                    AppHelpers.FileTable.Rows.RemoveAt(0)
+                End If
+            Loop
+
+            'Finally move result to the files table
+
+            AppHelpers.FileTable.Rows.Clear()
+            ' FileTable is replaced by a copy, so disposing TBLClone in Finally does not affect
+            ' the result.
+            AppHelpers.FileTable = TBLClone.Copy
+
+        Catch ex As Exception
+
+        Finally
+            TBLClone.Dispose()
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Get duplicate list according to picture taken form view
+    ''' </summary>
+    Public Sub GetDuplicateImageNew(ByVal matchRatio As Integer, bgw As BackgroundWorker)
+        Dim dup As Boolean = False
+        Dim duplicatedIndex As Integer = 1
+        Dim Thumbbyte As Byte() = New Byte(899) {}
+        Dim ThumbbytAltor As Byte() = New Byte(899) {}
+        Dim TotalCount As Integer = AppHelpers.FileTable.Rows.Count
+        Dim TBLRowCount As Integer = 1
+        Dim R_misMatchRatio As Integer = 100 - matchRatio
+        ' Example: matchRatio 90 gives a mismatch of 10, and 900 * 10 / 100 = 90.
+        Dim CalculatedStringSize As Integer = CInt((900 * R_misMatchRatio) / 100)
+        Dim Percent_ As Integer
+        Dim TBLClone As New System.Data.DataTable
+
+        Try
+            For Each dc As DataColumn In AppHelpers.FileTable.Columns
+                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            Next
+
+            Do While AppHelpers.FileTable.Rows.Count > 1
+
+                _CurDir = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609677))
+                ' 999 is passed in place of a percentage, and _CurDir carries the pivot's path.
+                bgw.ReportProgress(999)
+
+                TBLRowCount = AppHelpers.FileTable.Rows.Count
+                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
+                bgw.ReportProgress(Percent_)
+                dup = False
+                Thumbbyte = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
+
+                For i As Integer = AppHelpers.FileTable.Rows.Count - 1 To 1 Step -1
+                    _pauseGate.WaitOne() 'for pausing 
+                    'On cancel
+                    If bgw.CancellationPending = True Then
+                        'First set the cancel property to true
+                        IsCanceled = True
+                        Exit Sub
+                    End If
+
+                    ThumbbytAltor = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
+
+                    If ImageHelper.AreSimilar(Thumbbyte, ThumbbytAltor, 30, 1, CalculatedStringSize) Then
+                        dup = True
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                        TBLClone.ImportRow(AppHelpers.FileTable.Rows(i))
+                        ' Only rows matched against the pivot add to the count and size. The pivot
+                        ' kept for each group is not included.
+                        vv_TotalSelctedSize = vv_TotalSelctedSize + (AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607971)))
+                        AppHelpers.FileTable.Rows.RemoveAt(i)
+                        ' These totals are not reset here and accumulate across calls, so the
+                        ' caller must clear them before a new scan.
+                        vv_DuplicateCount = vv_DuplicateCount + 1
+                    End If
+                Next
+
+                If dup Then
+                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                    TBLClone.ImportRow(AppHelpers.FileTable.Rows(0))
+                    AppHelpers.FileTable.Rows.RemoveAt(0)
+                    vv_DuplicateGroups = duplicatedIndex
+                    duplicatedIndex = duplicatedIndex + 1
+                Else
+                    AppHelpers.FileTable.Rows.RemoveAt(0)
+                End If
+            Loop
+
+
+            AppHelpers.FileTable.Rows.Clear()
+            AppHelpers.FileTable = TBLClone.Copy()
+
+        Catch ex As Exception
+
+        Finally
+            TBLClone.Dispose()
+        End Try
+
+    End Sub
+
+#End Region
+
+#Region "Get Duplicate with file name"
+
+    '
+    '   GetDupByFileName
+    'Loop between files and get uplicate According to filename
+    '
+    Public Function GetDuplicateFileNameOneByOne(Tdt As DataTable, matchRatio As Double, bgw As BackgroundWorker, Compare_Column As String) As DataTable
+        Dim dup As Boolean
+        Dim duplicatedIndex As Integer = 1
+        Dim Thumbbyte, ThumbbytAltor As String
+        Dim TotalCount As Integer = Tdt.Rows.Count
+        Dim TBLRowCount As Integer = 0
+        Dim Percent_ As Integer
+        Dim TBLClone As New System.Data.DataTable
+
+        Try
+            For Each dc As DataColumn In Tdt.Columns
+                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            Next
+
+            Do While Tdt.Rows.Count > 1
+
+                _pauseGate.WaitOne() 'for pausing 
+                'On cancel
+                If bgw.CancellationPending = True Then
+                    'First set the cancel property to true
+                    IsCanceled = True
+                    ' The two cancel points differ: here the result is Nothing, while the inner
+                    ' one returns the partly consumed Tdt. Callers must handle both.
+                    Return Nothing
+                End If
+
+                TBLRowCount = Tdt.Rows.Count
+                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
+                bgw.ReportProgress(Percent_)
+
+                dup = False
+
+                Thumbbyte = Tdt.Rows(0).Item(Compare_Column)
+
+                For i As Integer = Tdt.Rows.Count - 1 To 1 Step -1
+
+                    _pauseGate.WaitOne() 'for pausing 
+                    'On cancel
+                    If bgw.CancellationPending = True Then
+                        'First set the cancel property To true
+                        IsCanceled = True
+                        Return Tdt
+                    End If
+
+                    ThumbbytAltor = Tdt.Rows(i).Item(Compare_Column)
+
+                    ' Each name is matched only against the pivot name, and the score must be at
+                    ' least matchRatio.
+                    If SimilarityCalculator.DiceSimilarity(Thumbbyte, ThumbbytAltor) >= matchRatio Then
+                        dup = True
+                        Tdt.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                        TBLClone.ImportRow(Tdt.Rows(i))
+                        Tdt.Rows.RemoveAt(i)
+                    End If
+                Next
+
+                ' Accepting changes after the removals keeps row positions in step for the next
+                ' pass.
+                Tdt.AcceptChanges()
+
+                If dup Then
+                    Tdt.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
+                    TBLClone.ImportRow(Tdt.Rows(0))
+                    Tdt.Rows.RemoveAt(0)
+                    vv_DuplicateGroups = duplicatedIndex
+                    duplicatedIndex = duplicatedIndex + 1
+                Else
+                    Tdt.Rows.RemoveAt(0)
+                End If
+
+                Tdt.AcceptChanges()
+            Loop
+
+            ' Only the reference to Tdt is passed by value, so this Clear also empties the
+            ' caller's table. The grouped rows come back in the returned copy.
+            Tdt.Rows.Clear()
+            Tdt = TBLClone.Copy
+            Return Tdt
+        Catch ex As Exception
+            ' On error, Tdt is returned in whatever state the loop left it.
+            Return Tdt
+        Finally
+            TBLClone.Dispose()
+        End Try
+    End Function
+    '
+    '   GetDupByFileName
+    'Loop between files of each duplicate group and keep those with similar names
+    '
+    Public Function GetDuplicateFileNameOneByOne_SameGroup(Tdt As DataTable, matchRatio As Double, bgw As BackgroundWorker, Compare_Column As String) As DataTable
+        Dim DupIndex_Str As String
+        Dim DupFil_DR As DataRow()
+        Dim addIT As Boolean
+        Dim Target, SrcNameWithoutExt As String
+        Dim Percent_ As Integer 'percent progress bar
+        Dim Ftdt As New System.Data.DataTable
+        Try 'add the same columns as orginal datatable
+            For Each dc As DataColumn In Tdt.Columns
+                Ftdt.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            Next
+
+            ' The groups are assumed to be numbered 1 to vv_DuplicateGroups by an earlier pass. If
+            ' it is 0, nothing is added and an empty table is returned.
+            For I As Long = 1 To vv_DuplicateGroups
+
+                _pauseGate.WaitOne() 'for pausing 
+
+                If bgw.CancellationPending = True Then
+                    IsCanceled = True
+                    Return Nothing
+                End If
+
+                'progress Works
+                Percent_ = CInt(((I) / vv_DuplicateGroups) * 100)
+                bgw.ReportProgress(Percent_)
+
+                DupIndex_Str = ResourceStrings.DecodeString(-1519598551) & I & ResourceStrings.DecodeString(-1519607979)
+
+                DupFil_DR = Tdt.Select(DupIndex_Str) 'select rows of specific group
+                If DupFil_DR.Length > 1 Then
+
+                    addIT = False
+                    ' Each member is compared only with the first row of its group. The first row
+                    ' is added last, and only if any member matched, so groups left with one file
+                    ' are dropped.
+                    Target = DupFil_DR(0).Item(Compare_Column)
+                    'loop between specific group columns
+                    For J As Integer = 1 To DupFil_DR.Length - 1
+                        SrcNameWithoutExt = DupFil_DR(J).Item(Compare_Column)
+
+                        If SimilarityCalculator.DiceSimilarity(Target, SrcNameWithoutExt) >= matchRatio Then
+                            addIT = True
+                            ' Group numbers are kept as they are, so the result may have gaps in
+                            ' the numbering.
+                            Ftdt.ImportRow(DupFil_DR(J))
+                        End If
+                    Next
+                    If addIT Then
+                        Ftdt.ImportRow(DupFil_DR(0))
+                    End If
+                End If
+            Next
+            ' This clears the caller's table as well. The filtered rows are in the returned copy.
+            Tdt.Rows.Clear()
+            Tdt = Ftdt.Copy
+            Return Tdt
+        Catch ex As Exception
+            Return Tdt
+        Finally
+            Ftdt.Dispose()
+        End Try
+    End Function
+
+#End Region
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_FileMask
+
+End Class

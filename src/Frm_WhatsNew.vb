@@ -1,0 +1,33 @@
+Public Class Frm_WhatsNew
+
+    Private Sub _ClickClose(sender As Object, e As EventArgs) Handles Btn_Close.Click
+        Dispose()
+        Close()
+    End Sub
+
+    Private Sub _LoadNewVersionInfo(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The resource text is a format string whose first placeholder receives the latest
+        ' version.
+        Me.Lbl_NewVersion.Text = String.Format(MessageText.Lbl_NewVersion, AppHelpers.LatestVersion)
+        Me.Txt_WhatsNew.Text = AppHelpers.UpdateUrl
+    End Sub
+
+    ''' <summary>
+    ''' A failure to start the target is reported in a message box and leaves this form open.
+    ''' </summary>
+    Private Sub _DownloadNewVersion(sender As Object, e As EventArgs) Handles Btn_DownloadNew.Click
+        Try
+            Dim ps As New Process
+            ps.StartInfo.FileName = AppConstants._reportFileName
+            ps.Start()
+            Dispose()
+            Close()
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub _DisposeMe(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
+
+    End Sub
+End Class
