@@ -95,4 +95,15 @@ Module AppConstants
         f_ByFileModifiedDate = -1
         f_ByFileCreateDate = 0
     End Enum
+
+    ''' <summary>
+    ''' The preview kinds, valued as the categories that AppHelpers.DetectFileCategory returns.
+    ''' </summary>
+    Public Enum PreviewKind
+        TextFile = 0
+        Music = 1
+        Graphic = 6
+        Video = 7
+        Unknown = 8
+    End Enum
 End Module

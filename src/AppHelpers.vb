@@ -494,6 +494,15 @@ Module AppHelpers
             SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519602742), GetType(String))
             SettingsTable.Columns(ResourceStrings.DecodeString(-1519602742)).DefaultValue = DefaultNote
 
+            ' The Boolean settings that the program reads and writes under these keys, with the
+            ' defaults of the settings dialog's presets (False where it has none).
+            For Each key As Integer In {-1519609834, -1519608149, -1519612643, -1519612475, -1519612636, -1519612910, -1519612919, -1519612430, -1519612584, -1519612213, -1519612189, -1519612511, -1519612558, -1519612714, -1519602877, -1519602887, -1519612686, -1519602928}
+                SettingsTable.Columns.Add(ResourceStrings.DecodeString(key), GetType(Boolean)).DefaultValue = True
+            Next
+            For Each key As Integer In {-1519609347, -1519612195, -1519612566, -1519612536, -1519612790, -1519612764, -1519612731, -1519602838, -1519602817, -1519602810, -1519602858, -1519612701, -1519602944, -1519609684, -1519602776, -1519602689, -1519598255, -1519598262, -1519598277, -1519598323}
+                SettingsTable.Columns.Add(ResourceStrings.DecodeString(key), GetType(Boolean)).DefaultValue = False
+            Next
+
 
             FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609726), GetType(Boolean))
             FileTable.Columns.Add(ResourceStrings.DecodeString(-1519609491), GetType(Integer))
@@ -659,7 +668,7 @@ Module AppHelpers
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519585257)) = 1
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602753)) = 1
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = 85
 

@@ -18,10 +18,10 @@ Public Class Frm_ActionCenter
     'Remove the rows that have no duplicate from the list
     Private Sub RemoveNonDuplicateRows()
         Dim GroupCount As Integer = 1
-        If Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount < 1 Then Exit Sub
+        If My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount < 1 Then Exit Sub
         ' A single row cannot have a duplicate, so it is removed outright.
-        If Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount = 1 Then
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(0)
+        If My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount = 1 Then
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(0)
             Exit Sub
         End If
 
@@ -29,11 +29,11 @@ Public Class Frm_ActionCenter
         ' length of the run of equal values ending at RowIndex. When the row above differs and
         ' that run is 1, RowIndex has no partner and is removed. Rows must already be sorted so
         ' that equal values sit next to each other. Example: A, A, B, C, C loses only B.
-        For RowIndex = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 To 0 Step -1
+        For RowIndex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
             If RowIndex = 0 Then Exit For
-            If Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(RowIndex).Cells(Col_NotUniqueValues).Value <>
-                Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(RowIndex - 1).Cells(Col_NotUniqueValues).Value Then
-                If GroupCount = 1 Then Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(RowIndex)
+            If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex).Cells(Col_NotUniqueValues).Value <>
+                My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex - 1).Cells(Col_NotUniqueValues).Value Then
+                If GroupCount = 1 Then My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(RowIndex)
                 GroupCount = 1
             Else
                 GroupCount += 1
@@ -41,7 +41,7 @@ Public Class Frm_ActionCenter
         Next
         ' Row 0 is never the current row in the loop. GroupCount still being 1 here means row 1
         ' differed from it, so row 0 stands alone.
-        If GroupCount = 1 Then Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(0)
+        If GroupCount = 1 Then My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(0)
     End Sub
 
     ''' <summary>
@@ -168,7 +168,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
             ' Hidden while rows are removed. It is made visible again after the loop and in the
             ' Catch.
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
 
             ' Unlicensed runs stop after ten successful moves. Licensed runs use the row count,
             ' which the loop never exceeds.
@@ -242,8 +242,8 @@ Public Class Frm_ActionCenter
                 AppHelpers.FileTable = GetOnlyDuplicatRecords_CompareCol(AppHelpers.FileTable)
             End If
 
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
 
             If DisCount > 0 Then
                 If Not LicenseManager._isLicensed Then
@@ -261,7 +261,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch Ex As Exception
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             MsgBox(Err.Description)
 
         Finally
@@ -304,7 +304,7 @@ Public Class Frm_ActionCenter
             End If
 
             sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
 
             If LicenseManager._isLicensed Then
                 FilesCount = AppHelpers.FileTable.Rows.Count
@@ -312,17 +312,17 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
+            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
                 ' Percent of rows passed, e.g. row 50 of 200 gives 25. The last index keeps it
                 ' below 100.
-                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
                 ' EditedFormattedValue reflects a checkbox still in edit mode. Upper-casing makes
                 ' the comparison independent of case.
-                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    ExistFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     CurrentFolder = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -333,7 +333,7 @@ Public Class Frm_ActionCenter
                         Continue For
                     End If
 
-                    If PcviousFile <> CurrentFolder And FileIdex <> Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 Then
+                    If PcviousFile <> CurrentFolder And FileIdex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
                         DeleteFolderOnProgress = True
                     End If
                     PcviousFile = CurrentFolder
@@ -348,7 +348,7 @@ Public Class Frm_ActionCenter
                             IO.Directory.CreateDirectory(DestinationPath)
                         End If
                     End If
-                    NewBackupFileNamePath = DestinationPath & "\" & Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value
+                    NewBackupFileNamePath = DestinationPath & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value
 
                     Try
                         IO.File.Move(ExistFile, NewBackupFileNamePath)
@@ -371,8 +371,8 @@ Public Class Frm_ActionCenter
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
 
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
             ActionProgressBar.Visible = False
 
             If DisCount > 0 Then
@@ -389,7 +389,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch ex As Exception
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             MsgBox(Err.Description)
         Finally
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, ActionSuccessCount, Space_Heder_Log))
@@ -463,7 +463,7 @@ Public Class Frm_ActionCenter
                 End Try
 
             Next
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
             If ActionSuccessCount + ActionFailedCount > 0 Then
 
                 If ActionFailedCount > 0 Then
@@ -520,13 +520,13 @@ Public Class Frm_ActionCenter
 
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
+            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
 
                 strDestinationFolder = DestinationFolder
-                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
-                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    strSourceFileName = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    strSourceFileName = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
                     CopiedCount += 1
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                         FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
@@ -539,7 +539,7 @@ Public Class Frm_ActionCenter
                         End If
                     End If
 
-                    strTempDestinationFolder = strDestinationFolder & "\" & Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value
+                    strTempDestinationFolder = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value
                     Try
                         IO.File.Copy(strSourceFileName, strTempDestinationFolder)
                         ActionSuccessCount += 1
@@ -553,7 +553,7 @@ Public Class Frm_ActionCenter
                 End If
 
             Next
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
             ActionProgressBar.Visible = False
             If ActionSuccessCount + ActionFailedCount > 0 Then
 
@@ -607,23 +607,23 @@ Public Class Frm_ActionCenter
 
         ' Unlicensed runs stop after ten deletions.
         If LicenseManager._isLicensed Then
-            disComplete = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount
+            disComplete = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount
         Else : disComplete = 10
         End If
         Try
 
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = False
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
             ActionProgressBar.Visible = True
 
             ' Runs bottom-up so removing a grid row does not shift rows still to be visited.
-            For FileIdex = Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 To 0 Step -1
+            For FileIdex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
                 ' Counts up as the index falls. With 200 rows, index 199 gives 0.5, shown as 0,
                 ' and index 0 gives 100.
-                ActionProgressBar.Value = 100 - (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+                ActionProgressBar.Value = 100 - (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
-                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ExistFullePath = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
+                    ExistFullePath = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
                     FilObje = My.Computer.FileSystem.GetFileInfo(ExistFullePath)
                     ' Counted before the system-file check, so skipped system files are included
                     ' in the logged total.
@@ -636,7 +636,7 @@ Public Class Frm_ActionCenter
                     End If
 
                     CurrentFolder = FilObje.DirectoryName
-                    If PcviousFile <> CurrentFolder And FileIdex <> Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1 Then
+                    If PcviousFile <> CurrentFolder And FileIdex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
                         DeleteFolders_IfNotPreseved = True
                     End If
                     PcviousFile = CurrentFolder
@@ -657,7 +657,7 @@ Public Class Frm_ActionCenter
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
                         ' listed.
-                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows.RemoveAt(FileIdex)
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(FileIdex)
                         disComplete -= 1
                         If disComplete <= 0 Then Exit For
                     Catch ex As Exception
@@ -675,9 +675,9 @@ Public Class Frm_ActionCenter
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
 
             ' Rebinds the grid to FileTable after the pass.
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.DataSource = AppHelpers.FileTable
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().DataSource = AppHelpers.FileTable
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             ActionProgressBar.Visible = False
 
             If deletFiles_Count > 0 Then
@@ -834,16 +834,16 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount - 1)
-                ActionProgressBar.Value = (FileIdex / Frm_MainForm.DgViewMain_DuplicatedFilesList.RowCount) * 100
+            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
                 ' A row whose check cell holds DBNull is skipped before its formatted value is
                 ' read.
-                If Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
-                If UCase(Convert.ToString(Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
                     SelectedCount += 1
-                    ExistFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value
-                    RenamedFile = Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value
+                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
+                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     PathFile = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -859,7 +859,7 @@ Public Class Frm_ActionCenter
                     ' the same folder.
                     RenamedFile = AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix &
-                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_SuffixCol).Value
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SuffixCol).Value
                     Try
                         My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
 
@@ -872,24 +872,24 @@ Public Class Frm_ActionCenter
                     End Try
 
                     ' The full path is rebuilt from the folder read before renaming.
-                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
 
                     'Adjust the new name
-                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value =
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value =
                         AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
-                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value &
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
 
-                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value =
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value =
                         AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
-                        Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).Cells(Col_FileName).Value &
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
 
                     ' Tints the row so renamed rows stand out.
-                    Frm_MainForm.DgViewMain_DuplicatedFilesList.Rows(FileIdex).DefaultCellStyle.BackColor = Color.MistyRose
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).DefaultCellStyle.BackColor = Color.MistyRose
                 End If
             Next
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Refresh()
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
             ActionProgressBar.Visible = False
 
             If ActionSuccessCount > 0 Then
@@ -899,7 +899,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch ex As Exception
-            Frm_MainForm.DgViewMain_DuplicatedFilesList.Visible = True
+            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         Finally
 
@@ -933,8 +933,8 @@ Public Class Frm_ActionCenter
 
     Private Sub Frm_AC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         loadSettnigs()
-        FilesInfoLabel.Text = MsgFileCounter_Prefix & Frm_MainForm.TxBox_TotalFiles_TotalGroups.Text & MsgFileCounter_And &
-            Frm_MainForm.TxBox_Dupllicated_TotalGroups.Text & ResourceStrings.DecodeString(-1519608132)
+        FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.GetSizeLabel().Text & MsgFileCounter_And &
+            My.Forms.Frm_DupFinder.GridTypeLabel.Text & ResourceStrings.DecodeString(-1519608132)
     End Sub
 
     Private Sub loadSettnigs()

@@ -35,12 +35,12 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnOkClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Ok.Click
         ' Saves only when the tracker reports a difference from the baseline taken at load. The
         ' refresh flag is raised only after a real save.
         If _settingsData.HasPendingChanges() Then
             SaveSettingsToTable()
-            SearchSettings.PrRefreshUIsettings = True
+            My.Forms.Frm_DupFinder.PrRefreshUIsettings = True
             Me.Close()
         Else
             Me.Close()
@@ -49,7 +49,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnExitClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnExitClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Cancel.Click
 
         If _settingsData.HasPendingChanges() Then
 
@@ -65,7 +65,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnClearListClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnClearListClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Clear.Click
 
         If MsgBox(MessageText.Lang_Setting_ClearListsMSG, MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MessageText.Lang_ClearListsTitle) = MsgBoxResult.Yes Then
 
@@ -75,7 +75,7 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub OnRemoveSelectedClicked(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRemoveSelectedClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Remove.Click
 
         ' With nothing selected, no confirmation is shown. Remove(SelectedItem) takes out just the
         ' first selected entry, even when several are selected.
@@ -96,7 +96,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnPresetTabChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnPresetTabChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_RestoreDef.Click
 
         ' Reset-all applies every page's defaults, then falls through to the Select below, which
         ' applies the current page's defaults a second time. Answering No exits before that
@@ -428,14 +428,14 @@ Partial Public Class Frm_AppSettings
 
             ' The AppConstants fields take the stored values as soon as the dialog loads, whether
             ' or not the user later presses OK.
-            AppConstants._configFolderName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608117)))
-            TextBox5.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608117)))
+            AppConstants._configFolderName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
+            TextBox5.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
 
-            AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608072)))
-            TextBox4.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608072)))
+            AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
+            TextBox4.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
 
-            AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608087)))
-            TextBox3.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608087)))
+            AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
+            TextBox3.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
 
             'display items for search in box
 

@@ -38,7 +38,7 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = GetByAlbumCheck.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = CheckBox28.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = GetByArtistCheck.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = CheckBox29.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = Chk_MusicFileName.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = RadioButton2.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602858)) = RadioButton1.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602877)) = CheckBox27.Checked
@@ -95,12 +95,12 @@ Partial Public Class Frm_AppSettings
             ' The AppConstants fields are updated alongside the table, so code that reads them
             ' sees the new values without reloading the table.
             AppConstants._configFolderName = Me.TextBox5.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608117)) = Me.TextBox5.Text
-            AppConstants._dailyLogPrefix = Me.TextBox2.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608072)) = AppConstants._dailyLogPrefix
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = Me.TextBox5.Text
+            AppConstants._dailyLogPrefix = Me.TextBox4.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
 
             AppConstants._configFileName = Me.TextBox3.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608087)) = AppConstants._configFileName
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
 
             ' The folder table is rebuilt from ListBox1 in display order. An empty list leaves it
             ' with no rows. Each row gets the item text as its first value.
@@ -118,7 +118,7 @@ Partial Public Class Frm_AppSettings
     ''' <summary>
     ''' A folder is added only on OK. Cancel or any exception leaves the list unchanged.
     ''' </summary>
-    Private Sub AddFolderToList(sender As System.Object, e As System.EventArgs)
+    Private Sub AddFolderToList(sender As System.Object, e As System.EventArgs) Handles Btn_Add.Click
         Try
 
             Dim fd As New System.Windows.Forms.FolderBrowserDialog
@@ -136,7 +136,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub BrowseOutputFolder(sender As System.Object, e As System.EventArgs)
+    Private Sub BrowseOutputFolder(sender As System.Object, e As System.EventArgs) Handles Btn_Browes.Click
 
         Dim FD As New FolderBrowserDialog
         If FD.ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -148,7 +148,7 @@ Partial Public Class Frm_AppSettings
     ''' A missing output folder is created only if the user says Yes. Answering No, or a failed
     ''' create, clears the text box, so it never keeps a path to a folder that does not exist.
     ''' </summary>
-    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs)
+    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs) Handles TextBox3.Leave
         If Not IO.Directory.Exists(TextBox3.Text) Then
             If MsgBox(MessageText.ja(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
                 Try
@@ -169,7 +169,7 @@ Partial Public Class Frm_AppSettings
     ''' Backspace (character code 8) always passes so text can still be deleted. Any character found
     ''' in _charBuffer is swallowed by setting Handled.
     ''' </summary>
-    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         Try
             If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
                 Exit Sub
@@ -186,7 +186,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub SuppressExcludedKeyPressAlt(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SuppressExcludedKeyPressAlt(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         Try
             If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
                 Exit Sub
@@ -203,7 +203,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub BrowseSaveFile(sender As System.Object, e As System.EventArgs)
+    Private Sub BrowseSaveFile(sender As System.Object, e As System.EventArgs) Handles Btn_ChooseAppLog.Click
         Dim FD As New System.Windows.Forms.SaveFileDialog
         FD.Filter = MessageText.mh()
         If FD.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -215,7 +215,7 @@ Partial Public Class Frm_AppSettings
     ''' The file is created empty first so the shell has something to open. UseShellExecute opens it
     ''' with the application associated with its extension.
     ''' </summary>
-    Private Sub OpenSettingsFile(sender As System.Object, e As System.EventArgs)
+    Private Sub OpenSettingsFile(sender As System.Object, e As System.EventArgs) Handles Btn_ReadAppLog.Click
 
         Dim LogFilepath As String = TextBox6.Text
         If IO.File.Exists(LogFilepath) = False Then IO.File.Create(LogFilepath).Close()
@@ -238,7 +238,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub ChoosePrimaryFont(sender As System.Object, e As System.EventArgs)
+    Private Sub ChoosePrimaryFont(sender As System.Object, e As System.EventArgs) Handles Btn_Font1.Click
 
         Dim Fd As New FontDialog
         Fd.ShowColor = True
@@ -260,7 +260,7 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChooseSecondaryFont(sender As System.Object, e As System.EventArgs)
+    Private Sub ChooseSecondaryFont(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim Fd As New FontDialog
         Fd.ShowColor = True
         Fd.Font = SecondaryFont
@@ -278,7 +278,7 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChoosePrimaryColor(sender As System.Object, e As System.EventArgs)
+    Private Sub ChoosePrimaryColor(sender As System.Object, e As System.EventArgs) Handles Button10.Click
 
         Dim fd As New ColorDialog
         ' The button's back colour is the visible swatch of the current colour, so the dialog
@@ -294,7 +294,7 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChooseSecondaryColor(sender As System.Object, e As System.EventArgs)
+    Private Sub ChooseSecondaryColor(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         Dim fd As New ColorDialog
         fd.Color = Button11.BackColor
         If fd.ShowDialog <> DialogResult.Cancel Then
@@ -366,7 +366,7 @@ Partial Public Class Frm_AppSettings
     ''' The checked radio is drawn blue and an unchecked one black, then the tab highlight is
     ''' reapplied to match.
     ''' </summary>
-    Private Sub UpdatePrimaryCheckColor(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdatePrimaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_AllFilesScan.CheckedChanged
         If GetAllFilesScanRadio.Checked Then
             GetAllFilesScanRadio.ForeColor = Color.Blue
         Else
@@ -375,7 +375,7 @@ Partial Public Class Frm_AppSettings
         ApplyTabHighlight()
     End Sub
 
-    Private Sub UpdateSecondaryCheckColor(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateSecondaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_AudioFiles.CheckedChanged
         If GetAudioFilesRadio.Checked Then
             GetAudioFilesRadio.ForeColor = Color.Blue
         Else
@@ -384,7 +384,7 @@ Partial Public Class Frm_AppSettings
         ApplyTabHighlight()
     End Sub
 
-    Private Sub UpdateTertiaryCheckColor(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateTertiaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_ImageFiles.CheckedChanged
         If GetImageFilesRadio.Checked Then
             GetImageFilesRadio.ForeColor = Color.Blue
         Else
@@ -397,18 +397,18 @@ Partial Public Class Frm_AppSettings
     ''' Checking RadioButton2 disables the album, artist and two related options. Otherwise they are
     ''' enabled.
     ''' </summary>
-    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs)
+    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs) Handles RadioButton2.CheckedChanged
         GetByAlbumCheck.Enabled = Not RadioButton2.Checked
         GetByArtistCheck.Enabled = Not RadioButton2.Checked
         CheckBox28.Enabled = Not RadioButton2.Checked
-        CheckBox29.Enabled = Not RadioButton2.Checked
+        Chk_MusicFileName.Enabled = Not RadioButton2.Checked
     End Sub
 
-    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs)
+    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs) Handles RadioButton1.CheckedChanged
         GetByAlbumCheck.Enabled = Not RadioButton2.Checked
         GetByArtistCheck.Enabled = Not RadioButton2.Checked
         CheckBox28.Enabled = Not RadioButton2.Checked
-        CheckBox29.Enabled = Not RadioButton2.Checked
+        Chk_MusicFileName.Enabled = Not RadioButton2.Checked
     End Sub
 
     ''' <summary>
@@ -433,6 +433,15 @@ Partial Public Class Frm_AppSettings
         Private _displayName As String
 
         Private _tag As Object
+
+        Public Property DisplayName As String
+            Get
+                Return _displayName
+            End Get
+            Set(ByVal value As String)
+                _displayName = value
+            End Set
+        End Property
 
         ''' <summary>
         ''' A ListBox without a DisplayMember shows ToString, so items appear by their display name.

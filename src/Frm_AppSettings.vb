@@ -7,57 +7,57 @@ Partial Public Class Frm_AppSettings
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents TabSettings As System.Windows.Forms.TabControl
+    Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents Tb_ScanSettings As System.Windows.Forms.TabPage
     Friend WithEvents Btn_RestoreDef As System.Windows.Forms.Button
-    Friend WithEvents Chk_ScanSubfolders As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DoNotScanRecycleBin As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SkipTmpFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_FilesAction As System.Windows.Forms.TabPage
-    Friend WithEvents Chk_ProtectSystemFolders As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SkipZeroFiles As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SkipSystemAppFolders As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SkipHiddenFolders As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DeleteEmptyFolders As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_ColorProccessedFiles As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DeleteToRecycleBin As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_ProtectedFolders As System.Windows.Forms.TabPage
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Btn_Cancel As System.Windows.Forms.Button
     Friend WithEvents Btn_Ok As System.Windows.Forms.Button
-    Friend WithEvents Lst_ProtectedFolders As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents Btn_Clear As System.Windows.Forms.Button
     Friend WithEvents Btn_Remove As System.Windows.Forms.Button
     Friend WithEvents Btn_Add As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Txt_BackupFolder As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Suffix As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Prefix As System.Windows.Forms.TextBox
-    Friend WithEvents Chk_MaintainFoldersStructur As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_Browes As System.Windows.Forms.Button
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Chk_ConfirmOnExit As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_LoadUserSettings As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_MaximizeWindow As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SaveUserSetting As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_MinimizeToTray As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents Txt_AppLogFile As System.Windows.Forms.TextBox
-    Friend WithEvents Chk_AppLog As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_ChooseAppLog As System.Windows.Forms.Button
     Friend WithEvents Btn_ReadAppLog As System.Windows.Forms.Button
-    Friend WithEvents Chk_AutoUpdateCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_UIsettings As System.Windows.Forms.TabPage
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Btn_Color1 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Btn_Color2 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lbl_SelectedRowFont As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -73,25 +73,25 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents Chk_StartHelp As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_ScanType As System.Windows.Forms.TabPage
-    Friend WithEvents Grp_AllFiles As System.Windows.Forms.GroupBox
-    Friend WithEvents Grp_Images As System.Windows.Forms.GroupBox
-    Friend WithEvents Chk_DupCRC As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DupExtention As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DupFileSize As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_DupSimilar_FileName As System.Windows.Forms.CheckBox
-    Friend WithEvents Grp_Audio As System.Windows.Forms.GroupBox
-    Friend WithEvents Chk_ImageSameName As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SameAspectRatio As System.Windows.Forms.CheckBox
-    Friend WithEvents Chk_SameResolution As System.Windows.Forms.CheckBox
-    Friend WithEvents Num_ImageSimilarity As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Chk_ImageSimilarity As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Rb_Tags_Properties As System.Windows.Forms.RadioButton
-    Friend WithEvents Rb_Music_Data As System.Windows.Forms.RadioButton
-    Friend WithEvents Chk_ByTitle As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_MusicFileName As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_ByAlbum As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_ByArtist As System.Windows.Forms.CheckBox
@@ -130,7 +130,7 @@ Partial Public Class Frm_AppSettings
     ''' <summary>
     ''' Nothing until assigned; any member access before then raises a NullReferenceException.
     ''' </summary>
-    Private _settingsData As SettingsStore
+    Private _settingsData As FormTracker
     ''' <summary>
     ''' Fixed order of six entries, index 0 to 5; code that reaches them by position depends on this
     ''' order.
@@ -154,6 +154,25 @@ Partial Public Class Frm_AppSettings
     End Sub
 
 #End Region
+
+    Friend Function GetImageFilesRadio() As RadioButton
+        Return Rb_ImageFiles
+    End Function
+    Friend Function GetAudioFilesRadio() As RadioButton
+        Return Rb_AudioFiles
+    End Function
+    Friend Function GetAllFilesScanRadio() As RadioButton
+        Return Rb_AllFilesScan
+    End Function
+    Friend Function GetByArtistCheck() As CheckBox
+        Return Chk_ByArtist
+    End Function
+    Friend Function GetByAlbumCheck() As CheckBox
+        Return Chk_ByAlbum
+    End Function
+    Friend Function GetSimilarFilesNumeric() As NumericUpDown
+        Return Num_Similar_FilesR
+    End Function
 
     'Form overrides dispose to clean up the component list.
     <DebuggerNonUserCode()> _

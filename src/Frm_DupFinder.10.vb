@@ -4,7 +4,6 @@ Imports Microsoft.WindowsAPICodePack.Shell.PropertySystem
 Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Drawing.Imaging
-Imports taglib = TagLib
 Imports Permissions
 
 Partial Public Class Frm_DupFinder
@@ -150,7 +149,7 @@ Partial Public Class Frm_DupFinder
             Me.GetRadioAll.Enabled = newStatus
 
             Me.GetRadioSelected.Enabled = newStatus
-            Me.StartScanButton.Visible = newStatus
+            Me.StopScanButton.Visible = newStatus
             Me.OpenFolderButton.Visible = Not newStatus
 
             ' RefreshOptionControls runs last so it applies on top of these settings. Any error
@@ -221,6 +220,40 @@ Partial Public Class Frm_DupFinder
         Catch ex As Exception
         End Try
     End Sub
+
+    ' Grouping helpers of FillFirstResultTable (by folder) and FillSecondResultTable (by file type):
+    ' each group gives its key, its number of files and their total size.
+    Private Function GetHashValue(ByVal row As DataRow) As String
+        Return CStr(row(ResourceStrings.DecodeString(-1519609449)))
+    End Function
+
+    Private Function GetRowPath(ByVal row As DataRow) As String
+        Return CStr(row(ResourceStrings.DecodeString(-1519609389)))
+    End Function
+
+    Private Function PassThroughRow(ByVal row As DataRow) As DataRow
+        Return row
+    End Function
+
+    Private Function PassThroughDataRow(ByVal row As DataRow) As DataRow
+        Return row
+    End Function
+
+    Private Function CreateKeyGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As Pair(Of String, IEnumerable(Of DataRow))
+        Return New Pair(Of String, IEnumerable(Of DataRow))(key, rows)
+    End Function
+
+    Private Function CreateTextGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As EquatablePair(Of String, IEnumerable(Of DataRow))
+        Return New EquatablePair(Of String, IEnumerable(Of DataRow))(key, rows)
+    End Function
+
+    Private Function SummarizeHashGroup(ByVal group As Pair(Of String, IEnumerable(Of DataRow))) As StateTriple(Of String, Integer, Long)
+        Return New StateTriple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
+    End Function
+
+    Private Function SummarizeTextGroup(ByVal group As EquatablePair(Of String, IEnumerable(Of DataRow))) As TupleTriple(Of String, Integer, Long)
+        Return New TupleTriple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
+    End Function
 
 #End Region
 
@@ -790,4 +823,56 @@ Partial Public Class Frm_DupFinder
 
 #End Region
 
+End Class
+
+' A key with its value, as the result grouping of Frm_DupFinder hands them on.
+Public Class Pair(Of K, V)
+    Public ReadOnly Key As K
+    Public ReadOnly Value As V
+
+    Public Sub New(ByVal key As K, ByVal value As V)
+        Me.Key = key
+        Me.Value = value
+    End Sub
+End Class
+
+Public NotInheritable Class EquatablePair(Of K, V)
+    Inherits Pair(Of K, V)
+
+    Public Sub New(ByVal key As K, ByVal value As V)
+        MyBase.New(key, value)
+    End Sub
+End Class
+
+' Three values of one result row.
+Public Class StateTriple(Of T1, T2, T3)
+    Private ReadOnly _first As T1
+    Private ReadOnly _second As T2
+    Private ReadOnly _third As T3
+
+    Public Sub New(ByVal first As T1, ByVal second As T2, ByVal third As T3)
+        _first = first
+        _second = second
+        _third = third
+    End Sub
+
+    Public Function GetFirst() As T1
+        Return _first
+    End Function
+
+    Public Function GetSecond() As T2
+        Return _second
+    End Function
+
+    Public Function GetThird() As T3
+        Return _third
+    End Function
+End Class
+
+Public NotInheritable Class TupleTriple(Of T1, T2, T3)
+    Inherits StateTriple(Of T1, T2, T3)
+
+    Public Sub New(ByVal first As T1, ByVal second As T2, ByVal third As T3)
+        MyBase.New(first, second, third)
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Imports Microsoft.WindowsAPICodePack.Taskbar
 Partial Public Class Frm_DupFinder
     Inherits Form
 
-    Private Sub UpdateProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    Private Sub UpdateProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles ScanWorker.ProgressChanged
         Try
             ' Values up to 100 are percentages. Larger values are codes that switch UI state
             ' instead of moving the bar.
@@ -22,7 +22,7 @@ Partial Public Class Frm_DupFinder
                     TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100)
                 End If
 
-                GetProgressTracker().SetProgressNoAnimation(e.ProgressPercentage)
+                GetProgressTracker().SetLevel(e.ProgressPercentage)
             Else
                 ' 666 shows _CurAction, 999 and 888 refresh the summary (999 also shows _CurDir),
                 ' and 444 and 555 switch the tracker state and show or hide the hash and
@@ -36,11 +36,11 @@ Partial Public Class Frm_DupFinder
                     Case 888
                         RefreshSummaryLabels(False, False)
                     Case 444
-                        GetProgressTracker().SetState(2)
+                        GetProgressTracker().SetAnimationMode(2)
                         HashLabel().Visible = True
                         ChartTitleLabel().Visible = True
                     Case 555
-                        GetProgressTracker().SetState(1)
+                        GetProgressTracker().SetAnimationMode(1)
                         HashLabel().Visible = False
                         ChartTitleLabel().Visible = False
                 End Select
@@ -50,7 +50,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub OnWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ScanWorker.RunWorkerCompleted
         Try
             ' The in-progress flag is cleared before anything else, so it is already false when
             ' the cancel and error branches exit early.
@@ -97,7 +97,7 @@ Partial Public Class Frm_DupFinder
             ElapsedLabel().ForeColor = Color.Green
             RefreshControl(ElapsedLabel())
             Me.GetFilterLabel().Text = String.Empty
-            Me.GetProgressTracker().SetProgressNoAnimation(100)
+            Me.GetProgressTracker().SetLevel(100)
             If FileTable IsNot Nothing Then
                 ' Walks backwards because RemoveAt shifts every later row down one index, so a
                 ' forward loop would skip the row after each removal.
@@ -206,23 +206,23 @@ Partial Public Class Frm_DupFinder
             ' up bold.
             ByDateRadio().Font = myFont
             ByNameRadio().Font = myFont
-            ThirdModeRadio().Font = myFont
+            ByContentRadio().Font = myFont
 
             ByDateRadio().ForeColor = Color.DarkSlateGray
             ByNameRadio().ForeColor = Color.DarkSlateGray
-            ThirdModeRadio().ForeColor = Color.DarkSlateGray
+            ByContentRadio().ForeColor = Color.DarkSlateGray
 
             ByDateRadio().FlatAppearance.BorderSize = 1
             ByNameRadio().FlatAppearance.BorderSize = 1
-            ThirdModeRadio().FlatAppearance.BorderSize = 1
+            ByContentRadio().FlatAppearance.BorderSize = 1
 
             ' Only this mode enables Start and the exclude box. The other two modes disable both.
             If ByNameRadio().Checked Then
                 PageSize = 1
                 ' Builds a space-separated list of every Log value whose isLog is True. The list
                 ' ends with a trailing space.
-                For Each _row In AppDataSet.Tables("1logs").Rows
-                    If _row("isLog") = True Then vstring = vstring & _row("Log") & " "
+                For Each _row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+                    If _row(ResourceStrings.DecodeString(-1519597876)) = True Then vstring = vstring & _row(ResourceStrings.DecodeString(-1519597831)) & " "
                 Next
                 ExcludeTextBox().Text = vstring
                 ExcludeTextBox().Enabled = True
@@ -245,15 +245,15 @@ Partial Public Class Frm_DupFinder
                 ByDateRadio().FlatAppearance.BorderSize = 2
             End If
 
-            If ThirdModeRadio().Checked Then
+            If ByContentRadio().Checked Then
                 PageSize = 3
                 ExcludeTextBox().Text = UCase(_updateUrl)
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
 
-                ThirdModeRadio().Font = myFontBold
-                ThirdModeRadio().ForeColor = vForeColor
-                ThirdModeRadio().FlatAppearance.BorderSize = 2
+                ByContentRadio().Font = myFontBold
+                ByContentRadio().ForeColor = vForeColor
+                ByContentRadio().FlatAppearance.BorderSize = 2
             End If
 
             ' While the form is loading, the mode is applied to the controls but not written back.
@@ -262,7 +262,7 @@ Partial Public Class Frm_DupFinder
 
             ' Assumes the settings table has a row 0. Any failure here is swallowed by the empty
             ' Catch.
-            AppDataSet.Tables("1showfilesasthumb").Rows(0).Item("val") = PageSize
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = PageSize
 
         Catch ex As Exception
 
@@ -309,7 +309,7 @@ Partial Public Class Frm_DupFinder
             HashProgress().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             HelpLinkLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             PreviewPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            If AppDataSet.Tables("1showfilesasthumb").Rows(0)(ResourceStrings.DecodeString(-1519612566)) = True Then
+            If AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = True Then
                 Me.WindowState = FormWindowState.Maximized
                 GetSaveButton().BackgroundImage = ImageResources.RestoreImage
             Else
@@ -317,12 +317,12 @@ Partial Public Class Frm_DupFinder
                 GetSaveButton().BackgroundImage = ImageResources.MaximizeImage
             End If
             args = Environment.GetCommandLineArgs()
-            VersionLabel().Text = My.Application.Info.Version.ToString()
+            VersionStatusLabel().Text = My.Application.Info.Version.ToString()
             ' Decimal.MaxValue removes the upper limit on both size inputs.
             MinSizeUpDown().Maximum = Decimal.MaxValue
-            MaxSizeUpDown().Maximum = Decimal.MaxValue
+            ThresholdUpDown().Maximum = Decimal.MaxValue
             HashAlgorithmComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
-            SizeUnitComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
+            FolderComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
             BuildSelectedSummary()
             RefreshOptionControls()
             UpdateStatusText()
@@ -351,27 +351,27 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ShowEntryDialog(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowEntryDialog(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
         Try
             ' Both entry handlers show the same dialog. The SchemaVersion value set first (1 here,
             ' 0 for edit) is the only difference between them.
             SchemaVersion = 1
-            My.Forms.Frm_Entry.ShowDialog()
+            My.Forms.Frm_FileMask.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
-    Private Sub ShowEntryEditDialog(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowEntryEditDialog(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
         Try
             SchemaVersion = 0
-            My.Forms.Frm_Entry.ShowDialog()
+            My.Forms.Frm_FileMask.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
-    Private Sub OnSortChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSortChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ScanProgress.CheckedChanged
         Try
             IsInitialized = ScanProgress().GetChecked()
             UpdateStatusText()
@@ -380,7 +380,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles HashProgress.CheckedChanged
         Try
             IsCancelled = HashProgress().GetChecked()
             ' The picker dates are copied into the session range only while the filter is switched
@@ -395,7 +395,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs) Handles Thumbnail.DoubleClick
         Try
             Dim StartInfo As New ProcessStartInfo()
             With StartInfo
@@ -411,7 +411,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub DrawTabItem(ByVal sender As Object, _
-     ByVal e As System.Windows.Forms.DrawItemEventArgs)
+     ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ResultTabControl.DrawItem
 
         Dim myFillBrush As Brush
         Dim myFont As Font
@@ -444,22 +444,22 @@ Partial Public Class Frm_DupFinder
                        myTextbrush, rect, sf)
     End Sub
 
-    Private Sub OnMinSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnMinSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
         SessionStart = ToDatePicker().Value
     End Sub
 
-    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FromDatePicker.ValueChanged
         SessionEnd = FromDatePicker().Value
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressTimer.Tick
         TickCount += 1
         Dim vSec As Single = ScanStopwatch.ElapsedMilliseconds / 1000.0F
         Dim vActualProgressPercent As Integer
         Dim vPercentToGo As Single
         Dim vTsPercent2Go As TimeSpan
         Dim vTsSecond As TimeSpan = TimeSpan.FromSeconds(vSec)
-        vActualProgressPercent = CInt(GetProgressTracker().GetProgress())
+        vActualProgressPercent = CInt(GetProgressTracker().GetLevel())
         If vActualProgressPercent > 0 Then
             ' Remaining time is elapsed divided by percent done, times percent left. For example,
             ' 30 s at 25% gives 30 / 25 * 75 = 90 s. At 0% there is no estimate, which avoids
@@ -477,43 +477,43 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnRadioOneChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRadioOneChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.CheckedChanged
         OnModeRadioChanged(sender, 1)
     End Sub
 
-    Private Sub OnRadioTwoChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRadioTwoChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.CheckedChanged
         OnModeRadioChanged(sender, 2)
     End Sub
 
-    Private Sub OnRadioZeroChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRadioZeroChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.CheckedChanged
         OnModeRadioChanged(sender, 0)
     End Sub
 
-    Private Sub OnOptionAChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOptionAChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseEnter
         ApplyHighlightStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub RefreshOptionA(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshOptionA(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseLeave
         ApplyPlainStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub OnOptionBChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOptionBChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseEnter
         ApplyHighlightStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub RefreshOptionB(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshOptionB(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseLeave
         ApplyPlainStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub OnOptionCChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOptionCChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseEnter
         ApplyHighlightStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
-    Private Sub RefreshOptionC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshOptionC(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseLeave
         ApplyPlainStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
-    Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ExclusionGrid.CellContentClick
         Try
             ' Only clicks in the checkbox column (index 0) trigger a recount.
             If e.ColumnIndex = 0 Then RecalculateSelection()
@@ -521,7 +521,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RestoreRowSelection(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RestoreRowSelection(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.SelectionChanged
         ' Selection is not restored while the duplicates or selected view is active.
         If GetRadioDuplicates().Checked Or GetRadioSelected().Checked Then Exit Sub
 
@@ -538,7 +538,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OpenFileWithInfo(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenFileWithInfo(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.CellDoubleClick
         Try
             Dim StartInfo As New ProcessStartInfo()
             With StartInfo
@@ -551,7 +551,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnSpaceToggleKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnSpaceToggleKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ExclusionGrid.KeyPress
         Try
             ' Keys.Space is 32, the same as Asc(" "), so this reacts to the space bar only.
             If Asc(e.KeyChar) = Keys.Space Then

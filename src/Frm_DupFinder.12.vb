@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' All exceptions are swallowed, so a failed delete or key press shows nothing to the user.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal e As Object, ByVal m As KeyEventArgs)
+    Private Sub HandleKeyDown(ByVal e As Object, ByVal m As KeyEventArgs) Handles ExclusionGrid.KeyDown
 
         Dim row As DataGridViewRow
 
@@ -38,7 +38,7 @@ Partial Public Class Frm_DupFinder
 
                     Next
 
-                    My.Forms.Frm_DeleteFiles.ShowDialog()
+                    My.Forms.Frm_ActionCenter.ShowDialog()
 
                 End Using
             End If
@@ -56,7 +56,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleMouseClick(ByVal e As Object, ByVal m As MouseEventArgs)
     End Sub
 
-    Private Sub OpenSelectedFile(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub OpenSelectedFile(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem15.Click
 
         Try
 
@@ -103,7 +103,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem2.Click
 
         Try
             Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
@@ -122,7 +122,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem7.Click
 
         Try
             Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
@@ -138,31 +138,31 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub SelectAllMarked(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub SelectAllMarked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem3.Click
         ApplyGridSelectionToPairs(True)
     End Sub
 
-    Private Sub DeselectAllMarked(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub DeselectAllMarked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem8.Click
         ApplyGridSelectionToPairs(False)
     End Sub
 
-    Private Sub CheckAllRows(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub CheckAllRows(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem4.Click
         ApplyGridSelectionToTables(True, False)
     End Sub
 
-    Private Sub UncheckAllRows(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub UncheckAllRows(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem9.Click
         ApplyGridSelectionToTables(False, False)
     End Sub
 
-    Private Sub CheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub CheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem5.Click
         ApplyGridSelectionToTables(True, True)
     End Sub
 
-    Private Sub UncheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub UncheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem10.Click
         ApplyGridSelectionToTables(False, True)
     End Sub
 
-    Private Sub RemoveCurrentRow(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub RemoveCurrentRow(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem12.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -177,7 +177,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem13.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -199,7 +199,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem14.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -216,7 +216,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem16.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -233,12 +233,12 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ClearSelectionState(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub ClearSelectionState(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem17.Click
         ' This clears the selection state by removing edited matching rows.
         RemoveEditedMatchingRows()
     End Sub
 
-    Private Sub OpenFileInShell(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub OpenFileInShell(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem18.Click
 
         Try
             Dim myProcessInfo As New ProcessStartInfo
@@ -260,7 +260,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "ResultListBox Column Event"
 
-    Private Sub SortByHeaderClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub SortByHeaderClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ExclusionGrid.ColumnHeaderMouseClick
 
         Try
             ' The column name is compared without regard to case. Only that one column toggles the
@@ -290,7 +290,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "DataGridView Event"
 
-    Private Sub BeginRenameCell(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub BeginRenameCell(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem19.Click
 
         Try
 
@@ -312,7 +312,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CommitRename(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub CommitRename(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles ExclusionGrid.CellEndEdit
 
         Try
 
@@ -365,7 +365,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub AttachKeyPressFilter(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub AttachKeyPressFilter(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ExclusionGrid.EditingControlShowing
 
         ' Swallowing Enter inside the editing control keeps it from beeping when an edit is
         ' confirmed.
@@ -380,7 +380,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub SelectCellOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub SelectCellOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DuplicateGrid.CellMouseDown
 
         If m.Button = MouseButtons.Right Then
             ' Setting the current cell on a right-click means the context menu handlers, which
@@ -392,7 +392,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleCheckOnSpace(ByVal e As Object, ByVal m As KeyPressEventArgs)
+    Private Sub ToggleCheckOnSpace(ByVal e As Object, ByVal m As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
 
         Try
             If Asc(m.KeyChar) = Keys.Space Then
@@ -424,7 +424,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowOptionsIfAllowed(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ShowOptionsIfAllowed(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem24.Click, MenuItem29.Click
         ' The registration dialog opens only when the licence flag is false; otherwise nothing
         ' happens.
         If Not LicenseManager._isLicensed Then
@@ -432,7 +432,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub SelectRowOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub SelectRowOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles FileGrid.CellMouseDown
 
         If m.Button = MouseButtons.Right Then
             GetFileGrid().CurrentCell = GetFileGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
@@ -442,7 +442,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleCheckOnSpaceAlt(ByVal e As Object, ByVal m As KeyPressEventArgs)
+    Private Sub ToggleCheckOnSpaceAlt(ByVal e As Object, ByVal m As KeyPressEventArgs) Handles FileGrid.KeyPress
 
         Try
             If Asc(m.KeyChar) = Keys.Space Then
@@ -461,13 +461,13 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ResetFilterAndReload(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ResetFilterAndReload(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
         ' Passing 0 resets or inverts the selection before the totals are recalculated.
         ResetOrInvertSelection(0)
         RecalculateSelection()
     End Sub
 
-    Private Sub ToggleCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ToggleCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
 
         Try
             If m.ColumnIndex = 0 Then
@@ -491,7 +491,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleSecondCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ToggleSecondCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
 
         If m.ColumnIndex = 0 Then
 
@@ -513,7 +513,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowContextMenu(ByVal e As Object, ByVal m As MouseEventArgs)
+    Private Sub ShowContextMenu(ByVal e As Object, ByVal m As MouseEventArgs) Handles DuplicateGrid.MouseUp
 
         If m.Button = MouseButtons.Right Then
             ' Both grids share ResultsContextMenu2. Every item is first made visible, then the
@@ -543,7 +543,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowSecondContextMenu(ByVal e As Object, ByVal m As MouseEventArgs)
+    Private Sub ShowSecondContextMenu(ByVal e As Object, ByVal m As MouseEventArgs) Handles FileGrid.MouseUp
 
         If m.Button = MouseButtons.Right Then
             ResultsContextMenu2.Show(Cursor.Position)
@@ -576,7 +576,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleNoOpClick(ByVal e As Object, ByVal m As System.EventArgs)
     End Sub
 
-    Private Sub ApplyFilterForName(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ApplyFilterForName(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem22.Click
 
         Try
             Dim CellValue As String
@@ -595,7 +595,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RemoveFilterForName(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub RemoveFilterForName(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem23.Click
 
         Try
             Dim CellValue As String
@@ -612,7 +612,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ApplyTheme(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ApplyTheme(ByVal e As Object, ByVal m As System.EventArgs) Handles PreviewHostPanel.Resize
         PreviewHost.RefreshPreview(GetPreviewPanel())
     End Sub
 
@@ -646,7 +646,7 @@ Partial Public Class Frm_DupFinder
 
             CheckModeOption(AppHelpers.PageSize)
 
-            AppHelpers.WriteLog(ResourceStrings.DecodeString(-1519610545), ResourceStrings.DecodeString(-1519586392))
+            AppHelpers.AppendLog(ResourceStrings.DecodeString(-1519610545), ResourceStrings.DecodeString(-1519586392))
 
             LoadFolderCombo()
 
@@ -660,7 +660,11 @@ Partial Public Class Frm_DupFinder
             ' Only the first row of the settings table is read. If that table is empty, this
             ' throws and the error is shown as critical.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = True Then
-                StartWorker(CheckNewVersionWorker, True)
+                StartWorker(CheckVersionWorker, True)
+            End If
+            ' The start help shows while its setting is on.
+            If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = True Then
+                My.Forms.Frm_StartHelp.ShowDialog()
             End If
 
         Catch ex As Exception
@@ -683,11 +687,11 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RefreshResults(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub RefreshResults(ByVal e As Object, ByVal m As System.EventArgs) Handles SelectAllButton.Click
         BrowseAndAddFolders()
     End Sub
 
-    Private Sub ClearResults(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ClearResults(ByVal e As Object, ByVal m As System.EventArgs) Handles MoveButton.Click
 
         Try
 
@@ -716,7 +720,11 @@ Partial Public Class Frm_DupFinder
 
 #Region "DragEvent"
 
-    Private Sub HandleFileDrop(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs)
+    Private Shared Function IsExistingFolder(ByVal path As String) As Boolean
+        Return IO.Directory.Exists(path)
+    End Function
+
+    Private Sub HandleFileDrop(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs) Handles DropZone.DragDrop, DropTarget.DragDrop
 
         Try
             ' A drop with no file list leaves droppedFiles as Nothing. The loop then throws and
@@ -749,7 +757,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Shared Sub HandleDragEnter(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs)
+    Private Shared Sub HandleDragEnter(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs) Handles DropZone.DragEnter, DropTarget.DragEnter
 
         Try
             ' Without setting an effect here, Windows Forms refuses the drop and HandleFileDrop

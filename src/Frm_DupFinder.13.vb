@@ -10,7 +10,7 @@ Partial Public Class Frm_DupFinder
     ''' colour on to the next row, flipping it where the group changes. Any error here is silently
     ''' dropped so painting carries on.
     ''' </summary>
-    Private Sub OnResultRowPrePaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs)
+    Private Sub OnResultRowPrePaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs) Handles ExclusionGrid.RowPrePaint
         Try
 
             Dim currentColor As Color
@@ -93,7 +93,7 @@ Partial Public Class Frm_DupFinder
     ''' FileToOpen for the menu actions. A header click gives a row index of -1, which throws and is
     ''' swallowed.
     ''' </summary>
-    Private Sub OnResultCellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
+    Private Sub OnResultCellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles ExclusionGrid.CellMouseDown
         Try
 
             If e.Button = MouseButtons.Right Then
@@ -131,21 +131,21 @@ Partial Public Class Frm_DupFinder
     ''' and the flag is never reset here.
     ''' </summary>
     Private Sub OnVersionCheckDoWork(ByVal sender As Object, _
-                                     ByVal e As System.ComponentModel.DoWorkEventArgs)
+                                     ByVal e As System.ComponentModel.DoWorkEventArgs) Handles CheckVersionWorker.DoWork
         If AppHelpers.CheckForUpdate Then NewVersionFound = True
     End Sub
 
     Private Sub OnVersionCheckCompleted(ByVal sender As Object, _
-                                        ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+                                        ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CheckVersionWorker.RunWorkerCompleted
         If NewVersionFound Then
-            MyProjectHelper.GetForms.FORMS_NewVersionAvailable.ShowDialog()
-            MyProjectHelper.GetForms.FORMS_NewVersionAvailable.Focus()
+            My.Forms.Frm_WhatsNew.ShowDialog()
+            My.Forms.Frm_WhatsNew.Focus()
         End If
 
     End Sub
 
     Private Sub OnFilterTextChanged(ByVal sender As System.Object, _
-                                    ByVal e As System.EventArgs)
+                                    ByVal e As System.EventArgs) Handles FolderCombo.SelectedIndexChanged
         ' The selected file may no longer be listed once the filter changes, so its path and
         ' preview are cleared first.
         FileToOpen = String.Empty

@@ -15,7 +15,6 @@ Partial Public Class Frm_DupFinder
 
 #Region "Dragging The Form"
 
-    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
 
 #End Region
 
@@ -84,7 +83,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MouseCanvas.MouseDown, LogoPicture.MouseDown, NoteLabel.MouseDown, OptionsLabel.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The control that got the mouse-down holds the capture. Releasing it first lets the
             ' system take over the drag.
@@ -237,7 +236,7 @@ Partial Public Class Frm_DupFinder
 
     Private Sub RefreshOptionControls()
 
-        ScanImgBtn.Visible = Not LicenseManager._isLicensed
+        OptionsDropDown.Visible = Not LicenseManager._isLicensed
         ClearMenuItem.Enabled = LicenseManager._isLicensed
         ExportMenuItem.Enabled = LicenseManager._isLicensed
 
@@ -255,7 +254,7 @@ Partial Public Class Frm_DupFinder
 
                     ' Exit Try falls through to the final Return, so Escape still reaches the base
                     ' handler after the cancel prompt.
-                    ConfirmCancelWork(bk_Analyse)
+                    ConfirmCancelWork(ScanWorker)
                     Exit Try
             End Select
             Return MyBase.ProcessCmdKey(msg, keyData)
@@ -322,8 +321,8 @@ Partial Public Class Frm_DupFinder
             '---  Save  Advanced Options for ?
             If ScanProgress.IsChecked() Then
                 sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ImageResolutionHeader & ResourceStrings.DecodeString(-1519608998))
-                sbuilder.Append(MessageText.ResolutionPrefix & CStr(customChk_Image_SimilarResolution.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
-                sbuilder.Append(MessageText.AspectRatioPrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & txt_Image_SizeRange.Text & ResourceStrings.DecodeString(-1519592620))
+                sbuilder.Append(MessageText.ResolutionPrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                sbuilder.Append(MessageText.AspectRatioPrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
             End If
             If HashProgress.IsChecked() Then
                 If ExactMatchRadio.Checked Then
@@ -481,7 +480,7 @@ Partial Public Class Frm_DupFinder
                 For i As Integer = 0 To tempTable.Rows.Count - 1
                     ' This blocks here while the scan is paused.
                     _pauseGate.WaitOne()
-                    If bk_Analyse.CancellationPending Then
+                    If ScanWorker.CancellationPending Then
                         IsCanceled = True
                         ' On cancel, FileTable is emptied and returned in place of the groups.
                         AppHelpers.FileTable.Clear()
@@ -489,7 +488,7 @@ Partial Public Class Frm_DupFinder
                     End If
 
                     Dim Prg As Integer = CInt((i + 1) / tempTable.Rows.Count * 100)
-                    bk_Analyse.ReportProgress(Prg)
+                    ScanWorker.ReportProgress(Prg)
 
                     ' The filter is built by concatenating the value. If the value makes the
                     ' expression invalid, Select throws and that value is skipped by the inner
@@ -525,7 +524,7 @@ Partial Public Class Frm_DupFinder
                             Next
 
                             vv_DuplicateGroups = groupNo
-                            bk_Analyse.ReportProgress(888)
+                            ScanWorker.ReportProgress(888)
 
                         End If
 

@@ -10,7 +10,7 @@ Partial Public Class Frm_DupFinder
 
     Private Function FindDuplicateRows(ByVal dv As DataTable, ByVal bgw As Boolean) As DataTable
         ' Group the duplicates to get count and all key fields
-        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) CStr(p("md5"))).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) CStr(p(ResourceStrings.DecodeString(-1519608063)))).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
 
         vv_DuplicateFiles = 0
         vv_DuplicateGroups = 0
@@ -30,7 +30,7 @@ Partial Public Class Frm_DupFinder
                 Dim mygroup_id As Integer = 0
                 For i As Integer = 0 To popdups.Count - 1
                     _pauseGate.WaitOne()
-                    If bwCalcMD5.CancellationPending Then
+                    If ScanWorker.CancellationPending Then
                         IsCanceled = True
                         AppHelpers.FileTable.Clear()
                         Return AppHelpers.FileTable
@@ -38,16 +38,16 @@ Partial Public Class Frm_DupFinder
 
                     ' Example: with 4 keys, i = 0 reports 25 and the last key reports 100.
                     Dim percentage As Integer = CInt((i + 1) / popdups.Count * 100)
-                    bwCalcMD5.ReportProgress(percentage)
+                    ScanWorker.ReportProgress(percentage)
 
                     ' In VB, comparing a String with Nothing also matches an empty string, so
-                    ' blank MD5 values never form a group.
+                    ' blank key values never form a group.
                     If Not popdups(i) = Nothing Then
                         If Not popdups(i).ToString = "System.Collections.Generic.Dictionary`2+KeyCollection[System.String,System.Collections.Generic.List`1[System.String]]" Then
 
                             ' A key containing an apostrophe makes Select throw, and the inner
                             ' Catch then skips only that group.
-                            SrchCriterea = "[MD5] = '" + popdups(i).ToString() + "'"
+                            SrchCriterea = "[" + ResourceStrings.DecodeString(-1519608063) + "] = '" + popdups(i).ToString() + "'"
                             Try
                                 Dim sr() As DataRow = dv.Select(SrchCriterea)
                                 If Not dv Is Nothing Then
@@ -55,14 +55,16 @@ Partial Public Class Frm_DupFinder
                                     mygroup_id += 1
 
                                     For Each aRow As DataRow In sr
-                                        ' Values are positional, so they must follow tempDt's
-                                        ' column order, which is copied from dv. is_selected
-                                        ' starts False, the group id follows it, and sr.Length
-                                        ' records the group size.
-                                        tempDt.Rows.Add(False, mygroup_id, aRow("FilePath"), aRow("FullPath"), aRow("crc32"), aRow("Ext"), aRow("MD5"), aRow("FileSize"), aRow("FileCreated"), aRow("FileAccessed"), aRow("FileName"), aRow("FileModified"), aRow("FileSizeKB"), aRow("FileReadOnly"), aRow("FileAttributes"), aRow("length"), aRow("Del_Reason"), aRow("ModifiedYear"), aRow("ModifiedMonth"), aRow("PHash"), aRow("ModifiedDate"), aRow("IsDirectory"), aRow("IsExplorable"), sr.Length, aRow("ProbableDupGroup_ID"))
+                                        ' The row is copied whole, in tempDt's column order,
+                                        ' which is copied from dv. The mark starts False, the
+                                        ' group id is set, and sr.Length records the group size.
+                                        Dim nRow As DataRow = tempDt.Rows.Add(aRow.ItemArray)
+                                        nRow(ResourceStrings.DecodeString(-1519609726)) = False
+                                        nRow(ResourceStrings.DecodeString(-1519609491)) = mygroup_id
+                                        nRow(ResourceStrings.DecodeString(-1519584808)) = sr.Length
                                     Next
                                     vv_DuplicateGroups = mygroup_id
-                                    bwCalcMD5.ReportProgress(888)
+                                    ScanWorker.ReportProgress(888)
                                 End If
                             Catch ex1 As Exception
                             End Try
@@ -83,30 +85,30 @@ Partial Public Class Frm_DupFinder
         Try
             Select Case DuplType
                 Case 1
-                    aRow("crc32") = AppHelpers.ComputeFileMd5(aRow("FullPath"))
+                    aRow(ResourceStrings.DecodeString(-1519607998)) = AppHelpers.ComputeFileMd5(aRow(ResourceStrings.DecodeString(-1519609677)))
                 Case 2
-                    aRow("crc32") = CalcFileMusicCrc(aRow("FullPath"))
+                    aRow(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicCrc(aRow(ResourceStrings.DecodeString(-1519609677)))
                 Case 3
-                    aRow("PHash") = ImageHelper.GetThumbnailBytes(aRow("FullPath"), 30, aRow)
+                    aRow(ResourceStrings.DecodeString(-1519608310)) = ImageHelper.GetThumbnailBytes(aRow(ResourceStrings.DecodeString(-1519609677)), 30, aRow)
             End Select
             ' Only one to four key fields are joined; with more fields, SrchKey keeps whatever it
             ' held before. Example: values 4096 and jpg give 4096_jpg.
             Select Case FieldsList.Count
                 Case 1
-                    aRow("SrchKey") = aRow(FieldsList(0))
+                    aRow(ResourceStrings.DecodeString(-1519608063)) = aRow(FieldsList(0))
                 Case 2
-                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1))
+                    aRow(ResourceStrings.DecodeString(-1519608063)) = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1))
                 Case 3
-                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2))
+                    aRow(ResourceStrings.DecodeString(-1519608063)) = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2))
                 Case 4
-                    aRow("SrchKey") = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2)) & "_" & aRow(FieldsList(3))
+                    aRow(ResourceStrings.DecodeString(-1519608063)) = aRow(FieldsList(0)) & "_" & aRow(FieldsList(1)) & "_" & aRow(FieldsList(2)) & "_" & aRow(FieldsList(3))
             End Select
             ' fldType 1 compares MD5 values and any other value compares file names. The result
             ' feeds the Dice check only when fldType > 0.
             If fldType = 1 Then
-                Return aRow("MD5")
+                Return aRow(ResourceStrings.DecodeString(-1519607998))
             Else
-                Return aRow("FileName")
+                Return aRow(ResourceStrings.DecodeString(-1519609612))
             End If
         Catch canex As Exception
             ' Every failing row returns this same text, so such rows compare as fully similar to
@@ -141,7 +143,7 @@ Partial Public Class Frm_DupFinder
 
                 While dv.Rows.Count > 1
                     _pauseGate.WaitOne()
-                    If bwCalcMD5.CancellationPending Then
+                    If ScanWorker.CancellationPending Then
                         IsCanceled = True
                         ' Unlike the other scans, cancellation here returns Nothing, so callers
                         ' must test for it.
@@ -153,7 +155,7 @@ Partial Public Class Frm_DupFinder
                     ' from running on a table with fewer than two rows, so nbrOfRecords is never
                     ' zero here.
                     Dim percentage As Integer = CInt((nbrOfRecords - myCurCount) / nbrOfRecords * 100)
-                    bwCalcMD5.ReportProgress(percentage)
+                    ScanWorker.ReportProgress(percentage)
 
                     Dim isduplicated As Boolean
 
@@ -165,7 +167,7 @@ Partial Public Class Frm_DupFinder
                     ' visited and never touches the pivot at index 0.
                     For i As Integer = dv.Rows.Count - 1 To 1 Step -1
                         _pauseGate.WaitOne()
-                        If bwCalcMD5.CancellationPending Then
+                        If ScanWorker.CancellationPending Then
                             IsCanceled = True
                             Return Nothing
                         End If
@@ -176,11 +178,11 @@ Partial Public Class Frm_DupFinder
                         ' square of the row count.
                         CurMd5Str = BuildRowKey(dv.Rows(i), FieldsList, DuplType, fldType)
 
-                        If dv.Rows(0)("SrchKey") = dv.Rows(i)("SrchKey") Then
+                        If dv.Rows(0)(ResourceStrings.DecodeString(-1519608063)) = dv.Rows(i)(ResourceStrings.DecodeString(-1519608063)) Then
                             If fldType > 0 Then
                                 If SimilarityCalculator.DiceSimilarity(OldMd5Str, CurMd5Str) >= FileNamesSimilarityRatio Then
                                     isduplicated = True
-                                    dv.Rows(i)("DuplGroup_count") = myOffset
+                                    dv.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myOffset
                                     bsd.ImportRow(dv.Rows(i))
                                     ' ImportRow has already copied the row into bsd, so removing
                                     ' it from dv leaves the copy intact.
@@ -189,26 +191,26 @@ Partial Public Class Frm_DupFinder
                                 End If
                             Else
                                 isduplicated = True
-                                dv.Rows(i)("DuplGroup_count") = myOffset
+                                dv.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myOffset
                                 bsd.ImportRow(dv.Rows(i))
                                 dv.Rows.RemoveAt(i)
                                 vv_DuplicateFiles += 1
 
                             End If
-                            bwCalcMD5.ReportProgress(888)
+                            ScanWorker.ReportProgress(888)
                         End If
                     Next
                     dv.AcceptChanges()
 
                     If isduplicated Then
-                        dv.Rows(0)("DuplGroup_count") = myOffset
+                        dv.Rows(0)(ResourceStrings.DecodeString(-1519609491)) = myOffset
                         bsd.ImportRow(dv.Rows(0))
                         dv.Rows.RemoveAt(0)
 
                         ' The last group number assigned equals the number of groups found so far.
                         vv_DuplicateGroups = myOffset
                         myOffset += 1
-                        bwCalcMD5.ReportProgress(888)
+                        ScanWorker.ReportProgress(888)
                     Else
                         dv.Rows.RemoveAt(0)
 
@@ -230,10 +232,10 @@ Partial Public Class Frm_DupFinder
 
     ''' <summary>
     ''' Files of a unique size cannot have a duplicate, so this prefilter drops them before any file
-    ''' is hashed. Only the first 13 columns are filled and the rest take their column defaults.
+    ''' is hashed. Each kept row is copied whole.
     ''' </summary>
     Public Function GetOnlyDuplicatRecords_BySize(ByVal dt As DataTable) As DataTable
-        Dim popdups As List(Of Long) = dt.AsEnumerable().Select(Function(p) CLng(p("FileSize"))).GroupBy(Function(s) s).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+        Dim popdups As List(Of Long) = dt.AsEnumerable().Select(Function(p) CLng(p(ResourceStrings.DecodeString(-1519607971)))).GroupBy(Function(s) s).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
 
         Using tempDt As New DataTable()
             Try
@@ -244,20 +246,20 @@ Partial Public Class Frm_DupFinder
                 Dim SrchCriterea As String = String.Empty
                 For i As Long = 0 To popdups.Count - 1
                     _pauseGate.WaitOne()
-                    If bwCalcMD5.CancellationPending Then
+                    If ScanWorker.CancellationPending Then
                         IsCanceled = True
                         AppHelpers.FileTable.Clear()
                         Return AppHelpers.FileTable
                     End If
 
-                    SrchCriterea = "[FileSize] = '" + popdups(CInt(i)).ToString() + "'"
+                    SrchCriterea = "[" + ResourceStrings.DecodeString(-1519607971) + "] = '" + popdups(CInt(i)).ToString() + "'"
                     Try
                         Dim sr() As DataRow = dt.Select(SrchCriterea)
                         ' The sr.Length > 1 check repeats the grouping test, so a size matched by
                         ' only one row adds nothing.
                         If dt IsNot Nothing AndAlso sr.Length > 1 Then
                             For Each aRow As DataRow In sr
-                                tempDt.Rows.Add(False, 0, aRow("FilePath"), aRow("FullPath"), aRow("crc32"), aRow("Ext"), aRow("MD5"), aRow("FileSize"), aRow("FileCreated"), aRow("FileAccessed"), aRow("FileName"), aRow("FileModified"), aRow("FileSizeKB"))
+                                tempDt.Rows.Add(aRow.ItemArray)
                             Next
                         End If
                     Catch ex1 As Exception
@@ -277,14 +279,14 @@ Partial Public Class Frm_DupFinder
             For Each c As DataColumn In AppHelpers.FileTable.Columns
                 ' Exit For is needed because removing a column from the collection being
                 ' enumerated would make the next iteration throw.
-                If c.ColumnName.ToString.StartsWith("SrchKey") Then
+                If c.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
                     AppHelpers.FileTable.Columns.Remove(c.ColumnName)
                     Exit For
                 End If
             Next
             ' An invalid expression is swallowed here, which leaves the table without any SrchKey
             ' column.
-            AppHelpers.FileTable.Columns.Add("SrchKey", GetType(String), expr)
+            AppHelpers.FileTable.Columns.Add(ResourceStrings.DecodeString(-1519608063), GetType(String), expr)
 
         Catch ex As Exception
         End Try
@@ -298,7 +300,7 @@ Partial Public Class Frm_DupFinder
         Try
             _CurAction = "Calculating Crc_32"
 
-            bwCalcMD5.ReportProgress(666)
+            ScanWorker.ReportProgress(666)
             AppHelpers.FileTable = GetOnlyDuplicatRecords_BySize(AppHelpers.FileTable)
             If IsCanceled Then
                 Return True
@@ -307,20 +309,20 @@ Partial Public Class Frm_DupFinder
 
             For j As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
                 _pauseGate.WaitOne()
-                If bwCalcMD5.CancellationPending Then
+                If ScanWorker.CancellationPending Then
                     Return True
                 End If
 
                 ' Example: with 10 rows, j = 4 reports 50.
                 percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
-                _CurDir = AppHelpers.FileTable.Rows(j)("FullPath")
-                bwCalcMD5.ReportProgress(percentage)
+                _CurDir = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
+                ScanWorker.ReportProgress(percentage)
 
-                AppHelpers.FileTable.Rows(j)("crc32") = AppHelpers.ComputeFileMd5(AppHelpers.FileTable.Rows(j)("FullPath"))
+                AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = AppHelpers.ComputeFileMd5(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
 
             Next
             percentage = 100
-            bwCalcMD5.ReportProgress(percentage)
+            ScanWorker.ReportProgress(percentage)
 
             Return False
         Catch ex As Exception
@@ -355,13 +357,13 @@ Partial Public Class Frm_DupFinder
                     Return True
                 End If
 
-                _CurDir = AppHelpers.FileTable.Rows(j)("FullPath")
+                _CurDir = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
                 percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
 
                 bgw.ReportProgress(percentage)
 
                 Try
-                    AppHelpers.FileTable.Rows(j)("crc32") = CalcFileMusicCrc(AppHelpers.FileTable.Rows(j)("FullPath"))
+                    AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicCrc(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
                 Catch ex As Exception
                 End Try
             Next
@@ -423,26 +425,26 @@ Partial Public Class Frm_DupFinder
 
         Try
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
-                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated"))
-                myCurrentGrupID = AppHelpers.FileTable.Rows(i)("DuplGroup_ID")
+                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
+                myCurrentGrupID = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
                 myFirstGrupID = i
                 ' Rows of one DuplGroup_ID must be contiguous, because the inner loop walks the
                 ' whole run by advancing i itself.
-                While AppHelpers.FileTable.Rows(i)("DuplGroup_ID") = myCurrentGrupID
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) = MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = True
-                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myCurrentGrupID
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) = MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
+                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) < MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = True
-                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) < MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated")) > MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = False
-                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = True
-                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileCreated"))
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) > MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = True
+                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
                         myFirstGrupID = i
                     End If
                     i += 1
@@ -465,26 +467,26 @@ Partial Public Class Frm_DupFinder
 
         Try
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
-                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified"))
-                myCurrentGrupID = AppHelpers.FileTable.Rows(i)("DuplGroup_ID")
+                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
+                myCurrentGrupID = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
                 myFirstGrupID = i
                 ' Same contiguous-group walk and step correction as in MarkOriginalByCreated,
                 ' comparing FileModified instead.
-                While AppHelpers.FileTable.Rows(i)("DuplGroup_ID") = myCurrentGrupID
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) = MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = True
-                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myCurrentGrupID
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) = MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
+                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) < MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = True
-                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = False
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) < MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified")) > MyDate1 Then
-                        AppHelpers.FileTable.Rows(i)("is_selected") = False
-                        AppHelpers.FileTable.Rows(myFirstGrupID)("is_selected") = True
-                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)("FileModified"))
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) > MyDate1 Then
+                        AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = True
+                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
                         myFirstGrupID = i
                     End If
                     i += 1

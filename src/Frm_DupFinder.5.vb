@@ -24,11 +24,11 @@ Partial Public Class Frm_DupFinder
                 ' The first row of a group sets the starting minimum date and the group number
                 ' that the inner loop follows.
                 vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964)))
-                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457))
+                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491))
                 vpeggv = vpc
                 ' vpc is advanced inside this loop, so the enclosing For sees the index where the
                 ' next group starts.
-                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457)) = dblstNum
+                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
                     ' When a date ties the current minimum, the later row takes the mark and the
                     ' row held in vpeggv is unmarked.
                     If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) = vval1 Then
@@ -78,9 +78,9 @@ Partial Public Class Frm_DupFinder
         Try
             For vpc = 0 To AppHelpers.FileTable.Rows.Count - 1
                 vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899)))
-                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457))
+                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491))
                 vpeggv = vpc
-                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519592457)) = dblstNum
+                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
                     If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) = vval1 Then
                         AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
                         If vpeggv <> vpc Then
@@ -256,9 +256,12 @@ Partial Public Class Frm_DupFinder
 #End Region
 #Region "Choose new culture"
     Public Sub set_CulturInfo()
-        ' The CultureInfo constructor throws for an unknown culture name. There is no handler
-        ' here, so the exception reaches the caller.
-        AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+        ' An unknown culture name leaves the current culture.
+        Try
+            AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+        Catch ex As System.Globalization.CultureNotFoundException
+            AppHelpers.Culture = System.Globalization.CultureInfo.CurrentCulture
+        End Try
     End Sub
 #End Region
 #Region "Starting Scan"
@@ -457,7 +460,7 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
     Private Sub StartScan()
         ShellDriveHelper.ResolveDriveRoot()
-        GetProgressTracker.SetStat(0.0F)
+        GetProgressTracker.SetLevel(0.0F)
         ElapsedLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
         ' An empty exclude box is given a default value before scanning starts.
         If ExcludeTextBox.Text.Length < 1 Then
@@ -479,7 +482,7 @@ Partial Public Class Frm_DupFinder
         GetFilterLabel.Text = String.Empty
         GetFilterLabel.Visible = True
         ElapsedLabel.Visible = True
-        LabelScanSub.Text = ResourceStrings.DecodeString(-1519598652)
+        StatusTextLabel.Text = ResourceStrings.DecodeString(-1519598652)
 
         RefreshChartWithLabels(True)
         VProcessInProgress = True

@@ -329,7 +329,7 @@ Partial Public Class Frm_DupFinder
                 Case 1
                     ByNameRadio.Checked = True
                 Case 3
-                    To_MoveCopy.Checked = True
+                    ByContentRadio.Checked = True
                 Case 2
                     ByDateRadio.Checked = True
             End Select
@@ -429,13 +429,13 @@ Partial Public Class Frm_DupFinder
             FilesFoundLabel.Text = 0
             DuplicatesLabel.Text = 0
 
-            LBL_Duplicates.Text = 0
+            GroupLabel.Text = 0
             CountLabel.Text = 0
 
             InfoLabel.Text = 0
-            lbl_StatsDuplicates.Text = 0
+            GridTypeLabel.Text = 0
 
-            lbl_SelectedFiles.Text = 0
+            GridDateLabel.Text = 0
 
 
             GetCountLabel.Text = ResourceStrings.DecodeString(-1519599113)
@@ -456,7 +456,7 @@ Partial Public Class Frm_DupFinder
                     FilesFoundLabel.Text = vv_TotalFiles
                     DuplicatesLabel.Text = vv_TotalScannedFiles
 
-                    LBL_Duplicates.Text = vv_DuplicateGroups
+                    GroupLabel.Text = vv_DuplicateGroups
                     CountLabel.Text = vv_DuplicateCount
 
                     InfoLabel.Text = lSelSize
@@ -467,18 +467,18 @@ Partial Public Class Frm_DupFinder
                     FilesFoundLabel.Text = vv_TotalFiles
                     DuplicatesLabel.Text = vv_TotalScannedFiles
 
-                    LBL_Duplicates.Text = vv_DuplicateGroups
+                    GroupLabel.Text = vv_DuplicateGroups
                     CountLabel.Text = lDupes
 
                 End If
 
                 InfoLabel.Text = lSelSize
-                lbl_SelectedFiles.Text = 0
+                GridDateLabel.Text = 0
 
                 GetCountLabel.Text = lSelSize
 
                 GetSizeLabel.Text = vv_TotalScannedFiles
-                lbl_StatsDuplicates.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & lDupes)
+                GridTypeLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & lDupes)
 
                 ' Other errors are enabled or displayed here
                 If Not VProcessInProgress Then
@@ -611,9 +611,9 @@ Partial Public Class Frm_DupFinder
                 gCount = 0
             End If
 
-            lbl_SelectedFiles.Text = vv_TotalSelectedCount
+            GridDateLabel.Text = vv_TotalSelectedCount
             GetCountLabel.Text = FormatFileSize(vv_TotalSelctedSize)
-            lbl_StatsDuplicates.Text = gCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - gCount)
+            GridTypeLabel.Text = gCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - gCount)
 
         Catch ex As Exception
 
@@ -671,9 +671,9 @@ Partial Public Class Frm_DupFinder
                 ' Each size is the spinner value times the multiplier returned for its unit text,
                 ' so 3 times 1024 is 3072. A product above Int32.MaxValue throws
                 ' OverflowException, which is caught below, and then no swap happens.
-                Dim FromFileSize As Integer = System.Convert.ToInt32(NUD_From.Value * ParseFileSizeEnum(HashAlgorithmComboBox.Text))
+                Dim FromFileSize As Integer = System.Convert.ToInt32(ThresholdUpDown.Value * ParseFileSizeEnum(HashAlgorithmComboBox.Text))
 
-                Dim ToFileSize As Integer = System.Convert.ToInt32(MinSizeUpDown.Value * ParseFileSizeEnum(CB_To.Text))
+                Dim ToFileSize As Integer = System.Convert.ToInt32(MinSizeUpDown.Value * ParseFileSizeEnum(FolderComboBox.Text))
 
                 Dim ConvTxt As String = String.Empty
                 Dim ConvNum As Integer = 0
@@ -683,13 +683,13 @@ Partial Public Class Frm_DupFinder
                     ' The number and the unit text are swapped together so that each bound keeps
                     ' its own unit. Convert.ToInt32 rounds a fractional spinner value to the
                     ' nearest even integer.
-                    ConvNum = System.Convert.ToInt32(NUD_From.Value)
-                    NUD_From.Value = MinSizeUpDown.Value
+                    ConvNum = System.Convert.ToInt32(ThresholdUpDown.Value)
+                    ThresholdUpDown.Value = MinSizeUpDown.Value
                     MinSizeUpDown.Value = ConvNum
 
                     ConvTxt = HashAlgorithmComboBox.Text
-                    HashAlgorithmComboBox.Text = CB_To.Text
-                    CB_To.Text = ConvTxt
+                    HashAlgorithmComboBox.Text = FolderComboBox.Text
+                    FolderComboBox.Text = ConvTxt
 
                 End If
             End If

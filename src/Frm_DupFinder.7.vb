@@ -109,7 +109,7 @@ Partial Public Class Frm_DupFinder
             ' The stopwatch starts right before the worker so it times the scan itself and not the
             ' checks above.
             ScanStopwatch = Stopwatch.StartNew
-            StartWorker(Bg_ScanforDupByname, False)
+            StartWorker(ScanWorker, False)
         Catch ex As Exception
         End Try
 
@@ -232,7 +232,7 @@ Partial Public Class Frm_DupFinder
             ' the event may not fire.
             GetRadioDuplicates.Checked = True
             OnModeRadioChanged(GetRadioDuplicates, 1)
-            StartWorker(Bg_ScanforDupByname, False)
+            StartWorker(ScanWorker, False)
 
         Catch ex As Exception
         End Try
@@ -315,7 +315,7 @@ Partial Public Class Frm_DupFinder
             ProgressTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew
-            StartWorker(Bg_ScanforDupByname, False)
+            StartWorker(ScanWorker, False)
         Catch ex As Exception
         End Try
     End Sub
@@ -326,15 +326,15 @@ Partial Public Class Frm_DupFinder
             ' IsBusy is False and the taskbar is reset.
             Dim vBw_TempDupName As New BackgroundWorker
             If AppHelpers.PageSize = 1 Then
-                vBw_TempDupName = Bg_ScanforDupByname
+                vBw_TempDupName = ScanWorker
             End If
 
             If AppHelpers.PageSize = 3 Then
-                vBw_TempDupName = Bg_ScanforDupByname
+                vBw_TempDupName = ScanWorker
             End If
 
             If AppHelpers.PageSize = 2 Then
-                vBw_TempDupName = Bg_ScanforDupByname
+                vBw_TempDupName = ScanWorker
             End If
 
             ' The taskbar is cleared only when no scan is running, so a running scan keeps its

@@ -308,10 +308,10 @@ Partial Public Class Frm_DupFinder
             AllFilesRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255))
             ExactMatchRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262))
 
-            SizeLimitUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227))
+            ThresholdUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227))
             MinSizeUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180))
             HashAlgorithmComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195))
-            SizeUnitComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
+            FolderComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
             ToDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123))
             FromDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140))
             AppHelpers.PrimaryLabel = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742))
@@ -448,8 +448,8 @@ Partial Public Class Frm_DupFinder
 
             ' The size value is multiplied by the unit factor for the chosen text. For example, 5
             ' with a factor of 1024 gives 5120 bytes.
-            AppHelpers.TotalBytes = SizeLimitUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
-            AppHelpers.ProcessedBytes = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(SizeUnitComboBox().Text)
+            AppHelpers.TotalBytes = ThresholdUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
+            AppHelpers.ProcessedBytes = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(FolderComboBox().Text)
 
             ' The grid is unbound before FileTable is cleared, so the grid does not react to rows
             ' being removed.

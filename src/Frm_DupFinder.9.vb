@@ -16,10 +16,10 @@ Partial Public Class Frm_DupFinder
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)) = HashProgress.GetValue()
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255)) = AllFilesRadio.Checked
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262)) = ExactMatchRadio.Checked
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227)) = MatchRatioUpDown.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227)) = ThresholdUpDown.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180)) = MinSizeUpDown.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195)) = HashAlgorithmComboBox.Text
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = SizeUnitComboBox.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = FolderComboBox.Text
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123)) = ToDatePicker.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140)) = FromDatePicker.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
@@ -81,7 +81,7 @@ Partial Public Class Frm_DupFinder
                         ' is used in every loop below.
                         _pauseGate.WaitOne() 'for pausing 
 
-                        If BGW_FolderFileList.CancellationPending = True Then
+                        If ScanWorker.CancellationPending = True Then
                             'First set the cancel property to true
                             IsCanceled = True
                             Exit Sub ' cancel the loop. 
@@ -260,7 +260,7 @@ Partial Public Class Frm_DupFinder
 
                     ' Reported once per pattern, after all its files. 999 is passed in place of a
                     ' percentage, and _CurDir carries the path.
-                    BGW_FolderFileList.ReportProgress(999)
+                    ScanWorker.ReportProgress(999)
                 End If
             Next 'end of for each in pattern
         Catch ex As Exception
@@ -356,7 +356,7 @@ Partial Public Class Frm_DupFinder
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
                 _pauseGate.WaitOne() 'for pausing 
                 'On cancel
-                If BGW_FolderFileList.CancellationPending = True Then
+                If ScanWorker.CancellationPending = True Then
                     ' Cancel returns True, and both normal completion and an error return False.
                     ' The table is left as it was at that point, with the temporary column still
                     ' present.
@@ -365,7 +365,7 @@ Partial Public Class Frm_DupFinder
 
                 ' Example: at i = 49 of 200 rows, CInt(50 / 200 * 100) = 25.
                 Percent_ = CInt(((i + 1) / AppHelpers.FileTable.Rows.Count) * 100)
-                BGW_FolderFileList.ReportProgress(Percent_)
+                ScanWorker.ReportProgress(Percent_)
 
                 ' Rows are compared only within a contiguous run sharing the same key value in
                 ' this column, so the table must already be sorted by it. FirstIndex marks where

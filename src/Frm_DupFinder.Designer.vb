@@ -293,6 +293,8 @@ Partial Class Frm_DupFinder
         'ToolbarImages
         '
         Me.ToolbarImages.ImageStream = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603437)), ImageListStreamer)
+        ' The list's art is missing: blank placeholders stand in for its images.
+        Me.ToolbarImages.Images.AddRange(Enumerable.Repeat(Of Image)(New Bitmap(16, 16), 5).ToArray())
         Me.ToolbarImages.TransparentColor = Color.Transparent
         Me.ToolbarImages.Images.SetKeyName(0, ResourceStrings.DecodeString(-1519603395))
         Me.ToolbarImages.Images.SetKeyName(1, ResourceStrings.DecodeString(-1519603415))
@@ -561,6 +563,8 @@ Partial Class Frm_DupFinder
         'ListImages
         '
         Me.ListImages.ImageStream = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600228)), ImageListStreamer)
+        ' The list's art is missing: blank placeholders stand in for its images.
+        Me.ListImages.Images.AddRange(Enumerable.Repeat(Of Image)(New Bitmap(16, 16), 2).ToArray())
         Me.ListImages.TransparentColor = Color.Transparent
         Me.ListImages.Images.SetKeyName(0, ResourceStrings.DecodeString(-1519600194))
         Me.ListImages.Images.SetKeyName(1, ResourceStrings.DecodeString(-1519600169))
@@ -2842,5 +2846,151 @@ Partial Class Frm_DupFinder
         Me.ResumeLayout(False)
 
     End Sub
+
+    ' The controls that InitializeComponent creates.
+    Friend WithEvents ToolbarImages As ImageList
+    Friend WithEvents ToolbarSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolbarSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolbarSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolbarSeparator4 As ToolStripSeparator
+    Friend WithEvents ToolbarSeparator5 As ToolStripSeparator
+    Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ProgressTimer As System.Windows.Forms.Timer
+    Friend WithEvents ResultsContextMenu2 As ContextMenuStrip
+    Friend WithEvents MenuItem18 As ToolStripMenuItem
+    Friend WithEvents MenuItem19 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator12 As ToolStripSeparator
+    Friend WithEvents MenuItem1 As ToolStripMenuItem
+    Friend WithEvents MenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator11 As ToolStripSeparator
+    Friend WithEvents MenuItem20 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator13 As ToolStripSeparator
+    Friend WithEvents MenuItem15 As ToolStripMenuItem
+    Friend WithEvents MenuItem6 As ToolStripMenuItem
+    Friend WithEvents MenuItem7 As ToolStripMenuItem
+    Friend WithEvents MenuItem8 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator7 As ToolStripSeparator
+    Friend WithEvents MenuItem9 As ToolStripMenuItem
+    Friend WithEvents MenuItem10 As ToolStripMenuItem
+    Friend WithEvents MenuItem23 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator16 As ToolStripSeparator
+    Friend WithEvents MenuItem21 As ToolStripMenuItem
+    Friend WithEvents MenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator6 As ToolStripSeparator
+    Friend WithEvents MenuItem4 As ToolStripMenuItem
+    Friend WithEvents MenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator15 As ToolStripSeparator
+    Friend WithEvents MenuItem22 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator14 As ToolStripSeparator
+    Friend WithEvents ToolbarSeparator8 As ToolStripSeparator
+    Friend WithEvents MenuItem11 As ToolStripMenuItem
+    Friend WithEvents MenuItem17 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator9 As ToolStripSeparator
+    Friend WithEvents MenuItem12 As ToolStripMenuItem
+    Friend WithEvents MenuItem13 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator10 As ToolStripSeparator
+    Friend WithEvents MenuItem14 As ToolStripMenuItem
+    Friend WithEvents MenuItem16 As ToolStripMenuItem
+    Friend WithEvents ListImages As ImageList
+    Friend WithEvents HelpTooltip As ToolTip
+    Friend WithEvents ContentPanel2 As Panel
+    Friend WithEvents StatusBar As StatusStrip
+    Friend WithEvents StatusLabel As ToolStripStatusLabel
+    Friend WithEvents OptionsDropDown As ToolStripDropDownButton
+    Friend WithEvents MenuItem24 As ToolStripMenuItem
+    Friend WithEvents MenuItem25 As ToolStripMenuItem
+    Friend WithEvents StatusLabel22 As ToolStripStatusLabel
+    Friend WithEvents StatusLabel3 As ToolStripStatusLabel
+    Friend WithEvents ListContextMenu As ContextMenuStrip
+    Friend WithEvents MenuItem26 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator17 As ToolStripSeparator
+    Friend WithEvents MenuItem27 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator18 As ToolStripSeparator
+    Friend WithEvents MenuItem28 As ToolStripMenuItem
+    Friend WithEvents MenuItem29 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator19 As ToolStripSeparator
+    Friend WithEvents MenuItem30 As ToolStripMenuItem
+    Friend WithEvents ContextMenu2 As ContextMenuStrip
+    Friend WithEvents MenuItem31 As ToolStripMenuItem
+    Friend WithEvents MenuItem32 As ToolStripMenuItem
+    Friend WithEvents MenuItem33 As ToolStripMenuItem
+    Friend WithEvents MenuItem34 As ToolStripMenuItem
+    Friend WithEvents MenuItem35 As ToolStripMenuItem
+    Friend WithEvents MenuItem36 As ToolStripMenuItem
+    Friend WithEvents ToolbarSeparator20 As ToolStripSeparator
+    Friend WithEvents MenuItem37 As ToolStripMenuItem
+    Friend WithEvents OptionsHostPanel As Panel
+    Friend WithEvents CheckVersionWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents StatusDetailLabel As ToolStripStatusLabel
+    Friend WithEvents DetailPanel As Panel
+    Friend WithEvents OutputGroup As GroupBox
+    Friend WithEvents HeaderPanel As Panel
+    Friend WithEvents SortGroup As GroupBox
+    Friend WithEvents FolderLabel As Label
+    Friend WithEvents FolderComboBox As ComboBox
+    Friend WithEvents ThresholdUpDown As NumericUpDown
+    Friend WithEvents FromLabel As Label
+    Friend WithEvents Comparer As GradientBorderPanel
+    Friend WithEvents ByContentRadio As RadioButton
+    Friend WithEvents FiltersGroup As GroupBox
+    Friend WithEvents DropZone As DoubleBufferedListView
+    Friend WithEvents DropTarget As DoubleBufferedListView
+    Friend WithEvents LegendCanvas As ContainerPanel
+    Friend WithEvents CloseButton2 As Button
+    Friend WithEvents SummaryGroupBox As GroupBox
+    Friend WithEvents FilterLabel As Label
+    Friend WithEvents HashEngine As GradientBorderPanel
+    Friend WithEvents FileList As DoubleBufferedTablePanel
+    Friend WithEvents ScanStatusLabel As Label
+    Friend WithEvents WastedLabel As Label
+    Friend WithEvents TotalLabel As Label
+    Friend WithEvents SortLabel As Label
+    Friend WithEvents ElapsedTimeLabel As Label
+    Friend WithEvents SummaryLabel As Label
+    Friend WithEvents ThumbCanvas As ContainerPanel
+    Friend WithEvents StatusTextLabel As Label
+    Friend WithEvents HashList As DoubleBufferedTablePanel
+    Friend WithEvents WarningLabel As Label
+    Friend WithEvents GroupLabel As Label
+    Friend WithEvents PreviewCanvas As ContainerPanel
+    Friend WithEvents ProgressTracker As GaugePanel
+    Friend WithEvents ExclusionGrid As DataGridView
+    Friend WithEvents ResultsGridTab As TabPage
+    Friend WithEvents DuplicateGrid As DataGridView
+    Friend WithEvents PreviewTab As TabPage
+    Friend WithEvents FileGrid As DataGridView
+    Friend WithEvents BrowsePanel As Panel
+    Friend WithEvents LayoutPanel As TableLayoutPanel
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents GridCountLabel As Label
+    Friend WithEvents GridSizeLabel As Label
+    Friend WithEvents PathLabel As Label
+    Friend WithEvents GridHashLabel As Label
+    Friend WithEvents GridDateLabel As Label
+    Friend WithEvents GridTypeLabel As Label
+    Friend WithEvents GridNameLabel As Label
+    Friend WithEvents DetailsBox As RichTextBox
+    Friend WithEvents Thumbnail As PictureBox
+    Friend WithEvents InfoPanel As Panel
+    Friend WithEvents HoverLabel As Label
+    Friend WithEvents ActionPanel As Panel
+    Friend WithEvents Scanner As GradientBorderPanel
+    Friend WithEvents ScanButton As Button
+    Friend WithEvents CancelScanButton As Button
+    Friend WithEvents FolderCombo As ComboBox
+    Friend WithEvents FolderCaptionLabel As Label
+    Friend WithEvents FolderBrowseButton As Button
+    Friend WithEvents SelectAllFilesButton As Button
+    Friend WithEvents MouseCanvas As ContainerPanel
+    Friend WithEvents RadioSelected As RadioButton
+    Friend WithEvents RadioDuplicates As RadioButton
+    Friend WithEvents RadioAll As RadioButton
+    Friend WithEvents NoteLabel As Label
+    Friend WithEvents ExportButton As Button
+    Friend WithEvents SaveReportButton As Button
+    Friend WithEvents OpenButton As Button
+    Friend WithEvents MoveFilesButton As Button
+    Friend WithEvents DeleteFilesButton As Button
+    Friend WithEvents OptionsLabel As Label
 
 End Class

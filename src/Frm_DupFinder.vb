@@ -157,4 +157,95 @@ Partial Public Class Frm_DupFinder
 
 #End Region
 
+#Region "Control accessors"
+    ' Each accessor returns the designer control that its callers use.
+    Friend Function GetExclusionGrid() As DataGridView
+        Return ExclusionGrid
+    End Function
+    Friend Function GetDuplicateGrid() As DataGridView
+        Return DuplicateGrid
+    End Function
+    Friend Function GetFileGrid() As DataGridView
+        Return FileGrid
+    End Function
+    Friend Function GetDropZone() As DoubleBufferedListView
+        Return DropZone
+    End Function
+    Friend Function GetDropTarget() As DoubleBufferedListView
+        Return DropTarget
+    End Function
+    Friend Function GetElapsedLabel() As Label
+        Return ElapsedTimeLabel
+    End Function
+    Friend Function GetFilterLabel() As Label
+        Return FilterLabel
+    End Function
+    Friend Function GetTotalLabel() As Label
+        Return TotalLabel
+    End Function
+    Friend Function GetCountLabel() As Label
+        Return GridCountLabel
+    End Function
+    Friend Function GetWastedLabel() As Label
+        Return WastedLabel
+    End Function
+    Friend Function GetSizeLabel() As Label
+        Return GridSizeLabel
+    End Function
+    Friend Function GetHoverLabel() As Label
+        Return HoverLabel
+    End Function
+    Friend Function GetRadioDuplicates() As RadioButton
+        Return RadioDuplicates
+    End Function
+    Friend Function GetRadioSelected() As RadioButton
+        Return RadioSelected
+    End Function
+    Friend Function GetRadioAll() As RadioButton
+        Return RadioAll
+    End Function
+    Friend Function GetPreviewPanel() As Panel
+        Return PreviewHostPanel
+    End Function
+    Friend Function GetOptionsPanel() As Panel
+        Return OptionsHostPanel
+    End Function
+    Friend Function GetMouseCanvas() As ContainerPanel
+        Return MouseCanvas
+    End Function
+    Friend Function GetThumbCanvas() As ContainerPanel
+        Return ThumbCanvas
+    End Function
+    Friend Function GetPieChartPanel() As ContainerPanel
+        Return PieChartPanel
+    End Function
+    Friend Function GetProgressTracker() As GaugePanel
+        Return ProgressTracker
+    End Function
+    Friend Function GetFolderCombo() As ComboBox
+        Return FolderCombo
+    End Function
+    Friend Function GetSaveButton() As Button
+        Return SaveReportButton
+    End Function
+    Friend Function GetDetailsBox() As RichTextBox
+        Return DetailsBox
+    End Function
+    Friend Function GetHashEngine() As GradientBorderPanel
+        Return HashEngine
+    End Function
+    Friend Function GetCancelButton() As Button
+        Return CancelScanButton
+    End Function
+    Friend Function GetScanButton() As Button
+        Return ScanButton
+    End Function
+    Friend Function GetSelectAllButton() As Button
+        Return SelectAllFilesButton
+    End Function
+    Friend Function GetThumbnail() As PictureBox
+        Return Thumbnail
+    End Function
+#End Region
+
 End Class

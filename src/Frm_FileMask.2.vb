@@ -1,4 +1,4 @@
-Public Class Frm_FileMask
+Partial Public Class Frm_FileMask
 #Region "Form_Events"
     '*****************************************************************
     '***                      Form - Events
@@ -37,7 +37,7 @@ Public Class Frm_FileMask
             Else
                 Sub_GetChkWhiteList()
             End If
-            Pm_Standard.PrIncludedExtList = StrCollectExtList
+            My.Forms.Frm_DupFinder.PrIncludedExtList = StrCollectExtList
             LstFileMask.Items.Clear()
             Me.Dispose()
             Me.Close()

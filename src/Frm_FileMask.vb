@@ -1,3 +1,6 @@
-Public Class Frm_FileMask
+Partial Public Class Frm_FileMask
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
 End Class

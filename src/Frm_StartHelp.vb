@@ -20,6 +20,7 @@ Public Class Frm_StartHelp
         ' Both pages fill the same area and overlap, so visibility alone decides which page shows.
         SearchPanel.Dock = DockStyle.Fill
         RemoveDuplicatesPanel.Dock = DockStyle.Fill
+        RemoveDuplicatesPanel.Visible = False
     End Sub
 
     Private Sub Btn_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click

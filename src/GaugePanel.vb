@@ -30,6 +30,13 @@ Partial Public NotInheritable Class GaugePanel
 #End Region
 
 
+    Public Sub New()
+        MyBase.New()
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
+        _tmrStyle3 = New Timer With {.Interval = 15}
+        AddHandler _tmrStyle3.Tick, Sub(sender, e) tickTasks()
+    End Sub
+
 #Region "Properties"
 
     Public Function GetLevel() As Single
@@ -307,3 +314,10 @@ Partial Public NotInheritable Class GaugePanel
 #End Region
 
 End Class
+
+' Where GaugePanel draws its text: Middle is the default, between the two.
+Public Enum LabelPosition
+    Middle
+    Top
+    Bottom
+End Enum

@@ -148,5 +148,13 @@ Module LicenseManager
 
     Private Sub New()
     End Sub
+
+    ''' <summary>
+    ''' Machine identity for the machine key: the computer name, the processor count and the
+    ''' operating system's word size, joined by the separator.
+    ''' </summary>
+    Public Shared Function si(ByVal separator As String) As String
+      Return String.Join(separator, Environment.MachineName, Environment.ProcessorCount, Environment.Is64BitOperatingSystem)
+    End Function
   End Class
 End Module

@@ -178,4 +178,28 @@ Partial Module ShellIcons
         ' Returns an HBITMAP
     End Interface
 
+    <Flags()> _
+    Public Enum SHGFIFlags As Integer
+        SHGFI_LARGEICON = &H0
+        SHGFI_SMALLICON = &H1
+        SHGFI_USEFILEATTRIBUTES = &H10
+        SHGFI_ICON = &H100
+    End Enum
+
+    ' Added to SHGFIFlags by AddIconToImageList: the shell's large and small icon flags.
+    Public Enum ShellIconSizes As Integer
+        LargeIcon = &H0
+        SmallIcon = &H1
+    End Enum
+
+    Public Enum SIGDN As UInteger
+        SIGDN_NORMALDISPLAY = &H0UI
+        SIGDN_FILESYSPATH = &H80058000UI
+    End Enum
+
+    <Flags()> _
+    Public Enum SIIGBF As Integer
+        SIIGBF_RESIZETOFIT = &H0
+    End Enum
+
 End Module

@@ -13,6 +13,178 @@ Partial Public NotInheritable Class GradientBorderPanel
     Private _EndColor As Color
     Private _Orientation As Drawing2D.LinearGradientMode
 
+    Public Sub New()
+        MyBase.New()
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.ResizeRedraw, True)
+    End Sub
+
+    Public Sub New(ByVal container As System.ComponentModel.IContainer)
+        Me.New()
+        container.Add(Me)
+    End Sub
+
+    Public Sub SetBorderColor(ByVal value As Color)
+        _BorderColor = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetGradientMode(ByVal value As Drawing2D.LinearGradientMode)
+        _Orientation = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetGradientStartColor(ByVal value As Color)
+        _StartColor = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetGradientEndColor(ByVal value As Color)
+        _EndColor = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetImage(ByVal value As Image)
+        _Image = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetImageLocation(ByVal value As Point)
+        _ImageLocation = value
+        Me.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' How far the shadow is shifted right and down.
+    ''' </summary>
+    Public Sub SetShadowOffset(ByVal value As Integer)
+        _Radius = value
+        Me.Invalidate()
+    End Sub
+
+    Public Sub SetCornerRadius(ByVal value As Integer)
+        _PanelTopMargin = value
+        Me.Invalidate()
+    End Sub
+
+    ' The same settings under the property names of the other forms' designer code.
+    Public Property ColorHeader As Color
+        Get
+            Return _EndColor
+        End Get
+        Set(ByVal value As Color)
+            SetGradientEndColor(value)
+        End Set
+    End Property
+
+    Public Property ColorHeaderBackground As Color
+        Get
+            Return _StartColor
+        End Get
+        Set(ByVal value As Color)
+            SetGradientStartColor(value)
+        End Set
+    End Property
+
+    Public Property InnerColor As Color
+        Get
+            Return _EndColor
+        End Get
+        Set(ByVal value As Color)
+            SetGradientEndColor(value)
+        End Set
+    End Property
+
+    Public Property OuterColor As Color
+        Get
+            Return _StartColor
+        End Get
+        Set(ByVal value As Color)
+            SetGradientStartColor(value)
+        End Set
+    End Property
+
+    Public Property HeaderBackgroundImage As Image
+        Get
+            Return _Image
+        End Get
+        Set(ByVal value As Image)
+            SetImage(value)
+        End Set
+    End Property
+
+    Public Property InnerPanel As Image
+        Get
+            Return _Image
+        End Get
+        Set(ByVal value As Image)
+            SetImage(value)
+        End Set
+    End Property
+
+    Public Property ImageLocation1 As Point
+        Get
+            Return _ImageLocation
+        End Get
+        Set(ByVal value As Point)
+            SetImageLocation(value)
+        End Set
+    End Property
+
+    Public Property StyleHeaderBackground As Drawing2D.LinearGradientMode
+        Get
+            Return _Orientation
+        End Get
+        Set(ByVal value As Drawing2D.LinearGradientMode)
+            SetGradientMode(value)
+        End Set
+    End Property
+
+    Public Property StyleSubHeader As Integer
+        Get
+            Return _Radius
+        End Get
+        Set(ByVal value As Integer)
+            SetShadowOffset(value)
+        End Set
+    End Property
+
+    Public Property OuterMargin As Integer
+        Get
+            Return _Radius
+        End Get
+        Set(ByVal value As Integer)
+            SetShadowOffset(value)
+        End Set
+    End Property
+
+    Public Property InnerMargin As Integer
+        Get
+            Return _BorderWidth
+        End Get
+        Set(ByVal value As Integer)
+            _BorderWidth = value
+            Me.Invalidate()
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' A rectangle with its corners rounded by the given radius; 0 or less gives square corners.
+    ''' </summary>
+    Public Function DrawRoundedRectangle(ByVal rect As Rectangle, ByVal radius As Integer) As Drawing2D.GraphicsPath
+        Dim path As New Drawing2D.GraphicsPath
+        If radius <= 0 Then
+            path.AddRectangle(rect)
+            Return path
+        End If
+        Dim d As Integer = radius * 2
+        path.AddArc(rect.X, rect.Y, d, d, 180, 90)
+        path.AddArc(rect.Right - d, rect.Y, d, d, 270, 90)
+        path.AddArc(rect.Right - d, rect.Bottom - d, d, d, 0, 90)
+        path.AddArc(rect.X, rect.Bottom - d, d, d, 90, 90)
+        path.CloseFigure()
+        Return path
+    End Function
+
     Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
         MyBase.OnPaintBackground(e)
         ' Clamping to Width - 2 and Height - 2 keeps both rectangle sizes below at least 1 pixel.
@@ -90,5 +262,99 @@ Public NotInheritable Class DoubleBufferedTabControl
         Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
     End Sub
 
+End Class
+#End Region
+
+#Region "Container panel"
+''' <summary>
+''' A double-buffered panel that the designer adds to the form's component container.
+''' </summary>
+Public NotInheritable Class ContainerPanel
+    Inherits Panel
+
+    Public Sub New()
+        MyBase.New()
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+    End Sub
+
+    Public Sub New(ByVal container As System.ComponentModel.IContainer)
+        MyBase.New()
+        container.Add(Me)
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+    End Sub
+End Class
+#End Region
+
+#Region "Filter group box"
+''' <summary>
+''' A GroupBox whose caption is a check box: while it is unchecked, the controls inside are
+''' disabled. CheckedChanged is raised when the box is switched.
+''' </summary>
+Public NotInheritable Class FilterGroupBox
+    Inherits GroupBox
+
+    Public Event CheckedChanged As EventHandler
+    Private ReadOnly _check As New CheckBox
+    Private _drawBorder As Boolean = True
+
+    Public Sub New()
+        MyBase.New()
+        _check.AutoSize = True
+        _check.Location = New Point(8, 0)
+        AddHandler _check.CheckedChanged, AddressOf OnCheckChanged
+        Me.Controls.Add(_check)
+        EnableChildren()
+    End Sub
+
+    Public Sub New(ByVal container As System.ComponentModel.IContainer)
+        Me.New()
+        container.Add(Me)
+    End Sub
+
+    Public Sub SetDrawBorder(ByVal value As Boolean)
+        _drawBorder = value
+        Me.Invalidate()
+    End Sub
+
+    Public Function IsChecked() As Boolean
+        Return _check.Checked
+    End Function
+
+    Public Function GetChecked() As Boolean
+        Return _check.Checked
+    End Function
+
+    Public Function GetValue() As Boolean
+        Return _check.Checked
+    End Function
+
+    Public Sub SetState(ByVal value As Object)
+        _check.Checked = CBool(value)
+    End Sub
+
+    Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+        MyBase.OnTextChanged(e)
+        _check.Text = Me.Text
+    End Sub
+
+    Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
+        MyBase.OnControlAdded(e)
+        If e.Control IsNot _check Then e.Control.Enabled = _check.Checked
+    End Sub
+
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        If _drawBorder Then MyBase.OnPaint(e)
+    End Sub
+
+    Private Sub OnCheckChanged(ByVal sender As Object, ByVal e As EventArgs)
+        EnableChildren()
+        RaiseEvent CheckedChanged(Me, e)
+    End Sub
+
+    Private Sub EnableChildren()
+        For Each child As Control In Me.Controls
+            If child IsNot _check Then child.Enabled = _check.Checked
+        Next
+    End Sub
 End Class
 #End Region

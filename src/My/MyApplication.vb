@@ -26,15 +26,18 @@ Namespace My
             If Not AppHelpers.LoadDataFile(AppHelpers.DataFilePath, True) Then
                 AppHelpers.ReloadAll(True)
             End If
-            If AppHelpers.RetryCount <> AppHelpers.AppDataSet.Tables("").Columns.Count Then
+            If AppHelpers.RetryCount <> AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Columns.Count Then
                 AppHelpers.SyncSettingsColumns()
             End If
-            If AppHelpers.AppDataSet.Tables("").Rows(0)("") = False Then
+            If AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = False Then
                 AppHelpers.ReloadAll(False)
             End If
-            AppHelpers.PrimaryLabel = CStr(AppHelpers.AppDataSet.Tables("").Rows(0)(""))
+            AppHelpers.PrimaryLabel = CStr(AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519602742)))
             AppHelpers.SecondaryLabel = AppHelpers.PrimaryLabel
-            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+            Try
+                Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+            Catch ex As Globalization.CultureNotFoundException
+            End Try
         End Sub
 
         Private Shared Function MyApplication_AssemblyResolve(ByVal sender As Object, ByVal args As ResolveEventArgs) As Reflection.Assembly

@@ -1,0 +1,878 @@
+Partial Public Class Frm_AppSettings
+
+    'Required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.MainTabControl = New System.Windows.Forms.TabControl()
+        Me.Chk_ResetAllPages = New System.Windows.Forms.CheckBox()
+        Me.Btn_RestoreDef = New System.Windows.Forms.Button()
+        Me.Btn_Ok = New System.Windows.Forms.Button()
+        Me.Btn_Cancel = New System.Windows.Forms.Button()
+        Me.Tb_ScanSettings = New System.Windows.Forms.TabPage()
+        Me.Tb_FilesAction = New System.Windows.Forms.TabPage()
+        Me.Tb_ProtectedFolders = New System.Windows.Forms.TabPage()
+        Me.Tab_UIsettings = New System.Windows.Forms.TabPage()
+        Me.Tab_ScanType = New System.Windows.Forms.TabPage()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox12 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox14 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox16 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox13 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox17 = New System.Windows.Forms.CheckBox()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.Btn_ChooseAppLog = New System.Windows.Forms.Button()
+        Me.Btn_ReadAppLog = New System.Windows.Forms.Button()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Btn_Browes = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.ListBox1 = New System.Windows.Forms.ListBox()
+        Me.Btn_Add = New System.Windows.Forms.Button()
+        Me.Btn_Remove = New System.Windows.Forms.Button()
+        Me.Btn_Clear = New System.Windows.Forms.Button()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.lbl_RowFont = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Btn_Font1 = New System.Windows.Forms.Button()
+        Me.lbl_SelectedRowFont = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.Rb_AllFilesScan = New System.Windows.Forms.RadioButton()
+        Me.Rb_AudioFiles = New System.Windows.Forms.RadioButton()
+        Me.Rb_ImageFiles = New System.Windows.Forms.RadioButton()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox22 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox20 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox23 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox21 = New System.Windows.Forms.CheckBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Num_Similar_FilesR = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.Chk_ByAlbum = New System.Windows.Forms.CheckBox()
+        Me.CheckBox28 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ByArtist = New System.Windows.Forms.CheckBox()
+        Me.Chk_MusicFileName = New System.Windows.Forms.CheckBox()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox27 = New System.Windows.Forms.CheckBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox26 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox25 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox24 = New System.Windows.Forms.CheckBox()
+        Me.Selected = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.Grp = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FileName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FileSize = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MainTabControl.SuspendLayout()
+        Me.Tb_ScanSettings.SuspendLayout()
+        Me.Tb_FilesAction.SuspendLayout()
+        Me.Tb_ProtectedFolders.SuspendLayout()
+        Me.Tab_UIsettings.SuspendLayout()
+        Me.Tab_ScanType.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MainTabControl
+        '
+        Me.MainTabControl.Controls.Add(Me.Tb_ScanSettings)
+        Me.MainTabControl.Controls.Add(Me.Tb_FilesAction)
+        Me.MainTabControl.Controls.Add(Me.Tb_ProtectedFolders)
+        Me.MainTabControl.Controls.Add(Me.Tab_UIsettings)
+        Me.MainTabControl.Controls.Add(Me.Tab_ScanType)
+        Me.MainTabControl.Location = New System.Drawing.Point(8, 8)
+        Me.MainTabControl.Name = "MainTabControl"
+        Me.MainTabControl.Size = New System.Drawing.Size(544, 400)
+        '
+        'Chk_ResetAllPages
+        '
+        Me.Chk_ResetAllPages.AutoSize = True
+        Me.Chk_ResetAllPages.Location = New System.Drawing.Point(12, 422)
+        Me.Chk_ResetAllPages.Name = "Chk_ResetAllPages"
+        Me.Chk_ResetAllPages.Text = "All pages"
+        '
+        'Btn_RestoreDef
+        '
+        Me.Btn_RestoreDef.Location = New System.Drawing.Point(100, 417)
+        Me.Btn_RestoreDef.Name = "Btn_RestoreDef"
+        Me.Btn_RestoreDef.Size = New System.Drawing.Size(120, 25)
+        Me.Btn_RestoreDef.Text = "Restore defaults"
+        Me.Btn_RestoreDef.UseVisualStyleBackColor = True
+        '
+        'Btn_Ok
+        '
+        Me.Btn_Ok.Location = New System.Drawing.Point(390, 417)
+        Me.Btn_Ok.Name = "Btn_Ok"
+        Me.Btn_Ok.Size = New System.Drawing.Size(75, 25)
+        Me.Btn_Ok.Text = "OK"
+        Me.Btn_Ok.UseVisualStyleBackColor = True
+        '
+        'Btn_Cancel
+        '
+        Me.Btn_Cancel.Location = New System.Drawing.Point(477, 417)
+        Me.Btn_Cancel.Name = "Btn_Cancel"
+        Me.Btn_Cancel.Size = New System.Drawing.Size(75, 25)
+        Me.Btn_Cancel.Text = "Cancel"
+        Me.Btn_Cancel.UseVisualStyleBackColor = True
+        '
+        'Tb_ScanSettings
+        '
+        Me.Tb_ScanSettings.Controls.Add(Me.GroupBox1)
+        Me.Tb_ScanSettings.Controls.Add(Me.GroupBox2)
+        Me.Tb_ScanSettings.Controls.Add(Me.GroupBox5)
+        Me.Tb_ScanSettings.Name = ResourceStrings.DecodeString(-1519608442)
+        Me.Tb_ScanSettings.Padding = New System.Windows.Forms.Padding(3)
+        Me.Tb_ScanSettings.Text = "General"
+        '
+        'Tb_FilesAction
+        '
+        Me.Tb_FilesAction.Controls.Add(Me.GroupBox3)
+        Me.Tb_FilesAction.Controls.Add(Me.GroupBox4)
+        Me.Tb_FilesAction.Controls.Add(Me.Label4)
+        Me.Tb_FilesAction.Controls.Add(Me.TextBox5)
+        Me.Tb_FilesAction.Controls.Add(Me.Label5)
+        Me.Tb_FilesAction.Controls.Add(Me.TextBox4)
+        Me.Tb_FilesAction.Name = ResourceStrings.DecodeString(-1519614509)
+        Me.Tb_FilesAction.Padding = New System.Windows.Forms.Padding(3)
+        Me.Tb_FilesAction.Text = "File actions"
+        '
+        'Tb_ProtectedFolders
+        '
+        Me.Tb_ProtectedFolders.Controls.Add(Me.ListBox1)
+        Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Add)
+        Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Remove)
+        Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Clear)
+        Me.Tb_ProtectedFolders.Name = ResourceStrings.DecodeString(-1519612968)
+        Me.Tb_ProtectedFolders.Padding = New System.Windows.Forms.Padding(3)
+        Me.Tb_ProtectedFolders.Text = "Protected folders"
+        '
+        'Tab_UIsettings
+        '
+        Me.Tab_UIsettings.Controls.Add(Me.GroupBox6)
+        Me.Tab_UIsettings.Controls.Add(Me.GroupBox7)
+        Me.Tab_UIsettings.Controls.Add(Me.DataGridView1)
+        Me.Tab_UIsettings.Name = ResourceStrings.DecodeString(-1519613560)
+        Me.Tab_UIsettings.Padding = New System.Windows.Forms.Padding(3)
+        Me.Tab_UIsettings.Text = "Appearance"
+        '
+        'Tab_ScanType
+        '
+        Me.Tab_ScanType.Controls.Add(Me.GroupBox11)
+        Me.Tab_ScanType.Controls.Add(Me.GroupBox8)
+        Me.Tab_ScanType.Controls.Add(Me.GroupBox10)
+        Me.Tab_ScanType.Controls.Add(Me.GroupBox9)
+        Me.Tab_ScanType.Name = ResourceStrings.DecodeString(-1519615602)
+        Me.Tab_ScanType.Padding = New System.Windows.Forms.Padding(3)
+        Me.Tab_ScanType.Text = "Scan type"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.CheckBox1)
+        Me.GroupBox1.Controls.Add(Me.CheckBox2)
+        Me.GroupBox1.Controls.Add(Me.CheckBox3)
+        Me.GroupBox1.Controls.Add(Me.CheckBox5)
+        Me.GroupBox1.Controls.Add(Me.CheckBox6)
+        Me.GroupBox1.Controls.Add(Me.CheckBox7)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(252, 190)
+        Me.GroupBox1.Text = "Scan"
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Text = "Scan subfolders"
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Location = New System.Drawing.Point(12, 48)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Text = "Do not scan the recycle bin"
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Location = New System.Drawing.Point(12, 74)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Text = "Skip temporary files"
+        '
+        'CheckBox5
+        '
+        Me.CheckBox5.AutoSize = True
+        Me.CheckBox5.Location = New System.Drawing.Point(12, 100)
+        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Text = "Skip empty files"
+        '
+        'CheckBox6
+        '
+        Me.CheckBox6.AutoSize = True
+        Me.CheckBox6.Location = New System.Drawing.Point(12, 126)
+        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Text = "Skip system files"
+        '
+        'CheckBox7
+        '
+        Me.CheckBox7.AutoSize = True
+        Me.CheckBox7.Location = New System.Drawing.Point(12, 152)
+        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Text = "Skip hidden files"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.CheckBox12)
+        Me.GroupBox2.Controls.Add(Me.CheckBox18)
+        Me.GroupBox2.Controls.Add(Me.CheckBox14)
+        Me.GroupBox2.Controls.Add(Me.CheckBox16)
+        Me.GroupBox2.Controls.Add(Me.CheckBox15)
+        Me.GroupBox2.Controls.Add(Me.CheckBox13)
+        Me.GroupBox2.Controls.Add(Me.CheckBox19)
+        Me.GroupBox2.Location = New System.Drawing.Point(264, 6)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(266, 212)
+        Me.GroupBox2.Text = "Program"
+        '
+        'CheckBox12
+        '
+        Me.CheckBox12.AutoSize = True
+        Me.CheckBox12.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox12.Name = "CheckBox12"
+        Me.CheckBox12.Text = "Confirm on exit"
+        '
+        'CheckBox18
+        '
+        Me.CheckBox18.AutoSize = True
+        Me.CheckBox18.Location = New System.Drawing.Point(12, 48)
+        Me.CheckBox18.Name = "CheckBox18"
+        Me.CheckBox18.Text = "Check for updates at start"
+        '
+        'CheckBox14
+        '
+        Me.CheckBox14.AutoSize = True
+        Me.CheckBox14.Location = New System.Drawing.Point(12, 74)
+        Me.CheckBox14.Name = "CheckBox14"
+        Me.CheckBox14.Text = "Maximize the window at start"
+        '
+        'CheckBox16
+        '
+        Me.CheckBox16.AutoSize = True
+        Me.CheckBox16.Location = New System.Drawing.Point(12, 100)
+        Me.CheckBox16.Name = "CheckBox16"
+        Me.CheckBox16.Text = "Minimize the window while scanning"
+        '
+        'CheckBox15
+        '
+        Me.CheckBox15.AutoSize = True
+        Me.CheckBox15.Location = New System.Drawing.Point(12, 126)
+        Me.CheckBox15.Name = "CheckBox15"
+        Me.CheckBox15.Text = "Save the user settings on exit"
+        '
+        'CheckBox13
+        '
+        Me.CheckBox13.AutoSize = True
+        Me.CheckBox13.Location = New System.Drawing.Point(12, 152)
+        Me.CheckBox13.Name = "CheckBox13"
+        Me.CheckBox13.Text = "Load the user settings at start"
+        '
+        'CheckBox19
+        '
+        Me.CheckBox19.AutoSize = True
+        Me.CheckBox19.Location = New System.Drawing.Point(12, 178)
+        Me.CheckBox19.Name = "CheckBox19"
+        Me.CheckBox19.Text = "Show the short help at start"
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.CheckBox17)
+        Me.GroupBox5.Controls.Add(Me.TextBox6)
+        Me.GroupBox5.Controls.Add(Me.Btn_ChooseAppLog)
+        Me.GroupBox5.Controls.Add(Me.Btn_ReadAppLog)
+        Me.GroupBox5.Location = New System.Drawing.Point(6, 226)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(524, 82)
+        Me.GroupBox5.Text = "Log file"
+        '
+        'CheckBox17
+        '
+        Me.CheckBox17.AutoSize = True
+        Me.CheckBox17.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox17.Name = "CheckBox17"
+        Me.CheckBox17.Text = "Write a log file"
+        '
+        'TextBox6
+        '
+        Me.TextBox6.Location = New System.Drawing.Point(12, 48)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(380, 20)
+        '
+        'Btn_ChooseAppLog
+        '
+        Me.Btn_ChooseAppLog.Location = New System.Drawing.Point(398, 46)
+        Me.Btn_ChooseAppLog.Name = "Btn_ChooseAppLog"
+        Me.Btn_ChooseAppLog.Size = New System.Drawing.Size(55, 23)
+        Me.Btn_ChooseAppLog.Text = "..."
+        Me.Btn_ChooseAppLog.UseVisualStyleBackColor = True
+        '
+        'Btn_ReadAppLog
+        '
+        Me.Btn_ReadAppLog.Location = New System.Drawing.Point(459, 46)
+        Me.Btn_ReadAppLog.Name = "Btn_ReadAppLog"
+        Me.Btn_ReadAppLog.Size = New System.Drawing.Size(55, 23)
+        Me.Btn_ReadAppLog.Text = "Open"
+        Me.Btn_ReadAppLog.UseVisualStyleBackColor = True
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.CheckBox4)
+        Me.GroupBox3.Controls.Add(Me.CheckBox8)
+        Me.GroupBox3.Controls.Add(Me.CheckBox9)
+        Me.GroupBox3.Controls.Add(Me.CheckBox10)
+        Me.GroupBox3.Controls.Add(Me.CheckBox11)
+        Me.GroupBox3.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(524, 160)
+        Me.GroupBox3.Text = "Delete, move and copy"
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Text = "Protect system folders and files"
+        '
+        'CheckBox8
+        '
+        Me.CheckBox8.AutoSize = True
+        Me.CheckBox8.Location = New System.Drawing.Point(12, 48)
+        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Text = "Delete empty folders"
+        '
+        'CheckBox9
+        '
+        Me.CheckBox9.AutoSize = True
+        Me.CheckBox9.Location = New System.Drawing.Point(12, 74)
+        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Text = "Mark processed files in another colour"
+        '
+        'CheckBox10
+        '
+        Me.CheckBox10.AutoSize = True
+        Me.CheckBox10.Location = New System.Drawing.Point(12, 100)
+        Me.CheckBox10.Name = "CheckBox10"
+        Me.CheckBox10.Text = "Delete files to the recycle bin"
+        '
+        'CheckBox11
+        '
+        Me.CheckBox11.AutoSize = True
+        Me.CheckBox11.Location = New System.Drawing.Point(12, 126)
+        Me.CheckBox11.Name = "CheckBox11"
+        Me.CheckBox11.Text = "Keep the folder structure when moving or copying"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.TextBox3)
+        Me.GroupBox4.Controls.Add(Me.Btn_Browes)
+        Me.GroupBox4.Location = New System.Drawing.Point(6, 174)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(524, 58)
+        Me.GroupBox4.Text = "Backup folder"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(12, 24)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(440, 20)
+        '
+        'Btn_Browes
+        '
+        Me.Btn_Browes.Location = New System.Drawing.Point(458, 22)
+        Me.Btn_Browes.Name = "Btn_Browes"
+        Me.Btn_Browes.Size = New System.Drawing.Size(55, 23)
+        Me.Btn_Browes.Text = "..."
+        Me.Btn_Browes.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(12, 248)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "Rename prefix:"
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Location = New System.Drawing.Point(110, 245)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(160, 20)
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(12, 276)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "Rename suffix:"
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Location = New System.Drawing.Point(110, 273)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(160, 20)
+        '
+        'ListBox1
+        '
+        Me.ListBox1.Location = New System.Drawing.Point(6, 6)
+        Me.ListBox1.Name = "ListBox1"
+        Me.ListBox1.Size = New System.Drawing.Size(420, 342)
+        '
+        'Btn_Add
+        '
+        Me.Btn_Add.Location = New System.Drawing.Point(436, 6)
+        Me.Btn_Add.Name = "Btn_Add"
+        Me.Btn_Add.Size = New System.Drawing.Size(90, 25)
+        Me.Btn_Add.Text = "Add..."
+        Me.Btn_Add.UseVisualStyleBackColor = True
+        '
+        'Btn_Remove
+        '
+        Me.Btn_Remove.Location = New System.Drawing.Point(436, 37)
+        Me.Btn_Remove.Name = "Btn_Remove"
+        Me.Btn_Remove.Size = New System.Drawing.Size(90, 25)
+        Me.Btn_Remove.Text = "Remove"
+        Me.Btn_Remove.UseVisualStyleBackColor = True
+        '
+        'Btn_Clear
+        '
+        Me.Btn_Clear.Location = New System.Drawing.Point(436, 68)
+        Me.Btn_Clear.Name = "Btn_Clear"
+        Me.Btn_Clear.Size = New System.Drawing.Size(90, 25)
+        Me.Btn_Clear.Text = "Clear"
+        Me.Btn_Clear.UseVisualStyleBackColor = True
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.lbl_RowFont)
+        Me.GroupBox6.Controls.Add(Me.Label7)
+        Me.GroupBox6.Controls.Add(Me.Btn_Font1)
+        Me.GroupBox6.Controls.Add(Me.lbl_SelectedRowFont)
+        Me.GroupBox6.Controls.Add(Me.Label6)
+        Me.GroupBox6.Controls.Add(Me.Button1)
+        Me.GroupBox6.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(300, 110)
+        Me.GroupBox6.Text = "Row fonts"
+        '
+        'lbl_RowFont
+        '
+        Me.lbl_RowFont.AutoSize = True
+        Me.lbl_RowFont.Location = New System.Drawing.Point(12, 26)
+        Me.lbl_RowFont.Name = "lbl_RowFont"
+        Me.lbl_RowFont.Text = "Row:"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(100, 26)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Text = "Sample"
+        '
+        'Btn_Font1
+        '
+        Me.Btn_Font1.Location = New System.Drawing.Point(210, 21)
+        Me.Btn_Font1.Name = "Btn_Font1"
+        Me.Btn_Font1.Size = New System.Drawing.Size(80, 23)
+        Me.Btn_Font1.Text = "Font..."
+        Me.Btn_Font1.UseVisualStyleBackColor = True
+        '
+        'lbl_SelectedRowFont
+        '
+        Me.lbl_SelectedRowFont.AutoSize = True
+        Me.lbl_SelectedRowFont.Location = New System.Drawing.Point(12, 66)
+        Me.lbl_SelectedRowFont.Name = "lbl_SelectedRowFont"
+        Me.lbl_SelectedRowFont.Text = "Marked row:"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(100, 66)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "Sample"
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(210, 61)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(80, 23)
+        Me.Button1.Text = "Font..."
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.Label1)
+        Me.GroupBox7.Controls.Add(Me.Button10)
+        Me.GroupBox7.Controls.Add(Me.Label3)
+        Me.GroupBox7.Controls.Add(Me.Button11)
+        Me.GroupBox7.Location = New System.Drawing.Point(312, 6)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(218, 110)
+        Me.GroupBox7.Text = "Group colours"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 26)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "First colour:"
+        '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(130, 21)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(70, 23)
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(12, 66)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "Second colour:"
+        '
+        'Button11
+        '
+        Me.Button11.Location = New System.Drawing.Point(130, 61)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(70, 23)
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.Location = New System.Drawing.Point(6, 124)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(524, 226)
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Selected, Me.Grp, Me.FileName, Me.FileSize})
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.Rb_AllFilesScan)
+        Me.GroupBox11.Controls.Add(Me.Rb_AudioFiles)
+        Me.GroupBox11.Controls.Add(Me.Rb_ImageFiles)
+        Me.GroupBox11.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(524, 50)
+        Me.GroupBox11.Text = "Scan mode"
+        '
+        'Rb_AllFilesScan
+        '
+        Me.Rb_AllFilesScan.AutoSize = True
+        Me.Rb_AllFilesScan.Location = New System.Drawing.Point(12, 20)
+        Me.Rb_AllFilesScan.Name = "Rb_AllFilesScan"
+        Me.Rb_AllFilesScan.Text = "All files"
+        '
+        'Rb_AudioFiles
+        '
+        Me.Rb_AudioFiles.AutoSize = True
+        Me.Rb_AudioFiles.Location = New System.Drawing.Point(180, 20)
+        Me.Rb_AudioFiles.Name = "Rb_AudioFiles"
+        Me.Rb_AudioFiles.Text = "Music files"
+        '
+        'Rb_ImageFiles
+        '
+        Me.Rb_ImageFiles.AutoSize = True
+        Me.Rb_ImageFiles.Location = New System.Drawing.Point(350, 20)
+        Me.Rb_ImageFiles.Name = "Rb_ImageFiles"
+        Me.Rb_ImageFiles.Text = "Image files"
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.Add(Me.CheckBox22)
+        Me.GroupBox8.Controls.Add(Me.CheckBox20)
+        Me.GroupBox8.Controls.Add(Me.CheckBox23)
+        Me.GroupBox8.Controls.Add(Me.CheckBox21)
+        Me.GroupBox8.Controls.Add(Me.Label8)
+        Me.GroupBox8.Controls.Add(Me.Num_Similar_FilesR)
+        Me.GroupBox8.Location = New System.Drawing.Point(6, 62)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(252, 166)
+        Me.GroupBox8.Text = "All files: compare"
+        '
+        'CheckBox22
+        '
+        Me.CheckBox22.AutoSize = True
+        Me.CheckBox22.Location = New System.Drawing.Point(12, 20)
+        Me.CheckBox22.Name = "CheckBox22"
+        Me.CheckBox22.Text = "File size"
+        '
+        'CheckBox20
+        '
+        Me.CheckBox20.AutoSize = True
+        Me.CheckBox20.Location = New System.Drawing.Point(12, 46)
+        Me.CheckBox20.Name = "CheckBox20"
+        Me.CheckBox20.Text = "Content (checksum)"
+        '
+        'CheckBox23
+        '
+        Me.CheckBox23.AutoSize = True
+        Me.CheckBox23.Location = New System.Drawing.Point(12, 72)
+        Me.CheckBox23.Name = "CheckBox23"
+        Me.CheckBox23.Text = "File name"
+        '
+        'CheckBox21
+        '
+        Me.CheckBox21.AutoSize = True
+        Me.CheckBox21.Location = New System.Drawing.Point(12, 98)
+        Me.CheckBox21.Name = "CheckBox21"
+        Me.CheckBox21.Text = "Extension"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(12, 132)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Text = "Name similarity (%):"
+        '
+        'Num_Similar_FilesR
+        '
+        Me.Num_Similar_FilesR.Location = New System.Drawing.Point(150, 130)
+        Me.Num_Similar_FilesR.Name = "Num_Similar_FilesR"
+        Me.Num_Similar_FilesR.Size = New System.Drawing.Size(60, 20)
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.RadioButton2)
+        Me.GroupBox10.Controls.Add(Me.RadioButton1)
+        Me.GroupBox10.Controls.Add(Me.Chk_ByAlbum)
+        Me.GroupBox10.Controls.Add(Me.CheckBox28)
+        Me.GroupBox10.Controls.Add(Me.Chk_ByArtist)
+        Me.GroupBox10.Controls.Add(Me.Chk_MusicFileName)
+        Me.GroupBox10.Location = New System.Drawing.Point(264, 62)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(266, 196)
+        Me.GroupBox10.Text = "Music files: compare"
+        '
+        'RadioButton2
+        '
+        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Location = New System.Drawing.Point(12, 20)
+        Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "Audio data only"
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Location = New System.Drawing.Point(12, 44)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "Tags and properties:"
+        '
+        'Chk_ByAlbum
+        '
+        Me.Chk_ByAlbum.AutoSize = True
+        Me.Chk_ByAlbum.Location = New System.Drawing.Point(32, 70)
+        Me.Chk_ByAlbum.Name = "Chk_ByAlbum"
+        Me.Chk_ByAlbum.Text = "Album"
+        '
+        'CheckBox28
+        '
+        Me.CheckBox28.AutoSize = True
+        Me.CheckBox28.Location = New System.Drawing.Point(32, 96)
+        Me.CheckBox28.Name = "CheckBox28"
+        Me.CheckBox28.Text = "Title"
+        '
+        'Chk_ByArtist
+        '
+        Me.Chk_ByArtist.AutoSize = True
+        Me.Chk_ByArtist.Location = New System.Drawing.Point(32, 122)
+        Me.Chk_ByArtist.Name = "Chk_ByArtist"
+        Me.Chk_ByArtist.Text = "Artist"
+        '
+        'Chk_MusicFileName
+        '
+        Me.Chk_MusicFileName.AutoSize = True
+        Me.Chk_MusicFileName.Location = New System.Drawing.Point(32, 148)
+        Me.Chk_MusicFileName.Name = "Chk_MusicFileName"
+        Me.Chk_MusicFileName.Text = "File name"
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.CheckBox27)
+        Me.GroupBox9.Controls.Add(Me.Label2)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDown1)
+        Me.GroupBox9.Controls.Add(Me.CheckBox26)
+        Me.GroupBox9.Controls.Add(Me.CheckBox25)
+        Me.GroupBox9.Controls.Add(Me.CheckBox24)
+        Me.GroupBox9.Location = New System.Drawing.Point(6, 234)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(252, 130)
+        Me.GroupBox9.Text = "Image files: compare"
+        '
+        'CheckBox27
+        '
+        Me.CheckBox27.AutoSize = True
+        Me.CheckBox27.Location = New System.Drawing.Point(12, 20)
+        Me.CheckBox27.Name = "CheckBox27"
+        Me.CheckBox27.Text = "Similar images"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(32, 46)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "Similarity (%):"
+        '
+        'NumericUpDown1
+        '
+        Me.NumericUpDown1.Location = New System.Drawing.Point(150, 44)
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
+        '
+        'CheckBox26
+        '
+        Me.CheckBox26.AutoSize = True
+        Me.CheckBox26.Location = New System.Drawing.Point(12, 70)
+        Me.CheckBox26.Name = "CheckBox26"
+        Me.CheckBox26.Text = "Same aspect ratio"
+        '
+        'CheckBox25
+        '
+        Me.CheckBox25.AutoSize = True
+        Me.CheckBox25.Location = New System.Drawing.Point(12, 90)
+        Me.CheckBox25.Name = "CheckBox25"
+        Me.CheckBox25.Text = "Same resolution"
+        '
+        'CheckBox24
+        '
+        Me.CheckBox24.AutoSize = True
+        Me.CheckBox24.Location = New System.Drawing.Point(12, 110)
+        Me.CheckBox24.Name = "CheckBox24"
+        Me.CheckBox24.Text = "Similar file name"
+        '
+        'Selected
+        '
+        Me.Selected.HeaderText = ""
+        Me.Selected.Name = ResourceStrings.DecodeString(-1519609726)
+        Me.Selected.Width = 30
+        '
+        'Grp
+        '
+        Me.Grp.HeaderText = "Group"
+        Me.Grp.Name = ResourceStrings.DecodeString(-1519609491)
+        Me.Grp.Width = 60
+        '
+        'FileName
+        '
+        Me.FileName.HeaderText = "File name"
+        Me.FileName.Name = "FileName"
+        Me.FileName.Width = 250
+        '
+        'FileSize
+        '
+        Me.FileSize.HeaderText = "Size"
+        Me.FileSize.Name = "FileSize"
+        Me.FileSize.Width = 100
+        '
+        'Frm_AppSettings
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(560, 452)
+        Me.Controls.Add(Me.Btn_Cancel)
+        Me.Controls.Add(Me.Btn_Ok)
+        Me.Controls.Add(Me.Btn_RestoreDef)
+        Me.Controls.Add(Me.Chk_ResetAllPages)
+        Me.Controls.Add(Me.MainTabControl)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Frm_AppSettings"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Settings"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.Tab_ScanType.ResumeLayout(False)
+        Me.Tab_ScanType.PerformLayout()
+        Me.Tab_UIsettings.ResumeLayout(False)
+        Me.Tab_UIsettings.PerformLayout()
+        Me.Tb_ProtectedFolders.ResumeLayout(False)
+        Me.Tb_ProtectedFolders.PerformLayout()
+        Me.Tb_FilesAction.ResumeLayout(False)
+        Me.Tb_FilesAction.PerformLayout()
+        Me.Tb_ScanSettings.ResumeLayout(False)
+        Me.Tb_ScanSettings.PerformLayout()
+        Me.MainTabControl.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,125 @@
+Partial Public Class Frm_DupFinder
+
+#Region "Control wiring"
+    ' The controls whose job an existing routine does, joined to it.
+
+    ' One worker serves the three scans: only the chosen mode's body runs.
+    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ScanWorker.DoWork
+        Select Case AppHelpers.PageIndex
+            Case 1
+                RunFileScan(sender, e)
+            Case 2
+                RunMusicScan(sender, e)
+            Case 3
+                RunImageScan(sender, e)
+        End Select
+    End Sub
+
+    Private Sub OnStartScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
+        StartScan()
+    End Sub
+
+    Private Sub OnRemoveFoldersClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
+        RemoveCheckedFolders()
+    End Sub
+
+    Private Sub OnStopScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenFolderButton.Click
+        ConfirmCancelWork(ScanWorker)
+    End Sub
+
+    Private Sub OnPreviewClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelScanButton.Click
+        TogglePreviewPanel()
+    End Sub
+
+    Private Sub OnScanModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ByNameRadio.CheckedChanged, ByContentRadio.CheckedChanged, ByDateRadio.CheckedChanged
+        ApplyScanMode()
+    End Sub
+
+    Private Sub OnFolderTabChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MainTabControl.SelectedIndexChanged
+        UpdateEmptyHint()
+    End Sub
+
+    Private Sub OnResultsPageClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+        GetRadioAll().Checked = True
+    End Sub
+
+    Private Sub OnActionWindowClick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanButton.Click, MenuItem20.Click
+        My.Forms.Frm_ActionCenter.ShowDialog()
+    End Sub
+
+    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteFilesButton.Click, HelpLinkLabel.LinkClicked
+        My.Forms.Frm_AppSettings.ShowDialog()
+    End Sub
+
+    Private Sub OnMenuButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles FolderBrowseButton.Click, SelectAllFilesButton.Click, MoveFilesButton.Click
+        Dim button As Control = CType(sender, Control)
+        Dim menu As ContextMenuStrip = If(sender Is FolderBrowseButton, ResultsContextMenu, If(sender Is SelectAllFilesButton, ContextMenu2, ListContextMenu))
+        menu.Show(button, New Point(0, button.Height))
+    End Sub
+
+    Private Sub OnReverseSelectionClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem37.Click
+        ResetOrInvertSelection(1)
+        RecalculateSelection()
+    End Sub
+
+    Private Sub OnCheckUpdateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem27.Click
+        StartWorker(CheckVersionWorker, True)
+    End Sub
+
+    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem26.Click
+        My.Forms.Frm_StartHelp.ShowDialog()
+    End Sub
+
+    ' The title bar's own buttons: maximise and restore, minimise, close.
+    Private Sub OnMaximizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveReportButton.Click
+        ToggleWindowState()
+    End Sub
+
+    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveSettings(AppHelpers.DataFilePath)
+    End Sub
+#End Region
+
+#Region "Export and import of the scan results"
+    Private Sub OnExportResultsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ClearMenuItem.Click
+        Using dlg As New SaveFileDialog With {.Filter = "XML (*.xml)|*.xml"}
+            If dlg.ShowDialog() = DialogResult.OK Then ExportResults(dlg.FileName)
+        End Using
+    End Sub
+
+    Private Sub OnImportResultsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportMenuItem.Click
+        Using dlg As New OpenFileDialog With {.Filter = "XML (*.xml)|*.xml"}
+            If dlg.ShowDialog() = DialogResult.OK Then ImportResults(dlg.FileName)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Writes the scan results (FileTable) with their schema to the file.
+    ''' </summary>
+    Friend Sub ExportResults(ByVal path As String)
+        AppHelpers.FileTable.WriteXml(path, XmlWriteMode.WriteSchema)
+    End Sub
+
+    ''' <summary>
+    ''' Reads scan results written by ExportResults back into FileTable and shows them.
+    ''' </summary>
+    Friend Sub ImportResults(ByVal path As String)
+        AppHelpers.FileTable.Rows.Clear()
+        AppHelpers.FileTable.ReadXml(path)
+        ResetFilterSelection()
+        FillFirstResultTable(True)
+        FillSecondResultTable(True)
+        RecalculateSelection()
+        RefreshSummaryLabels(True, False)
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,36 @@
+''' <summary>
+''' Names that the masks dialog and the start help read. The tables and columns are the ones that
+''' AppHelpers.CreateTables makes and LoadActionRows fills, under the same keys: the defaults
+''' (ProfileTable), the include list (ActiveTable) and the exclude list (ExcludedTable), each with
+''' the columns classic flag, checked, name and extension, in that order.
+''' </summary>
+Module MaskNames
+
+    ' Include list (schema 1): AppHelpers.ActiveTable.
+    Public ReadOnly Tbl_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
+    ' Default rows that restore brings back: AppHelpers.ProfileTable.
+    Public ReadOnly TblName_DefaultMasks As String = ResourceStrings.DecodeString(-1519587307)
+    ' Exclude list (schema 0): AppHelpers.ExcludedTable.
+    Public ReadOnly TblName_UserMasks As String = ResourceStrings.DecodeString(-1519598313)
+
+    Public ReadOnly StrChkOk As String = ResourceStrings.DecodeString(-1519597876)
+    Public ReadOnly StrName As String = ResourceStrings.DecodeString(-1519598982)
+    Public ReadOnly StrEndung As String = ResourceStrings.DecodeString(-1519597831)
+
+    ' The fixed first mask of the include list, the first row LoadActionRows adds.
+    Public ReadOnly Txt_ClassicMaskName As String = AppConstants.FolderPairs.ScanRootPairs(0)
+
+    ' Start help: the settings table and its start-help column, the one the settings dialog
+    ' loads into and saves from its start-help box.
+    Public ReadOnly Rhn As String = ResourceStrings.DecodeString(-1519609405)
+    Public ReadOnly Rhs As String = ResourceStrings.DecodeString(-1519612189)
+
+    Public ReadOnly msg_Txt_62 As String = "Select the mask to edit."
+    Public ReadOnly msg_Txt_63 As String = "Select the mask to delete."
+    Public ReadOnly msg_Txt_81 As String = "File masks to exclude"
+    Public ReadOnly msg_Txt_85 As String = "Delete the mask"
+    Public ReadOnly msg_Txt_87 As String = "The first mask cannot be edited."
+    Public ReadOnly msg_Txt_88 As String = "The first mask cannot be deleted."
+    Public ReadOnly msg_Txt_111 As String = "File masks to include"
+
+End Module
