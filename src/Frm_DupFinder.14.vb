@@ -57,6 +57,15 @@ Partial Public Class Frm_DupFinder
         menu.Show(button, New Point(0, button.Height))
     End Sub
 
+    ' Keep the oldest or the newest file of each group, by creation or by modification date.
+    Private Sub OnKeepByDateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem32.Click, MenuItem33.Click, MenuItem35.Click, MenuItem36.Click
+        If sender Is MenuItem32 Then MarkNewestRowsByFirstDate()
+        If sender Is MenuItem33 Then MarkOriginalByCreated()
+        If sender Is MenuItem35 Then MarkNewestRowsBySecondDate()
+        If sender Is MenuItem36 Then MarkOriginalByModified()
+        RecalculateSelection()
+    End Sub
+
     Private Sub OnReverseSelectionClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem37.Click
         ResetOrInvertSelection(1)
         RecalculateSelection()

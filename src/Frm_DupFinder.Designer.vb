@@ -335,7 +335,7 @@ Partial Class Frm_DupFinder
         '
         'ResultsContextMenu2
         '
-        Me.ResultsContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem18, Me.MenuItem19, Me.ToolbarSeparator12, Me.MenuItem1, Me.ToolbarSeparator11, Me.MenuItem20, Me.ToolbarSeparator13, Me.MenuItem15})
+        Me.ResultsContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem18, Me.MenuItem19, Me.ToolbarSeparator12, Me.MenuItem1, Me.MenuItem6, Me.MenuItem11, Me.ToolbarSeparator11, Me.MenuItem20, Me.ToolbarSeparator13, Me.MenuItem15})
         Me.ResultsContextMenu2.LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.ResultsContextMenu2.Name = ResourceStrings.DecodeString(-1519603696)
         Me.ResultsContextMenu2.Size = New Size(173, 132)
@@ -361,7 +361,7 @@ Partial Class Frm_DupFinder
         '
         'MenuItem1
         '
-        Me.MenuItem1.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem2})
+        Me.MenuItem1.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem2, Me.MenuItem3, Me.MenuItem4, Me.MenuItem5, Me.ToolbarSeparator6, Me.MenuItem22})
         Me.MenuItem1.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603460)), Image)
         Me.MenuItem1.Name = ResourceStrings.DecodeString(-1519601890)
         Me.MenuItem1.Size = New Size(172, 22)
@@ -701,7 +701,7 @@ Partial Class Frm_DupFinder
         '
         'ContextMenu2
         '
-        Me.ContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem31, Me.MenuItem34, Me.ToolbarSeparator20, Me.MenuItem3, Me.MenuItem4, Me.MenuItem5, Me.ToolbarSeparator14, Me.MenuItem22, Me.ToolbarSeparator8, Me.MenuItem11, Me.ToolbarSeparator6, Me.MenuItem6, Me.ToolbarSeparator15, Me.MenuItem37, Me.ScanMenuItem})
+        Me.ContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem31, Me.MenuItem34, Me.ToolbarSeparator20, Me.MenuItem37, Me.ScanMenuItem})
         Me.ContextMenu2.Name = ResourceStrings.DecodeString(-1519606840)
         Me.ContextMenu2.Size = New Size(214, 254)
         '
