@@ -48,7 +48,10 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteFilesButton.Click, HelpLinkLabel.LinkClicked
-        My.Forms.Frm_AppSettings.ShowDialog()
+        ' A new dialog each time, so that it loads the stored settings afresh.
+        Using settings As New Frm_AppSettings
+            settings.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub OnMenuButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles FolderBrowseButton.Click, SelectAllFilesButton.Click, MoveFilesButton.Click

@@ -87,7 +87,12 @@ Partial Public Class Frm_DupFinder
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The control that got the mouse-down holds the capture. Releasing it first lets the
             ' system take over the drag.
-            ReleaseCapture()
+            Try
+                ReleaseCapture()
+            Catch ex As EntryPointNotFoundException
+                ' Where the system has no such call, the control gives up the capture itself.
+                CType(sender, Control).Capture = False
+            End Try
             ' Wparam 2 is HTCAPTION. The click is reported as a press on a title bar, so the
             ' system moves the window.
             SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)

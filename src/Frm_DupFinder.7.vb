@@ -513,7 +513,7 @@ Partial Public Class Frm_DupFinder
                     GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608252)).Visible = True
             End Select
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519598064)).Width = 180
+            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609612)).Width = 180
             GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609449)).Width = 300
             GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609491)).Width = 30
 

@@ -39,8 +39,8 @@ Partial Public Class Frm_FileMask
             End If
             My.Forms.Frm_DupFinder.PrIncludedExtList = StrCollectExtList
             LstFileMask.Items.Clear()
-            Me.Dispose()
             Me.Close()
+            Me.Dispose()
         Catch ex As Exception
         End Try
     End Sub

@@ -92,7 +92,7 @@ Partial Class Frm_Register
         Me.MinimizeBox = False
         Me.Name = "Frm_Register"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Register"
         Me.ResumeLayout(False)
         Me.PerformLayout()

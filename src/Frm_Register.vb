@@ -15,7 +15,6 @@ Public Class Frm_Register
             LicenseManager.RefreshLicense()
             If LicenseManager._isLicensed Then
                 MsgBox("The program is now licensed.", MsgBoxStyle.Information)
-                Me.Dispose()
                 Me.Close()
             Else
                 MsgBox("The licence is not valid for this machine. The program is still unlicensed.", MsgBoxStyle.Exclamation)
@@ -26,8 +25,12 @@ Public Class Frm_Register
     End Sub
 
     Private Sub Btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Close.Click
-        Me.Dispose()
         Me.Close()
+    End Sub
+
+    ' Each opening starts afresh: Load fills the boxes again on the next ShowDialog.
+    Private Sub Frm_Register_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
     End Sub
 
 End Class

@@ -1,8 +1,8 @@
 Public Class Frm_WhatsNew
 
     Private Sub _ClickClose(sender As Object, e As EventArgs) Handles Btn_Close.Click
-        Dispose()
         Close()
+        Dispose()
     End Sub
 
     Private Sub _LoadNewVersionInfo(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -20,8 +20,8 @@ Public Class Frm_WhatsNew
             Dim ps As New Process
             ps.StartInfo.FileName = AppConstants._reportFileName
             ps.Start()
-            Dispose()
             Close()
+            Dispose()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         End Try

@@ -1,15 +1,15 @@
 ''' <summary>
 ''' Names that the masks dialog and the start help read. The tables and columns are the ones that
-''' AppHelpers.CreateTables makes and LoadActionRows fills, under the same keys: the defaults
-''' (ProfileTable), the include list (ActiveTable) and the exclude list (ExcludedTable), each with
-''' the columns classic flag, checked, name and extension, in that order.
+''' AppHelpers.CreateTables makes, under the same keys: the include list (ActiveTable) and the
+''' exclude list (ExcludedTable), which LoadActionRows and SplitActionRows fill from the default
+''' rows, each with the columns classic flag, checked, name and extension, in that order.
 ''' </summary>
 Module MaskNames
 
-    ' Include list (schema 1): AppHelpers.ActiveTable.
+    ' Include list (schema 1), the table the main window's include box and the scan read:
+    ' AppHelpers.ActiveTable, under both names.
     Public ReadOnly Tbl_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
-    ' Default rows that restore brings back: AppHelpers.ProfileTable.
-    Public ReadOnly TblName_DefaultMasks As String = ResourceStrings.DecodeString(-1519587307)
+    Public ReadOnly TblName_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
     ' Exclude list (schema 0): AppHelpers.ExcludedTable.
     Public ReadOnly TblName_UserMasks As String = ResourceStrings.DecodeString(-1519598313)
 

@@ -90,7 +90,7 @@ Partial Class Pm_FileMask
         Me.MinimizeBox = False
         Me.Name = "Pm_FileMask"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "File mask"
         Me.ResumeLayout(False)
         Me.PerformLayout()

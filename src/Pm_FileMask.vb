@@ -13,8 +13,10 @@ Public Class Pm_FileMask
 
     Private Sub Pm_FileMask_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Pr_EditMask Then
-            Txt_MaskName.Text = AppHelpers.ParseFieldValue(Pr_FileMaskDesc, 2)
-            Txt_MaskExt.Text = AppHelpers.ParseFieldValue(Pr_FileMaskDesc, 1)
+            ' The entry reads "name, extensions", the text Frm_FileMask and Btn_Ok_Click build.
+            Dim Pos As Integer = InStr(Pr_FileMaskDesc, ", ")
+            Txt_MaskName.Text = Trim(Mid(Pr_FileMaskDesc, 1, Pos - 1))
+            Txt_MaskExt.Text = Trim(Mid(Pr_FileMaskDesc, Pos + 2))
         Else
             Txt_MaskName.Text = String.Empty
             Txt_MaskExt.Text = String.Empty
@@ -37,13 +39,16 @@ Public Class Pm_FileMask
                 .Items.Add(StrNewItem)
             End If
         End With
-        Me.Dispose()
         Me.Close()
     End Sub
 
     Private Sub Btn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Cancel.Click
-        Me.Dispose()
         Me.Close()
+    End Sub
+
+    ' Each opening starts afresh: Load fills the boxes again on the next ShowDialog.
+    Private Sub Pm_FileMask_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
     End Sub
 
 End Class

@@ -32,4 +32,16 @@ Friend Module TestHelpers
         Return form
     End Function
 
+    ' Presses OK on each message box that the program shows while the returned timer runs.
+    Public Function DismissMessageBoxes() As Timer
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If open.GetType().FullName.Contains("MessageBox") Then open.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
 End Module
