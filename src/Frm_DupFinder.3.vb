@@ -89,14 +89,25 @@ Partial Public Class Frm_DupFinder
             ' system take over the drag.
             Try
                 ReleaseCapture()
+                ' Wparam 2 is HTCAPTION. The click is reported as a press on a title bar, so the
+                ' system moves the window.
+                SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)
             Catch ex As EntryPointNotFoundException
-                ' Where the system has no such call, the control gives up the capture itself.
-                CType(sender, Control).Capture = False
+                ' Where the system has no such calls, the control keeps the capture and the form
+                ' follows the mouse itself until the button is released.
+                _dragOffset = New Size(MousePosition.X - Left, MousePosition.Y - Top)
             End Try
-            ' Wparam 2 is HTCAPTION. The click is reported as a press on a title bar, so the
-            ' system moves the window.
-            SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)
         End If
+    End Sub
+
+    Private _dragOffset As Size? = Nothing
+
+    Private Sub FollowMouseOnDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseMove, LogoPicture.MouseMove, NoteLabel.MouseMove, OptionsLabel.MouseMove
+        If _dragOffset.HasValue AndAlso e.Button = MouseButtons.Left Then Location = MousePosition - _dragOffset.Value
+    End Sub
+
+    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseUp, LogoPicture.MouseUp, NoteLabel.MouseUp, OptionsLabel.MouseUp
+        _dragOffset = Nothing
     End Sub
 
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
