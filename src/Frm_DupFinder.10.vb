@@ -308,7 +308,7 @@ Partial Public Class Frm_DupFinder
             ' In a single-line If, everything after Then belongs to it. So e.Cancel is set and the
             ' method returns only when IsCanceled is True; otherwise the loop moves on to the next
             ' folder.
-            ReadFolderFilesList(ReadyList.Rows(R).Item(0).ToString(), fileMasks, 1) : If IsCanceled Then e.Cancel = True : Return
+            ReadFolderFilesList(ReadyList.Rows(R).Item(0).ToString(), fileMasks, AppHelpers.PageIndex) : If IsCanceled Then e.Cancel = True : Return
         Next
 
         ' This counts the rows ReadFolderFilesList added, so it can be lower than vv_TotalFiles

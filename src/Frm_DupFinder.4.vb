@@ -10,7 +10,7 @@ Partial Public Class Frm_DupFinder
 
     Private Function FindDuplicateRows(ByVal dv As DataTable, ByVal bgw As Boolean) As DataTable
         ' Group the duplicates to get count and all key fields
-        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) CStr(p(ResourceStrings.DecodeString(-1519608063)))).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) p(ResourceStrings.DecodeString(-1519608063)).ToString()).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
 
         vv_DuplicateFiles = 0
         vv_DuplicateGroups = 0
@@ -18,7 +18,7 @@ Partial Public Class Frm_DupFinder
 
 
         'New data table to hold the output of the group by
-        Using tempDt As New DataTable()
+        Using tempDt As New DataTable(dv.TableName)
             Try
                 AppHelpers.ArchiveTable.Rows.Clear()
 

@@ -184,8 +184,8 @@ Public NotInheritable Class ImageHelper
     ''' </summary>
     Public Shared Sub UpdateImageInfo()
 
-        ' Column 13 is read as the file path; columns 5, 6 and 9 get the horizontal DPI, the
-        ' reduced ratio and the WxH size. The first row that fails ends the whole update silently
+        ' The full-path column is read as the file path; the resolution, ratio and size columns
+        ' get the horizontal DPI, the reduced ratio and the WxH size. The first row that fails ends the whole update silently
         ' and leaves later rows unchanged.
         Try
 
@@ -193,7 +193,7 @@ Public NotInheritable Class ImageHelper
             For row As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
 
                 ' Open the image to get the info
-                Dim fStream As Stream = File.Open(CStr(AppHelpers.FileTable.Rows(row)(13)), FileMode.Open, FileAccess.Read)
+                Dim fStream As Stream = File.Open(CStr(AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519609677))), FileMode.Open, FileAccess.Read)
 
                 ' Open the image to get the info
                 Dim imgStream As Image = Image.FromStream(fStream, False, False)
@@ -205,11 +205,11 @@ Public NotInheritable Class ImageHelper
                 Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
 
                 ' Update the resolution in the table.
-                AppHelpers.FileTable.Rows(row)(5) = imgStream.HorizontalResolution
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
                 ' The ratio divides both sides by the Gcd result, e.g. 1920x1080 with 120 gives
                 ' "16:9".
-                AppHelpers.FileTable.Rows(row)(6) = resolutionWidth
-                AppHelpers.FileTable.Rows(row)(9) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
             Next
 
         Catch excp As Exception
@@ -243,9 +243,9 @@ Public NotInheritable Class ImageHelper
             Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
 
             ' Update the resolution in the table.
-            AppHelpers.FileTable.Rows(row)(5) = imgStream.HorizontalResolution
-            AppHelpers.FileTable.Rows(row)(6) = resolutionWidth
-            AppHelpers.FileTable.Rows(row)(9) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
+            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
+            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
 
             ' Open a byte array
             Dim pixelArray(size * size - 1) As Byte
@@ -313,9 +313,9 @@ Public NotInheritable Class ImageHelper
                 Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
 
                 ' Update the resolution in the table.
-                row(5) = imgStream.HorizontalResolution
-                row(6) = resolutionWidth
-                row(9) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                row(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
+                row(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
+                row(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
 
                 ' Open a byte array
                 Dim pixelArray(size * size - 1) As Byte

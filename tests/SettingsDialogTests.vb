@@ -1,0 +1,157 @@
+Imports System.Reflection
+
+' The settings dialog Frm_AppSettings: its load and save routines, restore defaults, the protected-folders list, OK.
+<Collection("Program")>
+Public Class SettingsDialogTests
+
+    Private Shared Function Settings() As DataRow
+        Return AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)
+    End Function
+
+    Private Shared Function Folders() As DataTable
+        Return AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968))
+    End Function
+
+    Private Shared Function OpenDialog() As Frm_AppSettings
+        Dim dialog As New Frm_AppSettings()
+        dialog.Show()
+        Application.DoEvents()
+        Return dialog
+    End Function
+
+    ' Runs a private routine or handler of the dialog.
+    Private Shared Sub Run(dialog As Frm_AppSettings, name As String)
+        Dim method As MethodInfo = GetType(Frm_AppSettings).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic)
+        method.Invoke(dialog, If(method.GetParameters().Length = 0, Nothing, New Object() {Nothing, EventArgs.Empty}))
+    End Sub
+
+    ' Answers each message box shown while the returned timer runs with this result.
+    Private Shared Function Answer(result As DialogResult) As Timer
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If open.GetType().FullName.Contains("MessageBox") Then open.DialogResult = result
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    <Fact>
+    Public Sub SavedOptionsAreReadBackByTheLoadRoutine()
+        TestHelpers.FreshStart()
+        Dim flipped As Boolean = Not CBool(Settings()(ResourceStrings.DecodeString(-1519612475)))
+        Using dialog As Frm_AppSettings = OpenDialog()
+            dialog.CheckBox1.Checked = flipped
+            dialog.Rb_ImageFiles.Checked = True
+            dialog.NumericUpDown1.Value = 70
+            dialog.TextBox4.Text = "sfx"
+            Run(dialog, "SaveSettingsToTable")
+        End Using
+        Assert.Equal(flipped, CBool(Settings()(ResourceStrings.DecodeString(-1519612475))))
+        Assert.Equal(3, CInt(Settings()(ResourceStrings.DecodeString(-1519602753))))
+        Assert.Equal(70, CInt(Settings()(ResourceStrings.DecodeString(-1519612801))))
+        Assert.Equal("sfx", CStr(Settings()(ResourceStrings.DecodeString(-1519584872))))
+
+        Using dialog As Frm_AppSettings = OpenDialog()
+            Assert.Equal(flipped, dialog.CheckBox1.Checked)
+            Assert.True(dialog.Rb_ImageFiles.Checked)
+            Assert.Equal(70D, dialog.NumericUpDown1.Value)
+            Assert.Equal("sfx", dialog.TextBox4.Text)
+            Assert.Equal(Color.AliceBlue, dialog.GroupBox9.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RestoreDefaultsAppliesThePresetsOfTheCurrentPage()
+        TestHelpers.FreshStart()
+        Using dialog As Frm_AppSettings = OpenDialog()
+            dialog.Rb_ImageFiles.Checked = True
+            dialog.CheckBox22.Checked = True
+            dialog.NumericUpDown1.Value = 70
+            dialog.CheckBox1.Checked = False
+            dialog.CheckBox12.Checked = True
+            dialog.CheckBox8.Checked = True
+            dialog.ListBox1.Items.Clear()
+
+            ' Only the page shown is reset.
+            dialog.MainTabControl.SelectedTab = dialog.Tab_ScanType
+            Run(dialog, "OnPresetTabChanged")
+            Assert.True(dialog.Rb_AllFilesScan.Checked)
+            Assert.False(dialog.CheckBox22.Checked)
+            Assert.Equal(85D, dialog.NumericUpDown1.Value)
+            Assert.False(dialog.CheckBox1.Checked)
+
+            dialog.MainTabControl.SelectedTab = dialog.Tb_ScanSettings
+            Run(dialog, "OnPresetTabChanged")
+            Assert.True(dialog.CheckBox1.Checked)
+            Assert.False(dialog.CheckBox12.Checked)
+            Assert.True(dialog.CheckBox8.Checked)
+
+            dialog.MainTabControl.SelectedTab = dialog.Tb_FilesAction
+            Run(dialog, "OnPresetTabChanged")
+            Assert.False(dialog.CheckBox8.Checked)
+
+            dialog.MainTabControl.SelectedTab = dialog.Tb_ProtectedFolders
+            Run(dialog, "OnPresetTabChanged")
+            Assert.Equal(AppConstants._specialFolderPaths.Count(Function(p) p.Length > 0), dialog.ListBox1.Items.Count)
+
+            dialog.Button10.BackColor = Color.Red
+            dialog.MainTabControl.SelectedTab = dialog.Tab_UIsettings
+            Run(dialog, "OnPresetTabChanged")
+            Assert.Equal(AppHelpers.NormalBackColor, dialog.Button10.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearingTheProtectedFoldersEmptiesTheirTableOnOk()
+        TestHelpers.FreshStart()
+        Folders().Rows.Clear()
+        Folders().Rows.Add("/tmp/a")
+        Folders().Rows.Add("/tmp/b")
+        Using dialog As Frm_AppSettings = OpenDialog()
+            Assert.Equal(2, dialog.ListBox1.Items.Count)
+            Using timer As Timer = Answer(DialogResult.No)
+                Run(dialog, "OnClearListClicked")
+            End Using
+            Assert.Equal(2, dialog.ListBox1.Items.Count)
+            Using timer As Timer = Answer(DialogResult.Yes)
+                Run(dialog, "OnClearListClicked")
+            End Using
+            Assert.Equal(0, dialog.ListBox1.Items.Count)
+            Run(dialog, "OnOkClicked")
+        End Using
+        Assert.Equal(0, Folders().Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OkSavesAChangeAndTheMainWindowUsesIt()
+        TestHelpers.FreshStart()
+        Settings()(ResourceStrings.DecodeString(-1519612189)) = False
+        Dim main As Frm_DupFinder = SimpleDuplicateFinder.My.MyProject.Forms.Frm_DupFinder
+        main.Show()
+        Application.DoEvents()
+        Try
+            Assert.True(main.ByNameRadio.Checked)
+            ' OK with nothing changed closes without saving.
+            Settings()(ResourceStrings.DecodeString(-1519602753)) = 2
+            Using dialog As Frm_AppSettings = OpenDialog()
+                Settings()(ResourceStrings.DecodeString(-1519602753)) = 1
+                Run(dialog, "OnOkClicked")
+            End Using
+            Assert.Equal(1, CInt(Settings()(ResourceStrings.DecodeString(-1519602753))))
+
+            Using dialog As Frm_AppSettings = OpenDialog()
+                dialog.Rb_ImageFiles.Checked = True
+                Run(dialog, "OnOkClicked")
+                Assert.False(dialog.Visible)
+            End Using
+            Assert.Equal(3, CInt(Settings()(ResourceStrings.DecodeString(-1519602753))))
+            Assert.Equal(3, AppHelpers.PageSize)
+            Assert.True(main.ByContentRadio.Checked)
+        Finally
+            SimpleDuplicateFinder.My.MyProject.Forms.Frm_DupFinder = Nothing
+        End Try
+    End Sub
+
+End Class
