@@ -1,0 +1,148 @@
+Imports System.Reflection
+Imports Prog = SimpleDuplicateFinder.My.MyProject
+
+' The masks dialog (Frm_FileMask) as the main window opens it for the include box (schema 1) and
+' the exclude box (schema 0), and its add/edit dialog (Pm_FileMask). The run is unlicensed, so the
+' list and its add and edit buttons are disabled: the tests reach them through the list itself and
+' the forms' own handlers.
+<Collection("Program")>
+Public Class MaskTests
+
+    <Fact>
+    Public Sub IncludeDialogOkHandsTheCheckedMasksToTheMainWindow()
+        Dim main As Frm_DupFinder = MainWindow()
+        Drive(Sub() Handler(main, "ShowEntryDialog"),
+              Sub()
+                  Assert.False(Masks().LstFileMask.Enabled)
+                  Assert.Equal(9, Masks().LstFileMask.Items.Count)
+                  ' In schema 1 checking another mask unchecks the first one.
+                  Masks().LstFileMask.SetItemChecked(2, True)
+                  Handler(Masks(), "Btn_OkMask_Click")
+              End Sub)
+        Assert.Contains(AppConstants.FolderPairs.RecyclePairs(1), main.PrIncludedExtList)
+        Assert.DoesNotContain(AppConstants.FolderPairs.ScanRootPairs(1), main.PrIncludedExtList)
+        Assert.Equal(main.PrIncludedExtList, main.ExcludeTextBox.Text)
+        ' The check marks are written back to the include table, row for row.
+        Dim checks = AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(MaskNames.StrChkOk)))
+        Assert.Equal({False, False, True, False, False, False, False, False, False}, checks.ToArray())
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExcludeDialogKeepsSeveralChecksAndFillsTheOtherBox()
+        Dim main As Frm_DupFinder = MainWindow()
+        Drive(Sub() Handler(main, "ShowEntryEditDialog"),
+              Sub()
+                  ' The exclude list holds the default masks but the first, none checked.
+                  Assert.Equal(8, Masks().LstFileMask.Items.Count)
+                  Masks().LstFileMask.SetItemChecked(0, True)
+                  Masks().LstFileMask.SetItemChecked(3, True)
+                  Handler(Masks(), "Btn_OkMask_Click")
+              End Sub)
+        Assert.Contains(AppConstants.FolderPairs.ExcludePairs(1), main.SearchTextBox.Text)
+        Assert.Contains(AppConstants.FolderPairs.HiddenPairs(1), main.SearchTextBox.Text)
+        Assert.DoesNotContain(AppConstants.FolderPairs.RecyclePairs(1), main.SearchTextBox.Text)
+        Assert.Equal(2, AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Select().Count(Function(r) CBool(r(MaskNames.StrChkOk))))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RestoreBringsBackTheDefaultRows()
+        Dim main As Frm_DupFinder = MainWindow()
+        Dim list As CheckedListBox = Nothing
+        Drive(Sub() Handler(main, "ShowEntryDialog"),
+              Sub()
+                  list = Masks().LstFileMask
+                  list.Items.Clear()
+                  AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Clear()
+                  Handler(Masks(), "Btn_RestoreDefaultMasks_Click")
+              End Sub)
+        Assert.Equal(9, AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Count)
+        Assert.Equal(9, list.Items.Count)
+        Assert.StartsWith(AppConstants.FolderPairs.ScanRootPairs(0), list.Items(0).ToString())
+        Assert.EndsWith(", " & AppConstants.FolderPairs.VideoPairs(1), list.Items(8).ToString())
+        Assert.Equal({0}, list.CheckedIndices.Cast(Of Integer)())
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MaskDialogEditsAndAddsAMaskInTheList()
+        Dim main As Frm_DupFinder = MainWindow()
+        Drive(Sub() Handler(main, "ShowEntryDialog"),
+              Sub()
+                  Masks().LstFileMask.SetItemChecked(2, True)
+                  Masks().LstFileMask.SelectedIndex = 2
+                  Masks().BeginInvoke(New Action(Sub() Handler(Masks(), "Btn_EditMask_Click")))
+              End Sub,
+              Sub()
+                  Assert.Equal(AppConstants.FolderPairs.RecyclePairs(0), Prog.Forms.Pm_FileMask.Txt_MaskName.Text)
+                  Assert.Equal(AppConstants.FolderPairs.RecyclePairs(1), Prog.Forms.Pm_FileMask.Txt_MaskExt.Text)
+                  Prog.Forms.Pm_FileMask.Txt_MaskName.Text = "Documents"
+                  Prog.Forms.Pm_FileMask.Txt_MaskExt.Text = "*.doc, *.odt"
+                  Handler(Prog.Forms.Pm_FileMask, "Btn_Ok_Click")
+                  Masks().BeginInvoke(New Action(Sub() Handler(Masks(), "Btn_AddMask_Click")))
+              End Sub,
+              Sub()
+                  Assert.Equal("", Prog.Forms.Pm_FileMask.Txt_MaskName.Text)
+                  Prog.Forms.Pm_FileMask.Txt_MaskName.Text = "Texts"
+                  Prog.Forms.Pm_FileMask.Txt_MaskExt.Text = "*.txt"
+                  Handler(Prog.Forms.Pm_FileMask, "Btn_Ok_Click")
+                  Dim list As CheckedListBox = Masks().LstFileMask
+                  Assert.Equal("Documents".PadRight(20) & ", *.doc, *.odt", list.Items(2))
+                  Assert.True(list.GetItemChecked(2))
+                  Assert.Equal("Texts".PadRight(20) & ", *.txt", list.Items(9))
+                  Assert.False(list.GetItemChecked(9))
+              End Sub,
+              Sub() Handler(Masks(), "Btn_OkMask_Click"))
+        Assert.Contains("*.doc, *.odt", main.PrIncludedExtList)
+        main.Close()
+    End Sub
+
+    Private Shared Function Masks() As Frm_FileMask
+        Return Prog.Forms.Frm_FileMask
+    End Function
+
+    ' The main window as the program starts it, its default instance, which the dialog writes to.
+    Private Shared Function MainWindow() As Frm_DupFinder
+        TestHelpers.FreshStart()
+        AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(MaskNames.Rhs) = False
+        Prog.Forms.Frm_DupFinder.Show()
+        Application.DoEvents()
+        Return Prog.Forms.Frm_DupFinder
+    End Function
+
+    Private Shared Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {target, EventArgs.Empty})
+    End Sub
+
+    ' Runs open (which shows a modal dialog) while a timer runs the steps one a tick, then closes
+    ' whatever dialog is still open; a failed step is thrown here.
+    Private Shared Sub Drive(open As Action, ParamArray steps As Action())
+        Dim done As Integer = 0
+        Dim failure As Exception = Nothing
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   If done < steps.Length AndAlso failure Is Nothing Then
+                                       done += 1
+                                       Try
+                                           steps(done - 1)()
+                                       Catch ex As Exception
+                                           failure = ex
+                                       End Try
+                                   Else
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                           dialog.Close()
+                                       Next
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            open()
+        Finally
+            timer.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("step " & done, failure)
+        Assert.Equal(steps.Length, done)
+    End Sub
+
+End Class

@@ -1,0 +1,99 @@
+Imports System.IO
+Imports System.Reflection
+Imports Prog = SimpleDuplicateFinder.My.MyProject
+
+' The main window's start help, registration and close.
+<Collection("Program")>
+Public Class WindowTests
+
+    <Fact>
+    Public Sub StartHelpDontShowAgainBoxTurnsItsSettingOff()
+        TestHelpers.FreshStart()
+        Dim settings As DataRow = AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)
+        Assert.True(CBool(settings(MaskNames.Rhs)))
+        Dim main As New Frm_DupFinder()
+        ' Shown at start while the setting is on; closed with the box unchecked it stays on.
+        Drive(Sub()
+                  main.Show()
+                  Application.DoEvents()
+              End Sub,
+              Sub() Handler(Prog.Forms.Frm_StartHelp, "Btn_CloseStartHelp_Click"))
+        Assert.True(CBool(settings(MaskNames.Rhs)))
+        ' The help menu item opens it again; the box checked turns the setting off.
+        Drive(Sub() Handler(main, "OnHelpClick"),
+              Sub()
+                  Prog.Forms.Frm_StartHelp.DontShowCheckBox.Checked = True
+                  Handler(Prog.Forms.Frm_StartHelp, "Btn_CloseStartHelp_Click")
+              End Sub)
+        Assert.False(CBool(settings(MaskNames.Rhs)))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationWithAMadeUpLicenceWritesItAndStaysUnlicensed()
+        TestHelpers.FreshStart()
+        Using main As Frm_DupFinder = TestHelpers.ShowMainForm(), messages As Timer = TestHelpers.DismissMessageBoxes()
+            Drive(Sub() Handler(main, "ShowOptionsIfAllowed"),
+                  Sub()
+                      Assert.Equal(AppConstants._machineKey, Prog.Forms.Frm_Register.Txt_MachineKey.Text)
+                      Prog.Forms.Frm_Register.Txt_License.Text = "MADE-UP-LICENCE-TEXT"
+                      Handler(Prog.Forms.Frm_Register, "Btn_Register_Click")
+                  End Sub)
+        End Using
+        Assert.False(LicenseManager._isLicensed)
+        Assert.Equal("MADE-UP-LICENCE-TEXT", File.ReadAllText(LicenseManager._licenseFilePath))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowSavesTheSettingsWhileItsSettingIsOn()
+        TestHelpers.FreshStart()
+        Using messages As Timer = TestHelpers.DismissMessageBoxes()
+            For Each saving As Boolean In {False, True}
+                Dim main As Frm_DupFinder = TestHelpers.ShowMainForm()
+                AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = saving
+                main.MinSizeUpDown.Value = 7
+                File.Delete(AppHelpers.DataFilePath)
+                main.Close()
+                Assert.Equal(saving, File.Exists(AppHelpers.DataFilePath))
+            Next
+        End Using
+        ' The next start reads the value saved on close.
+        TestHelpers.StartApplication()
+        Assert.Equal(7, CInt(AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(ResourceStrings.DecodeString(-1519598180))))
+    End Sub
+
+    Private Shared Sub Handler(target As Object, name As String)
+        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {target, EventArgs.Empty})
+    End Sub
+
+    ' Runs open (which shows a modal dialog) while a timer runs the steps one a tick, then closes
+    ' whatever dialog is still open; a failed step is thrown here.
+    Private Shared Sub Drive(open As Action, ParamArray steps As Action())
+        Dim done As Integer = 0
+        Dim failure As Exception = Nothing
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   If done < steps.Length AndAlso failure Is Nothing Then
+                                       done += 1
+                                       Try
+                                           steps(done - 1)()
+                                       Catch ex As Exception
+                                           failure = ex
+                                       End Try
+                                   Else
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                           dialog.Close()
+                                       Next
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            open()
+        Finally
+            timer.Dispose()
+        End Try
+        If failure IsNot Nothing Then Throw New Exception("step " & done, failure)
+        Assert.Equal(steps.Length, done)
+    End Sub
+
+End Class
