@@ -22,7 +22,7 @@ Public Class ResultsPageTests
             Dim grid As DataGridView = form.GetExclusionGrid()
             grid.CurrentCell = grid.Rows(1).Cells(0)
             Assert.Equal("FTTTF", Marks())
-            Invoke(form, "OnSpaceToggleKey", grid, New KeyPressEventArgs(" "c))
+            CallPrivate(form, "OnSpaceToggleKey", grid, New KeyPressEventArgs(" "c))
             Assert.Equal("FFTTF", Marks())
             form.MenuItem2.PerformClick()
             Assert.Equal("FTTTF", Marks())
@@ -69,10 +69,6 @@ Public Class ResultsPageTests
         Return String.Concat(AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) If(CBool(r(ResourceStrings.DecodeString(-1519609726))), "T", "F")))
     End Function
 
-    Private Shared Sub Invoke(target As Object, name As String, ParamArray args As Object())
-        GetType(Frm_DupFinder).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
-    End Sub
-
     ' Files of 3, 3, 3, 5, 5 and 7 bytes put in FileTable as the scan's case 1 adds them (with dates
     ' of their own), then grouped in the scan worker as RunFileScan's size search does; the form's
     ' own completion shows them, and its Results button opens the results page.
@@ -99,12 +95,12 @@ Public Class ResultsPageTests
                                                form.vv_TotalFiles = AppHelpers.FileTable.Rows.Count
                                                form.vv_TotalScannedFiles = AppHelpers.FileTable.Rows.Count
                                                form.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607971))
-                                               AppHelpers.FileTable = GetType(Frm_DupFinder).GetMethod("FindDuplicateRows", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {AppHelpers.FileTable, True})
+                                               AppHelpers.FileTable = CallPrivate(form, "FindDuplicateRows", AppHelpers.FileTable, True)
                                            End Sub
         Dim done As Boolean = False
         AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
         form.GetRadioDuplicates().Checked = True
-        Invoke(form, "StartWorker", form.ScanWorker, False)
+        CallPrivate(form, "StartWorker", form.ScanWorker, False)
         Dim waited As Stopwatch = Stopwatch.StartNew()
         While Not done AndAlso waited.ElapsedMilliseconds < 20000
             Application.DoEvents()

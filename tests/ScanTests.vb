@@ -146,10 +146,6 @@ Public Class ScanTests
         Return CType(CallPrivate(form, "FindDuplicateRows", AppHelpers.FileTable, True), DataTable)
     End Function
 
-    Private Shared Function CallPrivate(form As Frm_DupFinder, name As String, ParamArray args As Object()) As Object
-        Return GetType(Frm_DupFinder).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, args)
-    End Function
-
     ' A new folder with the given files, all of one content.
     Private Shared Function NewFolder(ParamArray names As String()) As String
         Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "sdf-scan-" & Guid.NewGuid().ToString("N"))).FullName

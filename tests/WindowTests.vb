@@ -62,38 +62,4 @@ Public Class WindowTests
         Assert.Equal(7, CInt(AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(ResourceStrings.DecodeString(-1519598180))))
     End Sub
 
-    Private Shared Sub Handler(target As Object, name As String)
-        target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {target, EventArgs.Empty})
-    End Sub
-
-    ' Runs open (which shows a modal dialog) while a timer runs the steps one a tick, then closes
-    ' whatever dialog is still open; a failed step is thrown here.
-    Private Shared Sub Drive(open As Action, ParamArray steps As Action())
-        Dim done As Integer = 0
-        Dim failure As Exception = Nothing
-        Dim timer As New Timer With {.Interval = 300}
-        AddHandler timer.Tick, Sub()
-                                   If done < steps.Length AndAlso failure Is Nothing Then
-                                       done += 1
-                                       Try
-                                           steps(done - 1)()
-                                       Catch ex As Exception
-                                           failure = ex
-                                       End Try
-                                   Else
-                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
-                                           dialog.Close()
-                                       Next
-                                   End If
-                               End Sub
-        timer.Start()
-        Try
-            open()
-        Finally
-            timer.Dispose()
-        End Try
-        If failure IsNot Nothing Then Throw New Exception("step " & done, failure)
-        Assert.Equal(steps.Length, done)
-    End Sub
-
 End Class
