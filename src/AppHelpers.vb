@@ -152,6 +152,7 @@ Module AppHelpers
 
                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
 
+                    lo_path = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
                     System.IO.File.Create(lo_path).Close()
                 End Try
 
@@ -190,6 +191,7 @@ Module AppHelpers
                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
 
                     System.IO.File.Create(AppDataFolder + ResourceStrings.DecodeString(-1519584266)).Close()
+                    lo_path = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
                 End Try
 
             End If
@@ -611,11 +613,23 @@ Module AppHelpers
 
                 If def_value.Contains(pro_co_co_din.ColumnName) = False Then
 
+                    ' A setting that is no ProgSettings member (text, number, date) takes the
+                    ' default of its column.
+                    If Not System.Enum.IsDefined(GetType(AppConstants.ProgSettings), pro_co_co_din.ColumnName) Then
+                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(pro_co_co_din.ColumnName, pro_co_co_din.DataType)
+                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(pro_co_co_din.ColumnName) = pro_co_co_din.DefaultValue
+                        Continue For
+                    End If
+
                     sel_sett = System.Enum.Parse(GetType(AppConstants.ProgSettings), pro_co_co_din.ColumnName.ToString())
 
                     If sel_sett = 0 Then
 
                         st_fol_in_sel = False
+
+                    Else
+
+                        st_fol_in_sel = True
 
                     End If
 
@@ -1075,6 +1089,9 @@ Module AppHelpers
         With My.Computer.FileSystem
 
             If .GetFileInfo(file1).Length = .GetFileInfo(file2).Length Then
+
+                ' Equal lengths count as identical until a byte differs, so two empty files are.
+                result = True
 
                 Using fs1 As New FileStream(file1, FileMode.Open, FileAccess.Read)
 

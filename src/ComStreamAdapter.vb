@@ -36,9 +36,10 @@ Friend NotInheritable Class ComStreamAdapter
     End Sub
 
     Public Sub Read(ByVal pv() As Byte, ByVal cb As Integer, ByVal pcbRead As IntPtr) Implements IStream.Read
-        Dim bytesRead As Long = _stream.Read(pv, 0, cb)
+        Dim bytesRead As Integer = _stream.Read(pv, 0, cb)
+        ' The read count is a four-byte ULONG.
         If pcbRead <> IntPtr.Zero Then
-            Marshal.WriteInt64(pcbRead, bytesRead)
+            Marshal.WriteInt32(pcbRead, bytesRead)
         End If
     End Sub
 
@@ -76,8 +77,8 @@ Friend NotInheritable Class ComStreamAdapter
         _stream.Write(pv, 0, cb)
         If pcbWritten <> IntPtr.Zero Then
             ' Stream.Write either writes all cb bytes or throws, so cb is reported as the count
-            ' written.
-            Marshal.WriteInt64(pcbWritten, CLng(cb))
+            ' written, in the four-byte ULONG the caller passes.
+            Marshal.WriteInt32(pcbWritten, cb)
         End If
     End Sub
 End Class

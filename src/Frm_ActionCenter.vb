@@ -178,6 +178,9 @@ Public Class Frm_ActionCenter
             End If
 
             For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
+                ' A moved row is removed and the index steps back, so the loop ends early by the
+                ' count of rows moved.
+                If FileIdex > AppHelpers.FileTable.Rows.Count - 1 Then Exit For
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
 
@@ -191,7 +194,7 @@ Public Class Frm_ActionCenter
 
                 'check ignore system file
                 If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
-                    FileObject.Attributes = IO.FileAttributes.System Then
+                    (FileObject.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
                     Continue For
                 End If
 
@@ -223,6 +226,8 @@ Public Class Frm_ActionCenter
                     DisCount += 1
                     sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
                     AppHelpers.FileTable.Rows.RemoveAt(FileIdex)
+                    ' The next row has moved up into this index.
+                    FileIdex -= 1
                     FilesCount -= 1
                     If FilesCount <= 0 Then Exit For
                 Catch ex As Exception
@@ -233,7 +238,7 @@ Public Class Frm_ActionCenter
 
                 ' PcviousFile already holds this file's own source folder, so the pass runs on the
                 ' folder just moved out of.
-                If DeleteFolderOnProgress Then DeleteEmptyFolders(PcviousFile)
+                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
 
             Next
             'Remove non-duplicated
@@ -313,6 +318,9 @@ Public Class Frm_ActionCenter
 
             ActionProgressBar.Visible = True
             For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+                ' A moved row leaves the grid and the index steps back, so the loop ends early by
+                ' the count of rows moved.
+                If FileIdex > My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then Exit For
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
                 ' Percent of rows passed, e.g. row 50 of 200 gives 25. The last index keeps it
@@ -354,9 +362,10 @@ Public Class Frm_ActionCenter
                         IO.File.Move(ExistFile, NewBackupFileNamePath)
                         DisCount += 1
                         sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
-                        ' Uses the grid row index on FileTable, so the grid must list FileTable
-                        ' rows in the same order.
-                        AppHelpers.FileTable.Rows.RemoveAt(FileIdex)
+                        ' The grid row's own FileTable row is removed, whatever order the grid
+                        ' shows; the next grid row moves up into this index.
+                        AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).DataBoundItem, DataRowView).Row)
+                        FileIdex -= 1
                         FilesCount -= 1
                         If FilesCount <= 0 Then Exit For
                     Catch ex As Exception
@@ -366,7 +375,7 @@ Public Class Frm_ActionCenter
                     End Try
                 End If
 
-                If DeleteFolderOnProgress Then DeleteEmptyFolders(PcviousFile)
+                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
             Next
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()

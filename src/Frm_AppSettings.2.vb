@@ -36,9 +36,9 @@ Partial Public Class Frm_AppSettings
     End Sub
 
     Private Sub OnOkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Ok.Click
-        ' Saves only when the tracker reports a difference from the baseline taken at load. The
-        ' refresh flag is raised only after a real save.
-        If _settingsData.HasPendingChanges() Then
+        ' Saves only when the tracker reports a difference from the baseline taken at load, or
+        ' the fonts and colours were reset. The refresh flag is raised only after a real save.
+        If _settingsData.HasPendingChanges() OrElse UiChanged Then
             SaveSettingsToTable()
             My.Forms.Frm_DupFinder.PrRefreshUIsettings = True
             Me.Close()
@@ -310,7 +310,7 @@ Partial Public Class Frm_AppSettings
     ''' <summary>
     ''' Every value comes from row 0 of one table. The whole body sits in a single Try with an empty
     ''' Catch. A missing table, an empty table, a DBNull or a failed conversion stops loading at
-    ''' that column. Every control after it keeps its designer value, and no message is shown.
+    ''' that column. Every control after it keeps its designer value, and the error is shown.
     ''' </summary>
     Private Sub LoadSettingsFromTable()
 
@@ -455,7 +455,7 @@ Partial Public Class Frm_AppSettings
             Chk_MusicFileName.Enabled = Not RadioButton2.Checked
 
         Catch ex As Exception
-
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub

@@ -218,9 +218,9 @@ Partial Public Class Frm_AppSettings
     Private Sub OpenSettingsFile(sender As System.Object, e As System.EventArgs) Handles Btn_ReadAppLog.Click
 
         Dim LogFilepath As String = TextBox6.Text
-        If IO.File.Exists(LogFilepath) = False Then IO.File.Create(LogFilepath).Close()
 
         Try
+            If IO.File.Exists(LogFilepath) = False Then IO.File.Create(LogFilepath).Close()
 
             Dim NextProc As New Diagnostics.ProcessStartInfo
             With NextProc
@@ -232,8 +232,8 @@ Partial Public Class Frm_AppSettings
 
             Process.Start(NextProc)
         Catch ex As Exception
-            ' Only a failure to launch reaches this message. The shell error text is shown,
-            ' followed by the stored suffix.
+            ' A failure to create the file or to launch reaches this message. The error text is
+            ' shown, followed by the stored suffix.
             MsgBox(Err.Description & ResourceStrings.DecodeString(-1519608998), MsgBoxStyle.Information)
         End Try
     End Sub

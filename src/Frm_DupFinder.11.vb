@@ -421,6 +421,7 @@ Partial Public Class Frm_DupFinder
         If e.Index = ResultTabControl().SelectedIndex Then
             myFont = New Font(e.Font, FontStyle.Bold)
             myFillBrush = New Drawing2D.LinearGradientBrush(e.Bounds, System.Drawing.SystemColors.Control, SystemColors.Control, LinearGradientMode.BackwardDiagonal)
+            myFillBrush.Dispose()
             myFillBrush = New Drawing2D.LinearGradientBrush(e.Bounds, Color.LightYellow, Color.LightSeaGreen, LinearGradientMode.BackwardDiagonal)
             myTextbrush = System.Drawing.Brushes.Black
         Else
@@ -442,6 +443,12 @@ Partial Public Class Frm_DupFinder
         rect = New Drawing.Rectangle(rect.X, rect.Y + 4, rect.Width, rect.Height - 4)
         e.Graphics.DrawString(vString, myFont, _
                        myTextbrush, rect, sf)
+        ' The brushes, the bold font and the format made here are released; the shared black
+        ' brush and the tab's own font are not.
+        myFillBrush.Dispose()
+        If myFont IsNot e.Font Then myFont.Dispose()
+        If myTextbrush IsNot System.Drawing.Brushes.Black Then myTextbrush.Dispose()
+        sf.Dispose()
     End Sub
 
     Private Sub OnMinSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
@@ -559,7 +566,7 @@ Partial Public Class Frm_DupFinder
                 ' the handler.
                 Dim rowIndex As Integer = Me.GetExclusionGrid().CurrentRow.Index
 
-                If Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                If Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 RecalculateSelection()
             End If
 

@@ -95,8 +95,8 @@ Partial Public Class Frm_DupFinder
 
             End If
 
-            ' The text is appended to the existing menu text rather than replacing it.
-            MenuItem3.Text &= ResourceStrings.DecodeString(-1519586450) & FileLocation & ResourceStrings.DecodeString(-1519597871)
+            ' The designer's caption followed by the location, so a later call replaces it.
+            MenuItem3.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & FileLocation & ResourceStrings.DecodeString(-1519597871)
 
         Catch ex As Exception
 
@@ -106,11 +106,10 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem2.Click
 
         Try
-            Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
+            ' The FileTable row shown in the current grid row, whatever order the grid shows.
+            Dim SelectedPaneIndex As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
 
-            ' The grid's current row index is also used as the FileTable row index, so the two
-            ' must list rows in the same order. Rows whose flag is DBNull are left alone and
-            ' nothing is recalculated.
+            ' Rows whose flag is DBNull are left alone and nothing is recalculated.
             If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
                 AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = True
                 RecalculateSelection()
@@ -125,7 +124,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem7.Click
 
         Try
-            Dim SelectedPaneIndex As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim SelectedPaneIndex As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
 
             If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
                 AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = False
@@ -180,7 +179,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem13.Click
 
         Try
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
             Dim FileKey As String
             ' This reads a different column from the one MoveRowToSecondGroup and CopyRowToGroup
             ' use as their key.
@@ -202,7 +201,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem14.Click
 
         Try
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveEqualRows(FileKey)
@@ -219,7 +218,7 @@ Partial Public Class Frm_DupFinder
     Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem16.Click
 
         Try
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveContainingRows(FileKey)
@@ -382,7 +381,8 @@ Partial Public Class Frm_DupFinder
 
     Private Sub SelectCellOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DuplicateGrid.CellMouseDown
 
-        If m.Button = MouseButtons.Right Then
+        ' A header cell has the index -1 and is no cell to select.
+        If m.Button = MouseButtons.Right AndAlso m.RowIndex >= 0 AndAlso m.ColumnIndex >= 0 Then
             ' Setting the current cell on a right-click means the context menu handlers, which
             ' read CurrentRow, act on the row that was clicked.
             GetDuplicateGrid().CurrentCell = GetDuplicateGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
@@ -399,7 +399,7 @@ Partial Public Class Frm_DupFinder
 
                 Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
 
-                If Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                If Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
                     GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 End If
 
@@ -434,7 +434,7 @@ Partial Public Class Frm_DupFinder
 
     Private Sub SelectRowOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles FileGrid.CellMouseDown
 
-        If m.Button = MouseButtons.Right Then
+        If m.Button = MouseButtons.Right AndAlso m.RowIndex >= 0 AndAlso m.ColumnIndex >= 0 Then
             GetFileGrid().CurrentCell = GetFileGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
             GetFileGrid().Rows(m.RowIndex).Selected = True
             GetFileGrid().Focus()
@@ -449,7 +449,7 @@ Partial Public Class Frm_DupFinder
 
                 Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
 
-                If Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                If Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
                     GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 End If
 

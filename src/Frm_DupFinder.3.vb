@@ -31,9 +31,10 @@ Partial Public Class Frm_DupFinder
             ' base handler.
             If m.Msg = 132 Then
                 ' LParam holds the cursor's screen position: x in the low 16 bits and y in the
-                ' high 16 bits. It is converted to client coordinates below.
-                Dim xLParam As Integer = m.LParam.ToInt64 And 65535
-                Dim yLParam As Integer = (m.LParam.ToInt64 And 4294901760) >> 16
+                ' high 16 bits, each signed, as a monitor left of or above the primary one gives
+                ' negative values. It is converted to client coordinates below.
+                Dim xLParam As Integer = BitConverter.ToInt16(BitConverter.GetBytes(m.LParam.ToInt64), 0)
+                Dim yLParam As Integer = BitConverter.ToInt16(BitConverter.GetBytes(m.LParam.ToInt64), 2)
                 Dim PT As Point = Me.PointToClient(New Point(xLParam, yLParam))
                 Dim ClientSize As Size = Me.ClientSize
                 ' Corners are tested before edges, so a point in a corner square gives a diagonal
@@ -123,14 +124,14 @@ Partial Public Class Frm_DupFinder
 
     ''' <summary>
     ''' Fills resolution, aspect ratio and size for each row of FileTable. It runs on the worker
-    ''' passed in and reports progress through it. Any exception ends the loop, and the remaining
-    ''' rows keep their old values.
+    ''' passed in and reports progress through it. A row that fails keeps its old values, and the
+    ''' loop goes on with the next row.
     ''' </summary>
     Public Sub CalcResolutionAspectRatio(ByVal bgw As System.ComponentModel.BackgroundWorker)
         Dim txt As String
 
-        Try
-            For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
+        For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
+            Try
                 _CurDir = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))  '---  for UI only
                 ' Percent of rows done. For example, row index 2 of 4 gives 3 / 4 * 100 = 75.
                 Dim prg As Integer = CInt((i + 1) / AppHelpers.FileTable.Rows.Count * 100)
@@ -140,24 +141,25 @@ Partial Public Class Frm_DupFinder
                 Using str As Stream = File.Open(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677)), FileMode.Open, FileAccess.Read)
                     ' The image is read only inside the Using, while the stream it depends on is
                     ' still open.
-                    Dim img As Image = Image.FromStream(str, False, False)
+                    Using img As Image = Image.FromStream(str, False, False)
 
-                    '---  calculating the Aspect Ratio = w/h
-                    Dim commonDivisor As Integer = AppHelpers.Gcd(img.Width, img.Height)
+                        '---  calculating the Aspect Ratio = w/h
+                        Dim commonDivisor As Integer = AppHelpers.Gcd(img.Width, img.Height)
 
-                    ' Width and height are reduced by their greatest common divisor. For example,
-                    ' 1920x1080 has GCD 120, giving 16 and 9.
-                    txt = String.Format(ResourceStrings.DecodeString(-1519594329), img.Width / commonDivisor, img.Height / commonDivisor)
-                    '---
+                        ' Width and height are reduced by their greatest common divisor. For example,
+                        ' 1920x1080 has GCD 120, giving 16 and 9.
+                        txt = String.Format(ResourceStrings.DecodeString(-1519594329), img.Width / commonDivisor, img.Height / commonDivisor)
+                        '---
 
-                    AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607831)) = img.HorizontalResolution
-                    AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608296)) = CStr(txt)
-                    AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519594283)) = String.Format(ResourceStrings.DecodeString(-1519594299), img.Size.Width, img.Size.Height)
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607831)) = img.HorizontalResolution
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608296)) = CStr(txt)
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519594283)) = String.Format(ResourceStrings.DecodeString(-1519594299), img.Size.Width, img.Size.Height)
 
+                    End Using
                 End Using
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
 #Region "Mouse Functionality on Radiobuttons"
@@ -506,10 +508,10 @@ Partial Public Class Frm_DupFinder
                     Dim Prg As Integer = CInt((i + 1) / tempTable.Rows.Count * 100)
                     ScanWorker.ReportProgress(Prg)
 
-                    ' The filter is built by concatenating the value. If the value makes the
-                    ' expression invalid, Select throws and that value is skipped by the inner
-                    ' Catch.
-                    sSearch = ResourceStrings.DecodeString(-1519608003) & tempTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608063)).ToString & ResourceStrings.DecodeString(-1519607979)
+                    ' The filter is built by concatenating the value, with its single quotes
+                    ' doubled so that it stays a valid string literal. If the expression is still
+                    ' invalid, Select throws and that value is skipped by the inner Catch.
+                    sSearch = ResourceStrings.DecodeString(-1519608003) & tempTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608063)).ToString.Replace("'", "''") & ResourceStrings.DecodeString(-1519607979)
 
                     Try
                         Dim dRows As DataRow() = dt.Select(sSearch)
@@ -549,7 +551,6 @@ Partial Public Class Frm_DupFinder
 
                 Next
                 sw.Stop()
-                MsgBox(sw.ElapsedMilliseconds)
 
                 Return dtClone
             Catch ex As Exception

@@ -45,9 +45,9 @@ Partial Public Class Frm_DupFinder
                     If Not popdups(i) = Nothing Then
                         If Not popdups(i).ToString = "System.Collections.Generic.Dictionary`2+KeyCollection[System.String,System.Collections.Generic.List`1[System.String]]" Then
 
-                            ' A key containing an apostrophe makes Select throw, and the inner
-                            ' Catch then skips only that group.
-                            SrchCriterea = "[" + ResourceStrings.DecodeString(-1519608063) + "] = '" + popdups(i).ToString() + "'"
+                            ' Single quotes in the key are doubled so that it stays a valid string
+                            ' literal; a Select that still throws skips only that group.
+                            SrchCriterea = "[" + ResourceStrings.DecodeString(-1519608063) + "] = '" + popdups(i).ToString().Replace("'", "''") + "'"
                             Try
                                 Dim sr() As DataRow = dv.Select(SrchCriterea)
                                 If Not dv Is Nothing Then
@@ -111,9 +111,9 @@ Partial Public Class Frm_DupFinder
                 Return aRow(ResourceStrings.DecodeString(-1519609612))
             End If
         Catch canex As Exception
-            ' Every failing row returns this same text, so such rows compare as fully similar to
-            ' one another in the Dice check.
-            Return "Error getting Crc_32"
+            ' A failing row returns no text, which has no letter pairs, so the Dice check never
+            ' finds it similar to another row.
+            Return String.Empty
         End Try
     End Function
 
@@ -225,7 +225,9 @@ Partial Public Class Frm_DupFinder
 
                 Return dv
             Catch ex As Exception
-                Return dv
+                ' The failure is shown and the groups found so far are returned.
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                Return bsd.Copy
             End Try
         End Using
     End Function

@@ -30,9 +30,10 @@ Partial Public Class Frm_DupFinder
                 ' next group starts.
                 While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
                     ' When a date ties the current minimum, the later row takes the mark and the
-                    ' row held in vpeggv is unmarked.
+                    ' row held in vpeggv is unmarked. The group's first row, the minimum itself,
+                    ' starts unmarked, so the only row of a group stays unmarked.
                     If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) = vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = (vpeggv <> vpc)
                         If vpeggv <> vpc Then
                             AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
                         End If
@@ -82,7 +83,7 @@ Partial Public Class Frm_DupFinder
                 vpeggv = vpc
                 While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
                     If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) = vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = (vpeggv <> vpc)
                         If vpeggv <> vpc Then
                             AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
                         End If

@@ -32,8 +32,8 @@ Partial Public Class Frm_DupFinder
         End If
 
         ' vf_ScanType is a bit sum of four settings (1, 2, 4, 8). Exactly 8 means the fourth is
-        ' set and none of the first three, e.g. 1 + 2 = 3 runs but 8 alone stops here.
-        If vf_ScanType = 8 Then
+        ' set and none of the first three, e.g. 1 + 2 = 3 runs but 8 alone or none stops here.
+        If vf_ScanType = 8 OrElse vf_ScanType = 0 Then
             MsgBox(MessageText.Err & ResourceStrings.DecodeString(-1519608998) & MessageText.NoOptionsSelected, MsgBoxStyle.Critical)
             Exit Sub
         End If
@@ -400,13 +400,13 @@ Partial Public Class Frm_DupFinder
                 ' The list and its table are added to together.
                 If MainTabControl.SelectedIndex = 0 Then
                     If GetDropZone.Items.ContainsKey(FolderName) = False Then
-                        GetDropZone.Items.Add(FolderName)
+                        GetDropZone.Items.Add(FolderName, FolderName, -1)
                         AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(FolderName)
                     End If
                     Exit Sub
                 End If
                 If GetDropTarget.Items.ContainsKey(FolderName) = False Then
-                    GetDropTarget.Items.Add(FolderName)
+                    GetDropTarget.Items.Add(FolderName, FolderName, -1)
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(FolderName)
                 End If
             End If

@@ -124,7 +124,11 @@ Partial Public Class Frm_DupFinder
                             GetThumbnail().Image = bmp
 
                         Else
-                            GetThumbnail().Image = Bitmap.FromStream(fs)
+                            ' A copy, as the decoded image reads from its stream until it is
+                            ' released, and the stream closes below.
+                            Using img As Image = Bitmap.FromStream(fs)
+                                GetThumbnail().Image = New Bitmap(img)
+                            End Using
 
                         End If
                         fs.Close()
@@ -135,6 +139,7 @@ Partial Public Class Frm_DupFinder
                         fs.Dispose()
 
                     Catch ex As Exception
+                        If fs IsNot Nothing Then fs.Dispose()
                         ShowIconFallbackPreview()
                     End Try
                 Case AppConstants.PreviewKind.TextFile
@@ -287,13 +292,13 @@ Partial Public Class Frm_DupFinder
             For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows
                 ' Only the first column of each row is used as the item text.
                 If Not GetDropZone().Items.ContainsKey(dr(0).ToString) Then
-                    GetDropZone().Items.Add(dr(0).ToString)
+                    GetDropZone().Items.Add(dr(0).ToString, dr(0).ToString, -1)
                 End If
             Next
 
             For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows
                 If Not GetDropTarget().Items.ContainsKey(dr(0).ToString) Then
-                    GetDropTarget().Items.Add(dr(0).ToString)
+                    GetDropTarget().Items.Add(dr(0).ToString, dr(0).ToString, -1)
                 End If
             Next
 
@@ -351,7 +356,7 @@ Partial Public Class Frm_DupFinder
         Catch ex As Exception
         End Try
     End Sub
-    Private Function ParseExtensionFilters(ByVal ext1 As String, ByVal ExclList As String, ByVal chkinitialmode As String()) As Boolean
+    Private Function ParseExtensionFilters(ByVal ext1 As String, ByVal ExclList As String, ByRef chkinitialmode As String()) As Boolean
         Dim incl_final As String
 
         Try

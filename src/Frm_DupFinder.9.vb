@@ -197,9 +197,8 @@ Partial Public Class Frm_DupFinder
                                     ' If TagLib cannot read the file, the inner Catch skips it
                                     ' without adding a row, but _CurDir is still updated.
                                     tagFile = TagLib.File.Create(fls.FullName)
-                                    ' TimeSpan.Minutes is the minutes part only (0–59), and the
-                                    ' hours part is not shown.
-                                    mSize = String.Format(ResourceStrings.DecodeString(-1519594329), Format(tagFile.Properties.Duration.Minutes, ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
+                                    ' The whole minutes, hours included, then the seconds part.
+                                    mSize = String.Format(ResourceStrings.DecodeString(-1519594329), Format(Math.Floor(tagFile.Properties.Duration.TotalMinutes), ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
 
                                     AppHelpers.FileTable.Rows.Add(False, TotarWidth,
                                                     fls.Length,
@@ -293,9 +292,9 @@ Partial Public Class Frm_DupFinder
 
                 'for exc folders
                 For iR As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
-                    ' This is a case-insensitive prefix match, so an entry "C:\Data" also excludes
-                    ' "C:\Data2".
-                    If sFold.StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(iR).Item(0).ToString, True, AppHelpers.Culture) _
+                    ' This is a case-insensitive match of the entry or of a folder inside it, so an
+                    ' entry "C:\Data" excludes "C:\Data\Old" but not "C:\Data2".
+                    If (sFold & IO.Path.DirectorySeparatorChar).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(iR).Item(0).ToString.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar, True, AppHelpers.Culture) _
                     Then
                         SkipFolder = True
                         Exit For
@@ -534,7 +533,9 @@ Partial Public Class Frm_DupFinder
             AppHelpers.FileTable = TBLClone.Copy
 
         Catch ex As Exception
-
+            ' The failure is shown and the groups found so far take the place of the file table.
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+            AppHelpers.FileTable = TBLClone.Copy
         Finally
             TBLClone.Dispose()
         End Try
@@ -615,7 +616,9 @@ Partial Public Class Frm_DupFinder
             AppHelpers.FileTable = TBLClone.Copy()
 
         Catch ex As Exception
-
+            ' The failure is shown and the groups found so far take the place of the file table.
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+            AppHelpers.FileTable = TBLClone.Copy()
         Finally
             TBLClone.Dispose()
         End Try

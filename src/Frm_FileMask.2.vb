@@ -109,9 +109,8 @@ Partial Public Class Frm_FileMask
         ' Outside schema 1, only default rows marked as checked are listed.
         For Each Entry In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
             ' The name is padded to 20 characters so the extensions line up: "Images" gets 14
-            ' spaces. Names over 20 characters make the count negative, which Space rejects with
-            ' an exception.
-            Spc = 20 - Len(Entry(StrName))
+            ' spaces. Names of 20 characters or more get none.
+            Spc = Math.Max(20 - Len(Entry(StrName)), 0)
             StrAusgabe = Entry(StrName) & Space(Spc) & ", " & Entry(StrEndung)
             If Entry(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
                 LstFileMask.Items.Add(StrAusgabe, Entry(StrChkOk))
@@ -137,7 +136,7 @@ Partial Public Class Frm_FileMask
             ' state.
             If AppHelpers.SchemaVersion = 1 And AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Count > 0 Then
                 For Each Eintrag In AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows
-                    Dim int_razor As Integer = 20 - Len(Eintrag(StrName))
+                    Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                     Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
                     If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
@@ -148,7 +147,7 @@ Partial Public Class Frm_FileMask
                 ' user table in schema 0 takes precedence over the defaults.
                 If AppHelpers.SchemaVersion = 0 And AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Count > 0 Then
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows
-                        Dim int_razor As Integer = 20 - Len(Eintrag(StrName))
+                        Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                     Next
@@ -156,7 +155,7 @@ Partial Public Class Frm_FileMask
                     ' The fallback shows only checked default rows, except in schema 1, where this
                     ' table is empty anyway.
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
-                        Dim int_razor As Integer = 20 - Len(Eintrag(StrName))
+                        Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
                         If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
                             LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
@@ -225,10 +224,11 @@ Partial Public Class Frm_FileMask
                 StrName = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 2)
                 StrEndung = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 1)
                 BoolChkOk = LstFileMask.GetItemChecked(X)
-                ' The name comparison ignores case. Once set, boolClassicHit stays True for this
-                ' row and every later row.
+                ' The name comparison ignores case; only the classic entry's row is flagged.
                 If UCase(StrName) = UCase(Txt_ClassicMaskName) Then
                     boolClassicHit = True
+                Else
+                    boolClassicHit = False
                 End If
                 ' The argument order must match the table's column order: classic flag, checked,
                 ' name, extension.
@@ -257,9 +257,11 @@ Partial Public Class Frm_FileMask
                 BoolChkOk = LstFileMask.GetItemChecked(X)
                 If UCase(StrName) = UCase(Txt_ClassicMaskName) Then
                     boolClassicHit = True
+                Else
+                    boolClassicHit = False
                 End If
-                ' The argument order must match the table's column order. As above, the classic
-                ' flag stays True after the first match.
+                ' The argument order must match the table's column order. As above, only the
+                ' classic entry's row is flagged.
                 AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Add(boolClassicHit, BoolChkOk, StrName, StrEndung)
             Next
         Catch ex As Exception

@@ -36,8 +36,9 @@ Public Class Frm_RenameFiles
     End Sub
 
     Private Sub Btn_OK_Rename_Click(sender As Object, e As EventArgs) Handles Btn_OK_Rename.Click
-        ' Both fields empty leaves nothing to rename, so warn and keep the dialog open.
-        If (Txt_Prefix.TextLength) + (Txt_Suffix.TextLength) = 0 Then
+        ' Both fields empty, or spaces only, leaves nothing to rename, so warn and keep the dialog
+        ' open.
+        If Len(Trim(Txt_Prefix.Text)) + Len(Trim(Txt_Suffix.Text)) = 0 Then
             MsgBox(AtLeastOneRenameModifierMSg, vbExclamation)
 
         Else 'True Else All GOOD!

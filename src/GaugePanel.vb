@@ -43,9 +43,9 @@ Partial Public NotInheritable Class GaugePanel
         Return _value
     End Function
     Public Sub SetLevel(ByVal newValue As Single)
-        ' The check compares the raw input with the stored integer before clamping and rounding,
-        ' so SetLevel(50.4) after 50 raises ValueChanged even though 50 is kept.
-        Dim hasChanged As Boolean = _value <> newValue
+        ' The stored level is compared after clamping and rounding, so SetLevel(50.4) after 50
+        ' raises no ValueChanged.
+        Dim previousValue As Integer = _value
 
         ' The level is clamped to 0..100 and CInt rounds halves to even, so 50.5 stores 50 and
         ' 51.5 stores 52.
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class GaugePanel
             _value = CInt(newValue)
         End If
 
-        If hasChanged Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+        If _value <> previousValue Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
         ' The control repaints even when the value did not change.
         Invalidate()
     End Sub
@@ -225,6 +225,7 @@ Partial Public NotInheritable Class GaugePanel
         ' The pie is inset 12 px on every side. A client area under 24 px gives a zero or negative
         ' size.
         desenho.FillPie(prgb, 12.0F, 12.0F, Me.ClientRectangle.Width - 24, Me.ClientRectangle.Height - 24, 125.0F, _angle)
+        prgb.Dispose()
 
 
     End Sub
@@ -241,6 +242,7 @@ Partial Public NotInheritable Class GaugePanel
         Dim _offset As Integer = 80 + _tmrStyleTickCount
 
         desenho.FillPie(prgb, 12.0F, 12.0F, Me.ClientRectangle.Width - 24, Me.ClientRectangle.Height - 24, _offset, _angle)
+        prgb.Dispose()
 
 
     End Sub
@@ -267,7 +269,9 @@ Partial Public NotInheritable Class GaugePanel
         Dim x_inner As Single = (Me.Width / 2.0F - w_inner / 2.0F)
         Dim y_inner As Single = Me.Height / 2.0F - h_inner / 2.0F
         Dim bg_brush_color = _progressColor
-        desenho.FillEllipse(New SolidBrush(bg_brush_color), x_inner, y_inner, w_inner, h_inner)
+        Using bg_brush As New SolidBrush(bg_brush_color)
+            desenho.FillEllipse(bg_brush, x_inner, y_inner, w_inner, h_inner)
+        End Using
     End Sub
 
 
@@ -297,6 +301,7 @@ Partial Public NotInheritable Class GaugePanel
 
         End If
         desenho.DrawString(levelText, Me.Font, bg, New PointF(x, y))
+        bg.Dispose()
 
 
     End Sub

@@ -75,8 +75,8 @@ Public NotInheritable Class ImageHelper
         Dim destinationVal As Integer ' Destination value
         Dim diffVal As Integer       ' Difference value    
 
-        ' A destination shorter than source makes the index throw, and the catch then returns the
-        ' raw count so far instead of a percentage.
+        ' A destination shorter than source makes the index throw, and the catch then returns 100,
+        ' as different as the arrays can be.
         Try
             ' Compare each array and make sure they match
             For i As Integer = 0 To source.Length - 1
@@ -103,10 +103,10 @@ Public NotInheritable Class ImageHelper
 
             ' diffCount now holds a whole percentage of size * size, e.g. 40 differing bytes with
             ' size 16 gives 40 / 256 * 100 = 15.625, rounded to 16. With size 0 the division is
-            ' not finite, CInt throws and the raw count is returned.
+            ' not finite, CInt throws and 100 is returned.
             Return diffCount
         Catch excp As Exception
-            Return diffCount
+            Return 100
         End Try
     End Function
     ''' <summary>
@@ -185,35 +185,33 @@ Public NotInheritable Class ImageHelper
     Public Shared Sub UpdateImageInfo()
 
         ' The full-path column is read as the file path; the resolution, ratio and size columns
-        ' get the horizontal DPI, the reduced ratio and the WxH size. The first row that fails ends the whole update silently
-        ' and leaves later rows unchanged.
-        Try
-
-            ' Find the resolution of each and add it.
-            For row As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
-
-                ' Open the image to get the info
-                Dim fStream As Stream = File.Open(CStr(AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519609677))), FileMode.Open, FileAccess.Read)
+        ' get the horizontal DPI, the reduced ratio and the WxH size. A row that fails keeps its
+        ' values, and the update goes on with the next row.
+        ' Find the resolution of each and add it.
+        For row As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
+            Try
 
                 ' Open the image to get the info
-                Dim imgStream As Image = Image.FromStream(fStream, False, False)
+                Using fStream As Stream = File.Open(CStr(AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519609677))), FileMode.Open, FileAccess.Read), _
+                    imgStream As Image = Image.FromStream(fStream, False, False)
 
-                ' Get the gcd
-                Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
+                    ' Get the gcd
+                    Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
 
-                ' Get the resolution
-                Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
+                    ' Get the resolution
+                    Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
 
-                ' Update the resolution in the table.
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
-                ' The ratio divides both sides by the Gcd result, e.g. 1920x1080 with 120 gives
-                ' "16:9".
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
-            Next
+                    ' Update the resolution in the table.
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
+                    ' The ratio divides both sides by the Gcd result, e.g. 1920x1080 with 120 gives
+                    ' "16:9".
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                End Using
 
-        Catch excp As Exception
-        End Try
+            Catch excp As Exception
+            End Try
+        Next
 
     End Sub
 
@@ -230,56 +228,57 @@ Public NotInheritable Class ImageHelper
         ' Besides the fingerprint, this fills columns 5, 6 and 9 of the given FileTable row, like
         ' UpdateImageInfo does.
         Try
-            ' Open the file
-            Dim imageStream As Stream = System.IO.File.Open(fileName, FileMode.Open, FileAccess.Read)
+            ' Open the file and image; Using closes both even when reading fails.
+            Using imageStream As Stream = System.IO.File.Open(fileName, FileMode.Open, FileAccess.Read), _
+                imgStream As Image = Image.FromStream(imageStream, False, False)
 
-            ' Open the image to get the info
-            Dim imgStream As Image = Image.FromStream(imageStream, False, False)
+                ' Get the gcd
+                Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
 
-            ' Get the gcd
-            Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
+                ' Get the resolution
+                Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
 
-            ' Get the resolution
-            Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
+                ' Update the resolution in the table.
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
 
-            ' Update the resolution in the table.
-            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
-            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
-            AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                ' Open a byte array
+                Dim pixelArray(size * size - 1) As Byte
 
-            ' Open a byte array
-            Dim pixelArray(size * size - 1) As Byte
+                ' Resize the image; the thumbnail and its greyscale copy are released after the loop.
+                Using thumbnail As Image = imgStream.GetThumbnailImage(size, size, New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero), _
+                    imgNew As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
 
-            ' Resize the image
-            Dim imgNew As Bitmap = CType(ToGrayscale(imgStream.GetThumbnailImage(size, size, New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero)), Bitmap)
+                    ' Reset index value
+                    Dim index As Integer = 0
 
-            ' Reset index value
-            Dim index As Integer = 0
+                    ' Loop through the bitmap
+                    For x As Integer = 0 To size - 1
+                        ' GetPixel takes (column, row), so with x as the row the array fills row by row at
+                        ' index x * size + y. The thumbnail is always size x size whatever the aspect
+                        ' ratio, so every fingerprint has size * size bytes.
+                        For y As Integer = 0 To size - 1
 
-            ' Loop through the bitmap
-            For x As Integer = 0 To size - 1
-                ' GetPixel takes (column, row), so with x as the row the array fills row by row at
-                ' index x * size + y. The thumbnail is always size x size whatever the aspect
-                ' ratio, so every fingerprint has size * size bytes.
-                For y As Integer = 0 To size - 1
+                            ' Add each pixel to an array
+                            Dim val As Integer = imgNew.GetPixel(y, x).R
+                            ' After the gray matrix R, G and B are equal, so R alone carries the
+                            ' brightness.
+                            pixelArray(index) = CByte(val)
 
-                    ' Add each pixel to an array
-                    Dim val As Integer = imgNew.GetPixel(y, x).R
-                    ' After the gray matrix R, G and B are equal, so R alone carries the
-                    ' brightness.
-                    pixelArray(index) = CByte(val)
+                            ' Increment index
+                            index = index + 1
+                        Next
+                    Next
+                End Using
 
-                    ' Increment index
-                    index = index + 1
-                Next
-            Next
+                ' Dispose of the streams
+                imageStream.Dispose()
+                imgStream.Dispose()
 
-            ' Dispose of the streams
-            imageStream.Dispose()
-            imgStream.Dispose()
-
-            ' Return the array
-            Return pixelArray
+                ' Return the array
+                Return pixelArray
+            End Using
 
         Catch excp As Exception
             ' Any failure gives AppHelpers.EmptyBytes rather than an exception; table columns
@@ -320,25 +319,27 @@ Public NotInheritable Class ImageHelper
                 ' Open a byte array
                 Dim pixelArray(size * size - 1) As Byte
 
-                ' Resize the image
-                Dim imgNew As Bitmap = CType(ToGrayscale(imgStream.GetThumbnailImage(size, size, _
-                New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero)), Bitmap)
+                ' Resize the image; the thumbnail and its greyscale copy are released after the loop.
+                Using thumbnail As Image = imgStream.GetThumbnailImage(size, size, _
+                New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero), _
+                    imgNew As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
 
-                ' Reset index value
-                Dim index As Integer = 0
+                    ' Reset index value
+                    Dim index As Integer = 0
 
-                ' Loop through the bitmap
-                For x As Integer = 0 To size - 1
-                    For y As Integer = 0 To size - 1
+                    ' Loop through the bitmap
+                    For x As Integer = 0 To size - 1
+                        For y As Integer = 0 To size - 1
 
-                        ' Add each pixel to an array
-                        Dim val As Integer = imgNew.GetPixel(y, x).R
-                        pixelArray(index) = CByte(val)
+                            ' Add each pixel to an array
+                            Dim val As Integer = imgNew.GetPixel(y, x).R
+                            pixelArray(index) = CByte(val)
 
-                        ' Increment index
-                        index = index + 1
+                            ' Increment index
+                            index = index + 1
+                        Next
                     Next
-                Next
+                End Using
 
                 ' Dispose of the streams
                 imageStream.Dispose()
@@ -376,8 +377,9 @@ Public NotInheritable Class ImageHelper
         g.DrawImage(image, New Rectangle(0, 0, image.Width, image.Height), 0, 0, image.Width, image.Height, _
                     GraphicsUnit.Pixel, ia)
 
-        ' Dispose of the object no longer needed.
+        ' Dispose of the objects no longer needed.
         g.Dispose()
+        ia.Dispose()
 
         ' Return the greyscale bitmap
         Return bm

@@ -47,7 +47,8 @@ Module Localization
     ''' <param name="defaultValue">The default value.</param>
     ''' <returns>The searched for text.</returns>
     Public Function GetString(ByVal index As Integer, ByVal defaultValue As String) As String
-        Return GetString(index)
+        ' A key missing from the current UI culture and its fallbacks gives the default value.
+        Return If(GetString(index), defaultValue)
     End Function
 
     ''' <summary>

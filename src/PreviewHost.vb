@@ -49,9 +49,9 @@ Public Module PreviewHost
                     If TypeOf _previewObject Is IInitializeWithFile Then
                         DirectCast(_previewObject, IInitializeWithFile).Initialize(fileName, 0UI)
                     ElseIf TypeOf _previewObject Is IInitializeWithStream AndAlso File.Exists(fileName) Then
-                        ' File.Open with only FileMode.Open asks for read-write access with no
-                        ' sharing; the stream stays open until ReleasePreview closes it.
-                        _previewStream = File.Open(fileName, FileMode.Open)
+                        ' The file is opened for reading only, sharing it with programs that hold it
+                        ' open; the stream stays open until ReleasePreview closes it.
+                        _previewStream = File.Open(fileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                         Dim adapter As New ComStreamAdapter(_previewStream)
                         DirectCast(_previewObject, IInitializeWithStream).Initialize(adapter, 0UI)
                     End If

@@ -28,7 +28,8 @@ Public NotInheritable Class RoundedPanel
     Public Sub BorderColor(ByVal value As Color)
         _borderColor = value
         ' A pen keeps the colour it was created with, so a new pen is needed for the new colour to
-        ' be drawn.
+        ' be drawn; the old one is released.
+        BorderPen.Dispose()
         BorderPen = New Pen(_borderColor, BorderSize)
         Me.Invalidate()
     End Sub
@@ -140,8 +141,12 @@ Public NotInheritable Class RoundedPanel
         sh.AddLine(0, Me.Height - BottomLeftRadius(), 0, BottomLeftRadius())
         sh.CloseFigure()
 
-        ' Painting and mouse input are clipped to the inside of the path.
+        ' Painting and mouse input are clipped to the inside of the path. The previous region and
+        ' the path are released.
+        Dim oldRegion As Region = Me.Region
         Me.Region = New Region(sh)
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        sh.Dispose()
 
     End Sub
 
@@ -151,7 +156,7 @@ Public NotInheritable Class RoundedPanel
         'Top Left
         gr.DrawArc(BorderPen, New Rectangle(0, 0, CornerRadius(), CornerRadius()), 180, 90)
         'Top Right
-        gr.DrawArc(BorderPen, New Rectangle(Me.Width - CornerRadius() - 1, -1, CornerRadius(), CornerRadius()), 270, 90)
+        gr.DrawArc(BorderPen, New Rectangle(Me.Width - CornerRadius() - 1, 0, CornerRadius(), CornerRadius()), 270, 90)
         'Bottom Right
         gr.DrawArc(BorderPen, New Rectangle(Me.Width - CornerRadius() - 1, Me.Height - CornerRadius() - 1, CornerRadius(), CornerRadius()), 0, 90)
         'Bottom Left

@@ -11,6 +11,10 @@ Partial Module ShellIcons
     ByVal uFlags As SHGFIFlags _
     ) As IntPtr
 
+    Private Declare Auto Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
+
+    Private Declare Auto Function DeleteObject Lib "gdi32" (ByVal hObject As IntPtr) As Boolean
+
     ''' <summary>
     ''' With PreserveSig off, a failing HRESULT is thrown as an exception, which GetThumbnail turns
     ''' into Nothing.
@@ -45,20 +49,23 @@ Partial Module ShellIcons
             ' The size flags are added, not combined with Or, so they must not share bits with the
             ' flags already set or the sum carries into other bits.
             flags = CType((flags + FileSizes), SHGFIFlags)
+            ' 128 is FILE_ATTRIBUTE_NORMAL: the name is taken as an ordinary file.
             SHGetFileInfo(FullFileName, _
-            251, _
+            128, _
             fileinfo, _
             cbfileinfo, _
             flags)
 
             fileIcon = System.Drawing.Icon.FromHandle(fileinfo.IconHandle)
             ' The key is the system icon index, so files sharing an icon add it to the list only
-            ' once.
+            ' once. The list keeps its own copy, so the shell's icon handle is destroyed.
             If il.Images.ContainsKey(CStr(fileinfo.IconIndex)) Then
 
+                DestroyIcon(fileinfo.IconHandle)
                 Return CStr(fileinfo.IconIndex)
             Else
                 il.Images.Add(CStr(fileinfo.IconIndex), fileIcon)
+                DestroyIcon(fileinfo.IconHandle)
                 Return CStr(fileinfo.IconIndex)
             End If
 
@@ -89,6 +96,8 @@ Partial Module ShellIcons
 
             '### Create an Image from the returned HBITMAP (img)
             Dim bmp As Bitmap = Bitmap.FromHbitmap(img)
+            ' FromHbitmap copies the pixels, so the shell's bitmap handle is deleted.
+            DeleteObject(img)
             ' Every pure black pixel becomes transparent, including black in the picture itself.
             bmp.MakeTransparent(Color.Black)
             Return bmp

@@ -219,7 +219,12 @@ Partial Public NotInheritable Class GradientBorderPanel
 
             Dim fillGradientBrush As New Drawing2D.LinearGradientBrush(RectangleBorder, _StartColor, _EndColor, _Orientation)
             e.Graphics.FillPath(fillGradientBrush, borderPath)
-            e.Graphics.DrawPath(New Pen(Color.FromArgb(180, _BorderColor), _BorderWidth), borderPath)
+            Using borderPen As New Pen(Color.FromArgb(180, _BorderColor), _BorderWidth)
+                e.Graphics.DrawPath(borderPen, borderPath)
+            End Using
+            fillGradientBrush.Dispose()
+            fillPath.Dispose()
+            borderPath.Dispose()
         End If
     End Sub
 End Class

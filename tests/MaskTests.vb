@@ -46,6 +46,16 @@ Public Class MaskTests
         main.Close()
     End Sub
 
+    ' A mask whose name is longer than the list's padding is listed when the dialog opens.
+    <Fact>
+    Public Sub ExcludeDialogListsAMaskWithALongName()
+        Dim main As Frm_DupFinder = MainWindow()
+        AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Rows.Add(False, True, "A mask with a long name", "*.log")
+        Drive(Sub() Handler(main, "ShowEntryEditDialog"),
+              Sub() Assert.Equal("A mask with a long name, *.log", Masks().LstFileMask.Items(Masks().LstFileMask.Items.Count - 1)))
+        main.Close()
+    End Sub
+
     <Fact>
     Public Sub RestoreBringsBackTheDefaultRows()
         Dim main As Frm_DupFinder = MainWindow()

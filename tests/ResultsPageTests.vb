@@ -33,6 +33,32 @@ Public Class ResultsPageTests
 
     ' Each keeps the newest file of each group unmarked: MenuItem33 by creation, MenuItem36 by
     ' modification date (the dates of ShowScanResults order the two differently).
+    ' Sorted by size, the grid's first row shows another FileTable row than the first.
+    <Fact>
+    Public Sub RowMenusMarkTheRowShownInASortedGrid()
+        Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
+            Dim grid As DataGridView = form.GetExclusionGrid()
+            grid.Sort(grid.Columns(ResourceStrings.DecodeString(-1519607971)), ComponentModel.ListSortDirection.Descending)
+            Try
+                grid.CurrentCell = grid.Rows(0).Cells(0)
+                form.MenuItem2.PerformClick()
+                Assert.True(CBool(CType(grid.Rows(0).DataBoundItem, DataRowView)(ResourceStrings.DecodeString(-1519609726))))
+                Assert.Equal("F"c, Marks()(0))
+            Finally
+                AppHelpers.FileTable.DefaultView.Sort = String.Empty ' the next test makes the table's columns anew
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RightClickOnAColumnHeaderSelectsNoRow()
+        Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
+            Dim header As New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+            CallPrivate(form, "SelectCellOnRightClick", form.GetDuplicateGrid(), header)
+            CallPrivate(form, "SelectRowOnRightClick", form.GetFileGrid(), header)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub KeepByDateMenusLeaveTheNewestOfEachGroupUnmarked()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()

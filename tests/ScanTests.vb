@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.ComponentModel
 Imports System.IO
 Imports System.Threading
@@ -36,6 +37,38 @@ Public Class ScanTests
         If f.CalcCrc() Then e.Cancel = True
         f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
         AppHelpers.FileTable = FindDuplicateRows(f)
+    End Sub
+
+    ' RunFileScan's name search (FindDuplicateRows on the name without extension), names with a quote.
+    <Fact>
+    Public Sub NameScanGroupsNamesWithAQuote()
+        Using form As Frm_DupFinder = RunScan(NewFolder("it's.txt", "it's.doc", "other.txt"), False, Sub(f, e)
+                                                                                                        f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607922))
+                                                                                                        AppHelpers.FileTable = FindDuplicateRows(f)
+                                                                                                    End Sub)
+            Assert.Equal({"it's.doc it's.txt"}, Groups())
+        End Using
+    End Sub
+
+    ' The window's scan start hands the listing the include masks less the excluded ones.
+    <Fact>
+    Public Sub ScanStartLeavesTheExcludedMasksOut()
+        TestHelpers.FreshStart()
+        Using boxes As Windows.Forms.Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = TestHelpers.ShowMainForm()
+            Dim done As Boolean = False
+            AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
+            form.GetDropZone().Items.Add(NewFolder("a.txt"))
+            form.ExcludeTextBox.Text = "*.txt;*.doc"
+            form.SearchTextBox.Text = "*.doc"
+            GetType(Frm_DupFinder).GetMethod("RunFileScan", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
+            Dim deadline As Date = Date.Now.AddSeconds(30)
+            Do While form.ScanWorker.IsBusy AndAlso Not done AndAlso Date.Now < deadline
+                Application.DoEvents()
+                Thread.Sleep(10)
+            Loop
+            Assert.Contains(AppHelpers.FileSizeNames, Function(n) n.ToUpper().Contains("TXT"))
+            Assert.DoesNotContain(AppHelpers.FileSizeNames, Function(n) n.ToUpper().Contains("DOC"))
+        End Using
     End Sub
 
     <Fact>
@@ -78,6 +111,18 @@ Public Class ScanTests
             Assert.Equal({"dark1.png dark2.png"}, Groups())
             ' The signature step leaves the file name column as it was.
             Assert.All(AppHelpers.FileTable.AsEnumerable(), Sub(r) Assert.Equal(Path.GetFileName(CStr(r(ResourceStrings.DecodeString(-1519609677)))), r(ResourceStrings.DecodeString(-1519609612))))
+        End Using
+    End Sub
+
+    ' RunImageScan's resolution step goes on past a file that is no image.
+    <Fact>
+    Public Sub ResolutionStepGoesOnPastAFileThatIsNoImage()
+        Dim folder As String = NewFolder("a.png")
+        Using picture As New Bitmap(40, 20)
+            picture.Save(Path.Combine(folder, "b.png"), Imaging.ImageFormat.Png)
+        End Using
+        Using form As Frm_DupFinder = RunScan(folder, False, Sub(f, e) f.CalcResolutionAspectRatio(f.ScanWorker))
+            Assert.Equal({String.Empty, "96"}, AppHelpers.FileTable.AsEnumerable().Select(Function(r) CStr(r(ResourceStrings.DecodeString(-1519607831)))))
         End Using
     End Sub
 

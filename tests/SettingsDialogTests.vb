@@ -104,6 +104,28 @@ Public Class SettingsDialogTests
     End Sub
 
     <Fact>
+    Public Sub OkSavesTheResetFontsAndColours()
+        TestHelpers.FreshStart()
+        Settings()(ResourceStrings.DecodeString(-1519612847)) = Color.Red.ToArgb()
+        Using dialog As Frm_AppSettings = OpenDialog()
+            Assert.Equal(Color.Red.ToArgb(), dialog.Button10.BackColor.ToArgb())
+            Run(dialog, "ResetUiDefaults")
+            Run(dialog, "OnOkClicked")
+        End Using
+        Assert.Equal(AppHelpers.NormalBackColor.ToArgb(), CInt(Settings()(ResourceStrings.DecodeString(-1519612847))))
+    End Sub
+
+    ' With no log path the open button shows the error in a message box.
+    <Fact>
+    Public Sub OpeningTheLogWithNoPathShowsTheError()
+        TestHelpers.FreshStart()
+        Using dialog As Frm_AppSettings = OpenDialog(), boxes As Timer = TestHelpers.DismissMessageBoxes()
+            dialog.TextBox6.Text = String.Empty
+            Run(dialog, "OpenSettingsFile")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClearingTheProtectedFoldersEmptiesTheirTableOnOk()
         TestHelpers.FreshStart()
         Folders().Rows.Clear()

@@ -28,6 +28,13 @@ Public Class StartTests
             Assert.True(form.Visible)
             Assert.Equal(1, AppHelpers.PageSize)
             Assert.Equal(0, form.GetExclusionGrid().Rows.Count)
+            ' The stored folders, read again as the load does (the runner's own arguments clear the
+            ' list at load): a folder stored twice is listed once.
+            For Each stored As String In {Path.GetTempPath(), Path.GetTempPath()}
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(stored)
+            Next
+            CallPrivate(form, "LoadSettingsIntoControls")
+            Assert.Equal(1, form.GetDropZone().Items.Count)
         End Using
     End Sub
 
