@@ -103,11 +103,16 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
+    ' The index in FileTable of the row shown in the grid's current row, whatever order the grid
+    ' shows.
+    Private Function CurrentFileTableIndex() As Integer
+        Return AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+    End Function
+
     Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem2.Click
 
         Try
-            ' The FileTable row shown in the current grid row, whatever order the grid shows.
-            Dim SelectedPaneIndex As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+            Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
 
             ' Rows whose flag is DBNull are left alone and nothing is recalculated.
             If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
@@ -124,7 +129,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem7.Click
 
         Try
-            Dim SelectedPaneIndex As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+            Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
 
             If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
                 AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = False
@@ -179,7 +184,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem13.Click
 
         Try
-            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+            Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String
             ' This reads a different column from the one MoveRowToSecondGroup and CopyRowToGroup
             ' use as their key.
@@ -201,7 +206,7 @@ Partial Public Class Frm_DupFinder
     Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem14.Click
 
         Try
-            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+            Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveEqualRows(FileKey)
@@ -218,7 +223,7 @@ Partial Public Class Frm_DupFinder
     Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem16.Click
 
         Try
-            Dim CurrentItem As Integer = AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+            Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveContainingRows(FileKey)
