@@ -1,82 +1,108 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-<Global.System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Naming", "CA1726")> _
 Partial Class Frm_FileMask
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
+    'Form-Objekt überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
-        End If
-        MyBase.Dispose(disposing)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
+    'Wird vom Windows Form-Designer benötigt.
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_FileMask))
-        Me.Lb_FileMask = New System.Windows.Forms.ListBox
-        Me.Btn_Add = New System.Windows.Forms.Button
-        Me.Btn_Remove = New System.Windows.Forms.Button
-        Me.Btn_Move = New System.Windows.Forms.Button
-        Me.Btn_OK = New System.Windows.Forms.Button
+        Me.LstFileMask = New System.Windows.Forms.CheckedListBox()
+        Me.BtnAddMask = New System.Windows.Forms.Button()
+        Me.BtnEditMask = New System.Windows.Forms.Button()
+        Me.BtnDeleteMask = New System.Windows.Forms.Button()
+        Me.BtnRestoreDefaultMasks = New System.Windows.Forms.Button()
+        Me.BtnOkMask = New System.Windows.Forms.Button()
+        Me.ButtonPanel = New GradientBorderPanel()
+        Me.ButtonPanel.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Lb_FileMask
+        'LstFileMask
         '
-        resources.ApplyResources(Me.Lb_FileMask, "Lb_FileMask")
-        Me.Lb_FileMask.FormattingEnabled = True
-        Me.Lb_FileMask.Name = "Lb_FileMask"
+        resources.ApplyResources(Me.LstFileMask, "Lst_FileMask")
+        Me.LstFileMask.FormattingEnabled = True
+        Me.LstFileMask.Name = "Lst_FileMask"
         '
-        'Btn_Add
+        'BtnAddMask
         '
-        resources.ApplyResources(Me.Btn_Add, "Btn_Add")
-        Me.Btn_Add.Name = "Btn_Add"
-        Me.Btn_Add.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.BtnAddMask, "Btn_AddMask")
+        Me.BtnAddMask.Name = "Btn_AddMask"
+        Me.BtnAddMask.UseVisualStyleBackColor = True
         '
-        'Btn_Remove
+        'BtnEditMask
         '
-        resources.ApplyResources(Me.Btn_Remove, "Btn_Remove")
-        Me.Btn_Remove.Name = "Btn_Remove"
-        Me.Btn_Remove.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.BtnEditMask, "Btn_EditMask")
+        Me.BtnEditMask.Name = "Btn_EditMask"
+        Me.BtnEditMask.UseVisualStyleBackColor = True
         '
-        'Btn_Move
+        'BtnDeleteMask
         '
-        resources.ApplyResources(Me.Btn_Move, "Btn_Move")
-        Me.Btn_Move.Name = "Btn_Move"
-        Me.Btn_Move.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.BtnDeleteMask, "Btn_DeleteMask")
+        Me.BtnDeleteMask.Name = "Btn_DeleteMask"
+        Me.BtnDeleteMask.UseVisualStyleBackColor = True
         '
-        'Btn_OK
+        'BtnRestoreDefaultMasks
         '
-        resources.ApplyResources(Me.Btn_OK, "Btn_OK")
-        Me.Btn_OK.Name = "Btn_OK"
-        Me.Btn_OK.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.BtnRestoreDefaultMasks, "Btn_RestoreDefaultMasks")
+        Me.BtnRestoreDefaultMasks.Name = "Btn_RestoreDefaultMasks"
+        Me.BtnRestoreDefaultMasks.UseVisualStyleBackColor = True
+        '
+        'BtnOkMask
+        '
+        resources.ApplyResources(Me.BtnOkMask, "Btn_OkMask")
+        Me.BtnOkMask.Name = "Btn_OkMask"
+        Me.BtnOkMask.UseVisualStyleBackColor = True
+        '
+        'ButtonPanel
+        '
+        Me.ButtonPanel.BackColor = System.Drawing.Color.Gray
+        Me.ButtonPanel.Controls.Add(Me.LstFileMask)
+        Me.ButtonPanel.Controls.Add(Me.BtnAddMask)
+        Me.ButtonPanel.Controls.Add(Me.BtnEditMask)
+        Me.ButtonPanel.Controls.Add(Me.BtnDeleteMask)
+        Me.ButtonPanel.Controls.Add(Me.BtnRestoreDefaultMasks)
+        Me.ButtonPanel.Controls.Add(Me.BtnOkMask)
+        resources.ApplyResources(Me.ButtonPanel, "CustomPanel1")
+        Me.ButtonPanel.ColorHeader = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ButtonPanel.ColorHeaderBackground = System.Drawing.Color.WhiteSmoke
+        Me.ButtonPanel.HeaderBackgroundImage = Nothing
+        Me.ButtonPanel.ImageLocation1 = New System.Drawing.Point(4, 4)
+        Me.ButtonPanel.Name = "CustomPanel1"
+        Me.ButtonPanel.StyleHeaderBackground = 1
+        Me.ButtonPanel.StyleSubHeader = 0
         '
         'Frm_FileMask
         '
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.Btn_OK)
-        Me.Controls.Add(Me.Btn_Move)
-        Me.Controls.Add(Me.Btn_Remove)
-        Me.Controls.Add(Me.Btn_Add)
-        Me.Controls.Add(Me.Lb_FileMask)
-        Me.MaximizeBox = False
-        Me.MinimizeBox = False
+        Me.ControlBox = False
+        Me.Controls.Add(Me.ButtonPanel)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "Frm_FileMask"
-        Me.ShowInTaskbar = False
+        Me.ButtonPanel.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
-    Public WithEvents Lb_FileMask As System.Windows.Forms.ListBox
-    Public WithEvents Btn_Add As System.Windows.Forms.Button
-    Public WithEvents Btn_Remove As System.Windows.Forms.Button
-    Public WithEvents Btn_Move As System.Windows.Forms.Button
-    Public WithEvents Btn_OK As System.Windows.Forms.Button
+    Friend WithEvents LstFileMask As System.Windows.Forms.CheckedListBox
+    Friend WithEvents BtnAddMask As System.Windows.Forms.Button
+    Friend WithEvents BtnEditMask As System.Windows.Forms.Button
+    Friend WithEvents BtnDeleteMask As System.Windows.Forms.Button
+    Friend WithEvents BtnRestoreDefaultMasks As System.Windows.Forms.Button
+    Friend WithEvents BtnOkMask As System.Windows.Forms.Button
+    Friend WithEvents ButtonPanel As GradientBorderPanel
 End Class
