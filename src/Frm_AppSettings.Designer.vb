@@ -17,35 +17,35 @@ Partial Public Class Frm_AppSettings
         Me.Tab_ScanType = New System.Windows.Forms.TabPage()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.Chk_DoNotScanRecycleBin = New System.Windows.Forms.CheckBox()
+        Me.Chk_SkipTmpFiles = New System.Windows.Forms.CheckBox()
+        Me.Chk_SkipZeroFiles = New System.Windows.Forms.CheckBox()
+        Me.Chk_SkipSystemFiles = New System.Windows.Forms.CheckBox()
+        Me.Chk_SkipHiddenFiles = New System.Windows.Forms.CheckBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.CheckBox12 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox14 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox16 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox13 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
+        Me.Chk_AutoUpdateCheck = New System.Windows.Forms.CheckBox()
+        Me.Chk_MaximizeWindow = New System.Windows.Forms.CheckBox()
+        Me.Chk_MinimizeWhileScanning = New System.Windows.Forms.CheckBox()
+        Me.Chk_SaveUserSetting = New System.Windows.Forms.CheckBox()
+        Me.Chk_LoadUserSettings = New System.Windows.Forms.CheckBox()
+        Me.Chk_StartHelp = New System.Windows.Forms.CheckBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
-        Me.CheckBox17 = New System.Windows.Forms.CheckBox()
+        Me.Chk_AppLog = New System.Windows.Forms.CheckBox()
         Me.TextBox6 = New System.Windows.Forms.TextBox()
         Me.Btn_ChooseAppLog = New System.Windows.Forms.Button()
         Me.Btn_ReadAppLog = New System.Windows.Forms.Button()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ProtectSystemFolders = New System.Windows.Forms.CheckBox()
         Me.CheckBox8 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ColorProccessedFiles = New System.Windows.Forms.CheckBox()
+        Me.Chk_DeleteToRecycleBin = New System.Windows.Forms.CheckBox()
+        Me.Chk_MaintainFoldersStructur = New System.Windows.Forms.CheckBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.Txt_BackupFolder = New System.Windows.Forms.TextBox()
         Me.Btn_Browes = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Txt_Prefix = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
@@ -54,42 +54,42 @@ Partial Public Class Frm_AppSettings
         Me.Btn_Clear = New System.Windows.Forms.Button()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.lbl_RowFont = New System.Windows.Forms.Label()
-        Me.Label7 = New System.Windows.Forms.Label()
+        Me.lbl_RowFontSample = New System.Windows.Forms.Label()
         Me.Btn_Font1 = New System.Windows.Forms.Button()
         Me.lbl_SelectedRowFont = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.lbl_SelectedRowFontSample = New System.Windows.Forms.Label()
+        Me.Btn_Font2 = New System.Windows.Forms.Button()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button10 = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Button11 = New System.Windows.Forms.Button()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Btn_Color2 = New System.Windows.Forms.Button()
+        Me.Dgv_SampleRows = New System.Windows.Forms.DataGridView()
         Me.GroupBox11 = New System.Windows.Forms.GroupBox()
         Me.Rb_AllFilesScan = New System.Windows.Forms.RadioButton()
         Me.Rb_AudioFiles = New System.Windows.Forms.RadioButton()
         Me.Rb_ImageFiles = New System.Windows.Forms.RadioButton()
-        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Grp_AllFiles = New System.Windows.Forms.GroupBox()
         Me.CheckBox22 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox20 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox23 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox21 = New System.Windows.Forms.CheckBox()
+        Me.Chk_DupCRC = New System.Windows.Forms.CheckBox()
+        Me.Chk_DupSimilar_FileName = New System.Windows.Forms.CheckBox()
+        Me.Chk_DupExtention = New System.Windows.Forms.CheckBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Num_Similar_FilesR = New System.Windows.Forms.NumericUpDown()
-        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
-        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.Grp_Audio = New System.Windows.Forms.GroupBox()
+        Me.Rb_Music_Data = New System.Windows.Forms.RadioButton()
+        Me.Rb_Tags_Properties = New System.Windows.Forms.RadioButton()
         Me.Chk_ByAlbum = New System.Windows.Forms.CheckBox()
-        Me.CheckBox28 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ByTitle = New System.Windows.Forms.CheckBox()
         Me.Chk_ByArtist = New System.Windows.Forms.CheckBox()
         Me.Chk_MusicFileName = New System.Windows.Forms.CheckBox()
         Me.GroupBox9 = New System.Windows.Forms.GroupBox()
-        Me.CheckBox27 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ImageSimilarity = New System.Windows.Forms.CheckBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
-        Me.CheckBox26 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox25 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox24 = New System.Windows.Forms.CheckBox()
+        Me.Chk_SameAspectRatio = New System.Windows.Forms.CheckBox()
+        Me.Chk_SameResolution = New System.Windows.Forms.CheckBox()
+        Me.Chk_ImageSameName = New System.Windows.Forms.CheckBox()
         Me.Selected = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Grp = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.FileName = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -108,10 +108,10 @@ Partial Public Class Frm_AppSettings
         Me.GroupBox6.SuspendLayout()
         Me.GroupBox7.SuspendLayout()
         Me.GroupBox11.SuspendLayout()
-        Me.GroupBox8.SuspendLayout()
-        Me.GroupBox10.SuspendLayout()
+        Me.Grp_AllFiles.SuspendLayout()
+        Me.Grp_Audio.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_SampleRows, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -172,7 +172,7 @@ Partial Public Class Frm_AppSettings
         Me.Tb_FilesAction.Controls.Add(Me.GroupBox3)
         Me.Tb_FilesAction.Controls.Add(Me.GroupBox4)
         Me.Tb_FilesAction.Controls.Add(Me.Label4)
-        Me.Tb_FilesAction.Controls.Add(Me.TextBox5)
+        Me.Tb_FilesAction.Controls.Add(Me.Txt_Prefix)
         Me.Tb_FilesAction.Controls.Add(Me.Label5)
         Me.Tb_FilesAction.Controls.Add(Me.TextBox4)
         Me.Tb_FilesAction.Name = ResourceStrings.DecodeString(-1519614509)
@@ -193,7 +193,7 @@ Partial Public Class Frm_AppSettings
         '
         Me.Tab_UIsettings.Controls.Add(Me.GroupBox6)
         Me.Tab_UIsettings.Controls.Add(Me.GroupBox7)
-        Me.Tab_UIsettings.Controls.Add(Me.DataGridView1)
+        Me.Tab_UIsettings.Controls.Add(Me.Dgv_SampleRows)
         Me.Tab_UIsettings.Name = ResourceStrings.DecodeString(-1519613560)
         Me.Tab_UIsettings.Padding = New System.Windows.Forms.Padding(3)
         Me.Tab_UIsettings.Text = "Appearance"
@@ -201,8 +201,8 @@ Partial Public Class Frm_AppSettings
         'Tab_ScanType
         '
         Me.Tab_ScanType.Controls.Add(Me.GroupBox11)
-        Me.Tab_ScanType.Controls.Add(Me.GroupBox8)
-        Me.Tab_ScanType.Controls.Add(Me.GroupBox10)
+        Me.Tab_ScanType.Controls.Add(Me.Grp_AllFiles)
+        Me.Tab_ScanType.Controls.Add(Me.Grp_Audio)
         Me.Tab_ScanType.Controls.Add(Me.GroupBox9)
         Me.Tab_ScanType.Name = ResourceStrings.DecodeString(-1519615602)
         Me.Tab_ScanType.Padding = New System.Windows.Forms.Padding(3)
@@ -211,11 +211,11 @@ Partial Public Class Frm_AppSettings
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.CheckBox1)
-        Me.GroupBox1.Controls.Add(Me.CheckBox2)
-        Me.GroupBox1.Controls.Add(Me.CheckBox3)
-        Me.GroupBox1.Controls.Add(Me.CheckBox5)
-        Me.GroupBox1.Controls.Add(Me.CheckBox6)
-        Me.GroupBox1.Controls.Add(Me.CheckBox7)
+        Me.GroupBox1.Controls.Add(Me.Chk_DoNotScanRecycleBin)
+        Me.GroupBox1.Controls.Add(Me.Chk_SkipTmpFiles)
+        Me.GroupBox1.Controls.Add(Me.Chk_SkipZeroFiles)
+        Me.GroupBox1.Controls.Add(Me.Chk_SkipSystemFiles)
+        Me.GroupBox1.Controls.Add(Me.Chk_SkipHiddenFiles)
         Me.GroupBox1.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(252, 190)
@@ -228,50 +228,50 @@ Partial Public Class Frm_AppSettings
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Text = "Scan subfolders"
         '
-        'CheckBox2
+        'Chk_DoNotScanRecycleBin
         '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(12, 48)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Text = "Do not scan the recycle bin"
+        Me.Chk_DoNotScanRecycleBin.AutoSize = True
+        Me.Chk_DoNotScanRecycleBin.Location = New System.Drawing.Point(12, 48)
+        Me.Chk_DoNotScanRecycleBin.Name = "Chk_DoNotScanRecycleBin"
+        Me.Chk_DoNotScanRecycleBin.Text = "Do not scan the recycle bin"
         '
-        'CheckBox3
+        'Chk_SkipTmpFiles
         '
-        Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Location = New System.Drawing.Point(12, 74)
-        Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Text = "Skip temporary files"
+        Me.Chk_SkipTmpFiles.AutoSize = True
+        Me.Chk_SkipTmpFiles.Location = New System.Drawing.Point(12, 74)
+        Me.Chk_SkipTmpFiles.Name = "Chk_SkipTmpFiles"
+        Me.Chk_SkipTmpFiles.Text = "Skip temporary files"
         '
-        'CheckBox5
+        'Chk_SkipZeroFiles
         '
-        Me.CheckBox5.AutoSize = True
-        Me.CheckBox5.Location = New System.Drawing.Point(12, 100)
-        Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Text = "Skip empty files"
+        Me.Chk_SkipZeroFiles.AutoSize = True
+        Me.Chk_SkipZeroFiles.Location = New System.Drawing.Point(12, 100)
+        Me.Chk_SkipZeroFiles.Name = "Chk_SkipZeroFiles"
+        Me.Chk_SkipZeroFiles.Text = "Skip empty files"
         '
-        'CheckBox6
+        'Chk_SkipSystemFiles
         '
-        Me.CheckBox6.AutoSize = True
-        Me.CheckBox6.Location = New System.Drawing.Point(12, 126)
-        Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Text = "Skip system files"
+        Me.Chk_SkipSystemFiles.AutoSize = True
+        Me.Chk_SkipSystemFiles.Location = New System.Drawing.Point(12, 126)
+        Me.Chk_SkipSystemFiles.Name = "Chk_SkipSystemFiles"
+        Me.Chk_SkipSystemFiles.Text = "Skip system files"
         '
-        'CheckBox7
+        'Chk_SkipHiddenFiles
         '
-        Me.CheckBox7.AutoSize = True
-        Me.CheckBox7.Location = New System.Drawing.Point(12, 152)
-        Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Text = "Skip hidden files"
+        Me.Chk_SkipHiddenFiles.AutoSize = True
+        Me.Chk_SkipHiddenFiles.Location = New System.Drawing.Point(12, 152)
+        Me.Chk_SkipHiddenFiles.Name = "Chk_SkipHiddenFiles"
+        Me.Chk_SkipHiddenFiles.Text = "Skip hidden files"
         '
         'GroupBox2
         '
         Me.GroupBox2.Controls.Add(Me.CheckBox12)
-        Me.GroupBox2.Controls.Add(Me.CheckBox18)
-        Me.GroupBox2.Controls.Add(Me.CheckBox14)
-        Me.GroupBox2.Controls.Add(Me.CheckBox16)
-        Me.GroupBox2.Controls.Add(Me.CheckBox15)
-        Me.GroupBox2.Controls.Add(Me.CheckBox13)
-        Me.GroupBox2.Controls.Add(Me.CheckBox19)
+        Me.GroupBox2.Controls.Add(Me.Chk_AutoUpdateCheck)
+        Me.GroupBox2.Controls.Add(Me.Chk_MaximizeWindow)
+        Me.GroupBox2.Controls.Add(Me.Chk_MinimizeWhileScanning)
+        Me.GroupBox2.Controls.Add(Me.Chk_SaveUserSetting)
+        Me.GroupBox2.Controls.Add(Me.Chk_LoadUserSettings)
+        Me.GroupBox2.Controls.Add(Me.Chk_StartHelp)
         Me.GroupBox2.Location = New System.Drawing.Point(264, 6)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(266, 212)
@@ -284,51 +284,51 @@ Partial Public Class Frm_AppSettings
         Me.CheckBox12.Name = "CheckBox12"
         Me.CheckBox12.Text = "Confirm on exit"
         '
-        'CheckBox18
+        'Chk_AutoUpdateCheck
         '
-        Me.CheckBox18.AutoSize = True
-        Me.CheckBox18.Location = New System.Drawing.Point(12, 48)
-        Me.CheckBox18.Name = "CheckBox18"
-        Me.CheckBox18.Text = "Check for updates at start"
+        Me.Chk_AutoUpdateCheck.AutoSize = True
+        Me.Chk_AutoUpdateCheck.Location = New System.Drawing.Point(12, 48)
+        Me.Chk_AutoUpdateCheck.Name = "Chk_AutoUpdateCheck"
+        Me.Chk_AutoUpdateCheck.Text = "Check for updates at start"
         '
-        'CheckBox14
+        'Chk_MaximizeWindow
         '
-        Me.CheckBox14.AutoSize = True
-        Me.CheckBox14.Location = New System.Drawing.Point(12, 74)
-        Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Text = "Maximize the window at start"
+        Me.Chk_MaximizeWindow.AutoSize = True
+        Me.Chk_MaximizeWindow.Location = New System.Drawing.Point(12, 74)
+        Me.Chk_MaximizeWindow.Name = "Chk_MaximizeWindow"
+        Me.Chk_MaximizeWindow.Text = "Maximize the window at start"
         '
-        'CheckBox16
+        'Chk_MinimizeWhileScanning
         '
-        Me.CheckBox16.AutoSize = True
-        Me.CheckBox16.Location = New System.Drawing.Point(12, 100)
-        Me.CheckBox16.Name = "CheckBox16"
-        Me.CheckBox16.Text = "Minimize the window while scanning"
+        Me.Chk_MinimizeWhileScanning.AutoSize = True
+        Me.Chk_MinimizeWhileScanning.Location = New System.Drawing.Point(12, 100)
+        Me.Chk_MinimizeWhileScanning.Name = "Chk_MinimizeWhileScanning"
+        Me.Chk_MinimizeWhileScanning.Text = "Minimize the window while scanning"
         '
-        'CheckBox15
+        'Chk_SaveUserSetting
         '
-        Me.CheckBox15.AutoSize = True
-        Me.CheckBox15.Location = New System.Drawing.Point(12, 126)
-        Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Text = "Save the user settings on exit"
+        Me.Chk_SaveUserSetting.AutoSize = True
+        Me.Chk_SaveUserSetting.Location = New System.Drawing.Point(12, 126)
+        Me.Chk_SaveUserSetting.Name = "Chk_SaveUserSetting"
+        Me.Chk_SaveUserSetting.Text = "Save the user settings on exit"
         '
-        'CheckBox13
+        'Chk_LoadUserSettings
         '
-        Me.CheckBox13.AutoSize = True
-        Me.CheckBox13.Location = New System.Drawing.Point(12, 152)
-        Me.CheckBox13.Name = "CheckBox13"
-        Me.CheckBox13.Text = "Load the user settings at start"
+        Me.Chk_LoadUserSettings.AutoSize = True
+        Me.Chk_LoadUserSettings.Location = New System.Drawing.Point(12, 152)
+        Me.Chk_LoadUserSettings.Name = "Chk_LoadUserSettings"
+        Me.Chk_LoadUserSettings.Text = "Load the user settings at start"
         '
-        'CheckBox19
+        'Chk_StartHelp
         '
-        Me.CheckBox19.AutoSize = True
-        Me.CheckBox19.Location = New System.Drawing.Point(12, 178)
-        Me.CheckBox19.Name = "CheckBox19"
-        Me.CheckBox19.Text = "Show the short help at start"
+        Me.Chk_StartHelp.AutoSize = True
+        Me.Chk_StartHelp.Location = New System.Drawing.Point(12, 178)
+        Me.Chk_StartHelp.Name = "Chk_StartHelp"
+        Me.Chk_StartHelp.Text = "Show the short help at start"
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.Add(Me.CheckBox17)
+        Me.GroupBox5.Controls.Add(Me.Chk_AppLog)
         Me.GroupBox5.Controls.Add(Me.TextBox6)
         Me.GroupBox5.Controls.Add(Me.Btn_ChooseAppLog)
         Me.GroupBox5.Controls.Add(Me.Btn_ReadAppLog)
@@ -337,12 +337,12 @@ Partial Public Class Frm_AppSettings
         Me.GroupBox5.Size = New System.Drawing.Size(524, 82)
         Me.GroupBox5.Text = "Log file"
         '
-        'CheckBox17
+        'Chk_AppLog
         '
-        Me.CheckBox17.AutoSize = True
-        Me.CheckBox17.Location = New System.Drawing.Point(12, 22)
-        Me.CheckBox17.Name = "CheckBox17"
-        Me.CheckBox17.Text = "Write a log file"
+        Me.Chk_AppLog.AutoSize = True
+        Me.Chk_AppLog.Location = New System.Drawing.Point(12, 22)
+        Me.Chk_AppLog.Name = "Chk_AppLog"
+        Me.Chk_AppLog.Text = "Write a log file"
         '
         'TextBox6
         '
@@ -368,22 +368,22 @@ Partial Public Class Frm_AppSettings
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.CheckBox4)
+        Me.GroupBox3.Controls.Add(Me.Chk_ProtectSystemFolders)
         Me.GroupBox3.Controls.Add(Me.CheckBox8)
-        Me.GroupBox3.Controls.Add(Me.CheckBox9)
-        Me.GroupBox3.Controls.Add(Me.CheckBox10)
-        Me.GroupBox3.Controls.Add(Me.CheckBox11)
+        Me.GroupBox3.Controls.Add(Me.Chk_ColorProccessedFiles)
+        Me.GroupBox3.Controls.Add(Me.Chk_DeleteToRecycleBin)
+        Me.GroupBox3.Controls.Add(Me.Chk_MaintainFoldersStructur)
         Me.GroupBox3.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(524, 160)
         Me.GroupBox3.Text = "Delete, move and copy"
         '
-        'CheckBox4
+        'Chk_ProtectSystemFolders
         '
-        Me.CheckBox4.AutoSize = True
-        Me.CheckBox4.Location = New System.Drawing.Point(12, 22)
-        Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Text = "Protect system folders and files"
+        Me.Chk_ProtectSystemFolders.AutoSize = True
+        Me.Chk_ProtectSystemFolders.Location = New System.Drawing.Point(12, 22)
+        Me.Chk_ProtectSystemFolders.Name = "Chk_ProtectSystemFolders"
+        Me.Chk_ProtectSystemFolders.Text = "Protect system folders and files"
         '
         'CheckBox8
         '
@@ -392,41 +392,41 @@ Partial Public Class Frm_AppSettings
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Text = "Delete empty folders"
         '
-        'CheckBox9
+        'Chk_ColorProccessedFiles
         '
-        Me.CheckBox9.AutoSize = True
-        Me.CheckBox9.Location = New System.Drawing.Point(12, 74)
-        Me.CheckBox9.Name = "CheckBox9"
-        Me.CheckBox9.Text = "Mark processed files in another colour"
+        Me.Chk_ColorProccessedFiles.AutoSize = True
+        Me.Chk_ColorProccessedFiles.Location = New System.Drawing.Point(12, 74)
+        Me.Chk_ColorProccessedFiles.Name = "Chk_ColorProccessedFiles"
+        Me.Chk_ColorProccessedFiles.Text = "Mark processed files in another colour"
         '
-        'CheckBox10
+        'Chk_DeleteToRecycleBin
         '
-        Me.CheckBox10.AutoSize = True
-        Me.CheckBox10.Location = New System.Drawing.Point(12, 100)
-        Me.CheckBox10.Name = "CheckBox10"
-        Me.CheckBox10.Text = "Delete files to the recycle bin"
+        Me.Chk_DeleteToRecycleBin.AutoSize = True
+        Me.Chk_DeleteToRecycleBin.Location = New System.Drawing.Point(12, 100)
+        Me.Chk_DeleteToRecycleBin.Name = "Chk_DeleteToRecycleBin"
+        Me.Chk_DeleteToRecycleBin.Text = "Delete files to the recycle bin"
         '
-        'CheckBox11
+        'Chk_MaintainFoldersStructur
         '
-        Me.CheckBox11.AutoSize = True
-        Me.CheckBox11.Location = New System.Drawing.Point(12, 126)
-        Me.CheckBox11.Name = "CheckBox11"
-        Me.CheckBox11.Text = "Keep the folder structure when moving or copying"
+        Me.Chk_MaintainFoldersStructur.AutoSize = True
+        Me.Chk_MaintainFoldersStructur.Location = New System.Drawing.Point(12, 126)
+        Me.Chk_MaintainFoldersStructur.Name = "Chk_MaintainFoldersStructur"
+        Me.Chk_MaintainFoldersStructur.Text = "Keep the folder structure when moving or copying"
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.TextBox3)
+        Me.GroupBox4.Controls.Add(Me.Txt_BackupFolder)
         Me.GroupBox4.Controls.Add(Me.Btn_Browes)
         Me.GroupBox4.Location = New System.Drawing.Point(6, 174)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(524, 58)
         Me.GroupBox4.Text = "Backup folder"
         '
-        'TextBox3
+        'Txt_BackupFolder
         '
-        Me.TextBox3.Location = New System.Drawing.Point(12, 24)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(440, 20)
+        Me.Txt_BackupFolder.Location = New System.Drawing.Point(12, 24)
+        Me.Txt_BackupFolder.Name = "Txt_BackupFolder"
+        Me.Txt_BackupFolder.Size = New System.Drawing.Size(440, 20)
         '
         'Btn_Browes
         '
@@ -443,11 +443,11 @@ Partial Public Class Frm_AppSettings
         Me.Label4.Name = "Label4"
         Me.Label4.Text = "Rename prefix:"
         '
-        'TextBox5
+        'Txt_Prefix
         '
-        Me.TextBox5.Location = New System.Drawing.Point(110, 245)
-        Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(160, 20)
+        Me.Txt_Prefix.Location = New System.Drawing.Point(110, 245)
+        Me.Txt_Prefix.Name = "Txt_Prefix"
+        Me.Txt_Prefix.Size = New System.Drawing.Size(160, 20)
         '
         'Label5
         '
@@ -495,11 +495,11 @@ Partial Public Class Frm_AppSettings
         'GroupBox6
         '
         Me.GroupBox6.Controls.Add(Me.lbl_RowFont)
-        Me.GroupBox6.Controls.Add(Me.Label7)
+        Me.GroupBox6.Controls.Add(Me.lbl_RowFontSample)
         Me.GroupBox6.Controls.Add(Me.Btn_Font1)
         Me.GroupBox6.Controls.Add(Me.lbl_SelectedRowFont)
-        Me.GroupBox6.Controls.Add(Me.Label6)
-        Me.GroupBox6.Controls.Add(Me.Button1)
+        Me.GroupBox6.Controls.Add(Me.lbl_SelectedRowFontSample)
+        Me.GroupBox6.Controls.Add(Me.Btn_Font2)
         Me.GroupBox6.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(300, 110)
@@ -512,12 +512,12 @@ Partial Public Class Frm_AppSettings
         Me.lbl_RowFont.Name = "lbl_RowFont"
         Me.lbl_RowFont.Text = "Row:"
         '
-        'Label7
+        'lbl_RowFontSample
         '
-        Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(100, 26)
-        Me.Label7.Name = "Label7"
-        Me.Label7.Text = "Sample"
+        Me.lbl_RowFontSample.AutoSize = True
+        Me.lbl_RowFontSample.Location = New System.Drawing.Point(100, 26)
+        Me.lbl_RowFontSample.Name = "lbl_RowFontSample"
+        Me.lbl_RowFontSample.Text = "Sample"
         '
         'Btn_Font1
         '
@@ -534,27 +534,27 @@ Partial Public Class Frm_AppSettings
         Me.lbl_SelectedRowFont.Name = "lbl_SelectedRowFont"
         Me.lbl_SelectedRowFont.Text = "Marked row:"
         '
-        'Label6
+        'lbl_SelectedRowFontSample
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(100, 66)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Text = "Sample"
+        Me.lbl_SelectedRowFontSample.AutoSize = True
+        Me.lbl_SelectedRowFontSample.Location = New System.Drawing.Point(100, 66)
+        Me.lbl_SelectedRowFontSample.Name = "lbl_SelectedRowFontSample"
+        Me.lbl_SelectedRowFontSample.Text = "Sample"
         '
-        'Button1
+        'Btn_Font2
         '
-        Me.Button1.Location = New System.Drawing.Point(210, 61)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(80, 23)
-        Me.Button1.Text = "Font..."
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Btn_Font2.Location = New System.Drawing.Point(210, 61)
+        Me.Btn_Font2.Name = "Btn_Font2"
+        Me.Btn_Font2.Size = New System.Drawing.Size(80, 23)
+        Me.Btn_Font2.Text = "Font..."
+        Me.Btn_Font2.UseVisualStyleBackColor = True
         '
         'GroupBox7
         '
         Me.GroupBox7.Controls.Add(Me.Label1)
         Me.GroupBox7.Controls.Add(Me.Button10)
         Me.GroupBox7.Controls.Add(Me.Label3)
-        Me.GroupBox7.Controls.Add(Me.Button11)
+        Me.GroupBox7.Controls.Add(Me.Btn_Color2)
         Me.GroupBox7.Location = New System.Drawing.Point(312, 6)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(218, 110)
@@ -581,23 +581,23 @@ Partial Public Class Frm_AppSettings
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "Second colour:"
         '
-        'Button11
+        'Btn_Color2
         '
-        Me.Button11.Location = New System.Drawing.Point(130, 61)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(70, 23)
-        Me.Button11.UseVisualStyleBackColor = True
+        Me.Btn_Color2.Location = New System.Drawing.Point(130, 61)
+        Me.Btn_Color2.Name = "Btn_Color2"
+        Me.Btn_Color2.Size = New System.Drawing.Size(70, 23)
+        Me.Btn_Color2.UseVisualStyleBackColor = True
         '
-        'DataGridView1
+        'Dgv_SampleRows
         '
-        Me.DataGridView1.Location = New System.Drawing.Point(6, 124)
-        Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(524, 226)
-        Me.DataGridView1.AllowUserToAddRows = False
-        Me.DataGridView1.AllowUserToDeleteRows = False
-        Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Selected, Me.Grp, Me.FileName, Me.FileSize})
+        Me.Dgv_SampleRows.Location = New System.Drawing.Point(6, 124)
+        Me.Dgv_SampleRows.Name = "Dgv_SampleRows"
+        Me.Dgv_SampleRows.Size = New System.Drawing.Size(524, 226)
+        Me.Dgv_SampleRows.AllowUserToAddRows = False
+        Me.Dgv_SampleRows.AllowUserToDeleteRows = False
+        Me.Dgv_SampleRows.RowHeadersVisible = False
+        Me.Dgv_SampleRows.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Dgv_SampleRows.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Selected, Me.Grp, Me.FileName, Me.FileSize})
         '
         'GroupBox11
         '
@@ -630,18 +630,18 @@ Partial Public Class Frm_AppSettings
         Me.Rb_ImageFiles.Name = "Rb_ImageFiles"
         Me.Rb_ImageFiles.Text = "Image files"
         '
-        'GroupBox8
+        'Grp_AllFiles
         '
-        Me.GroupBox8.Controls.Add(Me.CheckBox22)
-        Me.GroupBox8.Controls.Add(Me.CheckBox20)
-        Me.GroupBox8.Controls.Add(Me.CheckBox23)
-        Me.GroupBox8.Controls.Add(Me.CheckBox21)
-        Me.GroupBox8.Controls.Add(Me.Label8)
-        Me.GroupBox8.Controls.Add(Me.Num_Similar_FilesR)
-        Me.GroupBox8.Location = New System.Drawing.Point(6, 62)
-        Me.GroupBox8.Name = "GroupBox8"
-        Me.GroupBox8.Size = New System.Drawing.Size(252, 166)
-        Me.GroupBox8.Text = "All files: compare"
+        Me.Grp_AllFiles.Controls.Add(Me.CheckBox22)
+        Me.Grp_AllFiles.Controls.Add(Me.Chk_DupCRC)
+        Me.Grp_AllFiles.Controls.Add(Me.Chk_DupSimilar_FileName)
+        Me.Grp_AllFiles.Controls.Add(Me.Chk_DupExtention)
+        Me.Grp_AllFiles.Controls.Add(Me.Label8)
+        Me.Grp_AllFiles.Controls.Add(Me.Num_Similar_FilesR)
+        Me.Grp_AllFiles.Location = New System.Drawing.Point(6, 62)
+        Me.Grp_AllFiles.Name = "Grp_AllFiles"
+        Me.Grp_AllFiles.Size = New System.Drawing.Size(252, 166)
+        Me.Grp_AllFiles.Text = "All files: compare"
         '
         'CheckBox22
         '
@@ -650,26 +650,26 @@ Partial Public Class Frm_AppSettings
         Me.CheckBox22.Name = "CheckBox22"
         Me.CheckBox22.Text = "File size"
         '
-        'CheckBox20
+        'Chk_DupCRC
         '
-        Me.CheckBox20.AutoSize = True
-        Me.CheckBox20.Location = New System.Drawing.Point(12, 46)
-        Me.CheckBox20.Name = "CheckBox20"
-        Me.CheckBox20.Text = "Content (checksum)"
+        Me.Chk_DupCRC.AutoSize = True
+        Me.Chk_DupCRC.Location = New System.Drawing.Point(12, 46)
+        Me.Chk_DupCRC.Name = "Chk_DupCRC"
+        Me.Chk_DupCRC.Text = "Content (checksum)"
         '
-        'CheckBox23
+        'Chk_DupSimilar_FileName
         '
-        Me.CheckBox23.AutoSize = True
-        Me.CheckBox23.Location = New System.Drawing.Point(12, 72)
-        Me.CheckBox23.Name = "CheckBox23"
-        Me.CheckBox23.Text = "File name"
+        Me.Chk_DupSimilar_FileName.AutoSize = True
+        Me.Chk_DupSimilar_FileName.Location = New System.Drawing.Point(12, 72)
+        Me.Chk_DupSimilar_FileName.Name = "Chk_DupSimilar_FileName"
+        Me.Chk_DupSimilar_FileName.Text = "File name"
         '
-        'CheckBox21
+        'Chk_DupExtention
         '
-        Me.CheckBox21.AutoSize = True
-        Me.CheckBox21.Location = New System.Drawing.Point(12, 98)
-        Me.CheckBox21.Name = "CheckBox21"
-        Me.CheckBox21.Text = "Extension"
+        Me.Chk_DupExtention.AutoSize = True
+        Me.Chk_DupExtention.Location = New System.Drawing.Point(12, 98)
+        Me.Chk_DupExtention.Name = "Chk_DupExtention"
+        Me.Chk_DupExtention.Text = "Extension"
         '
         'Label8
         '
@@ -684,32 +684,32 @@ Partial Public Class Frm_AppSettings
         Me.Num_Similar_FilesR.Name = "Num_Similar_FilesR"
         Me.Num_Similar_FilesR.Size = New System.Drawing.Size(60, 20)
         '
-        'GroupBox10
+        'Grp_Audio
         '
-        Me.GroupBox10.Controls.Add(Me.RadioButton2)
-        Me.GroupBox10.Controls.Add(Me.RadioButton1)
-        Me.GroupBox10.Controls.Add(Me.Chk_ByAlbum)
-        Me.GroupBox10.Controls.Add(Me.CheckBox28)
-        Me.GroupBox10.Controls.Add(Me.Chk_ByArtist)
-        Me.GroupBox10.Controls.Add(Me.Chk_MusicFileName)
-        Me.GroupBox10.Location = New System.Drawing.Point(264, 62)
-        Me.GroupBox10.Name = "GroupBox10"
-        Me.GroupBox10.Size = New System.Drawing.Size(266, 196)
-        Me.GroupBox10.Text = "Music files: compare"
+        Me.Grp_Audio.Controls.Add(Me.Rb_Music_Data)
+        Me.Grp_Audio.Controls.Add(Me.Rb_Tags_Properties)
+        Me.Grp_Audio.Controls.Add(Me.Chk_ByAlbum)
+        Me.Grp_Audio.Controls.Add(Me.Chk_ByTitle)
+        Me.Grp_Audio.Controls.Add(Me.Chk_ByArtist)
+        Me.Grp_Audio.Controls.Add(Me.Chk_MusicFileName)
+        Me.Grp_Audio.Location = New System.Drawing.Point(264, 62)
+        Me.Grp_Audio.Name = "Grp_Audio"
+        Me.Grp_Audio.Size = New System.Drawing.Size(266, 196)
+        Me.Grp_Audio.Text = "Music files: compare"
         '
-        'RadioButton2
+        'Rb_Music_Data
         '
-        Me.RadioButton2.AutoSize = True
-        Me.RadioButton2.Location = New System.Drawing.Point(12, 20)
-        Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Text = "Audio data only"
+        Me.Rb_Music_Data.AutoSize = True
+        Me.Rb_Music_Data.Location = New System.Drawing.Point(12, 20)
+        Me.Rb_Music_Data.Name = "Rb_Music_Data"
+        Me.Rb_Music_Data.Text = "Audio data only"
         '
-        'RadioButton1
+        'Rb_Tags_Properties
         '
-        Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Location = New System.Drawing.Point(12, 44)
-        Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Text = "Tags and properties:"
+        Me.Rb_Tags_Properties.AutoSize = True
+        Me.Rb_Tags_Properties.Location = New System.Drawing.Point(12, 44)
+        Me.Rb_Tags_Properties.Name = "Rb_Tags_Properties"
+        Me.Rb_Tags_Properties.Text = "Tags and properties:"
         '
         'Chk_ByAlbum
         '
@@ -718,12 +718,12 @@ Partial Public Class Frm_AppSettings
         Me.Chk_ByAlbum.Name = "Chk_ByAlbum"
         Me.Chk_ByAlbum.Text = "Album"
         '
-        'CheckBox28
+        'Chk_ByTitle
         '
-        Me.CheckBox28.AutoSize = True
-        Me.CheckBox28.Location = New System.Drawing.Point(32, 96)
-        Me.CheckBox28.Name = "CheckBox28"
-        Me.CheckBox28.Text = "Title"
+        Me.Chk_ByTitle.AutoSize = True
+        Me.Chk_ByTitle.Location = New System.Drawing.Point(32, 96)
+        Me.Chk_ByTitle.Name = "Chk_ByTitle"
+        Me.Chk_ByTitle.Text = "Title"
         '
         'Chk_ByArtist
         '
@@ -741,23 +741,23 @@ Partial Public Class Frm_AppSettings
         '
         'GroupBox9
         '
-        Me.GroupBox9.Controls.Add(Me.CheckBox27)
+        Me.GroupBox9.Controls.Add(Me.Chk_ImageSimilarity)
         Me.GroupBox9.Controls.Add(Me.Label2)
         Me.GroupBox9.Controls.Add(Me.NumericUpDown1)
-        Me.GroupBox9.Controls.Add(Me.CheckBox26)
-        Me.GroupBox9.Controls.Add(Me.CheckBox25)
-        Me.GroupBox9.Controls.Add(Me.CheckBox24)
+        Me.GroupBox9.Controls.Add(Me.Chk_SameAspectRatio)
+        Me.GroupBox9.Controls.Add(Me.Chk_SameResolution)
+        Me.GroupBox9.Controls.Add(Me.Chk_ImageSameName)
         Me.GroupBox9.Location = New System.Drawing.Point(6, 234)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(252, 130)
         Me.GroupBox9.Text = "Image files: compare"
         '
-        'CheckBox27
+        'Chk_ImageSimilarity
         '
-        Me.CheckBox27.AutoSize = True
-        Me.CheckBox27.Location = New System.Drawing.Point(12, 20)
-        Me.CheckBox27.Name = "CheckBox27"
-        Me.CheckBox27.Text = "Similar images"
+        Me.Chk_ImageSimilarity.AutoSize = True
+        Me.Chk_ImageSimilarity.Location = New System.Drawing.Point(12, 20)
+        Me.Chk_ImageSimilarity.Name = "Chk_ImageSimilarity"
+        Me.Chk_ImageSimilarity.Text = "Similar images"
         '
         'Label2
         '
@@ -772,26 +772,26 @@ Partial Public Class Frm_AppSettings
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
         '
-        'CheckBox26
+        'Chk_SameAspectRatio
         '
-        Me.CheckBox26.AutoSize = True
-        Me.CheckBox26.Location = New System.Drawing.Point(12, 70)
-        Me.CheckBox26.Name = "CheckBox26"
-        Me.CheckBox26.Text = "Same aspect ratio"
+        Me.Chk_SameAspectRatio.AutoSize = True
+        Me.Chk_SameAspectRatio.Location = New System.Drawing.Point(12, 70)
+        Me.Chk_SameAspectRatio.Name = "Chk_SameAspectRatio"
+        Me.Chk_SameAspectRatio.Text = "Same aspect ratio"
         '
-        'CheckBox25
+        'Chk_SameResolution
         '
-        Me.CheckBox25.AutoSize = True
-        Me.CheckBox25.Location = New System.Drawing.Point(12, 90)
-        Me.CheckBox25.Name = "CheckBox25"
-        Me.CheckBox25.Text = "Same resolution"
+        Me.Chk_SameResolution.AutoSize = True
+        Me.Chk_SameResolution.Location = New System.Drawing.Point(12, 90)
+        Me.Chk_SameResolution.Name = "Chk_SameResolution"
+        Me.Chk_SameResolution.Text = "Same resolution"
         '
-        'CheckBox24
+        'Chk_ImageSameName
         '
-        Me.CheckBox24.AutoSize = True
-        Me.CheckBox24.Location = New System.Drawing.Point(12, 110)
-        Me.CheckBox24.Name = "CheckBox24"
-        Me.CheckBox24.Text = "Similar file name"
+        Me.Chk_ImageSameName.AutoSize = True
+        Me.Chk_ImageSameName.Location = New System.Drawing.Point(12, 110)
+        Me.Chk_ImageSameName.Name = "Chk_ImageSameName"
+        Me.Chk_ImageSameName.Text = "Similar file name"
         '
         'Selected
         '
@@ -834,15 +834,15 @@ Partial Public Class Frm_AppSettings
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Settings"
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Dgv_SampleRows, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()
-        Me.GroupBox10.ResumeLayout(False)
-        Me.GroupBox10.PerformLayout()
-        Me.GroupBox8.ResumeLayout(False)
-        Me.GroupBox8.PerformLayout()
+        Me.Grp_Audio.ResumeLayout(False)
+        Me.Grp_Audio.PerformLayout()
+        Me.Grp_AllFiles.ResumeLayout(False)
+        Me.Grp_AllFiles.PerformLayout()
         Me.GroupBox11.ResumeLayout(False)
         Me.GroupBox11.PerformLayout()
         Me.GroupBox7.ResumeLayout(False)

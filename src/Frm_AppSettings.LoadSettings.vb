@@ -13,22 +13,22 @@ Partial Public Class Frm_AppSettings
 
         If Rb_AllFilesScan.Checked Then
 
-            GroupBox8.BackColor = Color.AliceBlue
-            GroupBox10.BackColor = Color.White
+            Grp_AllFiles.BackColor = Color.AliceBlue
+            Grp_Audio.BackColor = Color.White
             GroupBox9.BackColor = Color.White
         End If
 
         If Rb_AudioFiles.Checked Then
 
-            GroupBox8.BackColor = Color.White
-            GroupBox10.BackColor = Color.AliceBlue
+            Grp_AllFiles.BackColor = Color.White
+            Grp_Audio.BackColor = Color.AliceBlue
             GroupBox9.BackColor = Color.White
         End If
 
         If Rb_ImageFiles.Checked Then
 
-            GroupBox8.BackColor = Color.White
-            GroupBox10.BackColor = Color.White
+            Grp_AllFiles.BackColor = Color.White
+            Grp_Audio.BackColor = Color.White
             GroupBox9.BackColor = Color.AliceBlue
         End If
 
@@ -170,9 +170,9 @@ Partial Public Class Frm_AppSettings
 
     Private Sub ApplyPresetOne()
 
-        CheckBox4.Checked = True
-        CheckBox10.Checked = True
-        CheckBox9.Checked = True
+        Chk_ProtectSystemFolders.Checked = True
+        Chk_DeleteToRecycleBin.Checked = True
+        Chk_ColorProccessedFiles.Checked = True
         CheckBox8.Checked = False
 
     End Sub
@@ -180,23 +180,23 @@ Partial Public Class Frm_AppSettings
     Private Sub ApplyPresetTwo()
 
         CheckBox1.Checked = True
-        CheckBox2.Checked = True
-        CheckBox3.Checked = True
-        CheckBox5.Checked = True
-        CheckBox6.Checked = True
-        CheckBox7.Checked = True
+        Chk_DoNotScanRecycleBin.Checked = True
+        Chk_SkipTmpFiles.Checked = True
+        Chk_SkipZeroFiles.Checked = True
+        Chk_SkipSystemFiles.Checked = True
+        Chk_SkipHiddenFiles.Checked = True
 
     End Sub
 
     Private Sub ApplyPresetThree()
 
         CheckBox12.Checked = False
-        CheckBox18.Checked = True
-        CheckBox19.Checked = True
-        CheckBox14.Checked = False
-        CheckBox16.Checked = False
-        CheckBox15.Checked = True
-        CheckBox13.Checked = True
+        Chk_AutoUpdateCheck.Checked = True
+        Chk_StartHelp.Checked = True
+        Chk_MaximizeWindow.Checked = False
+        Chk_MinimizeWhileScanning.Checked = False
+        Chk_SaveUserSetting.Checked = True
+        Chk_LoadUserSettings.Checked = True
 
     End Sub
 
@@ -204,17 +204,17 @@ Partial Public Class Frm_AppSettings
 
         Rb_AllFilesScan.Checked = True
         CheckBox22.Checked = False
-        CheckBox20.Checked = True
-        CheckBox23.Checked = False
-        CheckBox21.Checked = False
-        CheckBox27.Checked = True
-        CheckBox26.Checked = False
-        CheckBox25.Checked = False
-        CheckBox24.Checked = False
-        RadioButton2.Checked = True
-        RadioButton1.Checked = False
+        Chk_DupCRC.Checked = True
+        Chk_DupSimilar_FileName.Checked = False
+        Chk_DupExtention.Checked = False
+        Chk_ImageSimilarity.Checked = True
+        Chk_SameAspectRatio.Checked = False
+        Chk_SameResolution.Checked = False
+        Chk_ImageSameName.Checked = False
+        Rb_Music_Data.Checked = True
+        Rb_Tags_Properties.Checked = False
         Chk_ByAlbum.Checked = True
-        CheckBox28.Checked = False
+        Chk_ByTitle.Checked = False
         Chk_ByArtist.Checked = True
         Chk_MusicFileName.Checked = False
 
@@ -268,11 +268,11 @@ Partial Public Class Frm_AppSettings
         ' Cleared first so the four sample rows are never duplicated. The rows are added before
         ' ApplyFontsAndColors, which ends with RefreshRowStyles. Reordering these steps would run
         ' that call on an empty grid.
-        DataGridView1.Rows.Clear()
-        DataGridView1.Rows.Add(False, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612307), ResourceStrings.DecodeString(-1519612271))
-        DataGridView1.Rows.Add(True, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612283), ResourceStrings.DecodeString(-1519612271))
-        DataGridView1.Rows.Add(False, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612239), ResourceStrings.DecodeString(-1519612251))
-        DataGridView1.Rows.Add(True, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612247), ResourceStrings.DecodeString(-1519612251))
+        Dgv_SampleRows.Rows.Clear()
+        Dgv_SampleRows.Rows.Add(False, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612307), ResourceStrings.DecodeString(-1519612271))
+        Dgv_SampleRows.Rows.Add(True, ResourceStrings.DecodeString(-1519612315), ResourceStrings.DecodeString(-1519612283), ResourceStrings.DecodeString(-1519612271))
+        Dgv_SampleRows.Rows.Add(False, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612239), ResourceStrings.DecodeString(-1519612251))
+        Dgv_SampleRows.Rows.Add(True, ResourceStrings.DecodeString(-1519612279), ResourceStrings.DecodeString(-1519612247), ResourceStrings.DecodeString(-1519612251))
 
         ApplyFontsAndColors()
 
@@ -294,12 +294,12 @@ Partial Public Class Frm_AppSettings
     End Sub
 
     Private Sub ApplyFontsAndColors()
-        Label7.Font = PrimaryFont
-        Label7.ForeColor = PrimaryForeColor
-        Label6.Font = SecondaryFont
-        Label6.ForeColor = SecondaryForeColor
+        lbl_RowFontSample.Font = PrimaryFont
+        lbl_RowFontSample.ForeColor = PrimaryForeColor
+        lbl_SelectedRowFontSample.Font = SecondaryFont
+        lbl_SelectedRowFontSample.ForeColor = SecondaryForeColor
         Button10.BackColor = PrimaryColor
-        Button11.BackColor = SecondaryColor
+        Btn_Color2.BackColor = SecondaryColor
 
 
         ' RefreshRowStyles runs after the label and button values above are set.
@@ -317,27 +317,27 @@ Partial Public Class Frm_AppSettings
         Try
 
             CheckBox12.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612195)))
-            CheckBox18.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612213)))
-            CheckBox19.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612189)))
+            Chk_AutoUpdateCheck.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612213)))
+            Chk_StartHelp.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612189)))
 
-            CheckBox9.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612643)))
+            Chk_ColorProccessedFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612643)))
             CheckBox8.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609347)))
-            CheckBox10.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608149)))
+            Chk_DeleteToRecycleBin.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608149)))
 
-            CheckBox2.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)))
-            CheckBox7.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612584)))
+            Chk_DoNotScanRecycleBin.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)))
+            Chk_SkipHiddenFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612584)))
 
-            CheckBox13.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612558)))
-            CheckBox14.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612566)))
-            CheckBox16.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612536)))
-            CheckBox4.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609834)))
-            CheckBox15.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)))
+            Chk_LoadUserSettings.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612558)))
+            Chk_MaximizeWindow.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612566)))
+            Chk_MinimizeWhileScanning.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612536)))
+            Chk_ProtectSystemFolders.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609834)))
+            Chk_SaveUserSetting.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)))
 
             CheckBox1.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)))
-            CheckBox6.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)))
-            CheckBox3.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612910)))
-            CheckBox5.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)))
-            CheckBox11.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609684)))
+            Chk_SkipSystemFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)))
+            Chk_SkipTmpFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612910)))
+            Chk_SkipZeroFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)))
+            Chk_MaintainFoldersStructur.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609684)))
 
 
             PrimaryFont = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
@@ -358,22 +358,22 @@ Partial Public Class Frm_AppSettings
             Num_Similar_FilesR.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612777)))
 
             CheckBox22.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)))
-            CheckBox23.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)))
-            CheckBox20.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)))
-            CheckBox21.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)))
+            Chk_DupSimilar_FileName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)))
+            Chk_DupCRC.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)))
+            Chk_DupExtention.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)))
 
             Chk_ByAlbum.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612686)))
-            CheckBox28.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612701)))
+            Chk_ByTitle.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612701)))
             Chk_ByArtist.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602928)))
             Chk_MusicFileName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602944)))
 
-            RadioButton2.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)))
-            RadioButton1.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602858)))
+            Rb_Music_Data.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)))
+            Rb_Tags_Properties.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602858)))
 
-            CheckBox27.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)))
-            CheckBox25.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602817)))
-            CheckBox26.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602838)))
-            CheckBox24.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)))
+            Chk_ImageSimilarity.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)))
+            Chk_SameResolution.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602817)))
+            Chk_SameAspectRatio.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602838)))
+            Chk_ImageSameName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)))
 
             ' Only the stored values 1, 2 and 3 are handled. Any other value leaves the three
             ' radio buttons as they were, and ApplyTabHighlight then changes nothing.
@@ -400,7 +400,7 @@ Partial Public Class Frm_AppSettings
 
             End Select
 
-            CheckBox17.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)))
+            Chk_AppLog.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)))
 
             TextBox6.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)))
 
@@ -415,7 +415,7 @@ Partial Public Class Frm_AppSettings
                     ' When the file cannot be created, the option is switched off and the path is
                     ' cleared. This happens both in the control and in the in-memory table row, so
                     ' the table is changed during load without OK being pressed.
-                    CheckBox17.Checked = False
+                    Chk_AppLog.Checked = False
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)) = False
 
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)) = String.Empty
@@ -429,13 +429,13 @@ Partial Public Class Frm_AppSettings
             ' The AppConstants fields take the stored values as soon as the dialog loads, whether
             ' or not the user later presses OK.
             AppConstants._configFolderName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
-            TextBox5.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
+            Txt_Prefix.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
 
             AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
             TextBox4.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
 
             AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
-            TextBox3.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
+            Txt_BackupFolder.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
 
             'display items for search in box
 
@@ -447,12 +447,12 @@ Partial Public Class Frm_AppSettings
                 ListBox1.Items.Add(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(i).Item(0).ToString)
             Next
 
-            ' These four boxes are enabled only when RadioButton2 is unchecked. This is evaluated
+            ' These four boxes are enabled only when Rb_Music_Data is unchecked. This is evaluated
             ' here at load only.
-            Chk_ByAlbum.Enabled = Not RadioButton2.Checked
-            Chk_ByArtist.Enabled = Not RadioButton2.Checked
-            CheckBox28.Enabled = Not RadioButton2.Checked
-            Chk_MusicFileName.Enabled = Not RadioButton2.Checked
+            Chk_ByAlbum.Enabled = Not Rb_Music_Data.Checked
+            Chk_ByArtist.Enabled = Not Rb_Music_Data.Checked
+            Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
+            Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
 
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)

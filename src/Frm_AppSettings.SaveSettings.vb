@@ -9,42 +9,42 @@ Partial Public Class Frm_AppSettings
     Private Sub SaveSettingsToTable()
         Try
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612195)) = CheckBox12.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = CheckBox18.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = CheckBox19.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612643)) = CheckBox9.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = Chk_AutoUpdateCheck.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = Chk_StartHelp.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612643)) = Chk_ColorProccessedFiles.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = CheckBox8.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608149)) = CheckBox10.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612636)) = CheckBox2.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612584)) = CheckBox7.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = CheckBox13.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = CheckBox14.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612536)) = CheckBox16.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609834)) = CheckBox4.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = CheckBox15.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608149)) = Chk_DeleteToRecycleBin.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612636)) = Chk_DoNotScanRecycleBin.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612584)) = Chk_SkipHiddenFiles.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = Chk_LoadUserSettings.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = Chk_MaximizeWindow.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612536)) = Chk_MinimizeWhileScanning.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609834)) = Chk_ProtectSystemFolders.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = Chk_SaveUserSetting.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612475)) = CheckBox1.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612430)) = CheckBox6.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612910)) = CheckBox3.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612919)) = CheckBox5.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609684)) = CheckBox11.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612430)) = Chk_SkipSystemFiles.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612910)) = Chk_SkipTmpFiles.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612919)) = Chk_SkipZeroFiles.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609684)) = Chk_MaintainFoldersStructur.Checked
             ' This value comes from AppHelpers, not from a control on this form.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = CheckBox22.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = CheckBox23.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = Chk_DupSimilar_FileName.Checked
             ' This column is reset to False on every save, whatever its previous value.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602689)) = False
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = CheckBox20.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = CheckBox21.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = Chk_DupCRC.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = Chk_DupExtention.Checked
             ' These four are saved from Checked even while SetOptionsEnabled has them disabled.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = GetByAlbumCheck.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = CheckBox28.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = Chk_ByTitle.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = GetByArtistCheck.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = Chk_MusicFileName.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = RadioButton2.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602858)) = RadioButton1.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602877)) = CheckBox27.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602817)) = CheckBox25.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602838)) = CheckBox26.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = CheckBox24.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = Rb_Music_Data.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602858)) = Rb_Tags_Properties.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602877)) = Chk_ImageSimilarity.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602817)) = Chk_SameResolution.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602838)) = Chk_SameAspectRatio.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = Chk_ImageSameName.Checked
 
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = GetSimilarFilesNumeric.Value
@@ -58,7 +58,7 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602753)) = n
 
 
-            If CheckBox27.Checked Then
+            If Chk_ImageSimilarity.Checked Then
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
             End If
 
@@ -72,10 +72,10 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612882)) = AppHelpers.FontToString(SecondaryFont)
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612861)) = PrimaryForeColor.ToArgb.ToString
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612811)) = SecondaryForeColor.ToArgb.ToString
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = CheckBox17.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = Chk_AppLog.Checked
 
             ' The log path is stored only if the file exists or can be created empty here. If
-            ' creation fails, the option written just above from CheckBox17 is overwritten with
+            ' creation fails, the option written just above from Chk_AppLog is overwritten with
             ' False and the path is stored as empty.
             If IO.File.Exists(TextBox6.Text) = False Then
                 Try
@@ -94,12 +94,12 @@ Partial Public Class Frm_AppSettings
 
             ' The AppConstants fields are updated alongside the table, so code that reads them
             ' sees the new values without reloading the table.
-            AppConstants._configFolderName = Me.TextBox5.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = Me.TextBox5.Text
+            AppConstants._configFolderName = Me.Txt_Prefix.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = Me.Txt_Prefix.Text
             AppConstants._dailyLogPrefix = Me.TextBox4.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
 
-            AppConstants._configFileName = Me.TextBox3.Text
+            AppConstants._configFileName = Me.Txt_BackupFolder.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
 
             ' The folder table is rebuilt from ListBox1 in display order. An empty list leaves it
@@ -140,7 +140,7 @@ Partial Public Class Frm_AppSettings
 
         Dim FD As New FolderBrowserDialog
         If FD.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            TextBox3.Text = FD.SelectedPath
+            Txt_BackupFolder.Text = FD.SelectedPath
         End If
     End Sub
 
@@ -148,18 +148,18 @@ Partial Public Class Frm_AppSettings
     ''' A missing output folder is created only if the user says Yes. Answering No, or a failed
     ''' create, clears the text box, so it never keeps a path to a folder that does not exist.
     ''' </summary>
-    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs) Handles TextBox3.Leave
-        If Not IO.Directory.Exists(TextBox3.Text) Then
+    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs) Handles Txt_BackupFolder.Leave
+        If Not IO.Directory.Exists(Txt_BackupFolder.Text) Then
             If MsgBox(MessageText.ja(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
                 Try
-                    IO.Directory.CreateDirectory(TextBox3.Text)
+                    IO.Directory.CreateDirectory(Txt_BackupFolder.Text)
                 Catch ex As Exception
-                    TextBox3.Text = String.Empty
+                    Txt_BackupFolder.Text = String.Empty
 
                     Exit Try
                 End Try
             Else
-                TextBox3.Text = String.Empty
+                Txt_BackupFolder.Text = String.Empty
 
             End If
         End If
@@ -169,7 +169,7 @@ Partial Public Class Frm_AppSettings
     ''' Backspace (character code 8) always passes so text can still be deleted. Any character found
     ''' in _charBuffer is swallowed by setting Handled.
     ''' </summary>
-    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
+    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Prefix.KeyPress
         Try
             If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
                 Exit Sub
@@ -249,9 +249,9 @@ Partial Public Class Frm_AppSettings
         If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             PrimaryFont = Fd.Font
             PrimaryForeColor = Fd.Color
-            Label7.Text = MessageText.gp()
-            Label7.Font = PrimaryFont
-            Label7.ForeColor = PrimaryForeColor
+            lbl_RowFontSample.Text = MessageText.gp()
+            lbl_RowFontSample.Font = PrimaryFont
+            lbl_RowFontSample.ForeColor = PrimaryForeColor
             RefreshRowStyles()
             UiChanged = True
             ' The font and colour are held in fields, not in an input control, so the tracker is
@@ -260,7 +260,7 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChooseSecondaryFont(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub ChooseSecondaryFont(sender As System.Object, e As System.EventArgs) Handles Btn_Font2.Click
         Dim Fd As New FontDialog
         Fd.ShowColor = True
         Fd.Font = SecondaryFont
@@ -269,9 +269,9 @@ Partial Public Class Frm_AppSettings
         If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             SecondaryFont = Fd.Font
             SecondaryForeColor = Fd.Color
-            Label6.Text = MessageText.gp()
-            Label6.Font = SecondaryFont
-            Label6.ForeColor = SecondaryForeColor
+            lbl_SelectedRowFontSample.Text = MessageText.gp()
+            lbl_SelectedRowFontSample.Font = SecondaryFont
+            lbl_SelectedRowFontSample.ForeColor = SecondaryForeColor
             UiChanged = True
             RefreshRowStyles()
             _settingsData.SetForceDirty(True)
@@ -294,11 +294,11 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChooseSecondaryColor(sender As System.Object, e As System.EventArgs) Handles Button11.Click
+    Private Sub ChooseSecondaryColor(sender As System.Object, e As System.EventArgs) Handles Btn_Color2.Click
         Dim fd As New ColorDialog
-        fd.Color = Button11.BackColor
+        fd.Color = Btn_Color2.BackColor
         If fd.ShowDialog <> DialogResult.Cancel Then
-            Button11.BackColor = fd.Color
+            Btn_Color2.BackColor = fd.Color
             SecondaryColor = fd.Color
             UiChanged = True
             RefreshRowStyles()
@@ -315,18 +315,18 @@ Partial Public Class Frm_AppSettings
     Private Sub RefreshRowStyles()
         Try
             Dim col As Color = PrimaryColor
-            DataGridView1.Rows(0).DefaultCellStyle.BackColor = col
-            DataGridView1.Rows(0).DefaultCellStyle.BackColor = col
-            For i = 0 To DataGridView1.Rows.Count - 1
+            Dgv_SampleRows.Rows(0).DefaultCellStyle.BackColor = col
+            Dgv_SampleRows.Rows(0).DefaultCellStyle.BackColor = col
+            For i = 0 To Dgv_SampleRows.Rows.Count - 1
 
                 ' The last row has no successor to compare with, so it only gets the font step
                 ' below.
-                If i < DataGridView1.Rows.Count - 1 Then
+                If i < Dgv_SampleRows.Rows.Count - 1 Then
 
                     ' Val returns 0 for text that does not start with a number, so such rows count
                     ' as one group with value 0.
-                    Dim test1 As Double = Val(DataGridView1.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
-                    Dim test2 As Double = Val(DataGridView1.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+                    Dim test1 As Double = Val(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+                    Dim test2 As Double = Val(Dgv_SampleRows.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
 
                     If test1 <> test2 Then
                         If col = PrimaryColor Then
@@ -336,20 +336,20 @@ Partial Public Class Frm_AppSettings
                         End If
                     End If
 
-                    DataGridView1.Rows(i + 1).DefaultCellStyle.BackColor = col
+                    Dgv_SampleRows.Rows(i + 1).DefaultCellStyle.BackColor = col
                 End If
 
                 ' EditedFormattedValue also reflects an edit that has not been committed yet. Only
                 ' the cell text is upper-cased, so the match ignores the case of the cell.
-                Dim eeee As String = Convert.ToString(DataGridView1.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                Dim eeee As String = Convert.ToString(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
 
                 If UCase(eeee) = ResourceStrings.DecodeString(-1519608036) Then
-                    DataGridView1.Rows(i).DefaultCellStyle.Font = SecondaryFont
-                    DataGridView1.Rows(i).DefaultCellStyle.ForeColor = SecondaryForeColor
+                    Dgv_SampleRows.Rows(i).DefaultCellStyle.Font = SecondaryFont
+                    Dgv_SampleRows.Rows(i).DefaultCellStyle.ForeColor = SecondaryForeColor
 
                 Else
-                    DataGridView1.Rows(i).DefaultCellStyle.Font = PrimaryFont
-                    DataGridView1.Rows(i).DefaultCellStyle.ForeColor = PrimaryForeColor
+                    Dgv_SampleRows.Rows(i).DefaultCellStyle.Font = PrimaryFont
+                    Dgv_SampleRows.Rows(i).DefaultCellStyle.ForeColor = PrimaryForeColor
                 End If
             Next
 
@@ -394,21 +394,21 @@ Partial Public Class Frm_AppSettings
     End Sub
 
     ''' <summary>
-    ''' Checking RadioButton2 disables the album, artist and two related options. Otherwise they are
+    ''' Checking Rb_Music_Data disables the album, artist and two related options. Otherwise they are
     ''' enabled.
     ''' </summary>
-    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        GetByAlbumCheck.Enabled = Not RadioButton2.Checked
-        GetByArtistCheck.Enabled = Not RadioButton2.Checked
-        CheckBox28.Enabled = Not RadioButton2.Checked
-        Chk_MusicFileName.Enabled = Not RadioButton2.Checked
+    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs) Handles Rb_Music_Data.CheckedChanged
+        GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
+        GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
+        Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
     End Sub
 
-    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        GetByAlbumCheck.Enabled = Not RadioButton2.Checked
-        GetByArtistCheck.Enabled = Not RadioButton2.Checked
-        CheckBox28.Enabled = Not RadioButton2.Checked
-        Chk_MusicFileName.Enabled = Not RadioButton2.Checked
+    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs) Handles Rb_Tags_Properties.CheckedChanged
+        GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
+        GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
+        Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
     End Sub
 
     ''' <summary>

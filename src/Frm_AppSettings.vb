@@ -11,16 +11,16 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents Tb_ScanSettings As System.Windows.Forms.TabPage
     Friend WithEvents Btn_RestoreDef As System.Windows.Forms.Button
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DoNotScanRecycleBin As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SkipTmpFiles As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_FilesAction As System.Windows.Forms.TabPage
-    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_ProtectSystemFolders As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SkipZeroFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SkipSystemFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SkipHiddenFiles As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_ColorProccessedFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DeleteToRecycleBin As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_ProtectedFolders As System.Windows.Forms.TabPage
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
@@ -32,35 +32,35 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents Btn_Add As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BackupFolder As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Prefix As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_MaintainFoldersStructur As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_Browes As System.Windows.Forms.Button
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lbl_SelectedRowFontSample As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_LoadUserSettings As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_MaximizeWindow As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SaveUserSetting As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_MinimizeWhileScanning As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_AppLog As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_ChooseAppLog As System.Windows.Forms.Button
     Friend WithEvents Btn_ReadAppLog As System.Windows.Forms.Button
-    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_AutoUpdateCheck As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_UIsettings As System.Windows.Forms.TabPage
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Dgv_SampleRows As System.Windows.Forms.DataGridView
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Color2 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lbl_SelectedRowFont As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Font2 As System.Windows.Forms.Button
     Friend WithEvents lbl_RowFont As System.Windows.Forms.Label
     Friend WithEvents Btn_Font1 As System.Windows.Forms.Button
     Friend WithEvents Selected As System.Windows.Forms.DataGridViewCheckBoxColumn
@@ -73,25 +73,25 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_StartHelp As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_ScanType As System.Windows.Forms.TabPage
-    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Grp_AllFiles As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
-    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DupCRC As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DupExtention As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
-    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
-    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DupSimilar_FileName As System.Windows.Forms.CheckBox
+    Friend WithEvents Grp_Audio As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_ImageSameName As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SameAspectRatio As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_SameResolution As System.Windows.Forms.CheckBox
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
-    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Chk_ImageSimilarity As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_RowFontSample As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents Rb_Tags_Properties As System.Windows.Forms.RadioButton
+    Friend WithEvents Rb_Music_Data As System.Windows.Forms.RadioButton
+    Friend WithEvents Chk_ByTitle As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_MusicFileName As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_ByAlbum As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_ByArtist As System.Windows.Forms.CheckBox
