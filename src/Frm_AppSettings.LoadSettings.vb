@@ -9,7 +9,7 @@ Partial Public Class Frm_AppSettings
     ''' Colours the group box that matches the checked scan-type radio button. If none of the three
     ''' is checked, the colours stay as they were.
     ''' </summary>
-    Private Sub ApplyTabHighlight()
+    Private Sub HighlightScanTypeGroup()
 
         If Rb_AllFilesScan.Checked Then
 
@@ -38,7 +38,7 @@ Partial Public Class Frm_AppSettings
     Private Sub OnOkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Ok.Click
         ' Saves only when the tracker reports a difference from the baseline taken at load, or
         ' the fonts and colours were reset. The refresh flag is raised only after a real save.
-        If _settingsData.HasPendingChanges() OrElse UiChanged Then
+        If _changeTracker.HasPendingChanges() OrElse UiChanged Then
             SaveSettingsToTable()
             My.Forms.Frm_DupFinder.PrRefreshUIsettings = True
             Me.Close()
@@ -49,9 +49,9 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnExitClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Cancel.Click
+    Private Sub OnCancelClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Cancel.Click
 
-        If _settingsData.HasPendingChanges() Then
+        If _changeTracker.HasPendingChanges() Then
 
             ' Answering No leaves the form open with the edits intact.
             If (MsgBox(MessageText.Lang_DiscardChangesConfirm, MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, MessageText.Lang_ConfirmationMSG) = MsgBoxResult.Yes) Then
@@ -109,12 +109,12 @@ Partial Public Class Frm_AppSettings
 
             ' Refills the list from AppConstants._specialFolderPaths, not from the saved table
             ' that LoadSettingsFromTable reads.
-            LoadFileList()
-            ApplyPresetTwo()
-            ApplyPresetThree()
-            ApplyPresetOne()
+            ResetProtectedFolders()
+            ResetScanDefaults()
+            ResetProgramDefaults()
+            ResetFileActionDefaults()
             ResetUiDefaults()
-            ApplyPresetFour()
+            ResetScanTypeDefaults()
 
         End If
 
@@ -127,16 +127,16 @@ Partial Public Class Frm_AppSettings
 
             Case ResourceStrings.DecodeString(-1519612968)
 
-                LoadFileList()
+                ResetProtectedFolders()
 
             Case ResourceStrings.DecodeString(-1519608442)
 
-                ApplyPresetTwo()
-                ApplyPresetThree()
+                ResetScanDefaults()
+                ResetProgramDefaults()
 
             Case ResourceStrings.DecodeString(-1519614509)
 
-                ApplyPresetOne()
+                ResetFileActionDefaults()
 
             Case ResourceStrings.DecodeString(-1519613560)
 
@@ -144,7 +144,7 @@ Partial Public Class Frm_AppSettings
 
             Case ResourceStrings.DecodeString(-1519615602)
 
-                ApplyPresetFour()
+                ResetScanTypeDefaults()
 
 
         End Select
@@ -168,7 +168,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub ApplyPresetOne()
+    Private Sub ResetFileActionDefaults()
 
         Chk_ProtectSystemFolders.Checked = True
         Chk_DeleteToRecycleBin.Checked = True
@@ -177,7 +177,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub ApplyPresetTwo()
+    Private Sub ResetScanDefaults()
 
         CheckBox1.Checked = True
         Chk_DoNotScanRecycleBin.Checked = True
@@ -188,7 +188,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub ApplyPresetThree()
+    Private Sub ResetProgramDefaults()
 
         CheckBox12.Checked = False
         Chk_AutoUpdateCheck.Checked = True
@@ -200,7 +200,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub ApplyPresetFour()
+    Private Sub ResetScanTypeDefaults()
 
         Rb_AllFilesScan.Checked = True
         CheckBox22.Checked = False
@@ -224,7 +224,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub LoadFileList()
+    Private Sub ResetProtectedFolders()
 
         Try
 
@@ -244,7 +244,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnHelpRequested(ByVal sender As Object, ByVal m As HelpEventArgs) Handles Me.HelpRequested
+    Private Sub ShowHelpOnF1(ByVal sender As Object, ByVal m As HelpEventArgs) Handles Me.HelpRequested
 
         ' F1 on the form starts the process target returned by DecodeString. An exception from
         ' Process.Start is not caught here.
@@ -279,9 +279,9 @@ Partial Public Class Frm_AppSettings
         ' The tracker is created and committed only after all loading and styling is done. This
         ' makes the current control state the baseline that HasPendingChanges compares against.
         ' Any control change made before this point is therefore not reported as a change.
-        _settingsData = New FormTracker(Me)
-        _settingsData.CommitChanges()
-        ApplyTabHighlight()
+        _changeTracker = New FormTracker(Me)
+        _changeTracker.CommitChanges()
+        HighlightScanTypeGroup()
 
         If AppHelpers.ShowAlerts Then
 
@@ -376,7 +376,7 @@ Partial Public Class Frm_AppSettings
             Chk_ImageSameName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)))
 
             ' Only the stored values 1, 2 and 3 are handled. Any other value leaves the three
-            ' radio buttons as they were, and ApplyTabHighlight then changes nothing.
+            ' radio buttons as they were, and HighlightScanTypeGroup then changes nothing.
             Select Case AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753))
 
                 Case 1

@@ -34,7 +34,7 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602689)) = False
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = Chk_DupCRC.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = Chk_DupExtention.Checked
-            ' These four are saved from Checked even while SetOptionsEnabled has them disabled.
+            ' These four are saved from Checked even while OnMusicDataChanged has them disabled.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = GetByAlbumCheck.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = Chk_ByTitle.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = GetByArtistCheck.Checked
@@ -136,7 +136,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub BrowseOutputFolder(sender As System.Object, e As System.EventArgs) Handles Btn_Browes.Click
+    Private Sub BrowseBackupFolder(sender As System.Object, e As System.EventArgs) Handles Btn_Browes.Click
 
         Dim FD As New FolderBrowserDialog
         If FD.ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -148,7 +148,7 @@ Partial Public Class Frm_AppSettings
     ''' A missing output folder is created only if the user says Yes. Answering No, or a failed
     ''' create, clears the text box, so it never keeps a path to a folder that does not exist.
     ''' </summary>
-    Private Sub CreateOutputDirectory(sender As System.Object, e As System.EventArgs) Handles Txt_BackupFolder.Leave
+    Private Sub CreateBackupFolder(sender As System.Object, e As System.EventArgs) Handles Txt_BackupFolder.Leave
         If Not IO.Directory.Exists(Txt_BackupFolder.Text) Then
             If MsgBox(MessageText.ja(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
                 Try
@@ -169,7 +169,7 @@ Partial Public Class Frm_AppSettings
     ''' Backspace (character code 8) always passes so text can still be deleted. Any character found
     ''' in _charBuffer is swallowed by setting Handled.
     ''' </summary>
-    Private Sub SuppressExcludedKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Prefix.KeyPress
+    Private Sub SuppressExcludedPrefixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Prefix.KeyPress
         Try
             If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
                 Exit Sub
@@ -186,7 +186,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub SuppressExcludedKeyPressAlt(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
+    Private Sub SuppressExcludedSuffixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         Try
             If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
                 Exit Sub
@@ -203,7 +203,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub BrowseSaveFile(sender As System.Object, e As System.EventArgs) Handles Btn_ChooseAppLog.Click
+    Private Sub BrowseLogFile(sender As System.Object, e As System.EventArgs) Handles Btn_ChooseAppLog.Click
         Dim FD As New System.Windows.Forms.SaveFileDialog
         FD.Filter = MessageText.mh()
         If FD.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -256,7 +256,7 @@ Partial Public Class Frm_AppSettings
             UiChanged = True
             ' The font and colour are held in fields, not in an input control, so the tracker is
             ' flagged dirty by hand.
-            _settingsData.SetForceDirty(True)
+            _changeTracker.SetForceDirty(True)
         End If
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class Frm_AppSettings
             lbl_SelectedRowFontSample.ForeColor = SecondaryForeColor
             UiChanged = True
             RefreshRowStyles()
-            _settingsData.SetForceDirty(True)
+            _changeTracker.SetForceDirty(True)
         End If
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class Frm_AppSettings
             PrimaryColor = fd.Color
             UiChanged = True
             RefreshRowStyles()
-            _settingsData.SetForceDirty(True)
+            _changeTracker.SetForceDirty(True)
         End If
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class Frm_AppSettings
             SecondaryColor = fd.Color
             UiChanged = True
             RefreshRowStyles()
-            _settingsData.SetForceDirty(True)
+            _changeTracker.SetForceDirty(True)
         End If
     End Sub
 
@@ -366,45 +366,45 @@ Partial Public Class Frm_AppSettings
     ''' The checked radio is drawn blue and an unchecked one black, then the tab highlight is
     ''' reapplied to match.
     ''' </summary>
-    Private Sub UpdatePrimaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_AllFilesScan.CheckedChanged
+    Private Sub OnAllFilesScanChanged(sender As System.Object, e As System.EventArgs) Handles Rb_AllFilesScan.CheckedChanged
         If GetAllFilesScanRadio.Checked Then
             GetAllFilesScanRadio.ForeColor = Color.Blue
         Else
             GetAllFilesScanRadio.ForeColor = Color.Black
         End If
-        ApplyTabHighlight()
+        HighlightScanTypeGroup()
     End Sub
 
-    Private Sub UpdateSecondaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_AudioFiles.CheckedChanged
+    Private Sub OnAudioFilesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_AudioFiles.CheckedChanged
         If GetAudioFilesRadio.Checked Then
             GetAudioFilesRadio.ForeColor = Color.Blue
         Else
             GetAudioFilesRadio.ForeColor = Color.Black
         End If
-        ApplyTabHighlight()
+        HighlightScanTypeGroup()
     End Sub
 
-    Private Sub UpdateTertiaryCheckColor(sender As System.Object, e As System.EventArgs) Handles Rb_ImageFiles.CheckedChanged
+    Private Sub OnImageFilesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_ImageFiles.CheckedChanged
         If GetImageFilesRadio.Checked Then
             GetImageFilesRadio.ForeColor = Color.Blue
         Else
             GetImageFilesRadio.ForeColor = Color.Black
         End If
-        ApplyTabHighlight()
+        HighlightScanTypeGroup()
     End Sub
 
     ''' <summary>
     ''' Checking Rb_Music_Data disables the album, artist and two related options. Otherwise they are
     ''' enabled.
     ''' </summary>
-    Private Sub SetOptionsEnabled(sender As System.Object, e As System.EventArgs) Handles Rb_Music_Data.CheckedChanged
+    Private Sub OnMusicDataChanged(sender As System.Object, e As System.EventArgs) Handles Rb_Music_Data.CheckedChanged
         GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
         GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
         Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
         Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
     End Sub
 
-    Private Sub SetOptionsEnabledAlt(sender As System.Object, e As System.EventArgs) Handles Rb_Tags_Properties.CheckedChanged
+    Private Sub OnTagsPropertiesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_Tags_Properties.CheckedChanged
         GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
         GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
         Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
@@ -416,10 +416,10 @@ Partial Public Class Frm_AppSettings
     ''' information message is shown.
     ''' </summary>
     Private Sub PromptSaveOnClose(sender As System.Object, e As System.EventArgs)
-        If _settingsData.HasPendingChanges() Then
+        If _changeTracker.HasPendingChanges() Then
             If MessageBox.Show(ResourceStrings.DecodeString(-1519603181), ResourceStrings.DecodeString(-1519603154), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                _settingsData.CommitChanges()
+                _changeTracker.CommitChanges()
 
                 MessageBox.Show(ResourceStrings.DecodeString(-1519603110), ResourceStrings.DecodeString(-1519603072), MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If

@@ -130,7 +130,7 @@ Partial Public Class Frm_AppSettings
     ''' <summary>
     ''' Nothing until assigned; any member access before then raises a NullReferenceException.
     ''' </summary>
-    Private _settingsData As FormTracker
+    Private _changeTracker As FormTracker
     ''' <summary>
     ''' Fixed order of six entries, index 0 to 5; code that reaches them by position depends on this
     ''' order.
