@@ -232,10 +232,10 @@ Partial Public Class Frm_AppSettings
             ' partway through, the list is left partly filled and no error is shown.
             ListBox1.Items.Clear()
 
-            For Each TypeX As String In AppConstants._specialFolderPaths
+            For Each folderPath As String In AppConstants._specialFolderPaths
                 ' Empty entries are skipped.
-                If TypeX.Length > 0 Then
-                    ListBox1.Items.Add(TypeX.ToString)
+                If folderPath.Length > 0 Then
+                    ListBox1.Items.Add(folderPath)
                 End If
             Next
         Catch ex As Exception
@@ -244,7 +244,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub ShowHelpOnF1(ByVal sender As Object, ByVal m As HelpEventArgs) Handles Me.HelpRequested
+    Private Sub ShowHelpOnF1(ByVal sender As Object, ByVal e As HelpEventArgs) Handles Me.HelpRequested
 
         ' F1 on the form starts the process target returned by DecodeString. An exception from
         ' Process.Start is not caught here.

@@ -171,7 +171,7 @@ Partial Public Class Frm_AppSettings
     ''' </summary>
     Private Sub SuppressExcludedPrefixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Prefix.KeyPress
         Try
-            If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
+            If Microsoft.VisualBasic.Asc(e.KeyChar) = 8 Then
                 Exit Sub
             End If
 
@@ -188,7 +188,7 @@ Partial Public Class Frm_AppSettings
 
     Private Sub SuppressExcludedSuffixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         Try
-            If CInt(Microsoft.VisualBasic.Asc(e.KeyChar)) = 8 Then
+            If Microsoft.VisualBasic.Asc(e.KeyChar) = 8 Then
                 Exit Sub
             End If
 
@@ -325,10 +325,10 @@ Partial Public Class Frm_AppSettings
 
                     ' Val returns 0 for text that does not start with a number, so such rows count
                     ' as one group with value 0.
-                    Dim test1 As Double = Val(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
-                    Dim test2 As Double = Val(Dgv_SampleRows.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+                    Dim thisGroup As Double = Val(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
+                    Dim nextGroup As Double = Val(Dgv_SampleRows.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value)
 
-                    If test1 <> test2 Then
+                    If thisGroup <> nextGroup Then
                         If col = PrimaryColor Then
                             col = SecondaryColor
                         Else
@@ -341,9 +341,9 @@ Partial Public Class Frm_AppSettings
 
                 ' EditedFormattedValue also reflects an edit that has not been committed yet. Only
                 ' the cell text is upper-cased, so the match ignores the case of the cell.
-                Dim eeee As String = Convert.ToString(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                Dim checkText As String = Convert.ToString(Dgv_SampleRows.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
 
-                If UCase(eeee) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(checkText) = ResourceStrings.DecodeString(-1519608036) Then
                     Dgv_SampleRows.Rows(i).DefaultCellStyle.Font = SecondaryFont
                     Dgv_SampleRows.Rows(i).DefaultCellStyle.ForeColor = SecondaryForeColor
 
