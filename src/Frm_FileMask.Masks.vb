@@ -24,7 +24,7 @@ Partial Public Class Frm_FileMask
         Dim Eintrag As Object
         Try
             ' Only checked entries go into the search list. Each one adds field 1, the part
-            ' Sub_GetChk* store as the extension, plus ", ". Two checked entries with "a" and "b"
+            ' SaveListTo* store as the extension, plus ", ". Two checked entries with "a" and "b"
             ' give "a, b, ", with a trailing separator.
             For Each Eintrag In LstFileMask.CheckedItems
                 StrCollectExtList = StrCollectExtList & AppHelpers.ParseFieldValue(Eintrag.ToString, 1) & ", "
@@ -33,9 +33,9 @@ Partial Public Class Frm_FileMask
             ' user mask table. This must run before the list is cleared below, because both
             ' routines read the list items.
             If AppHelpers.SchemaVersion = 1 Then
-                Sub_GetChkClassic()
+                SaveListToDefaultMasks()
             Else
-                Sub_GetChkWhiteList()
+                SaveListToUserMasks()
             End If
             My.Forms.Frm_DupFinder.PrIncludedExtList = StrCollectExtList
             LstFileMask.Items.Clear()
@@ -136,8 +136,8 @@ Partial Public Class Frm_FileMask
             ' state.
             If AppHelpers.SchemaVersion = 1 And AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Count > 0 Then
                 For Each Eintrag In AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows
-                    Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
-                    Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
+                    Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
+                    Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                     If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                     End If
@@ -147,16 +147,16 @@ Partial Public Class Frm_FileMask
                 ' user table in schema 0 takes precedence over the defaults.
                 If AppHelpers.SchemaVersion = 0 And AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Count > 0 Then
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows
-                        Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
-                        Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
+                        Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
+                        Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                     Next
                 Else
                     ' The fallback shows only checked default rows, except in schema 1, where this
                     ' table is empty anyway.
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
-                        Dim int_razor As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
-                        Dim StrNewItem As String = Eintrag(StrName) & Space(int_razor) & ", " & Eintrag(StrEndung)
+                        Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
+                        Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                         If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
                             LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                         End If
@@ -209,30 +209,30 @@ Partial Public Class Frm_FileMask
     ' -------------------------------------------------------
     ' Hole S/W Typ Classic
     ' -------------------------------------------------------
-    Private Sub Sub_GetChkClassic()
+    Private Sub SaveListToDefaultMasks()
         Try
             ' The table is rebuilt from scratch in list order, so entries deleted from the list
             ' disappear here.
             AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Clear()
-            Dim StrName, StrEndung As String
-            StrName = String.Empty
-            StrEndung = String.Empty
+            Dim MaskName, MaskExt As String
+            MaskName = String.Empty
+            MaskExt = String.Empty
             Dim BoolChkOk As Boolean = False
             Dim boolClassicHit As Boolean = False
             Dim X As Integer
             For X = 0 To LstFileMask.Items.Count - 1
-                StrName = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 2)
-                StrEndung = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 1)
+                MaskName = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 2)
+                MaskExt = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 1)
                 BoolChkOk = LstFileMask.GetItemChecked(X)
                 ' The name comparison ignores case; only the classic entry's row is flagged.
-                If UCase(StrName) = UCase(Txt_ClassicMaskName) Then
+                If UCase(MaskName) = UCase(Txt_ClassicMaskName) Then
                     boolClassicHit = True
                 Else
                     boolClassicHit = False
                 End If
                 ' The argument order must match the table's column order: classic flag, checked,
                 ' name, extension.
-                AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Add(boolClassicHit, BoolChkOk, StrName, StrEndung)
+                AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
             Next
         Catch ex As Exception
         End Try
@@ -240,29 +240,29 @@ Partial Public Class Frm_FileMask
     ' ----------------------------------------------------------
     ' Hole S/W Typ White List
     ' ----------------------------------------------------------
-    Private Sub Sub_GetChkWhiteList()
+    Private Sub SaveListToUserMasks()
         Try
             ' The table is rebuilt from scratch in list order, so entries deleted from the list
             ' disappear here.
             AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Clear()
-            Dim StrName, StrEndung As String
-            StrName = String.Empty
-            StrEndung = String.Empty
+            Dim MaskName, MaskExt As String
+            MaskName = String.Empty
+            MaskExt = String.Empty
             Dim BoolChkOk As Boolean = False
             Dim boolClassicHit As Boolean = False
             Dim X As Integer
             For X = 0 To LstFileMask.Items.Count - 1
-                StrName = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 2)
-                StrEndung = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 1)
+                MaskName = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 2)
+                MaskExt = AppHelpers.ParseFieldValue(LstFileMask.Items(X).ToString, 1)
                 BoolChkOk = LstFileMask.GetItemChecked(X)
-                If UCase(StrName) = UCase(Txt_ClassicMaskName) Then
+                If UCase(MaskName) = UCase(Txt_ClassicMaskName) Then
                     boolClassicHit = True
                 Else
                     boolClassicHit = False
                 End If
                 ' The argument order must match the table's column order. As above, only the
                 ' classic entry's row is flagged.
-                AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Add(boolClassicHit, BoolChkOk, StrName, StrEndung)
+                AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
             Next
         Catch ex As Exception
         End Try
