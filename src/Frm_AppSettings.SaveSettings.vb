@@ -35,9 +35,9 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = Chk_DupCRC.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = Chk_DupExtention.Checked
             ' These four are saved from Checked even while OnMusicDataChanged has them disabled.
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = GetByAlbumCheck.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = Chk_ByAlbum.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = Chk_ByTitle.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = GetByArtistCheck.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = Chk_ByArtist.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = Chk_MusicFileName.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = Rb_Music_Data.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602858)) = Rb_Tags_Properties.Checked
@@ -47,14 +47,14 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = Chk_ImageSameName.Checked
 
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = GetSimilarFilesNumeric.Value
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = Num_Similar_FilesR.Value
 
 
             ' Scan type code: 1 is all files, 2 is audio and 3 is image. Image is tested last, so
             ' it wins if both radios report checked.
             Dim n As Integer = 1
-            If GetAudioFilesRadio.Checked Then n = 2
-            If GetImageFilesRadio.Checked Then n = 3
+            If Rb_AudioFiles.Checked Then n = 2
+            If Rb_ImageFiles.Checked Then n = 3
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602753)) = n
 
 
@@ -62,7 +62,7 @@ Partial Public Class Frm_AppSettings
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
             End If
 
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = GetSimilarFilesNumeric.Value
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = Num_Similar_FilesR.Value
 
             ' Colours are stored as signed ARGB integers in text form. For example, opaque red is
             ' &HFFFF0000, which is stored as "-65536".
@@ -367,28 +367,28 @@ Partial Public Class Frm_AppSettings
     ''' reapplied to match.
     ''' </summary>
     Private Sub OnAllFilesScanChanged(sender As System.Object, e As System.EventArgs) Handles Rb_AllFilesScan.CheckedChanged
-        If GetAllFilesScanRadio.Checked Then
-            GetAllFilesScanRadio.ForeColor = Color.Blue
+        If Rb_AllFilesScan.Checked Then
+            Rb_AllFilesScan.ForeColor = Color.Blue
         Else
-            GetAllFilesScanRadio.ForeColor = Color.Black
+            Rb_AllFilesScan.ForeColor = Color.Black
         End If
         HighlightScanTypeGroup()
     End Sub
 
     Private Sub OnAudioFilesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_AudioFiles.CheckedChanged
-        If GetAudioFilesRadio.Checked Then
-            GetAudioFilesRadio.ForeColor = Color.Blue
+        If Rb_AudioFiles.Checked Then
+            Rb_AudioFiles.ForeColor = Color.Blue
         Else
-            GetAudioFilesRadio.ForeColor = Color.Black
+            Rb_AudioFiles.ForeColor = Color.Black
         End If
         HighlightScanTypeGroup()
     End Sub
 
     Private Sub OnImageFilesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_ImageFiles.CheckedChanged
-        If GetImageFilesRadio.Checked Then
-            GetImageFilesRadio.ForeColor = Color.Blue
+        If Rb_ImageFiles.Checked Then
+            Rb_ImageFiles.ForeColor = Color.Blue
         Else
-            GetImageFilesRadio.ForeColor = Color.Black
+            Rb_ImageFiles.ForeColor = Color.Black
         End If
         HighlightScanTypeGroup()
     End Sub
@@ -398,15 +398,15 @@ Partial Public Class Frm_AppSettings
     ''' enabled.
     ''' </summary>
     Private Sub OnMusicDataChanged(sender As System.Object, e As System.EventArgs) Handles Rb_Music_Data.CheckedChanged
-        GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
-        GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByAlbum.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByArtist.Enabled = Not Rb_Music_Data.Checked
         Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
         Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
     End Sub
 
     Private Sub OnTagsPropertiesChanged(sender As System.Object, e As System.EventArgs) Handles Rb_Tags_Properties.CheckedChanged
-        GetByAlbumCheck.Enabled = Not Rb_Music_Data.Checked
-        GetByArtistCheck.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByAlbum.Enabled = Not Rb_Music_Data.Checked
+        Chk_ByArtist.Enabled = Not Rb_Music_Data.Checked
         Chk_ByTitle.Enabled = Not Rb_Music_Data.Checked
         Chk_MusicFileName.Enabled = Not Rb_Music_Data.Checked
     End Sub

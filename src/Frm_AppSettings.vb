@@ -155,25 +155,6 @@ Partial Public Class Frm_AppSettings
 
 #End Region
 
-    Friend Function GetImageFilesRadio() As RadioButton
-        Return Rb_ImageFiles
-    End Function
-    Friend Function GetAudioFilesRadio() As RadioButton
-        Return Rb_AudioFiles
-    End Function
-    Friend Function GetAllFilesScanRadio() As RadioButton
-        Return Rb_AllFilesScan
-    End Function
-    Friend Function GetByArtistCheck() As CheckBox
-        Return Chk_ByArtist
-    End Function
-    Friend Function GetByAlbumCheck() As CheckBox
-        Return Chk_ByAlbum
-    End Function
-    Friend Function GetSimilarFilesNumeric() As NumericUpDown
-        Return Num_Similar_FilesR
-    End Function
-
     'Form overrides dispose to clean up the component list.
     <DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
