@@ -16,14 +16,14 @@ Partial Public Class Frm_AppSettings
         Me.Tab_UIsettings = New System.Windows.Forms.TabPage()
         Me.Tab_ScanType = New System.Windows.Forms.TabPage()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ScanSubfolders = New System.Windows.Forms.CheckBox()
         Me.Chk_DoNotScanRecycleBin = New System.Windows.Forms.CheckBox()
         Me.Chk_SkipTmpFiles = New System.Windows.Forms.CheckBox()
         Me.Chk_SkipZeroFiles = New System.Windows.Forms.CheckBox()
         Me.Chk_SkipSystemFiles = New System.Windows.Forms.CheckBox()
         Me.Chk_SkipHiddenFiles = New System.Windows.Forms.CheckBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.CheckBox12 = New System.Windows.Forms.CheckBox()
+        Me.Chk_ConfirmOnExit = New System.Windows.Forms.CheckBox()
         Me.Chk_AutoUpdateCheck = New System.Windows.Forms.CheckBox()
         Me.Chk_MaximizeWindow = New System.Windows.Forms.CheckBox()
         Me.Chk_MinimizeWhileScanning = New System.Windows.Forms.CheckBox()
@@ -32,12 +32,12 @@ Partial Public Class Frm_AppSettings
         Me.Chk_StartHelp = New System.Windows.Forms.CheckBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.Chk_AppLog = New System.Windows.Forms.CheckBox()
-        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.Txt_AppLogFile = New System.Windows.Forms.TextBox()
         Me.Btn_ChooseAppLog = New System.Windows.Forms.Button()
         Me.Btn_ReadAppLog = New System.Windows.Forms.Button()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.Chk_ProtectSystemFolders = New System.Windows.Forms.CheckBox()
-        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.Chk_DeleteEmptyFolders = New System.Windows.Forms.CheckBox()
         Me.Chk_ColorProccessedFiles = New System.Windows.Forms.CheckBox()
         Me.Chk_DeleteToRecycleBin = New System.Windows.Forms.CheckBox()
         Me.Chk_MaintainFoldersStructur = New System.Windows.Forms.CheckBox()
@@ -47,8 +47,8 @@ Partial Public Class Frm_AppSettings
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Txt_Prefix = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.TextBox4 = New System.Windows.Forms.TextBox()
-        Me.ListBox1 = New System.Windows.Forms.ListBox()
+        Me.Txt_Suffix = New System.Windows.Forms.TextBox()
+        Me.Lst_ProtectedFolders = New System.Windows.Forms.ListBox()
         Me.Btn_Add = New System.Windows.Forms.Button()
         Me.Btn_Remove = New System.Windows.Forms.Button()
         Me.Btn_Clear = New System.Windows.Forms.Button()
@@ -61,7 +61,7 @@ Partial Public Class Frm_AppSettings
         Me.Btn_Font2 = New System.Windows.Forms.Button()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Btn_Color1 = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Btn_Color2 = New System.Windows.Forms.Button()
         Me.Dgv_SampleRows = New System.Windows.Forms.DataGridView()
@@ -70,7 +70,7 @@ Partial Public Class Frm_AppSettings
         Me.Rb_AudioFiles = New System.Windows.Forms.RadioButton()
         Me.Rb_ImageFiles = New System.Windows.Forms.RadioButton()
         Me.Grp_AllFiles = New System.Windows.Forms.GroupBox()
-        Me.CheckBox22 = New System.Windows.Forms.CheckBox()
+        Me.Chk_DupFileSize = New System.Windows.Forms.CheckBox()
         Me.Chk_DupCRC = New System.Windows.Forms.CheckBox()
         Me.Chk_DupSimilar_FileName = New System.Windows.Forms.CheckBox()
         Me.Chk_DupExtention = New System.Windows.Forms.CheckBox()
@@ -83,10 +83,10 @@ Partial Public Class Frm_AppSettings
         Me.Chk_ByTitle = New System.Windows.Forms.CheckBox()
         Me.Chk_ByArtist = New System.Windows.Forms.CheckBox()
         Me.Chk_MusicFileName = New System.Windows.Forms.CheckBox()
-        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.Grp_Images = New System.Windows.Forms.GroupBox()
         Me.Chk_ImageSimilarity = New System.Windows.Forms.CheckBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.Num_ImageSimilarity = New System.Windows.Forms.NumericUpDown()
         Me.Chk_SameAspectRatio = New System.Windows.Forms.CheckBox()
         Me.Chk_SameResolution = New System.Windows.Forms.CheckBox()
         Me.Chk_ImageSameName = New System.Windows.Forms.CheckBox()
@@ -110,10 +110,10 @@ Partial Public Class Frm_AppSettings
         Me.GroupBox11.SuspendLayout()
         Me.Grp_AllFiles.SuspendLayout()
         Me.Grp_Audio.SuspendLayout()
-        Me.GroupBox9.SuspendLayout()
+        Me.Grp_Images.SuspendLayout()
         CType(Me.Dgv_SampleRows, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Num_ImageSimilarity, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MainTabControl
@@ -174,14 +174,14 @@ Partial Public Class Frm_AppSettings
         Me.Tb_FilesAction.Controls.Add(Me.Label4)
         Me.Tb_FilesAction.Controls.Add(Me.Txt_Prefix)
         Me.Tb_FilesAction.Controls.Add(Me.Label5)
-        Me.Tb_FilesAction.Controls.Add(Me.TextBox4)
+        Me.Tb_FilesAction.Controls.Add(Me.Txt_Suffix)
         Me.Tb_FilesAction.Name = ResourceStrings.DecodeString(-1519614509)
         Me.Tb_FilesAction.Padding = New System.Windows.Forms.Padding(3)
         Me.Tb_FilesAction.Text = "File actions"
         '
         'Tb_ProtectedFolders
         '
-        Me.Tb_ProtectedFolders.Controls.Add(Me.ListBox1)
+        Me.Tb_ProtectedFolders.Controls.Add(Me.Lst_ProtectedFolders)
         Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Add)
         Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Remove)
         Me.Tb_ProtectedFolders.Controls.Add(Me.Btn_Clear)
@@ -203,14 +203,14 @@ Partial Public Class Frm_AppSettings
         Me.Tab_ScanType.Controls.Add(Me.GroupBox11)
         Me.Tab_ScanType.Controls.Add(Me.Grp_AllFiles)
         Me.Tab_ScanType.Controls.Add(Me.Grp_Audio)
-        Me.Tab_ScanType.Controls.Add(Me.GroupBox9)
+        Me.Tab_ScanType.Controls.Add(Me.Grp_Images)
         Me.Tab_ScanType.Name = ResourceStrings.DecodeString(-1519615602)
         Me.Tab_ScanType.Padding = New System.Windows.Forms.Padding(3)
         Me.Tab_ScanType.Text = "Scan type"
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.CheckBox1)
+        Me.GroupBox1.Controls.Add(Me.Chk_ScanSubfolders)
         Me.GroupBox1.Controls.Add(Me.Chk_DoNotScanRecycleBin)
         Me.GroupBox1.Controls.Add(Me.Chk_SkipTmpFiles)
         Me.GroupBox1.Controls.Add(Me.Chk_SkipZeroFiles)
@@ -221,12 +221,12 @@ Partial Public Class Frm_AppSettings
         Me.GroupBox1.Size = New System.Drawing.Size(252, 190)
         Me.GroupBox1.Text = "Scan"
         '
-        'CheckBox1
+        'Chk_ScanSubfolders
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(12, 22)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Text = "Scan subfolders"
+        Me.Chk_ScanSubfolders.AutoSize = True
+        Me.Chk_ScanSubfolders.Location = New System.Drawing.Point(12, 22)
+        Me.Chk_ScanSubfolders.Name = "Chk_ScanSubfolders"
+        Me.Chk_ScanSubfolders.Text = "Scan subfolders"
         '
         'Chk_DoNotScanRecycleBin
         '
@@ -265,7 +265,7 @@ Partial Public Class Frm_AppSettings
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.CheckBox12)
+        Me.GroupBox2.Controls.Add(Me.Chk_ConfirmOnExit)
         Me.GroupBox2.Controls.Add(Me.Chk_AutoUpdateCheck)
         Me.GroupBox2.Controls.Add(Me.Chk_MaximizeWindow)
         Me.GroupBox2.Controls.Add(Me.Chk_MinimizeWhileScanning)
@@ -277,12 +277,12 @@ Partial Public Class Frm_AppSettings
         Me.GroupBox2.Size = New System.Drawing.Size(266, 212)
         Me.GroupBox2.Text = "Program"
         '
-        'CheckBox12
+        'Chk_ConfirmOnExit
         '
-        Me.CheckBox12.AutoSize = True
-        Me.CheckBox12.Location = New System.Drawing.Point(12, 22)
-        Me.CheckBox12.Name = "CheckBox12"
-        Me.CheckBox12.Text = "Confirm on exit"
+        Me.Chk_ConfirmOnExit.AutoSize = True
+        Me.Chk_ConfirmOnExit.Location = New System.Drawing.Point(12, 22)
+        Me.Chk_ConfirmOnExit.Name = "Chk_ConfirmOnExit"
+        Me.Chk_ConfirmOnExit.Text = "Confirm on exit"
         '
         'Chk_AutoUpdateCheck
         '
@@ -329,7 +329,7 @@ Partial Public Class Frm_AppSettings
         'GroupBox5
         '
         Me.GroupBox5.Controls.Add(Me.Chk_AppLog)
-        Me.GroupBox5.Controls.Add(Me.TextBox6)
+        Me.GroupBox5.Controls.Add(Me.Txt_AppLogFile)
         Me.GroupBox5.Controls.Add(Me.Btn_ChooseAppLog)
         Me.GroupBox5.Controls.Add(Me.Btn_ReadAppLog)
         Me.GroupBox5.Location = New System.Drawing.Point(6, 226)
@@ -344,11 +344,11 @@ Partial Public Class Frm_AppSettings
         Me.Chk_AppLog.Name = "Chk_AppLog"
         Me.Chk_AppLog.Text = "Write a log file"
         '
-        'TextBox6
+        'Txt_AppLogFile
         '
-        Me.TextBox6.Location = New System.Drawing.Point(12, 48)
-        Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(380, 20)
+        Me.Txt_AppLogFile.Location = New System.Drawing.Point(12, 48)
+        Me.Txt_AppLogFile.Name = "Txt_AppLogFile"
+        Me.Txt_AppLogFile.Size = New System.Drawing.Size(380, 20)
         '
         'Btn_ChooseAppLog
         '
@@ -369,7 +369,7 @@ Partial Public Class Frm_AppSettings
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.Chk_ProtectSystemFolders)
-        Me.GroupBox3.Controls.Add(Me.CheckBox8)
+        Me.GroupBox3.Controls.Add(Me.Chk_DeleteEmptyFolders)
         Me.GroupBox3.Controls.Add(Me.Chk_ColorProccessedFiles)
         Me.GroupBox3.Controls.Add(Me.Chk_DeleteToRecycleBin)
         Me.GroupBox3.Controls.Add(Me.Chk_MaintainFoldersStructur)
@@ -385,12 +385,12 @@ Partial Public Class Frm_AppSettings
         Me.Chk_ProtectSystemFolders.Name = "Chk_ProtectSystemFolders"
         Me.Chk_ProtectSystemFolders.Text = "Protect system folders and files"
         '
-        'CheckBox8
+        'Chk_DeleteEmptyFolders
         '
-        Me.CheckBox8.AutoSize = True
-        Me.CheckBox8.Location = New System.Drawing.Point(12, 48)
-        Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Text = "Delete empty folders"
+        Me.Chk_DeleteEmptyFolders.AutoSize = True
+        Me.Chk_DeleteEmptyFolders.Location = New System.Drawing.Point(12, 48)
+        Me.Chk_DeleteEmptyFolders.Name = "Chk_DeleteEmptyFolders"
+        Me.Chk_DeleteEmptyFolders.Text = "Delete empty folders"
         '
         'Chk_ColorProccessedFiles
         '
@@ -456,17 +456,17 @@ Partial Public Class Frm_AppSettings
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "Rename suffix:"
         '
-        'TextBox4
+        'Txt_Suffix
         '
-        Me.TextBox4.Location = New System.Drawing.Point(110, 273)
-        Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(160, 20)
+        Me.Txt_Suffix.Location = New System.Drawing.Point(110, 273)
+        Me.Txt_Suffix.Name = "Txt_Suffix"
+        Me.Txt_Suffix.Size = New System.Drawing.Size(160, 20)
         '
-        'ListBox1
+        'Lst_ProtectedFolders
         '
-        Me.ListBox1.Location = New System.Drawing.Point(6, 6)
-        Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(420, 342)
+        Me.Lst_ProtectedFolders.Location = New System.Drawing.Point(6, 6)
+        Me.Lst_ProtectedFolders.Name = "Lst_ProtectedFolders"
+        Me.Lst_ProtectedFolders.Size = New System.Drawing.Size(420, 342)
         '
         'Btn_Add
         '
@@ -552,7 +552,7 @@ Partial Public Class Frm_AppSettings
         'GroupBox7
         '
         Me.GroupBox7.Controls.Add(Me.Label1)
-        Me.GroupBox7.Controls.Add(Me.Button10)
+        Me.GroupBox7.Controls.Add(Me.Btn_Color1)
         Me.GroupBox7.Controls.Add(Me.Label3)
         Me.GroupBox7.Controls.Add(Me.Btn_Color2)
         Me.GroupBox7.Location = New System.Drawing.Point(312, 6)
@@ -567,12 +567,12 @@ Partial Public Class Frm_AppSettings
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "First colour:"
         '
-        'Button10
+        'Btn_Color1
         '
-        Me.Button10.Location = New System.Drawing.Point(130, 21)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(70, 23)
-        Me.Button10.UseVisualStyleBackColor = True
+        Me.Btn_Color1.Location = New System.Drawing.Point(130, 21)
+        Me.Btn_Color1.Name = "Btn_Color1"
+        Me.Btn_Color1.Size = New System.Drawing.Size(70, 23)
+        Me.Btn_Color1.UseVisualStyleBackColor = True
         '
         'Label3
         '
@@ -632,7 +632,7 @@ Partial Public Class Frm_AppSettings
         '
         'Grp_AllFiles
         '
-        Me.Grp_AllFiles.Controls.Add(Me.CheckBox22)
+        Me.Grp_AllFiles.Controls.Add(Me.Chk_DupFileSize)
         Me.Grp_AllFiles.Controls.Add(Me.Chk_DupCRC)
         Me.Grp_AllFiles.Controls.Add(Me.Chk_DupSimilar_FileName)
         Me.Grp_AllFiles.Controls.Add(Me.Chk_DupExtention)
@@ -643,12 +643,12 @@ Partial Public Class Frm_AppSettings
         Me.Grp_AllFiles.Size = New System.Drawing.Size(252, 166)
         Me.Grp_AllFiles.Text = "All files: compare"
         '
-        'CheckBox22
+        'Chk_DupFileSize
         '
-        Me.CheckBox22.AutoSize = True
-        Me.CheckBox22.Location = New System.Drawing.Point(12, 20)
-        Me.CheckBox22.Name = "CheckBox22"
-        Me.CheckBox22.Text = "File size"
+        Me.Chk_DupFileSize.AutoSize = True
+        Me.Chk_DupFileSize.Location = New System.Drawing.Point(12, 20)
+        Me.Chk_DupFileSize.Name = "Chk_DupFileSize"
+        Me.Chk_DupFileSize.Text = "File size"
         '
         'Chk_DupCRC
         '
@@ -739,18 +739,18 @@ Partial Public Class Frm_AppSettings
         Me.Chk_MusicFileName.Name = "Chk_MusicFileName"
         Me.Chk_MusicFileName.Text = "File name"
         '
-        'GroupBox9
+        'Grp_Images
         '
-        Me.GroupBox9.Controls.Add(Me.Chk_ImageSimilarity)
-        Me.GroupBox9.Controls.Add(Me.Label2)
-        Me.GroupBox9.Controls.Add(Me.NumericUpDown1)
-        Me.GroupBox9.Controls.Add(Me.Chk_SameAspectRatio)
-        Me.GroupBox9.Controls.Add(Me.Chk_SameResolution)
-        Me.GroupBox9.Controls.Add(Me.Chk_ImageSameName)
-        Me.GroupBox9.Location = New System.Drawing.Point(6, 234)
-        Me.GroupBox9.Name = "GroupBox9"
-        Me.GroupBox9.Size = New System.Drawing.Size(252, 130)
-        Me.GroupBox9.Text = "Image files: compare"
+        Me.Grp_Images.Controls.Add(Me.Chk_ImageSimilarity)
+        Me.Grp_Images.Controls.Add(Me.Label2)
+        Me.Grp_Images.Controls.Add(Me.Num_ImageSimilarity)
+        Me.Grp_Images.Controls.Add(Me.Chk_SameAspectRatio)
+        Me.Grp_Images.Controls.Add(Me.Chk_SameResolution)
+        Me.Grp_Images.Controls.Add(Me.Chk_ImageSameName)
+        Me.Grp_Images.Location = New System.Drawing.Point(6, 234)
+        Me.Grp_Images.Name = "Grp_Images"
+        Me.Grp_Images.Size = New System.Drawing.Size(252, 130)
+        Me.Grp_Images.Text = "Image files: compare"
         '
         'Chk_ImageSimilarity
         '
@@ -766,11 +766,11 @@ Partial Public Class Frm_AppSettings
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Similarity (%):"
         '
-        'NumericUpDown1
+        'Num_ImageSimilarity
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(150, 44)
-        Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
+        Me.Num_ImageSimilarity.Location = New System.Drawing.Point(150, 44)
+        Me.Num_ImageSimilarity.Name = "Num_ImageSimilarity"
+        Me.Num_ImageSimilarity.Size = New System.Drawing.Size(60, 20)
         '
         'Chk_SameAspectRatio
         '
@@ -836,9 +836,9 @@ Partial Public Class Frm_AppSettings
         Me.Text = "Settings"
         CType(Me.Dgv_SampleRows, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Num_Similar_FilesR, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupBox9.ResumeLayout(False)
-        Me.GroupBox9.PerformLayout()
+        CType(Me.Num_ImageSimilarity, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Grp_Images.ResumeLayout(False)
+        Me.Grp_Images.PerformLayout()
         Me.Grp_Audio.ResumeLayout(False)
         Me.Grp_Audio.PerformLayout()
         Me.Grp_AllFiles.ResumeLayout(False)

@@ -15,21 +15,21 @@ Partial Public Class Frm_AppSettings
 
             Grp_AllFiles.BackColor = Color.AliceBlue
             Grp_Audio.BackColor = Color.White
-            GroupBox9.BackColor = Color.White
+            Grp_Images.BackColor = Color.White
         End If
 
         If Rb_AudioFiles.Checked Then
 
             Grp_AllFiles.BackColor = Color.White
             Grp_Audio.BackColor = Color.AliceBlue
-            GroupBox9.BackColor = Color.White
+            Grp_Images.BackColor = Color.White
         End If
 
         If Rb_ImageFiles.Checked Then
 
             Grp_AllFiles.BackColor = Color.White
             Grp_Audio.BackColor = Color.White
-            GroupBox9.BackColor = Color.AliceBlue
+            Grp_Images.BackColor = Color.AliceBlue
         End If
 
 
@@ -70,7 +70,7 @@ Partial Public Class Frm_AppSettings
         If MsgBox(MessageText.Lang_Setting_ClearListsMSG, MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MessageText.Lang_ClearListsTitle) = MsgBoxResult.Yes Then
 
             ' Clears only the list box. The table the list was loaded from is not touched here.
-            ListBox1.Items.Clear()
+            Lst_ProtectedFolders.Items.Clear()
 
         End If
     End Sub
@@ -79,15 +79,15 @@ Partial Public Class Frm_AppSettings
 
         ' With nothing selected, no confirmation is shown. Remove(SelectedItem) takes out just the
         ' first selected entry, even when several are selected.
-        If ListBox1.SelectedItems.Count < 1 Then
+        If Lst_ProtectedFolders.SelectedItems.Count < 1 Then
             Exit Sub
         End If
 
         Try
             If MsgBox(MessageText.Lang_ConfirmDeleteListItemMSG, MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, MessageText.Lang_WarningText) = MsgBoxResult.Yes Then
 
-                ListBox1.Items.Remove(ListBox1.SelectedItem)
-                ListBox1.Refresh()
+                Lst_ProtectedFolders.Items.Remove(Lst_ProtectedFolders.SelectedItem)
+                Lst_ProtectedFolders.Refresh()
 
             End If
         Catch ex As Exception
@@ -96,7 +96,7 @@ Partial Public Class Frm_AppSettings
 
     End Sub
 
-    Private Sub OnPresetTabChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_RestoreDef.Click
+    Private Sub OnRestoreDefaultsClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_RestoreDef.Click
 
         ' Reset-all applies every page's defaults, then falls through to the Select below, which
         ' applies the current page's defaults a second time. Answering No exits before that
@@ -173,13 +173,13 @@ Partial Public Class Frm_AppSettings
         Chk_ProtectSystemFolders.Checked = True
         Chk_DeleteToRecycleBin.Checked = True
         Chk_ColorProccessedFiles.Checked = True
-        CheckBox8.Checked = False
+        Chk_DeleteEmptyFolders.Checked = False
 
     End Sub
 
     Private Sub ResetScanDefaults()
 
-        CheckBox1.Checked = True
+        Chk_ScanSubfolders.Checked = True
         Chk_DoNotScanRecycleBin.Checked = True
         Chk_SkipTmpFiles.Checked = True
         Chk_SkipZeroFiles.Checked = True
@@ -190,7 +190,7 @@ Partial Public Class Frm_AppSettings
 
     Private Sub ResetProgramDefaults()
 
-        CheckBox12.Checked = False
+        Chk_ConfirmOnExit.Checked = False
         Chk_AutoUpdateCheck.Checked = True
         Chk_StartHelp.Checked = True
         Chk_MaximizeWindow.Checked = False
@@ -203,7 +203,7 @@ Partial Public Class Frm_AppSettings
     Private Sub ResetScanTypeDefaults()
 
         Rb_AllFilesScan.Checked = True
-        CheckBox22.Checked = False
+        Chk_DupFileSize.Checked = False
         Chk_DupCRC.Checked = True
         Chk_DupSimilar_FileName.Checked = False
         Chk_DupExtention.Checked = False
@@ -220,7 +220,7 @@ Partial Public Class Frm_AppSettings
 
         ' NumericUpDown.Value throws ArgumentOutOfRangeException if 85 is outside the control's
         ' Minimum to Maximum range.
-        NumericUpDown1.Value = 85
+        Num_ImageSimilarity.Value = 85
 
     End Sub
 
@@ -230,12 +230,12 @@ Partial Public Class Frm_AppSettings
 
             ' Cleared first so a repeated reset does not duplicate entries. If an exception occurs
             ' partway through, the list is left partly filled and no error is shown.
-            ListBox1.Items.Clear()
+            Lst_ProtectedFolders.Items.Clear()
 
             For Each folderPath As String In AppConstants._specialFolderPaths
                 ' Empty entries are skipped.
                 If folderPath.Length > 0 Then
-                    ListBox1.Items.Add(folderPath)
+                    Lst_ProtectedFolders.Items.Add(folderPath)
                 End If
             Next
         Catch ex As Exception
@@ -298,7 +298,7 @@ Partial Public Class Frm_AppSettings
         lbl_RowFontSample.ForeColor = PrimaryForeColor
         lbl_SelectedRowFontSample.Font = SecondaryFont
         lbl_SelectedRowFontSample.ForeColor = SecondaryForeColor
-        Button10.BackColor = PrimaryColor
+        Btn_Color1.BackColor = PrimaryColor
         Btn_Color2.BackColor = SecondaryColor
 
 
@@ -316,12 +316,12 @@ Partial Public Class Frm_AppSettings
 
         Try
 
-            CheckBox12.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612195)))
+            Chk_ConfirmOnExit.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612195)))
             Chk_AutoUpdateCheck.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612213)))
             Chk_StartHelp.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612189)))
 
             Chk_ColorProccessedFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612643)))
-            CheckBox8.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609347)))
+            Chk_DeleteEmptyFolders.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609347)))
             Chk_DeleteToRecycleBin.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519608149)))
 
             Chk_DoNotScanRecycleBin.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)))
@@ -333,7 +333,7 @@ Partial Public Class Frm_AppSettings
             Chk_ProtectSystemFolders.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519609834)))
             Chk_SaveUserSetting.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)))
 
-            CheckBox1.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)))
+            Chk_ScanSubfolders.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)))
             Chk_SkipSystemFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)))
             Chk_SkipTmpFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612910)))
             Chk_SkipZeroFiles.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)))
@@ -353,11 +353,11 @@ Partial Public Class Frm_AppSettings
 
             ' Assigning a value outside the control's Minimum to Maximum range throws. Through the
             ' outer Catch, that abandons the rest of the load.
-            NumericUpDown1.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801)))
+            Num_ImageSimilarity.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801)))
 
             Num_Similar_FilesR.Value = CDec(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612777)))
 
-            CheckBox22.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)))
+            Chk_DupFileSize.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)))
             Chk_DupSimilar_FileName.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)))
             Chk_DupCRC.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)))
             Chk_DupExtention.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)))
@@ -402,15 +402,15 @@ Partial Public Class Frm_AppSettings
 
             Chk_AppLog.Checked = CBool(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)))
 
-            TextBox6.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)))
+            Txt_AppLogFile.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)))
 
             ' A missing file at this path is created empty. Dispose releases the handle that
             ' File.Create leaves open. An empty path also fails File.Exists, then throws in
             ' File.Create, and ends up in the Catch.
-            If File.Exists(TextBox6.Text) = False Then
+            If File.Exists(Txt_AppLogFile.Text) = False Then
 
                 Try
-                    File.Create(TextBox6.Text).Dispose()
+                    File.Create(Txt_AppLogFile.Text).Dispose()
                 Catch ex As Exception
                     ' When the file cannot be created, the option is switched off and the path is
                     ' cleared. This happens both in the control and in the in-memory table row, so
@@ -419,7 +419,7 @@ Partial Public Class Frm_AppSettings
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)) = False
 
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602727)) = String.Empty
-                    TextBox6.Text = String.Empty
+                    Txt_AppLogFile.Text = String.Empty
 
                 End Try
 
@@ -432,19 +432,19 @@ Partial Public Class Frm_AppSettings
             Txt_Prefix.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
 
             AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
-            TextBox4.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
+            Txt_Suffix.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
 
             AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
             Txt_BackupFolder.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
 
             'display items for search in box
 
-            ListBox1.Items.Clear()
+            Lst_ProtectedFolders.Items.Clear()
 
             ' Only the first column of each row in the locations table is shown, converted with
             ' ToString.
             For i As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
-                ListBox1.Items.Add(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(i).Item(0).ToString)
+                Lst_ProtectedFolders.Items.Add(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(i).Item(0).ToString)
             Next
 
             ' These four boxes are enabled only when Rb_Music_Data is unchecked. This is evaluated

@@ -8,11 +8,11 @@ Partial Public Class Frm_AppSettings
     ''' </summary>
     Private Sub SaveSettingsToTable()
         Try
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612195)) = CheckBox12.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612195)) = Chk_ConfirmOnExit.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = Chk_AutoUpdateCheck.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = Chk_StartHelp.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612643)) = Chk_ColorProccessedFiles.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = CheckBox8.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = Chk_DeleteEmptyFolders.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519608149)) = Chk_DeleteToRecycleBin.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612636)) = Chk_DoNotScanRecycleBin.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612584)) = Chk_SkipHiddenFiles.Checked
@@ -21,14 +21,14 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612536)) = Chk_MinimizeWhileScanning.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609834)) = Chk_ProtectSystemFolders.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = Chk_SaveUserSetting.Checked
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612475)) = CheckBox1.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612475)) = Chk_ScanSubfolders.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612430)) = Chk_SkipSystemFiles.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612910)) = Chk_SkipTmpFiles.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612919)) = Chk_SkipZeroFiles.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609684)) = Chk_MaintainFoldersStructur.Checked
             ' This value comes from AppHelpers, not from a control on this form.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = CheckBox22.Checked
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = Chk_DupFileSize.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = Chk_DupSimilar_FileName.Checked
             ' This column is reset to False on every save, whatever its previous value.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602689)) = False
@@ -46,7 +46,7 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602838)) = Chk_SameAspectRatio.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = Chk_ImageSameName.Checked
 
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = Num_ImageSimilarity.Value
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = Num_Similar_FilesR.Value
 
 
@@ -59,7 +59,7 @@ Partial Public Class Frm_AppSettings
 
 
             If Chk_ImageSimilarity.Checked Then
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = NumericUpDown1.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612801)) = Num_ImageSimilarity.Value
             End If
 
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612777)) = Num_Similar_FilesR.Value
@@ -77,10 +77,10 @@ Partial Public Class Frm_AppSettings
             ' The log path is stored only if the file exists or can be created empty here. If
             ' creation fails, the option written just above from Chk_AppLog is overwritten with
             ' False and the path is stored as empty.
-            If IO.File.Exists(TextBox6.Text) = False Then
+            If IO.File.Exists(Txt_AppLogFile.Text) = False Then
                 Try
-                    IO.File.Create(TextBox6.Text).Close()
-                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = TextBox6.Text
+                    IO.File.Create(Txt_AppLogFile.Text).Close()
+                    AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = Txt_AppLogFile.Text
 
                 Catch ex As Exception
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602776)) = False
@@ -89,24 +89,24 @@ Partial Public Class Frm_AppSettings
                     Exit Try
                 End Try
             Else
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = TextBox6.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = Txt_AppLogFile.Text
             End If
 
             ' The AppConstants fields are updated alongside the table, so code that reads them
             ' sees the new values without reloading the table.
             AppConstants._configFolderName = Me.Txt_Prefix.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = Me.Txt_Prefix.Text
-            AppConstants._dailyLogPrefix = Me.TextBox4.Text
+            AppConstants._dailyLogPrefix = Me.Txt_Suffix.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
 
             AppConstants._configFileName = Me.Txt_BackupFolder.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
 
-            ' The folder table is rebuilt from ListBox1 in display order. An empty list leaves it
+            ' The folder table is rebuilt from Lst_ProtectedFolders in display order. An empty list leaves it
             ' with no rows. Each row gets the item text as its first value.
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Clear()
-            For i As Integer = 0 To Me.ListBox1.Items.Count - 1
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(Me.ListBox1.Items(i).ToString)
+            For i As Integer = 0 To Me.Lst_ProtectedFolders.Items.Count - 1
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(Me.Lst_ProtectedFolders.Items(i).ToString)
             Next
 
 
@@ -128,7 +128,7 @@ Partial Public Class Frm_AppSettings
             fd.Description = MessageText.lf()
 
             If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Me.ListBox1.Items.Add(fd.SelectedPath)
+                Me.Lst_ProtectedFolders.Items.Add(fd.SelectedPath)
 
             End If
         Catch ex As Exception
@@ -186,7 +186,7 @@ Partial Public Class Frm_AppSettings
         End Try
     End Sub
 
-    Private Sub SuppressExcludedSuffixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
+    Private Sub SuppressExcludedSuffixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Suffix.KeyPress
         Try
             If Microsoft.VisualBasic.Asc(e.KeyChar) = 8 Then
                 Exit Sub
@@ -207,7 +207,7 @@ Partial Public Class Frm_AppSettings
         Dim FD As New System.Windows.Forms.SaveFileDialog
         FD.Filter = MessageText.mh()
         If FD.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            TextBox6.Text = FD.FileName
+            Txt_AppLogFile.Text = FD.FileName
         End If
     End Sub
 
@@ -215,9 +215,9 @@ Partial Public Class Frm_AppSettings
     ''' The file is created empty first so the shell has something to open. UseShellExecute opens it
     ''' with the application associated with its extension.
     ''' </summary>
-    Private Sub OpenSettingsFile(sender As System.Object, e As System.EventArgs) Handles Btn_ReadAppLog.Click
+    Private Sub OpenLogFile(sender As System.Object, e As System.EventArgs) Handles Btn_ReadAppLog.Click
 
-        Dim LogFilepath As String = TextBox6.Text
+        Dim LogFilepath As String = Txt_AppLogFile.Text
 
         Try
             If IO.File.Exists(LogFilepath) = False Then IO.File.Create(LogFilepath).Close()
@@ -278,14 +278,14 @@ Partial Public Class Frm_AppSettings
         End If
     End Sub
 
-    Private Sub ChoosePrimaryColor(sender As System.Object, e As System.EventArgs) Handles Button10.Click
+    Private Sub ChoosePrimaryColor(sender As System.Object, e As System.EventArgs) Handles Btn_Color1.Click
 
         Dim fd As New ColorDialog
         ' The button's back colour is the visible swatch of the current colour, so the dialog
         ' starts from it and writes the pick back to it.
-        fd.Color = Button10.BackColor
+        fd.Color = Btn_Color1.BackColor
         If fd.ShowDialog <> DialogResult.Cancel Then
-            Button10.BackColor = fd.Color
+            Btn_Color1.BackColor = fd.Color
 
             PrimaryColor = fd.Color
             UiChanged = True

@@ -10,7 +10,7 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents Tb_ScanSettings As System.Windows.Forms.TabPage
     Friend WithEvents Btn_RestoreDef As System.Windows.Forms.Button
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_ScanSubfolders As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_DoNotScanRecycleBin As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SkipTmpFiles As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_FilesAction As System.Windows.Forms.TabPage
@@ -18,7 +18,7 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents Chk_SkipZeroFiles As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SkipSystemFiles As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SkipHiddenFiles As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DeleteEmptyFolders As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_ColorProccessedFiles As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_DeleteToRecycleBin As System.Windows.Forms.CheckBox
     Friend WithEvents Tb_ProtectedFolders As System.Windows.Forms.TabPage
@@ -26,14 +26,14 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Btn_Cancel As System.Windows.Forms.Button
     Friend WithEvents Btn_Ok As System.Windows.Forms.Button
-    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Lst_ProtectedFolders As System.Windows.Forms.ListBox
     Friend WithEvents Btn_Clear As System.Windows.Forms.Button
     Friend WithEvents Btn_Remove As System.Windows.Forms.Button
     Friend WithEvents Btn_Add As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Txt_BackupFolder As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Suffix As System.Windows.Forms.TextBox
     Friend WithEvents Txt_Prefix As System.Windows.Forms.TextBox
     Friend WithEvents Chk_MaintainFoldersStructur As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_Browes As System.Windows.Forms.Button
@@ -42,20 +42,20 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_ConfirmOnExit As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_LoadUserSettings As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_MaximizeWindow As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SaveUserSetting As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_MinimizeWhileScanning As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_AppLogFile As System.Windows.Forms.TextBox
     Friend WithEvents Chk_AppLog As System.Windows.Forms.CheckBox
     Friend WithEvents Btn_ChooseAppLog As System.Windows.Forms.Button
     Friend WithEvents Btn_ReadAppLog As System.Windows.Forms.Button
     Friend WithEvents Chk_AutoUpdateCheck As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_UIsettings As System.Windows.Forms.TabPage
     Friend WithEvents Dgv_SampleRows As System.Windows.Forms.DataGridView
-    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Color1 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Btn_Color2 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -76,16 +76,16 @@ Partial Public Class Frm_AppSettings
     Friend WithEvents Chk_StartHelp As System.Windows.Forms.CheckBox
     Friend WithEvents Tab_ScanType As System.Windows.Forms.TabPage
     Friend WithEvents Grp_AllFiles As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Grp_Images As System.Windows.Forms.GroupBox
     Friend WithEvents Chk_DupCRC As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_DupExtention As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_DupFileSize As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_DupSimilar_FileName As System.Windows.Forms.CheckBox
     Friend WithEvents Grp_Audio As System.Windows.Forms.GroupBox
     Friend WithEvents Chk_ImageSameName As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SameAspectRatio As System.Windows.Forms.CheckBox
     Friend WithEvents Chk_SameResolution As System.Windows.Forms.CheckBox
-    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Num_ImageSimilarity As System.Windows.Forms.NumericUpDown
     Friend WithEvents Chk_ImageSimilarity As System.Windows.Forms.CheckBox
     Friend WithEvents lbl_RowFontSample As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

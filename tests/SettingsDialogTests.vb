@@ -42,10 +42,10 @@ Public Class SettingsDialogTests
         TestHelpers.FreshStart()
         Dim flipped As Boolean = Not CBool(Settings()(ResourceStrings.DecodeString(-1519612475)))
         Using dialog As Frm_AppSettings = OpenDialog()
-            dialog.CheckBox1.Checked = flipped
+            dialog.Chk_ScanSubfolders.Checked = flipped
             dialog.Rb_ImageFiles.Checked = True
-            dialog.NumericUpDown1.Value = 70
-            dialog.TextBox4.Text = "sfx"
+            dialog.Num_ImageSimilarity.Value = 70
+            dialog.Txt_Suffix.Text = "sfx"
             Run(dialog, "SaveSettingsToTable")
         End Using
         Assert.Equal(flipped, CBool(Settings()(ResourceStrings.DecodeString(-1519612475))))
@@ -54,11 +54,11 @@ Public Class SettingsDialogTests
         Assert.Equal("sfx", CStr(Settings()(ResourceStrings.DecodeString(-1519584872))))
 
         Using dialog As Frm_AppSettings = OpenDialog()
-            Assert.Equal(flipped, dialog.CheckBox1.Checked)
+            Assert.Equal(flipped, dialog.Chk_ScanSubfolders.Checked)
             Assert.True(dialog.Rb_ImageFiles.Checked)
-            Assert.Equal(70D, dialog.NumericUpDown1.Value)
-            Assert.Equal("sfx", dialog.TextBox4.Text)
-            Assert.Equal(Color.AliceBlue, dialog.GroupBox9.BackColor)
+            Assert.Equal(70D, dialog.Num_ImageSimilarity.Value)
+            Assert.Equal("sfx", dialog.Txt_Suffix.Text)
+            Assert.Equal(Color.AliceBlue, dialog.Grp_Images.BackColor)
         End Using
     End Sub
 
@@ -67,39 +67,39 @@ Public Class SettingsDialogTests
         TestHelpers.FreshStart()
         Using dialog As Frm_AppSettings = OpenDialog()
             dialog.Rb_ImageFiles.Checked = True
-            dialog.CheckBox22.Checked = True
-            dialog.NumericUpDown1.Value = 70
-            dialog.CheckBox1.Checked = False
-            dialog.CheckBox12.Checked = True
-            dialog.CheckBox8.Checked = True
-            dialog.ListBox1.Items.Clear()
+            dialog.Chk_DupFileSize.Checked = True
+            dialog.Num_ImageSimilarity.Value = 70
+            dialog.Chk_ScanSubfolders.Checked = False
+            dialog.Chk_ConfirmOnExit.Checked = True
+            dialog.Chk_DeleteEmptyFolders.Checked = True
+            dialog.Lst_ProtectedFolders.Items.Clear()
 
             ' Only the page shown is reset.
             dialog.MainTabControl.SelectedTab = dialog.Tab_ScanType
-            Run(dialog, "OnPresetTabChanged")
+            Run(dialog, "OnRestoreDefaultsClicked")
             Assert.True(dialog.Rb_AllFilesScan.Checked)
-            Assert.False(dialog.CheckBox22.Checked)
-            Assert.Equal(85D, dialog.NumericUpDown1.Value)
-            Assert.False(dialog.CheckBox1.Checked)
+            Assert.False(dialog.Chk_DupFileSize.Checked)
+            Assert.Equal(85D, dialog.Num_ImageSimilarity.Value)
+            Assert.False(dialog.Chk_ScanSubfolders.Checked)
 
             dialog.MainTabControl.SelectedTab = dialog.Tb_ScanSettings
-            Run(dialog, "OnPresetTabChanged")
-            Assert.True(dialog.CheckBox1.Checked)
-            Assert.False(dialog.CheckBox12.Checked)
-            Assert.True(dialog.CheckBox8.Checked)
+            Run(dialog, "OnRestoreDefaultsClicked")
+            Assert.True(dialog.Chk_ScanSubfolders.Checked)
+            Assert.False(dialog.Chk_ConfirmOnExit.Checked)
+            Assert.True(dialog.Chk_DeleteEmptyFolders.Checked)
 
             dialog.MainTabControl.SelectedTab = dialog.Tb_FilesAction
-            Run(dialog, "OnPresetTabChanged")
-            Assert.False(dialog.CheckBox8.Checked)
+            Run(dialog, "OnRestoreDefaultsClicked")
+            Assert.False(dialog.Chk_DeleteEmptyFolders.Checked)
 
             dialog.MainTabControl.SelectedTab = dialog.Tb_ProtectedFolders
-            Run(dialog, "OnPresetTabChanged")
-            Assert.Equal(AppConstants._specialFolderPaths.Count(Function(p) p.Length > 0), dialog.ListBox1.Items.Count)
+            Run(dialog, "OnRestoreDefaultsClicked")
+            Assert.Equal(AppConstants._specialFolderPaths.Count(Function(p) p.Length > 0), dialog.Lst_ProtectedFolders.Items.Count)
 
-            dialog.Button10.BackColor = Color.Red
+            dialog.Btn_Color1.BackColor = Color.Red
             dialog.MainTabControl.SelectedTab = dialog.Tab_UIsettings
-            Run(dialog, "OnPresetTabChanged")
-            Assert.Equal(AppHelpers.NormalBackColor, dialog.Button10.BackColor)
+            Run(dialog, "OnRestoreDefaultsClicked")
+            Assert.Equal(AppHelpers.NormalBackColor, dialog.Btn_Color1.BackColor)
         End Using
     End Sub
 
@@ -108,7 +108,7 @@ Public Class SettingsDialogTests
         TestHelpers.FreshStart()
         Settings()(ResourceStrings.DecodeString(-1519612847)) = Color.Red.ToArgb()
         Using dialog As Frm_AppSettings = OpenDialog()
-            Assert.Equal(Color.Red.ToArgb(), dialog.Button10.BackColor.ToArgb())
+            Assert.Equal(Color.Red.ToArgb(), dialog.Btn_Color1.BackColor.ToArgb())
             Run(dialog, "ResetUiDefaults")
             Run(dialog, "OnOkClicked")
         End Using
@@ -120,8 +120,8 @@ Public Class SettingsDialogTests
     Public Sub OpeningTheLogWithNoPathShowsTheError()
         TestHelpers.FreshStart()
         Using dialog As Frm_AppSettings = OpenDialog(), boxes As Timer = TestHelpers.DismissMessageBoxes()
-            dialog.TextBox6.Text = String.Empty
-            Run(dialog, "OpenSettingsFile")
+            dialog.Txt_AppLogFile.Text = String.Empty
+            Run(dialog, "OpenLogFile")
         End Using
     End Sub
 
@@ -132,15 +132,15 @@ Public Class SettingsDialogTests
         Folders().Rows.Add("/tmp/a")
         Folders().Rows.Add("/tmp/b")
         Using dialog As Frm_AppSettings = OpenDialog()
-            Assert.Equal(2, dialog.ListBox1.Items.Count)
+            Assert.Equal(2, dialog.Lst_ProtectedFolders.Items.Count)
             Using timer As Timer = Answer(DialogResult.No)
                 Run(dialog, "OnClearListClicked")
             End Using
-            Assert.Equal(2, dialog.ListBox1.Items.Count)
+            Assert.Equal(2, dialog.Lst_ProtectedFolders.Items.Count)
             Using timer As Timer = Answer(DialogResult.Yes)
                 Run(dialog, "OnClearListClicked")
             End Using
-            Assert.Equal(0, dialog.ListBox1.Items.Count)
+            Assert.Equal(0, dialog.Lst_ProtectedFolders.Items.Count)
             Run(dialog, "OnOkClicked")
         End Using
         Assert.Equal(0, Folders().Rows.Count)
