@@ -11,14 +11,14 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' All exceptions are swallowed, so a failed delete or key press shows nothing to the user.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal e As Object, ByVal m As KeyEventArgs) Handles ExclusionGrid.KeyDown
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ExclusionGrid.KeyDown
 
         Dim row As DataGridViewRow
 
         Try
             ' Key code 46 is Delete, and it only acts when at least one row is selected. Each
             ' selected row adds its path and its grid index to the table.
-            If m.KeyCode = 46 Then
+            If e.KeyCode = 46 Then
                 If GetExclusionGrid().SelectedRows.Count = 0 Then
 
                     MsgBox(MessageText.fv(), MsgBoxStyle.Information)
@@ -45,18 +45,18 @@ Partial Public Class Frm_DupFinder
 
             ' Key code 13 is Enter. Suppressing the key press keeps the grid from moving to the
             ' next row.
-            If m.KeyCode = 13 Then
-                m.SuppressKeyPress = True
+            If e.KeyCode = 13 Then
+                e.SuppressKeyPress = True
             End If
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub HandleMouseClick(ByVal e As Object, ByVal m As MouseEventArgs)
+    Private Sub HandleMouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
     End Sub
 
-    Private Sub OpenSelectedFile(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem15.Click
+    Private Sub OpenSelectedFile(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem15.Click
 
         Try
 
@@ -73,7 +73,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub UpdateMenuItemText(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub UpdateMenuItemText(ByVal sender As Object, ByVal e As EventArgs)
 
         Try
             Dim SelectedPaneIndex As Integer = 0
@@ -109,7 +109,7 @@ Partial Public Class Frm_DupFinder
         Return AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
     End Function
 
-    Private Sub MarkRowChecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem2.Click
+    Private Sub MarkRowChecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem2.Click
 
         Try
             Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
@@ -126,7 +126,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MarkRowUnchecked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem7.Click
+    Private Sub MarkRowUnchecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem7.Click
 
         Try
             Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
@@ -142,31 +142,31 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub SelectAllMarked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem3.Click
+    Private Sub SelectAllMarked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem3.Click
         ApplyGridSelectionToPairs(True)
     End Sub
 
-    Private Sub DeselectAllMarked(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem8.Click
+    Private Sub DeselectAllMarked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
         ApplyGridSelectionToPairs(False)
     End Sub
 
-    Private Sub CheckAllRows(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem4.Click
+    Private Sub CheckAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
         ApplyGridSelectionToTables(True, False)
     End Sub
 
-    Private Sub UncheckAllRows(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem9.Click
+    Private Sub UncheckAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
         ApplyGridSelectionToTables(False, False)
     End Sub
 
-    Private Sub CheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem5.Click
+    Private Sub CheckAllRowsAndReset(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
         ApplyGridSelectionToTables(True, True)
     End Sub
 
-    Private Sub UncheckAllRowsAndReset(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem10.Click
+    Private Sub UncheckAllRowsAndReset(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
         ApplyGridSelectionToTables(False, True)
     End Sub
 
-    Private Sub RemoveCurrentRow(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem12.Click
+    Private Sub RemoveCurrentRow(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem12.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -181,7 +181,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToFirstGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem13.Click
+    Private Sub MoveRowToFirstGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -203,7 +203,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToSecondGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem14.Click
+    Private Sub MoveRowToSecondGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem14.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -220,7 +220,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CopyRowToGroup(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem16.Click
+    Private Sub CopyRowToGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem16.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -237,12 +237,12 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ClearSelectionState(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem17.Click
+    Private Sub ClearSelectionState(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem17.Click
         ' This clears the selection state by removing edited matching rows.
         RemoveEditedMatchingRows()
     End Sub
 
-    Private Sub OpenFileInShell(ByVal e As Object, ByVal m As EventArgs) Handles MenuItem18.Click
+    Private Sub OpenFileInShell(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem18.Click
 
         Try
             Dim myProcessInfo As New ProcessStartInfo
@@ -264,12 +264,12 @@ Partial Public Class Frm_DupFinder
 
 #Region "ResultListBox Column Event"
 
-    Private Sub SortByHeaderClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ExclusionGrid.ColumnHeaderMouseClick
+    Private Sub SortByHeaderClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ExclusionGrid.ColumnHeaderMouseClick
 
         Try
             ' The column name is compared without regard to case. Only that one column toggles the
             ' sort.
-            If UCase(GetExclusionGrid().Columns(m.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
+            If UCase(GetExclusionGrid().Columns(e.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
 
                 ' SizeDortDirection alternates between 0 and 1. The first click applies the first
                 ' sort string, the next click applies the other, and so on.
@@ -294,7 +294,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "DataGridView Event"
 
-    Private Sub BeginRenameCell(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem19.Click
+    Private Sub BeginRenameCell(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
 
         Try
 
@@ -316,7 +316,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CommitRename(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles ExclusionGrid.CellEndEdit
+    Private Sub CommitRename(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ExclusionGrid.CellEndEdit
 
         Try
 
@@ -369,38 +369,38 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub AttachKeyPressFilter(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ExclusionGrid.EditingControlShowing
+    Private Sub AttachKeyPressFilter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ExclusionGrid.EditingControlShowing
 
         ' Swallowing Enter inside the editing control keeps it from beeping when an edit is
         ' confirmed.
-        AddHandler m.Control.KeyPress, AddressOf SuppressEnterBeep
+        AddHandler e.Control.KeyPress, AddressOf SuppressEnterBeep
     End Sub
 
-    Private Sub SuppressEnterBeep(ByVal e As Object, ByVal m As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SuppressEnterBeep(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Keys.Enter is 13, which is the character code of a carriage return, so this comparison
         ' matches the Enter key press.
-        If Asc(m.KeyChar) = Keys.Enter Then
-            m.Handled = True
+        If Asc(e.KeyChar) = Keys.Enter Then
+            e.Handled = True
         End If
     End Sub
 
-    Private Sub SelectCellOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DuplicateGrid.CellMouseDown
+    Private Sub SelectCellOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DuplicateGrid.CellMouseDown
 
         ' A header cell has the index -1 and is no cell to select.
-        If m.Button = MouseButtons.Right AndAlso m.RowIndex >= 0 AndAlso m.ColumnIndex >= 0 Then
+        If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             ' Setting the current cell on a right-click means the context menu handlers, which
             ' read CurrentRow, act on the row that was clicked.
-            GetDuplicateGrid().CurrentCell = GetDuplicateGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
-            GetDuplicateGrid().Rows(m.RowIndex).Selected = True
+            GetDuplicateGrid().CurrentCell = GetDuplicateGrid().Rows(e.RowIndex).Cells(e.ColumnIndex)
+            GetDuplicateGrid().Rows(e.RowIndex).Selected = True
             GetDuplicateGrid().Focus()
         End If
 
     End Sub
 
-    Private Sub ToggleCheckOnSpace(ByVal e As Object, ByVal m As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
+    Private Sub ToggleCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
 
         Try
-            If Asc(m.KeyChar) = Keys.Space Then
+            If Asc(e.KeyChar) = Keys.Space Then
 
                 Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
 
@@ -429,7 +429,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowOptionsIfAllowed(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem24.Click, MenuItem29.Click
+    Private Sub ShowOptionsIfAllowed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem24.Click, MenuItem29.Click
         ' The registration dialog opens only when the licence flag is false; otherwise nothing
         ' happens.
         If Not LicenseManager._isLicensed Then
@@ -437,20 +437,20 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub SelectRowOnRightClick(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles FileGrid.CellMouseDown
+    Private Sub SelectRowOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles FileGrid.CellMouseDown
 
-        If m.Button = MouseButtons.Right AndAlso m.RowIndex >= 0 AndAlso m.ColumnIndex >= 0 Then
-            GetFileGrid().CurrentCell = GetFileGrid().Rows(m.RowIndex).Cells(m.ColumnIndex)
-            GetFileGrid().Rows(m.RowIndex).Selected = True
+        If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
+            GetFileGrid().CurrentCell = GetFileGrid().Rows(e.RowIndex).Cells(e.ColumnIndex)
+            GetFileGrid().Rows(e.RowIndex).Selected = True
             GetFileGrid().Focus()
         End If
 
     End Sub
 
-    Private Sub ToggleCheckOnSpaceAlt(ByVal e As Object, ByVal m As KeyPressEventArgs) Handles FileGrid.KeyPress
+    Private Sub ToggleCheckOnSpaceAlt(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles FileGrid.KeyPress
 
         Try
-            If Asc(m.KeyChar) = Keys.Space Then
+            If Asc(e.KeyChar) = Keys.Space Then
 
                 Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
 
@@ -466,16 +466,16 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ResetFilterAndReload(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
+    Private Sub ResetFilterAndReload(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
         ' Passing 0 resets or inverts the selection before the totals are recalculated.
         ResetOrInvertSelection(0)
         RecalculateSelection()
     End Sub
 
-    Private Sub ToggleCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
+    Private Sub ToggleCheckOnFirstColumn(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
 
         Try
-            If m.ColumnIndex = 0 Then
+            If e.ColumnIndex = 0 Then
 
                 Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
 
@@ -496,9 +496,9 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleSecondCheckOnFirstColumn(ByVal e As Object, ByVal m As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
+    Private Sub ToggleSecondCheckOnFirstColumn(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
 
-        If m.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 Then
 
             Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
 
@@ -518,9 +518,9 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowContextMenu(ByVal e As Object, ByVal m As MouseEventArgs) Handles DuplicateGrid.MouseUp
+    Private Sub ShowContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles DuplicateGrid.MouseUp
 
-        If m.Button = MouseButtons.Right Then
+        If e.Button = MouseButtons.Right Then
             ' Both grids share ResultsContextMenu2. Every item is first made visible, then the
             ' items that do not apply to this grid are hidden.
             ResultsContextMenu2.Show(Cursor.Position)
@@ -548,9 +548,9 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowSecondContextMenu(ByVal e As Object, ByVal m As MouseEventArgs) Handles FileGrid.MouseUp
+    Private Sub ShowSecondContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles FileGrid.MouseUp
 
-        If m.Button = MouseButtons.Right Then
+        If e.Button = MouseButtons.Right Then
             ResultsContextMenu2.Show(Cursor.Position)
             MakeMenuItemsVisible(ResultsContextMenu2.Items)
             MenuItem18.Visible = False
@@ -578,10 +578,10 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub HandleNoOpClick(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub HandleNoOpClick(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub ApplyFilterForName(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem22.Click
+    Private Sub ApplyFilterForName(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
 
         Try
             Dim CellValue As String
@@ -600,7 +600,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RemoveFilterForName(ByVal e As Object, ByVal m As System.EventArgs) Handles MenuItem23.Click
+    Private Sub RemoveFilterForName(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
 
         Try
             Dim CellValue As String
@@ -617,7 +617,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ApplyTheme(ByVal e As Object, ByVal m As System.EventArgs) Handles PreviewHostPanel.Resize
+    Private Sub ApplyTheme(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewHostPanel.Resize
         PreviewHost.RefreshPreview(GetPreviewPanel())
     End Sub
 
@@ -628,7 +628,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' This handles Shown, so it runs once after the form is first displayed, not at Load.
     ''' </summary>
-    Private Sub OnFormLoad2(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.Shown
+    Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         Try
 
@@ -678,25 +678,25 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnTimerNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.ResizeBegin
+    Private Sub OnTimerNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
 
     End Sub
 
-    Private Sub OnSplitterNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub OnSplitterNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
 
     End Sub
 
 #End Region
 
-    Private Sub OnTabChangedNoOp(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.Resize
+    Private Sub OnTabChangedNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
     End Sub
 
-    Private Sub RefreshResults(ByVal e As Object, ByVal m As System.EventArgs) Handles SelectAllButton.Click
+    Private Sub RefreshResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllButton.Click
         BrowseAndAddFolders()
     End Sub
 
-    Private Sub ClearResults(ByVal e As Object, ByVal m As System.EventArgs) Handles MoveButton.Click
+    Private Sub ClearResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveButton.Click
 
         Try
 
@@ -729,12 +729,12 @@ Partial Public Class Frm_DupFinder
         Return IO.Directory.Exists(path)
     End Function
 
-    Private Sub HandleFileDrop(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs) Handles DropZone.DragDrop, DropTarget.DragDrop
+    Private Sub HandleFileDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropZone.DragDrop, DropTarget.DragDrop
 
         Try
             ' A drop with no file list leaves droppedFiles as Nothing. The loop then throws and
             ' the error is shown.
-            Dim droppedFiles() As String = m.Data.GetData(DataFormats.FileDrop)
+            Dim droppedFiles() As String = e.Data.GetData(DataFormats.FileDrop)
 
             ' Only dropped paths that are existing folders are kept, and plain files are ignored.
             ' Folders always go into the drop zone, whichever tab is open.
@@ -762,12 +762,12 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Shared Sub HandleDragEnter(ByVal e As Object, ByVal m As System.Windows.Forms.DragEventArgs) Handles DropZone.DragEnter, DropTarget.DragEnter
+    Private Shared Sub HandleDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropZone.DragEnter, DropTarget.DragEnter
 
         Try
             ' Without setting an effect here, Windows Forms refuses the drop and HandleFileDrop
             ' never runs.
-            If m.Data.GetDataPresent(DataFormats.FileDrop, False) Then m.Effect = DragDropEffects.All
+            If e.Data.GetDataPresent(DataFormats.FileDrop, False) Then e.Effect = DragDropEffects.All
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
