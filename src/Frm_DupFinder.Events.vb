@@ -371,7 +371,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnSortChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ScanProgress.CheckedChanged
+    Private Sub OnSizeFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanProgress.CheckedChanged
         Try
             IsInitialized = ScanProgress().GetChecked()
             UpdateStatusText()
@@ -380,7 +380,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles HashProgress.CheckedChanged
+    Private Sub OnDateFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles HashProgress.CheckedChanged
         Try
             IsCancelled = HashProgress().GetChecked()
             ' The picker dates are copied into the session range only while the filter is switched
@@ -451,11 +451,11 @@ Partial Public Class Frm_DupFinder
         sf.Dispose()
     End Sub
 
-    Private Sub OnMinSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
+    Private Sub OnStartDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
         SessionStart = ToDatePicker().Value
     End Sub
 
-    Private Sub OnMaxSizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FromDatePicker.ValueChanged
+    Private Sub OnEndDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FromDatePicker.ValueChanged
         SessionEnd = FromDatePicker().Value
     End Sub
 
@@ -484,39 +484,39 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnRadioOneChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.CheckedChanged
+    Private Sub OnProgressPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.CheckedChanged
         OnModeRadioChanged(sender, 1)
     End Sub
 
-    Private Sub OnRadioTwoChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.CheckedChanged
+    Private Sub OnResultsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.CheckedChanged
         OnModeRadioChanged(sender, 2)
     End Sub
 
-    Private Sub OnRadioZeroChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.CheckedChanged
+    Private Sub OnSettingsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.CheckedChanged
         OnModeRadioChanged(sender, 0)
     End Sub
 
-    Private Sub OnOptionAChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseEnter
+    Private Sub OnResultsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseEnter
         ApplyHighlightStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub RefreshOptionA(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseLeave
+    Private Sub OnResultsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseLeave
         ApplyPlainStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub OnOptionBChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseEnter
+    Private Sub OnProgressPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseEnter
         ApplyHighlightStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub RefreshOptionB(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseLeave
+    Private Sub OnProgressPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseLeave
         ApplyPlainStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub OnOptionCChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseEnter
+    Private Sub OnSettingsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseEnter
         ApplyHighlightStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
-    Private Sub RefreshOptionC(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseLeave
+    Private Sub OnSettingsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseLeave
         ApplyPlainStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
@@ -545,7 +545,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OpenFileWithInfo(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.CellDoubleClick
+    Private Sub OpenFileOnCellDoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.CellDoubleClick
         Try
             Dim StartInfo As New ProcessStartInfo()
             With StartInfo
