@@ -74,7 +74,7 @@ Partial Public Class Frm_DupFinder
                 End If
                 ElapsedLabel().Text = "Canceled"
                 ElapsedLabel().ForeColor = Color.DarkOrange
-                SaveHtmlReport(ImageResources.ProcessCanceled)
+                LogScanSummary(ImageResources.ProcessCanceled)
                 RefreshChartWithLabels(True)
                 Exit Sub
             End If
@@ -88,7 +88,7 @@ Partial Public Class Frm_DupFinder
                 End If
                 ElapsedLabel().Text = "Error"
                 ElapsedLabel().ForeColor = Color.Red
-                SaveHtmlReport(ResourceStrings.DecodeString(-1519596150))
+                LogScanSummary(ResourceStrings.DecodeString(-1519596150))
                 RefreshChartWithLabels(True)
                 Exit Sub
             End If
@@ -142,7 +142,7 @@ Partial Public Class Frm_DupFinder
             ElapsedLabel().Text = "Gathering Data...7/13"
             RefreshControl(ElapsedLabel())
             RefreshSummaryLabels(True, False)
-            SaveHtmlReport(ImageResources.ResultsReady)
+            LogScanSummary(ImageResources.ResultsReady)
 
             ' A minimized window is brought back maximized so the finished results are visible.
             If Me.WindowState = FormWindowState.Minimized Then

@@ -56,7 +56,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleMouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
     End Sub
 
-    Private Sub OpenSelectedFile(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem15.Click
+    Private Sub OpenFileLocation(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem15.Click
 
         Try
 
@@ -142,27 +142,27 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub SelectAllMarked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem3.Click
+    Private Sub MarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem3.Click
         ApplyGridSelectionToPairs(True)
     End Sub
 
-    Private Sub DeselectAllMarked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
+    Private Sub UnmarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
         ApplyGridSelectionToPairs(False)
     End Sub
 
-    Private Sub CheckAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
+    Private Sub MarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
         ApplyGridSelectionToTables(True, False)
     End Sub
 
-    Private Sub UncheckAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
+    Private Sub UnmarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
         ApplyGridSelectionToTables(False, False)
     End Sub
 
-    Private Sub CheckAllRowsAndReset(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
+    Private Sub MarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
         ApplyGridSelectionToTables(True, True)
     End Sub
 
-    Private Sub UncheckAllRowsAndReset(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
+    Private Sub UnmarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
         ApplyGridSelectionToTables(False, True)
     End Sub
 
@@ -181,16 +181,16 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToFirstGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
+    Private Sub RemoveFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String
-            ' This reads a different column from the one MoveRowToSecondGroup and CopyRowToGroup
+            ' This reads a different column from the one RemoveFolder and RemoveFolderTree
             ' use as their key.
             FileKey = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519607918))
 
-            RemoveEqualRowsByKey(FileKey)
+            RemoveRowsOfFileType(FileKey)
             ' Both result tables are refilled after removing rows, so both grids show the change.
             FillFirstResultTable(True)
             FillSecondResultTable(True)
@@ -203,13 +203,13 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MoveRowToSecondGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem14.Click
+    Private Sub RemoveFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem14.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
-            RemoveEqualRows(FileKey)
+            RemoveRowsInFolder(FileKey)
             FillFirstResultTable(True)
             FillSecondResultTable(True)
             RecalculateSelection()
@@ -220,13 +220,13 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CopyRowToGroup(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem16.Click
+    Private Sub RemoveFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem16.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
             Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
-            RemoveContainingRows(FileKey)
+            RemoveRowsUnderFolder(FileKey)
             FillFirstResultTable(True)
             FillSecondResultTable(True)
             RecalculateSelection()
@@ -237,9 +237,9 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ClearSelectionState(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem17.Click
-        ' This clears the selection state by removing edited matching rows.
-        RemoveEditedMatchingRows()
+    Private Sub RemoveMarkedFiles(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem17.Click
+        ' This removes the marked rows.
+        RemoveMarkedRows()
     End Sub
 
     Private Sub OpenFileInShell(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem18.Click
@@ -397,7 +397,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
+    Private Sub ToggleFolderCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
 
         Try
             If Asc(e.KeyChar) = Keys.Space Then
@@ -447,7 +447,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleCheckOnSpaceAlt(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles FileGrid.KeyPress
+    Private Sub ToggleFileTypeCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles FileGrid.KeyPress
 
         Try
             If Asc(e.KeyChar) = Keys.Space Then
@@ -466,13 +466,13 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ResetFilterAndReload(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
+    Private Sub UnmarkAll(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
         ' Passing 0 resets or inverts the selection before the totals are recalculated.
         ResetOrInvertSelection(0)
         RecalculateSelection()
     End Sub
 
-    Private Sub ToggleCheckOnFirstColumn(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
+    Private Sub OnFolderCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
 
         Try
             If e.ColumnIndex = 0 Then
@@ -496,7 +496,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleSecondCheckOnFirstColumn(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
+    Private Sub OnFileTypeCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
 
         If e.ColumnIndex = 0 Then
 
@@ -518,7 +518,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles DuplicateGrid.MouseUp
+    Private Sub ShowFolderGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles DuplicateGrid.MouseUp
 
         If e.Button = MouseButtons.Right Then
             ' Both grids share ResultsContextMenu2. Every item is first made visible, then the
@@ -548,7 +548,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowSecondContextMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles FileGrid.MouseUp
+    Private Sub ShowFileTypeGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles FileGrid.MouseUp
 
         If e.Button = MouseButtons.Right Then
             ResultsContextMenu2.Show(Cursor.Position)
@@ -581,7 +581,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleNoOpClick(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub ApplyFilterForName(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
+    Private Sub MarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
 
         Try
             Dim CellValue As String
@@ -600,7 +600,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RemoveFilterForName(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
+    Private Sub UnmarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
 
         Try
             Dim CellValue As String
@@ -617,7 +617,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ApplyTheme(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewHostPanel.Resize
+    Private Sub RefreshPreviewOnResize(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewHostPanel.Resize
         PreviewHost.RefreshPreview(GetPreviewPanel())
     End Sub
 
@@ -628,7 +628,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' This handles Shown, so it runs once after the form is first displayed, not at Load.
     ''' </summary>
-    Private Sub OnFormLoad2(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub OnFormShown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         Try
 
@@ -678,25 +678,25 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnTimerNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
+    Private Sub OnFormResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
 
     End Sub
 
-    Private Sub OnSplitterNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub OnFormResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
 
     End Sub
 
 #End Region
 
-    Private Sub OnTabChangedNoOp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub OnFormResize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
     End Sub
 
-    Private Sub RefreshResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllButton.Click
+    Private Sub OnAddFoldersClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllButton.Click
         BrowseAndAddFolders()
     End Sub
 
-    Private Sub ClearResults(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveButton.Click
+    Private Sub ClearFolderList(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveButton.Click
 
         Try
 

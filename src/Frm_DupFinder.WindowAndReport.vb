@@ -285,7 +285,7 @@ Partial Public Class Frm_DupFinder
 
     End Function
 
-    Private Sub SaveHtmlReport(ByVal action As String)
+    Private Sub LogScanSummary(ByVal action As String)
 
         Try
             Dim prvRegKey As String
@@ -366,7 +366,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
 
-    Private Sub RemoveEqualRows(ByVal whatToRemove As String)
+    Private Sub RemoveRowsInFolder(ByVal whatToRemove As String)
         '---  Removing items from Grid with equal to whatToRemove
         Try
             ' Rows are walked from the end, so RemoveAt never shifts a row that has not been
@@ -395,14 +395,14 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveEqualRowsByKey(ByVal whatToRemove As String)
+    Private Sub RemoveRowsOfFileType(ByVal whatToRemove As String)
         '---  Removing groups of rows from Grid with equal to whatToRemove
         Try
             For row As Integer = AppHelpers.FileTable.Rows.Count - 1 To 0 Step -1
                 If AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
                 Else
 
-                    ' This compares a different column from RemoveEqualRows, so every row sharing
+                    ' This compares a different column from RemoveRowsInFolder, so every row sharing
                     ' the key is removed together.
                     If UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519607918))) = UCase(whatToRemove) Then
 
@@ -420,7 +420,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveContainingRows(ByVal whatToFilter As String)
+    Private Sub RemoveRowsUnderFolder(ByVal whatToFilter As String)
         Try
             Dim data As String = String.Empty
             For row As Integer = AppHelpers.FileTable.Rows.Count - 1 To 0 Step -1
@@ -445,7 +445,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveEditedMatchingRows()
+    Private Sub RemoveMarkedRows()
         Try
 
             For row As Integer = GetExclusionGrid.Rows.Count - 1 To 0 Step -1
