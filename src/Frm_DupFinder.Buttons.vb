@@ -95,7 +95,7 @@ Partial Public Class Frm_DupFinder
         Me.Close()
     End Sub
 
-    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub SaveSettingsOnClose(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         SaveSettings(AppHelpers.DataFilePath)
     End Sub
 #End Region
