@@ -160,13 +160,13 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub StartWorker(ByVal e As BackgroundWorker, ByVal n As Boolean)
+    Private Sub StartWorker(ByVal worker As BackgroundWorker, ByVal silent As Boolean)
         Try
             ' RunWorkerAsync throws if the worker is already running, so a busy worker is left
             ' alone. The gate is still set below, which releases a waiting worker either way.
-            If Not e.IsBusy() Then
-                If Not n Then StatusLabel22().Text = "Searching files... please wait..."
-                e.RunWorkerAsync()
+            If Not worker.IsBusy() Then
+                If Not silent Then StatusLabel22().Text = "Searching files... please wait..."
+                worker.RunWorkerAsync()
             End If
             _pauseGate.Set()
         Catch ex As Exception
@@ -180,14 +180,14 @@ Partial Public Class Frm_DupFinder
         _pauseGate.Reset()
     End Sub
 
-    Private Sub ConfirmCancelWork(ByVal e As BackgroundWorker)
-        If e.IsBusy Then
+    Private Sub ConfirmCancelWork(ByVal worker As BackgroundWorker)
+        If worker.IsBusy Then
             If MsgBox("Cancel Process Operation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, ImageResources.AppTitle) = MsgBoxResult.No Then Exit Sub
             ' IsBusy is checked again because the worker can finish while the modal question is
             ' open, and CancelAsync needs a running worker.
-            If e.IsBusy Then
+            If worker.IsBusy Then
                 ElapsedLabel().Text = ImageResources.CancellingText
-                e.CancelAsync()
+                worker.CancelAsync()
                 ' CancelAsync only raises a flag. Setting the gate also releases any thread
                 ' blocked on it.
                 _pauseGate.Set()
@@ -197,16 +197,16 @@ Partial Public Class Frm_DupFinder
 
     Private Sub ApplyScanMode()
         Try
-            Dim vstring As String = String.Empty
-            Dim myFont As New Drawing.Font("Segoe UI", 9, Drawing.FontStyle.Italic)
-            Dim myFontBold As New Drawing.Font("Segoe UI", 11, Drawing.FontStyle.Regular)
-            Dim vForeColor As Color = Color.MediumBlue
+            Dim extensionList As String = String.Empty
+            Dim plainFont As New Drawing.Font("Segoe UI", 9, Drawing.FontStyle.Italic)
+            Dim checkedFont As New Drawing.Font("Segoe UI", 11, Drawing.FontStyle.Regular)
+            Dim checkedForeColor As Color = Color.MediumBlue
 
             ' All three buttons are reset to the plain style first, so only the checked one ends
             ' up bold.
-            ByDateRadio().Font = myFont
-            ByNameRadio().Font = myFont
-            ByContentRadio().Font = myFont
+            ByDateRadio().Font = plainFont
+            ByNameRadio().Font = plainFont
+            ByContentRadio().Font = plainFont
 
             ByDateRadio().ForeColor = Color.DarkSlateGray
             ByNameRadio().ForeColor = Color.DarkSlateGray
@@ -222,15 +222,15 @@ Partial Public Class Frm_DupFinder
                 ' Builds a space-separated list of every Log value whose isLog is True. The list
                 ' ends with a trailing space.
                 For Each _row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
-                    If _row(ResourceStrings.DecodeString(-1519597876)) = True Then vstring = vstring & _row(ResourceStrings.DecodeString(-1519597831)) & " "
+                    If _row(ResourceStrings.DecodeString(-1519597876)) = True Then extensionList = extensionList & _row(ResourceStrings.DecodeString(-1519597831)) & " "
                 Next
-                ExcludeTextBox().Text = vstring
+                ExcludeTextBox().Text = extensionList
                 ExcludeTextBox().Enabled = True
 
                 StartButton().Enabled = True
 
-                ByNameRadio().Font = myFontBold
-                ByNameRadio().ForeColor = vForeColor
+                ByNameRadio().Font = checkedFont
+                ByNameRadio().ForeColor = checkedForeColor
                 ByNameRadio().FlatAppearance.BorderSize = 2
             End If
 
@@ -240,8 +240,8 @@ Partial Public Class Frm_DupFinder
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
 
-                ByDateRadio().Font = myFontBold
-                ByDateRadio().ForeColor = vForeColor
+                ByDateRadio().Font = checkedFont
+                ByDateRadio().ForeColor = checkedForeColor
                 ByDateRadio().FlatAppearance.BorderSize = 2
             End If
 
@@ -251,8 +251,8 @@ Partial Public Class Frm_DupFinder
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
 
-                ByContentRadio().Font = myFontBold
-                ByContentRadio().ForeColor = vForeColor
+                ByContentRadio().Font = checkedFont
+                ByContentRadio().ForeColor = checkedForeColor
                 ByContentRadio().FlatAppearance.BorderSize = 2
             End If
 
@@ -269,7 +269,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ShowHelp(ByVal sender As Object, ByVal hlpevent As HelpEventArgs) Handles Me.HelpRequested
+    Private Sub ShowHelp(ByVal sender As Object, ByVal e As HelpEventArgs) Handles Me.HelpRequested
         Try
             Dim helpProcess As New Process()
             helpProcess.StartInfo.FileName = ResourceStrings.DecodeString(-1519596313)
@@ -338,8 +338,8 @@ Partial Public Class Frm_DupFinder
                 GetDropTarget().Items.Clear()
                 GetDropZone().Items.Clear()
                 For Each arg As String In args
-                    If Directory.Exists(arg.ToString()) Then
-                        GetDropZone().Items.Add(arg.ToString())
+                    If Directory.Exists(arg) Then
+                        GetDropZone().Items.Add(arg)
                     End If
                 Next
             End If
@@ -430,7 +430,7 @@ Partial Public Class Frm_DupFinder
             myTextbrush = New SolidBrush(System.Drawing.Color.Black)
         End If
 
-        Dim vString As String = ResultTabControl().TabPages(e.Index).Text
+        Dim tabText As String = ResultTabControl().TabPages(e.Index).Text
         ' Create a StringFormat object for formatting text.
         Dim sf As New StringFormat()
 
@@ -441,7 +441,7 @@ Partial Public Class Frm_DupFinder
         ' The tab text is drawn 4 pixels below the top of the tab, with the height reduced by the
         ' same amount.
         rect = New Drawing.Rectangle(rect.X, rect.Y + 4, rect.Width, rect.Height - 4)
-        e.Graphics.DrawString(vString, myFont, _
+        e.Graphics.DrawString(tabText, myFont, _
                        myTextbrush, rect, sf)
         ' The brushes, the bold font and the format made here are released; the shared black
         ' brush and the tab's own font are not.
@@ -461,26 +461,26 @@ Partial Public Class Frm_DupFinder
 
     Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressTimer.Tick
         TickCount += 1
-        Dim vSec As Single = ScanStopwatch.ElapsedMilliseconds / 1000.0F
-        Dim vActualProgressPercent As Integer
-        Dim vPercentToGo As Single
-        Dim vTsPercent2Go As TimeSpan
-        Dim vTsSecond As TimeSpan = TimeSpan.FromSeconds(vSec)
-        vActualProgressPercent = CInt(GetProgressTracker().GetLevel())
-        If vActualProgressPercent > 0 Then
+        Dim elapsedSeconds As Single = ScanStopwatch.ElapsedMilliseconds / 1000.0F
+        Dim percentDone As Integer
+        Dim secondsToGo As Single
+        Dim timeToGo As TimeSpan
+        Dim elapsedTime As TimeSpan = TimeSpan.FromSeconds(elapsedSeconds)
+        percentDone = CInt(GetProgressTracker().GetLevel())
+        If percentDone > 0 Then
             ' Remaining time is elapsed divided by percent done, times percent left. For example,
             ' 30 s at 25% gives 30 / 25 * 75 = 90 s. At 0% there is no estimate, which avoids
             ' dividing by zero.
-            vPercentToGo = ((vSec / vActualProgressPercent) * (100 - vActualProgressPercent))
-            vTsPercent2Go = TimeSpan.FromSeconds(vPercentToGo)
+            secondsToGo = ((elapsedSeconds / percentDone) * (100 - percentDone))
+            timeToGo = TimeSpan.FromSeconds(secondsToGo)
             ' The estimate is rewritten only every 15th tick, or once progress reaches 100, so it
             ' changes less often than the elapsed clock.
-            If TickCount Mod 15 = 0 Or vActualProgressPercent = 100 Then HashLabel().Text = vTsPercent2Go.ToString("mm\:ss\:ff")
+            If TickCount Mod 15 = 0 Or percentDone = 100 Then HashLabel().Text = timeToGo.ToString("mm\:ss\:ff")
         End If
 
         ' The "mm" format shows only the minutes component. A run of 1 h 5 min therefore shows as
         ' 05, not 65.
-        ChartLegendLabel().Text = vTsSecond.ToString("mm\:ss\:ff")
+        ChartLegendLabel().Text = elapsedTime.ToString("mm\:ss\:ff")
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Public Class Frm_DupFinder
 
     'Required by the Windows Form Designer
 
-    Public PrvRadioButtons As New List(Of RadioButton)
+    Public PageRadioButtons As New List(Of RadioButton)
     Public NewVersionFound As Boolean = False
     ''' <summary>
     ''' Variable to manage the interval between events that raise progress fired from progress reporter
@@ -114,7 +114,7 @@ Partial Public Class Frm_DupFinder
     Public vf_ScanType As Integer = 0
     Public vm_ScanType As Integer = 0
     Public vi_ScanType As Integer = 0
-    Public SizeDortDirection As Integer = 0
+    Public SizeSortDirection As Integer = 0
 
     Public CurrRowIndex As Integer = 0
     Public ResetRow As Boolean = False

@@ -18,7 +18,7 @@ Partial Public Class Frm_DupFinder
         Try
             ' Key code 46 is Delete, and it only acts when at least one row is selected. Each
             ' selected row adds its path and its grid index to the table.
-            If e.KeyCode = 46 Then
+            If e.KeyCode = Keys.Delete Then
                 If GetExclusionGrid().SelectedRows.Count = 0 Then
 
                     MsgBox(MessageText.fv(), MsgBoxStyle.Information)
@@ -27,14 +27,14 @@ Partial Public Class Frm_DupFinder
 
                 End If
 
-                Using G_Table As New DataTable
+                Using selectedFiles As New DataTable
 
-                    G_Table.Columns.Add(ResourceStrings.DecodeString(-1519609677), GetType(String))
-                    G_Table.Columns.Add(ResourceStrings.DecodeString(-1519586477), GetType(Integer))
+                    selectedFiles.Columns.Add(ResourceStrings.DecodeString(-1519609677), GetType(String))
+                    selectedFiles.Columns.Add(ResourceStrings.DecodeString(-1519586477), GetType(Integer))
 
                     For Each row In GetExclusionGrid().SelectedRows
 
-                        G_Table.Rows.Add(row.Cells(ResourceStrings.DecodeString(-1519609677)).Value, row.Index)
+                        selectedFiles.Rows.Add(row.Cells(ResourceStrings.DecodeString(-1519609677)).Value, row.Index)
 
                     Next
 
@@ -45,7 +45,7 @@ Partial Public Class Frm_DupFinder
 
             ' Key code 13 is Enter. Suppressing the key press keeps the grid from moving to the
             ' next row.
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 e.SuppressKeyPress = True
             End If
         Catch ex As Exception
@@ -76,27 +76,27 @@ Partial Public Class Frm_DupFinder
     Private Sub UpdateMenuItemText(ByVal sender As Object, ByVal e As EventArgs)
 
         Try
-            Dim SelectedPaneIndex As Integer = 0
-            Dim FileLocation As String = String.Empty
+            Dim rowIndex As Integer = 0
+            Dim fileType As String = String.Empty
 
             ' Tab 0 reads the location from the exclusion grid and tab 2 from the file grid. Any
-            ' other tab leaves FileLocation empty.
+            ' other tab leaves fileType empty.
             If ResultTabControl.SelectedIndex = 0 Then
 
-                SelectedPaneIndex = GetExclusionGrid().CurrentRow.Index
-                FileLocation = GetExclusionGrid().Rows(SelectedPaneIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                rowIndex = GetExclusionGrid().CurrentRow.Index
+                fileType = GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
 
             End If
 
             If ResultTabControl.SelectedIndex = 2 Then
 
-                SelectedPaneIndex = GetFileGrid().CurrentRow.Index
-                FileLocation = GetFileGrid().Rows(SelectedPaneIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
+                rowIndex = GetFileGrid().CurrentRow.Index
+                fileType = GetFileGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
 
             End If
 
             ' The designer's caption followed by the location, so a later call replaces it.
-            MenuItem3.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & FileLocation & ResourceStrings.DecodeString(-1519597871)
+            MenuItem3.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & fileType & ResourceStrings.DecodeString(-1519597871)
 
         Catch ex As Exception
 
@@ -112,11 +112,11 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkRowChecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem2.Click
 
         Try
-            Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
+            Dim rowIndex As Integer = CurrentFileTableIndex()
 
             ' Rows whose flag is DBNull are left alone and nothing is recalculated.
-            If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
-                AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = True
+            If Not AppHelpers.FileTable.Rows(rowIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                AppHelpers.FileTable.Rows(rowIndex)(ResourceStrings.DecodeString(-1519609726)) = True
                 RecalculateSelection()
             End If
 
@@ -129,10 +129,10 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkRowUnchecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem7.Click
 
         Try
-            Dim SelectedPaneIndex As Integer = CurrentFileTableIndex()
+            Dim rowIndex As Integer = CurrentFileTableIndex()
 
-            If Not AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
-                AppHelpers.FileTable.Rows(SelectedPaneIndex)(ResourceStrings.DecodeString(-1519609726)) = False
+            If Not AppHelpers.FileTable.Rows(rowIndex)(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
+                AppHelpers.FileTable.Rows(rowIndex)(ResourceStrings.DecodeString(-1519609726)) = False
                 RecalculateSelection()
             End If
 
@@ -185,12 +185,12 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
-            Dim FileKey As String
+            Dim fileType As String
             ' This reads a different column from the one RemoveFolder and RemoveFolderTree
             ' use as their key.
-            FileKey = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519607918))
+            fileType = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519607918))
 
-            RemoveRowsOfFileType(FileKey)
+            RemoveRowsOfFileType(fileType)
             ' Both result tables are refilled after removing rows, so both grids show the change.
             FillFirstResultTable(True)
             FillSecondResultTable(True)
@@ -207,9 +207,9 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
-            Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
+            Dim folder As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
-            RemoveRowsInFolder(FileKey)
+            RemoveRowsInFolder(folder)
             FillFirstResultTable(True)
             FillSecondResultTable(True)
             RecalculateSelection()
@@ -224,9 +224,9 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
-            Dim FileKey As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
+            Dim folder As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
-            RemoveRowsUnderFolder(FileKey)
+            RemoveRowsUnderFolder(folder)
             FillFirstResultTable(True)
             FillSecondResultTable(True)
             RecalculateSelection()
@@ -271,14 +271,14 @@ Partial Public Class Frm_DupFinder
             ' sort.
             If UCase(GetExclusionGrid().Columns(e.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
 
-                ' SizeDortDirection alternates between 0 and 1. The first click applies the first
+                ' SizeSortDirection alternates between 0 and 1. The first click applies the first
                 ' sort string, the next click applies the other, and so on.
-                If SizeDortDirection = 0 Then
+                If SizeSortDirection = 0 Then
                     AppHelpers.FileTable.DefaultView.Sort = ResourceStrings.DecodeString(-1519586415)
-                    SizeDortDirection = 1
+                    SizeSortDirection = 1
                 Else
                     AppHelpers.FileTable.DefaultView.Sort = ResourceStrings.DecodeString(-1519586430)
-                    SizeDortDirection = 0
+                    SizeSortDirection = 0
                 End If
 
             End If
@@ -643,11 +643,11 @@ Partial Public Class Frm_DupFinder
 
             End If
 
-            ' PrvRadioButtons must already exist before Shown fires. The buttons are added in the
+            ' PageRadioButtons must already exist before Shown fires. The buttons are added in the
             ' order selected, all, duplicates.
-            PrvRadioButtons.Add(GetRadioSelected())
-            PrvRadioButtons.Add(GetRadioAll())
-            PrvRadioButtons.Add(GetRadioDuplicates())
+            PageRadioButtons.Add(GetRadioSelected())
+            PageRadioButtons.Add(GetRadioAll())
+            PageRadioButtons.Add(GetRadioDuplicates())
 
             CheckModeOption(AppHelpers.PageSize)
 
@@ -738,20 +738,20 @@ Partial Public Class Frm_DupFinder
 
             ' Only dropped paths that are existing folders are kept, and plain files are ignored.
             ' Folders always go into the drop zone, whichever tab is open.
-            For Each Str As String In droppedFiles.Where(AddressOf IsExistingFolder)
+            For Each folder As String In droppedFiles.Where(AddressOf IsExistingFolder)
 
-                Dim ExistFound = False
-                For Each lvitem As ListViewItem In GetDropZone().Items
+                Dim alreadyListed = False
+                For Each item As ListViewItem In GetDropZone().Items
 
                     ' The duplicate check is an exact, case-sensitive text match, so the same
                     ' folder written with different case is added twice.
-                    If lvitem.Text = Str.ToString Then
-                        ExistFound = True
+                    If item.Text = folder Then
+                        alreadyListed = True
                     End If
 
                 Next
 
-                If Not ExistFound Then GetDropZone().Items.Add(Str.ToString)
+                If Not alreadyListed Then GetDropZone().Items.Add(folder)
 
             Next
 

@@ -19,10 +19,10 @@ Partial Public Class Frm_DupFinder
             Dim currRow As DataGridViewRow
             Dim nextRow As DataGridViewRow
 
-            Dim dg_Font As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
-            Dim dg_Font_checked As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
-            Dim dg_fcolor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861))))
-            Dim dg_fcolor_checked As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811))))
+            Dim rowFont As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
+            Dim markedRowFont As Font = AppHelpers.StringToFont(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
+            Dim rowForeColor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861))))
+            Dim markedRowForeColor As Color = Color.FromArgb(CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811))))
 
             currRow = New DataGridViewRow
             nextRow = New DataGridViewRow
@@ -56,29 +56,29 @@ Partial Public Class Frm_DupFinder
                 ' EditedFormattedValue is read so that a tick still being edited already changes
                 ' the row's style.
                 If UCase(Convert.ToString(currRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    currRow.DefaultCellStyle.Font = dg_Font_checked
-                    currRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                    currRow.DefaultCellStyle.Font = markedRowFont
+                    currRow.DefaultCellStyle.ForeColor = markedRowForeColor
                 Else
-                    currRow.DefaultCellStyle.Font = dg_Font
-                    currRow.DefaultCellStyle.ForeColor = dg_fcolor
+                    currRow.DefaultCellStyle.Font = rowFont
+                    currRow.DefaultCellStyle.ForeColor = rowForeColor
                 End If
 
                 If UCase(Convert.ToString(nextRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    nextRow.DefaultCellStyle.Font = dg_Font_checked
-                    nextRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                    nextRow.DefaultCellStyle.Font = markedRowFont
+                    nextRow.DefaultCellStyle.ForeColor = markedRowForeColor
                 Else
-                    nextRow.DefaultCellStyle.Font = dg_Font
-                    nextRow.DefaultCellStyle.ForeColor = dg_fcolor
+                    nextRow.DefaultCellStyle.Font = rowFont
+                    nextRow.DefaultCellStyle.ForeColor = rowForeColor
                 End If
 
             Else
                 currRow = GetExclusionGrid.Rows(e.RowIndex)
                 If UCase(Convert.ToString(currRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    currRow.DefaultCellStyle.Font = dg_Font_checked
-                    currRow.DefaultCellStyle.ForeColor = dg_fcolor_checked
+                    currRow.DefaultCellStyle.Font = markedRowFont
+                    currRow.DefaultCellStyle.ForeColor = markedRowForeColor
                 Else
-                    currRow.DefaultCellStyle.Font = dg_Font
-                    currRow.DefaultCellStyle.ForeColor = dg_fcolor
+                    currRow.DefaultCellStyle.Font = rowFont
+                    currRow.DefaultCellStyle.ForeColor = rowForeColor
                 End If
 
             End If
@@ -104,13 +104,13 @@ Partial Public Class Frm_DupFinder
                 Try
                     ' If the row's values cannot be read into the menu text, every item falls back
                     ' to its default label.
-                    Dim currRow As Integer = e.RowIndex
-                    Dim ts_file As String = GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519607918)).Value
-                    MenuItem3.Text = MessageText.MenuItem3Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem8.Text = MessageText.MenuItem8Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem13.Text = MessageText.MenuItem13Prefix() & ts_file & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
-                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(currRow).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    Dim rowIndex As Integer = e.RowIndex
+                    Dim fileType As String = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                    MenuItem3.Text = MessageText.MenuItem3Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem8.Text = MessageText.MenuItem8Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem13.Text = MessageText.MenuItem13Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
                 Catch ex As Exception
                     MenuItem3.Text = MessageText.MenuItem3Default()
                     MenuItem8.Text = MessageText.MenuItem8Default()

@@ -92,7 +92,7 @@ Partial Public Class Frm_DupFinder
                 ReleaseCapture()
                 ' Wparam 2 is HTCAPTION. The click is reported as a press on a title bar, so the
                 ' system moves the window.
-                SendMessage(Me.Handle, WM_NCLBUTTONDOWN, 2, 0)
+                SendMessage(Me.Handle, WM_NCLBUTTONDOWN, HT_CAPTION, 0)
             Catch ex As EntryPointNotFoundException
                 ' Where the system has no such calls, the control keeps the capture and the form
                 ' follows the mouse itself until the button is released.
@@ -127,32 +127,32 @@ Partial Public Class Frm_DupFinder
     ''' passed in and reports progress through it. A row that fails keeps its old values, and the
     ''' loop goes on with the next row.
     ''' </summary>
-    Public Sub CalcResolutionAspectRatio(ByVal bgw As System.ComponentModel.BackgroundWorker)
-        Dim txt As String
+    Public Sub CalcResolutionAspectRatio(ByVal worker As System.ComponentModel.BackgroundWorker)
+        Dim aspectRatio As String
 
         For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
             Try
                 _CurDir = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))  '---  for UI only
                 ' Percent of rows done. For example, row index 2 of 4 gives 3 / 4 * 100 = 75.
-                Dim prg As Integer = CInt((i + 1) / AppHelpers.FileTable.Rows.Count * 100)
-                bgw.ReportProgress(prg)
+                Dim percent As Integer = CInt((i + 1) / AppHelpers.FileTable.Rows.Count * 100)
+                worker.ReportProgress(percent)
 
 
-                Using str As Stream = File.Open(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677)), FileMode.Open, FileAccess.Read)
+                Using imageStream As Stream = File.Open(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677)), FileMode.Open, FileAccess.Read)
                     ' The image is read only inside the Using, while the stream it depends on is
                     ' still open.
-                    Using img As Image = Image.FromStream(str, False, False)
+                    Using img As Image = Image.FromStream(imageStream, False, False)
 
                         '---  calculating the Aspect Ratio = w/h
                         Dim commonDivisor As Integer = AppHelpers.Gcd(img.Width, img.Height)
 
                         ' Width and height are reduced by their greatest common divisor. For example,
                         ' 1920x1080 has GCD 120, giving 16 and 9.
-                        txt = String.Format(ResourceStrings.DecodeString(-1519594329), img.Width / commonDivisor, img.Height / commonDivisor)
+                        aspectRatio = String.Format(ResourceStrings.DecodeString(-1519594329), img.Width / commonDivisor, img.Height / commonDivisor)
                         '---
 
                         AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607831)) = img.HorizontalResolution
-                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608296)) = CStr(txt)
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608296)) = aspectRatio
                         AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519594283)) = String.Format(ResourceStrings.DecodeString(-1519594299), img.Size.Width, img.Size.Height)
 
                     End Using
@@ -165,35 +165,35 @@ Partial Public Class Frm_DupFinder
 #Region "Mouse Functionality on Radiobuttons"
 
     ''' <summary>
-    ''' Only unchecked buttons are restyled. A checked button keeps the colour set when it was
+    ''' Only unchecked buttons are restyled. A checked radio keeps the colour set when it was
     ''' checked.
     ''' </summary>
-    Private Sub ApplyHighlightStyle(ByVal RB As Control, ByVal isChecked As Boolean)
+    Private Sub ApplyHighlightStyle(ByVal radio As Control, ByVal isChecked As Boolean)
         If Not isChecked Then
-            RB.ForeColor = System.Drawing.Color.Blue
-            RB.BackColor = System.Drawing.Color.Transparent
+            radio.ForeColor = System.Drawing.Color.Blue
+            radio.BackColor = System.Drawing.Color.Transparent
         End If
     End Sub
 
-    Private Sub ApplyPlainStyle(ByVal RB As Control, ByVal isChecked As Boolean)
+    Private Sub ApplyPlainStyle(ByVal radio As Control, ByVal isChecked As Boolean)
         If Not isChecked Then
-            RB.BackColor = System.Drawing.Color.Transparent
-            RB.ForeColor = System.Drawing.Color.White
+            radio.BackColor = System.Drawing.Color.Transparent
+            radio.ForeColor = System.Drawing.Color.White
         End If
     End Sub
 
     Private Sub OnModeRadioChanged(ByVal sender As Object, ByVal modeIndex As Integer)
-        Dim RB As RadioButton = CType(sender, RadioButton)
+        Dim radio As RadioButton = CType(sender, RadioButton)
         ' The list is still Nothing before setup, so change events raised then are ignored.
-        If Me.PrvRadioButtons Is Nothing Then
+        If Me.PageRadioButtons Is Nothing Then
             Exit Sub
         End If
 
-        If RB.Checked Then
+        If radio.Checked Then
             ' Drawing stays suspended while the settings page changes, and resumes before the
             ' other buttons are unchecked.
             DrawingSuspender.SuspendDrawing(GetOptionsPanel)
-            RB.ForeColor = System.Drawing.Color.Black
+            radio.ForeColor = System.Drawing.Color.Black
             ScanSettings.SelectedIndex = modeIndex
 
             If modeIndex = 1 Then UpdateStatusLabels()
@@ -202,15 +202,15 @@ Partial Public Class Frm_DupFinder
 
             ' Every button in the list except the sender is unchecked by hand, so only one mode
             ' stays selected.
-            For Each item As RadioButton In PrvRadioButtons
-                If item.Name = RB.Name Then
+            For Each item As RadioButton In PageRadioButtons
+                If item.Name = radio.Name Then
 
                 Else
                     item.Checked = False
                 End If
             Next
         Else
-            RB.ForeColor = Color.White
+            radio.ForeColor = Color.White
         End If
 
         ' This runs for mode 2 on both check and uncheck.
@@ -265,9 +265,9 @@ Partial Public Class Frm_DupFinder
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
         Try
-            Dim wordIndex As IntPtr = msg.WParam
-            Dim ind As Integer = wordIndex.ToInt32()
-            Select Case ind
+            Dim wParam As IntPtr = msg.WParam
+            Dim keyCode As Integer = wParam.ToInt32()
+            Select Case keyCode
                 Case Convert.ToInt32(Keys.Escape) '---  ESC
 
                     ' Exit Try falls through to the final Return, so Escape still reaches the base
@@ -288,77 +288,77 @@ Partial Public Class Frm_DupFinder
     Private Sub LogScanSummary(ByVal action As String)
 
         Try
-            Dim prvRegKey As String
+            Dim logTitle As String
             ' The summary is written only when this setting is on.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602776)) = False Then
                 Exit Sub
             End If
 
-            prvRegKey = ResourceStrings.DecodeString(-1519594251) & action & ResourceStrings.DecodeString(-1519594243)
+            logTitle = ResourceStrings.DecodeString(-1519594251) & action & ResourceStrings.DecodeString(-1519594243)
 
-            Dim sbuilder As New StringBuilder
+            Dim summary As New StringBuilder
 
             '---  Which scan ? (simple,audio,image)  1---2---3
-            If AppHelpers.PageSize = 1 Then prvRegKey += MessageText.ScanModeSimple
+            If AppHelpers.PageSize = 1 Then logTitle += MessageText.ScanModeSimple
             If AppHelpers.PageSize = 2 Then
-                prvRegKey += MessageText.ScanModeAudio
+                logTitle += MessageText.ScanModeAudio
 
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)) = True Then
-                    sbuilder.Append(ResourceStrings.DecodeString(-1519594266))
+                    summary.Append(ResourceStrings.DecodeString(-1519594266))
                 Else
-                    sbuilder.Append(ResourceStrings.DecodeString(-1519592677))
+                    summary.Append(ResourceStrings.DecodeString(-1519592677))
                 End If
 
             End If
 
-            If AppHelpers.PageSize = 3 Then prvRegKey += MessageText.ScanModeImage
+            If AppHelpers.PageSize = 3 Then logTitle += MessageText.ScanModeImage
             '---
 
-            sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.FileTypesHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.FileTypesHeader & ResourceStrings.DecodeString(-1519608998))
             '---  Save if user chose to Scan for ?
             For i As Integer = 0 To GetDropZone.Items.Count - 1
-                sbuilder.Append(MessageText.ItemPrefix & GetDropZone.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
+                summary.Append(MessageText.ItemPrefix & GetDropZone.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
             Next
             '---  Save if user chose to scan which folders(included)
-            sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.IncludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.IncludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
             If GetDropTarget.Items.Count = 0 Then
-                sbuilder.Append(MessageText.EmptyItem & ResourceStrings.DecodeString(-1519608998))
+                summary.Append(MessageText.EmptyItem & ResourceStrings.DecodeString(-1519608998))
             Else
                 For k As Integer = 0 To GetDropTarget.Items.Count - 1
-                    sbuilder.Append(MessageText.ItemPrefix & GetDropTarget.Items.Item(k).ToString & ResourceStrings.DecodeString(-1519608998))
+                    summary.Append(MessageText.ItemPrefix & GetDropTarget.Items.Item(k).ToString & ResourceStrings.DecodeString(-1519608998))
                 Next
             End If
-            sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.LocationHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.LocationHeader & ResourceStrings.DecodeString(-1519608998))
 
-            sbuilder.Append(ResourceStrings.DecodeString(-1519592672) & ExcludeTextBox.Text & ResourceStrings.DecodeString(-1519592620))
+            summary.Append(ResourceStrings.DecodeString(-1519592672) & ExcludeTextBox.Text & ResourceStrings.DecodeString(-1519592620))
             '---  Save Criteria 
-            sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.CriteriaHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.CriteriaHeader & ResourceStrings.DecodeString(-1519608998))
 
-            sbuilder.Append(ResourceStrings.DecodeString(-1519592672) & SearchTextBox.Text & ResourceStrings.DecodeString(-1519592620))
+            summary.Append(ResourceStrings.DecodeString(-1519592672) & SearchTextBox.Text & ResourceStrings.DecodeString(-1519592620))
 
             '---  Save  Advanced Options for ?
             If ScanProgress.IsChecked() Then
-                sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ImageResolutionHeader & ResourceStrings.DecodeString(-1519608998))
-                sbuilder.Append(MessageText.ResolutionPrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
-                sbuilder.Append(MessageText.AspectRatioPrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ImageResolutionHeader & ResourceStrings.DecodeString(-1519608998))
+                summary.Append(MessageText.ResolutionPrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(MessageText.AspectRatioPrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
             End If
             If HashProgress.IsChecked() Then
                 If ExactMatchRadio.Checked Then
-                    sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExactMatchHeader & ResourceStrings.DecodeString(-1519608998))
+                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExactMatchHeader & ResourceStrings.DecodeString(-1519608998))
                 Else
-                    sbuilder.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SimilarMatchHeader & ResourceStrings.DecodeString(-1519608998))
+                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SimilarMatchHeader & ResourceStrings.DecodeString(-1519608998))
                 End If
-                sbuilder.Append(String.Format(MessageText.ToDateFormat, ResourceStrings.DecodeString(-1519608998), ToDatePicker.Value))
-                sbuilder.Append(String.Format(MessageText.FromDateFormat, ResourceStrings.DecodeString(-1519608998), FromDatePicker.Value))
+                summary.Append(String.Format(MessageText.ToDateFormat, ResourceStrings.DecodeString(-1519608998), ToDatePicker.Value))
+                summary.Append(String.Format(MessageText.FromDateFormat, ResourceStrings.DecodeString(-1519608998), FromDatePicker.Value))
             End If
 
             ' The totals come from the vv_ fields as they stand when this runs. Any exception
             ' discards the whole summary.
-            sbuilder.Append(String.Format(MessageText.TotalFilesFormat, ResourceStrings.DecodeString(-1519608998), vv_TotalFiles))
-            sbuilder.Append(String.Format(MessageText.DuplicateGroupsFormat, ResourceStrings.DecodeString(-1519608998), vv_DuplicateGroups))
-            sbuilder.Append(String.Format(MessageText.DuplicateFilesFormat, ResourceStrings.DecodeString(-1519608998), vv_DuplicateFiles))
+            summary.Append(String.Format(MessageText.TotalFilesFormat, ResourceStrings.DecodeString(-1519608998), vv_TotalFiles))
+            summary.Append(String.Format(MessageText.DuplicateGroupsFormat, ResourceStrings.DecodeString(-1519608998), vv_DuplicateGroups))
+            summary.Append(String.Format(MessageText.DuplicateFilesFormat, ResourceStrings.DecodeString(-1519608998), vv_DuplicateFiles))
 
-            AppHelpers.AppendLog(prvRegKey, sbuilder)
+            AppHelpers.AppendLog(logTitle, summary)
 
         Catch ex As Exception
 
@@ -366,8 +366,8 @@ Partial Public Class Frm_DupFinder
     End Sub
 
 
-    Private Sub RemoveRowsInFolder(ByVal whatToRemove As String)
-        '---  Removing items from Grid with equal to whatToRemove
+    Private Sub RemoveRowsInFolder(ByVal folder As String)
+        '---  Removing items from Grid with equal to folder
         Try
             ' Rows are walked from the end, so RemoveAt never shifts a row that has not been
             ' visited yet.
@@ -377,7 +377,7 @@ Partial Public Class Frm_DupFinder
                 Else
 
                     ' UCase on both sides makes the match case-insensitive.
-                    If UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609449))) = UCase(whatToRemove) Then
+                    If UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609449))) = UCase(folder) Then
 
                         AppHelpers.FileTable.Rows.RemoveAt(row)
 
@@ -395,8 +395,8 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveRowsOfFileType(ByVal whatToRemove As String)
-        '---  Removing groups of rows from Grid with equal to whatToRemove
+    Private Sub RemoveRowsOfFileType(ByVal fileType As String)
+        '---  Removing groups of rows from Grid with equal to fileType
         Try
             For row As Integer = AppHelpers.FileTable.Rows.Count - 1 To 0 Step -1
                 If AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
@@ -404,7 +404,7 @@ Partial Public Class Frm_DupFinder
 
                     ' This compares a different column from RemoveRowsInFolder, so every row sharing
                     ' the key is removed together.
-                    If UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519607918))) = UCase(whatToRemove) Then
+                    If UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519607918))) = UCase(fileType) Then
 
                         AppHelpers.FileTable.Rows.RemoveAt(row)
 
@@ -420,18 +420,18 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveRowsUnderFolder(ByVal whatToFilter As String)
+    Private Sub RemoveRowsUnderFolder(ByVal folder As String)
         Try
-            Dim data As String = String.Empty
+            Dim rowFolder As String = String.Empty
             For row As Integer = AppHelpers.FileTable.Rows.Count - 1 To 0 Step -1
                 If AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726)) Is DBNull.Value Then
                 Else
 
-                    data = UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609449)))
+                    rowFolder = UCase(AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609449)))
 
                     ' This is a case-insensitive substring match. An empty filter is contained in
                     ' every string, so it removes every non-DBNull row.
-                    If data.Contains(UCase(whatToFilter)) Then
+                    If rowFolder.Contains(UCase(folder)) Then
                         AppHelpers.FileTable.Rows.RemoveAt(row)
                     End If
 
