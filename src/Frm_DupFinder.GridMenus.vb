@@ -584,13 +584,13 @@ Partial Public Class Frm_DupFinder
     Private Sub MarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
 
         Try
-            Dim CellValue As String
+            Dim groupValue As String
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
-            CellValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+            groupValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
 
             ' Every FileTable row whose value in this column equals the current cell's value is
             ' marked; the remove variant passes False.
-            MarkRowsMatchingValue(AppHelpers.FileTable, CellValue, ResourceStrings.DecodeString(-1519609491), True, False)
+            MarkRowsMatchingValue(AppHelpers.FileTable, groupValue, ResourceStrings.DecodeString(-1519609491), True, False)
             RecalculateSelection()
         Catch ex As Exception
 
@@ -603,11 +603,11 @@ Partial Public Class Frm_DupFinder
     Private Sub UnmarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
 
         Try
-            Dim CellValue As String
+            Dim groupValue As String
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
-            CellValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+            groupValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
 
-            MarkRowsMatchingValue(AppHelpers.FileTable, CellValue, ResourceStrings.DecodeString(-1519609491), False, False)
+            MarkRowsMatchingValue(AppHelpers.FileTable, groupValue, ResourceStrings.DecodeString(-1519609491), False, False)
             RecalculateSelection()
         Catch ex As Exception
 

@@ -104,13 +104,12 @@ Partial Public Class Frm_DupFinder
                 Try
                     ' If the row's values cannot be read into the menu text, every item falls back
                     ' to its default label.
-                    Dim rowIndex As Integer = e.RowIndex
-                    Dim fileType As String = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                    Dim fileType As String = GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
                     MenuItem3.Text = MessageText.MenuItem3Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
                     MenuItem8.Text = MessageText.MenuItem8Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
                     MenuItem13.Text = MessageText.MenuItem13Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
-                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
                 Catch ex As Exception
                     MenuItem3.Text = MessageText.MenuItem3Default()
                     MenuItem8.Text = MessageText.MenuItem8Default()
@@ -144,7 +143,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnFilterTextChanged(ByVal sender As System.Object, _
+    Private Sub OnFilterSelected(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) Handles FolderCombo.SelectedIndexChanged
         ' The selected file may no longer be listed once the filter changes, so its path and
         ' preview are cleared first.
