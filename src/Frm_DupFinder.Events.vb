@@ -221,8 +221,8 @@ Partial Public Class Frm_DupFinder
                 PageSize = 1
                 ' Builds a space-separated list of every Log value whose isLog is True. The list
                 ' ends with a trailing space.
-                For Each _row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
-                    If _row(ResourceStrings.DecodeString(-1519597876)) = True Then extensionList = extensionList & _row(ResourceStrings.DecodeString(-1519597831)) & " "
+                For Each row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+                    If row(ResourceStrings.DecodeString(-1519597876)) = True Then extensionList = extensionList & row(ResourceStrings.DecodeString(-1519597831)) & " "
                 Next
                 ExcludeTextBox().Text = extensionList
                 ExcludeTextBox().Enabled = True
@@ -528,7 +528,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RestoreRowSelection(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.SelectionChanged
+    Private Sub OnFileSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.SelectionChanged
         ' Selection is not restored while the duplicates or selected view is active.
         If GetRadioDuplicates().Checked Or GetRadioSelected().Checked Then Exit Sub
 

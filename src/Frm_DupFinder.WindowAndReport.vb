@@ -35,43 +35,43 @@ Partial Public Class Frm_DupFinder
                 ' negative values. It is converted to client coordinates below.
                 Dim xLParam As Integer = BitConverter.ToInt16(BitConverter.GetBytes(m.LParam.ToInt64), 0)
                 Dim yLParam As Integer = BitConverter.ToInt16(BitConverter.GetBytes(m.LParam.ToInt64), 2)
-                Dim PT As Point = Me.PointToClient(New Point(xLParam, yLParam))
+                Dim clientPoint As Point = Me.PointToClient(New Point(xLParam, yLParam))
                 Dim ClientSize As Size = Me.ClientSize
                 ' Corners are tested before edges, so a point in a corner square gives a diagonal
                 ' resize instead of a single-edge one. 17 is HTBOTTOMRIGHT and 16 is HTBOTTOMLEFT.
                 ' With a right-to-left mirrored layout the left and right codes swap.
-                If PT.X >= (ClientSize.Width - 16) AndAlso PT.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X >= (ClientSize.Width - 16) AndAlso clientPoint.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(If(Me.IsMirrored, 16, 17), System.IntPtr)
                     Return
                 End If
-                If PT.X <= 16 AndAlso PT.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X <= 16 AndAlso clientPoint.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(If(Me.IsMirrored, 17, 16), System.IntPtr)
                     Return
                 End If
                 ' 13 is HTTOPLEFT and 14 is HTTOPRIGHT, swapped when mirrored.
-                If PT.X <= 16 AndAlso PT.Y <= 16 AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X <= 16 AndAlso clientPoint.Y <= 16 AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(If(Me.IsMirrored, 14, 13), System.IntPtr)
                     Return
                 End If
-                If PT.X >= (ClientSize.Width - 16) AndAlso PT.Y <= 16 AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X >= (ClientSize.Width - 16) AndAlso clientPoint.Y <= 16 AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(If(Me.IsMirrored, 13, 14), System.IntPtr)
                     Return
                 End If
                 ' The edge codes are 12 HTTOP, 15 HTBOTTOM, 10 HTLEFT and 11 HTRIGHT. They are
                 ' reached only when no corner matched.
-                If PT.Y <= 16 AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.Y <= 16 AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(12, System.IntPtr)
                     Return
                 End If
-                If PT.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.Y >= (ClientSize.Height - 16) AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(15, System.IntPtr)
                     Return
                 End If
-                If PT.X <= 16 AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X <= 16 AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(10, System.IntPtr)
                     Return
                 End If
-                If PT.X >= (ClientSize.Width - 16) AndAlso ClientSize.Height >= 16 Then
+                If clientPoint.X >= (ClientSize.Width - 16) AndAlso ClientSize.Height >= 16 Then
                     m.Result = CType(11, System.IntPtr)
                     Return
                 End If
@@ -182,7 +182,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub OnModeRadioChanged(ByVal sender As Object, ByVal modeIndex As Integer)
+    Private Sub OnModeRadioChanged(ByVal sender As Object, ByVal page As Integer)
         Dim radio As RadioButton = CType(sender, RadioButton)
         ' The list is still Nothing before setup, so change events raised then are ignored.
         If Me.PageRadioButtons Is Nothing Then
@@ -194,9 +194,9 @@ Partial Public Class Frm_DupFinder
             ' other buttons are unchecked.
             DrawingSuspender.SuspendDrawing(GetOptionsPanel)
             radio.ForeColor = System.Drawing.Color.Black
-            ScanSettings.SelectedIndex = modeIndex
+            ScanSettings.SelectedIndex = page
 
-            If modeIndex = 1 Then UpdateStatusLabels()
+            If page = 1 Then UpdateStatusLabels()
 
             DrawingSuspender.ResumeDrawing(GetOptionsPanel)
 
@@ -214,7 +214,7 @@ Partial Public Class Frm_DupFinder
         End If
 
         ' This runs for mode 2 on both check and uncheck.
-        If modeIndex = 2 Then
+        If page = 2 Then
             RecalculateSelection()
             UpdateFilePreview()
 
@@ -484,15 +484,15 @@ Partial Public Class Frm_DupFinder
             vv_DuplicateFiles = 0
             vv_DuplicateGroups = 0
 
-            Dim dtClone As DataTable = New DataTable()
+            Dim groupTable As DataTable = New DataTable()
             Try
                 AppHelpers.ArchiveTable.Rows.Clear()
 
                 ' Copy the schema
                 For Each column As DataColumn In dt.Columns
-                    dtClone.Columns.Add(column.ColumnName.ToString(), column.DataType)
+                    groupTable.Columns.Add(column.ColumnName.ToString(), column.DataType)
                 Next
-                Dim sSearch As String = String.Empty
+                Dim filter As String = String.Empty
                 Dim groupNo As Integer = 0
                 ' Find and fill Exactly  duplicate filenames
                 For i As Integer = 0 To tempTable.Rows.Count - 1
@@ -505,16 +505,16 @@ Partial Public Class Frm_DupFinder
                         Return AppHelpers.FileTable
                     End If
 
-                    Dim Prg As Integer = CInt((i + 1) / tempTable.Rows.Count * 100)
-                    ScanWorker.ReportProgress(Prg)
+                    Dim percent As Integer = CInt((i + 1) / tempTable.Rows.Count * 100)
+                    ScanWorker.ReportProgress(percent)
 
                     ' The filter is built by concatenating the value, with its single quotes
                     ' doubled so that it stays a valid string literal. If the expression is still
                     ' invalid, Select throws and that value is skipped by the inner Catch.
-                    sSearch = ResourceStrings.DecodeString(-1519608003) & tempTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608063)).ToString.Replace("'", "''") & ResourceStrings.DecodeString(-1519607979)
+                    filter = ResourceStrings.DecodeString(-1519608003) & tempTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608063)).ToString.Replace("'", "''") & ResourceStrings.DecodeString(-1519607979)
 
                     Try
-                        Dim dRows As DataRow() = dt.Select(sSearch)
+                        Dim dRows As DataRow() = dt.Select(filter)
 
                         If dt IsNot Nothing AndAlso dRows.Length > 1 Then
 
@@ -527,7 +527,7 @@ Partial Public Class Frm_DupFinder
                                 ' column order copied from dt. The first column takes the group
                                 ' number, and the second-to-last takes dRows.Length, the size of
                                 ' the group.
-                                dtClone.Rows.Add(groupNo, row(ResourceStrings.DecodeString(-1519607971)),
+                                groupTable.Rows.Add(groupNo, row(ResourceStrings.DecodeString(-1519607971)),
                                     row(ResourceStrings.DecodeString(-1519609677)), row(ResourceStrings.DecodeString(-1519607998)),
                                     row(ResourceStrings.DecodeString(-1519607948)), row(ResourceStrings.DecodeString(-1519609612)),
                                     row(ResourceStrings.DecodeString(-1519609449)), row(ResourceStrings.DecodeString(-1519607964)),
@@ -552,14 +552,14 @@ Partial Public Class Frm_DupFinder
                 Next
                 sw.Stop()
 
-                Return dtClone
+                Return groupTable
             Catch ex As Exception
                 MsgBox(Err.Description, MsgBoxStyle.Exclamation)
                 ' On any other failure, FileTable is emptied and returned, the same as a cancel.
                 AppHelpers.FileTable.Clear()
                 Return AppHelpers.FileTable
             Finally
-                dtClone.Dispose()
+                groupTable.Dispose()
             End Try
         End Using
     End Function
