@@ -165,7 +165,7 @@ Partial Public Class Frm_DupFinder
 #Region "Mouse Functionality on Radiobuttons"
 
     ''' <summary>
-    ''' Only unchecked buttons are restyled. A checked radio keeps the colour set when it was
+    ''' Only unchecked buttons are restyled. A checked button keeps the colour set when it was
     ''' checked.
     ''' </summary>
     Private Sub ApplyHighlightStyle(ByVal radio As Control, ByVal isChecked As Boolean)
