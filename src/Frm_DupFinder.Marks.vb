@@ -12,53 +12,53 @@ Partial Public Class Frm_DupFinder
     ''' dates 5, 3, 7: the marks end as True, False, True.
     ''' </summary>
     Private Sub MarkNewestRowsByFirstDate()
-        Dim vpc As Integer
-        Dim vpeggv As Integer = 0
+        Dim i As Integer
+        Dim keptRow As Integer = 0
         ' Overwritten at the start of every group, so this starting value never takes part in a
         ' comparison.
-        Dim vval1 As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
-        Dim dblstNum As Integer = 0
+        Dim oldestDate As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
+        Dim groupId As Integer = 0
 
         Try
-            For vpc = 0 To AppHelpers.FileTable.Rows.Count - 1
+            For i = 0 To AppHelpers.FileTable.Rows.Count - 1
                 ' The first row of a group sets the starting minimum date and the group number
                 ' that the inner loop follows.
-                vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964)))
-                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491))
-                vpeggv = vpc
-                ' vpc is advanced inside this loop, so the enclosing For sees the index where the
+                oldestDate = Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607964)))
+                groupId = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491))
+                keptRow = i
+                ' i is advanced inside this loop, so the enclosing For sees the index where the
                 ' next group starts.
-                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
+                While AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = groupId
                     ' When a date ties the current minimum, the later row takes the mark and the
-                    ' row held in vpeggv is unmarked. The group's first row, the minimum itself,
+                    ' row held in keptRow is unmarked. The group's first row, the minimum itself,
                     ' starts unmarked, so the only row of a group stays unmarked.
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) = vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = (vpeggv <> vpc)
-                        If vpeggv <> vpc Then
-                            AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607964))) = oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = (keptRow <> i)
+                        If keptRow <> i Then
+                            AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                         End If
 
                     End If
                     ' A new minimum moves the "keep" row: the row that held the old minimum is
                     ' marked and this row is unmarked.
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) < vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = False
-                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = True
-                        vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) 'to get minimum date
-                        vpeggv = vpc
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607964))) < oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        oldestDate = Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607964))) 'to get minimum date
+                        keptRow = i
                     End If
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607964))) > vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
-                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607964))) > oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
-                    vpc = vpc + 1
+                    i = i + 1
                     ' Leaving here keeps the While test from indexing one row past the end of the
                     ' table.
-                    If vpc > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                    If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
                 End While
                 ' Steps back one row because Next adds one again; without this the first row of
                 ' every following group would be skipped.
-                vpc = vpc - 1
+                i = i - 1
             Next
         Catch ex As Exception
             ' A date that fails to parse stops the pass here, and the marks already changed in
@@ -71,70 +71,70 @@ Partial Public Class Frm_DupFinder
     ''' method usually belong in both.
     ''' </summary>
     Private Sub MarkNewestRowsBySecondDate()
-        Dim vpc As Integer
-        Dim vpeggv As Integer = 0
-        Dim vval1 As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
-        Dim dblstNum As Integer = 0
+        Dim i As Integer
+        Dim keptRow As Integer = 0
+        Dim oldestDate As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
+        Dim groupId As Integer = 0
 
         Try
-            For vpc = 0 To AppHelpers.FileTable.Rows.Count - 1
-                vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899)))
-                dblstNum = AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491))
-                vpeggv = vpc
-                While AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609491)) = dblstNum
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) = vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = (vpeggv <> vpc)
-                        If vpeggv <> vpc Then
-                            AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+            For i = 0 To AppHelpers.FileTable.Rows.Count - 1
+                oldestDate = Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607899)))
+                groupId = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491))
+                keptRow = i
+                While AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = groupId
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607899))) = oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = (keptRow <> i)
+                        If keptRow <> i Then
+                            AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                         End If
 
                     End If
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) < vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = False
-                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = True
-                        vval1 = Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) 'to get minimum date
-                        vpeggv = vpc
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607899))) < oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        oldestDate = Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607899))) 'to get minimum date
+                        keptRow = i
                     End If
-                    If Date.Parse(AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519607899))) > vval1 Then
-                        AppHelpers.FileTable.Rows(vpc).Item(ResourceStrings.DecodeString(-1519609726)) = True
-                        AppHelpers.FileTable.Rows(vpeggv).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                    If Date.Parse(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607899))) > oldestDate Then
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = True
+                        AppHelpers.FileTable.Rows(keptRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
-                    vpc = vpc + 1
-                    If vpc > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
+                    i = i + 1
+                    If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
                 End While
-                vpc = vpc - 1
+                i = i - 1
             Next
         Catch ex As Exception
             MessageBox.Show(ResourceStrings.DecodeString(-1519592455) & Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
     ''' <summary>
-    ''' vvvv = 0 clears the mark column in all three tables. Any other value inverts the marks in
+    ''' mode = 0 clears the mark column in all three tables. Any other value inverts the marks in
     ''' FileTable only.
     ''' </summary>
-    Private Sub ResetOrInvertSelection(ByVal vvvv As Integer)
-        Dim vpp As Integer
-        Dim vpp1 As Integer
-        Dim vpp2 As Integer
+    Private Sub ResetOrInvertSelection(ByVal mode As Integer)
+        Dim fileRow As Integer
+        Dim historyRow As Integer
+        Dim archiveRow As Integer
         Try
-            If vvvv = 0 Then
-                For vpp = 0 To AppHelpers.FileTable.Rows.Count - 1
-                    AppHelpers.FileTable.Rows(vpp).Item(ResourceStrings.DecodeString(-1519609726)) = False
+            If mode = 0 Then
+                For fileRow = 0 To AppHelpers.FileTable.Rows.Count - 1
+                    AppHelpers.FileTable.Rows(fileRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                 Next
-                For vpp1 = 0 To AppHelpers.HistoryTable.Rows.Count - 1
-                    AppHelpers.HistoryTable.Rows(vpp1).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                For historyRow = 0 To AppHelpers.HistoryTable.Rows.Count - 1
+                    AppHelpers.HistoryTable.Rows(historyRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                 Next
-                For vpp2 = 0 To AppHelpers.ArchiveTable.Rows.Count - 1
-                    AppHelpers.ArchiveTable.Rows(vpp2).Item(ResourceStrings.DecodeString(-1519609726)) = False
+                For archiveRow = 0 To AppHelpers.ArchiveTable.Rows.Count - 1
+                    AppHelpers.ArchiveTable.Rows(archiveRow).Item(ResourceStrings.DecodeString(-1519609726)) = False
                 Next
             Else
-                Dim kkk As Integer
+                Dim row As Integer
 
-                For kkk = 0 To AppHelpers.FileTable.Rows.Count - 1
+                For row = 0 To AppHelpers.FileTable.Rows.Count - 1
                     ' Rows with a DBNull mark are skipped so that Not is never applied to DBNull;
                     ' they stay DBNull.
-                    If AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
-                        AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726)) = Not AppHelpers.FileTable.Rows(kkk).Item(ResourceStrings.DecodeString(-1519609726))
+                    If AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
+                        AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726)) = Not AppHelpers.FileTable.Rows(row).Item(ResourceStrings.DecodeString(-1519609726))
                     End If
                 Next
             End If
@@ -144,32 +144,32 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
     ''' <summary>
-    ''' lnoop is the mark value written to matching rows. vlnop selects a substring match (True) or
-    ''' an exact match (False).
+    ''' markValue is the mark value written to matching rows. substringMatch selects a substring
+    ''' match (True) or an exact match (False).
     ''' </summary>
-    Private Sub ApplyGridSelectionToTables(ByVal lnoop As Boolean, ByVal vlnop As Boolean)
+    Private Sub ApplyGridSelectionToTables(ByVal markValue As Boolean, ByVal substringMatch As Boolean)
         Try
 
-            Dim vv As Integer = 0
-            Dim vgral As String = String.Empty
+            Dim rowIndex As Integer = 0
+            Dim folder As String = String.Empty
 
-            ' The key column depends on which result tab is open. On any other tab vgral stays
+            ' The key column depends on which result tab is open. On any other tab folder stays
             ' empty.
             If ResultTabControl.SelectedIndex = 0 Then
-                vv = GetExclusionGrid.CurrentRow.Index
-                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
+                rowIndex = GetExclusionGrid.CurrentRow.Index
+                folder = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
             End If
 
 
             If ResultTabControl.SelectedIndex = 1 Then
-                vv = GetDuplicateGrid.CurrentRow.Index
-                vgral = GetDuplicateGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
+                rowIndex = GetDuplicateGrid.CurrentRow.Index
+                folder = GetDuplicateGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
             End If
             ' The same value is matched against a different column in each table. With an empty
-            ' vgral and a substring match, every row with a non-null mark matches, because every
+            ' folder and a substring match, every row with a non-null mark matches, because every
             ' string contains the empty string.
-            MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519609449), lnoop, vlnop)
-            MarkRowsMatchingValue(AppHelpers.ArchiveTable, vgral, ResourceStrings.DecodeString(-1519609471), lnoop, vlnop)
+            MarkRowsMatchingValue(AppHelpers.FileTable, folder, ResourceStrings.DecodeString(-1519609449), markValue, substringMatch)
+            MarkRowsMatchingValue(AppHelpers.ArchiveTable, folder, ResourceStrings.DecodeString(-1519609471), markValue, substringMatch)
             ' Runs after both tables are updated, so the recalculation sees the combined marks.
             RecalculateSelection()
         Catch ex As Exception
@@ -180,25 +180,25 @@ Partial Public Class Frm_DupFinder
     ''' Always uses an exact match. Tab 0 matches two columns of the current row in two tables; tab
     ''' 2 matches one column in both tables.
     ''' </summary>
-    Private Sub ApplyGridSelectionToPairs(ByVal vlnop As Boolean)
+    Private Sub ApplyGridSelectionToPairs(ByVal markValue As Boolean)
         Try
-            Dim vv As Integer = 0
-            Dim vgral As String = String.Empty
+            Dim rowIndex As Integer = 0
+            Dim cellValue As String = String.Empty
 
             If ResultTabControl.SelectedIndex = 0 Then
                 ' CurrentRow is Nothing when the grid has no current row. The exception that
                 ' follows ends up in the message box below.
-                vv = GetExclusionGrid.CurrentRow.Index
-                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519607918)).Value.ToString
-                MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519607918), vlnop, False)
-                vgral = GetExclusionGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
-                MarkRowsMatchingValue(AppHelpers.HistoryTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
+                rowIndex = GetExclusionGrid.CurrentRow.Index
+                cellValue = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.FileTable, cellValue, ResourceStrings.DecodeString(-1519607918), markValue, False)
+                cellValue = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
             End If
             If ResultTabControl.SelectedIndex = 2 Then
-                vv = GetFileGrid.CurrentRow.Index
-                vgral = GetFileGrid.Rows(vv).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
-                MarkRowsMatchingValue(AppHelpers.HistoryTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
-                MarkRowsMatchingValue(AppHelpers.FileTable, vgral, ResourceStrings.DecodeString(-1519609389), vlnop, False)
+                rowIndex = GetFileGrid.CurrentRow.Index
+                cellValue = GetFileGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
+                MarkRowsMatchingValue(AppHelpers.FileTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
             End If
             RecalculateSelection()
         Catch ex As Exception
@@ -211,38 +211,38 @@ Partial Public Class Frm_DupFinder
     ''' Microsoft.VisualBasic.Strings function that is looked up by name at run time. Only rows
     ''' whose mark is not DBNull are compared or changed.
     ''' </summary>
-    Private Sub MarkRowsMatchingValue(ByVal vdt As DataTable, ByVal vfname As String, ByVal colInd As String, ByVal lnoop As Boolean, ByVal equalval As Boolean)
-        Dim pc As String
-        Dim vdelx As Integer
+    Private Sub MarkRowsMatchingValue(ByVal table As DataTable, ByVal searchValue As String, ByVal columnName As String, ByVal markValue As Boolean, ByVal substringMatch As Boolean)
+        Dim cellText As String
+        Dim i As Integer
 
         Try
-            vfname = UCase(vfname)
+            searchValue = UCase(searchValue)
 
-            pc = String.Empty
-            For vdelx = 0 To vdt.Rows.Count - 1
-                If vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
+            cellText = String.Empty
+            For i = 0 To table.Rows.Count - 1
+                If table.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) IsNot DBNull.Value Then
 
-                    Dim vrow As DataRow = vdt.Rows(vdelx)
-                    Dim vargs As Object() = New Object() {vrow(colInd)}
-                    Dim vcopyBack As Boolean() = New Boolean() {True}
+                    Dim row As DataRow = table.Rows(i)
+                    Dim args As Object() = New Object() {row(columnName)}
+                    Dim copyBack As Boolean() = New Boolean() {True}
                     ' The call is late-bound, so a wrong name or an argument of the wrong type
                     ' fails at run time, not at compile time.
-                    Dim vresult As Object = NewLateBinding.LateGet(Nothing, GetType(Strings), ResourceStrings.DecodeString(-1519592637), vargs, Nothing, Nothing, vcopyBack)
-                    If vcopyBack(0) Then
+                    Dim result As Object = NewLateBinding.LateGet(Nothing, GetType(Strings), ResourceStrings.DecodeString(-1519592637), args, Nothing, Nothing, copyBack)
+                    If copyBack(0) Then
                         ' When the copy-back flag is still set after the call, the argument is
                         ' written back into the row's own column. That assignment changes the row
                         ' and raises the table's change events.
-                        vrow(colInd) = vargs(0)
+                        row(columnName) = args(0)
                     End If
-                    pc = CStr(vresult)
-                    If equalval = False Then
-                        If pc = vfname Then
-                            vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) = lnoop
+                    cellText = CStr(result)
+                    If substringMatch = False Then
+                        If cellText = searchValue Then
+                            table.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = markValue
                         End If
                     Else
                         ' A substring match: an empty search value matches every row checked here.
-                        If pc.Contains(vfname) Then
-                            vdt.Rows(vdelx).Item(ResourceStrings.DecodeString(-1519609726)) = lnoop
+                        If cellText.Contains(searchValue) Then
+                            table.Rows(i).Item(ResourceStrings.DecodeString(-1519609726)) = markValue
                         End If
                     End If
 
@@ -274,25 +274,25 @@ Partial Public Class Frm_DupFinder
     ''' PageSize other than 1, 2 or 3 leaves both labels unchanged.
     ''' </summary>
     Private Sub UpdateStatusLabels()
-        Dim vmode As String = String.Empty
-        Dim newmark As Integer = 0
+        Dim activeFilters As String = String.Empty
+        Dim flagTotal As Integer = 0
         Select Case AppHelpers.PageSize
             Case 1
                 GetTotalLabel.Text = ResourceStrings.DecodeString(-1519592918)
                 ' Row 0 of the settings table must exist; there is no handler in this method.
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)) = True Then
-                    newmark = newmark + 1
+                    flagTotal = flagTotal + 1
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612714)) = True Then
-                    newmark = newmark + 2
+                    flagTotal = flagTotal + 2
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612764)) = True Then
-                    newmark = newmark + 4
+                    flagTotal = flagTotal + 4
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612731)) = True Then
-                    newmark = newmark + 8
+                    flagTotal = flagTotal + 8
                 End If
-                Select Case newmark
+                Select Case flagTotal
                     Case 1
                         GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592870)
                     Case 2
@@ -325,20 +325,20 @@ Partial Public Class Frm_DupFinder
             Case 3
                 GetTotalLabel.Text = ResourceStrings.DecodeString(-1519593372)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)) = True Then
-                    newmark = newmark + 1
+                    flagTotal = flagTotal + 1
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602838)) = True Then
-                    newmark = newmark + 2
+                    flagTotal = flagTotal + 2
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602817)) = True Then
-                    newmark = newmark + 4
+                    flagTotal = flagTotal + 4
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602810)) = True Then
-                    newmark = newmark + 8
+                    flagTotal = flagTotal + 8
                 End If
                 ' Every odd total (first flag set) also appends ImageSimilarityRatio, so StartScan
                 ' must set that field before calling this method.
-                Select Case newmark
+                Select Case flagTotal
                     Case 4
                         GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593316)
                     Case 12
@@ -382,22 +382,22 @@ Partial Public Class Frm_DupFinder
                 'audio attributes
                 GetTotalLabel.Text = ResourceStrings.DecodeString(-1519591705)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612686)) = True Then
-                    newmark = newmark + 1
+                    flagTotal = flagTotal + 1
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612701)) = True Then
-                    newmark = newmark + 2
+                    flagTotal = flagTotal + 2
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602928)) = True Then
-                    newmark = newmark + 4
+                    flagTotal = flagTotal + 4
                 End If
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602944)) = True Then
-                    newmark = newmark + 8
+                    flagTotal = flagTotal + 8
                 End If
                 ' This fifth flag replaces the total with 99, whatever the other four flags are.
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)) = True Then
-                    newmark = 99
+                    flagTotal = 99
                 End If
-                Select Case newmark
+                Select Case flagTotal
                     Case 1
                         GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592164)
                     Case 5
@@ -435,21 +435,21 @@ Partial Public Class Frm_DupFinder
         End Select
         ' Lists the active filters. If none of the four checks adds text, the fallback string is
         ' shown.
-        vmode = String.Empty
+        activeFilters = String.Empty
         If ScanProgress.IsChecked() Then
-            vmode &= ResourceStrings.DecodeString(-1519592246)
+            activeFilters &= ResourceStrings.DecodeString(-1519592246)
         End If
         If HashProgress.IsChecked() Then
-            vmode &= ResourceStrings.DecodeString(-1519598817)
+            activeFilters &= ResourceStrings.DecodeString(-1519598817)
         End If
         If Not ExcludeTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) Then
-            vmode &= ResourceStrings.DecodeString(-1519598816)
+            activeFilters &= ResourceStrings.DecodeString(-1519598816)
         End If
         If SearchTextBox.Text.Length > 1 Then
-            vmode &= ResourceStrings.DecodeString(-1519598736)
+            activeFilters &= ResourceStrings.DecodeString(-1519598736)
         End If
-        If vmode.Length > 1 Then
-            GetWastedLabel.Text = vmode
+        If activeFilters.Length > 1 Then
+            GetWastedLabel.Text = activeFilters
         Else
             GetWastedLabel.Text = ResourceStrings.DecodeString(-1519598718)
         End If
