@@ -8,9 +8,9 @@ Partial Public Class Frm_DupFinder
 #Region "DuplicationCalculation Part"
 
 
-    Private Function FindDuplicateRows(ByVal dv As DataTable, ByVal bgw As Boolean) As DataTable
+    Private Function FindDuplicateRows(ByVal table As DataTable, ByVal bgw As Boolean) As DataTable
         ' Group the duplicates to get count and all key fields
-        Dim popdups As List(Of String) = dv.AsEnumerable().Select(Function(p) p(ResourceStrings.DecodeString(-1519608063)).ToString()).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+        Dim duplicateKeys As List(Of String) = table.AsEnumerable().Select(Function(p) p(ResourceStrings.DecodeString(-1519608063)).ToString()).GroupBy(Function(b) b).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
 
         vv_DuplicateFiles = 0
         vv_DuplicateGroups = 0
@@ -18,17 +18,17 @@ Partial Public Class Frm_DupFinder
 
 
         'New data table to hold the output of the group by
-        Using tempDt As New DataTable(dv.TableName)
+        Using tempDt As New DataTable(table.TableName)
             Try
                 AppHelpers.ArchiveTable.Rows.Clear()
 
-                For Each column As DataColumn In dv.Columns
-                    tempDt.Columns.Add(column.ColumnName.ToString, column.DataType)
+                For Each column As DataColumn In table.Columns
+                    tempDt.Columns.Add(column.ColumnName, column.DataType)
                 Next
 
-                Dim SrchCriterea As String = String.Empty
-                Dim mygroup_id As Integer = 0
-                For i As Integer = 0 To popdups.Count - 1
+                Dim searchFilter As String = String.Empty
+                Dim groupId As Integer = 0
+                For i As Integer = 0 To duplicateKeys.Count - 1
                     _pauseGate.WaitOne()
                     If ScanWorker.CancellationPending Then
                         IsCanceled = True
@@ -37,33 +37,34 @@ Partial Public Class Frm_DupFinder
                     End If
 
                     ' Example: with 4 keys, i = 0 reports 25 and the last key reports 100.
-                    Dim percentage As Integer = CInt((i + 1) / popdups.Count * 100)
+                    Dim percentage As Integer = CInt((i + 1) / duplicateKeys.Count * 100)
                     ScanWorker.ReportProgress(percentage)
 
                     ' In VB, comparing a String with Nothing also matches an empty string, so
                     ' blank key values never form a group.
-                    If Not popdups(i) = Nothing Then
-                        If Not popdups(i).ToString = "System.Collections.Generic.Dictionary`2+KeyCollection[System.String,System.Collections.Generic.List`1[System.String]]" Then
+                    If Not duplicateKeys(i) = Nothing Then
+                        If Not duplicateKeys(i) = "System.Collections.Generic.Dictionary`2+KeyCollection[System.String,System.Collections.Generic.List`1[System.String]]" Then
 
                             ' Single quotes in the key are doubled so that it stays a valid string
                             ' literal; a Select that still throws skips only that group.
-                            SrchCriterea = "[" + ResourceStrings.DecodeString(-1519608063) + "] = '" + popdups(i).ToString().Replace("'", "''") + "'"
+                            searchFilter = "[" + ResourceStrings.DecodeString(-1519608063) + "] = '" + duplicateKeys(i).Replace("'", "''") + "'"
                             Try
-                                Dim sr() As DataRow = dv.Select(SrchCriterea)
-                                If Not dv Is Nothing Then
+                                Dim groupRows() As DataRow = table.Select(searchFilter)
+                                If Not table Is Nothing Then
 
-                                    mygroup_id += 1
+                                    groupId += 1
 
-                                    For Each aRow As DataRow In sr
+                                    For Each aRow As DataRow In groupRows
                                         ' The row is copied whole, in tempDt's column order,
-                                        ' which is copied from dv. The mark starts False, the
-                                        ' group id is set, and sr.Length records the group size.
+                                        ' which is copied from table. The mark starts False, the
+                                        ' group id is set, and groupRows.Length records the group
+                                        ' size.
                                         Dim nRow As DataRow = tempDt.Rows.Add(aRow.ItemArray)
                                         nRow(ResourceStrings.DecodeString(-1519609726)) = False
-                                        nRow(ResourceStrings.DecodeString(-1519609491)) = mygroup_id
-                                        nRow(ResourceStrings.DecodeString(-1519584808)) = sr.Length
+                                        nRow(ResourceStrings.DecodeString(-1519609491)) = groupId
+                                        nRow(ResourceStrings.DecodeString(-1519584808)) = groupRows.Length
                                     Next
-                                    vv_DuplicateGroups = mygroup_id
+                                    vv_DuplicateGroups = groupId
                                     ScanWorker.ReportProgress(888)
                                 End If
                             Catch ex1 As Exception
@@ -118,30 +119,30 @@ Partial Public Class Frm_DupFinder
     End Function
 
     ''' <summary>
-    ''' Consumes dv. Each pass takes row 0 as the pivot and moves every matching row, then the
-    ''' pivot, into bsd under group number myOffset. If nothing matched, the pivot is dropped. The
-    ''' loop ends with at most one row left, and that row is never grouped.
+    ''' Consumes table. Each pass takes row 0 as the pivot and moves every matching row, then the
+    ''' pivot, into groupedTable under group number groupId. If nothing matched, the pivot is
+    ''' dropped. The loop ends with at most one row left, and that row is never grouped.
     ''' </summary>
-    Private Function GroupSimilarRows(ByVal dv As DataTable,
+    Private Function GroupSimilarRows(ByVal table As DataTable,
                             ByVal FieldsList As List(Of String),
                             ByVal DuplType As Integer,
                             ByVal fldType As Integer) As DataTable
 
 
-        Using bsd As New DataTable
+        Using groupedTable As New DataTable
 
-            Dim myOffset As Integer = 1
+            Dim groupId As Integer = 1
 
-            Dim nbrOfRecords As Integer = dv.Rows.Count
-            Dim myCurCount As Integer = 0
-            Dim CurMd5Str, OldMd5Str As String
+            Dim nbrOfRecords As Integer = table.Rows.Count
+            Dim rowsLeft As Integer = 0
+            Dim rowKey, pivotKey As String
             Try
-                For Each column As DataColumn In dv.Columns
-                    bsd.Columns.Add(column.ColumnName.ToString, column.DataType)
+                For Each column As DataColumn In table.Columns
+                    groupedTable.Columns.Add(column.ColumnName, column.DataType)
                 Next
 
 
-                While dv.Rows.Count > 1
+                While table.Rows.Count > 1
                     _pauseGate.WaitOne()
                     If ScanWorker.CancellationPending Then
                         IsCanceled = True
@@ -150,22 +151,22 @@ Partial Public Class Frm_DupFinder
                         Return Nothing
                     End If
 
-                    myCurCount = dv.Rows.Count
+                    rowsLeft = table.Rows.Count
                     ' Example: 200 rows with 150 left reports 25. The While condition keeps this
                     ' from running on a table with fewer than two rows, so nbrOfRecords is never
                     ' zero here.
-                    Dim percentage As Integer = CInt((nbrOfRecords - myCurCount) / nbrOfRecords * 100)
+                    Dim percentage As Integer = CInt((nbrOfRecords - rowsLeft) / nbrOfRecords * 100)
                     ScanWorker.ReportProgress(percentage)
 
                     Dim isduplicated As Boolean
 
                     isduplicated = False
-                    OldMd5Str = BuildRowKey(dv.Rows(0), FieldsList, DuplType, fldType)
+                    pivotKey = BuildRowKey(table.Rows(0), FieldsList, DuplType, fldType)
 
 
                     ' Scans backwards and stops at 1, so RemoveAt(i) only shifts rows already
                     ' visited and never touches the pivot at index 0.
-                    For i As Integer = dv.Rows.Count - 1 To 1 Step -1
+                    For i As Integer = table.Rows.Count - 1 To 1 Step -1
                         _pauseGate.WaitOne()
                         If ScanWorker.CancellationPending Then
                             IsCanceled = True
@@ -176,58 +177,57 @@ Partial Public Class Frm_DupFinder
                         ' BuildRowKey runs again on every pass a row survives, so for DuplType 1
                         ' to 3 each file is read repeatedly. The work grows roughly with the
                         ' square of the row count.
-                        CurMd5Str = BuildRowKey(dv.Rows(i), FieldsList, DuplType, fldType)
+                        rowKey = BuildRowKey(table.Rows(i), FieldsList, DuplType, fldType)
 
-                        If dv.Rows(0)(ResourceStrings.DecodeString(-1519608063)) = dv.Rows(i)(ResourceStrings.DecodeString(-1519608063)) Then
+                        If table.Rows(0)(ResourceStrings.DecodeString(-1519608063)) = table.Rows(i)(ResourceStrings.DecodeString(-1519608063)) Then
                             If fldType > 0 Then
-                                If SimilarityCalculator.DiceSimilarity(OldMd5Str, CurMd5Str) >= FileNamesSimilarityRatio Then
+                                If SimilarityCalculator.DiceSimilarity(pivotKey, rowKey) >= FileNamesSimilarityRatio Then
                                     isduplicated = True
-                                    dv.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myOffset
-                                    bsd.ImportRow(dv.Rows(i))
-                                    ' ImportRow has already copied the row into bsd, so removing
-                                    ' it from dv leaves the copy intact.
-                                    dv.Rows.RemoveAt(i)
+                                    table.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = groupId
+                                    groupedTable.ImportRow(table.Rows(i))
+                                    ' ImportRow has already copied the row into groupedTable,
+                                    ' so removing it from table leaves the copy intact.
+                                    table.Rows.RemoveAt(i)
                                     vv_DuplicateFiles += 1
                                 End If
                             Else
                                 isduplicated = True
-                                dv.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myOffset
-                                bsd.ImportRow(dv.Rows(i))
-                                dv.Rows.RemoveAt(i)
+                                table.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = groupId
+                                groupedTable.ImportRow(table.Rows(i))
+                                table.Rows.RemoveAt(i)
                                 vv_DuplicateFiles += 1
 
                             End If
                             ScanWorker.ReportProgress(888)
                         End If
                     Next
-                    dv.AcceptChanges()
+                    table.AcceptChanges()
 
                     If isduplicated Then
-                        dv.Rows(0)(ResourceStrings.DecodeString(-1519609491)) = myOffset
-                        bsd.ImportRow(dv.Rows(0))
-                        dv.Rows.RemoveAt(0)
+                        table.Rows(0)(ResourceStrings.DecodeString(-1519609491)) = groupId
+                        groupedTable.ImportRow(table.Rows(0))
+                        table.Rows.RemoveAt(0)
 
                         ' The last group number assigned equals the number of groups found so far.
-                        vv_DuplicateGroups = myOffset
-                        myOffset += 1
+                        vv_DuplicateGroups = groupId
+                        groupId += 1
                         ScanWorker.ReportProgress(888)
                     Else
-                        dv.Rows.RemoveAt(0)
+                        table.Rows.RemoveAt(0)
 
                     End If
-                    dv.AcceptChanges()
+                    table.AcceptChanges()
 
                 End While
-                dv.Rows.Clear()
-                ' bsd is disposed when the Using block ends, so a copy is returned. The caller's
-                ' own table has been emptied by Rows.Clear and no longer holds the input rows.
-                dv = bsd.Copy
-
-                Return dv
+                table.Rows.Clear()
+                ' groupedTable is disposed when the Using block ends, so a copy is returned. The
+                ' caller's own table has been emptied by Rows.Clear and no longer holds the input
+                ' rows.
+                Return groupedTable.Copy
             Catch ex As Exception
                 ' The failure is shown and the groups found so far are returned.
                 MsgBox(Err.Description, MsgBoxStyle.Exclamation)
-                Return bsd.Copy
+                Return groupedTable.Copy
             End Try
         End Using
     End Function
@@ -237,7 +237,7 @@ Partial Public Class Frm_DupFinder
     ''' is hashed. Each kept row is copied whole.
     ''' </summary>
     Public Function GetOnlyDuplicatRecords_BySize(ByVal dt As DataTable) As DataTable
-        Dim popdups As List(Of Long) = dt.AsEnumerable().Select(Function(p) CLng(p(ResourceStrings.DecodeString(-1519607971)))).GroupBy(Function(s) s).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
+        Dim duplicateSizes As List(Of Long) = dt.AsEnumerable().Select(Function(p) CLng(p(ResourceStrings.DecodeString(-1519607971)))).GroupBy(Function(s) s).Where(Function(grou) grou.Count > 1).Select(Function(grou) grou.Key).ToList
 
         Using tempDt As New DataTable()
             Try
@@ -245,8 +245,8 @@ Partial Public Class Frm_DupFinder
                     tempDt.Columns.Add(column.ToString, column.DataType)
                 Next
 
-                Dim SrchCriterea As String = String.Empty
-                For i As Long = 0 To popdups.Count - 1
+                Dim searchFilter As String = String.Empty
+                For i As Long = 0 To duplicateSizes.Count - 1
                     _pauseGate.WaitOne()
                     If ScanWorker.CancellationPending Then
                         IsCanceled = True
@@ -254,13 +254,13 @@ Partial Public Class Frm_DupFinder
                         Return AppHelpers.FileTable
                     End If
 
-                    SrchCriterea = "[" + ResourceStrings.DecodeString(-1519607971) + "] = '" + popdups(CInt(i)).ToString() + "'"
+                    searchFilter = "[" + ResourceStrings.DecodeString(-1519607971) + "] = '" + duplicateSizes(CInt(i)).ToString() + "'"
                     Try
-                        Dim sr() As DataRow = dt.Select(SrchCriterea)
-                        ' The sr.Length > 1 check repeats the grouping test, so a size matched by
-                        ' only one row adds nothing.
-                        If dt IsNot Nothing AndAlso sr.Length > 1 Then
-                            For Each aRow As DataRow In sr
+                        Dim sizeRows() As DataRow = dt.Select(searchFilter)
+                        ' The sizeRows.Length > 1 check repeats the grouping test, so a size
+                        ' matched by only one row adds nothing.
+                        If dt IsNot Nothing AndAlso sizeRows.Length > 1 Then
+                            For Each aRow As DataRow In sizeRows
                                 tempDt.Rows.Add(aRow.ItemArray)
                             Next
                         End If
@@ -281,7 +281,7 @@ Partial Public Class Frm_DupFinder
             For Each c As DataColumn In AppHelpers.FileTable.Columns
                 ' Exit For is needed because removing a column from the collection being
                 ' enumerated would make the next iteration throw.
-                If c.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
+                If c.ColumnName.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
                     AppHelpers.FileTable.Columns.Remove(c.ColumnName)
                     Exit For
                 End If
@@ -335,8 +335,7 @@ Partial Public Class Frm_DupFinder
 
     Public Function CalcCrcOneRecord(ByVal fName As String) As String
         Try
-            Dim t As String = AppHelpers.ComputeFileMd5(fName)
-            Return t
+            Return AppHelpers.ComputeFileMd5(fName)
         Catch ex As Exception
             Return "Error getting Crc_32"
         End Try
@@ -402,16 +401,16 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub MakeMenuItemsVisible(ByVal menuitmColl As ToolStripItemCollection)
+    Private Sub MakeMenuItemsVisible(ByVal items As ToolStripItemCollection)
         Try
 
-            For i As Integer = 0 To menuitmColl.Count - 1 Step 1
-                menuitmColl.Item(i).Visible = True
-                Dim ctrl As ToolStripItem = menuitmColl.Item(i)
-                If TypeOf ctrl Is ToolStripDropDownItem Then
-                    Dim item As ToolStripDropDownItem = TryCast(ctrl, ToolStripDropDownItem)
-                    If item.DropDownItems IsNot Nothing Then
-                        MakeMenuItemsVisible(item.DropDownItems)
+            For i As Integer = 0 To items.Count - 1 Step 1
+                items.Item(i).Visible = True
+                Dim stripItem As ToolStripItem = items.Item(i)
+                If TypeOf stripItem Is ToolStripDropDownItem Then
+                    Dim dropDownItem As ToolStripDropDownItem = TryCast(stripItem, ToolStripDropDownItem)
+                    If dropDownItem.DropDownItems IsNot Nothing Then
+                        MakeMenuItemsVisible(dropDownItem.DropDownItems)
                     End If
                 End If
             Next
@@ -421,33 +420,33 @@ Partial Public Class Frm_DupFinder
 
 
     Private Shared Sub MarkOriginalByCreated()
-        Dim myCurrentGrupID As Integer
-        Dim myFirstGrupID As Integer
-        Dim MyDate1 As Date = Date.Parse("1900-01-01")
+        Dim groupId As Integer
+        Dim keptRow As Integer
+        Dim newestDate As Date = Date.Parse("1900-01-01")
 
         Try
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
-                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
-                myCurrentGrupID = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
-                myFirstGrupID = i
+                newestDate = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
+                groupId = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
+                keptRow = i
                 ' Rows of one DuplGroup_ID must be contiguous, because the inner loop walks the
                 ' whole run by advancing i itself.
-                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myCurrentGrupID
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) = MyDate1 Then
+                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = groupId
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) = newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
-                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
+                        If Not keptRow = i Then AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) < MyDate1 Then
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) < newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
-                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) > MyDate1 Then
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964))) > newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = False
-                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = True
-                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
-                        myFirstGrupID = i
+                        AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = True
+                        newestDate = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607964)))
+                        keptRow = i
                     End If
                     i += 1
                     If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
@@ -463,33 +462,33 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub MarkOriginalByModified()
-        Dim myFirstGrupID As Integer = 0
-        Dim MyDate1 As Date = Date.Parse("1900-01-01")
-        Dim myCurrentGrupID As Integer = 0
+        Dim keptRow As Integer = 0
+        Dim newestDate As Date = Date.Parse("1900-01-01")
+        Dim groupId As Integer = 0
 
         Try
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
-                MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
-                myCurrentGrupID = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
-                myFirstGrupID = i
+                newestDate = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
+                groupId = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
+                keptRow = i
                 ' Same contiguous-group walk and step correction as in MarkOriginalByCreated,
                 ' comparing FileModified instead.
-                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = myCurrentGrupID
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) = MyDate1 Then
+                While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = groupId
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) = newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
-                        If Not myFirstGrupID = i Then AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
+                        If Not keptRow = i Then AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) < MyDate1 Then
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) < newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = True
-                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = False
+                        AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = False
                     End If
 
-                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) > MyDate1 Then
+                    If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) > newestDate Then
                         AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609726)) = False
-                        AppHelpers.FileTable.Rows(myFirstGrupID)(ResourceStrings.DecodeString(-1519609726)) = True
-                        MyDate1 = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
-                        myFirstGrupID = i
+                        AppHelpers.FileTable.Rows(keptRow)(ResourceStrings.DecodeString(-1519609726)) = True
+                        newestDate = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
+                        keptRow = i
                     End If
                     i += 1
                     If i > AppHelpers.FileTable.Rows.Count - 1 Then Exit While
