@@ -31,43 +31,43 @@ Partial Public Class Frm_DupFinder
                     If ofd.ShowDialog() = CommonFileDialogResult.Ok Then
                         ' Every chosen folder goes to the list of the active tab: GetDropZone on
                         ' tab 0, GetDropTarget on any other tab.
-                        For Each fileName In ofd.FileNames
+                        For Each folderPath In ofd.FileNames
 
                             If MainTabControl.SelectedIndex = 0 Then
-                                Dim w_found As Boolean = False
+                                Dim alreadyListed As Boolean = False
                                 ' A folder counts as already listed only when its whole path text
                                 ' matches, ignoring case.
-                                For Each r_item As ListViewItem In GetDropZone.Items
-                                    If UCase(r_item.Text) = UCase(fileName) Then
-                                        w_found = True
+                                For Each listedItem As ListViewItem In GetDropZone.Items
+                                    If UCase(listedItem.Text) = UCase(folderPath) Then
+                                        alreadyListed = True
                                     End If
                                 Next
 
                                 ' The list item and the data table row are added together, so both
                                 ' hold the same folders.
-                                If Not w_found Then
+                                If Not alreadyListed Then
                                     ' Add item
-                                    GetDropZone.Items.Add(fileName)
+                                    GetDropZone.Items.Add(folderPath)
 
                                     ' Save into data table
-                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(fileName)
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(folderPath)
 
                                 End If
 
                             Else
-                                Dim w_found As Boolean = False
-                                For Each r_item As ListViewItem In GetDropTarget.Items
-                                    If UCase(r_item.Text) = UCase(fileName) Then
-                                        w_found = True
+                                Dim alreadyListed As Boolean = False
+                                For Each listedItem As ListViewItem In GetDropTarget.Items
+                                    If UCase(listedItem.Text) = UCase(folderPath) Then
+                                        alreadyListed = True
                                     End If
                                 Next
 
-                                If Not w_found Then
+                                If Not alreadyListed Then
                                     ' Add item
-                                    GetDropTarget.Items.Add(fileName)
+                                    GetDropTarget.Items.Add(folderPath)
 
                                     ' Save into data table
-                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(fileName)
+                                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(folderPath)
 
                                 End If
 
@@ -88,14 +88,14 @@ Partial Public Class Frm_DupFinder
                         If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
                             If MainTabControl.SelectedIndex = 0 Then
-                                Dim w_found As Boolean = False
-                                For Each r_item As ListViewItem In GetDropZone.Items
-                                    If UCase(r_item.Text) = UCase(.SelectedPath) Then
-                                        w_found = True
+                                Dim alreadyListed As Boolean = False
+                                For Each listedItem As ListViewItem In GetDropZone.Items
+                                    If UCase(listedItem.Text) = UCase(.SelectedPath) Then
+                                        alreadyListed = True
                                     End If
                                 Next
 
-                                If Not w_found Then
+                                If Not alreadyListed Then
                                     ' Add item
                                     GetDropZone.Items.Add(.SelectedPath)
 
@@ -105,14 +105,14 @@ Partial Public Class Frm_DupFinder
                                 End If
 
                             Else
-                                Dim w_found As Boolean = False
-                                For Each r_item As ListViewItem In GetDropTarget.Items
-                                    If UCase(r_item.Text) = UCase(.SelectedPath) Then
-                                        w_found = True
+                                Dim alreadyListed As Boolean = False
+                                For Each listedItem As ListViewItem In GetDropTarget.Items
+                                    If UCase(listedItem.Text) = UCase(.SelectedPath) Then
+                                        alreadyListed = True
                                     End If
                                 Next
 
-                                If Not w_found Then
+                                If Not alreadyListed Then
                                     ' Add item
                                     GetDropTarget.Items.Add(.SelectedPath)
 
@@ -149,7 +149,7 @@ Partial Public Class Frm_DupFinder
     ''' Chart Display - Space per Search Folder
     ''' </summary>
 
-    Private Sub RefreshChart(ByVal xbool As Boolean)
+    Private Sub RefreshChart(ByVal clearOnly As Boolean)
 
         Try
             DuplicatesChart.Titles.Clear()
@@ -159,7 +159,7 @@ Partial Public Class Frm_DupFinder
 
             ' Passing True only empties the chart, with titles already removed, and skips all
             ' computation.
-            If xbool = True Then
+            If clearOnly = True Then
                 aSeries.Points.Clear()
 
                 Exit Sub
@@ -168,47 +168,47 @@ Partial Public Class Frm_DupFinder
             aSeries.Points.Clear()
 
 
-            Dim EmtyIndex As Integer = 0
+            Dim pointIndex As Integer = 0
 
             ' An empty filter makes Compute aggregate over every FileTable row. That total is the
             ' denominator for every slice percentage below.
-            Dim tobj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
-            Dim decCapacity As Long = Val(tobj.ToString)
-            Dim pval As String = String.Empty
+            Dim totalObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
+            Dim totalSize As Long = Val(totalObj.ToString)
+            Dim percentText As String = String.Empty
             ' The first slice comes from a fixed filter. The loop below adds one slice per folder
             ' row, each filtered by that folder's name.
-            Dim minObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
+            Dim sliceObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
 
             ' Compute returns DBNull when no row matches the filter. The slice is then skipped and
-            ' EmtyIndex is not advanced, so it keeps pointing at the next point to be added.
-            If minObj IsNot DBNull.Value Then
+            ' pointIndex is not advanced, so it keeps pointing at the next point to be added.
+            If sliceObj IsNot DBNull.Value Then
                 ' The share is rounded to two places, with halves going away from zero. For
                 ' example, 1 of 3 gives 33.33 and 12.345 gives 12.35.
-                Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
-                pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+                Dim decPercent As Decimal = Decimal.Round(((Val(sliceObj.ToString) / totalSize) * 100), 2, MidpointRounding.AwayFromZero)
+                percentText = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
 
 
-                aSeries.Points.Add(CDbl(minObj.ToString))
+                aSeries.Points.Add(CDbl(sliceObj.ToString))
 
-                ' Points were cleared above, so EmtyIndex always equals the index of the point
+                ' Points were cleared above, so pointIndex always equals the index of the point
                 ' just added.
-                aSeries.Points(EmtyIndex).AxisLabel = pval
-                aSeries.Points(EmtyIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & pval & ResourceStrings.DecodeString(-1519599063))
-                EmtyIndex += 1
+                aSeries.Points(pointIndex).AxisLabel = percentText
+                aSeries.Points(pointIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & percentText & ResourceStrings.DecodeString(-1519599063))
+                pointIndex += 1
 
             End If
 
             For Each drInner As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
-                minObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
-                If minObj IsNot DBNull.Value Then
+                sliceObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
+                If sliceObj IsNot DBNull.Value Then
 
-                    Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
-                    pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+                    Dim decPercent As Decimal = Decimal.Round(((Val(sliceObj.ToString) / totalSize) * 100), 2, MidpointRounding.AwayFromZero)
+                    percentText = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
 
-                    aSeries.Points.Add(CDbl(minObj.ToString))
-                    aSeries.Points(EmtyIndex).AxisLabel = pval
-                    aSeries.Points(EmtyIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & pval & ResourceStrings.DecodeString(-1519599063)
-                    EmtyIndex += 1
+                    aSeries.Points.Add(CDbl(sliceObj.ToString))
+                    aSeries.Points(pointIndex).AxisLabel = percentText
+                    aSeries.Points(pointIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & percentText & ResourceStrings.DecodeString(-1519599063)
+                    pointIndex += 1
 
                 End If
 
@@ -223,7 +223,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     ' Chart Display - Space per Search Folder with point labels
-    Private Sub RefreshChartWithLabels(ByVal xbool As Boolean)
+    Private Sub RefreshChartWithLabels(ByVal clearOnly As Boolean)
         Try
 
 
@@ -232,50 +232,50 @@ Partial Public Class Frm_DupFinder
             Dim aSeries As DataVisualization.Charting.Series = DuplicatesChart.Series(0)
 
 
-            If xbool = True Then
+            If clearOnly = True Then
                 aSeries.Points.Clear()
                 Exit Sub
             End If
 
             aSeries.Points.Clear()
 
-            Dim EmtyIndex As Integer = 0
-            Dim tobj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
-            Dim decCapacity As Long = Val(tobj.ToString)
+            Dim pointIndex As Integer = 0
+            Dim totalObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), String.Empty)
+            Dim totalSize As Long = Val(totalObj.ToString)
 
-            Dim pval As String = String.Empty
-            Dim minObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
+            Dim percentText As String = String.Empty
+            Dim sliceObj As Object = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599098))
 
-            If minObj IsNot DBNull.Value Then
-                Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
-                pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+            If sliceObj IsNot DBNull.Value Then
+                Dim decPercent As Decimal = Decimal.Round(((Val(sliceObj.ToString) / totalSize) * 100), 2, MidpointRounding.AwayFromZero)
+                percentText = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
 
 
-                aSeries.Points.Add(CDbl(minObj.ToString))
+                aSeries.Points.Add(CDbl(sliceObj.ToString))
 
                 ' Unlike RefreshChart, this version shows the percentage as the point label and
                 ' puts the folder name on the axis.
-                aSeries.Points(EmtyIndex).AxisLabel = ResourceStrings.DecodeString(-1519598918)
-                aSeries.Points(EmtyIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & pval & ResourceStrings.DecodeString(-1519599063))
-                aSeries.Points(EmtyIndex).Label = pval
-                EmtyIndex += 1
+                aSeries.Points(pointIndex).AxisLabel = ResourceStrings.DecodeString(-1519598918)
+                aSeries.Points(pointIndex).LegendText = (ResourceStrings.DecodeString(-1519599048) & percentText & ResourceStrings.DecodeString(-1519599063))
+                aSeries.Points(pointIndex).Label = percentText
+                pointIndex += 1
 
             End If
 
 
             For Each drInner As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
-                minObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
-                If minObj IsNot DBNull.Value Then
+                sliceObj = FileTable.Compute(ResourceStrings.DecodeString(-1519598614), ResourceStrings.DecodeString(-1519599026) + drInner.Item(ResourceStrings.DecodeString(-1519598982)) + ResourceStrings.DecodeString(-1519607979))
+                If sliceObj IsNot DBNull.Value Then
 
-                    Dim decPercent As Decimal = Decimal.Round(((Val(minObj.ToString) / decCapacity) * 100), 2, MidpointRounding.AwayFromZero)
-                    pval = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
+                    Dim decPercent As Decimal = Decimal.Round(((Val(sliceObj.ToString) / totalSize) * 100), 2, MidpointRounding.AwayFromZero)
+                    percentText = ((decPercent).ToString & ResourceStrings.DecodeString(-1519591590))
 
-                    aSeries.Points.Add(CDbl(minObj.ToString))
+                    aSeries.Points.Add(CDbl(sliceObj.ToString))
 
-                    aSeries.Points(EmtyIndex).AxisLabel = drInner.Item(ResourceStrings.DecodeString(-1519598982))
-                    aSeries.Points(EmtyIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & pval & ResourceStrings.DecodeString(-1519599063)
-                    aSeries.Points(EmtyIndex).Label = pval
-                    EmtyIndex += 1
+                    aSeries.Points(pointIndex).AxisLabel = drInner.Item(ResourceStrings.DecodeString(-1519598982))
+                    aSeries.Points(pointIndex).LegendText = drInner.Item(ResourceStrings.DecodeString(-1519598982)) & ResourceStrings.DecodeString(-1519598997) & percentText & ResourceStrings.DecodeString(-1519599063)
+                    aSeries.Points(pointIndex).Label = percentText
+                    pointIndex += 1
 
 
                 End If
@@ -319,12 +319,12 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' Check the option that matches the given index
     ''' </summary>
-    ''' <param name="tmi">Option index</param>
-    Private Sub CheckModeOption(ByVal tmi As Integer)
+    ''' <param name="modeIndex">Option index</param>
+    Private Sub CheckModeOption(ByVal modeIndex As Integer)
         Try
             ' Only 1, 2 and 3 select an option. Any other index leaves the current choice
             ' unchanged.
-            Select Case tmi
+            Select Case modeIndex
 
                 Case 1
                     ByNameRadio.Checked = True
@@ -348,27 +348,27 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
     Private Sub UpdateStatusText()
         Try
-            Dim w_btn_caption As String = String.Empty
+            Dim filterCaption As String = String.Empty
 
             If ScanProgress.IsChecked Then
-                w_btn_caption = ResourceStrings.DecodeString(-1519598930)
+                filterCaption = ResourceStrings.DecodeString(-1519598930)
             End If
 
             If HashProgress.IsChecked Then
                 ' A caption longer than one character already holds a part, so the next part is
                 ' appended instead of replacing it.
-                If w_btn_caption.Length > 1 Then
-                    w_btn_caption += ResourceStrings.DecodeString(-1519598906)
+                If filterCaption.Length > 1 Then
+                    filterCaption += ResourceStrings.DecodeString(-1519598906)
                 Else
-                    w_btn_caption = ResourceStrings.DecodeString(-1519598855)
+                    filterCaption = ResourceStrings.DecodeString(-1519598855)
                 End If
             End If
 
             If SearchTextBox.Text.Length > 0 Then
-                If w_btn_caption.Length > 1 Then
-                    w_btn_caption += ResourceStrings.DecodeString(-1519599338)
+                If filterCaption.Length > 1 Then
+                    filterCaption += ResourceStrings.DecodeString(-1519599338)
                 Else
-                    w_btn_caption = ResourceStrings.DecodeString(-1519599306)
+                    filterCaption = ResourceStrings.DecodeString(-1519599306)
                 End If
             Else
                 If ByNameRadio.Checked = True Then
@@ -379,10 +379,10 @@ Partial Public Class Frm_DupFinder
                     If ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519610951) Or ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519598684) Then
 
                     Else
-                        If w_btn_caption.Length > 1 Then
-                            w_btn_caption += ResourceStrings.DecodeString(-1519599338)
+                        If filterCaption.Length > 1 Then
+                            filterCaption += ResourceStrings.DecodeString(-1519599338)
                         Else
-                            w_btn_caption = ResourceStrings.DecodeString(-1519599275)
+                            filterCaption = ResourceStrings.DecodeString(-1519599275)
                         End If
 
                     End If
@@ -392,15 +392,15 @@ Partial Public Class Frm_DupFinder
 
             ' An empty caption means no filter is active, so the default text and the logo are
             ' shown instead.
-            If w_btn_caption.Length > 1 Then
-                StatusLabel2.Text = String.Format(ResourceStrings.DecodeString(-1519599286), ResourceStrings.DecodeString(-1519608998), w_btn_caption)
+            If filterCaption.Length > 1 Then
+                StatusLabel2.Text = String.Format(ResourceStrings.DecodeString(-1519599286), ResourceStrings.DecodeString(-1519608998), filterCaption)
                 StatusLabel2.ForeColor = Drawing.Color.RosyBrown
                 LogoPictureBox.Visible = False
 
 
             Else
-                w_btn_caption = ResourceStrings.DecodeString(-1519599254)
-                StatusLabel2.Text = w_btn_caption
+                filterCaption = ResourceStrings.DecodeString(-1519599254)
+                StatusLabel2.Text = filterCaption
                 StatusLabel2.ForeColor = Drawing.Color.SteelBlue
                 LogoPictureBox.Visible = True
 
@@ -421,10 +421,10 @@ Partial Public Class Frm_DupFinder
     ''' Reset Some Statistics Text Counts on textboxes
     ''' </summary>
 
-    Private Sub RefreshSummaryLabels(ByVal xreset As Boolean, ByVal updated As Boolean)
+    Private Sub RefreshSummaryLabels(ByVal xreset As Boolean, ByVal resetToZero As Boolean)
 
-        ' When updated is True, every counter label is reset to zero and nothing is computed.
-        If updated Then
+        ' When resetToZero is True, every counter label is reset to zero and nothing is computed.
+        If resetToZero Then
 
             FilesFoundLabel.Text = 0
             DuplicatesLabel.Text = 0
@@ -443,12 +443,12 @@ Partial Public Class Frm_DupFinder
         Else
             Try
 
-                Dim lUnique As Long = FileTable.Rows.Count
+                Dim rowCount As Long = FileTable.Rows.Count
 
                 ' Each group keeps one file, so the extra copies are the rows minus the groups.
                 ' Ten rows in three groups give 7.
-                Dim lDupes As Long = lUnique - vv_DuplicateGroups
-                Dim lSelSize As String = FormatFileSize(vv_TotalSelctedSize)
+                Dim extraCopies As Long = rowCount - vv_DuplicateGroups
+                Dim selectedSize As String = FormatFileSize(vv_TotalSelctedSize)
 
                 ' While a scan runs, the running counters are shown. Afterwards the duplicate
                 ' count is derived from the rows and groups.
@@ -459,7 +459,7 @@ Partial Public Class Frm_DupFinder
                     GroupLabel.Text = vv_DuplicateGroups
                     CountLabel.Text = vv_DuplicateCount
 
-                    InfoLabel.Text = lSelSize
+                    InfoLabel.Text = selectedSize
 
 
                 Else
@@ -468,17 +468,17 @@ Partial Public Class Frm_DupFinder
                     DuplicatesLabel.Text = vv_TotalScannedFiles
 
                     GroupLabel.Text = vv_DuplicateGroups
-                    CountLabel.Text = lDupes
+                    CountLabel.Text = extraCopies
 
                 End If
 
-                InfoLabel.Text = lSelSize
+                InfoLabel.Text = selectedSize
                 GridDateLabel.Text = 0
 
-                GetCountLabel.Text = lSelSize
+                GetCountLabel.Text = selectedSize
 
                 GetSizeLabel.Text = vv_TotalScannedFiles
-                GridTypeLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & lDupes)
+                GridTypeLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & extraCopies)
 
                 ' Other errors are enabled or displayed here
                 If Not VProcessInProgress Then
@@ -502,26 +502,26 @@ Partial Public Class Frm_DupFinder
                             ' A result with no duplicates explains which active filters may have
                             ' caused it. Otherwise the save button is shown and the message label
                             ' is hidden.
-                            If lDupes = 0 Then
+                            If extraCopies = 0 Then
 
-                                Dim tcs As String = String.Empty
+                                Dim filterHint As String = String.Empty
 
                                 If HashProgress.IsChecked Or ScanProgress.IsChecked Then
-                                    tcs = ResourceStrings.DecodeString(-1519597781)
+                                    filterHint = ResourceStrings.DecodeString(-1519597781)
                                 End If
 
                                 If ByNameRadio.Checked = False Then
 
-                                    If tcs.Length > 1 Then
-                                        tcs += ResourceStrings.DecodeString(-1519597750)
+                                    If filterHint.Length > 1 Then
+                                        filterHint += ResourceStrings.DecodeString(-1519597750)
                                     Else
-                                        tcs = ResourceStrings.DecodeString(-1519597676)
+                                        filterHint = ResourceStrings.DecodeString(-1519597676)
                                     End If
 
 
                                 End If
 
-                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597660) & tcs
+                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597660) & filterHint
 
                             Else
                                 SaveButton.Visible = True
@@ -550,15 +550,15 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
 
     Private Sub RecalculateSelection()
-        Dim Vchk As String = String.Empty
-        Dim vgp As Boolean = False
+        Dim checkText As String = String.Empty
+        Dim rowMarked As Boolean = False
 
-        Dim gCount As Integer = 1
+        Dim groupCount As Integer = 1
 
-        Dim xkk As Font
-        Dim Nxkk As Font
-        Dim xCol As Color
-        Dim NxCol As Color
+        Dim regularRowFont As Font
+        Dim strikeoutRowFont As Font
+        Dim textRowColor As Color
+        Dim disabledRowColor As Color
         Try
 
             ' The totals are rebuilt from scratch on each call rather than adjusted.
@@ -567,35 +567,35 @@ Partial Public Class Frm_DupFinder
 
             ' The settings table must have a first row. Otherwise the exception is swallowed and
             ' the labels below keep their old text.
-            xkk = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
-            Nxkk = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
+            regularRowFont = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612889)).ToString)
+            strikeoutRowFont = StringToFont(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612882)).ToString)
 
-            xCol = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861)))
-            NxCol = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811)))
+            textRowColor = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612861)))
+            disabledRowColor = Color.FromArgb(AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612811)))
 
 
-            ' gCount starts at 1 and goes up each time the group value changes between
+            ' groupCount starts at 1 and goes up each time the group value changes between
             ' neighbouring rows, so the count is only right when rows of one group sit together.
             ' Group values 5,5,7,7,7 give 2 groups and 3 extra copies.
             For i As Integer = 0 To GetExclusionGrid.Rows.Count - 1
 
                 ' EditedFormattedValue is read so that a tick still being edited in the cell is
                 ' already counted.
-                Vchk = Convert.ToString(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                checkText = Convert.ToString(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
 
-                If (UCase(Vchk) = ResourceStrings.DecodeString(-1519608036)) Then
-                    vgp = True
+                If (UCase(checkText) = ResourceStrings.DecodeString(-1519608036)) Then
+                    rowMarked = True
                 Else
-                    vgp = False
+                    rowMarked = False
                 End If
 
                 If i < GetExclusionGrid.Rows.Count - 1 AndAlso Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value) <> Val(GetExclusionGrid.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value) Then
 
-                    gCount += 1
+                    groupCount += 1
 
                 End If
 
-                If vgp = True Then
+                If rowMarked = True Then
 
                     vv_TotalSelectedCount += 1
                     ' Val turns a missing or non-numeric size cell into 0, so such a row adds
@@ -608,12 +608,12 @@ Partial Public Class Frm_DupFinder
 
             ' An empty grid would otherwise report the starting value of 1 group.
             If GetExclusionGrid.RowCount = 0 Then
-                gCount = 0
+                groupCount = 0
             End If
 
             GridDateLabel.Text = vv_TotalSelectedCount
             GetCountLabel.Text = FormatFileSize(vv_TotalSelctedSize)
-            GridTypeLabel.Text = gCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - gCount)
+            GridTypeLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - groupCount)
 
         Catch ex As Exception
 
@@ -675,21 +675,21 @@ Partial Public Class Frm_DupFinder
 
                 Dim ToFileSize As Integer = System.Convert.ToInt32(MinSizeUpDown.Value * ParseFileSizeEnum(FolderComboBox.Text))
 
-                Dim ConvTxt As String = String.Empty
-                Dim ConvNum As Integer = 0
+                Dim swapText As String = String.Empty
+                Dim swapNumber As Integer = 0
                 ' Swap the sizes when the first is greater
                 If FromFileSize > ToFileSize Then
 
                     ' The number and the unit text are swapped together so that each bound keeps
                     ' its own unit. Convert.ToInt32 rounds a fractional spinner value to the
                     ' nearest even integer.
-                    ConvNum = System.Convert.ToInt32(ThresholdUpDown.Value)
+                    swapNumber = System.Convert.ToInt32(ThresholdUpDown.Value)
                     ThresholdUpDown.Value = MinSizeUpDown.Value
-                    MinSizeUpDown.Value = ConvNum
+                    MinSizeUpDown.Value = swapNumber
 
-                    ConvTxt = HashAlgorithmComboBox.Text
+                    swapText = HashAlgorithmComboBox.Text
                     HashAlgorithmComboBox.Text = FolderComboBox.Text
-                    FolderComboBox.Text = ConvTxt
+                    FolderComboBox.Text = swapText
 
                 End If
             End If
