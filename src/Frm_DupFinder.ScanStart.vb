@@ -56,32 +56,32 @@ Partial Public Class Frm_DupFinder
         End If
 
         Try
-            Dim v_sp As Char() = {";"c}
-            AppHelpers.FileSizeNames = ExcludeTextBox.Text.Split(v_sp)
+            Dim separators As Char() = {";"c}
+            AppHelpers.FileSizeNames = ExcludeTextBox.Text.Split(separators)
             ResetScanState()
 
             ' A False result ends the scan before any control is disabled, so the form stays
             ' usable.
-            Dim v_Ckb_Ret As Boolean = ParseExtensionFilters(ExcludeTextBox.Text, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(ExcludeTextBox.Text, SearchTextBox.Text,
                                                              AppHelpers.FileSizeNames)
-            If v_Ckb_Ret = False Then Exit Sub
+            If filtersOk = False Then Exit Sub
 
 
             ' ReDim with Count gives Count + 1 slots, e.g. 3 folders give indices 0 to 3, and the
             ' last slot stays Nothing.
             ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
 
-            Dim v_Counters As Integer
-            For v_Counters = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(v_Counters) = GetDropZone.Items(v_Counters).Text
+            Dim folderIndex As Integer
+            For folderIndex = 0 To GetDropZone.Items.Count - 1
+                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
             ' Same sizing as above: one more slot than there are items in the list.
             ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
 
-            Dim v_Counters1 As Integer
-            For v_Counters1 = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(v_Counters1) = GetDropTarget.Items(v_Counters1).Text
+            Dim excludedIndex As Integer
+            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
+                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             ' From here on the scan is being started; an exception below is swallowed by the empty
@@ -189,27 +189,27 @@ Partial Public Class Frm_DupFinder
         End If
 
         Try
-            Dim v_sp As Char() = {";"c}
+            Dim separators As Char() = {";"c}
             ' Here the semicolon list from AppConstants._supportUrl takes the place of the exclude
             ' text box.
-            AppHelpers.PageNames = AppConstants._supportUrl.Split(v_sp)
+            AppHelpers.PageNames = AppConstants._supportUrl.Split(separators)
             ResetScanState()
-            Dim v_SRet As Boolean = ParseExtensionFilters(AppConstants._supportUrl, SearchTextBox.Text,
-                                                          AppHelpers.PageNames)
-            If v_SRet = False Then Exit Sub
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._supportUrl, SearchTextBox.Text,
+                                                             AppHelpers.PageNames)
+            If filtersOk = False Then Exit Sub
 
             ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
 
-            Dim v_Counters As Integer
-            For v_Counters = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(v_Counters) = GetDropZone.Items(v_Counters).Text
+            Dim folderIndex As Integer
+            For folderIndex = 0 To GetDropZone.Items.Count - 1
+                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
             ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
 
-            Dim v_Counters1 As Integer
-            For v_Counters1 = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(v_Counters1) = GetDropTarget.Items(v_Counters1).Text
+            Dim excludedIndex As Integer
+            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
+                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -273,27 +273,27 @@ Partial Public Class Frm_DupFinder
         End If
 
         Try
-            Dim v_sp As Char() = {";"c}
+            Dim separators As Char() = {";"c}
             ' Here the semicolon list from AppConstants._updateUrl takes the place of the exclude
             ' text box.
-            AppHelpers.SiteNames = AppConstants._updateUrl.Split(v_sp)
+            AppHelpers.SiteNames = AppConstants._updateUrl.Split(separators)
             ResetScanState()
-            Dim v_SRet As Boolean = ParseExtensionFilters(AppConstants._updateUrl, SearchTextBox.Text,
-                                                          AppHelpers.SiteNames)
-            If v_SRet = False Then Exit Sub
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._updateUrl, SearchTextBox.Text,
+                                                             AppHelpers.SiteNames)
+            If filtersOk = False Then Exit Sub
 
             ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
 
-            Dim v_Counters As Integer
-            For v_Counters = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(v_Counters) = GetDropZone.Items(v_Counters).Text
+            Dim folderIndex As Integer
+            For folderIndex = 0 To GetDropZone.Items.Count - 1
+                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
             ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
 
-            Dim v_Counters1 As Integer
-            For v_Counters1 = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(v_Counters1) = GetDropTarget.Items(v_Counters1).Text
+            Dim excludedIndex As Integer
+            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
+                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -324,22 +324,22 @@ Partial Public Class Frm_DupFinder
         Try
             ' For a PageSize outside 1 to 3 this fresh worker is kept; it is never started, so
             ' IsBusy is False and the taskbar is reset.
-            Dim vBw_TempDupName As New BackgroundWorker
+            Dim worker As New BackgroundWorker
             If AppHelpers.PageSize = 1 Then
-                vBw_TempDupName = ScanWorker
+                worker = ScanWorker
             End If
 
             If AppHelpers.PageSize = 3 Then
-                vBw_TempDupName = ScanWorker
+                worker = ScanWorker
             End If
 
             If AppHelpers.PageSize = 2 Then
-                vBw_TempDupName = ScanWorker
+                worker = ScanWorker
             End If
 
             ' The taskbar is cleared only when no scan is running, so a running scan keeps its
             ' progress display.
-            If vBw_TempDupName.IsBusy = False Then
+            If worker.IsBusy = False Then
                 If TaskbarManager.IsPlatformSupported Then
                     TaskbarManager.Instance.SetOverlayIcon(Handle, Nothing, Localization.GetString(455, ResourceStrings.DecodeString(-1519597580)))
                     ' The value goes to zero before the state changes, so a later switch back to
@@ -356,8 +356,7 @@ Partial Public Class Frm_DupFinder
         Try
             ' If the format string does not fit, the exception is caught and an empty string comes
             ' back instead.
-            Dim returnStr As String = String.Format(ResourceStrings.DecodeString(-1519597576), ComboBoxText)
-            Return returnStr
+            Return String.Format(ResourceStrings.DecodeString(-1519597576), ComboBoxText)
         Catch ex As Exception
             Return String.Empty
         End Try
@@ -457,14 +456,14 @@ Partial Public Class Frm_DupFinder
     Private Function SumRowValues() As Object
         ' Sums one column across all grid rows and returns the total, or 0 on any error.
         Try
-            Dim v_FileSize As Long = 0
-            Dim v_Count As Integer
-            For v_Count = 0 To GetExclusionGrid.Rows.Count - 1
+            Dim totalSize As Long = 0
+            Dim i As Integer
+            For i = 0 To GetExclusionGrid.Rows.Count - 1
                 ' Val reads only a leading number, e.g. "1024" gives 1024, "12kb" gives 12 and
                 ' "abc" gives 0.
-                v_FileSize += Val(GetExclusionGrid.Rows(v_Count).Cells(ResourceStrings.DecodeString(-1519607971)).Value)
+                totalSize += Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value)
             Next
-            Return v_FileSize
+            Return totalSize
         Catch ex As Exception
             Return 0
         End Try
