@@ -90,7 +90,7 @@ Partial Public Class Frm_DupFinder
 
             If TaskbarManager.IsPlatformSupported Then
                 TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Normal)
-                TaskbarManager.Instance.SetOverlayIcon(Handle, CType(MessageText.icn_loader, Icon),
+                TaskbarManager.Instance.SetOverlayIcon(Handle, MessageText.icn_loader,
                                                        ResourceStrings.DecodeString(-1519597625))
             End If
 
@@ -216,7 +216,7 @@ Partial Public Class Frm_DupFinder
 
             If TaskbarManager.IsPlatformSupported Then
                 TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Normal)
-                TaskbarManager.Instance.SetOverlayIcon(Handle, CType(MessageText.icn_loader, Icon),
+                TaskbarManager.Instance.SetOverlayIcon(Handle, MessageText.icn_loader,
                                                        ResourceStrings.DecodeString(-1519597625))
             End If
 
@@ -300,7 +300,7 @@ Partial Public Class Frm_DupFinder
 
             If TaskbarManager.IsPlatformSupported Then
                 TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Normal)
-                TaskbarManager.Instance.SetOverlayIcon(Handle, CType(MessageText.icn_loader, Icon),
+                TaskbarManager.Instance.SetOverlayIcon(Handle, MessageText.icn_loader,
                                                        ResourceStrings.DecodeString(-1519597625))
             End If
 
