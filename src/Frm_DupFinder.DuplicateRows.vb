@@ -333,7 +333,7 @@ Partial Public Class Frm_DupFinder
     End Function
 
 
-    Public Function CalcCrcOneRecord(ByVal fName As String) As String
+    Public Function CalcMd5OneRecord(ByVal fName As String) As String
         Try
             Return AppHelpers.ComputeFileMd5(fName)
         Catch ex As Exception
