@@ -16,31 +16,31 @@ Partial Public Class Frm_DupFinder
     ''' is on. Folders matching the table are left out, and exclude folders and their subfolders are
     ''' removed. Returns a one-column table, or Nothing on failure or cancel.
     ''' </summary>
-    Public Function UniqueFolderList_NewVer(ByVal inList As String(),
-                                            ByVal exList As String(),
-                                            ByVal bgw As System.ComponentModel.BackgroundWorker) As DataTable
+    Public Function BuildScanFolderList(ByVal includeFolders As String(),
+                                        ByVal excludeFolders As String(),
+                                        ByVal bgw As System.ComponentModel.BackgroundWorker) As DataTable
         Try
 
-            Dim subFolderArray As New List(Of String)
-            Dim subFolderToRemoveArray As New List(Of String)
-            Dim FolderExistsInIncludeList As Boolean = False
-            Dim dtAskedList As New DataTable
-            dtAskedList.Columns.Add(ResourceStrings.DecodeString(-1519598497))
+            Dim folderList As New List(Of String)
+            Dim excludedFolderList As New List(Of String)
+            Dim skipFolder As Boolean = False
+            Dim folderTable As New DataTable
+            folderTable.Columns.Add(ResourceStrings.DecodeString(-1519598497))
 
-            ' The loop starts at Length - 2, so the last element of inList is never read, and a
+            ' The loop starts at Length - 2, so the last element of includeFolders is never read, and a
             ' one-element list yields no folders. Walking backwards also reverses the order in
-            ' which folders reach subFolderArray.
-            For i As Integer = inList.Length - 2 To 0 Step -1
-                Dim vFolder As String = inList(i)
-                FolderExistsInIncludeList = False
+            ' which folders reach folderList.
+            For i As Integer = includeFolders.Length - 2 To 0 Step -1
+                Dim folder As String = includeFolders(i)
+                skipFolder = False
 
                 For j As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
 
                     ' This is a case-insensitive prefix match under AppHelpers.Culture. An entry
                     ' "C:\Data" also skips "C:\Data\Old" and "C:\Database". One matching row is
                     ' enough, so row order does not matter.
-                    If vFolder.StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
-                        FolderExistsInIncludeList = True
+                    If folder.StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
+                        skipFolder = True
                         Exit For
                     End If
                 Next
@@ -48,28 +48,28 @@ Partial Public Class Frm_DupFinder
                 ' When this setting is True, a folder is also skipped if its upper-cased path
                 ' contains the decoded text. Contains is case-sensitive, so that text can only
                 ' match if it is upper case.
-                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True AndAlso UCase(vFolder).Contains(ResourceStrings.DecodeString(-1519598514)) Then
-                    FolderExistsInIncludeList = True
+                If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True AndAlso UCase(folder).Contains(ResourceStrings.DecodeString(-1519598514)) Then
+                    skipFolder = True
                 End If
 
-                If Not FolderExistsInIncludeList Then
+                If Not skipFolder Then
 
-                    subFolderArray.Add(vFolder)
+                    folderList.Add(folder)
 
                 End If
 
             Next
 
-            ' A For bound is evaluated once, at loop start. Entries appended to subFolderArray
+            ' A For bound is evaluated once, at loop start. Entries appended to folderList
             ' during the loop are therefore not walked by this loop.
-            For i As Integer = 0 To subFolderArray.Count - 1
-                Dim vFolder As String = subFolderArray(i)
+            For i As Integer = 0 To folderList.Count - 1
+                Dim folder As String = folderList(i)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)) = True Then
                     Try
                         ' A True result ends the whole method with Nothing, which
                         ' PrepareFolderScan treats as a cancelled scan. An exception on one folder
                         ' is swallowed so the remaining folders are still read.
-                        If ReadAllSubFolders(vFolder, subFolderArray, bgw, False) = True Then
+                        If ReadAllSubFolders(folder, folderList, bgw, False) = True Then
                             Return Nothing
                         End If
                     Catch ex As Exception
@@ -77,16 +77,16 @@ Partial Public Class Frm_DupFinder
                 End If
             Next
 
-            ' As with inList, the last element of exList is never read. Each exclude folder is
+            ' As with includeFolders, the last element of excludeFolders is never read. Each exclude folder is
             ' added before its subfolders, so the folder itself is removed even when subfolder
             ' reading is off.
-            For i As Integer = 0 To exList.Length - 2 Step 1
-                Dim vFolder As String = exList(i)
+            For i As Integer = 0 To excludeFolders.Length - 2 Step 1
+                Dim folder As String = excludeFolders(i)
 
-                subFolderToRemoveArray.Add(vFolder)
+                excludedFolderList.Add(folder)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612475)) = True Then
                     Try
-                        If ReadAllSubFolders(vFolder, subFolderToRemoveArray, bgw, True) = True Then
+                        If ReadAllSubFolders(folder, excludedFolderList, bgw, True) = True Then
                             Return Nothing
                         End If
                     Catch ex As Exception
@@ -97,29 +97,29 @@ Partial Public Class Frm_DupFinder
             ' Except returns distinct items and compares by exact, case-sensitive string equality,
             ' unlike the prefix checks. Duplicate folders from overlapping include entries
             ' collapse here.
-            Dim removeItems = subFolderArray.Except(subFolderToRemoveArray)
+            Dim keptFolders = folderList.Except(excludedFolderList)
 
-            ' removeItems is a deferred query, so LongCount and each removeItems(i) run Except
+            ' keptFolders is a deferred query, so LongCount and each keptFolders(i) run Except
             ' again from the start. The table check is repeated because subfolders added by
             ' ReadAllSubFolders were never tested against it.
-            For i As Long = 0 To removeItems.LongCount - 1
+            For i As Long = 0 To keptFolders.LongCount - 1
 
-                FolderExistsInIncludeList = False
+                skipFolder = False
                 For j As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
 
-                    If removeItems(i).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
-                        FolderExistsInIncludeList = True
+                    If keptFolders(i).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString(), True, AppHelpers.Culture) Then
+                        skipFolder = True
                         Exit For
                     End If
                 Next
 
-                If Not FolderExistsInIncludeList Then
-                    dtAskedList.Rows.Add(removeItems(i))
+                If Not skipFolder Then
+                    folderTable.Rows.Add(keptFolders(i))
                 End If
             Next
 
             ' ToTable with True keeps one row per distinct value of the column.
-            Return dtAskedList.DefaultView.ToTable(True, ResourceStrings.DecodeString(-1519598497))
+            Return folderTable.DefaultView.ToTable(True, ResourceStrings.DecodeString(-1519598497))
         Catch ex As Exception
             ' Any failure returns Nothing, the same value as a cancel, so the caller cannot tell
             ' the two apart.
@@ -263,7 +263,7 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
     Private Sub PrepareFolderScan(ByVal e As System.ComponentModel.DoWorkEventArgs, ByVal fileMasks() As String)
 
-        Dim ReadyList As New DataTable
+        Dim folderTable As New DataTable
         ' IsCanceled is reset here, so a cancel set before the scan starts is discarded.
         IsCanceled = False
         VProcessInProgress = True
@@ -273,10 +273,10 @@ Partial Public Class Frm_DupFinder
         ' text.
         ScanWorker.ReportProgress(666)
 
-        ReadyList = Me.UniqueFolderList_NewVer(AppHelpers.CategoryNames, AppHelpers.TagNames, ScanWorker)
+        folderTable = Me.BuildScanFolderList(AppHelpers.CategoryNames, AppHelpers.TagNames, ScanWorker)
         ' Nothing from the folder list means a failure or a cancel while reading subfolders; both
         ' end the scan with e.Cancel.
-        If ReadyList Is Nothing Or IsCanceled Then
+        If folderTable Is Nothing Or IsCanceled Then
             e.Cancel = True
             Return
         End If
@@ -290,32 +290,32 @@ Partial Public Class Frm_DupFinder
         _CurAction = ResourceStrings.DecodeString(-1519598435)
         ScanWorker.ReportProgress(666)
 
-        Dim count_file As Integer
-        For R As Integer = 0 To ReadyList.Rows.Count - 1
+        Dim fileCount As Integer
+        For i As Integer = 0 To folderTable.Rows.Count - 1
 
             Try
                 ' GetFiles without a pattern counts only top-level files and ignores fileMasks. A
                 ' folder that cannot be listed counts as 0. The count feeds the progress total
                 ' only.
-                count_file = IO.Directory.GetFiles(ReadyList.Rows(R).Item(0).ToString()).Count
+                fileCount = IO.Directory.GetFiles(folderTable.Rows(i).Item(0).ToString()).Count
             Catch ex As Exception
-                count_file = 0
+                fileCount = 0
             End Try
 
             ' vv_TotalFiles is only added to here and is never reset in this method.
-            vv_TotalFiles += count_file
+            vv_TotalFiles += fileCount
             ScanWorker.ReportProgress(999)
             ' In a single-line If, everything after Then belongs to it. So e.Cancel is set and the
             ' method returns only when IsCanceled is True; otherwise the loop moves on to the next
             ' folder.
-            ReadFolderFilesList(ReadyList.Rows(R).Item(0).ToString(), fileMasks, AppHelpers.PageIndex) : If IsCanceled Then e.Cancel = True : Return
+            ReadFolderFilesList(folderTable.Rows(i).Item(0).ToString(), fileMasks, AppHelpers.PageIndex) : If IsCanceled Then e.Cancel = True : Return
         Next
 
         ' This counts the rows ReadFolderFilesList added, so it can be lower than vv_TotalFiles
         ' when masks filter files out.
         vv_TotalScannedFiles = AppHelpers.FileTable.Rows.Count
 
-        ReadyList.Dispose()
+        folderTable.Dispose()
 
         _CurDir = String.Empty
 
