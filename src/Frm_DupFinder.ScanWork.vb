@@ -167,16 +167,16 @@ Partial Public Class Frm_DupFinder
         Try
             AppHelpers.ArchiveTable.Rows.Clear()
 
-            ' Rows are grouped by GetHashValue, and each group becomes one summary row with its
+            ' Rows are grouped by GetRowFolder, and each group becomes one summary row with its
             ' key, an integer and a formatted size. The leading False leaves every group
             ' unchecked.
-            Dim groups As IEnumerable(Of StateTriple(Of String, Integer, Long))
-            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetHashValue),
-                                                                 New Func(Of DataRow, DataRow)(AddressOf PassThroughRow),
-                                                                 New Func(Of String, IEnumerable(Of DataRow), Pair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateKeyGroup)) _
-                                                        .Select(New Func(Of Pair(Of String, IEnumerable(Of DataRow)), StateTriple(Of String, Integer, Long))(AddressOf SummarizeHashGroup))
+            Dim groups As IEnumerable(Of Triple(Of String, Integer, Long))
+            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetRowFolder),
+                                                                 New Func(Of DataRow, DataRow)(AddressOf PassFolderRow),
+                                                                 New Func(Of String, IEnumerable(Of DataRow), Pair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateFolderGroup)) _
+                                                        .Select(New Func(Of Pair(Of String, IEnumerable(Of DataRow)), Triple(Of String, Integer, Long))(AddressOf SummarizeFolderGroup))
 
-            For Each item As StateTriple(Of String, Integer, Long) In groups
+            For Each item As Triple(Of String, Integer, Long) In groups
                 AppHelpers.ArchiveTable.Rows.Add(False, item.GetFirst(), item.GetSecond(), AppHelpers.FormatFileSize(item.GetThird()))
             Next
 
@@ -199,15 +199,15 @@ Partial Public Class Frm_DupFinder
         Try
             AppHelpers.HistoryTable.Rows.Clear()
 
-            Dim groups As IEnumerable(Of TupleTriple(Of String, Integer, Long))
-            ' This has the same shape as FillFirstResultTable, but rows are grouped by GetRowPath
+            Dim groups As IEnumerable(Of FileTypeTriple(Of String, Integer, Long))
+            ' This has the same shape as FillFirstResultTable, but rows are grouped by GetRowFileType
             ' into HistoryTable.
-            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetRowPath),
-                                                                 New Func(Of DataRow, DataRow)(AddressOf PassThroughDataRow),
-                                                                 New Func(Of String, IEnumerable(Of DataRow), EquatablePair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateTextGroup)) _
-                                                        .Select(New Func(Of EquatablePair(Of String, IEnumerable(Of DataRow)), TupleTriple(Of String, Integer, Long))(AddressOf SummarizeTextGroup))
+            groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetRowFileType),
+                                                                 New Func(Of DataRow, DataRow)(AddressOf PassFileTypeRow),
+                                                                 New Func(Of String, IEnumerable(Of DataRow), FileTypePair(Of String, IEnumerable(Of DataRow)))(AddressOf CreateFileTypeGroup)) _
+                                                        .Select(New Func(Of FileTypePair(Of String, IEnumerable(Of DataRow)), FileTypeTriple(Of String, Integer, Long))(AddressOf SummarizeFileTypeGroup))
 
-            For Each item As TupleTriple(Of String, Integer, Long) In groups
+            For Each item As FileTypeTriple(Of String, Integer, Long) In groups
                 AppHelpers.HistoryTable.Rows.Add(False, item.GetFirst(), item.GetSecond(), AppHelpers.FormatFileSize(item.GetThird()))
             Next
 
@@ -223,36 +223,36 @@ Partial Public Class Frm_DupFinder
 
     ' Grouping helpers of FillFirstResultTable (by folder) and FillSecondResultTable (by file type):
     ' each group gives its key, its number of files and their total size.
-    Private Function GetHashValue(ByVal row As DataRow) As String
+    Private Function GetRowFolder(ByVal row As DataRow) As String
         Return CStr(row(ResourceStrings.DecodeString(-1519609449)))
     End Function
 
-    Private Function GetRowPath(ByVal row As DataRow) As String
+    Private Function GetRowFileType(ByVal row As DataRow) As String
         Return CStr(row(ResourceStrings.DecodeString(-1519609389)))
     End Function
 
-    Private Function PassThroughRow(ByVal row As DataRow) As DataRow
+    Private Function PassFolderRow(ByVal row As DataRow) As DataRow
         Return row
     End Function
 
-    Private Function PassThroughDataRow(ByVal row As DataRow) As DataRow
+    Private Function PassFileTypeRow(ByVal row As DataRow) As DataRow
         Return row
     End Function
 
-    Private Function CreateKeyGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As Pair(Of String, IEnumerable(Of DataRow))
+    Private Function CreateFolderGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As Pair(Of String, IEnumerable(Of DataRow))
         Return New Pair(Of String, IEnumerable(Of DataRow))(key, rows)
     End Function
 
-    Private Function CreateTextGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As EquatablePair(Of String, IEnumerable(Of DataRow))
-        Return New EquatablePair(Of String, IEnumerable(Of DataRow))(key, rows)
+    Private Function CreateFileTypeGroup(ByVal key As String, ByVal rows As IEnumerable(Of DataRow)) As FileTypePair(Of String, IEnumerable(Of DataRow))
+        Return New FileTypePair(Of String, IEnumerable(Of DataRow))(key, rows)
     End Function
 
-    Private Function SummarizeHashGroup(ByVal group As Pair(Of String, IEnumerable(Of DataRow))) As StateTriple(Of String, Integer, Long)
-        Return New StateTriple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
+    Private Function SummarizeFolderGroup(ByVal group As Pair(Of String, IEnumerable(Of DataRow))) As Triple(Of String, Integer, Long)
+        Return New Triple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
     End Function
 
-    Private Function SummarizeTextGroup(ByVal group As EquatablePair(Of String, IEnumerable(Of DataRow))) As TupleTriple(Of String, Integer, Long)
-        Return New TupleTriple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
+    Private Function SummarizeFileTypeGroup(ByVal group As FileTypePair(Of String, IEnumerable(Of DataRow))) As FileTypeTriple(Of String, Integer, Long)
+        Return New FileTypeTriple(Of String, Integer, Long)(group.Key, group.Value.Count(), group.Value.Sum(Function(r) CLng(r(ResourceStrings.DecodeString(-1519607971)))))
     End Function
 
 #End Region
@@ -836,7 +836,7 @@ Public Class Pair(Of K, V)
     End Sub
 End Class
 
-Public NotInheritable Class EquatablePair(Of K, V)
+Public NotInheritable Class FileTypePair(Of K, V)
     Inherits Pair(Of K, V)
 
     Public Sub New(ByVal key As K, ByVal value As V)
@@ -845,7 +845,7 @@ Public NotInheritable Class EquatablePair(Of K, V)
 End Class
 
 ' Three values of one result row.
-Public Class StateTriple(Of T1, T2, T3)
+Public Class Triple(Of T1, T2, T3)
     Private ReadOnly _first As T1
     Private ReadOnly _second As T2
     Private ReadOnly _third As T3
@@ -869,8 +869,8 @@ Public Class StateTriple(Of T1, T2, T3)
     End Function
 End Class
 
-Public NotInheritable Class TupleTriple(Of T1, T2, T3)
-    Inherits StateTriple(Of T1, T2, T3)
+Public NotInheritable Class FileTypeTriple(Of T1, T2, T3)
+    Inherits Triple(Of T1, T2, T3)
 
     Public Sub New(ByVal first As T1, ByVal second As T2, ByVal third As T3)
         MyBase.New(first, second, third)
