@@ -7,7 +7,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "Global Vars"
 
-    Public Sub SaveSettings(filNameToSave As String) 'sub save setting
+    Public Sub SaveSettings(fileName As String) 'sub save setting
         Try
 
             ' Nothing is written unless this setting is True.
@@ -26,8 +26,8 @@ Partial Public Class Frm_DupFinder
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = AppHelpers.PageSize
 
                 ' The old file is removed first, so the saved file holds only the current values.
-                If My.Computer.FileSystem.FileExists(filNameToSave) Then My.Computer.FileSystem.DeleteFile(filNameToSave)
-                AppHelpers.SaveDataSet(AppHelpers.AppDataSet, filNameToSave)
+                If My.Computer.FileSystem.FileExists(fileName) Then My.Computer.FileSystem.DeleteFile(fileName)
+                AppHelpers.SaveDataSet(AppHelpers.AppDataSet, fileName)
             End If
 
         Catch ex As Exception
@@ -46,35 +46,35 @@ Partial Public Class Frm_DupFinder
     '
 
     Public Sub ReadFolderFilesList(ByVal path As String,
-                                    ByVal patern() As String,
+                                    ByVal patterns() As String,
                                     ByVal scanType As Integer)
         Dim folder As New System.IO.DirectoryInfo(path) 'strore folder informations
-        Dim mSize As String 'mp3 size
+        Dim duration As String 'mp3 duration
         Dim fileFormat As String = String.Empty 'format of the file like jpg,pdf,mp3...
-        Dim fl As FileInfo() 'founded files in the current folder to be readed
-        Dim PatternExt As String = String.Empty 'the scanning patern
+        Dim foundFiles As FileInfo() 'founded files in the current folder to be readed
+        Dim patternExt As String = String.Empty 'the scanning patern
 
-        mSize = String.Empty
+        duration = String.Empty
         If Trim(path) = String.Empty Then Exit Sub
         Dim tagFile As TagLib.File 'to create file of tagLib
         Try
-            For Each pat As String In patern 'loop the patern arry
-                If pat = String.Empty Then Continue For
-                PatternExt = pat.Replace(ResourceStrings.DecodeString(-1519598566), String.Empty)
+            For Each pattern As String In patterns 'loop the patterns arry
+                If pattern = String.Empty Then Continue For
+                patternExt = pattern.Replace(ResourceStrings.DecodeString(-1519598566), String.Empty)
 
                 ' If the folder cannot be listed, GetFiles throws and the outer Catch ends this
                 ' folder silently. Rows added for earlier patterns stay.
-                fl = folder.GetFiles(pat, System.IO.SearchOption.TopDirectoryOnly) 'get the list files of current folder according to the patern
+                foundFiles = folder.GetFiles(pattern, System.IO.SearchOption.TopDirectoryOnly) 'get the list files of current folder according to the patern
 
                 'Loop in the readed files
-                If Not fl Is Nothing Then 'if there is no files founded then skip the folder
-                    For Each fls As FileInfo In fl 'loop in the founded files
+                If Not foundFiles Is Nothing Then 'if there is no files founded then skip the folder
+                    For Each foundFile As FileInfo In foundFiles 'loop in the founded files
                         'select specific file if cutom option is selected (Read only Specific extension in one folder )
-                        If pat <> ResourceStrings.DecodeString(-1519610951) Then
+                        If pattern <> ResourceStrings.DecodeString(-1519610951) Then
                             ' GetFiles with a three-character extension pattern also returns
                             ' longer extensions, so the exact extension is compared again,
                             ' ignoring case. The one pattern tested above is exempt.
-                            If fls.Extension.ToLower <> PatternExt.ToLower Then Continue For
+                            If foundFile.Extension.ToLower <> patternExt.ToLower Then Continue For
                         End If
                         ' Cancellation is checked only after the gate lets the thread through. A
                         ' paused scan must be resumed before a cancel takes effect. The same order
@@ -89,22 +89,22 @@ Partial Public Class Frm_DupFinder
 
                         'skip system files
                         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)) = True Then
-                            If (fls.Attributes And FileAttributes.System) = FileAttributes.System Then Continue For
+                            If (foundFile.Attributes And FileAttributes.System) = FileAttributes.System Then Continue For
                         End If
 
                         'skip empty files 
                         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612919)) = True Then
-                            If fls.Length = 0 Then Continue For
+                            If foundFile.Length = 0 Then Continue For
                         End If
 
                         'skip temporary files 
                         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612430)) = True Then
-                            If (fls.Attributes And FileAttributes.Temporary) = FileAttributes.Temporary Or UCase(fls.Extension) = ResourceStrings.DecodeString(-1519598590) Then Continue For
+                            If (foundFile.Attributes And FileAttributes.Temporary) = FileAttributes.Temporary Or UCase(foundFile.Extension) = ResourceStrings.DecodeString(-1519598590) Then Continue For
                         End If
 
                         'skip hidden files
                         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612584)) = True Then
-                            If (fls.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
+                            If (foundFile.Attributes And FileAttributes.Hidden) = FileAttributes.Hidden Then Continue For
                         End If
 
                         'skip files modified In unwilling period
@@ -113,19 +113,19 @@ Partial Public Class Frm_DupFinder
                                 ' With ExactMatchRadio checked the creation date is tested, and
                                 ' with AllFilesRadio the last-write date. Both bounds are
                                 ' inclusive and compared by whole day.
-                                If Date.Parse(fls.CreationTime).Date < AppHelpers.SessionStart Then
+                                If Date.Parse(foundFile.CreationTime).Date < AppHelpers.SessionStart Then
                                     Continue For
                                 End If
-                                If Date.Parse(fls.CreationTime).Date > AppHelpers.SessionEnd Then
+                                If Date.Parse(foundFile.CreationTime).Date > AppHelpers.SessionEnd Then
                                     Continue For
                                 End If
                             End If
 
                             If AllFilesRadio.Checked Then
-                                If Date.Parse(fls.LastWriteTime).Date < AppHelpers.SessionStart Then
+                                If Date.Parse(foundFile.LastWriteTime).Date < AppHelpers.SessionStart Then
                                     Continue For
                                 End If
-                                If Date.Parse(fls.LastWriteTime).Date > AppHelpers.SessionEnd Then
+                                If Date.Parse(foundFile.LastWriteTime).Date > AppHelpers.SessionEnd Then
                                     Continue For
                                 End If
                             End If
@@ -136,31 +136,31 @@ Partial Public Class Frm_DupFinder
                             ' Both bounds are inclusive. Example: with TotalBytes 1024 and
                             ' ProcessedBytes 2048, a file of 1024 bytes is kept and one of 2049
                             ' bytes is skipped.
-                            If fls.Length < AppHelpers.TotalBytes OrElse fls.Length > AppHelpers.ProcessedBytes Then Continue For
+                            If foundFile.Length < AppHelpers.TotalBytes OrElse foundFile.Length > AppHelpers.ProcessedBytes Then Continue For
                         End If
 
                         'skip unwilling extension file
                         If AppHelpers.IsDirty Then
-                            Dim file_skip As Boolean = False
-                            Dim flSkip_Ext As String
-                            For Each flSkip_Ext In AppHelpers.FileTypeNames
+                            Dim skipFile As Boolean = False
+                            Dim skipExt As String
+                            For Each skipExt In AppHelpers.FileTypeNames
                                 ' Each entry is stripped and upper-cased the same way as the file
                                 ' extension, so the match ignores case.
-                                flSkip_Ext = UCase(Replace(flSkip_Ext, ResourceStrings.DecodeString(-1519598566), String.Empty, 1, , CompareMethod.Binary))
-                                If UCase(fls.Extension) = flSkip_Ext Then
-                                    file_skip = True
+                                skipExt = UCase(Replace(skipExt, ResourceStrings.DecodeString(-1519598566), String.Empty, 1, , CompareMethod.Binary))
+                                If UCase(foundFile.Extension) = skipExt Then
+                                    skipFile = True
                                     Exit For
                                 End If
                             Next
 
-                            If file_skip Then
+                            If skipFile Then
                                 Continue For
                             End If
                         End If
 
-                        fileFormat = AppHelpers.FindActionValue(fls.Extension) 'separate line
-                        Dim flNameWithoutExt As String = System.IO.Path.GetFileNameWithoutExtension(fls.Name) 'separate line
-                        Dim TotarWidth As Integer = 0
+                        fileFormat = AppHelpers.FindActionValue(foundFile.Extension) 'separate line
+                        Dim flNameWithoutExt As String = System.IO.Path.GetFileNameWithoutExtension(foundFile.Name) 'separate line
+                        Dim groupNumber As Integer = 0
 
                         'save fiel into Table 
                         Try
@@ -169,17 +169,17 @@ Partial Public Class Frm_DupFinder
                             ' audio columns.
                             Select Case scanType
                                 Case 1
-                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
-                                                   fls.Length,
-                                                   fls.FullName,
+                                    AppHelpers.FileTable.Rows.Add(False, groupNumber,
+                                                   foundFile.Length,
+                                                   foundFile.FullName,
                                                    ResourceStrings.DecodeString(-1519598537),
-                                                   AppHelpers.FormatFileSize(fls.Length), 'MBSize
-                                                   fls.Name,
-                                                   fls.DirectoryName,
-                                                   fls.CreationTime,
-                                                   fls.Extension,
+                                                   AppHelpers.FormatFileSize(foundFile.Length), 'MBSize
+                                                   foundFile.Name,
+                                                   foundFile.DirectoryName,
+                                                   foundFile.CreationTime,
+                                                   foundFile.Extension,
                                                    flNameWithoutExt,
-                                                   fls.LastWriteTime,
+                                                   foundFile.LastWriteTime,
                                                    fileFormat,
                                                    0,
                                                    String.Empty,
@@ -196,21 +196,21 @@ Partial Public Class Frm_DupFinder
                                 Case 2
                                     ' If TagLib cannot read the file, the inner Catch skips it
                                     ' without adding a row, but _CurDir is still updated.
-                                    tagFile = TagLib.File.Create(fls.FullName)
+                                    tagFile = TagLib.File.Create(foundFile.FullName)
                                     ' The whole minutes, hours included, then the seconds part.
-                                    mSize = String.Format(ResourceStrings.DecodeString(-1519594329), Format(Math.Floor(tagFile.Properties.Duration.TotalMinutes), ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
+                                    duration = String.Format(ResourceStrings.DecodeString(-1519594329), Format(Math.Floor(tagFile.Properties.Duration.TotalMinutes), ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
 
-                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
-                                                    fls.Length,
-                                                    fls.FullName,
+                                    AppHelpers.FileTable.Rows.Add(False, groupNumber,
+                                                    foundFile.Length,
+                                                    foundFile.FullName,
                                                    ResourceStrings.DecodeString(-1519598537),
-                                                    AppHelpers.FormatFileSize(fls.Length), 'MBSize
-                                                   fls.Name,
-                                                   fls.DirectoryName,
-                                                   fls.CreationTime,
-                                                   fls.Extension,
+                                                    AppHelpers.FormatFileSize(foundFile.Length), 'MBSize
+                                                   foundFile.Name,
+                                                   foundFile.DirectoryName,
+                                                   foundFile.CreationTime,
+                                                   foundFile.Extension,
                                                    flNameWithoutExt,
-                                                   fls.LastWriteTime,
+                                                   foundFile.LastWriteTime,
                                                    fileFormat,
                                                    0,
                                                    tagFile.Tag.Album,
@@ -219,23 +219,23 @@ Partial Public Class Frm_DupFinder
                                                    String.Empty,
                                                    String.Empty,
                                                    AppHelpers.EmptyBytes,
-                                                   mSize,
+                                                   duration,
                                                    tagFile.Properties.AudioBitrate,
                                                    tagFile.Properties.AudioSampleRate,
                                                    0)
 
                                 Case 3
-                                    AppHelpers.FileTable.Rows.Add(False, TotarWidth,
-                                                   fls.Length,
-                                                   fls.FullName,
+                                    AppHelpers.FileTable.Rows.Add(False, groupNumber,
+                                                   foundFile.Length,
+                                                   foundFile.FullName,
                                                    ResourceStrings.DecodeString(-1519598537),
-                                                   AppHelpers.FormatFileSize(fls.Length), 'MBSize
-                                                   fls.Name,
-                                                   fls.DirectoryName,
-                                                   fls.CreationTime,
-                                                   fls.Extension,
+                                                   AppHelpers.FormatFileSize(foundFile.Length), 'MBSize
+                                                   foundFile.Name,
+                                                   foundFile.DirectoryName,
+                                                   foundFile.CreationTime,
+                                                   foundFile.Extension,
                                                    flNameWithoutExt,
-                                                   fls.LastWriteTime,
+                                                   foundFile.LastWriteTime,
                                                    fileFormat,
                                                    0,
                                                    String.Empty,
@@ -254,7 +254,7 @@ Partial Public Class Frm_DupFinder
 
                         End Try
 
-                        _CurDir = fls.FullName
+                        _CurDir = foundFile.FullName
                     Next 'for each
 
                     ' Reported once per pattern, after all its files. 999 is passed in place of a
@@ -266,7 +266,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Public Function ReadAllSubFolders(flder As String, fldrLst As List(Of String), bgw As BackgroundWorker, Optional exc As Boolean = False) As Boolean
+    Public Function ReadAllSubFolders(folder As String, folderList As List(Of String), bgw As BackgroundWorker, Optional excluding As Boolean = False) As Boolean
         Try
             Dim SkipFolder As Boolean = False
             If IsCanceled Then  'on cancel
@@ -274,12 +274,12 @@ Partial Public Class Frm_DupFinder
                 Return True
             End If
 
-            Dim subFolder As String() = Directory.GetDirectories(flder)
+            Dim subFolders As String() = Directory.GetDirectories(folder)
             ' Every direct subfolder is listed, including those skipped below. Exclusion only
             ' stops the descent into them.
-            fldrLst.AddRange(subFolder)
+            folderList.AddRange(subFolders)
 
-            For Each sFold As String In subFolder ' loop in the sub folders
+            For Each subFolder As String In subFolders ' loop in the sub folders
 
                 SkipFolder = False
                 _pauseGate.WaitOne() 'for pausing 
@@ -290,11 +290,11 @@ Partial Public Class Frm_DupFinder
                 End If
 
 
-                'for exc folders
-                For iR As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
+                'for excluding folders
+                For j As Integer = 0 To AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Count - 1
                     ' This is a case-insensitive match of the entry or of a folder inside it, so an
                     ' entry "C:\Data" excludes "C:\Data\Old" but not "C:\Data2".
-                    If (sFold & IO.Path.DirectorySeparatorChar).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(iR).Item(0).ToString.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar, True, AppHelpers.Culture) _
+                    If (subFolder & IO.Path.DirectorySeparatorChar).StartsWith(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows(j).Item(0).ToString.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar, True, AppHelpers.Culture) _
                     Then
                         SkipFolder = True
                         Exit For
@@ -302,22 +302,22 @@ Partial Public Class Frm_DupFinder
                 Next
 
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True Then
-                    If ShellDriveHelper.StartsWithDriveRoot(sFold) = True Then
+                    If ShellDriveHelper.StartsWithDriveRoot(subFolder) = True Then
                         SkipFolder = True
                     End If
                 End If
 
                 If SkipFolder = False Then 'Folder Is Not existed in excluded list
-                    If exc Then 'do not progress 
+                    If excluding Then 'do not progress 
                     Else
-                        _CurDir = sFold
+                        _CurDir = subFolder
                         bgw.ReportProgress(999)
                     End If
 
-                    ' The recursive call omits exc, so deeper levels always report progress. Its
+                    ' The recursive call omits excluding, so deeper levels always report progress. Its
                     ' result is ignored, but IsCanceled, checked on entry, stops further descent
                     ' after a cancel.
-                    ReadAllSubFolders(sFold, fldrLst, bgw)
+                    ReadAllSubFolders(subFolder, folderList, bgw)
                 End If
             Next
 
