@@ -334,16 +334,16 @@ Partial Public Class Frm_DupFinder
 
 #Region "images sub compare"
 
-    '   GetDuplByByte
+    '   GroupIdenticalFiles
     'Loop between all files and get duplicate According to identical file content
     '
-    Public Function GetDuplByByte_NewUpdate() As Boolean 'new GetDuplByByte_NewUpdate
-        Dim GroupIndex As Integer = 0
-        Dim FirstIndex As Integer = 0
+    Public Function GroupIdenticalFiles() As Boolean
+        Dim runKey As Integer = 0
+        Dim runStart As Integer = 0
         Dim IsDuplicated As Boolean = False
         Dim CurrentIndex As Integer = 0
-        Dim SC_Status_DataCash As Integer = 1
-        Dim Percent_ As Integer = 0
+        Dim groupNumber As Integer = 1
+        Dim percent As Integer = 0
         Try
 
             If AppHelpers.FileTable.Columns.Contains(ResourceStrings.DecodeString(-1519598559)) = False Then
@@ -363,24 +363,24 @@ Partial Public Class Frm_DupFinder
                 End If
 
                 ' Example: at i = 49 of 200 rows, CInt(50 / 200 * 100) = 25.
-                Percent_ = CInt(((i + 1) / AppHelpers.FileTable.Rows.Count) * 100)
-                ScanWorker.ReportProgress(Percent_)
+                percent = CInt(((i + 1) / AppHelpers.FileTable.Rows.Count) * 100)
+                ScanWorker.ReportProgress(percent)
 
                 ' Rows are compared only within a contiguous run sharing the same key value in
-                ' this column, so the table must already be sorted by it. FirstIndex marks where
+                ' this column, so the table must already be sorted by it. runStart marks where
                 ' the current run starts.
-                If GroupIndex <> AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)) Then
-                    FirstIndex = i
+                If runKey <> AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)) Then
+                    runStart = i
                 End If
 
-                CurrentIndex = FirstIndex
+                CurrentIndex = runStart
 
                 'if group index not defined yet
                 If AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519598559)) Is System.DBNull.Value Then
-                    GroupIndex = CInt(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)))
+                    runKey = CInt(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519592457)))
                     ' The run ends at the first row with a different key. The bounds check at the
                     ' end of the loop body stops CurrentIndex before it indexes past the last row.
-                    Do While AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519592457)) = GroupIndex
+                    Do While AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519592457)) = runKey
                         If CurrentIndex <> i Then 'to avoid chwck on the current element 
                             ' A row that already has a group number is not compared again, so each
                             ' file joins at most one group.
@@ -388,8 +388,8 @@ Partial Public Class Frm_DupFinder
 
                                 Try
                                     If AppHelpers.FilesAreIdentical(CStr(AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))), CStr(AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519609677)))) Then 'Compare file 1 by file 2
-                                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519598559)) = SC_Status_DataCash 'set group number idex 
-                                        AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519598559)) = SC_Status_DataCash 'set group number idex 
+                                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519598559)) = groupNumber 'set group number idex 
+                                        AppHelpers.FileTable.Rows(CurrentIndex).Item(ResourceStrings.DecodeString(-1519598559)) = groupNumber 'set group number idex 
                                         IsDuplicated = True 'set dupliccation status to true
                                     End If
                                 Catch ex As Exception
@@ -405,7 +405,7 @@ Partial Public Class Frm_DupFinder
                 'Pass to orher duplication
                 If IsDuplicated Then
                     'increment file inex
-                    SC_Status_DataCash = SC_Status_DataCash + 1
+                    groupNumber = groupNumber + 1
                     IsDuplicated = False
                 End If
             Next
@@ -432,13 +432,13 @@ Partial Public Class Frm_DupFinder
     End Function
 
     Public Sub GetImagesSignatur(bgw As BackgroundWorker)
-        Dim Percent_ As Integer = 1
-        Dim TBLRowCount As Integer = AppHelpers.FileTable.Rows.Count
+        Dim percent As Integer = 1
+        Dim rowCount As Integer = AppHelpers.FileTable.Rows.Count
         Try
-            For I As Integer = 0 To TBLRowCount - 1
+            For I As Integer = 0 To rowCount - 1
                 _CurDir = AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519609677))
-                Percent_ = CInt(((I + 1) / TBLRowCount) * 100)
-                bgw.ReportProgress(Percent_)
+                percent = CInt(((I + 1) / rowCount) * 100)
+                bgw.ReportProgress(percent)
                 _pauseGate.WaitOne()  'for pausing 
                 If bgw.CancellationPending = True Then
                     IsCanceled = True
@@ -457,35 +457,35 @@ Partial Public Class Frm_DupFinder
     ''' Get duplicate list according to picture taken form view
     ''' </summary>
     Public Sub GetDuplicateImageOneByOne(ByVal matchRatio As Integer, bgw As BackgroundWorker)
-        Dim dup As Boolean = False
-        Dim duplicatedIndex As Integer = 1
-        Dim Thumbbyte As Byte() = New Byte(899) {}
-        Dim ThumbbytAltor As Byte() = New Byte(899) {}
-        Dim TotalCount As Integer = AppHelpers.FileTable.Rows.Count
-        Dim TBLRowCount As Integer = 1
+        Dim foundMatch As Boolean = False
+        Dim groupNumber As Integer = 1
+        Dim pivotSignature As Byte() = New Byte(899) {}
+        Dim otherSignature As Byte() = New Byte(899) {}
+        Dim totalCount As Integer = AppHelpers.FileTable.Rows.Count
+        Dim rowsLeft As Integer = 1
         ' Example: matchRatio 90 gives a mismatch limit of 10, so a difference of up to 10 counts
         ' as a match.
-        Dim R_misMatchRatio As Integer = 100 - matchRatio
-        Dim Percent_ As Integer
-        Dim TBLClone As New System.Data.DataTable
+        Dim misMatchRatio As Integer = 100 - matchRatio
+        Dim percent As Integer
+        Dim groupedTable As New System.Data.DataTable
 
         Try
             For Each dc As DataColumn In AppHelpers.FileTable.Columns
-                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
             Next
 
             ' Row 0 is the pivot on each pass. The loop stops when at most one row is left,
             ' because a lone row has nothing to match and is dropped by the Clear below.
             Do While AppHelpers.FileTable.Rows.Count > 1
 
-                TBLRowCount = AppHelpers.FileTable.Rows.Count
-                ' Example: with TotalCount 200 and 150 rows left, the progress is 25. With no rows
+                rowsLeft = AppHelpers.FileTable.Rows.Count
+                ' Example: with totalCount 200 and 150 rows left, the progress is 25. With no rows
                 ' the loop is never entered, so there is no division by zero.
-                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
-                bgw.ReportProgress(Percent_)
+                percent = CInt(((totalCount - rowsLeft) / totalCount) * 100)
+                bgw.ReportProgress(percent)
 
-                dup = False
-                Thumbbyte = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
+                foundMatch = False
+                pivotSignature = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
 
                 ' The loop walks backwards so that RemoveAt(i) does not shift rows not yet
                 ' compared.
@@ -501,25 +501,25 @@ Partial Public Class Frm_DupFinder
                         Exit Sub ' cancel the loop. 
                     End If
 
-                    ThumbbytAltor = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
+                    otherSignature = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
                     ' Each row is matched against the pivot only, not transitively. If A matches B
                     ' and B matches C while A does not match C, C goes to another group or none.
-                    If ImageHelper.ComputeDifferencePercent(Thumbbyte, ThumbbytAltor, 30, 1) <= R_misMatchRatio Then
-                        dup = True
-                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                        TBLClone.ImportRow(AppHelpers.FileTable.Rows(i))
+                    If ImageHelper.ComputeDifferencePercent(pivotSignature, otherSignature, 30, 1) <= misMatchRatio Then
+                        foundMatch = True
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                        groupedTable.ImportRow(AppHelpers.FileTable.Rows(i))
                         AppHelpers.FileTable.Rows.RemoveAt(i)
                     End If
                 Next
 
                 ' The pivot is moved with its group only if something matched it. Otherwise it is
                 ' discarded.
-                If dup Then
-                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                    TBLClone.ImportRow(AppHelpers.FileTable.Rows(0))
+                If foundMatch Then
+                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                    groupedTable.ImportRow(AppHelpers.FileTable.Rows(0))
                     AppHelpers.FileTable.Rows.RemoveAt(0)
-                    vv_DuplicateGroups = duplicatedIndex
-                    duplicatedIndex = duplicatedIndex + 1
+                    vv_DuplicateGroups = groupNumber
+                    groupNumber = groupNumber + 1
                 Else
                     AppHelpers.FileTable.Rows.RemoveAt(0)
                 End If
@@ -528,16 +528,16 @@ Partial Public Class Frm_DupFinder
             'Finally move result to the files table
 
             AppHelpers.FileTable.Rows.Clear()
-            ' FileTable is replaced by a copy, so disposing TBLClone in Finally does not affect
+            ' FileTable is replaced by a copy, so disposing groupedTable in Finally does not affect
             ' the result.
-            AppHelpers.FileTable = TBLClone.Copy
+            AppHelpers.FileTable = groupedTable.Copy
 
         Catch ex As Exception
             ' The failure is shown and the groups found so far take the place of the file table.
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
-            AppHelpers.FileTable = TBLClone.Copy
+            AppHelpers.FileTable = groupedTable.Copy
         Finally
-            TBLClone.Dispose()
+            groupedTable.Dispose()
         End Try
 
     End Sub
@@ -546,21 +546,21 @@ Partial Public Class Frm_DupFinder
     ''' Get duplicate list according to picture taken form view
     ''' </summary>
     Public Sub GetDuplicateImageNew(ByVal matchRatio As Integer, bgw As BackgroundWorker)
-        Dim dup As Boolean = False
-        Dim duplicatedIndex As Integer = 1
-        Dim Thumbbyte As Byte() = New Byte(899) {}
-        Dim ThumbbytAltor As Byte() = New Byte(899) {}
-        Dim TotalCount As Integer = AppHelpers.FileTable.Rows.Count
-        Dim TBLRowCount As Integer = 1
-        Dim R_misMatchRatio As Integer = 100 - matchRatio
+        Dim foundMatch As Boolean = False
+        Dim groupNumber As Integer = 1
+        Dim pivotSignature As Byte() = New Byte(899) {}
+        Dim otherSignature As Byte() = New Byte(899) {}
+        Dim totalCount As Integer = AppHelpers.FileTable.Rows.Count
+        Dim rowsLeft As Integer = 1
+        Dim misMatchRatio As Integer = 100 - matchRatio
         ' Example: matchRatio 90 gives a mismatch of 10, and 900 * 10 / 100 = 90.
-        Dim CalculatedStringSize As Integer = CInt((900 * R_misMatchRatio) / 100)
-        Dim Percent_ As Integer
-        Dim TBLClone As New System.Data.DataTable
+        Dim maxDifferentBytes As Integer = CInt((900 * misMatchRatio) / 100)
+        Dim percent As Integer
+        Dim groupedTable As New System.Data.DataTable
 
         Try
             For Each dc As DataColumn In AppHelpers.FileTable.Columns
-                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
             Next
 
             Do While AppHelpers.FileTable.Rows.Count > 1
@@ -569,11 +569,11 @@ Partial Public Class Frm_DupFinder
                 ' 999 is passed in place of a percentage, and _CurDir carries the pivot's path.
                 bgw.ReportProgress(999)
 
-                TBLRowCount = AppHelpers.FileTable.Rows.Count
-                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
-                bgw.ReportProgress(Percent_)
-                dup = False
-                Thumbbyte = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
+                rowsLeft = AppHelpers.FileTable.Rows.Count
+                percent = CInt(((totalCount - rowsLeft) / totalCount) * 100)
+                bgw.ReportProgress(percent)
+                foundMatch = False
+                pivotSignature = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519608310))
 
                 For i As Integer = AppHelpers.FileTable.Rows.Count - 1 To 1 Step -1
                     _pauseGate.WaitOne() 'for pausing 
@@ -584,12 +584,12 @@ Partial Public Class Frm_DupFinder
                         Exit Sub
                     End If
 
-                    ThumbbytAltor = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
+                    otherSignature = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519608310))
 
-                    If ImageHelper.AreSimilar(Thumbbyte, ThumbbytAltor, 30, 1, CalculatedStringSize) Then
-                        dup = True
-                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                        TBLClone.ImportRow(AppHelpers.FileTable.Rows(i))
+                    If ImageHelper.AreSimilar(pivotSignature, otherSignature, 30, 1, maxDifferentBytes) Then
+                        foundMatch = True
+                        AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                        groupedTable.ImportRow(AppHelpers.FileTable.Rows(i))
                         ' Only rows matched against the pivot add to the count and size. The pivot
                         ' kept for each group is not included.
                         vv_TotalSelctedSize = vv_TotalSelctedSize + (AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607971)))
@@ -600,12 +600,12 @@ Partial Public Class Frm_DupFinder
                     End If
                 Next
 
-                If dup Then
-                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                    TBLClone.ImportRow(AppHelpers.FileTable.Rows(0))
+                If foundMatch Then
+                    AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                    groupedTable.ImportRow(AppHelpers.FileTable.Rows(0))
                     AppHelpers.FileTable.Rows.RemoveAt(0)
-                    vv_DuplicateGroups = duplicatedIndex
-                    duplicatedIndex = duplicatedIndex + 1
+                    vv_DuplicateGroups = groupNumber
+                    groupNumber = groupNumber + 1
                 Else
                     AppHelpers.FileTable.Rows.RemoveAt(0)
                 End If
@@ -613,14 +613,14 @@ Partial Public Class Frm_DupFinder
 
 
             AppHelpers.FileTable.Rows.Clear()
-            AppHelpers.FileTable = TBLClone.Copy()
+            AppHelpers.FileTable = groupedTable.Copy()
 
         Catch ex As Exception
             ' The failure is shown and the groups found so far take the place of the file table.
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
-            AppHelpers.FileTable = TBLClone.Copy()
+            AppHelpers.FileTable = groupedTable.Copy()
         Finally
-            TBLClone.Dispose()
+            groupedTable.Dispose()
         End Try
 
     End Sub
@@ -633,21 +633,21 @@ Partial Public Class Frm_DupFinder
     '   GetDupByFileName
     'Loop between files and get uplicate According to filename
     '
-    Public Function GetDuplicateFileNameOneByOne(Tdt As DataTable, matchRatio As Double, bgw As BackgroundWorker, Compare_Column As String) As DataTable
-        Dim dup As Boolean
-        Dim duplicatedIndex As Integer = 1
-        Dim Thumbbyte, ThumbbytAltor As String
-        Dim TotalCount As Integer = Tdt.Rows.Count
-        Dim TBLRowCount As Integer = 0
-        Dim Percent_ As Integer
-        Dim TBLClone As New System.Data.DataTable
+    Public Function GetDuplicateFileNameOneByOne(table As DataTable, matchRatio As Double, bgw As BackgroundWorker, compareColumn As String) As DataTable
+        Dim foundMatch As Boolean
+        Dim groupNumber As Integer = 1
+        Dim pivotName, otherName As String
+        Dim totalCount As Integer = table.Rows.Count
+        Dim rowsLeft As Integer = 0
+        Dim percent As Integer
+        Dim groupedTable As New System.Data.DataTable
 
         Try
-            For Each dc As DataColumn In Tdt.Columns
-                TBLClone.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            For Each dc As DataColumn In table.Columns
+                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
             Next
 
-            Do While Tdt.Rows.Count > 1
+            Do While table.Rows.Count > 1
 
                 _pauseGate.WaitOne() 'for pausing 
                 'On cancel
@@ -655,83 +655,83 @@ Partial Public Class Frm_DupFinder
                     'First set the cancel property to true
                     IsCanceled = True
                     ' The two cancel points differ: here the result is Nothing, while the inner
-                    ' one returns the partly consumed Tdt. Callers must handle both.
+                    ' one returns the partly consumed table. Callers must handle both.
                     Return Nothing
                 End If
 
-                TBLRowCount = Tdt.Rows.Count
-                Percent_ = CInt(((TotalCount - TBLRowCount) / TotalCount) * 100)
-                bgw.ReportProgress(Percent_)
+                rowsLeft = table.Rows.Count
+                percent = CInt(((totalCount - rowsLeft) / totalCount) * 100)
+                bgw.ReportProgress(percent)
 
-                dup = False
+                foundMatch = False
 
-                Thumbbyte = Tdt.Rows(0).Item(Compare_Column)
+                pivotName = table.Rows(0).Item(compareColumn)
 
-                For i As Integer = Tdt.Rows.Count - 1 To 1 Step -1
+                For i As Integer = table.Rows.Count - 1 To 1 Step -1
 
                     _pauseGate.WaitOne() 'for pausing 
                     'On cancel
                     If bgw.CancellationPending = True Then
                         'First set the cancel property To true
                         IsCanceled = True
-                        Return Tdt
+                        Return table
                     End If
 
-                    ThumbbytAltor = Tdt.Rows(i).Item(Compare_Column)
+                    otherName = table.Rows(i).Item(compareColumn)
 
                     ' Each name is matched only against the pivot name, and the score must be at
                     ' least matchRatio.
-                    If SimilarityCalculator.DiceSimilarity(Thumbbyte, ThumbbytAltor) >= matchRatio Then
-                        dup = True
-                        Tdt.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                        TBLClone.ImportRow(Tdt.Rows(i))
-                        Tdt.Rows.RemoveAt(i)
+                    If SimilarityCalculator.DiceSimilarity(pivotName, otherName) >= matchRatio Then
+                        foundMatch = True
+                        table.Rows(i).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                        groupedTable.ImportRow(table.Rows(i))
+                        table.Rows.RemoveAt(i)
                     End If
                 Next
 
                 ' Accepting changes after the removals keeps row positions in step for the next
                 ' pass.
-                Tdt.AcceptChanges()
+                table.AcceptChanges()
 
-                If dup Then
-                    Tdt.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = duplicatedIndex
-                    TBLClone.ImportRow(Tdt.Rows(0))
-                    Tdt.Rows.RemoveAt(0)
-                    vv_DuplicateGroups = duplicatedIndex
-                    duplicatedIndex = duplicatedIndex + 1
+                If foundMatch Then
+                    table.Rows(0).Item(ResourceStrings.DecodeString(-1519609491)) = groupNumber
+                    groupedTable.ImportRow(table.Rows(0))
+                    table.Rows.RemoveAt(0)
+                    vv_DuplicateGroups = groupNumber
+                    groupNumber = groupNumber + 1
                 Else
-                    Tdt.Rows.RemoveAt(0)
+                    table.Rows.RemoveAt(0)
                 End If
 
-                Tdt.AcceptChanges()
+                table.AcceptChanges()
             Loop
 
-            ' Only the reference to Tdt is passed by value, so this Clear also empties the
+            ' Only the reference to table is passed by value, so this Clear also empties the
             ' caller's table. The grouped rows come back in the returned copy.
-            Tdt.Rows.Clear()
-            Tdt = TBLClone.Copy
-            Return Tdt
+            table.Rows.Clear()
+            table = groupedTable.Copy
+            Return table
         Catch ex As Exception
-            ' On error, Tdt is returned in whatever state the loop left it.
-            Return Tdt
+            ' On error, table is returned in whatever state the loop left it.
+            Return table
         Finally
-            TBLClone.Dispose()
+            groupedTable.Dispose()
         End Try
     End Function
     '
     '   GetDupByFileName
     'Loop between files of each duplicate group and keep those with similar names
     '
-    Public Function GetDuplicateFileNameOneByOne_SameGroup(Tdt As DataTable, matchRatio As Double, bgw As BackgroundWorker, Compare_Column As String) As DataTable
-        Dim DupIndex_Str As String
-        Dim DupFil_DR As DataRow()
-        Dim addIT As Boolean
-        Dim Target, SrcNameWithoutExt As String
-        Dim Percent_ As Integer 'percent progress bar
-        Dim Ftdt As New System.Data.DataTable
+    Public Function GetDuplicateFileNameOneByOne_SameGroup(table As DataTable, matchRatio As Double, bgw As BackgroundWorker, compareColumn As String) As DataTable
+        Dim groupFilter As String
+        Dim groupRows As DataRow()
+        Dim anyMatched As Boolean
+        Dim firstName, otherName As String
+        Dim percent As Integer 'percent progress bar
+        Dim filteredTable As New System.Data.DataTable
         Try 'add the same columns as orginal datatable
-            For Each dc As DataColumn In Tdt.Columns
-                Ftdt.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+            For Each dc As DataColumn In table.Columns
+                filteredTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
             Next
 
             ' The groups are assumed to be numbered 1 to vv_DuplicateGroups by an earlier pass. If
@@ -746,43 +746,43 @@ Partial Public Class Frm_DupFinder
                 End If
 
                 'progress Works
-                Percent_ = CInt(((I) / vv_DuplicateGroups) * 100)
-                bgw.ReportProgress(Percent_)
+                percent = CInt(((I) / vv_DuplicateGroups) * 100)
+                bgw.ReportProgress(percent)
 
-                DupIndex_Str = ResourceStrings.DecodeString(-1519598551) & I & ResourceStrings.DecodeString(-1519607979)
+                groupFilter = ResourceStrings.DecodeString(-1519598551) & I & ResourceStrings.DecodeString(-1519607979)
 
-                DupFil_DR = Tdt.Select(DupIndex_Str) 'select rows of specific group
-                If DupFil_DR.Length > 1 Then
+                groupRows = table.Select(groupFilter) 'select rows of specific group
+                If groupRows.Length > 1 Then
 
-                    addIT = False
+                    anyMatched = False
                     ' Each member is compared only with the first row of its group. The first row
                     ' is added last, and only if any member matched, so groups left with one file
                     ' are dropped.
-                    Target = DupFil_DR(0).Item(Compare_Column)
+                    firstName = groupRows(0).Item(compareColumn)
                     'loop between specific group columns
-                    For J As Integer = 1 To DupFil_DR.Length - 1
-                        SrcNameWithoutExt = DupFil_DR(J).Item(Compare_Column)
+                    For J As Integer = 1 To groupRows.Length - 1
+                        otherName = groupRows(J).Item(compareColumn)
 
-                        If SimilarityCalculator.DiceSimilarity(Target, SrcNameWithoutExt) >= matchRatio Then
-                            addIT = True
+                        If SimilarityCalculator.DiceSimilarity(firstName, otherName) >= matchRatio Then
+                            anyMatched = True
                             ' Group numbers are kept as they are, so the result may have gaps in
                             ' the numbering.
-                            Ftdt.ImportRow(DupFil_DR(J))
+                            filteredTable.ImportRow(groupRows(J))
                         End If
                     Next
-                    If addIT Then
-                        Ftdt.ImportRow(DupFil_DR(0))
+                    If anyMatched Then
+                        filteredTable.ImportRow(groupRows(0))
                     End If
                 End If
             Next
             ' This clears the caller's table as well. The filtered rows are in the returned copy.
-            Tdt.Rows.Clear()
-            Tdt = Ftdt.Copy
-            Return Tdt
+            table.Rows.Clear()
+            table = filteredTable.Copy
+            Return table
         Catch ex As Exception
-            Return Tdt
+            Return table
         Finally
-            Ftdt.Dispose()
+            filteredTable.Dispose()
         End Try
     End Function
 
