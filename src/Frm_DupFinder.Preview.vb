@@ -40,13 +40,13 @@ Partial Public Class Frm_DupFinder
             Me.GetThumbnail().Visible = True
             Me.GetThumbnail().Dock = DockStyle.Fill
             Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
-        Catch ex4 As System.EntryPointNotFoundException
+        Catch ex As System.EntryPointNotFoundException
             ' Not supported - use the associated icon
             Me.GetThumbnail().Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
             Me.GetThumbnail().Visible = True
             Me.GetThumbnail().Dock = DockStyle.Fill
             Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
-        Catch ex4 As Exception
+        Catch ex As Exception
             'show an error image here.
             Me.GetThumbnail().Image = MessageText.GetErrorImage()
             Me.GetThumbnail().Visible = True
@@ -55,25 +55,25 @@ Partial Public Class Frm_DupFinder
         End Try
 
     End Sub
-    Private Sub StyleGroupRows(ByVal e As DataGridView)
+    Private Sub StyleGroupRows(ByVal grid As DataGridView)
         Try
 
             'datagridview special column
             Dim SelectionStatus As String = String.Empty
             ' Both fonts are created once and shared by every row instead of being built per row.
-            Dim fntUnderLine As New System.Drawing.Font(e.Font, System.Drawing.FontStyle.Italic Or System.Drawing.FontStyle.Underline)
-            Dim fntRegular As New System.Drawing.Font(e.Font, System.Drawing.FontStyle.Regular)
+            Dim fntUnderLine As New System.Drawing.Font(grid.Font, System.Drawing.FontStyle.Italic Or System.Drawing.FontStyle.Underline)
+            Dim fntRegular As New System.Drawing.Font(grid.Font, System.Drawing.FontStyle.Regular)
 
-            For index = 0 To e.Rows.Count - 1
+            For index = 0 To grid.Rows.Count - 1
                 ' EditedFormattedValue includes a checkbox change the user has not committed yet,
                 ' so styling follows the click at once.
-                SelectionStatus = Convert.ToString(e.Rows(index).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                SelectionStatus = Convert.ToString(grid.Rows(index).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
                 If UCase(SelectionStatus) = ResourceStrings.DecodeString(-1519608036) Then
-                    e.Rows(index).DefaultCellStyle.Font = fntUnderLine
-                    e.Rows(index).DefaultCellStyle.ForeColor = Color.FromArgb(0, 0, 102)
+                    grid.Rows(index).DefaultCellStyle.Font = fntUnderLine
+                    grid.Rows(index).DefaultCellStyle.ForeColor = Color.FromArgb(0, 0, 102)
                 Else
-                    e.Rows(index).DefaultCellStyle.Font = fntRegular
-                    e.Rows(index).DefaultCellStyle.ForeColor = Color.Black
+                    grid.Rows(index).DefaultCellStyle.Font = fntRegular
+                    grid.Rows(index).DefaultCellStyle.ForeColor = Color.Black
                 End If
             Next
         Catch ex As Exception
@@ -92,8 +92,8 @@ Partial Public Class Frm_DupFinder
             If FileToOpen.Length = 0 Then Exit Sub
 
 
-            Dim TagFileKind As AppConstants.PreviewKind = Nothing
-            TagFileKind = AppHelpers.DetectFileCategory(FileToOpen)
+            Dim fileKind As AppConstants.PreviewKind = Nothing
+            fileKind = AppHelpers.DetectFileCategory(FileToOpen)
 
             Dim finfo As New IO.FileInfo(FileToOpen)
             Me.GetHoverLabel().Text = FileToOpen & ResourceStrings.DecodeString(-1519597890) & AppHelpers.FormatFileSize(finfo.Length) & ResourceStrings.DecodeString(-1519597871)
@@ -104,7 +104,7 @@ Partial Public Class Frm_DupFinder
             Me.GetDetailsBox().Visible = False
             Me.GetPreviewPanel().Visible = False
 
-            Select Case TagFileKind
+            Select Case fileKind
                 Case AppConstants.PreviewKind.Graphic
 
                     Dim fs As System.IO.FileStream
@@ -236,7 +236,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
     Private Sub BuildSelectedSummary()
-        Dim OutputList As String = String.Empty
+        Dim maskText As String = String.Empty
 
         Try
 
@@ -244,25 +244,25 @@ Partial Public Class Frm_DupFinder
                 ' Only rows whose flag column is True are listed. Each entry is followed by the
                 ' separator, so the text ends with one.
                 If dr(ResourceStrings.DecodeString(-1519597876)) = True Then
-                    OutputList = OutputList + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
+                    maskText = maskText + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
 
                 End If
 
             Next
 
-            ExcludeTextBox().Text = OutputList
+            ExcludeTextBox().Text = maskText
             ' The buffer is reset so the search list does not repeat the exclude entries.
-            OutputList = String.Empty
+            maskText = String.Empty
 
             For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows
                 If dr(ResourceStrings.DecodeString(-1519597876)) = True Then
-                    OutputList = OutputList + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
+                    maskText = maskText + dr(ResourceStrings.DecodeString(-1519597831)) + ResourceStrings.DecodeString(-1519597841)
 
                 End If
 
             Next
 
-            SearchTextBox().Text = OutputList
+            SearchTextBox().Text = maskText
 
         Catch ex As Exception
         End Try
@@ -356,84 +356,84 @@ Partial Public Class Frm_DupFinder
         Catch ex As Exception
         End Try
     End Sub
-    Private Function ParseExtensionFilters(ByVal ext1 As String, ByVal ExclList As String, ByRef chkinitialmode As String()) As Boolean
-        Dim incl_final As String
+    Private Function ParseExtensionFilters(ByVal includeMasks As String, ByVal excludeMasks As String, ByRef scanMasks As String()) As Boolean
+        Dim includedMasks As String
 
         Try
 
 
-            ext1 = UCase(ext1)   'filename ext to check
-            ExclList = UCase(ExclList)
+            includeMasks = UCase(includeMasks)   'filename ext to check
+            excludeMasks = UCase(excludeMasks)
 
             ' IsDirty is written on every call, so a previous True never carries over to a later
             ' check.
-            If ext1.Contains(ResourceStrings.DecodeString(-1519610951)) And AppHelpers.PageSize = 1 Then
+            If includeMasks.Contains(ResourceStrings.DecodeString(-1519610951)) And AppHelpers.PageSize = 1 Then
                 AppHelpers.IsDirty = True
             Else
                 AppHelpers.IsDirty = False
             End If
             ' Replace runs until the token no longer occurs at all, covering any occurrences a
             ' single pass leaves behind or creates.
-            While (ext1.Contains(ResourceStrings.DecodeString(-1519598573)))
-                ext1 = ext1.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
+            While (includeMasks.Contains(ResourceStrings.DecodeString(-1519598573)))
+                includeMasks = includeMasks.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
             End While
             ' The exclusion list is normalised the same way, so that entries compare equal to the
             ' extension entries.
-            While (ExclList.Contains(ResourceStrings.DecodeString(-1519598573)))
-                ExclList = ExclList.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
+            While (excludeMasks.Contains(ResourceStrings.DecodeString(-1519598573)))
+                excludeMasks = excludeMasks.Replace(ResourceStrings.DecodeString(-1519598573), ResourceStrings.DecodeString(-1519597841))
             End While
             ' A list shorter than 3 characters is treated as empty and replaced by the default
             ' list.
-            If (ext1).Length < 3 Then ext1 = ResourceStrings.DecodeString(-1519598684)
+            If (includeMasks).Length < 3 Then includeMasks = ResourceStrings.DecodeString(-1519598684)
 
-            If ext1.Last <> ResourceStrings.DecodeString(-1519597841) Then
-                ext1 = ext1 + ResourceStrings.DecodeString(-1519597841)
+            If includeMasks.Last <> ResourceStrings.DecodeString(-1519597841) Then
+                includeMasks = includeMasks + ResourceStrings.DecodeString(-1519597841)
             End If
 
             'split items to array
-            If ExclList.Length > 2 Then
-                If ExclList.Last <> ResourceStrings.DecodeString(-1519597841) Then
-                    ExclList = ExclList + ResourceStrings.DecodeString(-1519597841)
+            If excludeMasks.Length > 2 Then
+                If excludeMasks.Last <> ResourceStrings.DecodeString(-1519597841) Then
+                    excludeMasks = excludeMasks + ResourceStrings.DecodeString(-1519597841)
                 End If
 
-                AppHelpers.FileTypeNames = ExclList.Split(";"c)
+                AppHelpers.FileTypeNames = excludeMasks.Split(";"c)
 
             Else
                 AppHelpers.FileTypeNames = {String.Empty}
 
             End If
 
-            incl_final = String.Empty
+            includedMasks = String.Empty
 
-            Dim exclude_is_present As Boolean = False
-            chkinitialmode = ext1.Split(";"c)
+            Dim isExcluded As Boolean = False
+            scanMasks = includeMasks.Split(";"c)
 
-            If ExclList.Length > 2 Then
-                For Each s As String In chkinitialmode
+            If excludeMasks.Length > 2 Then
+                For Each s As String In scanMasks
 
                     'search excludes list
-                    exclude_is_present = False
+                    isExcluded = False
                     For Each m As String In AppHelpers.FileTypeNames
                         ' Both sides were uppercased above, so this exact match ignores case.
                         If s = m Then
-                            exclude_is_present = True
+                            isExcluded = True
                         End If
                     Next
                     'if it is not present in the exclusion list, include it
-                    If exclude_is_present = False Then
-                        incl_final = incl_final + s + ResourceStrings.DecodeString(-1519597841)
+                    If isExcluded = False Then
+                        includedMasks = includedMasks + s + ResourceStrings.DecodeString(-1519597841)
                     End If
 
                 Next
 
                 ' A result shorter than 4 characters means no usable extension is left after
                 ' exclusions. The scan is refused with a message.
-                If (incl_final.Length < 4) Then
+                If (includedMasks.Length < 4) Then
                     MsgBox(MessageText.GetNoExtensionsMessage(), MsgBoxStyle.Exclamation)
                     Return False
                 End If
 
-                chkinitialmode = incl_final.Split(";"c)
+                scanMasks = includedMasks.Split(";"c)
             End If
 
             ' True is also returned when there are no exclusions, leaving the extension list
@@ -495,21 +495,21 @@ Partial Public Class Frm_DupFinder
 
     End Sub
     Public Sub DeleteEmptyFolders(ByVal Path As String)
-        Dim file As String
-        Dim Folder As System.IO.DirectoryInfo
+        Dim subFolder As String
+        Dim folderInfo As System.IO.DirectoryInfo
 
         Try
 
             ' The setting is read again at every level of the recursion. When it is off, nothing
             ' is deleted at any depth.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609347)) = False Then Exit Sub
-            Folder = My.Computer.FileSystem.GetDirectoryInfo(Path)
+            folderInfo = My.Computer.FileSystem.GetDirectoryInfo(Path)
             Dim dirs() As String = System.IO.Directory.GetDirectories(Path)
 
-            For Each file In dirs
+            For Each subFolder In dirs
                 ' Children are handled first, so a folder emptied by deleting its subfolders is
                 ' then seen as empty and removed in the same pass.
-                DeleteEmptyFolders(file)
+                DeleteEmptyFolders(subFolder)
             Next
 
             ' The folder is listed again after the recursion, because child deletions may have
@@ -524,7 +524,7 @@ Partial Public Class Frm_DupFinder
                 Else
 
                     'delete all dirs except system
-                    If (Folder.Attributes And FileAttributes.System) <> FileAttributes.System Then
+                    If (folderInfo.Attributes And FileAttributes.System) <> FileAttributes.System Then
                         IO.Directory.Delete(Path)
                     End If
 
