@@ -471,7 +471,7 @@ Partial Public Class Frm_DupFinder
 
         Try
             For Each dc As DataColumn In AppHelpers.FileTable.Columns
-                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                groupedTable.Columns.Add(dc.ColumnName, dc.DataType)
             Next
 
             ' Row 0 is the pivot on each pass. The loop stops when at most one row is left,
@@ -560,7 +560,7 @@ Partial Public Class Frm_DupFinder
 
         Try
             For Each dc As DataColumn In AppHelpers.FileTable.Columns
-                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                groupedTable.Columns.Add(dc.ColumnName, dc.DataType)
             Next
 
             Do While AppHelpers.FileTable.Rows.Count > 1
@@ -644,7 +644,7 @@ Partial Public Class Frm_DupFinder
 
         Try
             For Each dc As DataColumn In table.Columns
-                groupedTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                groupedTable.Columns.Add(dc.ColumnName, dc.DataType)
             Next
 
             Do While table.Rows.Count > 1
@@ -709,8 +709,7 @@ Partial Public Class Frm_DupFinder
             ' Only the reference to table is passed by value, so this Clear also empties the
             ' caller's table. The grouped rows come back in the returned copy.
             table.Rows.Clear()
-            table = groupedTable.Copy
-            Return table
+            Return groupedTable.Copy
         Catch ex As Exception
             ' On error, table is returned in whatever state the loop left it.
             Return table
@@ -731,7 +730,7 @@ Partial Public Class Frm_DupFinder
         Dim filteredTable As New System.Data.DataTable
         Try 'add the same columns as orginal datatable
             For Each dc As DataColumn In table.Columns
-                filteredTable.Columns.Add(dc.ColumnName.ToString, dc.DataType)
+                filteredTable.Columns.Add(dc.ColumnName, dc.DataType)
             Next
 
             ' The groups are assumed to be numbered 1 to vv_DuplicateGroups by an earlier pass. If
@@ -777,8 +776,7 @@ Partial Public Class Frm_DupFinder
             Next
             ' This clears the caller's table as well. The filtered rows are in the returned copy.
             table.Rows.Clear()
-            table = filteredTable.Copy
-            Return table
+            Return filteredTable.Copy
         Catch ex As Exception
             Return table
         Finally

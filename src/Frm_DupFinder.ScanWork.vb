@@ -460,7 +460,7 @@ Partial Public Class Frm_DupFinder
             ' Exit For is required here. Removing a column from Columns while For Each is walking
             ' it breaks the enumeration, so only the first column whose name starts with this
             ' prefix is removed.
-            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+            If Col.ColumnName.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
         Next
         '=================================================================================================================================================
     End Sub
@@ -591,7 +591,7 @@ Partial Public Class Frm_DupFinder
 
             ' Exit For is required because the column is removed from the collection being
             ' enumerated. Only the first matching column goes.
-            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+            If Col.ColumnName.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
         Next
         '=================================================================================================================================================
     End Sub
@@ -813,7 +813,7 @@ Partial Public Class Frm_DupFinder
 
             ' Exit For is required because the column is removed from the collection being
             ' enumerated. Only the first matching column goes.
-            If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
+            If Col.ColumnName.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then AppHelpers.FileTable.Columns.Remove(Col.ColumnName) : Exit For
 
         Next
 
