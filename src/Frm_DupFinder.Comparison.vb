@@ -5,7 +5,7 @@ Imports System.Threading
 Partial Public Class Frm_DupFinder
     Inherits Form
 
-#Region "Global Vars"
+#Region "Save Settings"
 
     Public Sub SaveSettings(fileName As String) 'sub save setting
         Try
@@ -630,7 +630,7 @@ Partial Public Class Frm_DupFinder
 #Region "Get Duplicate with file name"
 
     '
-    '   GetDupByFileName
+    '   GetDuplicateFileNameOneByOne
     'Loop between files and get uplicate According to filename
     '
     Public Function GetDuplicateFileNameOneByOne(table As DataTable, matchRatio As Double, bgw As BackgroundWorker, compareColumn As String) As DataTable
@@ -718,7 +718,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Function
     '
-    '   GetDupByFileName
+    '   GetDuplicateFileNameOneByOne_SameGroup
     'Loop between files of each duplicate group and keep those with similar names
     '
     Public Function GetDuplicateFileNameOneByOne_SameGroup(table As DataTable, matchRatio As Double, bgw As BackgroundWorker, compareColumn As String) As DataTable

@@ -9,7 +9,7 @@ Imports Permissions
 Partial Public Class Frm_DupFinder
     Inherits Form
 
-#Region "Find Duplicate Folders"
+#Region "Scan Folder List"
 
     ''' <summary>
     ''' Builds the folders to scan from the include folders, plus their subfolders when the setting
