@@ -4,7 +4,7 @@ Imports Microsoft.WindowsAPICodePack.Shell.PropertySystem
 Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Drawing.Imaging
-Imports Permissions
+Imports System.Security.Permissions
 
 Partial Public Class Frm_DupFinder
     Inherits Form
