@@ -27,26 +27,26 @@ Partial Class Frm_ActionCenter
         Me.ContentPanel = New GradientBorderPanel(Me.components)
         Me.ActionProgressBar = New System.Windows.Forms.ProgressBar()
         Me.OptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.CloseButton2 = New System.Windows.Forms.Button()
+        Me.CloseButton = New System.Windows.Forms.Button()
         Me.RemoveNonDuplicatesCheck = New System.Windows.Forms.CheckBox()
         Me.DeleteEmptyFoldersCheck = New System.Windows.Forms.CheckBox()
         Me.MainTabControl = New System.Windows.Forms.TabControl()
-        Me.DeleteTabPage2 = New System.Windows.Forms.TabPage()
+        Me.DeleteTabPage = New System.Windows.Forms.TabPage()
         Me.DeleteModeGroup = New System.Windows.Forms.GroupBox()
         Me.DeleteOkButton = New System.Windows.Forms.Button()
         Me.PermanentDeleteRadio = New System.Windows.Forms.RadioButton()
         Me.RecycleBinRadio = New System.Windows.Forms.RadioButton()
         Me.RenameTabPage = New System.Windows.Forms.TabPage()
-        Me.PrefixSuffixGroup2 = New System.Windows.Forms.GroupBox()
+        Me.PrefixSuffixGroup = New System.Windows.Forms.GroupBox()
         Me.RenameFilesButton = New System.Windows.Forms.Button()
         Me.PrefixBox = New System.Windows.Forms.TextBox()
-        Me.SuffixBox2 = New System.Windows.Forms.TextBox()
+        Me.SuffixBox = New System.Windows.Forms.TextBox()
         Me.PrefixLabel = New System.Windows.Forms.Label()
-        Me.SuffixLabel2 = New System.Windows.Forms.Label()
+        Me.SuffixLabel = New System.Windows.Forms.Label()
         Me.BackupTabPage = New System.Windows.Forms.TabPage()
-        Me.BackupFolderGroup2 = New System.Windows.Forms.GroupBox()
-        Me.MoveButton2 = New System.Windows.Forms.Button()
-        Me.CopyButton2 = New System.Windows.Forms.Button()
+        Me.BackupFolderGroup = New System.Windows.Forms.GroupBox()
+        Me.MoveButton = New System.Windows.Forms.Button()
+        Me.CopyButton = New System.Windows.Forms.Button()
         Me.BackupFolderLabel = New System.Windows.Forms.Label()
         Me.BackupFolderBox = New System.Windows.Forms.TextBox()
         Me.MaintainFolderStructureCheck = New System.Windows.Forms.CheckBox()
@@ -56,12 +56,12 @@ Partial Class Frm_ActionCenter
         Me.ContentPanel.SuspendLayout()
         Me.OptionsGroup.SuspendLayout()
         Me.MainTabControl.SuspendLayout()
-        Me.DeleteTabPage2.SuspendLayout()
+        Me.DeleteTabPage.SuspendLayout()
         Me.DeleteModeGroup.SuspendLayout()
         Me.RenameTabPage.SuspendLayout()
-        Me.PrefixSuffixGroup2.SuspendLayout()
+        Me.PrefixSuffixGroup.SuspendLayout()
         Me.BackupTabPage.SuspendLayout()
-        Me.BackupFolderGroup2.SuspendLayout()
+        Me.BackupFolderGroup.SuspendLayout()
         Me.InfoPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -89,18 +89,18 @@ Partial Class Frm_ActionCenter
         'OptionsGroup
         '
         Me.OptionsGroup.BackColor = System.Drawing.Color.Transparent
-        Me.OptionsGroup.Controls.Add(Me.CloseButton2)
+        Me.OptionsGroup.Controls.Add(Me.CloseButton)
         Me.OptionsGroup.Controls.Add(Me.RemoveNonDuplicatesCheck)
         Me.OptionsGroup.Controls.Add(Me.DeleteEmptyFoldersCheck)
         resources.ApplyResources(Me.OptionsGroup, "GroupBox2")
         Me.OptionsGroup.Name = "GroupBox2"
         Me.OptionsGroup.TabStop = False
         '
-        'CloseButton2
+        'CloseButton
         '
-        resources.ApplyResources(Me.CloseButton2, "Btn_Close")
-        Me.CloseButton2.Name = "Btn_Close"
-        Me.CloseButton2.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.CloseButton, "Btn_Close")
+        Me.CloseButton.Name = "Btn_Close"
+        Me.CloseButton.UseVisualStyleBackColor = True
         '
         'RemoveNonDuplicatesCheck
         '
@@ -116,19 +116,19 @@ Partial Class Frm_ActionCenter
         '
         'MainTabControl
         '
-        Me.MainTabControl.Controls.Add(Me.DeleteTabPage2)
+        Me.MainTabControl.Controls.Add(Me.DeleteTabPage)
         Me.MainTabControl.Controls.Add(Me.RenameTabPage)
         Me.MainTabControl.Controls.Add(Me.BackupTabPage)
         resources.ApplyResources(Me.MainTabControl, "TabControl1")
         Me.MainTabControl.Name = "TabControl1"
         Me.MainTabControl.SelectedIndex = 0
         '
-        'DeleteTabPage2
+        'DeleteTabPage
         '
-        Me.DeleteTabPage2.Controls.Add(Me.DeleteModeGroup)
-        resources.ApplyResources(Me.DeleteTabPage2, "Page_Delete")
-        Me.DeleteTabPage2.Name = "Page_Delete"
-        Me.DeleteTabPage2.UseVisualStyleBackColor = True
+        Me.DeleteTabPage.Controls.Add(Me.DeleteModeGroup)
+        resources.ApplyResources(Me.DeleteTabPage, "Page_Delete")
+        Me.DeleteTabPage.Name = "Page_Delete"
+        Me.DeleteTabPage.UseVisualStyleBackColor = True
         '
         'DeleteModeGroup
         '
@@ -167,21 +167,21 @@ Partial Class Frm_ActionCenter
         '
         'RenameTabPage
         '
-        Me.RenameTabPage.Controls.Add(Me.PrefixSuffixGroup2)
+        Me.RenameTabPage.Controls.Add(Me.PrefixSuffixGroup)
         resources.ApplyResources(Me.RenameTabPage, "TabPage2")
         Me.RenameTabPage.Name = "TabPage2"
         Me.RenameTabPage.UseVisualStyleBackColor = True
         '
-        'PrefixSuffixGroup2
+        'PrefixSuffixGroup
         '
-        Me.PrefixSuffixGroup2.Controls.Add(Me.RenameFilesButton)
-        Me.PrefixSuffixGroup2.Controls.Add(Me.PrefixBox)
-        Me.PrefixSuffixGroup2.Controls.Add(Me.SuffixBox2)
-        Me.PrefixSuffixGroup2.Controls.Add(Me.PrefixLabel)
-        Me.PrefixSuffixGroup2.Controls.Add(Me.SuffixLabel2)
-        resources.ApplyResources(Me.PrefixSuffixGroup2, "GroupBox3")
-        Me.PrefixSuffixGroup2.Name = "GroupBox3"
-        Me.PrefixSuffixGroup2.TabStop = False
+        Me.PrefixSuffixGroup.Controls.Add(Me.RenameFilesButton)
+        Me.PrefixSuffixGroup.Controls.Add(Me.PrefixBox)
+        Me.PrefixSuffixGroup.Controls.Add(Me.SuffixBox)
+        Me.PrefixSuffixGroup.Controls.Add(Me.PrefixLabel)
+        Me.PrefixSuffixGroup.Controls.Add(Me.SuffixLabel)
+        resources.ApplyResources(Me.PrefixSuffixGroup, "GroupBox3")
+        Me.PrefixSuffixGroup.Name = "GroupBox3"
+        Me.PrefixSuffixGroup.TabStop = False
         '
         'RenameFilesButton
         '
@@ -194,51 +194,51 @@ Partial Class Frm_ActionCenter
         resources.ApplyResources(Me.PrefixBox, "Txt_Prefix")
         Me.PrefixBox.Name = "Txt_Prefix"
         '
-        'SuffixBox2
+        'SuffixBox
         '
-        resources.ApplyResources(Me.SuffixBox2, "Txt_Suffix")
-        Me.SuffixBox2.Name = "Txt_Suffix"
+        resources.ApplyResources(Me.SuffixBox, "Txt_Suffix")
+        Me.SuffixBox.Name = "Txt_Suffix"
         '
         'PrefixLabel
         '
         resources.ApplyResources(Me.PrefixLabel, "Label4")
         Me.PrefixLabel.Name = "Label4"
         '
-        'SuffixLabel2
+        'SuffixLabel
         '
-        resources.ApplyResources(Me.SuffixLabel2, "Label5")
-        Me.SuffixLabel2.Name = "Label5"
+        resources.ApplyResources(Me.SuffixLabel, "Label5")
+        Me.SuffixLabel.Name = "Label5"
         '
         'BackupTabPage
         '
-        Me.BackupTabPage.Controls.Add(Me.BackupFolderGroup2)
+        Me.BackupTabPage.Controls.Add(Me.BackupFolderGroup)
         resources.ApplyResources(Me.BackupTabPage, "TabPage1")
         Me.BackupTabPage.Name = "TabPage1"
         Me.BackupTabPage.UseVisualStyleBackColor = True
         '
-        'BackupFolderGroup2
+        'BackupFolderGroup
         '
-        Me.BackupFolderGroup2.Controls.Add(Me.MoveButton2)
-        Me.BackupFolderGroup2.Controls.Add(Me.CopyButton2)
-        Me.BackupFolderGroup2.Controls.Add(Me.BackupFolderLabel)
-        Me.BackupFolderGroup2.Controls.Add(Me.BackupFolderBox)
-        Me.BackupFolderGroup2.Controls.Add(Me.MaintainFolderStructureCheck)
-        Me.BackupFolderGroup2.Controls.Add(Me.BrowseButton)
-        resources.ApplyResources(Me.BackupFolderGroup2, "GroupBox4")
-        Me.BackupFolderGroup2.Name = "GroupBox4"
-        Me.BackupFolderGroup2.TabStop = False
+        Me.BackupFolderGroup.Controls.Add(Me.MoveButton)
+        Me.BackupFolderGroup.Controls.Add(Me.CopyButton)
+        Me.BackupFolderGroup.Controls.Add(Me.BackupFolderLabel)
+        Me.BackupFolderGroup.Controls.Add(Me.BackupFolderBox)
+        Me.BackupFolderGroup.Controls.Add(Me.MaintainFolderStructureCheck)
+        Me.BackupFolderGroup.Controls.Add(Me.BrowseButton)
+        resources.ApplyResources(Me.BackupFolderGroup, "GroupBox4")
+        Me.BackupFolderGroup.Name = "GroupBox4"
+        Me.BackupFolderGroup.TabStop = False
         '
-        'MoveButton2
+        'MoveButton
         '
-        resources.ApplyResources(Me.MoveButton2, "Btn_Move")
-        Me.MoveButton2.Name = "Btn_Move"
-        Me.MoveButton2.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.MoveButton, "Btn_Move")
+        Me.MoveButton.Name = "Btn_Move"
+        Me.MoveButton.UseVisualStyleBackColor = True
         '
-        'CopyButton2
+        'CopyButton
         '
-        resources.ApplyResources(Me.CopyButton2, "Btn_Copy")
-        Me.CopyButton2.Name = "Btn_Copy"
-        Me.CopyButton2.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.CopyButton, "Btn_Copy")
+        Me.CopyButton.Name = "Btn_Copy"
+        Me.CopyButton.UseVisualStyleBackColor = True
         '
         'BackupFolderLabel
         '
@@ -289,42 +289,42 @@ Partial Class Frm_ActionCenter
         Me.OptionsGroup.ResumeLayout(False)
         Me.OptionsGroup.PerformLayout()
         Me.MainTabControl.ResumeLayout(False)
-        Me.DeleteTabPage2.ResumeLayout(False)
+        Me.DeleteTabPage.ResumeLayout(False)
         Me.DeleteModeGroup.ResumeLayout(False)
         Me.DeleteModeGroup.PerformLayout()
         Me.RenameTabPage.ResumeLayout(False)
-        Me.PrefixSuffixGroup2.ResumeLayout(False)
-        Me.PrefixSuffixGroup2.PerformLayout()
+        Me.PrefixSuffixGroup.ResumeLayout(False)
+        Me.PrefixSuffixGroup.PerformLayout()
         Me.BackupTabPage.ResumeLayout(False)
-        Me.BackupFolderGroup2.ResumeLayout(False)
-        Me.BackupFolderGroup2.PerformLayout()
+        Me.BackupFolderGroup.ResumeLayout(False)
+        Me.BackupFolderGroup.PerformLayout()
         Me.InfoPanel.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents BackupFolderGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents BackupFolderGroup As System.Windows.Forms.GroupBox
     Friend WithEvents BackupFolderLabel As System.Windows.Forms.Label
     Friend WithEvents BackupFolderBox As System.Windows.Forms.TextBox
     Friend WithEvents MaintainFolderStructureCheck As System.Windows.Forms.CheckBox
     Friend WithEvents BrowseButton As System.Windows.Forms.Button
-    Friend WithEvents PrefixSuffixGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PrefixSuffixGroup As System.Windows.Forms.GroupBox
     Friend WithEvents PrefixBox As System.Windows.Forms.TextBox
-    Friend WithEvents SuffixBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents SuffixBox As System.Windows.Forms.TextBox
     Friend WithEvents PrefixLabel As System.Windows.Forms.Label
-    Friend WithEvents SuffixLabel2 As System.Windows.Forms.Label
+    Friend WithEvents SuffixLabel As System.Windows.Forms.Label
     Friend WithEvents DeleteModeGroup As System.Windows.Forms.GroupBox
     Friend WithEvents RenameFilesButton As System.Windows.Forms.Button
     Friend WithEvents DeleteOkButton As System.Windows.Forms.Button
     Friend WithEvents PermanentDeleteRadio As System.Windows.Forms.RadioButton
     Friend WithEvents RecycleBinRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents MoveButton2 As System.Windows.Forms.Button
-    Friend WithEvents CopyButton2 As System.Windows.Forms.Button
+    Friend WithEvents MoveButton As System.Windows.Forms.Button
+    Friend WithEvents CopyButton As System.Windows.Forms.Button
     Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
     Friend WithEvents RemoveNonDuplicatesCheck As System.Windows.Forms.CheckBox
     Friend WithEvents DeleteEmptyFoldersCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents CloseButton2 As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
     Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
-    Friend WithEvents DeleteTabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents DeleteTabPage As System.Windows.Forms.TabPage
     Friend WithEvents RenameTabPage As System.Windows.Forms.TabPage
     Friend WithEvents BackupTabPage As System.Windows.Forms.TabPage
     Friend WithEvents InfoPanel As System.Windows.Forms.Panel

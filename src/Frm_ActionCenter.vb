@@ -921,7 +921,7 @@ Public Class Frm_ActionCenter
 
     End Sub
 
-    Private Sub Btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton2.Click
+    Private Sub Btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         Me.Close()
         ' Dispose follows Close because a form shown with ShowDialog is only hidden by Close.
         Me.Dispose()
@@ -962,18 +962,18 @@ Public Class Frm_ActionCenter
             AppConstants._configFolderName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenamePrefix)
             PrefixBox.Text = AppConstants._configFolderName
             AppConstants._dailyLogPrefix = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenameSuffix)
-            SuffixBox2.Text = AppConstants._dailyLogPrefix
+            SuffixBox.Text = AppConstants._dailyLogPrefix
             AppConstants._configFileName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_BackupDestinationFolder)
             BackupFolderBox.Text = AppConstants._configFileName
         Catch ex As Exception : End Try
     End Sub
 
-    Private Sub Btn_Move_Click(sender As Object, e As EventArgs) Handles MoveButton2.Click
+    Private Sub Btn_Move_Click(sender As Object, e As EventArgs) Handles MoveButton.Click
         ' Uses the text box path as typed, not the saved setting.
         FileMove_Remaining(BackupFolderBox.Text)
     End Sub
 
-    Private Sub Btn_Copy_Click(sender As Object, e As EventArgs) Handles CopyButton2.Click
+    Private Sub Btn_Copy_Click(sender As Object, e As EventArgs) Handles CopyButton.Click
         FileCopy_Remaining(BackupFolderBox.Text)
     End Sub
 
