@@ -244,7 +244,7 @@ Public Class Frm_ActionCenter
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then
                 AddNewExpressionCol(Col_NotUniqueValues)
-                AppHelpers.FileTable = GetOnlyDuplicatRecords_CompareCol(AppHelpers.FileTable)
+                AppHelpers.FileTable = GetOnlyDuplicateRecords_CompareCol(AppHelpers.FileTable)
             End If
 
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
@@ -585,9 +585,9 @@ Public Class Frm_ActionCenter
         End Try
 
     End Sub
-    Private Sub FileChecker(ByVal CallID As Integer)
-        ' CallID 2 deletes permanently, 1 sends to the recycle bin, and 3 does nothing.
-        If CallID = 3 Then Exit Sub
+    Private Sub DeleteMarkedFiles(ByVal DeleteMode As Integer)
+        ' DeleteMode 2 deletes permanently, 1 sends to the recycle bin, and 3 does nothing.
+        If DeleteMode = 3 Then Exit Sub
 
         Dim sbError As New System.Text.StringBuilder
         Dim disComplete As Integer = 10
@@ -601,7 +601,7 @@ Public Class Frm_ActionCenter
         Dim DeleteFolders_IfNotPreseved As Boolean = False
         Dim TotalFiles_Count As Integer = 0
 
-        If CallID = 2 Then
+        If DeleteMode = 2 Then
             strMsg = MessageText.MsgBox_DeletePermanently
 
             sbError.Append(MessageText.Streaming_PeplesText_DeletePermanently & Space_Heder_Log)
@@ -651,7 +651,7 @@ Public Class Frm_ActionCenter
                     PcviousFile = CurrentFolder
 
                     Try
-                        If CallID = 2 Then
+                        If DeleteMode = 2 Then
                             ' With OnlyErrorDialogs the shell shows its own error dialogs. A
                             ' failure or a cancel there raises an exception, which is handled
                             ' below as a failed delete.
@@ -724,7 +724,7 @@ Public Class Frm_ActionCenter
     ''' Returns a new table holding only the rows whose expression-column value occurs more than
     ''' once, each with a group number and its group size.
     ''' </summary>
-    Public Function GetOnlyDuplicatRecords_CompareCol(ByVal dt As DataTable) As DataTable
+    Public Function GetOnlyDuplicateRecords_CompareCol(ByVal dt As DataTable) As DataTable
         Dim ResultTable As DataTable
         Dim FilterExpr As String
         Dim DistinctTable As DataTable
@@ -835,7 +835,7 @@ Public Class Frm_ActionCenter
         Dim FileObject As IO.FileInfo
         Dim SelectedCount As Integer = 0
         Try
-            ' Prefix and suffix come from the values loaded in loadSettnigs, not from the text
+            ' Prefix and suffix come from the values loaded in LoadSettings, not from the text
             ' boxes. Only both being empty stops the rename.
             If Len(AppConstants._configFolderName & AppConstants._dailyLogPrefix) < 1 Then
                 MsgBox(MessageText.MsgBox_EnterPrefixOrSuffix, MsgBoxStyle.Information)
@@ -929,10 +929,10 @@ Public Class Frm_ActionCenter
 
     Private Sub Btn_OK_Delete_Click(sender As Object, e As EventArgs) Handles DeleteOkButton.Click
         If PermanentDeleteRadio.Checked = True Then
-            ' 2 deletes permanently and 1 uses the recycle bin; see FileChecker.
-            FileChecker(2)
+            ' 2 deletes permanently and 1 uses the recycle bin; see DeleteMarkedFiles.
+            DeleteMarkedFiles(2)
         Else
-            FileChecker(1)
+            DeleteMarkedFiles(1)
         End If
     End Sub
 
@@ -941,12 +941,12 @@ Public Class Frm_ActionCenter
     End Sub
 
     Private Sub Frm_AC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        loadSettnigs()
+        LoadSettings()
         FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.GetSizeLabel().Text & MsgFileCounter_And &
             My.Forms.Frm_DupFinder.GridTypeLabel.Text & ResourceStrings.DecodeString(-1519608132)
     End Sub
 
-    Private Sub loadSettnigs()
+    Private Sub LoadSettings()
         ' A failure reading any setting stops the rest. Later controls keep their designer
         ' defaults, such as the recycle bin option.
         Try
