@@ -54,8 +54,8 @@ Public Class Frm_ActionCenter
         Dim RowIndex As Integer = 0
         CellValue = String.Empty
         AppHelpers.ArchiveTable.Rows.Clear()
-        For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
-            CellValue = CStr(AppHelpers.FileTable.Rows(FileIdex)(ResourceStrings.DecodeString(-1519609449)))
+        For FileIndex = 0 To AppHelpers.FileTable.Rows.Count - 1
+            CellValue = CStr(AppHelpers.FileTable.Rows(FileIndex)(ResourceStrings.DecodeString(-1519609449)))
             ' The first row is added without a lookup because the table is empty.
             If AppHelpers.ArchiveTable.Rows.Count < 1 Then
                 AppHelpers.ArchiveTable.Rows.Add(False, CellValue, 1)
@@ -78,8 +78,8 @@ Public Class Frm_ActionCenter
         Dim RowIndex As Integer = 0
         Dim CellValue As String = String.Empty
         AppHelpers.HistoryTable.Rows.Clear()
-        For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
-            CellValue = CStr(AppHelpers.FileTable.Rows(FileIdex)(ResourceStrings.DecodeString(-1519609389)))
+        For FileIndex = 0 To AppHelpers.FileTable.Rows.Count - 1
+            CellValue = CStr(AppHelpers.FileTable.Rows(FileIndex)(ResourceStrings.DecodeString(-1519609389)))
             If AppHelpers.HistoryTable.Rows.Count < 1 Then
                 AppHelpers.HistoryTable.Rows.Add(False, CellValue, 1)
             Else
@@ -177,16 +177,16 @@ Public Class Frm_ActionCenter
             Else : FilesCount = 10
             End If
 
-            For FileIdex = 0 To AppHelpers.FileTable.Rows.Count - 1
+            For FileIndex = 0 To AppHelpers.FileTable.Rows.Count - 1
                 ' A moved row is removed and the index steps back, so the loop ends early by the
                 ' count of rows moved.
-                If FileIdex > AppHelpers.FileTable.Rows.Count - 1 Then Exit For
+                If FileIndex > AppHelpers.FileTable.Rows.Count - 1 Then Exit For
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
 
-                If AppHelpers.FileTable.Rows(FileIdex)(Col_SelecetedToDelete) = False Then Continue For
+                If AppHelpers.FileTable.Rows(FileIndex)(Col_SelecetedToDelete) = False Then Continue For
 
-                ExistFile = AppHelpers.FileTable.Rows(FileIdex)(Col_Full_Path).ToString
+                ExistFile = AppHelpers.FileTable.Rows(FileIndex)(Col_Full_Path).ToString
                 FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
 
                 CurrentFolder = FileObject.DirectoryName
@@ -200,7 +200,7 @@ Public Class Frm_ActionCenter
 
                 ' Marks the first file seen from each new source folder, except on the last row,
                 ' for an empty-folder pass after its move.
-                If PcviousFile <> CurrentFolder And FileIdex <> AppHelpers.FileTable.Rows.Count - 1 Then
+                If PcviousFile <> CurrentFolder And FileIndex <> AppHelpers.FileTable.Rows.Count - 1 Then
                     DeleteFolderOnProgress = True
                 End If
                 PcviousFile = CurrentFolder
@@ -219,15 +219,15 @@ Public Class Frm_ActionCenter
 
                     If Not IO.Directory.Exists(DestinationPath) Then IO.Directory.CreateDirectory(DestinationPath)
                 End If
-                NewBackupFileNamePath = DestinationPath & "\" & AppHelpers.FileTable.Rows(FileIdex)(Col_FileName).ToString
+                NewBackupFileNamePath = DestinationPath & "\" & AppHelpers.FileTable.Rows(FileIndex)(Col_FileName).ToString
 
                 Try
                     IO.File.Move(ExistFile, NewBackupFileNamePath)
                     DisCount += 1
                     sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
-                    AppHelpers.FileTable.Rows.RemoveAt(FileIdex)
+                    AppHelpers.FileTable.Rows.RemoveAt(FileIndex)
                     ' The next row has moved up into this index.
-                    FileIdex -= 1
+                    FileIndex -= 1
                     FilesCount -= 1
                     If FilesCount <= 0 Then Exit For
                 Catch ex As Exception
@@ -317,20 +317,20 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
                 ' A moved row leaves the grid and the index steps back, so the loop ends early by
                 ' the count of rows moved.
-                If FileIdex > My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then Exit For
+                If FileIndex > My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then Exit For
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
                 ' Percent of rows passed, e.g. row 50 of 200 gives 25. The last index keeps it
                 ' below 100.
-                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
                 ' EditedFormattedValue reflects a checkbox still in edit mode. Upper-casing makes
                 ' the comparison independent of case.
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     CurrentFolder = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -341,7 +341,7 @@ Public Class Frm_ActionCenter
                         Continue For
                     End If
 
-                    If PcviousFile <> CurrentFolder And FileIdex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                    If PcviousFile <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
                         DeleteFolderOnProgress = True
                     End If
                     PcviousFile = CurrentFolder
@@ -356,7 +356,7 @@ Public Class Frm_ActionCenter
                             IO.Directory.CreateDirectory(DestinationPath)
                         End If
                     End If
-                    NewBackupFileNamePath = DestinationPath & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value
+                    NewBackupFileNamePath = DestinationPath & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
 
                     Try
                         IO.File.Move(ExistFile, NewBackupFileNamePath)
@@ -364,8 +364,8 @@ Public Class Frm_ActionCenter
                         sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
                         ' The grid row's own FileTable row is removed, whatever order the grid
                         ' shows; the next grid row moves up into this index.
-                        AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).DataBoundItem, DataRowView).Row)
-                        FileIdex -= 1
+                        AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DataBoundItem, DataRowView).Row)
+                        FileIndex -= 1
                         FilesCount -= 1
                         If FilesCount <= 0 Then Exit For
                     Catch ex As Exception
@@ -436,12 +436,12 @@ Public Class Frm_ActionCenter
                 End Try
             End If
 
-            For FileIdex = 0 To (AppHelpers.FileTable.Rows.Count - 1)
+            For FileIndex = 0 To (AppHelpers.FileTable.Rows.Count - 1)
 
                 strDestinationFolder = DestinationFolder
-                If AppHelpers.FileTable.Rows(FileIdex)(Col_SelecetedToDelete) = False Then Continue For
+                If AppHelpers.FileTable.Rows(FileIndex)(Col_SelecetedToDelete) = False Then Continue For
 
-                strSourceFileName = AppHelpers.FileTable.Rows(FileIdex)(Col_Full_Path).ToString
+                strSourceFileName = AppHelpers.FileTable.Rows(FileIndex)(Col_Full_Path).ToString
                 ' CopiedCount counts selected files. ActionSuccessCount counts the copies that
                 ' succeeded.
                 CopiedCount += 1
@@ -455,7 +455,7 @@ Public Class Frm_ActionCenter
                     End If
 
                 End If
-                strTempDestinationFolder = strDestinationFolder & "\" & AppHelpers.FileTable.Rows(FileIdex)(Col_FileName).ToString
+                strTempDestinationFolder = strDestinationFolder & "\" & AppHelpers.FileTable.Rows(FileIndex)(Col_FileName).ToString
 
                 Try
                     ' Copies without overwrite. An existing file of that name throws, and the file
@@ -529,13 +529,13 @@ Public Class Frm_ActionCenter
 
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
 
                 strDestinationFolder = DestinationFolder
-                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    strSourceFileName = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
+                    strSourceFileName = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
                     CopiedCount += 1
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                         FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
@@ -548,7 +548,7 @@ Public Class Frm_ActionCenter
                         End If
                     End If
 
-                    strTempDestinationFolder = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value
+                    strTempDestinationFolder = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
                     Try
                         IO.File.Copy(strSourceFileName, strTempDestinationFolder)
                         ActionSuccessCount += 1
@@ -625,14 +625,14 @@ Public Class Frm_ActionCenter
             ActionProgressBar.Visible = True
 
             ' Runs bottom-up so removing a grid row does not shift rows still to be visited.
-            For FileIdex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
+            For FileIndex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
                 ' Counts up as the index falls. With 200 rows, index 199 gives 0.5, shown as 0,
                 ' and index 0 gives 100.
-                ActionProgressBar.Value = 100 - (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                ActionProgressBar.Value = 100 - (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ExistFullePath = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
+                    ExistFullePath = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
                     FilObje = My.Computer.FileSystem.GetFileInfo(ExistFullePath)
                     ' Counted before the system-file check, so skipped system files are included
                     ' in the logged total.
@@ -645,7 +645,7 @@ Public Class Frm_ActionCenter
                     End If
 
                     CurrentFolder = FilObje.DirectoryName
-                    If PcviousFile <> CurrentFolder And FileIdex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                    If PcviousFile <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
                         DeleteFolders_IfNotPreseved = True
                     End If
                     PcviousFile = CurrentFolder
@@ -666,7 +666,7 @@ Public Class Frm_ActionCenter
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
                         ' listed.
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(FileIdex)
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(FileIndex)
                         disComplete -= 1
                         If disComplete <= 0 Then Exit For
                     Catch ex As Exception
@@ -843,16 +843,16 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIdex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
-                ActionProgressBar.Value = (FileIdex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
 
                 ' A row whose check cell holds DBNull is skipped before its formatted value is
                 ' read.
-                If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
                     SelectedCount += 1
-                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value
-                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value
+                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
+                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     PathFile = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -868,7 +868,7 @@ Public Class Frm_ActionCenter
                     ' the same folder.
                     RenamedFile = AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_SuffixCol).Value
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SuffixCol).Value
                     Try
                         My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
 
@@ -881,21 +881,21 @@ Public Class Frm_ActionCenter
                     End Try
 
                     ' The full path is rebuilt from the folder read before renaming.
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
 
                     'Adjust the new name
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value =
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value =
                         AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName_With_Prefix_Suffix).Value &
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
 
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value =
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value =
                         AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).Cells(Col_FileName).Value &
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
 
                     ' Tints the row so renamed rows stand out.
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIdex).DefaultCellStyle.BackColor = Color.MistyRose
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DefaultCellStyle.BackColor = Color.MistyRose
                 End If
             Next
             My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
