@@ -139,11 +139,11 @@ Public Class Frm_ActionCenter
         Dim ExistFile As String
         Dim FileObject As IO.FileInfo
         Dim FilesCount As Integer = 0
-        Dim ActionSuccessCount As Integer = 0
+        Dim SelectedCount As Integer = 0
         Dim ActionFailedCount As Integer = 0
         Dim DisCount As Integer = 0
         Dim sbWriteLog As New System.Text.StringBuilder
-        Dim PcviousFile As String = String.Empty
+        Dim PreviousFolder As String = String.Empty
         Dim CurrentFolder As String = String.Empty
         Dim DeleteFolderOnProgress As Boolean = False
         Try
@@ -200,13 +200,13 @@ Public Class Frm_ActionCenter
 
                 ' Marks the first file seen from each new source folder, except on the last row,
                 ' for an empty-folder pass after its move.
-                If PcviousFile <> CurrentFolder And FileIndex <> AppHelpers.FileTable.Rows.Count - 1 Then
+                If PreviousFolder <> CurrentFolder And FileIndex <> AppHelpers.FileTable.Rows.Count - 1 Then
                     DeleteFolderOnProgress = True
                 End If
-                PcviousFile = CurrentFolder
+                PreviousFolder = CurrentFolder
                 ' Counts files attempted, before the move. DisCount counts only the moves that
                 ' succeeded.
-                ActionSuccessCount += 1
+                SelectedCount += 1
 
                 If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                     CurrentFolder = FileObject.DirectoryName
@@ -236,9 +236,9 @@ Public Class Frm_ActionCenter
                     ActionFailedCount += 1
                 End Try
 
-                ' PcviousFile already holds this file's own source folder, so the pass runs on the
+                ' PreviousFolder already holds this file's own source folder, so the pass runs on the
                 ' folder just moved out of.
-                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
+                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PreviousFolder)
 
             Next
             'Remove non-duplicated
@@ -270,7 +270,7 @@ Public Class Frm_ActionCenter
             MsgBox(Err.Description)
 
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
 
@@ -284,11 +284,11 @@ Public Class Frm_ActionCenter
         Dim ExistFile As String
         Dim FileObject As IO.FileInfo
         Dim FilesCount As Integer = 0
-        Dim ActionSuccessCount As Integer = 0
+        Dim SelectedCount As Integer = 0
         Dim ActionFailedCount As Integer = 0
         Dim DisCount As Integer = 0
         Dim sbWriteLog As New System.Text.StringBuilder
-        Dim PcviousFile As String = String.Empty
+        Dim PreviousFolder As String = String.Empty
         Dim CurrentFolder As String = String.Empty
         Dim DeleteFolderOnProgress As Boolean = False
         Try
@@ -341,11 +341,11 @@ Public Class Frm_ActionCenter
                         Continue For
                     End If
 
-                    If PcviousFile <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
                         DeleteFolderOnProgress = True
                     End If
-                    PcviousFile = CurrentFolder
-                    ActionSuccessCount += 1
+                    PreviousFolder = CurrentFolder
+                    SelectedCount += 1
 
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                         CurrentFolder = FileObject.DirectoryName
@@ -375,7 +375,7 @@ Public Class Frm_ActionCenter
                     End Try
                 End If
 
-                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
+                If DeleteFolderOnProgress AndAlso DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PreviousFolder)
             Next
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
@@ -401,7 +401,7 @@ Public Class Frm_ActionCenter
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, ActionSuccessCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
             AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
@@ -412,14 +412,14 @@ Public Class Frm_ActionCenter
 
         Dim strDestinationFolder As String
         Dim strSourceFileName As String
-        Dim strTempDestinationFolder As String
+        Dim strDestinationFile As String
         Dim FileObject As IO.FileInfo
-        Dim CopiedCount As Integer = 0
+        Dim SelectedCount As Integer = 0
         Dim ActionSuccessCount As Integer = 0
         Dim ActionFailedCount As Integer = 0
 
         Dim sbWriteLog As New System.Text.StringBuilder
-        Dim PcviousFile As String = String.Empty
+        Dim strSourceFolder As String = String.Empty
         Try
             strDestinationFolder = DestinationFolder
 
@@ -442,30 +442,30 @@ Public Class Frm_ActionCenter
                 If AppHelpers.FileTable.Rows(FileIndex)(Col_SelecetedToDelete) = False Then Continue For
 
                 strSourceFileName = AppHelpers.FileTable.Rows(FileIndex)(Col_Full_Path).ToString
-                ' CopiedCount counts selected files. ActionSuccessCount counts the copies that
+                ' SelectedCount counts selected files. ActionSuccessCount counts the copies that
                 ' succeeded.
-                CopiedCount += 1
+                SelectedCount += 1
                 If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                     FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
-                    PcviousFile = FileObject.DirectoryName
-                    PcviousFile = Mid(PcviousFile, 4, Len(PcviousFile) - 3)
-                    strDestinationFolder &= "\" & PcviousFile
+                    strSourceFolder = FileObject.DirectoryName
+                    strSourceFolder = Mid(strSourceFolder, 4, Len(strSourceFolder) - 3)
+                    strDestinationFolder &= "\" & strSourceFolder
                     If Not IO.Directory.Exists(strDestinationFolder) Then
                         IO.Directory.CreateDirectory(strDestinationFolder)
                     End If
 
                 End If
-                strTempDestinationFolder = strDestinationFolder & "\" & AppHelpers.FileTable.Rows(FileIndex)(Col_FileName).ToString
+                strDestinationFile = strDestinationFolder & "\" & AppHelpers.FileTable.Rows(FileIndex)(Col_FileName).ToString
 
                 Try
                     ' Copies without overwrite. An existing file of that name throws, and the file
                     ' is logged and counted as failed. Copies have no licence cap.
-                    IO.File.Copy(strSourceFileName, strTempDestinationFolder)
+                    IO.File.Copy(strSourceFileName, strDestinationFile)
                     ActionSuccessCount += 1
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
 
                 Catch ex As Exception
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
                     sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
                     ActionFailedCount += 1
 
@@ -488,7 +488,7 @@ Public Class Frm_ActionCenter
         Catch ex As Exception
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, CopiedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
             AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
@@ -499,14 +499,14 @@ Public Class Frm_ActionCenter
 
         Dim strDestinationFolder As String
         Dim strSourceFileName As String
-        Dim strTempDestinationFolder As String
+        Dim strDestinationFile As String
         Dim FileObject As IO.FileInfo
-        Dim CopiedCount As Integer = 0
+        Dim SelectedCount As Integer = 0
         Dim ActionSuccessCount As Integer = 0
         Dim ActionFailedCount As Integer = 0
 
         Dim sbWriteLog As New System.Text.StringBuilder
-        Dim PcviousFile As String = String.Empty
+        Dim strSourceFolder As String = String.Empty
         Try
             strDestinationFolder = DestinationFolder
 
@@ -536,26 +536,26 @@ Public Class Frm_ActionCenter
                 If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
                     strSourceFileName = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
-                    CopiedCount += 1
+                    SelectedCount += 1
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                         FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
-                        PcviousFile = FileObject.DirectoryName
-                        PcviousFile = Mid(PcviousFile, 4, Len(PcviousFile) - 3)
-                        strDestinationFolder &= "\" & PcviousFile
+                        strSourceFolder = FileObject.DirectoryName
+                        strSourceFolder = Mid(strSourceFolder, 4, Len(strSourceFolder) - 3)
+                        strDestinationFolder &= "\" & strSourceFolder
                         If Not IO.Directory.Exists(strDestinationFolder) Then
                             IO.Directory.CreateDirectory(strDestinationFolder)
 
                         End If
                     End If
 
-                    strTempDestinationFolder = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
+                    strDestinationFile = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
                     Try
-                        IO.File.Copy(strSourceFileName, strTempDestinationFolder)
+                        IO.File.Copy(strSourceFileName, strDestinationFile)
                         ActionSuccessCount += 1
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
 
                     Catch ex As Exception
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strTempDestinationFolder, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
                         sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
                         ActionFailedCount += 1
                     End Try
@@ -578,7 +578,7 @@ Public Class Frm_ActionCenter
         Catch ex As Exception
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, CopiedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
             AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
@@ -589,26 +589,26 @@ Public Class Frm_ActionCenter
         ' DeleteMode 2 deletes permanently, 1 sends to the recycle bin, and 3 does nothing.
         If DeleteMode = 3 Then Exit Sub
 
-        Dim sbError As New System.Text.StringBuilder
+        Dim sbWriteLog As New System.Text.StringBuilder
         Dim disComplete As Integer = 10
         Dim strMsg As String = String.Empty
-        Dim ExistFullePath As String
-        Dim FilObje As IO.FileInfo
-        Dim PcviousFile As String = String.Empty
+        Dim ExistFile As String
+        Dim FileObject As IO.FileInfo
+        Dim PreviousFolder As String = String.Empty
         Dim CurrentFolder As String = String.Empty
         Dim deletFiles_Count As Integer = 0
-        Dim ForExecption_Count As Integer = 0
-        Dim DeleteFolders_IfNotPreseved As Boolean = False
+        Dim ActionFailedCount As Integer = 0
+        Dim DeleteFolderOnProgress As Boolean = False
         Dim TotalFiles_Count As Integer = 0
 
         If DeleteMode = 2 Then
             strMsg = MessageText.MsgBox_DeletePermanently
 
-            sbError.Append(MessageText.Streaming_PeplesText_DeletePermanently & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Streaming_PeplesText_DeletePermanently & Space_Heder_Log)
         Else
             strMsg = MessageText.MsgBox_MoveToRecycleBin
 
-            sbError.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & Space_Heder_Log)
         End If
         ' This exit comes before the Try, so a No answer writes no log.
         If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MessageText.MsgBoxTitle_Invalid) = MsgBoxResult.No Then Exit Sub
@@ -632,36 +632,36 @@ Public Class Frm_ActionCenter
 
                 If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ExistFullePath = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
-                    FilObje = My.Computer.FileSystem.GetFileInfo(ExistFullePath)
+                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
+                    FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     ' Counted before the system-file check, so skipped system files are included
                     ' in the logged total.
                     TotalFiles_Count += 1
 
                     ' Skip system files when the setting asks for it
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_SkipDeletingSysystemFiles) = True AndAlso
-                        (FilObje.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
+                        (FileObject.Attributes And IO.FileAttributes.System) = IO.FileAttributes.System Then
                         Continue For
                     End If
 
-                    CurrentFolder = FilObje.DirectoryName
-                    If PcviousFile <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
-                        DeleteFolders_IfNotPreseved = True
+                    CurrentFolder = FileObject.DirectoryName
+                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                        DeleteFolderOnProgress = True
                     End If
-                    PcviousFile = CurrentFolder
+                    PreviousFolder = CurrentFolder
 
                     Try
                         If DeleteMode = 2 Then
                             ' With OnlyErrorDialogs the shell shows its own error dialogs. A
                             ' failure or a cancel there raises an exception, which is handled
                             ' below as a failed delete.
-                            My.Computer.FileSystem.DeleteFile(ExistFullePath, FileIO.UIOption.OnlyErrorDialogs, _
+                            My.Computer.FileSystem.DeleteFile(ExistFile, FileIO.UIOption.OnlyErrorDialogs, _
                                                               Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                         Else
-                            My.Computer.FileSystem.DeleteFile(ExistFullePath, FileIO.UIOption.OnlyErrorDialogs, _
+                            My.Computer.FileSystem.DeleteFile(ExistFile, FileIO.UIOption.OnlyErrorDialogs, _
                                                               Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
                         End If
-                        sbError.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFullePath, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFile, Space_Heder_Log))
 
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
@@ -670,13 +670,13 @@ Public Class Frm_ActionCenter
                         disComplete -= 1
                         If disComplete <= 0 Then Exit For
                     Catch ex As Exception
-                        ForExecption_Count += 1
-                        sbError.Append(String.Format(MessageText.MsgErr_DeletFile, ExistFullePath, Space_Heder_Log))
-                        sbError.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        ActionFailedCount += 1
+                        sbWriteLog.Append(String.Format(MessageText.MsgErr_DeletFile, ExistFile, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
 
                     End Try
                     'Delete Empty Subfolders
-                    If DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PcviousFile)
+                    If DeleteEmptyFoldersCheck.Checked Then DeleteEmptyFolders(PreviousFolder)
                 End If
 
             Next
@@ -710,11 +710,11 @@ Public Class Frm_ActionCenter
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         Finally
 
-            sbError.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, TotalFiles_Count, Space_Heder_Log))
-            sbError.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, Space_Heder_Log))
-            sbError.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ForExecption_Count, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, TotalFiles_Count, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ActionFailedCount, Space_Heder_Log))
 
-            AppHelpers.AppendLog(MessageText.Common_Del_LogFilePath, sbError)
+            AppHelpers.AppendLog(MessageText.Common_Del_LogFilePath, sbWriteLog)
 
         End Try
 
