@@ -1,11 +1,11 @@
 Public Class Frm_WhatsNew
 
-    Private Sub _ClickClose(sender As Object, e As EventArgs) Handles Btn_Close.Click
+    Private Sub Btn_Close_Click(sender As Object, e As EventArgs) Handles Btn_Close.Click
         Close()
         Dispose()
     End Sub
 
-    Private Sub _LoadNewVersionInfo(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Frm_WhatsNew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The resource text is a format string whose first placeholder receives the latest
         ' version.
         Me.Lbl_NewVersion.Text = String.Format(MessageText.Lbl_NewVersion, AppHelpers.LatestVersion)
@@ -15,7 +15,7 @@ Public Class Frm_WhatsNew
     ''' <summary>
     ''' A failure to start the target is reported in a message box and leaves this form open.
     ''' </summary>
-    Private Sub _DownloadNewVersion(sender As Object, e As EventArgs) Handles Btn_DownloadNew.Click
+    Private Sub Btn_DownloadNew_Click(sender As Object, e As EventArgs) Handles Btn_DownloadNew.Click
         Try
             Dim ps As New Process
             ps.StartInfo.FileName = AppConstants._reportFileName
@@ -27,7 +27,7 @@ Public Class Frm_WhatsNew
         End Try
     End Sub
 
-    Private Sub _DisposeMe(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
+    Private Sub Frm_WhatsNew_Disposed(sender As Object, e As System.EventArgs) Handles MyBase.Disposed
 
     End Sub
 End Class
