@@ -27,11 +27,11 @@ Partial Class Frm_RenameFiles
         Me.Txt_Suffix = New System.Windows.Forms.TextBox()
         Me.Btn_CancelRename = New System.Windows.Forms.Button()
         Me.Btn_OK_Rename = New System.Windows.Forms.Button()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.PrefixLabel = New System.Windows.Forms.Label()
+        Me.SuffixLabel = New System.Windows.Forms.Label()
         Me.Txt_ConfirmMessage = New System.Windows.Forms.TextBox()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.QuestionPicture = New System.Windows.Forms.PictureBox()
+        CType(Me.QuestionPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Txt_Prefix
@@ -56,15 +56,15 @@ Partial Class Frm_RenameFiles
         Me.Btn_OK_Rename.Name = "Btn_OK_Rename"
         Me.Btn_OK_Rename.UseVisualStyleBackColor = True
         '
-        'Label1
+        'PrefixLabel
         '
-        resources.ApplyResources(Me.Label1, "Label1")
-        Me.Label1.Name = "Label1"
+        resources.ApplyResources(Me.PrefixLabel, "Label1")
+        Me.PrefixLabel.Name = "Label1"
         '
-        'Label2
+        'SuffixLabel
         '
-        resources.ApplyResources(Me.Label2, "Label2")
-        Me.Label2.Name = "Label2"
+        resources.ApplyResources(Me.SuffixLabel, "Label2")
+        Me.SuffixLabel.Name = "Label2"
         '
         'Txt_ConfirmMessage
         '
@@ -75,28 +75,28 @@ Partial Class Frm_RenameFiles
         Me.Txt_ConfirmMessage.Name = "Txt_ConfirmMessage"
         Me.Txt_ConfirmMessage.ReadOnly = True
         '
-        'PictureBox1
+        'QuestionPicture
         '
-        resources.ApplyResources(Me.PictureBox1, "PictureBox1")
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.TabStop = False
+        resources.ApplyResources(Me.QuestionPicture, "PictureBox1")
+        Me.QuestionPicture.Name = "PictureBox1"
+        Me.QuestionPicture.TabStop = False
         '
         'Frm_RenameFiles
         '
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ControlBox = False
-        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.QuestionPicture)
         Me.Controls.Add(Me.Txt_ConfirmMessage)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.SuffixLabel)
+        Me.Controls.Add(Me.PrefixLabel)
         Me.Controls.Add(Me.Btn_CancelRename)
         Me.Controls.Add(Me.Btn_OK_Rename)
         Me.Controls.Add(Me.Txt_Suffix)
         Me.Controls.Add(Me.Txt_Prefix)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "Frm_RenameFiles"
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.QuestionPicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -105,8 +105,8 @@ Partial Class Frm_RenameFiles
     Friend WithEvents Txt_Suffix As System.Windows.Forms.TextBox
     Friend WithEvents Btn_CancelRename As System.Windows.Forms.Button
     Friend WithEvents Btn_OK_Rename As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PrefixLabel As System.Windows.Forms.Label
+    Friend WithEvents SuffixLabel As System.Windows.Forms.Label
     Friend WithEvents Txt_ConfirmMessage As System.Windows.Forms.TextBox
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents QuestionPicture As System.Windows.Forms.PictureBox
 End Class

@@ -3,7 +3,7 @@ Public Class Frm_RenameFiles
     Public Event Ev_RenameSelectedFiles()
 
     Private Sub Frm_RenameFiles_Load(sender As Object, e As EventArgs) Handles Me.Load
-        PictureBox1.Image = SystemIcons.Question.ToBitmap
+        QuestionPicture.Image = SystemIcons.Question.ToBitmap
         ' Pre-fill with the previously stored values.
         Txt_Prefix.Text = cGlobals.Prefix
         Txt_Suffix.Text = cGlobals.Suffix
@@ -17,8 +17,8 @@ Public Class Frm_RenameFiles
         ' Backspace also arrives as a KeyPress character (code 8); let it through so the user can
         ' still delete.
         If Asc(e.KeyChar) = Keys.Back Then Exit Sub
-        For Each C In cGlobals.InvalidIOChars
-            If e.KeyChar = C Then ' e.Handled = True or set e.KeyChar = vbNullChar.
+        For Each InvalidChar In cGlobals.InvalidIOChars
+            If e.KeyChar = InvalidChar Then ' e.Handled = True or set e.KeyChar = vbNullChar.
                 e.Handled = True
                 Exit For
             End If
@@ -27,8 +27,8 @@ Public Class Frm_RenameFiles
 
     Private Sub Txt_Suffix_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Suffix.KeyPress
         If Asc(e.KeyChar) = Keys.Back Then Exit Sub
-        For Each C In cGlobals.InvalidIOChars
-            If e.KeyChar = C Then ' e.Handled = True or set e.KeyChar = vbNullChar.
+        For Each InvalidChar In cGlobals.InvalidIOChars
+            If e.KeyChar = InvalidChar Then ' e.Handled = True or set e.KeyChar = vbNullChar.
                 e.Handled = True
                 Exit For
             End If
