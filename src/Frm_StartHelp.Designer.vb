@@ -42,9 +42,9 @@ Partial Class Frm_StartHelp
         Me.SearchPanel = New System.Windows.Forms.Panel()
         Me.MoreInfoLink1 = New System.Windows.Forms.LinkLabel()
         Me.MoreInfoLink = New System.Windows.Forms.LinkLabel()
-        Me.Help1Label = New System.Windows.Forms.Label()
+        Me.SearchDuplicatesLabel = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.LblStep41 = New System.Windows.Forms.Label()
+        Me.SettingsTipLabel = New System.Windows.Forms.Label()
         Me.PictureBox7 = New System.Windows.Forms.PictureBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
@@ -197,9 +197,9 @@ Partial Class Frm_StartHelp
         '
         Me.SearchPanel.Controls.Add(Me.MoreInfoLink1)
         Me.SearchPanel.Controls.Add(Me.MoreInfoLink)
-        Me.SearchPanel.Controls.Add(Me.Help1Label)
+        Me.SearchPanel.Controls.Add(Me.SearchDuplicatesLabel)
         Me.SearchPanel.Controls.Add(Me.Label16)
-        Me.SearchPanel.Controls.Add(Me.LblStep41)
+        Me.SearchPanel.Controls.Add(Me.SettingsTipLabel)
         Me.SearchPanel.Controls.Add(Me.PictureBox7)
         Me.SearchPanel.Controls.Add(Me.Label8)
         Me.SearchPanel.Controls.Add(Me.PictureBox3)
@@ -227,12 +227,12 @@ Partial Class Frm_StartHelp
         Me.MoreInfoLink.Name = "Lnk_MoreInfo"
         Me.MoreInfoLink.TabStop = True
         '
-        'Help1Label
+        'SearchDuplicatesLabel
         '
-        resources.ApplyResources(Me.Help1Label, "lbl_help1")
-        Me.Help1Label.ForeColor = System.Drawing.Color.Crimson
-        Me.Help1Label.Name = "lbl_help1"
-        Me.Help1Label.UseCompatibleTextRendering = True
+        resources.ApplyResources(Me.SearchDuplicatesLabel, "lbl_help1")
+        Me.SearchDuplicatesLabel.ForeColor = System.Drawing.Color.Crimson
+        Me.SearchDuplicatesLabel.Name = "lbl_help1"
+        Me.SearchDuplicatesLabel.UseCompatibleTextRendering = True
         '
         'Label16
         '
@@ -240,11 +240,11 @@ Partial Class Frm_StartHelp
         Me.Label16.Name = "Label16"
         Me.Label16.UseCompatibleTextRendering = True
         '
-        'LblStep41
+        'SettingsTipLabel
         '
-        resources.ApplyResources(Me.LblStep41, "lbl_step41")
-        Me.LblStep41.ForeColor = System.Drawing.Color.DarkBlue
-        Me.LblStep41.Name = "lbl_step41"
+        resources.ApplyResources(Me.SettingsTipLabel, "lbl_step41")
+        Me.SettingsTipLabel.ForeColor = System.Drawing.Color.DarkBlue
+        Me.SettingsTipLabel.Name = "lbl_step41"
         '
         'PictureBox7
         '
@@ -358,7 +358,7 @@ Partial Class Frm_StartHelp
     Friend WithEvents CloseButton As System.Windows.Forms.Button
     Friend WithEvents SearchPanel As System.Windows.Forms.Panel
     Friend WithEvents MoreInfoLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents Help1Label As System.Windows.Forms.Label
+    Friend WithEvents SearchDuplicatesLabel As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -369,7 +369,7 @@ Partial Class Frm_StartHelp
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents MoreInfoLink1 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents LblStep41 As System.Windows.Forms.Label
+    Friend WithEvents SettingsTipLabel As System.Windows.Forms.Label
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox

@@ -54,7 +54,7 @@ Public Class Frm_StartHelp
 
     End Sub
 
-    Private Sub Lnk_MoreInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreInfoLink1.Click
+    Private Sub Lnk_MoreInfo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreInfoLink1.Click
 
 
         Dim help As New Process
@@ -75,7 +75,7 @@ Public Class Frm_StartHelp
 
     End Sub
 
-    Private Sub lbl_scanProgressTime4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
+    Private Sub Label21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
 
     End Sub
 
