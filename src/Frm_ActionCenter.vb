@@ -744,7 +744,7 @@ Public Class Frm_ActionCenter
             FirstGroup = 1
             NewTable = New DataTable
             For Each Col In dt.Columns
-                NewTable.Columns.Add(Col.ColumnName.ToString, Col.DataType)
+                NewTable.Columns.Add(Col.ColumnName, Col.DataType)
             Next
             FilterExpr = String.Empty
             GroupNumber = 0
@@ -812,7 +812,7 @@ Public Class Frm_ActionCenter
             ' adding it again, so repeated calls do not collide on the name. Exit For is needed
             ' because the collection cannot change while For Each walks it.
             For Each Col As DataColumn In AppHelpers.FileTable.Columns
-                If Col.ColumnName.ToString.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
+                If Col.ColumnName.StartsWith(ResourceStrings.DecodeString(-1519608063)) Then
                     AppHelpers.FileTable.Columns.Remove(Col.ColumnName)
                     Exit For
                 End If
