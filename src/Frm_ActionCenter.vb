@@ -940,7 +940,7 @@ Public Class Frm_ActionCenter
         RenameSelectedFiles()
     End Sub
 
-    Private Sub Frm_AC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_ActionCenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadSettings()
         FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.GetSizeLabel().Text & MsgFileCounter_And &
             My.Forms.Frm_DupFinder.GridTypeLabel.Text & ResourceStrings.DecodeString(-1519608132)
