@@ -278,7 +278,7 @@ Public Class Frm_ActionCenter
         End Try
 
     End Sub
-    Private Sub FileMove_Remaining(ByVal DestinationFolder As String)
+    Private Sub MoveMarkedFilesInGrid(ByVal DestinationFolder As String)
         Dim DestinationPath As String
         Dim NewBackupFileNamePath As String
         Dim ExistFile As String
@@ -408,7 +408,7 @@ Public Class Frm_ActionCenter
         End Try
 
     End Sub
-    Private Sub FileCopy_Skip(ByVal DestinationFolder As String)
+    Private Sub CopyMarkedFilesInTable(ByVal DestinationFolder As String)
 
         Dim strDestinationFolder As String
         Dim strSourceFileName As String
@@ -495,7 +495,7 @@ Public Class Frm_ActionCenter
         End Try
 
     End Sub
-    Private Sub FileCopy_Remaining(ByVal DestinationFolder As String)
+    Private Sub CopyMarkedFilesInGrid(ByVal DestinationFolder As String)
 
         Dim strDestinationFolder As String
         Dim strSourceFileName As String
@@ -970,11 +970,11 @@ Public Class Frm_ActionCenter
 
     Private Sub Btn_Move_Click(sender As Object, e As EventArgs) Handles MoveButton.Click
         ' Uses the text box path as typed, not the saved setting.
-        FileMove_Remaining(BackupFolderBox.Text)
+        MoveMarkedFilesInGrid(BackupFolderBox.Text)
     End Sub
 
     Private Sub Btn_Copy_Click(sender As Object, e As EventArgs) Handles CopyButton.Click
-        FileCopy_Remaining(BackupFolderBox.Text)
+        CopyMarkedFilesInGrid(BackupFolderBox.Text)
     End Sub
 
     Private Sub Btn_Browes_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
