@@ -1,10 +1,10 @@
-#Region "Roundede Panel"
+#Region "Gradient border panel"
 Partial Public NotInheritable Class GradientBorderPanel
     Inherits Panel
 
     Private _BorderWidth As Integer
-    Private _Radius As Integer
-    Private _PanelTopMargin As Integer
+    Private _ShadowOffset As Integer
+    Private _CornerRadius As Integer
 
     Private _Image As Image
     Private _ImageLocation As Point
@@ -57,12 +57,12 @@ Partial Public NotInheritable Class GradientBorderPanel
     ''' How far the shadow is shifted right and down.
     ''' </summary>
     Public Sub SetShadowOffset(ByVal value As Integer)
-        _Radius = value
+        _ShadowOffset = value
         Me.Invalidate()
     End Sub
 
     Public Sub SetCornerRadius(ByVal value As Integer)
-        _PanelTopMargin = value
+        _CornerRadius = value
         Me.Invalidate()
     End Sub
 
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class GradientBorderPanel
 
     Public Property StyleSubHeader As Integer
         Get
-            Return _Radius
+            Return _ShadowOffset
         End Get
         Set(ByVal value As Integer)
             SetShadowOffset(value)
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class GradientBorderPanel
 
     Public Property OuterMargin As Integer
         Get
-            Return _Radius
+            Return _ShadowOffset
         End Get
         Set(ByVal value As Integer)
             SetShadowOffset(value)
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class GradientBorderPanel
     ''' <summary>
     ''' A rectangle with its corners rounded by the given radius; 0 or less gives square corners.
     ''' </summary>
-    Public Function DrawRoundedRectangle(ByVal rect As Rectangle, ByVal radius As Integer) As Drawing2D.GraphicsPath
+    Public Function RoundedRectanglePath(ByVal rect As Rectangle, ByVal radius As Integer) As Drawing2D.GraphicsPath
         Dim path As New Drawing2D.GraphicsPath
         If radius <= 0 Then
             path.AddRectangle(rect)
@@ -188,21 +188,21 @@ Partial Public NotInheritable Class GradientBorderPanel
     Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
         MyBase.OnPaintBackground(e)
         ' Clamping to Width - 2 and Height - 2 keeps both rectangle sizes below at least 1 pixel.
-        ' Example: Width 100, Radius 10 gives a border rectangle 89 wide.
-        Dim cornerDiamater As Integer = Math.Min(Math.Min(Me._Radius, Me.Width - 2), Me.Height - 2)
-        Dim currentLocation As Integer = Math.Min(Math.Min(Me._PanelTopMargin, Me.Width - 2), Me.Height - 2)
+        ' Example: Width 100, shadow offset 10 gives a border rectangle 89 wide.
+        Dim shadowOffset As Integer = Math.Min(Math.Min(Me._ShadowOffset, Me.Width - 2), Me.Height - 2)
+        Dim cornerRadius As Integer = Math.Min(Math.Min(Me._CornerRadius, Me.Width - 2), Me.Height - 2)
         If Me.Width > 1 AndAlso Me.Height > 1 Then
             e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            Dim RectangleBorder As New Rectangle(0, 0, Me.Width - cornerDiamater - 1, Me.Height - cornerDiamater - 1)
-            ' Same size as the border rectangle but shifted right and down by the corner value, so
+            Dim RectangleBorder As New Rectangle(0, 0, Me.Width - shadowOffset - 1, Me.Height - shadowOffset - 1)
+            ' Same size as the border rectangle but shifted right and down by the shadow offset, so
             ' this path shows from under the panel as its shadow.
-            Dim RectangleFill As New Rectangle(cornerDiamater, cornerDiamater, Me.Width - cornerDiamater - 1, Me.Height - cornerDiamater - 1)
-            Dim fillPath As Drawing2D.GraphicsPath = Me.DrawRoundedRectangle(RectangleFill, currentLocation)
-            Dim borderPath As Drawing2D.GraphicsPath = Me.DrawRoundedRectangle(RectangleBorder, currentLocation)
+            Dim RectangleFill As New Rectangle(shadowOffset, shadowOffset, Me.Width - shadowOffset - 1, Me.Height - shadowOffset - 1)
+            Dim fillPath As Drawing2D.GraphicsPath = Me.RoundedRectanglePath(RectangleFill, cornerRadius)
+            Dim borderPath As Drawing2D.GraphicsPath = Me.RoundedRectanglePath(RectangleBorder, cornerRadius)
 
             ' The shadow is filled before the gradient body, so the body covers all but the offset
             ' edge.
-            If currentLocation > 0 Then
+            If cornerRadius > 0 Then
                 Using pthGrBrush As New Drawing2D.PathGradientBrush(fillPath)
                     pthGrBrush.WrapMode = Drawing2D.WrapMode.Clamp
                     Dim ShadowInterpolation As New Drawing2D.ColorBlend(3)
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class GradientBorderPanel
 End Class
 #End Region
 
-#Region "3D-ListView"
+#Region "Double-buffered list view"
 Public NotInheritable Class DoubleBufferedListView
     Inherits ListView
 
@@ -251,7 +251,7 @@ Public NotInheritable Class DoubleBufferedListView
 End Class
 #End Region
 
-#Region "3D-TabControl"
+#Region "Double-buffered tab control"
 Public NotInheritable Class DoubleBufferedTabControl
     Inherits TabControl
 
