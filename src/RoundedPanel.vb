@@ -14,10 +14,10 @@ Public NotInheritable Class RoundedPanel
     Private _borderColor As Color = Color.White
     Private BorderPen As New Pen(_borderColor, BorderSize)
     Private _radius As Integer = 50
-    Private _tlrad As Integer = 3
-    Private _trrad As Integer = 3
-    Private _brrad As Integer = 3
-    Private _blrad As Integer = 3
+    Private _topLeftRadius As Integer = 3
+    Private _topRightRadius As Integer = 3
+    Private _bottomRightRadius As Integer = 3
+    Private _bottomLeftRadius As Integer = 3
 
 
     Public Function BorderColor() As Color
@@ -55,38 +55,38 @@ Public NotInheritable Class RoundedPanel
     End Sub
 
     Public Function TopLeftRadius() As Integer
-        Return _tlrad
+        Return _topLeftRadius
     End Function
 
     Public Sub TopLeftRadius(ByVal value As Integer)
-        _tlrad = value
+        _topLeftRadius = value
         Me.Invalidate()
     End Sub
 
     Public Function TopRightRadius() As Integer
-        Return _trrad
+        Return _topRightRadius
     End Function
 
     Public Sub TopRightRadius(ByVal value As Integer)
-        _trrad = value
+        _topRightRadius = value
         Me.Invalidate()
     End Sub
 
     Public Function BottomLeftRadius() As Integer
-        Return _blrad
+        Return _bottomLeftRadius
     End Function
 
     Public Sub BottomLeftRadius(ByVal value As Integer)
-        _blrad = value
+        _bottomLeftRadius = value
         Me.Invalidate()
     End Sub
 
     Public Function BottomRightRadius() As Integer
-        Return _brrad
+        Return _bottomRightRadius
     End Function
 
     Public Sub BottomRightRadius(ByVal value As Integer)
-        _brrad = value
+        _bottomRightRadius = value
         Me.Invalidate()
     End Sub
 
@@ -94,26 +94,22 @@ Public NotInheritable Class RoundedPanel
     Private Function TopLeftRect(ByVal size As Integer) As Rectangle
         ' The size is the arc's bounding square, so the curve's radius is half of it, e.g. a
         ' corner radius of 3 gives a 3x3 square and a 1.5 pixel curve.
-        Dim ZeroBased As New Rectangle(0, 0, size, size)
-        Return ZeroBased
+        Return New Rectangle(0, 0, size, size)
     End Function
 
     'Top right
     Private Function TopRightRect(ByVal size As Integer) As Rectangle
-        Dim ZeroBased As New Rectangle(Me.Width - size, 0, size, size)
-        Return ZeroBased
+        Return New Rectangle(Me.Width - size, 0, size, size)
     End Function
 
     'Bottom Right
     Private Function BottomRightRect(ByVal size As Integer) As Rectangle
-        Dim ZeroBased As New Rectangle(Me.Width - size, Me.Height - size, size, size)
-        Return ZeroBased
+        Return New Rectangle(Me.Width - size, Me.Height - size, size, size)
     End Function
 
     'Bottom left
     Private Function BottomLeftRect(ByVal size As Integer) As Rectangle
-        Dim ZeroBased As New Rectangle(0, Me.Height - size, size, size)
-        Return ZeroBased
+        Return New Rectangle(0, Me.Height - size, size, size)
     End Function
 
     ''' <summary>
@@ -125,28 +121,28 @@ Public NotInheritable Class RoundedPanel
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
 
 
-        Dim sh As New GraphicsPath
-        sh.StartFigure()
+        Dim shape As New GraphicsPath
+        shape.StartFigure()
 
-        sh.StartFigure()
+        shape.StartFigure()
         ' Arcs and lines are added clockwise from the top left, so each segment starts where the
         ' last ended and the figure closes.
-        sh.AddArc(TopLeftRect(TopLeftRadius()), 180, 90)
-        sh.AddLine(TopLeftRadius(), 0, Me.Width - TopLeftRadius(), 0)
-        sh.AddArc(TopRightRect(TopRightRadius()), 270, 90)
-        sh.AddLine(Me.Width, TopRightRadius(), Me.Width, Me.Height - TopRightRadius())
-        sh.AddArc(BottomRightRect(BottomRightRadius()), 0, 90)
-        sh.AddLine(Me.Width - BottomRightRadius(), Me.Height, BottomRightRadius(), Me.Height)
-        sh.AddArc(BottomLeftRect(BottomLeftRadius()), 90, 90)
-        sh.AddLine(0, Me.Height - BottomLeftRadius(), 0, BottomLeftRadius())
-        sh.CloseFigure()
+        shape.AddArc(TopLeftRect(TopLeftRadius()), 180, 90)
+        shape.AddLine(TopLeftRadius(), 0, Me.Width - TopLeftRadius(), 0)
+        shape.AddArc(TopRightRect(TopRightRadius()), 270, 90)
+        shape.AddLine(Me.Width, TopRightRadius(), Me.Width, Me.Height - TopRightRadius())
+        shape.AddArc(BottomRightRect(BottomRightRadius()), 0, 90)
+        shape.AddLine(Me.Width - BottomRightRadius(), Me.Height, BottomRightRadius(), Me.Height)
+        shape.AddArc(BottomLeftRect(BottomLeftRadius()), 90, 90)
+        shape.AddLine(0, Me.Height - BottomLeftRadius(), 0, BottomLeftRadius())
+        shape.CloseFigure()
 
         ' Painting and mouse input are clipped to the inside of the path. The previous region and
         ' the path are released.
         Dim oldRegion As Region = Me.Region
-        Me.Region = New Region(sh)
+        Me.Region = New Region(shape)
         If oldRegion IsNot Nothing Then oldRegion.Dispose()
-        sh.Dispose()
+        shape.Dispose()
 
     End Sub
 
