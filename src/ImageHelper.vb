@@ -193,20 +193,20 @@ Public NotInheritable Class ImageHelper
 
                 ' Open the image to get the info
                 Using fStream As Stream = File.Open(CStr(AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519609677))), FileMode.Open, FileAccess.Read), _
-                    imgStream As Image = Image.FromStream(fStream, False, False)
+                    sourceImage As Image = Image.FromStream(fStream, False, False)
 
                     ' Get the gcd
-                    Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
+                    Dim gcd As Integer = AppHelpers.Gcd(sourceImage.Width, sourceImage.Height)
 
                     ' Get the resolution
-                    Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
+                    Dim aspectRatio As String = String.Format("{0}:{1}", sourceImage.Width / gcd, sourceImage.Height / gcd)
 
                     ' Update the resolution in the table.
-                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = sourceImage.HorizontalResolution
                     ' The ratio divides both sides by the Gcd result, e.g. 1920x1080 with 120 gives
                     ' "16:9".
-                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
-                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = aspectRatio
+                    AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", sourceImage.Size.Width, sourceImage.Size.Height)
                 End Using
 
             Catch excp As Exception
@@ -230,25 +230,25 @@ Public NotInheritable Class ImageHelper
         Try
             ' Open the file and image; Using closes both even when reading fails.
             Using imageStream As Stream = System.IO.File.Open(fileName, FileMode.Open, FileAccess.Read), _
-                imgStream As Image = Image.FromStream(imageStream, False, False)
+                sourceImage As Image = Image.FromStream(imageStream, False, False)
 
                 ' Get the gcd
-                Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
+                Dim gcd As Integer = AppHelpers.Gcd(sourceImage.Width, sourceImage.Height)
 
                 ' Get the resolution
-                Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
+                Dim aspectRatio As String = String.Format("{0}:{1}", sourceImage.Width / gcd, sourceImage.Height / gcd)
 
                 ' Update the resolution in the table.
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
-                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519607831)) = sourceImage.HorizontalResolution
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519608296)) = aspectRatio
+                AppHelpers.FileTable.Rows(row)(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", sourceImage.Size.Width, sourceImage.Size.Height)
 
                 ' Open a byte array
                 Dim pixelArray(size * size - 1) As Byte
 
                 ' Resize the image; the thumbnail and its greyscale copy are released after the loop.
-                Using thumbnail As Image = imgStream.GetThumbnailImage(size, size, New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero), _
-                    imgNew As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
+                Using thumbnail As Image = sourceImage.GetThumbnailImage(size, size, New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero), _
+                    grayThumbnail As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
 
                     ' Reset index value
                     Dim index As Integer = 0
@@ -261,10 +261,9 @@ Public NotInheritable Class ImageHelper
                         For y As Integer = 0 To size - 1
 
                             ' Add each pixel to an array
-                            Dim val As Integer = imgNew.GetPixel(y, x).R
                             ' After the gray matrix R, G and B are equal, so R alone carries the
                             ' brightness.
-                            pixelArray(index) = CByte(val)
+                            pixelArray(index) = grayThumbnail.GetPixel(y, x).R
 
                             ' Increment index
                             index = index + 1
@@ -274,7 +273,7 @@ Public NotInheritable Class ImageHelper
 
                 ' Dispose of the streams
                 imageStream.Dispose()
-                imgStream.Dispose()
+                sourceImage.Dispose()
 
                 ' Return the array
                 Return pixelArray
@@ -303,26 +302,26 @@ Public NotInheritable Class ImageHelper
             ' Open the file and image
             Using imageStream As System.IO.Stream = System.IO.File.Open( _
             fileName, FileMode.Open, FileAccess.Read), _
-                imgStream As Image = Image.FromStream(imageStream, False, False)
+                sourceImage As Image = Image.FromStream(imageStream, False, False)
 
                 ' Get the gcd
-                Dim gcd As Integer = AppHelpers.Gcd(imgStream.Width, imgStream.Height)
+                Dim gcd As Integer = AppHelpers.Gcd(sourceImage.Width, sourceImage.Height)
 
                 ' Get the resolution
-                Dim resolutionWidth As String = String.Format("{0}:{1}", imgStream.Width / gcd, imgStream.Height / gcd)
+                Dim aspectRatio As String = String.Format("{0}:{1}", sourceImage.Width / gcd, sourceImage.Height / gcd)
 
                 ' Update the resolution in the table.
-                row(ResourceStrings.DecodeString(-1519607831)) = imgStream.HorizontalResolution
-                row(ResourceStrings.DecodeString(-1519608296)) = resolutionWidth
-                row(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", imgStream.Size.Width, imgStream.Size.Height)
+                row(ResourceStrings.DecodeString(-1519607831)) = sourceImage.HorizontalResolution
+                row(ResourceStrings.DecodeString(-1519608296)) = aspectRatio
+                row(ResourceStrings.DecodeString(-1519594283)) = String.Format("{0}x{1}", sourceImage.Size.Width, sourceImage.Size.Height)
 
                 ' Open a byte array
                 Dim pixelArray(size * size - 1) As Byte
 
                 ' Resize the image; the thumbnail and its greyscale copy are released after the loop.
-                Using thumbnail As Image = imgStream.GetThumbnailImage(size, size, _
+                Using thumbnail As Image = sourceImage.GetThumbnailImage(size, size, _
                 New Image.GetThumbnailImageAbort(AddressOf NeverAbort), IntPtr.Zero), _
-                    imgNew As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
+                    grayThumbnail As Bitmap = CType(ToGrayscale(thumbnail), Bitmap)
 
                     ' Reset index value
                     Dim index As Integer = 0
@@ -332,8 +331,7 @@ Public NotInheritable Class ImageHelper
                         For y As Integer = 0 To size - 1
 
                             ' Add each pixel to an array
-                            Dim val As Integer = imgNew.GetPixel(y, x).R
-                            pixelArray(index) = CByte(val)
+                            pixelArray(index) = grayThumbnail.GetPixel(y, x).R
 
                             ' Increment index
                             index = index + 1
@@ -343,7 +341,7 @@ Public NotInheritable Class ImageHelper
 
                 ' Dispose of the streams
                 imageStream.Dispose()
-                imgStream.Dispose()
+                sourceImage.Dispose()
 
                 ' Return the array
                 Return pixelArray
@@ -400,21 +398,21 @@ Public NotInheritable Class ImageHelper
     ''' </summary>
     ''' <param name="img">The image to resize.</param>
     ''' <param name="newWidth">Width of the new.</param>
-    ''' <param name="maxHeight">Height of the max.</param>
+    ''' <param name="newHeight">Height of the new image.</param>
     ''' <returns>The resized bitmap.</returns>
     Public Shared Function Resize(ByVal img As Image, _
-    ByVal newWidth As Integer, ByVal maxHeight As Integer) As Image
+    ByVal newWidth As Integer, ByVal newHeight As Integer) As Image
 
-        ' The output is exactly newWidth x maxHeight and the source is stretched to fill it, so
+        ' The output is exactly newWidth x newHeight and the source is stretched to fill it, so
         ' the aspect ratio is kept only if the caller passes matching sizes. The caller owns the
         ' returned image.
-        Dim imgNew As Image = New Bitmap(newWidth, maxHeight)
+        Dim imgNew As Image = New Bitmap(newWidth, newHeight)
 
         Using g As Graphics = Graphics.FromImage(imgNew)
             g.SmoothingMode = SmoothingMode.HighQuality
             g.InterpolationMode = InterpolationMode.HighQualityBicubic
             g.PixelOffsetMode = PixelOffsetMode.HighQuality
-            g.DrawImage(img, 0, 0, newWidth, maxHeight)
+            g.DrawImage(img, 0, 0, newWidth, newHeight)
         End Using
         Return imgNew
     End Function
