@@ -26,11 +26,11 @@ Module AppHelpers
 
     Public SessionEnd As DateTime
 
-    Public RetryCount As Integer
+    Public SettingsColumnCount As Integer
 
     'info
 
-    Public Title As String = ResourceStrings.DecodeString(-1519602965)
+    Public RecycleBinFolderName As String = ResourceStrings.DecodeString(-1519602965)
 
     Public PrimaryLabel As String = ResourceStrings.DecodeString(-1519608568)
 
@@ -134,7 +134,7 @@ Module AppHelpers
 
     Public EmptyDataSet As New DataSet
 
-    Public Sub AppendLog(ByVal me_tit As String, ByVal me_tx As StringBuilder)
+    Public Sub AppendLog(ByVal title As String, ByVal text As StringBuilder)
 
         Try
 
@@ -143,27 +143,27 @@ Module AppHelpers
                 Exit Sub
             End If
 
-            Dim lo_path As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
+            Dim logPath As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
 
-            If System.IO.File.Exists(lo_path) = False Then
+            If System.IO.File.Exists(logPath) = False Then
                 Try
-                    System.IO.File.Create(lo_path).Close()
+                    System.IO.File.Create(logPath).Close()
                 Catch ex As Exception
 
                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
 
-                    lo_path = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
-                    System.IO.File.Create(lo_path).Close()
+                    logPath = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
+                    System.IO.File.Create(logPath).Close()
                 End Try
 
             End If
 
-            me_tx.Insert(0, Now() + ResourceStrings.DecodeString(-1519584273) + me_tit + ResourceStrings.DecodeString(-1519608998))
+            text.Insert(0, Now() + ResourceStrings.DecodeString(-1519584273) + title + ResourceStrings.DecodeString(-1519608998))
 
-            me_tx.Append(ResourceStrings.DecodeString(-1519584715))
+            text.Append(ResourceStrings.DecodeString(-1519584715))
 
 
-            System.IO.File.AppendAllText(lo_path, me_tx.ToString())
+            System.IO.File.AppendAllText(logPath, text.ToString())
 
         Catch ex As Exception
 
@@ -172,7 +172,7 @@ Module AppHelpers
 
     End Sub
 
-    Public Sub AppendLog(ByVal me_tit As String, ByVal me_tx As String)
+    Public Sub AppendLog(ByVal title As String, ByVal text As String)
 
         Try
 
@@ -181,30 +181,30 @@ Module AppHelpers
                 Exit Sub
             End If
 
-            Dim lo_path As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
+            Dim logPath As String = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727))
 
-            If System.IO.File.Exists(lo_path) = False Then
+            If System.IO.File.Exists(logPath) = False Then
                 Try
-                    System.IO.File.Create(lo_path).Close()
+                    System.IO.File.Create(logPath).Close()
                 Catch ex As Exception
 
                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602727)) = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
 
                     System.IO.File.Create(AppDataFolder + ResourceStrings.DecodeString(-1519584266)).Close()
-                    lo_path = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
+                    logPath = AppDataFolder + ResourceStrings.DecodeString(-1519584266)
                 End Try
 
             End If
 
-            me_tx = ResourceStrings.DecodeString(-1519584685) + me_tx
+            text = ResourceStrings.DecodeString(-1519584685) + text
 
-            me_tx = Now() + ResourceStrings.DecodeString(-1519608998) + me_tx
+            text = Now() + ResourceStrings.DecodeString(-1519608998) + text
 
-            me_tx = me_tit + ResourceStrings.DecodeString(-1519608998) + me_tx
+            text = title + ResourceStrings.DecodeString(-1519608998) + text
 
-            me_tx = String.Format(ResourceStrings.DecodeString(-1519584641), me_tx, ResourceStrings.DecodeString(-1519608998))
+            text = String.Format(ResourceStrings.DecodeString(-1519584641), text, ResourceStrings.DecodeString(-1519608998))
 
-            System.IO.File.AppendAllText(lo_path, me_tx.ToString())
+            System.IO.File.AppendAllText(logPath, text.ToString())
 
         Catch ex As Exception
 
@@ -214,33 +214,33 @@ Module AppHelpers
     End Sub
 
     'resize image
-    Public Function ResizeImage(ByVal imgToResize As Bitmap, ByVal fw As Integer, ByVal fh As Integer) As Bitmap
+    Public Function ResizeImage(ByVal imgToResize As Bitmap, ByVal width As Integer, ByVal height As Integer) As Bitmap
 
         Try
 
-            Dim crops As New Bitmap(fw, fh, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
+            Dim resized As New Bitmap(width, height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
 
-            Dim sc_ima As Double = CDbl(imgToResize.Width) / CDbl(imgToResize.Height)
+            Dim sourceRatio As Double = CDbl(imgToResize.Width) / CDbl(imgToResize.Height)
 
-            Dim sc_crops As Double = CDbl(crops.Width) / CDbl(crops.Height)
+            Dim targetRatio As Double = CDbl(resized.Width) / CDbl(resized.Height)
 
-            Dim tar_x As Integer = 0
-            Dim tar_y As Integer = 0
-            Dim tar_w As Integer = crops.Width
-            Dim tar_h As Integer = crops.Height
+            Dim drawX As Integer = 0
+            Dim drawY As Integer = 0
+            Dim drawWidth As Integer = resized.Width
+            Dim drawHeight As Integer = resized.Height
 
-            If (sc_crops = sc_ima) Then
-            ElseIf (sc_crops > sc_ima) Then
+            If (targetRatio = sourceRatio) Then
+            ElseIf (targetRatio > sourceRatio) Then
 
-                tar_w = System.Convert.ToInt32(Math.Floor(sc_ima * tar_h))
-                tar_x = System.Convert.ToInt32(Math.Floor(CDbl(crops.Width - tar_w) / 2))
+                drawWidth = System.Convert.ToInt32(Math.Floor(sourceRatio * drawHeight))
+                drawX = System.Convert.ToInt32(Math.Floor(CDbl(resized.Width - drawWidth) / 2))
             Else
 
-                tar_h = System.Convert.ToInt32(Math.Floor((1 / sc_ima * tar_w)))
-                tar_y = System.Convert.ToInt32(Math.Floor(CDbl(crops.Height - tar_h) / 2))
+                drawHeight = System.Convert.ToInt32(Math.Floor((1 / sourceRatio * drawWidth)))
+                drawY = System.Convert.ToInt32(Math.Floor(CDbl(resized.Height - drawHeight) / 2))
             End If
 
-            Using g As Graphics = Graphics.FromImage(crops)
+            Using g As Graphics = Graphics.FromImage(resized)
 
                 With g
                     .CompositingQuality = CompositingQuality.HighQuality
@@ -249,11 +249,11 @@ Module AppHelpers
                     .SmoothingMode = SmoothingMode.AntiAlias
                     .CompositingMode = CompositingMode.SourceOver
 
-                    .DrawImage(imgToResize, tar_x, tar_y, tar_w, tar_h)
+                    .DrawImage(imgToResize, drawX, drawY, drawWidth, drawHeight)
                 End With
             End Using
 
-            Return crops
+            Return resized
 
 
         Catch ex As Exception
@@ -269,13 +269,13 @@ Module AppHelpers
 
         Dim tempPath As String = String.Empty
 
-        Dim xmlz = New XmlTextReader(ResourceStrings.DecodeString(-1519584627))
+        Dim reader = New XmlTextReader(ResourceStrings.DecodeString(-1519584627))
 
         Try
 
             Try
 
-                xmlz.MoveToContent()
+                reader.MoveToContent()
 
             Catch ex As Exception
 
@@ -285,35 +285,35 @@ Module AppHelpers
 
             Dim currentProperty As String = String.Empty
 
-            If xmlz.NodeType = XmlNodeType.Element _
-                AndAlso xmlz.Name = ResourceStrings.DecodeString(-1519584568) Then
+            If reader.NodeType = XmlNodeType.Element _
+                AndAlso reader.Name = ResourceStrings.DecodeString(-1519584568) Then
 
-                Do While xmlz.Read()
-                    If xmlz.NodeType = XmlNodeType.Element Then
-                        currentProperty = xmlz.Name
-                    ElseIf xmlz.NodeType = XmlNodeType.Text AndAlso xmlz.HasValue Then
+                Do While reader.Read()
+                    If reader.NodeType = XmlNodeType.Element Then
+                        currentProperty = reader.Name
+                    ElseIf reader.NodeType = XmlNodeType.Text AndAlso reader.HasValue Then
 
                         Select Case currentProperty
                             Case ResourceStrings.DecodeString(-1519584532)
-                                LatestVersion = New Version(xmlz.Value)
+                                LatestVersion = New Version(reader.Value)
 
                             Case ResourceStrings.DecodeString(-1519585006)
-                                tempPath = xmlz.Value
+                                tempPath = reader.Value
 
                             Case ResourceStrings.DecodeString(-1519585020)
-                                UpdateUrl = xmlz.Value
+                                UpdateUrl = reader.Value
 
                             Case ResourceStrings.DecodeString(-1519584971)
-                                AppConstants._reportFileName = xmlz.Value
+                                AppConstants._reportFileName = reader.Value
 
                         End Select
                     End If
                 Loop
             End If
 
-            Dim av As System.Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
+            Dim currentVersion As System.Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
 
-            If av.CompareTo(LatestVersion) < 0 Then
+            If currentVersion.CompareTo(LatestVersion) < 0 Then
 
                 Return True
             Else
@@ -327,8 +327,8 @@ Module AppHelpers
 
         Finally
 
-            If xmlz IsNot Nothing Then
-                xmlz.Close()
+            If reader IsNot Nothing Then
+                reader.Close()
             End If
 
         End Try
@@ -390,7 +390,7 @@ Module AppHelpers
 
     Public Sub CreateTables()
 
-        Dim desc As Array
+        Dim names As Array
 
         Dim i As Integer
 
@@ -427,11 +427,11 @@ Module AppHelpers
             ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
 
 
-            desc = [Enum].GetNames(GetType(AppConstants.ProgSettings))
+            names = [Enum].GetNames(GetType(AppConstants.ProgSettings))
 
-            For i = 0 To desc.Length - 1
+            For i = 0 To names.Length - 1
 
-                SettingsTable.Columns.Add(desc(i).ToString(), GetType(Boolean))
+                SettingsTable.Columns.Add(names(i).ToString(), GetType(Boolean))
 
             Next
 
@@ -601,41 +601,41 @@ Module AppHelpers
 
     Public Sub SyncSettingsColumns()
 
-        Dim sel_sett As Integer = 0
+        Dim defaultValue As Integer = 0
 
-        Dim st_fol_in_sel As Boolean = True
+        Dim isOn As Boolean = True
 
         Try
 
-            Dim def_value As DataColumnCollection = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns
+            Dim savedColumns As DataColumnCollection = AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns
 
-            For Each pro_co_co_din As DataColumn In SettingsTable.Columns
+            For Each column As DataColumn In SettingsTable.Columns
 
-                If def_value.Contains(pro_co_co_din.ColumnName) = False Then
+                If savedColumns.Contains(column.ColumnName) = False Then
 
                     ' A setting that is no ProgSettings member (text, number, date) takes the
                     ' default of its column.
-                    If Not System.Enum.IsDefined(GetType(AppConstants.ProgSettings), pro_co_co_din.ColumnName) Then
-                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(pro_co_co_din.ColumnName, pro_co_co_din.DataType)
-                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(pro_co_co_din.ColumnName) = pro_co_co_din.DefaultValue
+                    If Not System.Enum.IsDefined(GetType(AppConstants.ProgSettings), column.ColumnName) Then
+                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(column.ColumnName, column.DataType)
+                        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(column.ColumnName) = column.DefaultValue
                         Continue For
                     End If
 
-                    sel_sett = System.Enum.Parse(GetType(AppConstants.ProgSettings), pro_co_co_din.ColumnName.ToString())
+                    defaultValue = System.Enum.Parse(GetType(AppConstants.ProgSettings), column.ColumnName.ToString())
 
-                    If sel_sett = 0 Then
+                    If defaultValue = 0 Then
 
-                        st_fol_in_sel = False
+                        isOn = False
 
                     Else
 
-                        st_fol_in_sel = True
+                        isOn = True
 
                     End If
 
-                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(pro_co_co_din.ColumnName, pro_co_co_din.DataType)
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Columns.Add(column.ColumnName, column.DataType)
 
-                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(pro_co_co_din.ColumnName) = st_fol_in_sel
+                    AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(column.ColumnName) = isOn
 
                 End If
 
@@ -649,30 +649,30 @@ Module AppHelpers
 
     Public Sub SaveSettingsRow()
 
-        Dim desc As Array = [Enum].GetNames(GetType(AppConstants.ProgSettings))
+        Dim names As Array = [Enum].GetNames(GetType(AppConstants.ProgSettings))
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows.Clear()
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows.Add(0)
 
-        Dim r As String
+        Dim defaultValue As String
 
-        Dim columnproperty As Boolean
+        Dim isOn As Boolean
 
-        For i As Integer = 0 To desc.Length - 1
+        For i As Integer = 0 To names.Length - 1
 
-            r = System.Enum.Parse(GetType(AppConstants.ProgSettings), desc(i).ToString())
+            defaultValue = System.Enum.Parse(GetType(AppConstants.ProgSettings), names(i).ToString())
 
-            If r = 0.0 Then
+            If defaultValue = 0.0 Then
 
-                columnproperty = False
+                isOn = False
             Else
 
-                columnproperty = True
+                isOn = True
 
             End If
 
-            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(desc(i)) = columnproperty
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(names(i)) = isOn
 
         Next
 
@@ -719,18 +719,18 @@ Module AppHelpers
     End Sub
 
     'search
-    Public Function FindActionValue(ByVal desc As String) As String
+    Public Function FindActionValue(ByVal extension As String) As String
 
         Try
 
-            Dim par = String.Empty
+            Dim extensions = String.Empty
 
-            For Each settin As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
+            For Each row As DataRow In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
 
-                par = UCase(settin(3))
+                extensions = UCase(row(3))
 
-                If par.ToString().Contains(UCase(desc)) Then
-                    Return CStr(settin(2))
+                If extensions.ToString().Contains(UCase(extension)) Then
+                    Return CStr(row(2))
                 End If
 
             Next
@@ -747,48 +747,48 @@ Module AppHelpers
     End Function
 
     'restore configuration
-    Public Sub ReloadAll(ByVal bool_contr_post_vers_sel As Boolean)
+    Public Sub ReloadAll(ByVal saveToFile As Boolean)
 
-        Dim tab As DataTable
+        Dim table As DataTable
 
-        For Each tab In AppDataSet.Tables
+        For Each table In AppDataSet.Tables
 
-            tab.Rows.Clear()
+            table.Rows.Clear()
 
         Next
 
         LoadActionRows()
 
-        Dim r_dir As DataRow
+        Dim row As DataRow
 
-        For Each r_dir In AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows
+        For Each row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows
 
-            AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Add(r_dir.ItemArray)
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Add(row.ItemArray)
 
-            If r_dir(ResourceStrings.DecodeString(-1519597831)).ToString().Contains(ResourceStrings.DecodeString(-1519610951)) Then
+            If row(ResourceStrings.DecodeString(-1519597831)).ToString().Contains(ResourceStrings.DecodeString(-1519610951)) Then
 
             Else
 
-                AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows.Add(r_dir.ItemArray)
+                AppDataSet.Tables(ResourceStrings.DecodeString(-1519598313)).Rows.Add(row.ItemArray)
             End If
 
         Next
 
         SaveSettingsRow()
 
-        Dim s_t As String
+        Dim folderPath As String
 
-        For Each s_t In AppConstants._specialFolderPaths
+        For Each folderPath In AppConstants._specialFolderPaths
 
-            If s_t.Length > 0 Then
+            If folderPath.Length > 0 Then
 
-                AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(s_t.ToString())
+                AppDataSet.Tables(ResourceStrings.DecodeString(-1519612968)).Rows.Add(folderPath.ToString())
 
             End If
 
         Next
 
-        If bool_contr_post_vers_sel = True Then
+        If saveToFile = True Then
             Try
 
                 If My.Computer.FileSystem.FileExists(DataFilePath) Then My.Computer.FileSystem.DeleteFile(DataFilePath)
@@ -867,16 +867,16 @@ Module AppHelpers
 
     Public Function SumFileSizes() As Object
 
-        Dim s_files_rows As Object
+        Dim row As Object
 
         Try
-            Dim tota As Long = 0
+            Dim total As Long = 0
 
-            For Each s_files_rows In FileTable.Rows
-                tota = tota + Val(s_files_rows(ResourceStrings.DecodeString(-1519607971)))
+            For Each row In FileTable.Rows
+                total = total + Val(row(ResourceStrings.DecodeString(-1519607971)))
             Next
 
-            Return tota
+            Return total
         Catch ex As Exception
             Return 0
         End Try
@@ -929,9 +929,7 @@ Module AppHelpers
                         sb.Append(String.Format(ResourceStrings.DecodeString(-1519585198), b))
                     Next
 
-                    Dim result As String = sb.ToString()
-
-                    Return result
+                    Return sb.ToString()
 
                 End Using
 
@@ -979,9 +977,7 @@ Module AppHelpers
                 sb.Append(String.Format(ResourceStrings.DecodeString(-1519585198), b))
             Next
 
-            Dim result As String = sb.ToString()
-
-            Return result
+            Return sb.ToString()
 
         Catch ex As Exception
 
@@ -997,35 +993,35 @@ Module AppHelpers
 
             Dim fi As New FileInfo(filePath)
 
-            If fi.Extension.ToString() = String.Empty Then
+            If fi.Extension = String.Empty Then
                 Return CStr(8)
             End If
 
-            If UCase(AppConstants.FolderPairs.TempPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.TempPairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(2)
             End If
 
-            If UCase(AppConstants.FolderPairs.HiddenPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.HiddenPairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(0)
             End If
 
-            If UCase(AppConstants.FolderPairs.MusicPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.MusicPairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(1)
             End If
 
-            If UCase(AppConstants.FolderPairs.RecyclePairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.RecyclePairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(4)
             End If
 
-            If UCase(AppConstants.FolderPairs.ImagePairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.ImagePairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(6)
             End If
 
-            If UCase(AppConstants.FolderPairs.SystemPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.SystemPairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(3)
             End If
 
-            If UCase(AppConstants.FolderPairs.VideoPairs(1).ToString()).Contains(UCase(fi.Extension.ToString())) Then
+            If UCase(AppConstants.FolderPairs.VideoPairs(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(7)
             End If
 
@@ -1041,9 +1037,7 @@ Module AppHelpers
 
     Public Function ParseFileSizeEnum(ByVal name As String) As Integer
 
-        Dim result As Integer = CInt(System.Enum.Parse(GetType(AppConstants.EnumFileSizes), name))
-
-        Return result
+        Return CInt(System.Enum.Parse(GetType(AppConstants.EnumFileSizes), name))
 
     End Function
 
@@ -1160,7 +1154,7 @@ Module AppHelpers
 
     Public Function SortTable(ByVal table As DataTable, ByVal column As String, ByVal direction As String) As DataTable
 
-        table.DefaultView.Sort = System.Convert.ToString(column + System.Convert.ToString(ResourceStrings.DecodeString(-1519611129))) + direction
+        table.DefaultView.Sort = column + ResourceStrings.DecodeString(-1519611129) + direction
 
         table = table.DefaultView.ToTable()
 
@@ -1168,16 +1162,16 @@ Module AppHelpers
 
     End Function
 
-    Private Function SerializeDataSet(ByVal data_set_import As DataSet) As Byte()
+    Private Function SerializeDataSet(ByVal source As DataSet) As Byte()
 
         Dim Data() As Byte = Nothing
 
         Using mStream As New MemoryStream
 
             Dim binFormatter As New BinaryFormatter()
-            data_set_import.RemotingFormat = System.Data.SerializationFormat.Binary
+            source.RemotingFormat = System.Data.SerializationFormat.Binary
 
-            binFormatter.Serialize(mStream, data_set_import)
+            binFormatter.Serialize(mStream, source)
 
             Data = mStream.ToArray
 
@@ -1187,9 +1181,9 @@ Module AppHelpers
 
     End Function
 
-    Public Sub SaveDataSet(ByVal data_set_import As DataSet, ByVal path As String)
+    Public Sub SaveDataSet(ByVal source As DataSet, ByVal path As String)
 
-        File.WriteAllBytes(path, SerializeDataSet(data_set_import))
+        File.WriteAllBytes(path, SerializeDataSet(source))
 
     End Sub
 
@@ -1197,8 +1191,8 @@ Module AppHelpers
 
         Try
 
-            Dim bnFormt As BinaryFormatter
-            Dim buffer As Object
+            Dim formatter As BinaryFormatter
+            Dim result As Object
 
             Dim fs As New FileStream(filePath, FileMode.OpenOrCreate, FileAccess.ReadWrite)
 
@@ -1210,11 +1204,11 @@ Module AppHelpers
 
             fs.Close()
 
-            bnFormt = New BinaryFormatter
+            formatter = New BinaryFormatter
 
-            buffer = bnFormt.Deserialize(ms)
+            result = formatter.Deserialize(ms)
 
-            Return CType(buffer, DataSet)
+            Return CType(result, DataSet)
 
         Catch ex As Exception
 
@@ -1224,15 +1218,15 @@ Module AppHelpers
 
     End Function
 
-    Public Function FindRowIndex(ByVal table As DataTable, ByVal srchColu As String, ByVal srchTerm As String) As Integer
+    Public Function FindRowIndex(ByVal table As DataTable, ByVal column As String, ByVal term As String) As Integer
 
-        Dim i_Row As Integer
+        Dim i As Integer
 
         Try
             'search the row index by the term we search
-            For i_Row = 0 To table.Rows.Count - 1
-                If String.Compare(table.Rows(i_Row)(srchColu).ToString(), srchTerm, True) = 0 Then
-                    Return i_Row
+            For i = 0 To table.Rows.Count - 1
+                If String.Compare(table.Rows(i)(column).ToString(), term, True) = 0 Then
+                    Return i
                 End If
             Next
             Return -1
@@ -1263,15 +1257,13 @@ Module AppHelpers
         End Try
     End Function
 
-    Public Function FontToString(ByVal font_object As Font) As String
+    Public Function FontToString(ByVal font As Font) As String
 
         Try
 
-            Dim fontinfo As FontConverter = New FontConverter()
+            Dim converter As FontConverter = New FontConverter()
 
-            Dim strList As String = fontinfo.ConvertToString(font_object)
-
-            Return strList
+            Return converter.ConvertToString(font)
 
         Catch ex As Exception
 
@@ -1281,14 +1273,12 @@ Module AppHelpers
 
     End Function
 
-    Public Function StringToFont(ByVal string_al As String) As Font
+    Public Function StringToFont(ByVal text As String) As Font
 
         Try
 
-            Dim fontinfo As FontConverter = New FontConverter()
-            Dim fontNew As Font = TryCast(fontinfo.ConvertFromString(string_al), Font)
-
-            Return fontNew
+            Dim converter As FontConverter = New FontConverter()
+            Return TryCast(converter.ConvertFromString(text), Font)
 
         Catch ex As Exception
 
@@ -1301,9 +1291,9 @@ Module AppHelpers
 
         Try
 
-            Using my_cl As New System.Net.WebClient()
+            Using client As New System.Net.WebClient()
 
-                Using my_cl.OpenRead(ResourceStrings.DecodeString(-1519583679))
+                Using client.OpenRead(ResourceStrings.DecodeString(-1519583679))
                     Return True
                 End Using
 
@@ -1316,15 +1306,15 @@ Module AppHelpers
 
     End Function
 
-    Public Sub SetGroupForeColor(ByVal GroupBox_1 As GroupBox, ByVal ColorDlg As Color)
+    Public Sub SetGroupForeColor(ByVal group As GroupBox, ByVal foreColor As Color)
 
-        GroupBox_1.ForeColor = ColorDlg
+        group.ForeColor = foreColor
 
-        Dim ctrlz As Control
+        Dim child As Control
 
-        For Each ctrlz In GroupBox_1.Controls
+        For Each child In group.Controls
 
-            ctrlz.ForeColor = Color.Black
+            child.ForeColor = Color.Black
         Next
 
     End Sub

@@ -22,11 +22,11 @@ Namespace My
         Private Sub InitializeApplication()
             LicenseManager.CheckLicense()
             AppHelpers.CreateTables()
-            AppHelpers.RetryCount = AppHelpers.SettingsTable.Columns.Count
+            AppHelpers.SettingsColumnCount = AppHelpers.SettingsTable.Columns.Count
             If Not AppHelpers.LoadDataFile(AppHelpers.DataFilePath, True) Then
                 AppHelpers.ReloadAll(True)
             End If
-            If AppHelpers.RetryCount <> AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Columns.Count Then
+            If AppHelpers.SettingsColumnCount <> AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Columns.Count Then
                 AppHelpers.SyncSettingsColumns()
             End If
             If AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = False Then
