@@ -23,15 +23,15 @@ Module AppConstants
     ''' Each pair holds a display text from MessageText followed by a resource string.
     ''' </summary>
     Public Structure FolderPairs
-        Public Shared ScanRootPairs As String() = {MessageText.ha(), ResourceStrings.DecodeString(-1519610951)}
-        Public Shared ExcludePairs As String() = {MessageText.gz(), ResourceStrings.DecodeString(-1519610973)}
-        Public Shared RecyclePairs As String() = {MessageText.ke(), ResourceStrings.DecodeString(-1519610921)}
-        Public Shared SystemPairs As String() = {MessageText.hb(), ResourceStrings.DecodeString(-1519611320)}
-        Public Shared HiddenPairs As String() = {MessageText.kf(), ResourceStrings.DecodeString(-1519611176)}
-        Public Shared TempPairs As String() = {MessageText.ju(), ResourceStrings.DecodeString(-1519611602)}
-        Public Shared MusicPairs As String() = {MessageText.nc(), ResourceStrings.DecodeString(-1519611444)}
-        Public Shared ImagePairs As String() = {MessageText.nf(), ResourceStrings.DecodeString(-1519611820)}
-        Public Shared VideoPairs As String() = {MessageText.mg(), ResourceStrings.DecodeString(-1519611802)}
+        Public Shared ScanRootPairs As String() = {MessageText.AllFilesMaskName(), ResourceStrings.DecodeString(-1519610951)}
+        Public Shared ExcludePairs As String() = {MessageText.DocumentsMaskName(), ResourceStrings.DecodeString(-1519610973)}
+        Public Shared RecyclePairs As String() = {MessageText.ArchivesMaskName(), ResourceStrings.DecodeString(-1519610921)}
+        Public Shared SystemPairs As String() = {MessageText.SystemFilesMaskName(), ResourceStrings.DecodeString(-1519611320)}
+        Public Shared HiddenPairs As String() = {MessageText.TextFilesMaskName(), ResourceStrings.DecodeString(-1519611176)}
+        Public Shared TempPairs As String() = {MessageText.TempFilesMaskName(), ResourceStrings.DecodeString(-1519611602)}
+        Public Shared MusicPairs As String() = {MessageText.AudioFilesMaskName(), ResourceStrings.DecodeString(-1519611444)}
+        Public Shared ImagePairs As String() = {MessageText.ImageFilesMaskName(), ResourceStrings.DecodeString(-1519611820)}
+        Public Shared VideoPairs As String() = {MessageText.VideoFilesMaskName(), ResourceStrings.DecodeString(-1519611802)}
 
         ''' <summary>
         ''' A VB Structure needs at least one instance member, and the Shared arrays do not count.

@@ -36,7 +36,7 @@ Module AppHelpers
 
     Public SecondaryLabel As String = ResourceStrings.DecodeString(-1519608568)
 
-    Public DefaultNote As String = ResourceStrings.DecodeString(-1519608568)
+    Public DefaultUiCultureName As String = ResourceStrings.DecodeString(-1519608568)
 
 
     'text colors, fonts etc
@@ -279,7 +279,7 @@ Module AppHelpers
 
             Catch ex As Exception
 
-                Throw New Exception(MessageText.ho())
+                Throw New Exception(MessageText.UpdateInfoUnreadable())
 
             End Try
 
@@ -494,7 +494,7 @@ Module AppHelpers
             SettingsTable.Columns(ResourceStrings.DecodeString(-1519612811)).DefaultValue = DisabledColor.ToArgb().ToString()
 
             SettingsTable.Columns.Add(ResourceStrings.DecodeString(-1519602742), GetType(String))
-            SettingsTable.Columns(ResourceStrings.DecodeString(-1519602742)).DefaultValue = DefaultNote
+            SettingsTable.Columns(ResourceStrings.DecodeString(-1519602742)).DefaultValue = DefaultUiCultureName
 
             ' The Boolean settings that the program reads and writes under these keys, with the
             ' defaults of the settings dialog's presets (False where it has none).
@@ -714,7 +714,7 @@ Module AppHelpers
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612811)) = DisabledColor.ToArgb().ToString()
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = DefaultNote
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = DefaultUiCultureName
 
     End Sub
 

@@ -16,7 +16,7 @@ Public NotInheritable Class AssemblyLoader
             Dim loaded As Assembly = Nothing
             Dim executingAssembly As Assembly = Assembly.GetExecutingAssembly()
             Using resourceStream As Stream = executingAssembly.GetManifestResourceStream(libraryName)
-                If resourceStream Is Nothing Then Throw New Exception(libraryName & Convert.ToString(MessageText.fp()))
+                If resourceStream Is Nothing Then Throw New Exception(libraryName & MessageText.NotAmongEmbeddedResources())
                 bytes = New Byte(CInt(resourceStream.Length) - 1) {}
                 resourceStream.Read(bytes, 0, CInt(resourceStream.Length))
 

@@ -6,18 +6,18 @@ Friend NotInheritable Class MessageText
 
     ' Display names of the default file-type masks (AppConstants.FolderPairs). The first is the
     ' all-files mask.
-    Public Shared ReadOnly Property ha As String = "All files"
-    Public Shared ReadOnly Property gz As String = "Documents"
-    Public Shared ReadOnly Property ke As String = "Archives"
-    Public Shared ReadOnly Property hb As String = "System files"
-    Public Shared ReadOnly Property kf As String = "Text files"
-    Public Shared ReadOnly Property ju As String = "Temporary files"
-    Public Shared ReadOnly Property nc As String = "Audio files"
-    Public Shared ReadOnly Property nf As String = "Image files"
-    Public Shared ReadOnly Property mg As String = "Video files"
+    Public Shared ReadOnly Property AllFilesMaskName As String = "All files"
+    Public Shared ReadOnly Property DocumentsMaskName As String = "Documents"
+    Public Shared ReadOnly Property ArchivesMaskName As String = "Archives"
+    Public Shared ReadOnly Property SystemFilesMaskName As String = "System files"
+    Public Shared ReadOnly Property TextFilesMaskName As String = "Text files"
+    Public Shared ReadOnly Property TempFilesMaskName As String = "Temporary files"
+    Public Shared ReadOnly Property AudioFilesMaskName As String = "Audio files"
+    Public Shared ReadOnly Property ImageFilesMaskName As String = "Image files"
+    Public Shared ReadOnly Property VideoFilesMaskName As String = "Video files"
 
-    Public Shared ReadOnly Property ho As String = "The update information could not be read."
-    Public Shared ReadOnly Property fp As String = " was not found among the embedded resources."
+    Public Shared ReadOnly Property UpdateInfoUnreadable As String = "The update information could not be read."
+    Public Shared ReadOnly Property NotAmongEmbeddedResources As String = " was not found among the embedded resources."
 
     ' Action window: log titles.
     Public Shared ReadOnly Property Common_LogFilePath As String = "Move files"
