@@ -16,7 +16,7 @@ Public NotInheritable Class FormTracker
     ''' <remarks></remarks>
     Private _window As Windows.Forms.Form
     Private _formControls As TrackedControlList
-    Private _manualOverride As Boolean
+    Private _forceDirty As Boolean
 
     ''' <summary>
     ''' Get the setting that states the form has been modified regardless of its controls.
@@ -24,7 +24,7 @@ Public NotInheritable Class FormTracker
     ''' <returns>True or False</returns>
     ''' <remarks></remarks>
     Public Function GetForceDirty() As Boolean
-        Return _manualOverride
+        Return _forceDirty
     End Function
 
     ''' <summary>
@@ -33,7 +33,7 @@ Public NotInheritable Class FormTracker
     ''' <param name="value">True or False</param>
     ''' <remarks></remarks>
     Public Sub SetForceDirty(ByVal value As Boolean)
-        _manualOverride = value
+        _forceDirty = value
     End Sub
 
     ''' <summary>
@@ -45,9 +45,9 @@ Public NotInheritable Class FormTracker
     ''' <remarks>
     ''' </remarks>
     Public Function HasPendingChanges() As Boolean
-        Dim newList = _formControls.GetChangedControls
-        If _manualOverride Then Return True
-        Return newList.Count > 0
+        Dim changedControls = _formControls.GetChangedControls
+        If _forceDirty Then Return True
+        Return changedControls.Count > 0
     End Function
 
     ''' <summary>

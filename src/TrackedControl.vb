@@ -24,7 +24,7 @@ Public NotInheritable Class TrackedControl
     ''' State of the control.
     ''' </summary>
     ''' <remarks></remarks>
-    Private _orgMask As String
+    Private _savedValue As String
 
     ''' <summary>
     ''' Retrieve the 'control' instance.
@@ -40,7 +40,7 @@ Public NotInheritable Class TrackedControl
     ''' </summary>
     ''' <remarks></remarks>
     Public Function GetSavedValue() As String
-        Return _orgMask
+        Return _savedValue
     End Function
 
     ''' <summary>
@@ -48,7 +48,7 @@ Public NotInheritable Class TrackedControl
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub SaveValue()
-        _orgMask = ReturnCurrentMask()
+        _savedValue = GetCurrentValue()
     End Sub
 
     ''' <summary>
@@ -57,7 +57,7 @@ Public NotInheritable Class TrackedControl
     ''' <returns>If any changes occur, returns 'True'</returns>
     ''' <remarks></remarks>
     Public Function HasChanged() As Boolean
-        Return IIf(String.Compare(_orgMask, ReturnCurrentMask, False) = 0, False, True)
+        Return IIf(String.Compare(_savedValue, GetCurrentValue, False) = 0, False, True)
     End Function
 
     ''' <summary>
@@ -82,10 +82,10 @@ Public NotInheritable Class TrackedControl
     ''' <summary>
     ''' Retrieve the current control state based on the control in question.
     ''' </summary>
-    ''' <returns>The mask for the given control, otherwise an empty string.</returns>
+    ''' <returns>The value for the given control, otherwise an empty string.</returns>
     ''' <remarks>
     ''' </remarks>
-    Private Function ReturnCurrentMask() As String
+    Private Function GetCurrentValue() As String
         'For known control types, return the control state.
         If TypeOf _control Is Windows.Forms.TextBox Then Return CType(_control, Windows.Forms.TextBox).Text
         If TypeOf _control Is Windows.Forms.CheckBox Then Return CType(_control, Windows.Forms.CheckBox).Checked.ToString

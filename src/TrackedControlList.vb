@@ -27,9 +27,9 @@ Public NotInheritable Class TrackedControlList
     ''' <param name="formControls">The list of controls to be added.</param>
     ''' <remarks></remarks>
     Public Sub AddControls(ByVal formControls As Windows.Forms.Control.ControlCollection)
-        For Each win_control As Windows.Forms.Control In formControls
-            If TrackedControl.IsSupportedControl(win_control) Then Me.Add(New TrackedControl(win_control))
-            If win_control.HasChildren Then AddControls(win_control.Controls)
+        For Each child As Windows.Forms.Control In formControls
+            If TrackedControl.IsSupportedControl(child) Then Me.Add(New TrackedControl(child))
+            If child.HasChildren Then AddControls(child.Controls)
         Next
     End Sub
 
