@@ -8,19 +8,19 @@ Public Module SimilarityCalculator
     ''' <param name="otherStr">Compared string.</param>
     Public Function DiceSimilarity(ByVal str As String, ByVal otherStr As String) As Double
         ' ToUpper makes the comparison case-insensitive. Either argument being Nothing throws.
-        Dim OLD_str As List(Of String) = GetWordLetterPairs(str.ToUpper())
-        Dim NEW_otherStr As List(Of String) = GetWordLetterPairs(otherStr.ToUpper())
+        Dim firstPairs As List(Of String) = GetWordLetterPairs(str.ToUpper())
+        Dim secondPairs As List(Of String) = GetWordLetterPairs(otherStr.ToUpper())
 
         Dim similar As Integer = 0
         ' The total is taken before any pairs are removed from the second list.
-        Dim total As Integer = OLD_str.Count + NEW_otherStr.Count
+        Dim total As Integer = firstPairs.Count + secondPairs.Count
 
-        For i As Integer = 0 To OLD_str.Count - 1
-            For y As Integer = 0 To NEW_otherStr.Count - 1
-                If OLD_str(i) = NEW_otherStr(y) Then
+        For i As Integer = 0 To firstPairs.Count - 1
+            For y As Integer = 0 To secondPairs.Count - 1
+                If firstPairs(i) = secondPairs(y) Then
                     similar += 1
                     ' Prevent duplicate letter pairs
-                    NEW_otherStr.RemoveAt(y)
+                    secondPairs.RemoveAt(y)
 
                     ' Leaving the loop right after RemoveAt keeps y from skipping the shifted
                     ' element, so each pair is matched at most once.
@@ -41,10 +41,10 @@ Public Module SimilarityCalculator
         For w As Integer = 0 To words.Length - 1
             ' Empty pieces from the split add no pairs.
             If Not String.IsNullOrEmpty(words(w)) Then
-                Dim letter_pairs As String() = PairText(words(w))
+                Dim wordPairs As String() = PairText(words(w))
 
-                For p As Integer = 0 To letter_pairs.Length - 1
-                    pairs.Add(letter_pairs(p))
+                For p As Integer = 0 To wordPairs.Length - 1
+                    pairs.Add(wordPairs(p))
                 Next
             End If
         Next
@@ -52,13 +52,13 @@ Public Module SimilarityCalculator
         Return pairs
     End Function
 
-    Private Function PairText(ByVal ss As String) As String()
-        ' A one-character word gives number_of_pairs = 0 and an empty array.
-        Dim number_of_pairs As Integer = ss.Length - 1
-        Dim pairs As String() = New String(number_of_pairs - 1) {}
+    Private Function PairText(ByVal word As String) As String()
+        ' A one-character word gives pairCount = 0 and an empty array.
+        Dim pairCount As Integer = word.Length - 1
+        Dim pairs As String() = New String(pairCount - 1) {}
 
-        For c As Integer = 0 To number_of_pairs - 1
-            pairs(c) = ss.Substring(c, 2)
+        For c As Integer = 0 To pairCount - 1
+            pairs(c) = word.Substring(c, 2)
         Next
 
         Return pairs
