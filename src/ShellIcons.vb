@@ -32,7 +32,7 @@ Partial Module ShellIcons
     ''' <summary>
     ''' Returns the image list key of the icon, or an empty string on any failure.
     ''' </summary>
-    Public Function AddIconToImageList(ByVal il As ImageList, ByVal FullFileName As String, ByVal FileSizes As ShellIconSizes, ByVal Attributes As String) As String
+    Public Function AddIconToImageList(ByVal imageList As ImageList, ByVal FullFileName As String, ByVal iconSize As ShellIconSizes, ByVal Attributes As String) As String
         Dim cbfileinfo As Integer
         Dim flags As SHGFIFlags
         Dim fileIcon As Icon
@@ -48,7 +48,7 @@ Partial Module ShellIcons
 
             ' The size flags are added, not combined with Or, so they must not share bits with the
             ' flags already set or the sum carries into other bits.
-            flags = CType((flags + FileSizes), SHGFIFlags)
+            flags = CType((flags + iconSize), SHGFIFlags)
             ' 128 is FILE_ATTRIBUTE_NORMAL: the name is taken as an ordinary file.
             SHGetFileInfo(FullFileName, _
             128, _
@@ -59,12 +59,12 @@ Partial Module ShellIcons
             fileIcon = System.Drawing.Icon.FromHandle(fileinfo.IconHandle)
             ' The key is the system icon index, so files sharing an icon add it to the list only
             ' once. The list keeps its own copy, so the shell's icon handle is destroyed.
-            If il.Images.ContainsKey(CStr(fileinfo.IconIndex)) Then
+            If imageList.Images.ContainsKey(CStr(fileinfo.IconIndex)) Then
 
                 DestroyIcon(fileinfo.IconHandle)
                 Return CStr(fileinfo.IconIndex)
             Else
-                il.Images.Add(CStr(fileinfo.IconIndex), fileIcon)
+                imageList.Images.Add(CStr(fileinfo.IconIndex), fileIcon)
                 DestroyIcon(fileinfo.IconHandle)
                 Return CStr(fileinfo.IconIndex)
             End If
@@ -74,30 +74,30 @@ Partial Module ShellIcons
         End Try
     End Function
 
-    Public Function GetThumbnail(ByVal sFilename As String, ByVal iWidth As Integer, ByVal iHeight As Integer) As Image
+    Public Function GetThumbnail(ByVal fileName As String, ByVal width As Integer, ByVal height As Integer) As Image
 
         Try
 
             '### Get ShellItem from FileName
 
-            Dim info As IShellItem = Nothing
-            Dim img As IntPtr = IntPtr.Zero
+            Dim shellItem As IShellItem = Nothing
+            Dim hBitmap As IntPtr = IntPtr.Zero
             Dim iid As New Guid(ResourceStrings.DecodeString(-1519610389))
-            SHCreateItemFromParsingName(sFilename, IntPtr.Zero, iid, info)
+            SHCreateItemFromParsingName(fileName, IntPtr.Zero, iid, shellItem)
 
             ' The cast queries the item for the image factory and throws if it is not supported.
-            Dim pici As IShellItemImageFactory = CType(info, IShellItemImageFactory)
+            Dim imageFactory As IShellItemImageFactory = CType(shellItem, IShellItemImageFactory)
 
-            Dim size As New Drawing.Size(iWidth, iHeight)
+            Dim size As New Drawing.Size(width, height)
 
             ' RESIZETOFIT keeps the aspect ratio, so one side may come out smaller than asked.
-            pici.GetImage(size, SIIGBF.SIIGBF_RESIZETOFIT, img)
+            imageFactory.GetImage(size, SIIGBF.SIIGBF_RESIZETOFIT, hBitmap)
             ' returns an HBITMAP that can be 32 bits (with alpha), 24 bits or black and white with 1 bit color depth.
 
-            '### Create an Image from the returned HBITMAP (img)
-            Dim bmp As Bitmap = Bitmap.FromHbitmap(img)
+            '### Create an Image from the returned HBITMAP (hBitmap)
+            Dim bmp As Bitmap = Bitmap.FromHbitmap(hBitmap)
             ' FromHbitmap copies the pixels, so the shell's bitmap handle is deleted.
-            DeleteObject(img)
+            DeleteObject(hBitmap)
             ' Every pure black pixel becomes transparent, including black in the picture itself.
             bmp.MakeTransparent(Color.Black)
             Return bmp
