@@ -335,25 +335,25 @@ Module AppHelpers
 
     End Function
 
-    Public Function ParseFieldValue(ByVal nametoextract As String, ByVal work As Integer) As String
+    Public Function ParseFieldValue(ByVal listItem As String, ByVal part As Integer) As String
 
         Try
 
-            Dim temp As Integer = InStr(nametoextract, ResourceStrings.DecodeString(-1519584986), CompareMethod.Binary)
+            Dim separatorPos As Integer = InStr(listItem, ResourceStrings.DecodeString(-1519584986), CompareMethod.Binary)
 
-            temp = temp + 2
+            separatorPos = separatorPos + 2
 
-            Dim dsrGetName As String = String.Empty
+            Dim value As String = String.Empty
 
-            If work = 1 Then
+            If part = 1 Then
 
-                dsrGetName = (Trim(Mid(nametoextract, temp, Len(nametoextract) - temp + 1)))
+                value = (Trim(Mid(listItem, separatorPos, Len(listItem) - separatorPos + 1)))
             Else
 
-                dsrGetName = (Trim(Mid(nametoextract, 1, temp - 3)))
+                value = (Trim(Mid(listItem, 1, separatorPos - 3)))
             End If
 
-            Return dsrGetName
+            Return value
 
         Catch ex As Exception
 
@@ -805,7 +805,7 @@ Module AppHelpers
     End Sub
 
     'app. database file
-    Public Function LoadDataFile(ByVal filePath As String, ByVal bo_del_table_rows As Boolean) As Boolean
+    Public Function LoadDataFile(ByVal filePath As String, ByVal keepRows As Boolean) As Boolean
 
         Try
 
@@ -817,7 +817,7 @@ Module AppHelpers
 
             End If
 
-            If bo_del_table_rows = False Then
+            If keepRows = False Then
 
                 For Each t As DataTable In AppDataSet.Tables
 
