@@ -15,7 +15,7 @@ Module Localization
     Private _ResourceMan As System.Resources.ResourceManager
 
     ' The tooltip translation
-    Public LocalizedStrings() As String = New String(6) {"SortDups_ToolTip", "SortGroups_ToolTip", "ShowTitle_ToolTip", "ShowDetails_ToolTip", "ShowGroups_ToolTip", "RemoveGroups_ToolTip", "KeepDups_ToolTip"}
+    Public ToolTipKeys() As String = New String(6) {"SortDups_ToolTip", "SortGroups_ToolTip", "ShowTitle_ToolTip", "ShowDetails_ToolTip", "ShowGroups_ToolTip", "RemoveGroups_ToolTip", "KeepDups_ToolTip"}
 #End Region
 
 #Region "Methods"
