@@ -945,17 +945,13 @@ Module AppHelpers
 
     Public Function ReadStreamBytes(ByVal input As Stream) As Byte()
 
-        Dim result As Byte()
-
         Using ms As New MemoryStream()
 
             input.CopyTo(ms)
 
-            result = ms.ToArray()
+            Return ms.ToArray()
 
         End Using
-
-        Return result
 
     End Function
 
