@@ -647,7 +647,7 @@ Module AppHelpers
 
     End Sub
 
-    Public Sub SaveSettingsRow()
+    Public Sub WriteDefaultSettings()
 
         Dim names As Array = [Enum].GetNames(GetType(AppConstants.ProgSettings))
 
@@ -774,7 +774,7 @@ Module AppHelpers
 
         Next
 
-        SaveSettingsRow()
+        WriteDefaultSettings()
 
         Dim folderPath As String
 
