@@ -7,11 +7,11 @@ Partial Public Class Frm_DupFinder
     Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ScanWorker.DoWork
         Select Case AppHelpers.PageIndex
             Case 1
-                RunFileScan(sender, e)
+                DoFileScanWork(sender, e)
             Case 2
-                RunMusicScan(sender, e)
+                DoMusicScanWork(sender, e)
             Case 3
-                RunImageScan(sender, e)
+                DoImageScanWork(sender, e)
         End Select
     End Sub
 
@@ -126,9 +126,9 @@ Partial Public Class Frm_DupFinder
     Friend Sub ImportResults(ByVal path As String)
         AppHelpers.FileTable.Rows.Clear()
         AppHelpers.FileTable.ReadXml(path)
-        ResetFilterSelection()
-        FillFirstResultTable(True)
-        FillSecondResultTable(True)
+        BindResultsAndShowFirstTab()
+        FillFolderSummaryTable(True)
+        FillFileTypeSummaryTable(True)
         RecalculateSelection()
         RefreshSummaryLabels(True, False)
     End Sub

@@ -431,7 +431,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Function
 
-    Public Sub GetImagesSignatur(bgw As BackgroundWorker)
+    Public Sub ComputeImageSignatures(bgw As BackgroundWorker)
         Dim percent As Integer = 1
         Dim rowCount As Integer = AppHelpers.FileTable.Rows.Count
         Try
@@ -545,7 +545,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' Get duplicate list according to picture taken form view
     ''' </summary>
-    Public Sub GetDuplicateImageNew(ByVal matchRatio As Integer, bgw As BackgroundWorker)
+    Public Sub GetDuplicateImageByDiffCount(ByVal matchRatio As Integer, bgw As BackgroundWorker)
         Dim foundMatch As Boolean = False
         Dim groupNumber As Integer = 1
         Dim pivotSignature As Byte() = New Byte(899) {}

@@ -127,13 +127,13 @@ Partial Public Class Frm_DupFinder
 
             ElapsedLabel().Text = "Gathering Data...4/13"
             RefreshControl(ElapsedLabel())
-            ResetFilterSelection()
+            BindResultsAndShowFirstTab()
 
             ElapsedLabel().Text = "Gathering Data...5/13"
             RefreshControl(ElapsedLabel())
             MarkOriginalByModified()
-            FillFirstResultTable(True)
-            FillSecondResultTable(True)
+            FillFolderSummaryTable(True)
+            FillFileTypeSummaryTable(True)
 
             ElapsedLabel().Text = "Gathering Data...6/13"
             RefreshControl(ElapsedLabel())
@@ -323,7 +323,7 @@ Partial Public Class Frm_DupFinder
             ThresholdUpDown().Maximum = Decimal.MaxValue
             HashAlgorithmComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
             FolderComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
-            BuildSelectedSummary()
+            ShowCheckedMasks()
             RefreshOptionControls()
             UpdateStatusText()
             LoadSettingsIntoControls()

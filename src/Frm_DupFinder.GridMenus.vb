@@ -192,8 +192,8 @@ Partial Public Class Frm_DupFinder
 
             RemoveRowsOfFileType(fileType)
             ' Both result tables are refilled after removing rows, so both grids show the change.
-            FillFirstResultTable(True)
-            FillSecondResultTable(True)
+            FillFolderSummaryTable(True)
+            FillFileTypeSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
 
@@ -210,8 +210,8 @@ Partial Public Class Frm_DupFinder
             Dim folder As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveRowsInFolder(folder)
-            FillFirstResultTable(True)
-            FillSecondResultTable(True)
+            FillFolderSummaryTable(True)
+            FillFileTypeSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
 
@@ -227,8 +227,8 @@ Partial Public Class Frm_DupFinder
             Dim folder As String = AppHelpers.FileTable.Rows(CurrentItem)(ResourceStrings.DecodeString(-1519609449))
 
             RemoveRowsUnderFolder(folder)
-            FillFirstResultTable(True)
-            FillSecondResultTable(True)
+            FillFolderSummaryTable(True)
+            FillFileTypeSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
 

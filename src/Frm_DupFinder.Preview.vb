@@ -10,7 +10,7 @@ Partial Public Class Frm_DupFinder
     'Frm Duplicates: counters
     'Frm Dup Stats
 
-    Private Sub BindResultsGrid()
+    Private Sub BindFileTypeGrid()
         Try
             ' Clearing DataSource first forces the grid to rebuild its columns, even when the same
             ' table is bound again.
@@ -235,7 +235,7 @@ Partial Public Class Frm_DupFinder
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         End Try
     End Sub
-    Private Sub BuildSelectedSummary()
+    Private Sub ShowCheckedMasks()
         Dim maskText As String = String.Empty
 
         Try
@@ -344,7 +344,7 @@ Partial Public Class Frm_DupFinder
         End Try
 
     End Sub
-    Private Sub ResetFilterSelection()
+    Private Sub BindResultsAndShowFirstTab()
         Try
 
 

@@ -540,7 +540,7 @@ Partial Public Class Frm_DupFinder
             GetExclusionGrid.DataSource = AppHelpers.FileTable
             ConfigureResultColumns()
             BindDetailGrid()
-            BindResultsGrid()
+            BindFileTypeGrid()
 
         Catch ex As Exception
             MessageBox.Show(ResourceStrings.DecodeString(-1519598080) & Err.Description, ResourceStrings.DecodeString(-1519610545),

@@ -163,7 +163,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "Format Result Datatable"
 
-    Private Sub FillFirstResultTable(ByVal bindGrid As Boolean)
+    Private Sub FillFolderSummaryTable(ByVal bindGrid As Boolean)
         Try
             AppHelpers.ArchiveTable.Rows.Clear()
 
@@ -190,17 +190,17 @@ Partial Public Class Frm_DupFinder
             End If
 
         Catch ex As Exception
-            ' Errors here are shown to the user; FillSecondResultTable swallows them instead.
+            ' Errors here are shown to the user; FillFileTypeSummaryTable swallows them instead.
             MsgBox(Err.Description)
         End Try
     End Sub
 
-    Private Sub FillSecondResultTable(ByVal bindGrid As Boolean)
+    Private Sub FillFileTypeSummaryTable(ByVal bindGrid As Boolean)
         Try
             AppHelpers.HistoryTable.Rows.Clear()
 
             Dim groups As IEnumerable(Of FileTypeTriple(Of String, Integer, Long))
-            ' This has the same shape as FillFirstResultTable, but rows are grouped by GetRowFileType
+            ' This has the same shape as FillFolderSummaryTable, but rows are grouped by GetRowFileType
             ' into HistoryTable.
             groups = AppHelpers.FileTable.AsEnumerable().GroupBy(New Func(Of DataRow, String)(AddressOf GetRowFileType),
                                                                  New Func(Of DataRow, DataRow)(AddressOf PassFileTypeRow),
@@ -214,14 +214,14 @@ Partial Public Class Frm_DupFinder
             AppHelpers.HistoryTable = AppHelpers.SortTable(AppHelpers.HistoryTable, ResourceStrings.DecodeString(-1519609389), ResourceStrings.DecodeString(-1519609431))
 
             If bindGrid Then
-                BindResultsGrid()
+                BindFileTypeGrid()
             End If
 
         Catch ex As Exception
         End Try
     End Sub
 
-    ' Grouping helpers of FillFirstResultTable (by folder) and FillSecondResultTable (by file type):
+    ' Grouping helpers of FillFolderSummaryTable (by folder) and FillFileTypeSummaryTable (by file type):
     ' each group gives its key, its number of files and their total size.
     Private Function GetRowFolder(ByVal row As DataRow) As String
         Return CStr(row(ResourceStrings.DecodeString(-1519609449)))
@@ -329,7 +329,7 @@ Partial Public Class Frm_DupFinder
     ''' DoWork handler for file scans. It collects files, then runs the search chosen by
     ''' vf_ScanType.
     ''' </summary>
-    Private Sub RunFileScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub DoFileScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
         Dim Mask_Query As New List(Of String)
 
@@ -465,7 +465,7 @@ Partial Public Class Frm_DupFinder
         '=================================================================================================================================================
     End Sub
 
-    Private Sub RunMusicScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub DoMusicScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
         ScanWorker.ReportProgress(555)
 
@@ -596,7 +596,7 @@ Partial Public Class Frm_DupFinder
         '=================================================================================================================================================
     End Sub
 
-    Private Sub RunImageScan(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub DoImageScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
         ScanWorker.ReportProgress(555)
 
@@ -604,21 +604,21 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(444)
 
-        ' Signature cases check IsCanceled right after GetImagesSignatur, so a cancel there skips
+        ' Signature cases check IsCanceled right after ComputeImageSignatures, so a cancel there skips
         ' the later steps.
         Select Case vi_ScanType
 
-            ' Case 1 runs GetDuplicateImageNew with no narrowing step before it.
+            ' Case 1 runs GetDuplicateImageByDiffCount with no narrowing step before it.
             Case 1
 
                 _CurAction = MessageText.SignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SimilarImageSearchText()
                 ScanWorker.ReportProgress(666)
-                GetDuplicateImageNew(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                GetDuplicateImageByDiffCount(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 2
                 _CurAction = MessageText.AspectRatioCalcText()
@@ -654,7 +654,7 @@ Partial Public Class Frm_DupFinder
 
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureAspectRatioSearchText()
@@ -670,7 +670,7 @@ Partial Public Class Frm_DupFinder
             Case 5
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureResolutionSearchText()
@@ -697,7 +697,7 @@ Partial Public Class Frm_DupFinder
 
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureAspectResolutionSearchText()
@@ -713,7 +713,7 @@ Partial Public Class Frm_DupFinder
 
                 _CurAction = MessageText.SignatureFileNameCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureFileNameSearchText()
@@ -739,7 +739,7 @@ Partial Public Class Frm_DupFinder
 
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureSizeSearchText()
@@ -765,7 +765,7 @@ Partial Public Class Frm_DupFinder
             Case 13
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureSameResolutionSearchText()
@@ -791,7 +791,7 @@ Partial Public Class Frm_DupFinder
 
                 _CurAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
-                GetImagesSignatur(ScanWorker)
+                ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 _CurAction = MessageText.SignatureSameAspectRatioSearchText()

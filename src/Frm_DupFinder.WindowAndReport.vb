@@ -387,8 +387,8 @@ Partial Public Class Frm_DupFinder
             Next
             ' Both result tables are refilled from FileTable before the selection is recalculated,
             ' so the selection counts the remaining rows.
-            FillSecondResultTable(True)
-            FillFirstResultTable(True)
+            FillFileTypeSummaryTable(True)
+            FillFolderSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
             MessageBox.Show(Err.Description, ResourceStrings.DecodeString(-1519592585), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -412,8 +412,8 @@ Partial Public Class Frm_DupFinder
                     End If
                 End If
             Next
-            FillSecondResultTable(True)
-            FillFirstResultTable(True)
+            FillFileTypeSummaryTable(True)
+            FillFolderSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
             MessageBox.Show(Err.Description, ResourceStrings.DecodeString(-1519592585), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -437,8 +437,8 @@ Partial Public Class Frm_DupFinder
 
                 End If
             Next
-            FillSecondResultTable(True)
-            FillFirstResultTable(True)
+            FillFileTypeSummaryTable(True)
+            FillFolderSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
             MessageBox.Show(Err.Description, ResourceStrings.DecodeString(-1519592585), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -457,8 +457,8 @@ Partial Public Class Frm_DupFinder
                 End If
 
             Next
-            FillSecondResultTable(True)
-            FillFirstResultTable(True)
+            FillFileTypeSummaryTable(True)
+            FillFolderSummaryTable(True)
             RecalculateSelection()
         Catch ex As Exception
             MessageBox.Show(Err.Description, ResourceStrings.DecodeString(-1519592556), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

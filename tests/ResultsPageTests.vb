@@ -96,7 +96,7 @@ Public Class ResultsPageTests
     End Function
 
     ' Files of 3, 3, 3, 5, 5 and 7 bytes put in FileTable as the scan's case 1 adds them (with dates
-    ' of their own), then grouped in the scan worker as RunFileScan's size search does; the form's
+    ' of their own), then grouped in the scan worker as DoFileScanWork's size search does; the form's
     ' own completion shows them, and its Results button opens the results page.
     Private Shared Function ShowScanResults() As Frm_DupFinder
         TestHelpers.FreshStart()

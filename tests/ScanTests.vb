@@ -32,14 +32,14 @@ Public Class ScanTests
         End Using
     End Sub
 
-    ' RunFileScan, case 3: content hash, then the groups of equal hash.
+    ' DoFileScanWork, case 3: content hash, then the groups of equal hash.
     Private Shared Sub FileScanByContent(f As Frm_DupFinder, e As DoWorkEventArgs)
         If f.CalcCrc() Then e.Cancel = True
         f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
         AppHelpers.FileTable = FindDuplicateRows(f)
     End Sub
 
-    ' RunFileScan's name search (FindDuplicateRows on the name without extension), names with a quote.
+    ' DoFileScanWork's name search (FindDuplicateRows on the name without extension), names with a quote.
     <Fact>
     Public Sub NameScanGroupsNamesWithAQuote()
         Using form As Frm_DupFinder = RunScan(NewFolder("it's.txt", "it's.doc", "other.txt"), False, Sub(f, e)
@@ -82,7 +82,7 @@ Public Class ScanTests
                 tagged.Save()
             End Using
         Next
-        ' RunMusicScan, case 99: the hash of the audio with the tags stripped (NamedStream, StreamFileAbstraction).
+        ' DoMusicScanWork, case 99: the hash of the audio with the tags stripped (NamedStream, StreamFileAbstraction).
         Using form As Frm_DupFinder = RunScan(folder, True, Sub(f, e)
                                                                 If f.CalcMusicCrc(f.ScanWorker) Then e.Cancel = True
                                                                 f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
@@ -102,11 +102,11 @@ Public Class ScanTests
             End Using
         Next
         File.Copy(Path.Combine(folder, "dark1.png"), Path.Combine(folder, "dark2.png"))
-        ' RunImageScan, case 1: image signatures (ImageHelper), then the similar images.
+        ' DoImageScanWork, case 1: image signatures (ImageHelper), then the similar images.
         Using form As Frm_DupFinder = RunScan(folder, False, Sub(f, e)
-                                                                 f.GetImagesSignatur(f.ScanWorker)
+                                                                 f.ComputeImageSignatures(f.ScanWorker)
                                                                  If f.IsCanceled Then e.Cancel = True : Exit Sub
-                                                                 f.GetDuplicateImageNew(f.ImageSimilarityRatio, f.ScanWorker)
+                                                                 f.GetDuplicateImageByDiffCount(f.ImageSimilarityRatio, f.ScanWorker)
                                                              End Sub)
             Assert.Equal({"dark1.png dark2.png"}, Groups())
             ' The signature step leaves the file name column as it was.
@@ -114,7 +114,7 @@ Public Class ScanTests
         End Using
     End Sub
 
-    ' RunImageScan's resolution step goes on past a file that is no image.
+    ' DoImageScanWork's resolution step goes on past a file that is no image.
     <Fact>
     Public Sub ResolutionStepGoesOnPastAFileThatIsNoImage()
         Dim folder As String = NewFolder("a.png")
