@@ -195,7 +195,7 @@ Partial Public Class Frm_DupFinder
 
                                 Case 2
                                     ' If TagLib cannot read the file, the inner Catch skips it
-                                    ' without adding a row, but _CurDir is still updated.
+                                    ' without adding a row, but CurrentPath is still updated.
                                     tagFile = TagLib.File.Create(foundFile.FullName)
                                     ' The whole minutes, hours included, then the seconds part.
                                     duration = String.Format(ResourceStrings.DecodeString(-1519594329), Format(Math.Floor(tagFile.Properties.Duration.TotalMinutes), ResourceStrings.DecodeString(-1519598530)), Format(tagFile.Properties.Duration.Seconds, ResourceStrings.DecodeString(-1519598530)))
@@ -254,11 +254,11 @@ Partial Public Class Frm_DupFinder
 
                         End Try
 
-                        _CurDir = foundFile.FullName
+                        CurrentPath = foundFile.FullName
                     Next 'for each
 
                     ' Reported once per pattern, after all its files. 999 is passed in place of a
-                    ' percentage, and _CurDir carries the path.
+                    ' percentage, and CurrentPath carries the path.
                     ScanWorker.ReportProgress(999)
                 End If
             Next 'end of for each in pattern
@@ -310,7 +310,7 @@ Partial Public Class Frm_DupFinder
                 If SkipFolder = False Then 'Folder Is Not existed in excluded list
                     If excluding Then 'do not progress 
                     Else
-                        _CurDir = subFolder
+                        CurrentPath = subFolder
                         bgw.ReportProgress(999)
                     End If
 
@@ -436,7 +436,7 @@ Partial Public Class Frm_DupFinder
         Dim rowCount As Integer = AppHelpers.FileTable.Rows.Count
         Try
             For I As Integer = 0 To rowCount - 1
-                _CurDir = AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519609677))
+                CurrentPath = AppHelpers.FileTable.Rows(I).Item(ResourceStrings.DecodeString(-1519609677))
                 percent = CInt(((I + 1) / rowCount) * 100)
                 bgw.ReportProgress(percent)
                 _pauseGate.WaitOne()  'for pausing 
@@ -565,8 +565,8 @@ Partial Public Class Frm_DupFinder
 
             Do While AppHelpers.FileTable.Rows.Count > 1
 
-                _CurDir = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609677))
-                ' 999 is passed in place of a percentage, and _CurDir carries the pivot's path.
+                CurrentPath = AppHelpers.FileTable.Rows(0).Item(ResourceStrings.DecodeString(-1519609677))
+                ' 999 is passed in place of a percentage, and CurrentPath carries the pivot's path.
                 bgw.ReportProgress(999)
 
                 rowsLeft = AppHelpers.FileTable.Rows.Count
@@ -592,7 +592,7 @@ Partial Public Class Frm_DupFinder
                         groupedTable.ImportRow(AppHelpers.FileTable.Rows(i))
                         ' Only rows matched against the pivot add to the count and size. The pivot
                         ' kept for each group is not included.
-                        vv_TotalSelctedSize = vv_TotalSelctedSize + (AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607971)))
+                        vv_TotalSelectedSize = vv_TotalSelectedSize + (AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519607971)))
                         AppHelpers.FileTable.Rows.RemoveAt(i)
                         ' These totals are not reset here and accumulate across calls, so the
                         ' caller must clear them before a new scan.

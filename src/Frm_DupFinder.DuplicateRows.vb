@@ -300,7 +300,7 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
     Public Function CalcCrc() As Boolean
         Try
-            _CurAction = "Calculating Crc_32"
+            CurrentAction = "Calculating Crc_32"
 
             ScanWorker.ReportProgress(666)
             AppHelpers.FileTable = GetOnlyDuplicatRecords_BySize(AppHelpers.FileTable)
@@ -317,7 +317,7 @@ Partial Public Class Frm_DupFinder
 
                 ' Example: with 10 rows, j = 4 reports 50.
                 percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
-                _CurDir = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
+                CurrentPath = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
                 ScanWorker.ReportProgress(percentage)
 
                 AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = AppHelpers.ComputeFileMd5(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
@@ -358,7 +358,7 @@ Partial Public Class Frm_DupFinder
                     Return True
                 End If
 
-                _CurDir = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
+                CurrentPath = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
                 percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
 
                 bgw.ReportProgress(percentage)

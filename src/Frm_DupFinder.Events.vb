@@ -11,12 +11,12 @@ Partial Public Class Frm_DupFinder
             ' Values up to 100 are percentages. Larger values are codes that switch UI state
             ' instead of moving the bar.
             If e.ProgressPercentage <= 100 Then
-                Me.GetFilterLabel().Text = "Please wait... Hashing " & _CurDir
+                Me.GetFilterLabel().Text = "Please wait... Hashing " & CurrentPath
 
                 ' The filter label above is refreshed on every report, but the taskbar and
                 ' progress bar are only touched when the percentage actually changes.
-                If VprogressValue = e.ProgressPercentage Then Exit Sub
-                VprogressValue = e.ProgressPercentage
+                If LastProgressValue = e.ProgressPercentage Then Exit Sub
+                LastProgressValue = e.ProgressPercentage
                 If TaskbarManager.IsPlatformSupported Then
                     TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Normal)
                     TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100)
@@ -24,15 +24,15 @@ Partial Public Class Frm_DupFinder
 
                 GetProgressTracker().SetLevel(e.ProgressPercentage)
             Else
-                ' 666 shows _CurAction, 999 and 888 refresh the summary (999 also shows _CurDir),
+                ' 666 shows CurrentAction, 999 and 888 refresh the summary (999 also shows CurrentPath),
                 ' and 444 and 555 switch the tracker state and show or hide the hash and
                 ' chart-title labels. Any other code above 100 is ignored.
                 Select Case e.ProgressPercentage
                     Case 666
-                        ElapsedLabel().Text = _CurAction
+                        ElapsedLabel().Text = CurrentAction
                     Case 999
                         RefreshSummaryLabels(False, False)
-                        GetFilterLabel().Text = _CurDir
+                        GetFilterLabel().Text = CurrentPath
                     Case 888
                         RefreshSummaryLabels(False, False)
                     Case 444
@@ -351,7 +351,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ShowEntryDialog(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
+    Private Sub EditIncludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
         Try
             ' Both entry handlers show the same dialog. The SchemaVersion value set first (1 here,
             ' 0 for edit) is the only difference between them.
@@ -362,7 +362,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub ShowEntryEditDialog(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
+    Private Sub EditExcludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
         Try
             SchemaVersion = 0
             My.Forms.Frm_FileMask.ShowDialog()
@@ -485,15 +485,15 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnProgressPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.CheckedChanged
-        OnModeRadioChanged(sender, 1)
+        OnPageRadioChanged(sender, 1)
     End Sub
 
     Private Sub OnResultsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.CheckedChanged
-        OnModeRadioChanged(sender, 2)
+        OnPageRadioChanged(sender, 2)
     End Sub
 
     Private Sub OnSettingsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.CheckedChanged
-        OnModeRadioChanged(sender, 0)
+        OnPageRadioChanged(sender, 0)
     End Sub
 
     Private Sub OnResultsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseEnter

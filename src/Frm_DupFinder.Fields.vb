@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
     ''' Variable to manage the interval between events that raise progress fired from progress reporter
     ''' </summary>
     ''' <remarks></remarks>
-    Public TimInterv As Long = 0
+    Public ProgressInterval As Long = 0
     ''' <summary>
     ''' Variable that hold the state of if a process is still running
     ''' </summary>
@@ -21,7 +21,7 @@ Partial Public Class Frm_DupFinder
     ''' Variable that hold the last progress value
     ''' </summary>
     ''' <remarks></remarks>
-    Public VprogressValue As Integer = 0
+    Public LastProgressValue As Integer = 0
     ''' <summary>
     ''' Using a counter to count the milliseconds a background process is working
     ''' </summary>
@@ -76,12 +76,12 @@ Partial Public Class Frm_DupFinder
     ''' Hold the DIr path of the current foldre being processed
     ''' </summary>
     ''' <remarks></remarks>
-    Public _CurDir As String = String.Empty
+    Public CurrentPath As String = String.Empty
     ''' <summary>
     ''' Holds the value of the current action
     ''' </summary>
     ''' <remarks></remarks>
-    Public _CurAction As String = String.Empty 'Holds the value of the current action
+    Public CurrentAction As String = String.Empty 'Holds the value of the current action
     ''' <summary>
     ''' Holds the state if the preview panel is opend or closed
     ''' </summary>
@@ -110,10 +110,10 @@ Partial Public Class Frm_DupFinder
     Public vv_SelectedFilesCount As Long = 0
     Public vv_SelectedFilesSize As String = ResourceStrings.DecodeString(-1519602965)
     Public vv_TotalSelectedCount As Long = 0
-    Public vv_TotalSelctedSize As Long = 0
-    Public vf_ScanType As Integer = 0
-    Public vm_ScanType As Integer = 0
-    Public vi_ScanType As Integer = 0
+    Public vv_TotalSelectedSize As Long = 0
+    Public FileScanType As Integer = 0
+    Public MusicScanType As Integer = 0
+    Public ImageScanType As Integer = 0
     Public SizeSortDirection As Integer = 0
 
     Public CurrRowIndex As Integer = 0

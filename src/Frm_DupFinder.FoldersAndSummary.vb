@@ -448,7 +448,7 @@ Partial Public Class Frm_DupFinder
                 ' Each group keeps one file, so the extra copies are the rows minus the groups.
                 ' Ten rows in three groups give 7.
                 Dim extraCopies As Long = rowCount - vv_DuplicateGroups
-                Dim selectedSize As String = FormatFileSize(vv_TotalSelctedSize)
+                Dim selectedSize As String = FormatFileSize(vv_TotalSelectedSize)
 
                 ' While a scan runs, the running counters are shown. Afterwards the duplicate
                 ' count is derived from the rows and groups.
@@ -563,7 +563,7 @@ Partial Public Class Frm_DupFinder
 
             ' The totals are rebuilt from scratch on each call rather than adjusted.
             vv_TotalSelectedCount = 0
-            vv_TotalSelctedSize = 0
+            vv_TotalSelectedSize = 0
 
             ' The settings table must have a first row. Otherwise the exception is swallowed and
             ' the labels below keep their old text.
@@ -600,7 +600,7 @@ Partial Public Class Frm_DupFinder
                     vv_TotalSelectedCount += 1
                     ' Val turns a missing or non-numeric size cell into 0, so such a row adds
                     ' nothing.
-                    vv_TotalSelctedSize = (vv_TotalSelctedSize + Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value))
+                    vv_TotalSelectedSize = (vv_TotalSelectedSize + Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value))
 
                 End If
 
@@ -612,7 +612,7 @@ Partial Public Class Frm_DupFinder
             End If
 
             GridDateLabel.Text = vv_TotalSelectedCount
-            GetCountLabel.Text = FormatFileSize(vv_TotalSelctedSize)
+            GetCountLabel.Text = FormatFileSize(vv_TotalSelectedSize)
             GridTypeLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - groupCount)
 
         Catch ex As Exception

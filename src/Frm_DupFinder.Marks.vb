@@ -476,8 +476,8 @@ Partial Public Class Frm_DupFinder
 
         ProgressLabel.Visible = False
         SaveButton.Visible = False
-        TimInterv = 0
-        VprogressValue = 0
+        ProgressInterval = 0
+        LastProgressValue = 0
 
         ElapsedLabel.Text = ResourceStrings.DecodeString(-1519598679)
         GetFilterLabel.Text = String.Empty

@@ -478,7 +478,7 @@ Partial Public Class Frm_DupFinder
             vv_DuplicateFiles = 0
             vv_DuplicateGroups = 0
             vv_TotalScannedFiles = 0
-            vv_TotalSelctedSize = 0
+            vv_TotalSelectedSize = 0
             vv_TotalSelectedCount = 0
 
             Me.GetThumbnail().Visible = False

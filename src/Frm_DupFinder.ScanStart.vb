@@ -13,27 +13,27 @@ Partial Public Class Frm_DupFinder
             Exit Sub
         End If
 
-        vf_ScanType = 0
+        FileScanType = 0
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = True Then
-            vf_ScanType += 1
+            FileScanType += 1
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612714)) = True Then
-            vf_ScanType += 2
+            FileScanType += 2
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = True Then
-            vf_ScanType += 4
+            FileScanType += 4
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612731)) = True Then
-            vf_ScanType += 8
+            FileScanType += 8
         End If
 
-        ' vf_ScanType is a bit sum of four settings (1, 2, 4, 8). Exactly 8 means the fourth is
+        ' FileScanType is a bit sum of four settings (1, 2, 4, 8). Exactly 8 means the fourth is
         ' set and none of the first three, e.g. 1 + 2 = 3 runs but 8 alone or none stops here.
-        If vf_ScanType = 8 OrElse vf_ScanType = 0 Then
+        If FileScanType = 8 OrElse FileScanType = 0 Then
             MsgBox(MessageText.Err & ResourceStrings.DecodeString(-1519608998) & MessageText.NoOptionsSelected, MsgBoxStyle.Critical)
             Exit Sub
         End If
@@ -103,7 +103,7 @@ Partial Public Class Frm_DupFinder
 
             ' Called directly because setting Checked to a value it already has raises no
             ' CheckedChanged event.
-            OnModeRadioChanged(GetRadioDuplicates, 1)
+            OnPageRadioChanged(GetRadioDuplicates, 1)
 
             ProgressTimer.Enabled = True
             ' The stopwatch starts right before the worker so it times the scan itself and not the
@@ -153,26 +153,26 @@ Partial Public Class Frm_DupFinder
             Exit Sub
         End If
 
-        vm_ScanType = 0
+        MusicScanType = 0
 
         ' A value of 99 stands alone; when that setting is on, the four flags below are not read
         ' at all.
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602887)) = True Then
-            vm_ScanType = 99
+            MusicScanType = 99
         Else
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612686)) = True Then
-                ' Otherwise vm_ScanType is a bit sum, e.g. the first and third settings give 1 + 4
+                ' Otherwise MusicScanType is a bit sum, e.g. the first and third settings give 1 + 4
                 ' = 5.
-                vm_ScanType = vm_ScanType + 1
+                MusicScanType = MusicScanType + 1
             End If
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612701)) = True Then
-                vm_ScanType = vm_ScanType + 2
+                MusicScanType = MusicScanType + 2
             End If
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602928)) = True Then
-                vm_ScanType = vm_ScanType + 4
+                MusicScanType = MusicScanType + 4
             End If
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602944)) = True Then
-                vm_ScanType = vm_ScanType + 8
+                MusicScanType = MusicScanType + 8
             End If
         End If
 
@@ -231,7 +231,7 @@ Partial Public Class Frm_DupFinder
             ' As in the other scans, the handler is called directly after Checked is set, since
             ' the event may not fire.
             GetRadioDuplicates.Checked = True
-            OnModeRadioChanged(GetRadioDuplicates, 1)
+            OnPageRadioChanged(GetRadioDuplicates, 1)
             StartWorker(ScanWorker, False)
 
         Catch ex As Exception
@@ -243,23 +243,23 @@ Partial Public Class Frm_DupFinder
             MsgBox(MessageText.NoScanFolder, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        vi_ScanType = 0
+        ImageScanType = 0
 
-        ' vi_ScanType is built the same way as a bit sum of 1, 2, 4 and 8.
+        ' ImageScanType is built the same way as a bit sum of 1, 2, 4 and 8.
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602877)) = True Then
-            vi_ScanType = vi_ScanType + 1
+            ImageScanType = ImageScanType + 1
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602838)) = True Then
-            vi_ScanType = vi_ScanType + 2
+            ImageScanType = ImageScanType + 2
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602817)) = True Then
-            vi_ScanType = vi_ScanType + 4
+            ImageScanType = ImageScanType + 4
         End If
 
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = True Then
-            vi_ScanType = vi_ScanType + 8
+            ImageScanType = ImageScanType + 8
         End If
         If SearchTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
             If MsgBox(MessageText.SearchStringInvalid & ResourceStrings.DecodeString(-1519608998) & MessageText.Replace,
@@ -311,7 +311,7 @@ Partial Public Class Frm_DupFinder
             GetExclusionGrid.Visible = False
             GetRadioDuplicates.Checked = True
 
-            OnModeRadioChanged(GetRadioDuplicates, 1)
+            OnPageRadioChanged(GetRadioDuplicates, 1)
             ProgressTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew

@@ -268,8 +268,8 @@ Partial Public Class Frm_DupFinder
         IsCanceled = False
         VProcessInProgress = True
         '--------------Read All Allow FolderList  ---------------------------
-        _CurAction = ResourceStrings.DecodeString(-1519598469)
-        ' _CurAction is set before ReportProgress so the progress handler can show the new action
+        CurrentAction = ResourceStrings.DecodeString(-1519598469)
+        ' CurrentAction is set before ReportProgress so the progress handler can show the new action
         ' text.
         ScanWorker.ReportProgress(666)
 
@@ -281,13 +281,13 @@ Partial Public Class Frm_DupFinder
             Return
         End If
 
-        _CurDir = String.Empty
+        CurrentPath = String.Empty
         ScanWorker.ReportProgress(999)
         '-----------------loop on every unique folder -------------------
         AppHelpers.FileTable.Rows.Clear()
         ' FileTable has just been cleared, after the folder list was built, so rows from an
         ' earlier scan are gone before files are read.
-        _CurAction = ResourceStrings.DecodeString(-1519598435)
+        CurrentAction = ResourceStrings.DecodeString(-1519598435)
         ScanWorker.ReportProgress(666)
 
         Dim fileCount As Integer
@@ -317,7 +317,7 @@ Partial Public Class Frm_DupFinder
 
         folderTable.Dispose()
 
-        _CurDir = String.Empty
+        CurrentPath = String.Empty
 
         ScanWorker.ReportProgress(999)
 
@@ -327,7 +327,7 @@ Partial Public Class Frm_DupFinder
 
     ''' <summary>
     ''' DoWork handler for file scans. It collects files, then runs the search chosen by
-    ''' vf_ScanType.
+    ''' FileScanType.
     ''' </summary>
     Private Sub DoFileScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
@@ -339,12 +339,12 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(444)
 
-        ' A vf_ScanType value that matches no Case runs no search, and FileTable keeps every
+        ' A FileScanType value that matches no Case runs no search, and FileTable keeps every
         ' collected row.
-        Select Case vf_ScanType
+        Select Case FileScanType
 
             Case 1
-                _CurAction = ResourceStrings.DecodeString(-1519598416)
+                CurrentAction = ResourceStrings.DecodeString(-1519598416)
                 ScanWorker.ReportProgress(666)
                 Mask_Query.Add(ResourceStrings.DecodeString(-1519607971))
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607971))  'add new expressions col to datatable
@@ -352,28 +352,28 @@ Partial Public Class Frm_DupFinder
 
             ' Case 2 differs from case 3 only by passing False to FindDuplicateRows.
             Case 2
-                _CurAction = ResourceStrings.DecodeString(-1519598376)
+                CurrentAction = ResourceStrings.DecodeString(-1519598376)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, False)
 
             Case 3
-                _CurAction = ResourceStrings.DecodeString(-1519598366)
+                CurrentAction = ResourceStrings.DecodeString(-1519598366)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
-                _CurAction = ResourceStrings.DecodeString(-1519596739)
+                CurrentAction = ResourceStrings.DecodeString(-1519596739)
                 ScanWorker.ReportProgress(666)
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607922))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 5
-                _CurAction = ResourceStrings.DecodeString(-1519596731)
+                CurrentAction = ResourceStrings.DecodeString(-1519596731)
                 ScanWorker.ReportProgress(666)
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596694))  'add new expressions col to datatable
@@ -381,7 +381,7 @@ Partial Public Class Frm_DupFinder
 
             Case 6
 
-                _CurAction = ResourceStrings.DecodeString(-1519596624)
+                CurrentAction = ResourceStrings.DecodeString(-1519596624)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
@@ -389,7 +389,7 @@ Partial Public Class Frm_DupFinder
 
             ' Cases 6 and 7 run identical steps, as do 10 and 11, and 14 and 15.
             Case 7
-                _CurAction = ResourceStrings.DecodeString(-1519596624)
+                CurrentAction = ResourceStrings.DecodeString(-1519596624)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
 
@@ -401,20 +401,20 @@ Partial Public Class Frm_DupFinder
                 MsgBox(ResourceStrings.DecodeString(-1519596565), MsgBoxStyle.Critical)
 
             Case 9
-                _CurAction = ResourceStrings.DecodeString(-1519596985)
+                CurrentAction = ResourceStrings.DecodeString(-1519596985)
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596912))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 10
-                _CurAction = ResourceStrings.DecodeString(-1519596865)
+                CurrentAction = ResourceStrings.DecodeString(-1519596865)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
-                _CurAction = ResourceStrings.DecodeString(-1519596865)
+                CurrentAction = ResourceStrings.DecodeString(-1519596865)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
@@ -422,27 +422,27 @@ Partial Public Class Frm_DupFinder
 
             Case 12
 
-                _CurAction = ResourceStrings.DecodeString(-1519597294)
+                CurrentAction = ResourceStrings.DecodeString(-1519597294)
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
-                _CurAction = ResourceStrings.DecodeString(-1519597200)
+                CurrentAction = ResourceStrings.DecodeString(-1519597200)
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597174))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 14
 
-                _CurAction = ResourceStrings.DecodeString(-1519597106)
+                CurrentAction = ResourceStrings.DecodeString(-1519597106)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
-                _CurAction = ResourceStrings.DecodeString(-1519597106)
+                CurrentAction = ResourceStrings.DecodeString(-1519597106)
                 ScanWorker.ReportProgress(666)
                 If CalcCrc() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
@@ -473,75 +473,75 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(444)
 
-        ' Cases are not in numeric order; only the value of vm_ScanType decides the branch.
-        Select Case vm_ScanType
+        ' Cases are not in numeric order; only the value of MusicScanType decides the branch.
+        Select Case MusicScanType
 
             Case 1
 
-                _CurAction = MessageText.MusicSearchText1()
+                CurrentAction = MessageText.MusicSearchText1()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607870))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
-                _CurAction = MessageText.MusicSearchText4()
+                CurrentAction = MessageText.MusicSearchText4()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 2
 
-                _CurAction = MessageText.MusicSearchText2()
+                CurrentAction = MessageText.MusicSearchText2()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607835))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 8
-                _CurAction = MessageText.MusicSearchText8()
+                CurrentAction = MessageText.MusicSearchText8()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 3
 
-                _CurAction = MessageText.MusicSearchText3()
+                CurrentAction = MessageText.MusicSearchText3()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597501))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 5
-                _CurAction = MessageText.MusicSearchText5()
+                CurrentAction = MessageText.MusicSearchText5()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597467))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 6
-                _CurAction = MessageText.MusicSearchText6()
+                CurrentAction = MessageText.MusicSearchText6()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597410))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 7
 
-                _CurAction = MessageText.MusicSearchText7()
+                CurrentAction = MessageText.MusicSearchText7()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597389))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 9
-                _CurAction = MessageText.MusicSearchText9()
+                CurrentAction = MessageText.MusicSearchText9()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597350))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 10
-                _CurAction = MessageText.MusicSearchText10()
+                CurrentAction = MessageText.MusicSearchText10()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595747))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
-                _CurAction = MessageText.MusicSearchText11()
+                CurrentAction = MessageText.MusicSearchText11()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595692))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -549,26 +549,26 @@ Partial Public Class Frm_DupFinder
             ' Two expression columns are added, and both are in place before FindDuplicateRows
             ' runs.
             Case 12
-                _CurAction = MessageText.MusicSearchText12()
+                CurrentAction = MessageText.MusicSearchText12()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595619))
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
-                _CurAction = MessageText.MusicSearchText13()
+                CurrentAction = MessageText.MusicSearchText13()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595561))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 14
-                _CurAction = MessageText.MusicSearchText14()
+                CurrentAction = MessageText.MusicSearchText14()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596001))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
-                _CurAction = MessageText.MusicSearchText15()
+                CurrentAction = MessageText.MusicSearchText15()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595961))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -577,7 +577,7 @@ Partial Public Class Frm_DupFinder
             ' cases 2 and 3.
             Case 99
 
-                _CurAction = MessageText.MusicHashSearchText()
+                CurrentAction = MessageText.MusicHashSearchText()
                 ScanWorker.ReportProgress(666)
                 If CalcMusicCrc(ScanWorker) Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
@@ -606,36 +606,36 @@ Partial Public Class Frm_DupFinder
 
         ' Signature cases check IsCanceled right after ComputeImageSignatures, so a cancel there skips
         ' the later steps.
-        Select Case vi_ScanType
+        Select Case ImageScanType
 
             ' Case 1 runs GetDuplicateImageByDiffCount with no narrowing step before it.
             Case 1
 
-                _CurAction = MessageText.SignatureCalcText()
+                CurrentAction = MessageText.SignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SimilarImageSearchText()
+                CurrentAction = MessageText.SimilarImageSearchText()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageByDiffCount(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 2
-                _CurAction = MessageText.AspectRatioCalcText()
+                CurrentAction = MessageText.AspectRatioCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.AspectRatioSearchText()
+                CurrentAction = MessageText.AspectRatioSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
-                _CurAction = MessageText.ResolutionCalcText()
+                CurrentAction = MessageText.ResolutionCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.ResolutionSearchText()
+                CurrentAction = MessageText.ResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -643,7 +643,7 @@ Partial Public Class Frm_DupFinder
             ' Case 8 compares file names one by one with FileNamesSimilarityRatio instead of an
             ' expression column.
             Case 8
-                _CurAction = ResourceStrings.DecodeString(-1519595843)
+                CurrentAction = ResourceStrings.DecodeString(-1519595843)
 
                 ScanWorker.ReportProgress(666)
                 AppHelpers.FileTable = GetDuplicateFileNameOneByOne(AppHelpers.FileTable, FileNamesSimilarityRatio, ScanWorker, ResourceStrings.DecodeString(-1519609612))
@@ -652,154 +652,154 @@ Partial Public Class Frm_DupFinder
             ' runs after that. Cases 5, 7, 9, 11, 13 and 15 follow the same order.
             Case 3
 
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureAspectRatioSearchText()
+                CurrentAction = MessageText.SignatureAspectRatioSearchText()
 
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText()
+                CurrentAction = MessageText.SimilarImageCompareText()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 5
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureResolutionSearchText()
+                CurrentAction = MessageText.SignatureResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText()
+                CurrentAction = MessageText.SimilarImageCompareText()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 6
 
-                _CurAction = MessageText.AspectResolutionCalcText()
+                CurrentAction = MessageText.AspectResolutionCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.AspectResolutionSearchText()
+                CurrentAction = MessageText.AspectResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 7
 
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureAspectResolutionSearchText()
+                CurrentAction = MessageText.SignatureAspectResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText2()
+                CurrentAction = MessageText.SimilarImageCompareText2()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 9
 
-                _CurAction = MessageText.SignatureFileNameCalcText()
+                CurrentAction = MessageText.SignatureFileNameCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureFileNameSearchText()
+                CurrentAction = MessageText.SignatureFileNameSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519609612))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageFileNameCompareText()
+                CurrentAction = MessageText.SimilarImageFileNameCompareText()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 10
-                _CurAction = MessageText.SizeCalcText()
+                CurrentAction = MessageText.SizeCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.SizeSearchText()
+                CurrentAction = MessageText.SizeSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
 
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureSizeSearchText()
+                CurrentAction = MessageText.SignatureSizeSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText()
+                CurrentAction = MessageText.SimilarImageCompareText()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 12
 
-                _CurAction = MessageText.ResolutionCalcText()
+                CurrentAction = MessageText.ResolutionCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.SameResolutionSearchText()
+                CurrentAction = MessageText.SameResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureSameResolutionSearchText()
+                CurrentAction = MessageText.SignatureSameResolutionSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText2()
+                CurrentAction = MessageText.SimilarImageCompareText2()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 14
-                _CurAction = MessageText.AspectRatioOnlyCalcText()
+                CurrentAction = MessageText.AspectRatioOnlyCalcText()
                 ScanWorker.ReportProgress(666)
                 CalcResolutionAspectRatio(ScanWorker)
 
-                _CurAction = MessageText.SameAspectRatioSearchText()
+                CurrentAction = MessageText.SameAspectRatioSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
 
-                _CurAction = MessageText.ImageSignatureCalcText()
+                CurrentAction = MessageText.ImageSignatureCalcText()
                 ScanWorker.ReportProgress(666)
                 ComputeImageSignatures(ScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
-                _CurAction = MessageText.SignatureSameAspectRatioSearchText()
+                CurrentAction = MessageText.SignatureSameAspectRatioSearchText()
                 ScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-                _CurAction = MessageText.SimilarImageCompareText2()
+                CurrentAction = MessageText.SimilarImageCompareText2()
                 ScanWorker.ReportProgress(666)
                 GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 

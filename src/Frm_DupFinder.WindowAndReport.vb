@@ -132,7 +132,7 @@ Partial Public Class Frm_DupFinder
 
         For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
             Try
-                _CurDir = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))  '---  for UI only
+                CurrentPath = AppHelpers.FileTable.Rows(i).Item(ResourceStrings.DecodeString(-1519609677))  '---  for UI only
                 ' Percent of rows done. For example, row index 2 of 4 gives 3 / 4 * 100 = 75.
                 Dim percent As Integer = CInt((i + 1) / AppHelpers.FileTable.Rows.Count * 100)
                 worker.ReportProgress(percent)
@@ -182,7 +182,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub OnModeRadioChanged(ByVal sender As Object, ByVal page As Integer)
+    Private Sub OnPageRadioChanged(ByVal sender As Object, ByVal page As Integer)
         Dim radio As RadioButton = CType(sender, RadioButton)
         ' The list is still Nothing before setup, so change events raised then are ignored.
         If Me.PageRadioButtons Is Nothing Then

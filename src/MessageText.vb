@@ -79,7 +79,7 @@ Friend NotInheritable Class MessageText
     Public Shared ReadOnly Property mh As String = "Log files (*.log)|*.log|Text files (*.txt)|*.txt|All files (*.*)|*.*"
     Public Shared ReadOnly Property gp As String = "Sample text"
 
-    ' Audio scan steps: 1 album, 2 title, 4 artist, 8 file name (the bits of vm_ScanType).
+    ' Audio scan steps: 1 album, 2 title, 4 artist, 8 file name (the bits of MusicScanType).
     Public Shared ReadOnly Property MusicSearchText1 As String = "Searching for audio files with the same album..."
     Public Shared ReadOnly Property MusicSearchText2 As String = "Searching for audio files with the same title..."
     Public Shared ReadOnly Property MusicSearchText3 As String = "Searching for audio files with the same album and title..."
@@ -98,7 +98,7 @@ Friend NotInheritable Class MessageText
     Public Shared ReadOnly Property MusicHashSearchText As String = "Comparing the audio content of the files..."
 
     ' Image scan steps: 1 similar content, 2 resolution, 4 aspect ratio, 8 file name (the bits of
-    ' vi_ScanType and the columns each step groups by).
+    ' ImageScanType and the columns each step groups by).
     Public Shared ReadOnly Property SignatureCalcText As String = "Calculating image signatures..."
     Public Shared ReadOnly Property SimilarImageSearchText As String = "Searching for similar images..."
     Public Shared ReadOnly Property AspectRatioCalcText As String = "Reading image resolutions..."

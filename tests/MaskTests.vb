@@ -11,7 +11,7 @@ Public Class MaskTests
     <Fact>
     Public Sub IncludeDialogOkHandsTheCheckedMasksToTheMainWindow()
         Dim main As Frm_DupFinder = MainWindow()
-        Drive(Sub() Handler(main, "ShowEntryDialog"),
+        Drive(Sub() Handler(main, "EditIncludedMasks"),
               Sub()
                   Assert.False(Masks().LstFileMask.Enabled)
                   Assert.Equal(9, Masks().LstFileMask.Items.Count)
@@ -31,7 +31,7 @@ Public Class MaskTests
     <Fact>
     Public Sub ExcludeDialogKeepsSeveralChecksAndFillsTheOtherBox()
         Dim main As Frm_DupFinder = MainWindow()
-        Drive(Sub() Handler(main, "ShowEntryEditDialog"),
+        Drive(Sub() Handler(main, "EditExcludedMasks"),
               Sub()
                   ' The exclude list holds the default masks but the first, none checked.
                   Assert.Equal(8, Masks().LstFileMask.Items.Count)
@@ -51,7 +51,7 @@ Public Class MaskTests
     Public Sub ExcludeDialogListsAMaskWithALongName()
         Dim main As Frm_DupFinder = MainWindow()
         AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Rows.Add(False, True, "A mask with a long name", "*.log")
-        Drive(Sub() Handler(main, "ShowEntryEditDialog"),
+        Drive(Sub() Handler(main, "EditExcludedMasks"),
               Sub() Assert.Equal("A mask with a long name, *.log", Masks().LstFileMask.Items(Masks().LstFileMask.Items.Count - 1)))
         main.Close()
     End Sub
@@ -60,7 +60,7 @@ Public Class MaskTests
     Public Sub RestoreBringsBackTheDefaultRows()
         Dim main As Frm_DupFinder = MainWindow()
         Dim list As CheckedListBox = Nothing
-        Drive(Sub() Handler(main, "ShowEntryDialog"),
+        Drive(Sub() Handler(main, "EditIncludedMasks"),
               Sub()
                   list = Masks().LstFileMask
                   list.Items.Clear()
@@ -78,7 +78,7 @@ Public Class MaskTests
     <Fact>
     Public Sub MaskDialogEditsAndAddsAMaskInTheList()
         Dim main As Frm_DupFinder = MainWindow()
-        Drive(Sub() Handler(main, "ShowEntryDialog"),
+        Drive(Sub() Handler(main, "EditIncludedMasks"),
               Sub()
                   Masks().LstFileMask.SetItemChecked(2, True)
                   Masks().LstFileMask.SelectedIndex = 2
