@@ -62,10 +62,10 @@ Partial Public Class Frm_DupFinder
 
     ' Keep the oldest or the newest file of each group, by creation or by modification date.
     Private Sub OnKeepByDateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem32.Click, MenuItem33.Click, MenuItem35.Click, MenuItem36.Click
-        If sender Is MenuItem32 Then MarkNewestRowsByFirstDate()
-        If sender Is MenuItem33 Then MarkOriginalByCreated()
-        If sender Is MenuItem35 Then MarkNewestRowsBySecondDate()
-        If sender Is MenuItem36 Then MarkOriginalByModified()
+        If sender Is MenuItem32 Then KeepOldestByCreated()
+        If sender Is MenuItem33 Then KeepNewestByCreated()
+        If sender Is MenuItem35 Then KeepOldestByModified()
+        If sender Is MenuItem36 Then KeepNewestByModified()
         RecalculateSelection()
     End Sub
 

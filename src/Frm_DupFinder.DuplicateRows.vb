@@ -88,7 +88,7 @@ Partial Public Class Frm_DupFinder
                 Case 1
                     aRow(ResourceStrings.DecodeString(-1519607998)) = AppHelpers.ComputeFileMd5(aRow(ResourceStrings.DecodeString(-1519609677)))
                 Case 2
-                    aRow(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicCrc(aRow(ResourceStrings.DecodeString(-1519609677)))
+                    aRow(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicMd5(aRow(ResourceStrings.DecodeString(-1519609677)))
                 Case 3
                     aRow(ResourceStrings.DecodeString(-1519608310)) = ImageHelper.GetThumbnailBytes(aRow(ResourceStrings.DecodeString(-1519609677)), 30, aRow)
             End Select
@@ -298,7 +298,7 @@ Partial Public Class Frm_DupFinder
     ''' Returns True when cancelled or on error, and False on success. The MD5 is stored in the
     ''' crc32 column.
     ''' </summary>
-    Public Function CalcCrc() As Boolean
+    Public Function CalcMd5() As Boolean
         Try
             CurrentAction = "Calculating Crc_32"
 
@@ -346,7 +346,7 @@ Partial Public Class Frm_DupFinder
     ''' Returns True when cancelled or on error, and False after all rows. A row whose music
     ''' checksum fails keeps its old crc32 value and the scan goes on.
     ''' </summary>
-    Public Function CalcMusicCrc(ByVal bgw As BackgroundWorker) As Boolean
+    Public Function CalcMusicMd5(ByVal bgw As BackgroundWorker) As Boolean
         Try
             Dim percentage As Integer = 1
             If IsCanceled Then
@@ -364,7 +364,7 @@ Partial Public Class Frm_DupFinder
                 bgw.ReportProgress(percentage)
 
                 Try
-                    AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicCrc(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
+                    AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = CalcFileMusicMd5(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
                 Catch ex As Exception
                 End Try
             Next
@@ -386,7 +386,7 @@ Partial Public Class Frm_DupFinder
 #End Region
 
 
-    Private Sub ResetState()
+    Private Sub ReloadScanSettings()
         LoadThresholdSettings()
         UpdateStatusLabels()
     End Sub
@@ -419,7 +419,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
 
-    Private Shared Sub MarkOriginalByCreated()
+    Private Shared Sub KeepNewestByCreated()
         Dim groupId As Integer
         Dim keptRow As Integer
         Dim newestDate As Date = Date.Parse("1900-01-01")
@@ -461,7 +461,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub MarkOriginalByModified()
+    Private Sub KeepNewestByModified()
         Dim keptRow As Integer = 0
         Dim newestDate As Date = Date.Parse("1900-01-01")
         Dim groupId As Integer = 0
@@ -471,7 +471,7 @@ Partial Public Class Frm_DupFinder
                 newestDate = Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899)))
                 groupId = AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491))
                 keptRow = i
-                ' Same contiguous-group walk and step correction as in MarkOriginalByCreated,
+                ' Same contiguous-group walk and step correction as in KeepNewestByCreated,
                 ' comparing FileModified instead.
                 While AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519609491)) = groupId
                     If Date.Parse(AppHelpers.FileTable.Rows(i)(ResourceStrings.DecodeString(-1519607899))) = newestDate Then

@@ -131,7 +131,7 @@ Partial Public Class Frm_DupFinder
 
             ElapsedLabel().Text = "Gathering Data...5/13"
             RefreshControl(ElapsedLabel())
-            MarkOriginalByModified()
+            KeepNewestByModified()
             FillFolderSummaryTable(True)
             FillFileTypeSummaryTable(True)
 

@@ -143,27 +143,27 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub MarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem3.Click
-        ApplyGridSelectionToPairs(True)
+        MarkRowsOfCurrentType(True)
     End Sub
 
     Private Sub UnmarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
-        ApplyGridSelectionToPairs(False)
+        MarkRowsOfCurrentType(False)
     End Sub
 
     Private Sub MarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
-        ApplyGridSelectionToTables(True, False)
+        MarkRowsInCurrentFolder(True, False)
     End Sub
 
     Private Sub UnmarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
-        ApplyGridSelectionToTables(False, False)
+        MarkRowsInCurrentFolder(False, False)
     End Sub
 
     Private Sub MarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
-        ApplyGridSelectionToTables(True, True)
+        MarkRowsInCurrentFolder(True, True)
     End Sub
 
     Private Sub UnmarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
-        ApplyGridSelectionToTables(False, True)
+        MarkRowsInCurrentFolder(False, True)
     End Sub
 
     Private Sub RemoveCurrentRow(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem12.Click
@@ -412,13 +412,13 @@ Partial Public Class Frm_DupFinder
                 ' change is committed to the cell.
                 If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ' Checking and unchecking both go through ApplyGridSelectionToTables with
+                    ' Checking and unchecking both go through MarkRowsInCurrentFolder with
                     ' False, unlike the reset menu variants.
-                    ApplyGridSelectionToTables(True, False)
+                    MarkRowsInCurrentFolder(True, False)
 
                 Else
 
-                    ApplyGridSelectionToTables(False, False)
+                    MarkRowsInCurrentFolder(False, False)
 
                 End If
 
@@ -481,11 +481,11 @@ Partial Public Class Frm_DupFinder
 
                 If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ApplyGridSelectionToTables(True, False)
+                    MarkRowsInCurrentFolder(True, False)
 
                 Else
 
-                    ApplyGridSelectionToTables(False, False)
+                    MarkRowsInCurrentFolder(False, False)
 
                 End If
 
@@ -502,15 +502,15 @@ Partial Public Class Frm_DupFinder
 
             Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
 
-            ' This grid passes the check state to ApplyGridSelectionToPairs, not to
-            ' ApplyGridSelectionToTables.
+            ' This grid passes the check state to MarkRowsOfCurrentType, not to
+            ' MarkRowsInCurrentFolder.
             If UCase(Convert.ToString(GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                ApplyGridSelectionToPairs(True)
+                MarkRowsOfCurrentType(True)
 
             Else
 
-                ApplyGridSelectionToPairs(False)
+                MarkRowsOfCurrentType(False)
 
             End If
 
@@ -660,7 +660,7 @@ Partial Public Class Frm_DupFinder
             AppConstants._charBuffer.AddRange(IO.Path.GetInvalidFileNameChars())
             AppConstants._charBuffer.AddRange(IO.Path.GetInvalidPathChars())
 
-            set_CulturInfo()
+            SetCultureInfo()
 
             ' Only the first row of the settings table is read. If that table is empty, this
             ' throws and the error is shown as critical.

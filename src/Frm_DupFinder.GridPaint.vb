@@ -157,10 +157,10 @@ Partial Public Class Frm_DupFinder
             If UCase(GetFolderCombo.Text).Contains(ResourceStrings.DecodeString(-1519586610)) Then
                 AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
             Else
-                AppHelpers.FileTable.DefaultView.RowFilter = FormatMessage(GetFolderCombo.Text)
+                AppHelpers.FileTable.DefaultView.RowFilter = BuildRowFilter(GetFolderCombo.Text)
             End If
             ' Disk usage is recomputed only after the new filter is in place.
-            vv_DuplicateDiskUsage = AppHelpers.FormatFileSize(CLng(SumRowValues()))
+            vv_DuplicateDiskUsage = AppHelpers.FormatFileSize(CLng(SumGridFileSizes()))
 
             RecalculateSelection()
 

@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
     ''' row with the earliest date ends unmarked and every later-dated row ends marked. Example with
     ''' dates 5, 3, 7: the marks end as True, False, True.
     ''' </summary>
-    Private Sub MarkNewestRowsByFirstDate()
+    Private Sub KeepOldestByCreated()
         Dim i As Integer
         Dim keptRow As Integer = 0
         ' Overwritten at the start of every group, so this starting value never takes part in a
@@ -67,10 +67,10 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
     ''' <summary>
-    ''' Same pass as MarkNewestRowsByFirstDate, but it reads the second date column. Changes to one
+    ''' Same pass as KeepOldestByCreated, but it reads the second date column. Changes to one
     ''' method usually belong in both.
     ''' </summary>
-    Private Sub MarkNewestRowsBySecondDate()
+    Private Sub KeepOldestByModified()
         Dim i As Integer
         Dim keptRow As Integer = 0
         Dim oldestDate As Date = Date.Parse(ResourceStrings.DecodeString(-1519592508))
@@ -147,7 +147,7 @@ Partial Public Class Frm_DupFinder
     ''' markValue is the mark value written to matching rows. substringMatch selects a substring
     ''' match (True) or an exact match (False).
     ''' </summary>
-    Private Sub ApplyGridSelectionToTables(ByVal markValue As Boolean, ByVal substringMatch As Boolean)
+    Private Sub MarkRowsInCurrentFolder(ByVal markValue As Boolean, ByVal substringMatch As Boolean)
         Try
 
             Dim rowIndex As Integer = 0
@@ -180,7 +180,7 @@ Partial Public Class Frm_DupFinder
     ''' Always uses an exact match. Tab 0 matches two columns of the current row in two tables; tab
     ''' 2 matches one column in both tables.
     ''' </summary>
-    Private Sub ApplyGridSelectionToPairs(ByVal markValue As Boolean)
+    Private Sub MarkRowsOfCurrentType(ByVal markValue As Boolean)
         Try
             Dim rowIndex As Integer = 0
             Dim cellValue As String = String.Empty
@@ -256,7 +256,7 @@ Partial Public Class Frm_DupFinder
 
 #End Region
 #Region "Choose new culture"
-    Public Sub set_CulturInfo()
+    Public Sub SetCultureInfo()
         ' An unknown culture name leaves the current culture.
         Try
             AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.PrimaryLabel)

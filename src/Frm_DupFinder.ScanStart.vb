@@ -119,7 +119,7 @@ Partial Public Class Frm_DupFinder
     ''' Returns an MD5 of the file's content with all tags removed, so two files that differ only in
     ''' their tags give the same hash. Returns Nothing if the file cannot be opened or parsed.
     ''' </summary>
-    Public Function CalcFileMusicCrc(ByVal fileName As String) As String
+    Public Function CalcFileMusicMd5(ByVal fileName As String) As String
         Try
             ' The file is opened read-only and copied whole into memory, so the whole file is held
             ' in memory at once.
@@ -352,7 +352,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Function FormatMessage(ByVal ComboBoxText As String) As String
+    Private Function BuildRowFilter(ByVal ComboBoxText As String) As String
         Try
             ' If the format string does not fit, the exception is caught and an empty string comes
             ' back instead.
@@ -453,7 +453,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
     ' =========================================================================
-    Private Function SumRowValues() As Object
+    Private Function SumGridFileSizes() As Object
         ' Sums one column across all grid rows and returns the total, or 0 on any error.
         Try
             Dim totalSize As Long = 0

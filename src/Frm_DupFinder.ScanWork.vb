@@ -354,14 +354,14 @@ Partial Public Class Frm_DupFinder
             Case 2
                 CurrentAction = ResourceStrings.DecodeString(-1519598376)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, False)
 
             Case 3
                 CurrentAction = ResourceStrings.DecodeString(-1519598366)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -383,7 +383,7 @@ Partial Public Class Frm_DupFinder
 
                 CurrentAction = ResourceStrings.DecodeString(-1519596624)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -391,7 +391,7 @@ Partial Public Class Frm_DupFinder
             Case 7
                 CurrentAction = ResourceStrings.DecodeString(-1519596624)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -409,14 +409,14 @@ Partial Public Class Frm_DupFinder
             Case 10
                 CurrentAction = ResourceStrings.DecodeString(-1519596865)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
                 CurrentAction = ResourceStrings.DecodeString(-1519596865)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -437,14 +437,14 @@ Partial Public Class Frm_DupFinder
 
                 CurrentAction = ResourceStrings.DecodeString(-1519597106)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
                 CurrentAction = ResourceStrings.DecodeString(-1519597106)
                 ScanWorker.ReportProgress(666)
-                If CalcCrc() Then e.Cancel = True
+                If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -573,13 +573,13 @@ Partial Public Class Frm_DupFinder
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595961))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
-            ' Case 99 hashes audio with CalcMusicCrc and uses the same expression column as file
+            ' Case 99 hashes audio with CalcMusicMd5 and uses the same expression column as file
             ' cases 2 and 3.
             Case 99
 
                 CurrentAction = MessageText.MusicHashSearchText()
                 ScanWorker.ReportProgress(666)
-                If CalcMusicCrc(ScanWorker) Then e.Cancel = True
+                If CalcMusicMd5(ScanWorker) Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
         End Select

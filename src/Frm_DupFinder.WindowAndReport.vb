@@ -244,7 +244,7 @@ Partial Public Class Frm_DupFinder
         Set(ByVal value As Boolean)
             Me.IsRefreshPending = value
             ' Only setting True triggers a reset; setting False just stores the flag.
-            If Me.IsRefreshPending Then ResetState()
+            If Me.IsRefreshPending Then ReloadScanSettings()
         End Set
     End Property
 

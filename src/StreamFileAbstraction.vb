@@ -12,7 +12,7 @@ Public NotInheritable Class NamedStream
 End Class
 
 ''' <summary>
-''' Lets TagLib read and write a file held in a stream: CalcFileMusicCrc strips the tags of an
+''' Lets TagLib read and write a file held in a stream: CalcFileMusicMd5 strips the tags of an
 ''' in-memory copy, so the file on disk stays as it is.
 ''' </summary>
 Public NotInheritable Class StreamFileAbstraction

@@ -34,7 +34,7 @@ Public Class ScanTests
 
     ' DoFileScanWork, case 3: content hash, then the groups of equal hash.
     Private Shared Sub FileScanByContent(f As Frm_DupFinder, e As DoWorkEventArgs)
-        If f.CalcCrc() Then e.Cancel = True
+        If f.CalcMd5() Then e.Cancel = True
         f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
         AppHelpers.FileTable = FindDuplicateRows(f)
     End Sub
@@ -84,7 +84,7 @@ Public Class ScanTests
         Next
         ' DoMusicScanWork, case 99: the hash of the audio with the tags stripped (NamedStream, StreamFileAbstraction).
         Using form As Frm_DupFinder = RunScan(folder, True, Sub(f, e)
-                                                                If f.CalcMusicCrc(f.ScanWorker) Then e.Cancel = True
+                                                                If f.CalcMusicMd5(f.ScanWorker) Then e.Cancel = True
                                                                 f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
                                                                 AppHelpers.FileTable = FindDuplicateRows(f)
                                                             End Sub)
@@ -131,7 +131,7 @@ Public Class ScanTests
         Dim go As New ManualResetEvent(False)
         ' Pause, then the stop button's question (answered by closing it), then the scan's steps go on.
         Using form As Frm_DupFinder = RunScan(NewFolder("a.txt", "b.txt"), False,
-            Sub(f, e) If go.WaitOne() AndAlso f.CalcCrc() Then e.Cancel = True,
+            Sub(f, e) If go.WaitOne() AndAlso f.CalcMd5() Then e.Cancel = True,
             Sub(f)
                 CallPrivate(f, "ResetPauseGate")
                 CallPrivate(f, "ConfirmCancelWork", f.ScanWorker)
