@@ -133,7 +133,7 @@ Public Class Frm_ActionCenter
         End If
     End Sub
 
-    Private Sub FileMove_Skip(ByVal DestinationFolder As String)
+    Private Sub MoveMarkedFilesInTable(ByVal DestinationFolder As String)
         Dim DestinationPath As String
         Dim NewBackupFileNamePath As String
         Dim ExistFile As String

@@ -25,7 +25,7 @@ Public Class ActionWindowTests
         Using messages As Timer = TestHelpers.DismissMessageBoxes(), actions As New Frm_ActionCenter()
             actions.DeleteEmptyFoldersCheck.Checked = False
             actions.RemoveNonDuplicatesCheck.Checked = False
-            Drive(Sub() CallPrivate(actions, "FileMove_Skip", target))
+            Drive(Sub() CallPrivate(actions, "MoveMarkedFilesInTable", target))
         End Using
         Prog.Forms.Frm_DupFinder = Nothing
         Assert.True(File.Exists(Path.Combine(target, "one.txt")))
