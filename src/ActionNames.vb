@@ -46,19 +46,19 @@ Friend Module cGlobals
 
     Friend Property Prefix As String
         Get
-            Return AppConstants._configFolderName
+            Return AppConstants._renamePrefix
         End Get
         Set(ByVal value As String)
-            AppConstants._configFolderName = value
+            AppConstants._renamePrefix = value
         End Set
     End Property
 
     Friend Property Suffix As String
         Get
-            Return AppConstants._dailyLogPrefix
+            Return AppConstants._renameSuffix
         End Get
         Set(ByVal value As String)
-            AppConstants._dailyLogPrefix = value
+            AppConstants._renameSuffix = value
         End Set
     End Property
 

@@ -1,12 +1,12 @@
 Module AppConstants
-    Public _configFolderName As String = ResourceStrings.DecodeString(-1519611772)
+    Public _renamePrefix As String = ResourceStrings.DecodeString(-1519611772)
     ''' <summary>
     ''' The date is formatted once at module start, so a session that runs past midnight keeps its
     ''' starting day in the prefix.
     ''' </summary>
-    Public _dailyLogPrefix As String = ResourceStrings.DecodeString(-1519611767) & Now.Date.ToString(ResourceStrings.DecodeString(-1519611727))
-    Public _configFileName As String = ResourceStrings.DecodeString(-1519611738)
-    Public _reportFileName As String = ResourceStrings.DecodeString(-1519611688)
+    Public _renameSuffix As String = ResourceStrings.DecodeString(-1519611767) & Now.Date.ToString(ResourceStrings.DecodeString(-1519611727))
+    Public _backupFolder As String = ResourceStrings.DecodeString(-1519611738)
+    Public _downloadUrl As String = ResourceStrings.DecodeString(-1519611688)
     ''' <summary>
     ''' The key stays empty until CheckLicense or RefreshLicense sets it.
     ''' </summary>
@@ -14,24 +14,24 @@ Module AppConstants
     Public _productTag As String = ResourceStrings.DecodeString(-1519610064)
     Public _licenseFileName As String = ResourceStrings.DecodeString(-1519610066)
     Public _defaultLimit As Integer
-    Public _supportUrl As String = ResourceStrings.DecodeString(-1519610000)
-    Public _updateUrl As String = ResourceStrings.DecodeString(-1519610337)
-    Public _charBuffer As New List(Of Char)
+    Public _musicExtensions As String = ResourceStrings.DecodeString(-1519610000)
+    Public _imageExtensions As String = ResourceStrings.DecodeString(-1519610337)
+    Public _invalidNameChars As New List(Of Char)
     Public _specialFolderPaths As String() = {Environment.GetFolderPath(Environment.SpecialFolder.Windows), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86), Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)}
 
     ''' <summary>
     ''' Each pair holds a display text from MessageText followed by a resource string.
     ''' </summary>
-    Public Structure FolderPairs
-        Public Shared ScanRootPairs As String() = {MessageText.AllFilesMaskName(), ResourceStrings.DecodeString(-1519610951)}
-        Public Shared ExcludePairs As String() = {MessageText.DocumentsMaskName(), ResourceStrings.DecodeString(-1519610973)}
-        Public Shared RecyclePairs As String() = {MessageText.ArchivesMaskName(), ResourceStrings.DecodeString(-1519610921)}
-        Public Shared SystemPairs As String() = {MessageText.SystemFilesMaskName(), ResourceStrings.DecodeString(-1519611320)}
-        Public Shared HiddenPairs As String() = {MessageText.TextFilesMaskName(), ResourceStrings.DecodeString(-1519611176)}
-        Public Shared TempPairs As String() = {MessageText.TempFilesMaskName(), ResourceStrings.DecodeString(-1519611602)}
-        Public Shared MusicPairs As String() = {MessageText.AudioFilesMaskName(), ResourceStrings.DecodeString(-1519611444)}
-        Public Shared ImagePairs As String() = {MessageText.ImageFilesMaskName(), ResourceStrings.DecodeString(-1519611820)}
-        Public Shared VideoPairs As String() = {MessageText.VideoFilesMaskName(), ResourceStrings.DecodeString(-1519611802)}
+    Public Structure FileTypeMasks
+        Public Shared AllFilesMask As String() = {MessageText.AllFilesMaskName(), ResourceStrings.DecodeString(-1519610951)}
+        Public Shared DocumentsMask As String() = {MessageText.DocumentsMaskName(), ResourceStrings.DecodeString(-1519610973)}
+        Public Shared ArchivesMask As String() = {MessageText.ArchivesMaskName(), ResourceStrings.DecodeString(-1519610921)}
+        Public Shared SystemFilesMask As String() = {MessageText.SystemFilesMaskName(), ResourceStrings.DecodeString(-1519611320)}
+        Public Shared TextFilesMask As String() = {MessageText.TextFilesMaskName(), ResourceStrings.DecodeString(-1519611176)}
+        Public Shared TempFilesMask As String() = {MessageText.TempFilesMaskName(), ResourceStrings.DecodeString(-1519611602)}
+        Public Shared AudioFilesMask As String() = {MessageText.AudioFilesMaskName(), ResourceStrings.DecodeString(-1519611444)}
+        Public Shared ImageFilesMask As String() = {MessageText.ImageFilesMaskName(), ResourceStrings.DecodeString(-1519611820)}
+        Public Shared VideoFilesMask As String() = {MessageText.VideoFilesMaskName(), ResourceStrings.DecodeString(-1519611802)}
 
         ''' <summary>
         ''' A VB Structure needs at least one instance member, and the Shared arrays do not count.

@@ -304,7 +304,7 @@ Module AppHelpers
                                 UpdateUrl = reader.Value
 
                             Case ResourceStrings.DecodeString(-1519584971)
-                                AppConstants._reportFileName = reader.Value
+                                AppConstants._downloadUrl = reader.Value
 
                         End Select
                     End If
@@ -368,23 +368,23 @@ Module AppHelpers
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Clear()
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(0, 1, AppConstants.FolderPairs.ScanRootPairs(0), AppConstants.FolderPairs.ScanRootPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(0, 1, AppConstants.FileTypeMasks.AllFilesMask(0), AppConstants.FileTypeMasks.AllFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.ExcludePairs(0), AppConstants.FolderPairs.ExcludePairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.DocumentsMask(0), AppConstants.FileTypeMasks.DocumentsMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.RecyclePairs(0), AppConstants.FolderPairs.RecyclePairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.ArchivesMask(0), AppConstants.FileTypeMasks.ArchivesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.SystemPairs(0), AppConstants.FolderPairs.SystemPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.SystemFilesMask(0), AppConstants.FileTypeMasks.SystemFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.HiddenPairs(0), AppConstants.FolderPairs.HiddenPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.TextFilesMask(0), AppConstants.FileTypeMasks.TextFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.TempPairs(0), AppConstants.FolderPairs.TempPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.TempFilesMask(0), AppConstants.FileTypeMasks.TempFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.MusicPairs(0), AppConstants.FolderPairs.MusicPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.AudioFilesMask(0), AppConstants.FileTypeMasks.AudioFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.ImagePairs(0), AppConstants.FolderPairs.ImagePairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.ImageFilesMask(0), AppConstants.FileTypeMasks.ImageFilesMask(1))
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FolderPairs.VideoPairs(0), AppConstants.FolderPairs.VideoPairs(1))
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Add(1, 0, AppConstants.FileTypeMasks.VideoFilesMask(0), AppConstants.FileTypeMasks.VideoFilesMask(1))
 
     End Sub
 
@@ -676,11 +676,11 @@ Module AppHelpers
 
         Next
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = AppConstants._configFolderName
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = AppConstants._renamePrefix
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._renameSuffix
 
-        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
+        AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._backupFolder
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602753)) = 1
 
@@ -993,31 +993,31 @@ Module AppHelpers
                 Return CStr(8)
             End If
 
-            If UCase(AppConstants.FolderPairs.TempPairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.TempFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(2)
             End If
 
-            If UCase(AppConstants.FolderPairs.HiddenPairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.TextFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(0)
             End If
 
-            If UCase(AppConstants.FolderPairs.MusicPairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.AudioFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(1)
             End If
 
-            If UCase(AppConstants.FolderPairs.RecyclePairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.ArchivesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(4)
             End If
 
-            If UCase(AppConstants.FolderPairs.ImagePairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.ImageFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(6)
             End If
 
-            If UCase(AppConstants.FolderPairs.SystemPairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.SystemFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(3)
             End If
 
-            If UCase(AppConstants.FolderPairs.VideoPairs(1)).Contains(UCase(fi.Extension)) Then
+            If UCase(AppConstants.FileTypeMasks.VideoFilesMask(1)).Contains(UCase(fi.Extension)) Then
                 Return CStr(7)
             End If
 

@@ -837,7 +837,7 @@ Public Class Frm_ActionCenter
         Try
             ' Prefix and suffix come from the values loaded in LoadSettings, not from the text
             ' boxes. Only both being empty stops the rename.
-            If Len(AppConstants._configFolderName & AppConstants._dailyLogPrefix) < 1 Then
+            If Len(AppConstants._renamePrefix & AppConstants._renameSuffix) < 1 Then
                 MsgBox(MessageText.MsgBox_EnterPrefixOrSuffix, MsgBoxStyle.Information)
                 Exit Sub
             End If
@@ -866,8 +866,8 @@ Public Class Frm_ActionCenter
                     ' The new name is the prefix, separator, name, separator and suffix, then the
                     ' value of Col_SuffixCol. RenameFile takes a name only, so the file stays in
                     ' the same folder.
-                    RenamedFile = AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
-                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix &
+                    RenamedFile = AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix &
                         My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SuffixCol).Value
                     Try
                         My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
@@ -885,14 +885,14 @@ Public Class Frm_ActionCenter
 
                     'Adjust the new name
                     My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value =
-                        AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
+                        AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) &
                         My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value &
-                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix
 
                     My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value =
-                        AppConstants._configFolderName & ResourceStrings.DecodeString(-1519611767) &
+                        AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) &
                         My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value &
-                        ResourceStrings.DecodeString(-1519611767) & AppConstants._dailyLogPrefix
+                        ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix
 
                     ' Tints the row so renamed rows stand out.
                     My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DefaultCellStyle.BackColor = Color.MistyRose
@@ -959,12 +959,12 @@ Public Class Frm_ActionCenter
             End If
 
             MaintainFolderStructureCheck.Checked = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur)
-            AppConstants._configFolderName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenamePrefix)
-            PrefixBox.Text = AppConstants._configFolderName
-            AppConstants._dailyLogPrefix = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenameSuffix)
-            SuffixBox.Text = AppConstants._dailyLogPrefix
-            AppConstants._configFileName = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_BackupDestinationFolder)
-            BackupFolderBox.Text = AppConstants._configFileName
+            AppConstants._renamePrefix = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenamePrefix)
+            PrefixBox.Text = AppConstants._renamePrefix
+            AppConstants._renameSuffix = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_RenameSuffix)
+            SuffixBox.Text = AppConstants._renameSuffix
+            AppConstants._backupFolder = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_BackupDestinationFolder)
+            BackupFolderBox.Text = AppConstants._backupFolder
         Catch ex As Exception : End Try
     End Sub
 

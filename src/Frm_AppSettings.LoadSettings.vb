@@ -428,13 +428,13 @@ Partial Public Class Frm_AppSettings
 
             ' The AppConstants fields take the stored values as soon as the dialog loads, whether
             ' or not the user later presses OK.
-            AppConstants._configFolderName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
+            AppConstants._renamePrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
             Txt_Prefix.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584917)))
 
-            AppConstants._dailyLogPrefix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
+            AppConstants._renameSuffix = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
             Txt_Suffix.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584872)))
 
-            AppConstants._configFileName = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
+            AppConstants._backupFolder = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
             Txt_BackupFolder.Text = CStr(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519584887)))
 
             'display items for search in box

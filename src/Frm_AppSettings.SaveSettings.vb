@@ -94,13 +94,13 @@ Partial Public Class Frm_AppSettings
 
             ' The AppConstants fields are updated alongside the table, so code that reads them
             ' sees the new values without reloading the table.
-            AppConstants._configFolderName = Me.Txt_Prefix.Text
+            AppConstants._renamePrefix = Me.Txt_Prefix.Text
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584917)) = Me.Txt_Prefix.Text
-            AppConstants._dailyLogPrefix = Me.Txt_Suffix.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._dailyLogPrefix
+            AppConstants._renameSuffix = Me.Txt_Suffix.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584872)) = AppConstants._renameSuffix
 
-            AppConstants._configFileName = Me.Txt_BackupFolder.Text
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._configFileName
+            AppConstants._backupFolder = Me.Txt_BackupFolder.Text
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519584887)) = AppConstants._backupFolder
 
             ' The folder table is rebuilt from Lst_ProtectedFolders in display order. An empty list leaves it
             ' with no rows. Each row gets the item text as its first value.
@@ -167,7 +167,7 @@ Partial Public Class Frm_AppSettings
 
     ''' <summary>
     ''' Backspace (character code 8) always passes so text can still be deleted. Any character found
-    ''' in _charBuffer is swallowed by setting Handled.
+    ''' in _invalidNameChars is swallowed by setting Handled.
     ''' </summary>
     Private Sub SuppressExcludedPrefixChars(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Prefix.KeyPress
         Try
@@ -175,7 +175,7 @@ Partial Public Class Frm_AppSettings
                 Exit Sub
             End If
 
-            For Each elem In AppConstants._charBuffer
+            For Each elem In AppConstants._invalidNameChars
                 If e.KeyChar = elem Then
                     e.Handled = True
                     Exit Try
@@ -192,7 +192,7 @@ Partial Public Class Frm_AppSettings
                 Exit Sub
             End If
 
-            For Each elem In AppConstants._charBuffer
+            For Each elem In AppConstants._invalidNameChars
                 If e.KeyChar = elem Then
                     e.Handled = True
                     Exit Try

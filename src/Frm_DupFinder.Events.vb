@@ -236,7 +236,7 @@ Partial Public Class Frm_DupFinder
 
             If ByDateRadio().Checked Then
                 PageSize = 2
-                ExcludeTextBox().Text = UCase(_supportUrl)
+                ExcludeTextBox().Text = UCase(_musicExtensions)
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
 
@@ -247,7 +247,7 @@ Partial Public Class Frm_DupFinder
 
             If ByContentRadio().Checked Then
                 PageSize = 3
-                ExcludeTextBox().Text = UCase(_updateUrl)
+                ExcludeTextBox().Text = UCase(_imageExtensions)
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
 

@@ -657,8 +657,8 @@ Partial Public Class Frm_DupFinder
 
             ' Invalid file name and path characters are gathered into one list, which may hold the
             ' same character twice.
-            AppConstants._charBuffer.AddRange(IO.Path.GetInvalidFileNameChars())
-            AppConstants._charBuffer.AddRange(IO.Path.GetInvalidPathChars())
+            AppConstants._invalidNameChars.AddRange(IO.Path.GetInvalidFileNameChars())
+            AppConstants._invalidNameChars.AddRange(IO.Path.GetInvalidPathChars())
 
             SetCultureInfo()
 

@@ -190,11 +190,11 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim separators As Char() = {";"c}
-            ' Here the semicolon list from AppConstants._supportUrl takes the place of the exclude
+            ' Here the semicolon list from AppConstants._musicExtensions takes the place of the exclude
             ' text box.
-            AppHelpers.PageNames = AppConstants._supportUrl.Split(separators)
+            AppHelpers.PageNames = AppConstants._musicExtensions.Split(separators)
             ResetScanState()
-            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._supportUrl, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._musicExtensions, SearchTextBox.Text,
                                                              AppHelpers.PageNames)
             If filtersOk = False Then Exit Sub
 
@@ -274,11 +274,11 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim separators As Char() = {";"c}
-            ' Here the semicolon list from AppConstants._updateUrl takes the place of the exclude
+            ' Here the semicolon list from AppConstants._imageExtensions takes the place of the exclude
             ' text box.
-            AppHelpers.SiteNames = AppConstants._updateUrl.Split(separators)
+            AppHelpers.SiteNames = AppConstants._imageExtensions.Split(separators)
             ResetScanState()
-            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._updateUrl, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._imageExtensions, SearchTextBox.Text,
                                                              AppHelpers.SiteNames)
             If filtersOk = False Then Exit Sub
 

@@ -18,7 +18,7 @@ Public Class Frm_WhatsNew
     Private Sub Btn_DownloadNew_Click(sender As Object, e As EventArgs) Handles Btn_DownloadNew.Click
         Try
             Dim ps As New Process
-            ps.StartInfo.FileName = AppConstants._reportFileName
+            ps.StartInfo.FileName = AppConstants._downloadUrl
             ps.Start()
             Close()
             Dispose()

@@ -18,7 +18,7 @@ Module MaskNames
     Public ReadOnly StrEndung As String = ResourceStrings.DecodeString(-1519597831)
 
     ' The fixed first mask of the include list, the first row LoadActionRows adds.
-    Public ReadOnly Txt_ClassicMaskName As String = AppConstants.FolderPairs.ScanRootPairs(0)
+    Public ReadOnly Txt_ClassicMaskName As String = AppConstants.FileTypeMasks.AllFilesMask(0)
 
     ' Start help: the settings table and its start-help column, the one the settings dialog
     ' loads into and saves from its start-help box.

@@ -4,7 +4,7 @@
 ''' </summary>
 Friend NotInheritable Class MessageText
 
-    ' Display names of the default file-type masks (AppConstants.FolderPairs). The first is the
+    ' Display names of the default file-type masks (AppConstants.FileTypeMasks). The first is the
     ' all-files mask.
     Public Shared ReadOnly Property AllFilesMaskName As String = "All files"
     Public Shared ReadOnly Property DocumentsMaskName As String = "Documents"

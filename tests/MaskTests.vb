@@ -19,8 +19,8 @@ Public Class MaskTests
                   Masks().LstFileMask.SetItemChecked(2, True)
                   Handler(Masks(), "Btn_OkMask_Click")
               End Sub)
-        Assert.Contains(AppConstants.FolderPairs.RecyclePairs(1), main.PrIncludedExtList)
-        Assert.DoesNotContain(AppConstants.FolderPairs.ScanRootPairs(1), main.PrIncludedExtList)
+        Assert.Contains(AppConstants.FileTypeMasks.ArchivesMask(1), main.PrIncludedExtList)
+        Assert.DoesNotContain(AppConstants.FileTypeMasks.AllFilesMask(1), main.PrIncludedExtList)
         Assert.Equal(main.PrIncludedExtList, main.ExcludeTextBox.Text)
         ' The check marks are written back to the include table, row for row.
         Dim checks = AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(MaskNames.StrChkOk)))
@@ -39,9 +39,9 @@ Public Class MaskTests
                   Masks().LstFileMask.SetItemChecked(3, True)
                   Handler(Masks(), "Btn_OkMask_Click")
               End Sub)
-        Assert.Contains(AppConstants.FolderPairs.ExcludePairs(1), main.SearchTextBox.Text)
-        Assert.Contains(AppConstants.FolderPairs.HiddenPairs(1), main.SearchTextBox.Text)
-        Assert.DoesNotContain(AppConstants.FolderPairs.RecyclePairs(1), main.SearchTextBox.Text)
+        Assert.Contains(AppConstants.FileTypeMasks.DocumentsMask(1), main.SearchTextBox.Text)
+        Assert.Contains(AppConstants.FileTypeMasks.TextFilesMask(1), main.SearchTextBox.Text)
+        Assert.DoesNotContain(AppConstants.FileTypeMasks.ArchivesMask(1), main.SearchTextBox.Text)
         Assert.Equal(2, AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Select().Count(Function(r) CBool(r(MaskNames.StrChkOk))))
         main.Close()
     End Sub
@@ -69,8 +69,8 @@ Public Class MaskTests
               End Sub)
         Assert.Equal(9, AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Count)
         Assert.Equal(9, list.Items.Count)
-        Assert.StartsWith(AppConstants.FolderPairs.ScanRootPairs(0), list.Items(0).ToString())
-        Assert.EndsWith(", " & AppConstants.FolderPairs.VideoPairs(1), list.Items(8).ToString())
+        Assert.StartsWith(AppConstants.FileTypeMasks.AllFilesMask(0), list.Items(0).ToString())
+        Assert.EndsWith(", " & AppConstants.FileTypeMasks.VideoFilesMask(1), list.Items(8).ToString())
         Assert.Equal({0}, list.CheckedIndices.Cast(Of Integer)())
         main.Close()
     End Sub
@@ -85,8 +85,8 @@ Public Class MaskTests
                   Masks().BeginInvoke(New Action(Sub() Handler(Masks(), "Btn_EditMask_Click")))
               End Sub,
               Sub()
-                  Assert.Equal(AppConstants.FolderPairs.RecyclePairs(0), Prog.Forms.Pm_FileMask.Txt_MaskName.Text)
-                  Assert.Equal(AppConstants.FolderPairs.RecyclePairs(1), Prog.Forms.Pm_FileMask.Txt_MaskExt.Text)
+                  Assert.Equal(AppConstants.FileTypeMasks.ArchivesMask(0), Prog.Forms.Pm_FileMask.Txt_MaskName.Text)
+                  Assert.Equal(AppConstants.FileTypeMasks.ArchivesMask(1), Prog.Forms.Pm_FileMask.Txt_MaskExt.Text)
                   Prog.Forms.Pm_FileMask.Txt_MaskName.Text = "Documents"
                   Prog.Forms.Pm_FileMask.Txt_MaskExt.Text = "*.doc, *.odt"
                   Handler(Prog.Forms.Pm_FileMask, "Btn_Ok_Click")
