@@ -10,21 +10,21 @@ Module AppHelpers
 
     Public Culture As CultureInfo
 
-    Public FileTypeNames As String()
+    Public SkippedExtensions As String()
 
-    Public FileSizeNames As String()
+    Public FileScanMasks As String()
 
-    Public PageNames As String()
+    Public MusicScanMasks As String()
 
-    Public SiteNames As String()
+    Public ImageScanMasks As String()
 
-    Public CategoryNames As String()
+    Public IncludedScanFolders As String()
 
-    Public TagNames As String()
+    Public ExcludedScanFolders As String()
 
-    Public SessionStart As DateTime
+    Public DateFilterFrom As DateTime
 
-    Public SessionEnd As DateTime
+    Public DateFilterTo As DateTime
 
     Public SettingsColumnCount As Integer
 
@@ -32,9 +32,9 @@ Module AppHelpers
 
     Public RecycleBinFolderName As String = ResourceStrings.DecodeString(-1519602965)
 
-    Public PrimaryLabel As String = ResourceStrings.DecodeString(-1519608568)
+    Public UiCultureName As String = ResourceStrings.DecodeString(-1519608568)
 
-    Public SecondaryLabel As String = ResourceStrings.DecodeString(-1519608568)
+    Public SavedUiCultureName As String = ResourceStrings.DecodeString(-1519608568)
 
     Public DefaultUiCultureName As String = ResourceStrings.DecodeString(-1519608568)
 
@@ -61,18 +61,18 @@ Module AppHelpers
 
     Public ForceUpdate As Boolean = False
 
-    Public IsDirty As Boolean = False
+    Public SkipExcludedExtensions As Boolean = False
 
     'update
-    Public UpdateUrl As String = String.Empty
+    Public WhatsNewText As String = String.Empty
 
-    Public TotalBytes As Long = 1
+    Public SizeFilterMin As Long = 1
 
-    Public ProcessedBytes As Long = 1
+    Public SizeFilterMax As Long = 1
 
-    Public PageSize As Integer = 1
+    Public SelectedScanMode As Integer = 1
 
-    Public PageIndex As Integer = 1
+    Public RunningScanMode As Integer = 1
 
     Public LatestVersion As Version = Nothing
 
@@ -82,9 +82,9 @@ Module AppHelpers
 
     Public IsBusy As Boolean = False
 
-    Public IsInitialized As Boolean = False
+    Public SizeFilterOn As Boolean = False
 
-    Public IsCancelled As Boolean = False
+    Public DateFilterOn As Boolean = False
 
     Public IsLoaded As Boolean = False
 
@@ -104,25 +104,25 @@ Module AppHelpers
 
     Public PendingText As String = String.Empty
 
-    Public SchemaVersion As Integer = 1
+    Public EditedMaskList As Integer = 1
 
 
     'database variables
     Public AppDataSet As DataSet = New DataSet(ResourceStrings.DecodeString(-1519584315))
 
-    Public ProfileTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519587307))
+    Public DefaultMasksTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519587307))
 
-    Public ActiveTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519599024))
+    Public IncludeMasksTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519599024))
 
-    Public ExcludedTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598313))
+    Public ExcludeMasksTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598313))
 
-    Public RuleTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598645))
+    Public ScanFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598645))
 
-    Public MappingTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598598))
+    Public ExcludedFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598598))
 
     Public SettingsTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519609405))
 
-    Public ExtensionTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519612968))
+    Public ProtectedFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519612968))
 
     'temp storage
 
@@ -301,7 +301,7 @@ Module AppHelpers
                                 tempPath = reader.Value
 
                             Case ResourceStrings.DecodeString(-1519585020)
-                                UpdateUrl = reader.Value
+                                WhatsNewText = reader.Value
 
                             Case ResourceStrings.DecodeString(-1519584971)
                                 AppConstants._downloadUrl = reader.Value
@@ -364,7 +364,7 @@ Module AppHelpers
     End Function
 
     'restore, backup and data reset
-    Public Sub LoadActionRows()
+    Public Sub LoadDefaultMasks()
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519587307)).Rows.Clear()
 
@@ -396,35 +396,35 @@ Module AppHelpers
 
         Try
 
-            RuleTable.Columns.Add(ResourceStrings.DecodeString(-1519584983), GetType(String))
+            ScanFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584983), GetType(String))
 
-            MappingTable.Columns.Add(ResourceStrings.DecodeString(-1519584953), GetType(String))
+            ExcludedFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584953), GetType(String))
 
-            ExtensionTable.Columns.Add(ResourceStrings.DecodeString(-1519584899), GetType(String))
+            ProtectedFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584899), GetType(String))
 
-            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+            DefaultMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
 
-            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+            DefaultMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
 
-            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+            DefaultMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
 
-            ProfileTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+            DefaultMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
 
-            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+            IncludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
 
-            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+            IncludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
 
-            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+            IncludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
 
-            ActiveTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+            IncludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
 
-            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
+            ExcludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519586821), GetType(Boolean))
 
-            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
+            ExcludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597876), GetType(Boolean))
 
-            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
+            ExcludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519598982), GetType(String))
 
-            ExcludedTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
+            ExcludeMasksTable.Columns.Add(ResourceStrings.DecodeString(-1519597831), GetType(String))
 
 
             names = [Enum].GetNames(GetType(AppConstants.ProgSettings))
@@ -545,23 +545,23 @@ Module AppHelpers
 
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519587307)) = False Then
-                AppDataSet.Tables.Add(ProfileTable)
+                AppDataSet.Tables.Add(DefaultMasksTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519599024)) = False Then
-                AppDataSet.Tables.Add(ActiveTable)
+                AppDataSet.Tables.Add(IncludeMasksTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598313)) = False Then
-                AppDataSet.Tables.Add(ExcludedTable)
+                AppDataSet.Tables.Add(ExcludeMasksTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598645)) = False Then
-                AppDataSet.Tables.Add(RuleTable)
+                AppDataSet.Tables.Add(ScanFoldersTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598598)) = False Then
-                AppDataSet.Tables.Add(MappingTable)
+                AppDataSet.Tables.Add(ExcludedFoldersTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519609405)) = False Then
@@ -569,7 +569,7 @@ Module AppHelpers
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519612968)) = False Then
-                AppDataSet.Tables.Add(ExtensionTable)
+                AppDataSet.Tables.Add(ProtectedFoldersTable)
             End If
 
         Catch ex As Exception
@@ -578,7 +578,7 @@ Module AppHelpers
 
     End Sub
 
-    Public Sub SplitActionRows(ByVal requested_files As Boolean, ByVal requested_folders As Boolean)
+    Public Sub SplitDefaultMasks(ByVal requested_files As Boolean, ByVal requested_folders As Boolean)
 
         AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows.Clear()
 
@@ -719,7 +719,7 @@ Module AppHelpers
     End Sub
 
     'search
-    Public Function FindActionValue(ByVal extension As String) As String
+    Public Function FindMaskName(ByVal extension As String) As String
 
         Try
 
@@ -757,7 +757,7 @@ Module AppHelpers
 
         Next
 
-        LoadActionRows()
+        LoadDefaultMasks()
 
         Dim row As DataRow
 

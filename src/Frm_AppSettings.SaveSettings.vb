@@ -27,7 +27,7 @@ Partial Public Class Frm_AppSettings
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612919)) = Chk_SkipZeroFiles.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519609684)) = Chk_MaintainFoldersStructur.Checked
             ' This value comes from AppHelpers, not from a control on this form.
-            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
+            AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SavedUiCultureName
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612790)) = Chk_DupFileSize.Checked
             AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612764)) = Chk_DupSimilar_FileName.Checked
             ' This column is reset to False on every save, whatever its previous value.

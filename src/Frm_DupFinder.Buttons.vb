@@ -5,7 +5,7 @@ Partial Public Class Frm_DupFinder
 
     ' One worker serves the three scans: only the chosen mode's body runs.
     Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ScanWorker.DoWork
-        Select Case AppHelpers.PageIndex
+        Select Case AppHelpers.RunningScanMode
             Case 1
                 DoFileScanWork(sender, e)
             Case 2

@@ -22,8 +22,8 @@ Partial Public Class Frm_DupFinder
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = FolderComboBox.Text
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123)) = ToDatePicker.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140)) = FromDatePicker.Value
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SecondaryLabel
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = AppHelpers.PageSize
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SavedUiCultureName
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = AppHelpers.SelectedScanMode
 
                 ' The old file is removed first, so the saved file holds only the current values.
                 If My.Computer.FileSystem.FileExists(fileName) Then My.Computer.FileSystem.DeleteFile(fileName)
@@ -108,42 +108,42 @@ Partial Public Class Frm_DupFinder
                         End If
 
                         'skip files modified In unwilling period
-                        If AppHelpers.IsCancelled Then
+                        If AppHelpers.DateFilterOn Then
                             If ExactMatchRadio.Checked Then
                                 ' With ExactMatchRadio checked the creation date is tested, and
                                 ' with AllFilesRadio the last-write date. Both bounds are
                                 ' inclusive and compared by whole day.
-                                If Date.Parse(foundFile.CreationTime).Date < AppHelpers.SessionStart Then
+                                If Date.Parse(foundFile.CreationTime).Date < AppHelpers.DateFilterFrom Then
                                     Continue For
                                 End If
-                                If Date.Parse(foundFile.CreationTime).Date > AppHelpers.SessionEnd Then
+                                If Date.Parse(foundFile.CreationTime).Date > AppHelpers.DateFilterTo Then
                                     Continue For
                                 End If
                             End If
 
                             If AllFilesRadio.Checked Then
-                                If Date.Parse(foundFile.LastWriteTime).Date < AppHelpers.SessionStart Then
+                                If Date.Parse(foundFile.LastWriteTime).Date < AppHelpers.DateFilterFrom Then
                                     Continue For
                                 End If
-                                If Date.Parse(foundFile.LastWriteTime).Date > AppHelpers.SessionEnd Then
+                                If Date.Parse(foundFile.LastWriteTime).Date > AppHelpers.DateFilterTo Then
                                     Continue For
                                 End If
                             End If
                         End If
 
                         'skip files has length not within the period
-                        If AppHelpers.IsInitialized Then
-                            ' Both bounds are inclusive. Example: with TotalBytes 1024 and
-                            ' ProcessedBytes 2048, a file of 1024 bytes is kept and one of 2049
+                        If AppHelpers.SizeFilterOn Then
+                            ' Both bounds are inclusive. Example: with SizeFilterMin 1024 and
+                            ' SizeFilterMax 2048, a file of 1024 bytes is kept and one of 2049
                             ' bytes is skipped.
-                            If foundFile.Length < AppHelpers.TotalBytes OrElse foundFile.Length > AppHelpers.ProcessedBytes Then Continue For
+                            If foundFile.Length < AppHelpers.SizeFilterMin OrElse foundFile.Length > AppHelpers.SizeFilterMax Then Continue For
                         End If
 
                         'skip unwilling extension file
-                        If AppHelpers.IsDirty Then
+                        If AppHelpers.SkipExcludedExtensions Then
                             Dim skipFile As Boolean = False
                             Dim skipExt As String
-                            For Each skipExt In AppHelpers.FileTypeNames
+                            For Each skipExt In AppHelpers.SkippedExtensions
                                 ' Each entry is stripped and upper-cased the same way as the file
                                 ' extension, so the match ignores case.
                                 skipExt = UCase(Replace(skipExt, ResourceStrings.DecodeString(-1519598566), String.Empty, 1, , CompareMethod.Binary))
@@ -158,7 +158,7 @@ Partial Public Class Frm_DupFinder
                             End If
                         End If
 
-                        fileFormat = AppHelpers.FindActionValue(foundFile.Extension) 'separate line
+                        fileFormat = AppHelpers.FindMaskName(foundFile.Extension) 'separate line
                         Dim flNameWithoutExt As String = System.IO.Path.GetFileNameWithoutExtension(foundFile.Name) 'separate line
                         Dim groupNumber As Integer = 0
 

@@ -109,8 +109,8 @@ Partial Public Class Frm_DupFinder
 
             ElapsedLabel().Text = "Gathering Data...2/13"
             RefreshControl(ElapsedLabel())
-            ' The chart is refreshed here only in the mode where PageSize is 1.
-            If PageSize = 1 Then
+            ' The chart is refreshed here only in the mode where SelectedScanMode is 1.
+            If SelectedScanMode = 1 Then
                 RefreshChartWithLabels(False)
             End If
 
@@ -218,7 +218,7 @@ Partial Public Class Frm_DupFinder
 
             ' Only this mode enables Start and the exclude box. The other two modes disable both.
             If ByNameRadio().Checked Then
-                PageSize = 1
+                SelectedScanMode = 1
                 ' Builds a space-separated list of every Log value whose isLog is True. The list
                 ' ends with a trailing space.
                 For Each row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
@@ -235,7 +235,7 @@ Partial Public Class Frm_DupFinder
             End If
 
             If ByDateRadio().Checked Then
-                PageSize = 2
+                SelectedScanMode = 2
                 ExcludeTextBox().Text = UCase(_musicExtensions)
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
@@ -246,7 +246,7 @@ Partial Public Class Frm_DupFinder
             End If
 
             If ByContentRadio().Checked Then
-                PageSize = 3
+                SelectedScanMode = 3
                 ExcludeTextBox().Text = UCase(_imageExtensions)
                 ExcludeTextBox().Enabled = False
                 StartButton().Enabled = False
@@ -262,7 +262,7 @@ Partial Public Class Frm_DupFinder
 
             ' Assumes the settings table has a row 0. Any failure here is swallowed by the empty
             ' Catch.
-            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = PageSize
+            AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = SelectedScanMode
 
         Catch ex As Exception
 
@@ -353,9 +353,9 @@ Partial Public Class Frm_DupFinder
 
     Private Sub EditIncludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
         Try
-            ' Both entry handlers show the same dialog. The SchemaVersion value set first (1 here,
+            ' Both entry handlers show the same dialog. The EditedMaskList value set first (1 here,
             ' 0 for edit) is the only difference between them.
-            SchemaVersion = 1
+            EditedMaskList = 1
             My.Forms.Frm_FileMask.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
@@ -364,7 +364,7 @@ Partial Public Class Frm_DupFinder
 
     Private Sub EditExcludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
         Try
-            SchemaVersion = 0
+            EditedMaskList = 0
             My.Forms.Frm_FileMask.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
@@ -373,7 +373,7 @@ Partial Public Class Frm_DupFinder
 
     Private Sub OnSizeFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanProgress.CheckedChanged
         Try
-            IsInitialized = ScanProgress().GetChecked()
+            SizeFilterOn = ScanProgress().GetChecked()
             UpdateStatusText()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
@@ -382,12 +382,12 @@ Partial Public Class Frm_DupFinder
 
     Private Sub OnDateFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles HashProgress.CheckedChanged
         Try
-            IsCancelled = HashProgress().GetChecked()
+            DateFilterOn = HashProgress().GetChecked()
             ' The picker dates are copied into the session range only while the filter is switched
             ' on.
-            If IsCancelled Then
-                SessionStart = ToDatePicker().Value
-                SessionEnd = FromDatePicker().Value
+            If DateFilterOn Then
+                DateFilterFrom = ToDatePicker().Value
+                DateFilterTo = FromDatePicker().Value
             End If
             UpdateStatusText()
         Catch ex As Exception
@@ -452,11 +452,11 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnStartDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
-        SessionStart = ToDatePicker().Value
+        DateFilterFrom = ToDatePicker().Value
     End Sub
 
     Private Sub OnEndDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FromDatePicker.ValueChanged
-        SessionEnd = FromDatePicker().Value
+        DateFilterTo = FromDatePicker().Value
     End Sub
 
     Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressTimer.Tick

@@ -649,7 +649,7 @@ Partial Public Class Frm_DupFinder
             PageRadioButtons.Add(GetRadioAll())
             PageRadioButtons.Add(GetRadioDuplicates())
 
-            CheckModeOption(AppHelpers.PageSize)
+            CheckModeOption(AppHelpers.SelectedScanMode)
 
             AppHelpers.AppendLog(ResourceStrings.DecodeString(-1519610545), ResourceStrings.DecodeString(-1519586392))
 

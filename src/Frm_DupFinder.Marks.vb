@@ -259,7 +259,7 @@ Partial Public Class Frm_DupFinder
     Public Sub SetCultureInfo()
         ' An unknown culture name leaves the current culture.
         Try
-            AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+            AppHelpers.Culture = New System.Globalization.CultureInfo(AppHelpers.UiCultureName)
         Catch ex As System.Globalization.CultureNotFoundException
             AppHelpers.Culture = System.Globalization.CultureInfo.CurrentCulture
         End Try
@@ -271,12 +271,12 @@ Partial Public Class Frm_DupFinder
     ''' Each scan mode adds up four option flags from row 0 of the settings table as 1, 2, 4 and 8
     ''' and picks a label for the total. For example, only the second and fourth flags set gives 2 +
     ''' 8 = 10. Totals with no Case, such as 0, leave GetElapsedLabel with its previous text. A
-    ''' PageSize other than 1, 2 or 3 leaves both labels unchanged.
+    ''' SelectedScanMode other than 1, 2 or 3 leaves both labels unchanged.
     ''' </summary>
     Private Sub UpdateStatusLabels()
         Dim activeFilters As String = String.Empty
         Dim flagTotal As Integer = 0
-        Select Case AppHelpers.PageSize
+        Select Case AppHelpers.SelectedScanMode
             Case 1
                 GetTotalLabel.Text = ResourceStrings.DecodeString(-1519592918)
                 ' Row 0 of the settings table must exist; there is no handler in this method.
@@ -494,7 +494,7 @@ Partial Public Class Frm_DupFinder
         vv_DuplicateCount = 0
         RefreshSummaryLabels(True, True)
         NormalizeRangeInputs()
-        AppHelpers.PageIndex = AppHelpers.PageSize 'assign current status to a diff variable. dont work on this. use passstatus for all scanning operations
+        AppHelpers.RunningScanMode = AppHelpers.SelectedScanMode 'assign current status to a diff variable. dont work on this. use passstatus for all scanning operations
         ' Both ratios come from row 0 of the settings table; a missing row or column throws here
         ' with no handler.
         ImageSimilarityRatio = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801))
@@ -504,7 +504,7 @@ Partial Public Class Frm_DupFinder
         UpdateStatusLabels()
         ' 1 runs the file scan, 2 the music scan and 3 the image scan. Any other value starts no
         ' scan, but the state above has still been reset.
-        Select Case AppHelpers.PageSize
+        Select Case AppHelpers.SelectedScanMode
             Case 1
                 RunFileScan()
             Case 2

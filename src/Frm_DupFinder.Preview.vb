@@ -270,12 +270,12 @@ Partial Public Class Frm_DupFinder
     End Sub
     Private Sub LoadThresholdSettings()
         Try
-            AppHelpers.PageSize = CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)))
-            CheckModeOption(AppHelpers.PageSize)
+            AppHelpers.SelectedScanMode = CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)))
+            CheckModeOption(AppHelpers.SelectedScanMode)
 
             'program settings 
             ImageSimilarityRatio = CInt(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612801)))
-            ' ApplyScanMode runs only after both PageSize and ImageSimilarityRatio have been read.
+            ' ApplyScanMode runs only after both SelectedScanMode and ImageSimilarityRatio have been read.
             ApplyScanMode()
 
         Catch ex As Exception
@@ -319,7 +319,7 @@ Partial Public Class Frm_DupFinder
             FolderComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
             ToDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123))
             FromDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140))
-            AppHelpers.PrimaryLabel = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742))
+            AppHelpers.UiCultureName = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742))
 
         Catch ex As Exception
             MsgBox(ResourceStrings.DecodeString(-1519598091) + Err.Description, MsgBoxStyle.Critical)
@@ -331,7 +331,7 @@ Partial Public Class Frm_DupFinder
             ' With schema version 1, a cached path of 2 characters or fewer leaves the exclude box
             ' unchanged. The other branch always overwrites the search box, even with an empty
             ' value.
-            If AppHelpers.SchemaVersion = 1 Then
+            If AppHelpers.EditedMaskList = 1 Then
                 If Len(CachedPath) > 2 Then
                     ExcludeTextBox().Text = CachedPath
                 End If
@@ -365,12 +365,12 @@ Partial Public Class Frm_DupFinder
             includeMasks = UCase(includeMasks)   'filename ext to check
             excludeMasks = UCase(excludeMasks)
 
-            ' IsDirty is written on every call, so a previous True never carries over to a later
+            ' SkipExcludedExtensions is written on every call, so a previous True never carries over to a later
             ' check.
-            If includeMasks.Contains(ResourceStrings.DecodeString(-1519610951)) And AppHelpers.PageSize = 1 Then
-                AppHelpers.IsDirty = True
+            If includeMasks.Contains(ResourceStrings.DecodeString(-1519610951)) And AppHelpers.SelectedScanMode = 1 Then
+                AppHelpers.SkipExcludedExtensions = True
             Else
-                AppHelpers.IsDirty = False
+                AppHelpers.SkipExcludedExtensions = False
             End If
             ' Replace runs until the token no longer occurs at all, covering any occurrences a
             ' single pass leaves behind or creates.
@@ -396,10 +396,10 @@ Partial Public Class Frm_DupFinder
                     excludeMasks = excludeMasks + ResourceStrings.DecodeString(-1519597841)
                 End If
 
-                AppHelpers.FileTypeNames = excludeMasks.Split(";"c)
+                AppHelpers.SkippedExtensions = excludeMasks.Split(";"c)
 
             Else
-                AppHelpers.FileTypeNames = {String.Empty}
+                AppHelpers.SkippedExtensions = {String.Empty}
 
             End If
 
@@ -413,7 +413,7 @@ Partial Public Class Frm_DupFinder
 
                     'search excludes list
                     isExcluded = False
-                    For Each m As String In AppHelpers.FileTypeNames
+                    For Each m As String In AppHelpers.SkippedExtensions
                         ' Both sides were uppercased above, so this exact match ignores case.
                         If s = m Then
                             isExcluded = True
@@ -453,8 +453,8 @@ Partial Public Class Frm_DupFinder
 
             ' The size value is multiplied by the unit factor for the chosen text. For example, 5
             ' with a factor of 1024 gives 5120 bytes.
-            AppHelpers.TotalBytes = ThresholdUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
-            AppHelpers.ProcessedBytes = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(FolderComboBox().Text)
+            AppHelpers.SizeFilterMin = ThresholdUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
+            AppHelpers.SizeFilterMax = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(FolderComboBox().Text)
 
             ' The grid is unbound before FileTable is cleared, so the grid does not react to rows
             ' being removed.

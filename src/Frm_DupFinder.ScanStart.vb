@@ -57,31 +57,31 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim separators As Char() = {";"c}
-            AppHelpers.FileSizeNames = ExcludeTextBox.Text.Split(separators)
+            AppHelpers.FileScanMasks = ExcludeTextBox.Text.Split(separators)
             ResetScanState()
 
             ' A False result ends the scan before any control is disabled, so the form stays
             ' usable.
             Dim filtersOk As Boolean = ParseExtensionFilters(ExcludeTextBox.Text, SearchTextBox.Text,
-                                                             AppHelpers.FileSizeNames)
+                                                             AppHelpers.FileScanMasks)
             If filtersOk = False Then Exit Sub
 
 
             ' ReDim with Count gives Count + 1 slots, e.g. 3 folders give indices 0 to 3, and the
             ' last slot stays Nothing.
-            ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
 
             Dim folderIndex As Integer
             For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
+                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
             ' Same sizing as above: one more slot than there are items in the list.
-            ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
 
             Dim excludedIndex As Integer
             For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             ' From here on the scan is being started; an exception below is swallowed by the empty
@@ -192,24 +192,24 @@ Partial Public Class Frm_DupFinder
             Dim separators As Char() = {";"c}
             ' Here the semicolon list from AppConstants._musicExtensions takes the place of the exclude
             ' text box.
-            AppHelpers.PageNames = AppConstants._musicExtensions.Split(separators)
+            AppHelpers.MusicScanMasks = AppConstants._musicExtensions.Split(separators)
             ResetScanState()
             Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._musicExtensions, SearchTextBox.Text,
-                                                             AppHelpers.PageNames)
+                                                             AppHelpers.MusicScanMasks)
             If filtersOk = False Then Exit Sub
 
-            ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
 
             Dim folderIndex As Integer
             For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
+                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
-            ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
 
             Dim excludedIndex As Integer
             For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -276,24 +276,24 @@ Partial Public Class Frm_DupFinder
             Dim separators As Char() = {";"c}
             ' Here the semicolon list from AppConstants._imageExtensions takes the place of the exclude
             ' text box.
-            AppHelpers.SiteNames = AppConstants._imageExtensions.Split(separators)
+            AppHelpers.ImageScanMasks = AppConstants._imageExtensions.Split(separators)
             ResetScanState()
             Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._imageExtensions, SearchTextBox.Text,
-                                                             AppHelpers.SiteNames)
+                                                             AppHelpers.ImageScanMasks)
             If filtersOk = False Then Exit Sub
 
-            ReDim AppHelpers.CategoryNames(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
 
             Dim folderIndex As Integer
             For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.CategoryNames(folderIndex) = GetDropZone.Items(folderIndex).Text
+                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
             Next
 
-            ReDim AppHelpers.TagNames(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
 
             Dim excludedIndex As Integer
             For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.TagNames(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -322,18 +322,18 @@ Partial Public Class Frm_DupFinder
     ' =========================================================================
     Private Sub ResetTaskbarProgress()
         Try
-            ' For a PageSize outside 1 to 3 this fresh worker is kept; it is never started, so
+            ' For a SelectedScanMode outside 1 to 3 this fresh worker is kept; it is never started, so
             ' IsBusy is False and the taskbar is reset.
             Dim worker As New BackgroundWorker
-            If AppHelpers.PageSize = 1 Then
+            If AppHelpers.SelectedScanMode = 1 Then
                 worker = ScanWorker
             End If
 
-            If AppHelpers.PageSize = 3 Then
+            If AppHelpers.SelectedScanMode = 3 Then
                 worker = ScanWorker
             End If
 
-            If AppHelpers.PageSize = 2 Then
+            If AppHelpers.SelectedScanMode = 2 Then
                 worker = ScanWorker
             End If
 
@@ -496,9 +496,9 @@ Partial Public Class Frm_DupFinder
             GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607899)).Visible = True
             GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609389)).Visible = True
 
-            ' PageSize 3 and 2 each add their own extra columns; any other value shows only the
+            ' SelectedScanMode 3 and 2 each add their own extra columns; any other value shows only the
             ' base set above.
-            Select Case AppHelpers.PageSize
+            Select Case AppHelpers.SelectedScanMode
                 Case 3
                     GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607831)).Visible = True
                     GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608296)).Visible = True

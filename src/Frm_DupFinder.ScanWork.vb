@@ -273,7 +273,7 @@ Partial Public Class Frm_DupFinder
         ' text.
         ScanWorker.ReportProgress(666)
 
-        folderTable = Me.BuildScanFolderList(AppHelpers.CategoryNames, AppHelpers.TagNames, ScanWorker)
+        folderTable = Me.BuildScanFolderList(AppHelpers.IncludedScanFolders, AppHelpers.ExcludedScanFolders, ScanWorker)
         ' Nothing from the folder list means a failure or a cancel while reading subfolders; both
         ' end the scan with e.Cancel.
         If folderTable Is Nothing Or IsCanceled Then
@@ -308,7 +308,7 @@ Partial Public Class Frm_DupFinder
             ' In a single-line If, everything after Then belongs to it. So e.Cancel is set and the
             ' method returns only when IsCanceled is True; otherwise the loop moves on to the next
             ' folder.
-            ReadFolderFilesList(folderTable.Rows(i).Item(0).ToString(), fileMasks, AppHelpers.PageIndex) : If IsCanceled Then e.Cancel = True : Return
+            ReadFolderFilesList(folderTable.Rows(i).Item(0).ToString(), fileMasks, AppHelpers.RunningScanMode) : If IsCanceled Then e.Cancel = True : Return
         Next
 
         ' This counts the rows ReadFolderFilesList added, so it can be lower than vv_TotalFiles
@@ -335,7 +335,7 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(555)
 
-        PrepareFolderScan(e, AppHelpers.FileSizeNames)
+        PrepareFolderScan(e, AppHelpers.FileScanMasks)
 
         ScanWorker.ReportProgress(444)
 
@@ -469,7 +469,7 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(555)
 
-        PrepareFolderScan(e, AppHelpers.PageNames)
+        PrepareFolderScan(e, AppHelpers.MusicScanMasks)
 
         ScanWorker.ReportProgress(444)
 
@@ -600,7 +600,7 @@ Partial Public Class Frm_DupFinder
 
         ScanWorker.ReportProgress(555)
 
-        PrepareFolderScan(e, AppHelpers.SiteNames)
+        PrepareFolderScan(e, AppHelpers.ImageScanMasks)
 
         ScanWorker.ReportProgress(444)
 

@@ -299,8 +299,8 @@ Partial Public Class Frm_DupFinder
             Dim summary As New StringBuilder
 
             '---  Which scan ? (simple,audio,image)  1---2---3
-            If AppHelpers.PageSize = 1 Then logTitle += MessageText.ScanModeSimple
-            If AppHelpers.PageSize = 2 Then
+            If AppHelpers.SelectedScanMode = 1 Then logTitle += MessageText.ScanModeSimple
+            If AppHelpers.SelectedScanMode = 2 Then
                 logTitle += MessageText.ScanModeAudio
 
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602887)) = True Then
@@ -311,7 +311,7 @@ Partial Public Class Frm_DupFinder
 
             End If
 
-            If AppHelpers.PageSize = 3 Then logTitle += MessageText.ScanModeImage
+            If AppHelpers.SelectedScanMode = 3 Then logTitle += MessageText.ScanModeImage
             '---
 
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.FileTypesHeader & ResourceStrings.DecodeString(-1519608998))

@@ -32,7 +32,7 @@ Partial Public Class Frm_FileMask
             ' Schema 1 writes the list back to the default mask table, any other schema to the
             ' user mask table. This must run before the list is cleared below, because both
             ' routines read the list items.
-            If AppHelpers.SchemaVersion = 1 Then
+            If AppHelpers.EditedMaskList = 1 Then
                 SaveListToDefaultMasks()
             Else
                 SaveListToUserMasks()
@@ -53,7 +53,7 @@ Partial Public Class Frm_FileMask
             Exit Sub
         End If
         ' In schema 1 the first entry is fixed and cannot be edited.
-        If LstFileMask.SelectedIndex = 0 And AppHelpers.SchemaVersion = 1 Then
+        If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
             MsgBox(msg_Txt_87, MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -81,7 +81,7 @@ Partial Public Class Frm_FileMask
             Exit Sub
         End If
         ' In schema 1 the first entry cannot be deleted.
-        If LstFileMask.SelectedIndex = 0 And AppHelpers.SchemaVersion = 1 Then
+        If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
             MsgBox(msg_Txt_88, MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -100,8 +100,8 @@ Partial Public Class Frm_FileMask
     ' RestoreDefaultMasks Button - Ereignisprozedur
     ' ----------------------------------------------------------
     Private Sub Btn_RestoreDefaultMasks_Click(sender As System.Object, e As System.EventArgs) Handles BtnRestoreDefaultMasks.Click
-        AppHelpers.LoadActionRows()
-        AppHelpers.SplitActionRows(False, False)
+        AppHelpers.LoadDefaultMasks()
+        AppHelpers.SplitDefaultMasks(False, False)
         LstFileMask.Items.Clear()
         Dim Entry As Object
         Dim Spc As Integer
@@ -112,7 +112,7 @@ Partial Public Class Frm_FileMask
             ' spaces. Names of 20 characters or more get none.
             Spc = Math.Max(20 - Len(Entry(StrName)), 0)
             StrAusgabe = Entry(StrName) & Space(Spc) & ", " & Entry(StrEndung)
-            If Entry(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
+            If Entry(StrChkOk) = True Or AppHelpers.EditedMaskList = 1 Then
                 LstFileMask.Items.Add(StrAusgabe, Entry(StrChkOk))
             End If
         Next
@@ -126,7 +126,7 @@ Partial Public Class Frm_FileMask
     Private Sub LoadFileMasksToFrm()
         Try
             LstFileMask.Items.Clear()
-            If AppHelpers.SchemaVersion = 1 Then
+            If AppHelpers.EditedMaskList = 1 Then
                 Me.Text = msg_Txt_111
             Else
                 Me.Text = msg_Txt_81
@@ -134,18 +134,18 @@ Partial Public Class Frm_FileMask
             Dim Eintrag As Object
             ' Inside this branch schema is 1, so every default row is added with its stored check
             ' state.
-            If AppHelpers.SchemaVersion = 1 And AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Count > 0 Then
+            If AppHelpers.EditedMaskList = 1 And AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Count > 0 Then
                 For Each Eintrag In AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows
                     Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                     Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
-                    If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
+                    If Eintrag(StrChkOk) = True Or AppHelpers.EditedMaskList = 1 Then
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                     End If
                 Next
             Else
                 ' This is reached when schema is not 1 or the default table is empty. A non-empty
                 ' user table in schema 0 takes precedence over the defaults.
-                If AppHelpers.SchemaVersion = 0 And AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Count > 0 Then
+                If AppHelpers.EditedMaskList = 0 And AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Count > 0 Then
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows
                         Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
@@ -157,7 +157,7 @@ Partial Public Class Frm_FileMask
                     For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
                         Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
-                        If Eintrag(StrChkOk) = True Or AppHelpers.SchemaVersion = 1 Then
+                        If Eintrag(StrChkOk) = True Or AppHelpers.EditedMaskList = 1 Then
                             LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                         End If
                     Next
@@ -185,7 +185,7 @@ Partial Public Class Frm_FileMask
             ' In schema 1 the first entry excludes all others. Changing it unchecks the rest, and
             ' changing any other entry unchecks the first. Each SetItemChecked call can raise this
             ' handler again.
-            If AppHelpers.SchemaVersion = 1 Then
+            If AppHelpers.EditedMaskList = 1 Then
                 If e.Index = 0 Then
                     Dim StartItem As Integer = 1
                     Dim X As Integer

@@ -9,7 +9,7 @@ Public Class Frm_WhatsNew
         ' The resource text is a format string whose first placeholder receives the latest
         ' version.
         Me.Lbl_NewVersion.Text = String.Format(MessageText.Lbl_NewVersion, AppHelpers.LatestVersion)
-        Me.Txt_WhatsNew.Text = AppHelpers.UpdateUrl
+        Me.Txt_WhatsNew.Text = AppHelpers.WhatsNewText
     End Sub
 
     ''' <summary>

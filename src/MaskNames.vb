@@ -1,23 +1,23 @@
 ''' <summary>
 ''' Names that the masks dialog and the start help read. The tables and columns are the ones that
-''' AppHelpers.CreateTables makes, under the same keys: the include list (ActiveTable) and the
-''' exclude list (ExcludedTable), which LoadActionRows and SplitActionRows fill from the default
+''' AppHelpers.CreateTables makes, under the same keys: the include list (IncludeMasksTable) and the
+''' exclude list (ExcludeMasksTable), which LoadDefaultMasks and SplitDefaultMasks fill from the default
 ''' rows, each with the columns classic flag, checked, name and extension, in that order.
 ''' </summary>
 Module MaskNames
 
     ' Include list (schema 1), the table the main window's include box and the scan read:
-    ' AppHelpers.ActiveTable, under both names.
+    ' AppHelpers.IncludeMasksTable, under both names.
     Public ReadOnly Tbl_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
     Public ReadOnly TblName_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
-    ' Exclude list (schema 0): AppHelpers.ExcludedTable.
+    ' Exclude list (schema 0): AppHelpers.ExcludeMasksTable.
     Public ReadOnly TblName_UserMasks As String = ResourceStrings.DecodeString(-1519598313)
 
     Public ReadOnly StrChkOk As String = ResourceStrings.DecodeString(-1519597876)
     Public ReadOnly StrName As String = ResourceStrings.DecodeString(-1519598982)
     Public ReadOnly StrEndung As String = ResourceStrings.DecodeString(-1519597831)
 
-    ' The fixed first mask of the include list, the first row LoadActionRows adds.
+    ' The fixed first mask of the include list, the first row LoadDefaultMasks adds.
     Public ReadOnly Txt_ClassicMaskName As String = AppConstants.FileTypeMasks.AllFilesMask(0)
 
     ' Start help: the settings table and its start-help column, the one the settings dialog

@@ -111,12 +111,12 @@ Public Class ResultsPageTests
             fls.Refresh()
             AppHelpers.FileTable.Rows.Add(False, 0, fls.Length, fls.FullName, ResourceStrings.DecodeString(-1519598537), AppHelpers.FormatFileSize(fls.Length),
                 fls.Name, fls.DirectoryName, day.AddDays(created(i)), fls.Extension, Path.GetFileNameWithoutExtension(fls.Name), day.AddDays(modified(i)),
-                AppHelpers.FindActionValue(fls.Extension), 0, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, AppHelpers.EmptyBytes,
+                AppHelpers.FindMaskName(fls.Extension), 0, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, AppHelpers.EmptyBytes,
                 String.Empty, String.Empty, String.Empty, 0)
         Next
         ' No mode's DoWork body runs (PrepareFolderScan would clear the rows); this one runs in its
         ' place and sets the file counts as PrepareFolderScan does.
-        AppHelpers.PageIndex = 0
+        AppHelpers.RunningScanMode = 0
         AddHandler form.ScanWorker.DoWork, Sub(sender, e)
                                                form.vv_TotalFiles = AppHelpers.FileTable.Rows.Count
                                                form.vv_TotalScannedFiles = AppHelpers.FileTable.Rows.Count

@@ -66,8 +66,8 @@ Public Class ScanTests
                 Application.DoEvents()
                 Thread.Sleep(10)
             Loop
-            Assert.Contains(AppHelpers.FileSizeNames, Function(n) n.ToUpper().Contains("TXT"))
-            Assert.DoesNotContain(AppHelpers.FileSizeNames, Function(n) n.ToUpper().Contains("DOC"))
+            Assert.Contains(AppHelpers.FileScanMasks, Function(n) n.ToUpper().Contains("TXT"))
+            Assert.DoesNotContain(AppHelpers.FileScanMasks, Function(n) n.ToUpper().Contains("DOC"))
         End Using
     End Sub
 
@@ -152,7 +152,7 @@ Public Class ScanTests
         Dim form As Frm_DupFinder = TestHelpers.ShowMainForm()
         For Each fls As FileInfo In New DirectoryInfo(folder).GetFiles().OrderBy(Function(f) f.Name)
             Dim values As Object() = {False, 0, fls.Length, fls.FullName, ResourceStrings.DecodeString(-1519598537), AppHelpers.FormatFileSize(fls.Length), fls.Name,
-                fls.DirectoryName, fls.CreationTime, fls.Extension, Path.GetFileNameWithoutExtension(fls.Name), fls.LastWriteTime, AppHelpers.FindActionValue(fls.Extension), 0,
+                fls.DirectoryName, fls.CreationTime, fls.Extension, Path.GetFileNameWithoutExtension(fls.Name), fls.LastWriteTime, AppHelpers.FindMaskName(fls.Extension), 0,
                 String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, AppHelpers.EmptyBytes, String.Empty, String.Empty, String.Empty, 0}
             If music Then
                 Using tagFile As TagLib.File = TagLib.File.Create(fls.FullName)
@@ -163,7 +163,7 @@ Public Class ScanTests
             End If
             AppHelpers.FileTable.Rows.Add(values)
         Next
-        AppHelpers.PageIndex = 0 ' the form's own DoWork dispatcher runs none of its scans
+        AppHelpers.RunningScanMode = 0 ' the form's own DoWork dispatcher runs none of its scans
         Completed = Nothing
         AddHandler form.ScanWorker.DoWork, Sub(s, e) body(form, e)
         AddHandler form.ScanWorker.RunWorkerCompleted, Sub(s, e) Completed = e

@@ -169,7 +169,7 @@ Public Class SettingsDialogTests
                 Assert.False(dialog.Visible)
             End Using
             Assert.Equal(3, CInt(Settings()(ResourceStrings.DecodeString(-1519602753))))
-            Assert.Equal(3, AppHelpers.PageSize)
+            Assert.Equal(3, AppHelpers.SelectedScanMode)
             Assert.True(main.ByContentRadio.Checked)
         Finally
             SimpleDuplicateFinder.My.MyProject.Forms.Frm_DupFinder = Nothing

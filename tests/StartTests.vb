@@ -26,7 +26,7 @@ Public Class StartTests
         TestHelpers.FreshStart()
         Using form As Frm_DupFinder = TestHelpers.ShowMainForm()
             Assert.True(form.Visible)
-            Assert.Equal(1, AppHelpers.PageSize)
+            Assert.Equal(1, AppHelpers.SelectedScanMode)
             Assert.Equal(0, form.GetExclusionGrid().Rows.Count)
             ' The stored folders, read again as the load does (the runner's own arguments clear the
             ' list at load): a folder stored twice is listed once.

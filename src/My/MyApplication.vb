@@ -32,10 +32,10 @@ Namespace My
             If AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519612558)) = False Then
                 AppHelpers.ReloadAll(False)
             End If
-            AppHelpers.PrimaryLabel = CStr(AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519602742)))
-            AppHelpers.SecondaryLabel = AppHelpers.PrimaryLabel
+            AppHelpers.UiCultureName = CStr(AppHelpers.AppDataSet.Tables(AppHelpers.SettingsTable.TableName).Rows(0)(ResourceStrings.DecodeString(-1519602742)))
+            AppHelpers.SavedUiCultureName = AppHelpers.UiCultureName
             Try
-                Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(AppHelpers.PrimaryLabel)
+                Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo(AppHelpers.UiCultureName)
             Catch ex As Globalization.CultureNotFoundException
             End Try
         End Sub
