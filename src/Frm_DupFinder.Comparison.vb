@@ -302,7 +302,7 @@ Partial Public Class Frm_DupFinder
                 Next
 
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612636)) = True Then
-                    If ShellDriveHelper.StartsWithDriveRoot(subFolder) = True Then
+                    If ShellDriveHelper.IsInRecycleBin(subFolder) = True Then
                         SkipFolder = True
                     End If
                 End If

@@ -460,7 +460,7 @@ Partial Public Class Frm_DupFinder
     ''' runs.
     ''' </summary>
     Private Sub StartScan()
-        ShellDriveHelper.ResolveDriveRoot()
+        ShellDriveHelper.ResolveRecycleBinFolder()
         GetProgressTracker.SetLevel(0.0F)
         ElapsedLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
         ' An empty exclude box is given a default value before scanning starts.

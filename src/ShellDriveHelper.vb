@@ -1,5 +1,5 @@
 Module ShellDriveHelper
-  Public Sub ResolveDriveRoot()
+  Public Sub ResolveRecycleBinFolder()
     Try
       Dim shellType = Type.GetTypeFromCLSID(New Guid(ResourceStrings.DecodeString(-1519636346)))
       Dim Shell = CType(Activator.CreateInstance(shellType), Shell32.Shell)
@@ -21,7 +21,7 @@ Module ShellDriveHelper
     End Try
   End Sub
 
-  Public Function StartsWithDriveRoot(ByVal fullpath As String) As Boolean
+  Public Function IsInRecycleBin(ByVal fullpath As String) As Boolean
     Try
       Dim recycleBinRoot As String = fullpath.Substring(0, 3) & AppHelpers.RecycleBinFolderName
       If fullpath.StartsWith(recycleBinRoot, True, AppHelpers.Culture) Then Return True Else Return False
