@@ -49,12 +49,12 @@ Partial Public Class Frm_FileMask
     ' ----------------------------------------------------------
     Private Sub Btn_EditMask_Click(sender As System.Object, e As System.EventArgs) Handles BtnEditMask.Click
         If LstFileMask.SelectedItems.Count = 0 Then
-            MsgBox(msg_Txt_62, MsgBoxStyle.Information)
+            MsgBox(SelectMaskToEdit, MsgBoxStyle.Information)
             Exit Sub
         End If
         ' In schema 1 the first entry is fixed and cannot be edited.
         If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
-            MsgBox(msg_Txt_87, MsgBoxStyle.Information)
+            MsgBox(FirstMaskNotEditable, MsgBoxStyle.Information)
             Exit Sub
         End If
         ' Edit mode passes the entry text and its list index to the shared mask dialog.
@@ -77,15 +77,15 @@ Partial Public Class Frm_FileMask
     ' ----------------------------------------------------------
     Private Sub Btn_DeleteMask_Click(sender As System.Object, e As System.EventArgs) Handles BtnDeleteMask.Click
         If LstFileMask.SelectedItems.Count = 0 Then
-            MsgBox(msg_Txt_63, MsgBoxStyle.Information)
+            MsgBox(SelectMaskToDelete, MsgBoxStyle.Information)
             Exit Sub
         End If
         ' In schema 1 the first entry cannot be deleted.
         If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
-            MsgBox(msg_Txt_88, MsgBoxStyle.Information)
+            MsgBox(FirstMaskNotDeletable, MsgBoxStyle.Information)
             Exit Sub
         End If
-        Dim StrQuestion As String = msg_Txt_85 & ", "
+        Dim StrQuestion As String = DeleteMaskQuestion & ", "
         ' The question shows field 2 (the name) before field 1 (the extension).
         StrQuestion = StrQuestion & AppHelpers.ParseFieldValue(LstFileMask.SelectedItem.ToString, 2) & ", "
         StrQuestion = StrQuestion & AppHelpers.ParseFieldValue(LstFileMask.SelectedItem.ToString, 1)
@@ -127,9 +127,9 @@ Partial Public Class Frm_FileMask
         Try
             LstFileMask.Items.Clear()
             If AppHelpers.EditedMaskList = 1 Then
-                Me.Text = msg_Txt_111
+                Me.Text = IncludeMasksTitle
             Else
-                Me.Text = msg_Txt_81
+                Me.Text = ExcludeMasksTitle
             End If
             Dim Eintrag As Object
             ' Inside this branch schema is 1, so every default row is added with its stored check

@@ -6,8 +6,8 @@ Public Class Frm_StartHelp
 
             ' Only ever writes False. Leaving the box unchecked keeps whatever value is already
             ' stored, and row 0 must exist in that table.
-            AppHelpers.AppDataSet.Tables(Rhn). _
-                   Rows(0).Item(Rhs) = False
+            AppHelpers.AppDataSet.Tables(SettingsTableName). _
+                   Rows(0).Item(StartHelpColumn) = False
 
         End If
 

@@ -22,15 +22,15 @@ Module MaskNames
 
     ' Start help: the settings table and its start-help column, the one the settings dialog
     ' loads into and saves from its start-help box.
-    Public ReadOnly Rhn As String = ResourceStrings.DecodeString(-1519609405)
-    Public ReadOnly Rhs As String = ResourceStrings.DecodeString(-1519612189)
+    Public ReadOnly SettingsTableName As String = ResourceStrings.DecodeString(-1519609405)
+    Public ReadOnly StartHelpColumn As String = ResourceStrings.DecodeString(-1519612189)
 
-    Public ReadOnly msg_Txt_62 As String = "Select the mask to edit."
-    Public ReadOnly msg_Txt_63 As String = "Select the mask to delete."
-    Public ReadOnly msg_Txt_81 As String = "File masks to exclude"
-    Public ReadOnly msg_Txt_85 As String = "Delete the mask"
-    Public ReadOnly msg_Txt_87 As String = "The first mask cannot be edited."
-    Public ReadOnly msg_Txt_88 As String = "The first mask cannot be deleted."
-    Public ReadOnly msg_Txt_111 As String = "File masks to include"
+    Public ReadOnly SelectMaskToEdit As String = "Select the mask to edit."
+    Public ReadOnly SelectMaskToDelete As String = "Select the mask to delete."
+    Public ReadOnly ExcludeMasksTitle As String = "File masks to exclude"
+    Public ReadOnly DeleteMaskQuestion As String = "Delete the mask"
+    Public ReadOnly FirstMaskNotEditable As String = "The first mask cannot be edited."
+    Public ReadOnly FirstMaskNotDeletable As String = "The first mask cannot be deleted."
+    Public ReadOnly IncludeMasksTitle As String = "File masks to include"
 
 End Module

@@ -115,7 +115,7 @@ Public Class MaskTests
     ' The main window as the program starts it, its default instance, which the dialog writes to.
     Private Shared Function MainWindow() As Frm_DupFinder
         TestHelpers.FreshStart()
-        AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(MaskNames.Rhs) = False
+        AppHelpers.AppDataSet.Tables(MaskNames.SettingsTableName).Rows(0)(MaskNames.StartHelpColumn) = False
         Prog.Forms.Frm_DupFinder.Show()
         Application.DoEvents()
         Return Prog.Forms.Frm_DupFinder

@@ -9,8 +9,8 @@ Public Class WindowTests
     <Fact>
     Public Sub StartHelpDontShowAgainBoxTurnsItsSettingOff()
         TestHelpers.FreshStart()
-        Dim settings As DataRow = AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)
-        Assert.True(CBool(settings(MaskNames.Rhs)))
+        Dim settings As DataRow = AppHelpers.AppDataSet.Tables(MaskNames.SettingsTableName).Rows(0)
+        Assert.True(CBool(settings(MaskNames.StartHelpColumn)))
         Dim main As New Frm_DupFinder()
         ' Shown at start while the setting is on; closed with the box unchecked it stays on.
         Drive(Sub()
@@ -18,14 +18,14 @@ Public Class WindowTests
                   Application.DoEvents()
               End Sub,
               Sub() Handler(Prog.Forms.Frm_StartHelp, "Btn_CloseStartHelp_Click"))
-        Assert.True(CBool(settings(MaskNames.Rhs)))
+        Assert.True(CBool(settings(MaskNames.StartHelpColumn)))
         ' The help menu item opens it again; the box checked turns the setting off.
         Drive(Sub() Handler(main, "OnHelpClick"),
               Sub()
                   Prog.Forms.Frm_StartHelp.DontShowCheckBox.Checked = True
                   Handler(Prog.Forms.Frm_StartHelp, "Btn_CloseStartHelp_Click")
               End Sub)
-        Assert.False(CBool(settings(MaskNames.Rhs)))
+        Assert.False(CBool(settings(MaskNames.StartHelpColumn)))
         main.Close()
     End Sub
 
@@ -50,7 +50,7 @@ Public Class WindowTests
         Using messages As Timer = TestHelpers.DismissMessageBoxes()
             For Each saving As Boolean In {False, True}
                 Dim main As Frm_DupFinder = TestHelpers.ShowMainForm()
-                AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = saving
+                AppHelpers.AppDataSet.Tables(MaskNames.SettingsTableName).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = saving
                 main.MinSizeUpDown.Value = 7
                 File.Delete(AppHelpers.DataFilePath)
                 main.Close()
@@ -59,7 +59,7 @@ Public Class WindowTests
         End Using
         ' The next start reads the value saved on close.
         TestHelpers.StartApplication()
-        Assert.Equal(7, CInt(AppHelpers.AppDataSet.Tables(MaskNames.Rhn).Rows(0)(ResourceStrings.DecodeString(-1519598180))))
+        Assert.Equal(7, CInt(AppHelpers.AppDataSet.Tables(MaskNames.SettingsTableName).Rows(0)(ResourceStrings.DecodeString(-1519598180))))
     End Sub
 
 End Class
