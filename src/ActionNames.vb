@@ -11,23 +11,23 @@ Friend Module ActionNames
     ' FileTable columns, in the order AppHelpers.CreateTables makes them: 0 mark, 1 group number,
     ' 3 full path, 6 file name, 9 extension, 10 name without extension.
     Friend ReadOnly Col_SelecetedToDelete As String = ResourceStrings.DecodeString(-1519609726)
-    Friend ReadOnly Col_NotUniqueValues As String = ResourceStrings.DecodeString(-1519609491)
+    Friend ReadOnly Col_GroupNumber As String = ResourceStrings.DecodeString(-1519609491)
     Friend ReadOnly Col_Full_Path As String = ResourceStrings.DecodeString(-1519609677)
     Friend ReadOnly Col_FileName As String = ResourceStrings.DecodeString(-1519609612)
-    Friend ReadOnly Col_SuffixCol As String = ResourceStrings.DecodeString(-1519607918)
-    Friend ReadOnly Col_FileName_With_Prefix_Suffix As String = ResourceStrings.DecodeString(-1519607922)
+    Friend ReadOnly Col_Extension As String = ResourceStrings.DecodeString(-1519607918)
+    Friend ReadOnly Col_NameWithoutExtension As String = ResourceStrings.DecodeString(-1519607922)
 
     ' Settings columns.
     Friend ReadOnly Col_DeleteEmptyFolders As String = ResourceStrings.DecodeString(-1519609347)
     Friend ReadOnly Col_SkipDeletingSysystemFiles As String = ResourceStrings.DecodeString(-1519609834)
-    Friend ReadOnly Col_EnableRadomFileDelete As String = ResourceStrings.DecodeString(-1519608149)
+    Friend ReadOnly Col_DeleteToRecycleBin As String = ResourceStrings.DecodeString(-1519608149)
     Friend ReadOnly Col_MaintainFoldersStructur As String = ResourceStrings.DecodeString(-1519609684)
     Friend ReadOnly Col_RenamePrefix As String = ResourceStrings.DecodeString(-1519584917)
     Friend ReadOnly Col_RenameSuffix As String = ResourceStrings.DecodeString(-1519584872)
     Friend ReadOnly Col_BackupDestinationFolder As String = ResourceStrings.DecodeString(-1519584887)
 
     ' Ends each log line and separates the lines of the result messages.
-    Friend ReadOnly Space_Heder_Log As String = vbCrLf
+    Friend ReadOnly LogLineEnd As String = vbCrLf
 
     Friend ReadOnly MsgBox_FolderDoesNotExist As String = "The backup folder does not exist. Do you want to create it?"
     Friend ReadOnly MsgBox_UnableToCreatePath As String = "Unable to create the backup folder."

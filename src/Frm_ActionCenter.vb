@@ -31,8 +31,8 @@ Public Class Frm_ActionCenter
         ' that equal values sit next to each other. Example: A, A, B, C, C loses only B.
         For RowIndex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
             If RowIndex = 0 Then Exit For
-            If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex).Cells(Col_NotUniqueValues).Value <>
-                My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex - 1).Cells(Col_NotUniqueValues).Value Then
+            If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex).Cells(Col_GroupNumber).Value <>
+                My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex - 1).Cells(Col_GroupNumber).Value Then
                 If GroupCount = 1 Then My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(RowIndex)
                 GroupCount = 1
             Else
@@ -165,7 +165,7 @@ Public Class Frm_ActionCenter
                 End Try
             End If
 
-            sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Common_LogFilePath & LogLineEnd)
             ' Hidden while rows are removed. It is made visible again after the loop and in the
             ' Catch.
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
@@ -224,15 +224,15 @@ Public Class Frm_ActionCenter
                 Try
                     IO.File.Move(ExistFile, NewBackupFileNamePath)
                     DisCount += 1
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, LogLineEnd))
                     AppHelpers.FileTable.Rows.RemoveAt(FileIndex)
                     ' The next row has moved up into this index.
                     FileIndex -= 1
                     FilesCount -= 1
                     If FilesCount <= 0 Then Exit For
                 Catch ex As Exception
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
-                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, LogLineEnd))
+                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, LogLineEnd))
                     ActionFailedCount += 1
                 End Try
 
@@ -243,7 +243,7 @@ Public Class Frm_ActionCenter
             Next
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then
-                AddNewExpressionCol(Col_NotUniqueValues)
+                AddNewExpressionCol(Col_GroupNumber)
                 AppHelpers.FileTable = GetOnlyDuplicateRecords_CompareCol(AppHelpers.FileTable)
             End If
 
@@ -252,7 +252,7 @@ Public Class Frm_ActionCenter
 
             If DisCount > 0 Then
                 If Not LicenseManager._isLicensed Then
-                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, Space_Heder_Log, DisCount, DisCount), MsgBoxStyle.Information)
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, LogLineEnd, DisCount, DisCount), MsgBoxStyle.Information)
                     Frm_Register.ShowDialog()
                 Else : MsgBox(String.Format(MessageText.MsgActionSuccessAlertFree, DisCount), MsgBoxStyle.Information)
                 End If
@@ -270,9 +270,9 @@ Public Class Frm_ActionCenter
             MsgBox(Err.Description)
 
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, LogLineEnd))
 
             AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
         End Try
@@ -308,7 +308,7 @@ Public Class Frm_ActionCenter
                 End Try
             End If
 
-            sbWriteLog.Append(MessageText.Common_LogFilePath & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Common_LogFilePath & LogLineEnd)
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
 
             If LicenseManager._isLicensed Then
@@ -361,7 +361,7 @@ Public Class Frm_ActionCenter
                     Try
                         IO.File.Move(ExistFile, NewBackupFileNamePath)
                         DisCount += 1
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, LogLineEnd))
                         ' The grid row's own FileTable row is removed, whatever order the grid
                         ' shows; the next grid row moves up into this index.
                         AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DataBoundItem, DataRowView).Row)
@@ -369,8 +369,8 @@ Public Class Frm_ActionCenter
                         FilesCount -= 1
                         If FilesCount <= 0 Then Exit For
                     Catch ex As Exception
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, Space_Heder_Log))
-                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedMovingFile, ExistFile, NewBackupFileNamePath, LogLineEnd))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, LogLineEnd))
                         ActionFailedCount += 1
                     End Try
                 End If
@@ -386,7 +386,7 @@ Public Class Frm_ActionCenter
 
             If DisCount > 0 Then
                 If Not LicenseManager._isLicensed Then
-                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, Space_Heder_Log, DisCount, DisCount), MsgBoxStyle.Information)
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_ActionSuccess, LogLineEnd, DisCount, DisCount), MsgBoxStyle.Information)
                     Frm_Register.ShowDialog()
                 Else : MsgBox(String.Format(MessageText.MsgActionSuccessAlertFree, DisCount), MsgBoxStyle.Information)
                 End If
@@ -401,9 +401,9 @@ Public Class Frm_ActionCenter
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, LogLineEnd))
             AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
         End Try
 
@@ -462,11 +462,11 @@ Public Class Frm_ActionCenter
                     ' is logged and counted as failed. Copies have no licence cap.
                     IO.File.Copy(strSourceFileName, strDestinationFile)
                     ActionSuccessCount += 1
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, LogLineEnd))
 
                 Catch ex As Exception
-                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
-                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                    sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, LogLineEnd))
+                    sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, LogLineEnd))
                     ActionFailedCount += 1
 
                 End Try
@@ -477,7 +477,7 @@ Public Class Frm_ActionCenter
 
                 If ActionFailedCount > 0 Then
                     MsgBox(String.Format(MessageText.MsgFile_FailedToCopySucceedFiled_CountOfSkippedItem,
-                                         ActionSuccessCount, Space_Heder_Log, ActionFailedCount, Space_Heder_Log, Space_Heder_Log), MsgBoxStyle.Information)
+                                         ActionSuccessCount, LogLineEnd, ActionFailedCount, LogLineEnd, LogLineEnd), MsgBoxStyle.Information)
 
                 Else : MsgBox(String.Format(MessageText.MsgFile_SucceedToCopyCountOfFiles, ActionSuccessCount), MsgBoxStyle.Information)
                 End If
@@ -488,9 +488,9 @@ Public Class Frm_ActionCenter
         Catch ex As Exception
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, LogLineEnd))
             AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
         End Try
 
@@ -552,11 +552,11 @@ Public Class Frm_ActionCenter
                     Try
                         IO.File.Copy(strSourceFileName, strDestinationFile)
                         ActionSuccessCount += 1
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessCopyFile, strSourceFileName, strDestinationFile, LogLineEnd))
 
                     Catch ex As Exception
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, Space_Heder_Log))
-                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedCopyFile, strSourceFileName, strDestinationFile, LogLineEnd))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, LogLineEnd))
                         ActionFailedCount += 1
                     End Try
                 End If
@@ -568,7 +568,7 @@ Public Class Frm_ActionCenter
 
                 If ActionFailedCount > 0 Then
                     MsgBox(String.Format(MessageText.MsgFile_FailedToCopySucceedFiled_CountOfSkippedItem,
-                                         ActionSuccessCount, Space_Heder_Log, ActionFailedCount, Space_Heder_Log, Space_Heder_Log), MsgBoxStyle.Information)
+                                         ActionSuccessCount, LogLineEnd, ActionFailedCount, LogLineEnd, LogLineEnd), MsgBoxStyle.Information)
 
                 Else : MsgBox(String.Format(MessageText.MsgFile_SucceedToCopyCountOfFiles, ActionSuccessCount), MsgBoxStyle.Information)
                 End If
@@ -578,9 +578,9 @@ Public Class Frm_ActionCenter
         Catch ex As Exception
             MsgBox(Err.Description)
         Finally
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, LogLineEnd))
             AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
         End Try
 
@@ -604,11 +604,11 @@ Public Class Frm_ActionCenter
         If DeleteMode = 2 Then
             strMsg = MessageText.MsgBox_DeletePermanently
 
-            sbWriteLog.Append(MessageText.Streaming_PeplesText_DeletePermanently & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Streaming_PeplesText_DeletePermanently & LogLineEnd)
         Else
             strMsg = MessageText.MsgBox_MoveToRecycleBin
 
-            sbWriteLog.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & Space_Heder_Log)
+            sbWriteLog.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & LogLineEnd)
         End If
         ' This exit comes before the Try, so a No answer writes no log.
         If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MessageText.MsgBoxTitle_Invalid) = MsgBoxResult.No Then Exit Sub
@@ -661,7 +661,7 @@ Public Class Frm_ActionCenter
                             My.Computer.FileSystem.DeleteFile(ExistFile, FileIO.UIOption.OnlyErrorDialogs, _
                                                               Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
                         End If
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFile, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFile, LogLineEnd))
 
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
@@ -671,8 +671,8 @@ Public Class Frm_ActionCenter
                         If disComplete <= 0 Then Exit For
                     Catch ex As Exception
                         ActionFailedCount += 1
-                        sbWriteLog.Append(String.Format(MessageText.MsgErr_DeletFile, ExistFile, Space_Heder_Log))
-                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgErr_DeletFile, ExistFile, LogLineEnd))
+                        sbWriteLog.Append(String.Format(MsgErr_Empty_Div, ex.Message, LogLineEnd))
 
                     End Try
                     'Delete Empty Subfolders
@@ -692,7 +692,7 @@ Public Class Frm_ActionCenter
             If deletFiles_Count > 0 Then
                 If Not LicenseManager._isLicensed Then
                     ' The cap of ten is passed as the allowed count.
-                    MsgBox(String.Format(MessageText.MsgBox_Confirm_DeleteSuccess, Space_Heder_Log, deletFiles_Count, 10), MsgBoxStyle.Information)
+                    MsgBox(String.Format(MessageText.MsgBox_Confirm_DeleteSuccess, LogLineEnd, deletFiles_Count, 10), MsgBoxStyle.Information)
                     Frm_Register.ShowDialog()
                     ' After an unlicensed run the tabs are disabled, so no further action can
                     ' start from this window.
@@ -710,9 +710,9 @@ Public Class Frm_ActionCenter
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         Finally
 
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, TotalFiles_Count, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, TotalFiles_Count, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ActionFailedCount, LogLineEnd))
 
             AppHelpers.AppendLog(MessageText.Common_Del_LogFilePath, sbWriteLog)
 
@@ -775,8 +775,8 @@ Public Class Frm_ActionCenter
                                               Row(Col_FileName),
                                               Row(ResourceStrings.DecodeString(-1519609449)),
                                               Row(ResourceStrings.DecodeString(-1519607964)),
-                                              Row(Col_SuffixCol),
-                                              Row(Col_FileName_With_Prefix_Suffix),
+                                              Row(Col_Extension),
+                                              Row(Col_NameWithoutExtension),
                                               Row(ResourceStrings.DecodeString(-1519607899)),
                                               Row(ResourceStrings.DecodeString(-1519609389)),
                                               Row(ResourceStrings.DecodeString(-1519607843)),
@@ -852,7 +852,7 @@ Public Class Frm_ActionCenter
                 If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
                     SelectedCount += 1
                     ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
-                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value
+                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     PathFile = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -864,19 +864,19 @@ Public Class Frm_ActionCenter
                     End If
 
                     ' The new name is the prefix, separator, name, separator and suffix, then the
-                    ' value of Col_SuffixCol. RenameFile takes a name only, so the file stays in
+                    ' value of Col_Extension. RenameFile takes a name only, so the file stays in
                     ' the same folder.
                     RenamedFile = AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SuffixCol).Value
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Extension).Value
                     Try
                         My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
 
                         ActionSuccessCount += 1
 
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessRenameFile, ExistFile, RenamedFile, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessRenameFile, ExistFile, RenamedFile, LogLineEnd))
                     Catch ex As Exception
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedRenameFile, ExistFile, RenamedFile, Space_Heder_Log))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_FailedRenameFile, ExistFile, RenamedFile, LogLineEnd))
                         ActionFailedCount += 1
                     End Try
 
@@ -884,9 +884,9 @@ Public Class Frm_ActionCenter
                     My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
 
                     'Adjust the new name
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value =
+                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value =
                         AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName_With_Prefix_Suffix).Value &
+                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix
 
                     My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value =
@@ -912,9 +912,9 @@ Public Class Frm_ActionCenter
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         Finally
 
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSelectedItem, SelectedCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfRenamed, ActionSuccessCount, Space_Heder_Log))
-            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedRename, ActionFailedCount, Space_Heder_Log))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSelectedItem, SelectedCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfRenamed, ActionSuccessCount, LogLineEnd))
+            sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedRename, ActionFailedCount, LogLineEnd))
             AppHelpers.AppendLog(MessageText.Common_MoveFilesLogFilePath, sbWriteLog)
 
         End Try
@@ -953,7 +953,7 @@ Public Class Frm_ActionCenter
             DeleteEmptyFoldersCheck.Checked = AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_DeleteEmptyFolders)
 
             ' True selects the recycle bin and false selects permanent delete.
-            If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_EnableRadomFileDelete) = True Then
+            If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_DeleteToRecycleBin) = True Then
                 RecycleBinRadio.Checked = True
             Else : PermanentDeleteRadio.Checked = True
             End If
