@@ -165,7 +165,7 @@ Public Class Frm_ActionCenter
                 End Try
             End If
 
-            sbWriteLog.Append(MessageText.Common_LogFilePath & LogLineEnd)
+            sbWriteLog.Append(MessageText.MoveFilesLogTitle & LogLineEnd)
             ' Hidden while rows are removed. It is made visible again after the loop and in the
             ' Catch.
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
@@ -274,7 +274,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, LogLineEnd))
 
-            AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.MoveFilesLogTitle, sbWriteLog)
         End Try
 
     End Sub
@@ -308,7 +308,7 @@ Public Class Frm_ActionCenter
                 End Try
             End If
 
-            sbWriteLog.Append(MessageText.Common_LogFilePath & LogLineEnd)
+            sbWriteLog.Append(MessageText.MoveFilesLogTitle & LogLineEnd)
             My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
 
             If LicenseManager._isLicensed Then
@@ -404,7 +404,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfMoved, DisCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailed, ActionFailedCount, LogLineEnd))
-            AppHelpers.AppendLog(MessageText.Common_LogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.MoveFilesLogTitle, sbWriteLog)
         End Try
 
     End Sub
@@ -491,7 +491,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, LogLineEnd))
-            AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.CopyFilesLogTitle, sbWriteLog)
         End Try
 
     End Sub
@@ -581,7 +581,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfCopied, ActionSuccessCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedCopy, ActionFailedCount, LogLineEnd))
-            AppHelpers.AppendLog(MessageText.Common_CopyFilesLogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.CopyFilesLogTitle, sbWriteLog)
         End Try
 
     End Sub
@@ -604,14 +604,14 @@ Public Class Frm_ActionCenter
         If DeleteMode = 2 Then
             strMsg = MessageText.MsgBox_DeletePermanently
 
-            sbWriteLog.Append(MessageText.Streaming_PeplesText_DeletePermanently & LogLineEnd)
+            sbWriteLog.Append(MessageText.DeletePermanentlyLogTitle & LogLineEnd)
         Else
             strMsg = MessageText.MsgBox_MoveToRecycleBin
 
-            sbWriteLog.Append(MessageText.Streaming_PeplesText_ToToRecycleBin & LogLineEnd)
+            sbWriteLog.Append(MessageText.RecycleBinLogTitle & LogLineEnd)
         End If
         ' This exit comes before the Try, so a No answer writes no log.
-        If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MessageText.MsgBoxTitle_Invalid) = MsgBoxResult.No Then Exit Sub
+        If MsgBox(strMsg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical, MessageText.MsgBoxTitle_ConfirmDeletion) = MsgBoxResult.No Then Exit Sub
 
 
         ' Unlicensed runs stop after ten deletions.
@@ -661,7 +661,7 @@ Public Class Frm_ActionCenter
                             My.Computer.FileSystem.DeleteFile(ExistFile, FileIO.UIOption.OnlyErrorDialogs, _
                                                               Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
                         End If
-                        sbWriteLog.Append(String.Format(MessageText.MsgFile_Error_DeletedFile, ExistFile, LogLineEnd))
+                        sbWriteLog.Append(String.Format(MessageText.MsgFile_DeletedFile, ExistFile, LogLineEnd))
 
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
@@ -703,7 +703,7 @@ Public Class Frm_ActionCenter
                 ' Recalculate the counts
                 UpdateHistoryCounts()
                 UpdateArchiveCounts()
-            Else : MsgBox(MessageText.MsgAlert_DuplicatedFilesNotProperlyRemoved, MsgBoxStyle.Exclamation)
+            Else : MsgBox(MessageText.MsgAlert_NoFileDeleted, MsgBoxStyle.Exclamation)
 
             End If
         Catch ex As Exception
@@ -714,7 +714,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfDeletedItem, deletFiles_Count, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedDelete, ActionFailedCount, LogLineEnd))
 
-            AppHelpers.AppendLog(MessageText.Common_Del_LogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.DeleteFilesLogTitle, sbWriteLog)
 
         End Try
 
@@ -902,9 +902,9 @@ Public Class Frm_ActionCenter
             ActionProgressBar.Visible = False
 
             If ActionSuccessCount > 0 Then
-                MsgBox(MessageText.MsgFile_Move_SucceedToMoveCountOfFiles &
-                       ActionSuccessCount & MessageText.MsgFile_Move_UnSelectedFileWasNotMoved, MsgBoxStyle.Information)
-            Else : MsgBox(MessageText.MsgFile_Move_NoFileMoved, MsgBoxStyle.Exclamation)
+                MsgBox(MessageText.MsgFile_RenamedCountPrefix &
+                       ActionSuccessCount & MessageText.MsgFile_UnmarkedFilesLeftAlone, MsgBoxStyle.Information)
+            Else : MsgBox(MessageText.MsgFile_NoFileRenamed, MsgBoxStyle.Exclamation)
             End If
 
         Catch ex As Exception
@@ -915,7 +915,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSelectedItem, SelectedCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfRenamed, ActionSuccessCount, LogLineEnd))
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfFailedRename, ActionFailedCount, LogLineEnd))
-            AppHelpers.AppendLog(MessageText.Common_MoveFilesLogFilePath, sbWriteLog)
+            AppHelpers.AppendLog(MessageText.RenameFilesLogTitle, sbWriteLog)
 
         End Try
 

@@ -125,7 +125,7 @@ Partial Public Class Frm_AppSettings
 
             fd.RootFolder = System.Environment.SpecialFolder.Desktop
             fd.SelectedPath = ResourceStrings.DecodeString(-1519602711)
-            fd.Description = MessageText.lf()
+            fd.Description = MessageText.ChooseFolderToSkip()
 
             If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Me.Lst_ProtectedFolders.Items.Add(fd.SelectedPath)
@@ -150,7 +150,7 @@ Partial Public Class Frm_AppSettings
     ''' </summary>
     Private Sub CreateBackupFolder(sender As System.Object, e As System.EventArgs) Handles Txt_BackupFolder.Leave
         If Not IO.Directory.Exists(Txt_BackupFolder.Text) Then
-            If MsgBox(MessageText.ja(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
+            If MsgBox(MessageText.FolderMissingCreateIt(), MsgBoxStyle.Critical Or MsgBoxStyle.YesNo) = vbYes Then
                 Try
                     IO.Directory.CreateDirectory(Txt_BackupFolder.Text)
                 Catch ex As Exception
@@ -205,7 +205,7 @@ Partial Public Class Frm_AppSettings
 
     Private Sub BrowseLogFile(sender As System.Object, e As System.EventArgs) Handles Btn_ChooseAppLog.Click
         Dim FD As New System.Windows.Forms.SaveFileDialog
-        FD.Filter = MessageText.mh()
+        FD.Filter = MessageText.LogFileFilter()
         If FD.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Txt_AppLogFile.Text = FD.FileName
         End If
@@ -249,7 +249,7 @@ Partial Public Class Frm_AppSettings
         If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             PrimaryFont = Fd.Font
             PrimaryForeColor = Fd.Color
-            lbl_RowFontSample.Text = MessageText.gp()
+            lbl_RowFontSample.Text = MessageText.SampleText()
             lbl_RowFontSample.Font = PrimaryFont
             lbl_RowFontSample.ForeColor = PrimaryForeColor
             RefreshRowStyles()
@@ -269,7 +269,7 @@ Partial Public Class Frm_AppSettings
         If Fd.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             SecondaryFont = Fd.Font
             SecondaryForeColor = Fd.Color
-            lbl_SelectedRowFontSample.Text = MessageText.gp()
+            lbl_SelectedRowFontSample.Text = MessageText.SampleText()
             lbl_SelectedRowFontSample.Font = SecondaryFont
             lbl_SelectedRowFontSample.ForeColor = SecondaryForeColor
             UiChanged = True

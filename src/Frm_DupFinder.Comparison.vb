@@ -32,7 +32,7 @@ Partial Public Class Frm_DupFinder
 
         Catch ex As Exception
             ' Any exception, from the table lookups to the write, shows this same message.
-            MsgBox(MessageText.MissingFile(), MsgBoxStyle.Information)
+            MsgBox(MessageText.SettingsNotSaved(), MsgBoxStyle.Information)
         End Try
 
     End Sub

@@ -182,7 +182,7 @@ Partial Public Class Frm_DupFinder
 
     Private Sub ConfirmCancelWork(ByVal worker As BackgroundWorker)
         If worker.IsBusy Then
-            If MsgBox("Cancel Process Operation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, ImageResources.AppTitle) = MsgBoxResult.No Then Exit Sub
+            If MsgBox("Cancel Process Operation?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, ImageResources.CancelScanTitle) = MsgBoxResult.No Then Exit Sub
             ' IsBusy is checked again because the worker can finish while the modal question is
             ' open, and CancelAsync needs a running worker.
             If worker.IsBusy Then

@@ -21,7 +21,7 @@ Partial Public Class Frm_DupFinder
             If e.KeyCode = Keys.Delete Then
                 If GetExclusionGrid().SelectedRows.Count = 0 Then
 
-                    MsgBox(MessageText.fv(), MsgBoxStyle.Information)
+                    MsgBox(MessageText.SelectFilesToDeleteFirst(), MsgBoxStyle.Information)
 
                     Exit Sub
 

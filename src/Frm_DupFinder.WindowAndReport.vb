@@ -314,13 +314,13 @@ Partial Public Class Frm_DupFinder
             If AppHelpers.SelectedScanMode = 3 Then logTitle += MessageText.ScanModeImage
             '---
 
-            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.FileTypesHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ScanFoldersHeader & ResourceStrings.DecodeString(-1519608998))
             '---  Save if user chose to Scan for ?
             For i As Integer = 0 To GetDropZone.Items.Count - 1
                 summary.Append(MessageText.ItemPrefix & GetDropZone.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
             Next
             '---  Save if user chose to scan which folders(included)
-            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.IncludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExcludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
             If GetDropTarget.Items.Count = 0 Then
                 summary.Append(MessageText.EmptyItem & ResourceStrings.DecodeString(-1519608998))
             Else
@@ -328,28 +328,28 @@ Partial Public Class Frm_DupFinder
                     summary.Append(MessageText.ItemPrefix & GetDropTarget.Items.Item(k).ToString & ResourceStrings.DecodeString(-1519608998))
                 Next
             End If
-            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.LocationHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ScanFileTypesHeader & ResourceStrings.DecodeString(-1519608998))
 
             summary.Append(ResourceStrings.DecodeString(-1519592672) & ExcludeTextBox.Text & ResourceStrings.DecodeString(-1519592620))
             '---  Save Criteria 
-            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.CriteriaHeader & ResourceStrings.DecodeString(-1519608998))
+            summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SkippedFileTypesHeader & ResourceStrings.DecodeString(-1519608998))
 
             summary.Append(ResourceStrings.DecodeString(-1519592672) & SearchTextBox.Text & ResourceStrings.DecodeString(-1519592620))
 
             '---  Save  Advanced Options for ?
             If ScanProgress.IsChecked() Then
-                summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ImageResolutionHeader & ResourceStrings.DecodeString(-1519608998))
-                summary.Append(MessageText.ResolutionPrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
-                summary.Append(MessageText.AspectRatioPrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SizeRangeHeader & ResourceStrings.DecodeString(-1519608998))
+                summary.Append(MessageText.MinSizePrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(MessageText.MaxSizePrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
             End If
             If HashProgress.IsChecked() Then
                 If ExactMatchRadio.Checked Then
-                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExactMatchHeader & ResourceStrings.DecodeString(-1519608998))
+                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.CreationDateRangeHeader & ResourceStrings.DecodeString(-1519608998))
                 Else
-                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SimilarMatchHeader & ResourceStrings.DecodeString(-1519608998))
+                    summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ModifiedDateRangeHeader & ResourceStrings.DecodeString(-1519608998))
                 End If
-                summary.Append(String.Format(MessageText.ToDateFormat, ResourceStrings.DecodeString(-1519608998), ToDatePicker.Value))
-                summary.Append(String.Format(MessageText.FromDateFormat, ResourceStrings.DecodeString(-1519608998), FromDatePicker.Value))
+                summary.Append(String.Format(MessageText.StartDateFormat, ResourceStrings.DecodeString(-1519608998), ToDatePicker.Value))
+                summary.Append(String.Format(MessageText.EndDateFormat, ResourceStrings.DecodeString(-1519608998), FromDatePicker.Value))
             End If
 
             ' The totals come from the vv_ fields as they stand when this runs. Any exception

@@ -12,7 +12,7 @@ Friend NotInheritable Class ImageResources
     Public Shared ReadOnly Property ErrorMessage As String = "The scan stopped because of an error."
     Public Shared ReadOnly Property DoneText As String = "Scan complete"
     Public Shared ReadOnly Property ResultsReady As String = "Scan complete, results ready"
-    Public Shared ReadOnly Property AppTitle As String = "Cancel scan"
+    Public Shared ReadOnly Property CancelScanTitle As String = "Cancel scan"
     Public Shared ReadOnly Property CancellingText As String = "Canceling..."
 
     ' Maximise and restore button pictures.
