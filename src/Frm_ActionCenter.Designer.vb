@@ -75,10 +75,10 @@ Partial Class Frm_ActionCenter
         resources.ApplyResources(Me.ContentPanel, "CustomPanel1")
         Me.ContentPanel.InnerColor = System.Drawing.Color.LightSteelBlue
         Me.ContentPanel.OuterColor = System.Drawing.Color.WhiteSmoke
-        Me.ContentPanel.InnerPanel = Nothing
+        Me.ContentPanel.InnerImage = Nothing
         Me.ContentPanel.Location = New System.Drawing.Point(4, 4)
         Me.ContentPanel.Name = "CustomPanel1"
-        Me.ContentPanel.InnerMargin = 1
+        Me.ContentPanel.BorderWidth = 1
         Me.ContentPanel.OuterMargin = 0
         '
         'ActionProgressBar

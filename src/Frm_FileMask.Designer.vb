@@ -81,10 +81,10 @@ Partial Class Frm_FileMask
         Me.ButtonPanel.ColorHeader = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ButtonPanel.ColorHeaderBackground = System.Drawing.Color.WhiteSmoke
         Me.ButtonPanel.HeaderBackgroundImage = Nothing
-        Me.ButtonPanel.ImageLocation1 = New System.Drawing.Point(4, 4)
+        Me.ButtonPanel.ImageLocation = New System.Drawing.Point(4, 4)
         Me.ButtonPanel.Name = "CustomPanel1"
-        Me.ButtonPanel.StyleHeaderBackground = 1
-        Me.ButtonPanel.StyleSubHeader = 0
+        Me.ButtonPanel.GradientMode = 1
+        Me.ButtonPanel.ShadowSize = 0
         '
         'Frm_FileMask
         '

@@ -112,7 +112,7 @@ Partial Public NotInheritable Class GradientBorderPanel
         End Set
     End Property
 
-    Public Property InnerPanel As Image
+    Public Property InnerImage As Image
         Get
             Return _Image
         End Get
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class GradientBorderPanel
         End Set
     End Property
 
-    Public Property ImageLocation1 As Point
+    Public Property ImageLocation As Point
         Get
             Return _ImageLocation
         End Get
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class GradientBorderPanel
         End Set
     End Property
 
-    Public Property StyleHeaderBackground As Drawing2D.LinearGradientMode
+    Public Property GradientMode As Drawing2D.LinearGradientMode
         Get
             Return _Orientation
         End Get
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class GradientBorderPanel
         End Set
     End Property
 
-    Public Property StyleSubHeader As Integer
+    Public Property ShadowSize As Integer
         Get
             Return _ShadowOffset
         End Get
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class GradientBorderPanel
         End Set
     End Property
 
-    Public Property InnerMargin As Integer
+    Public Property BorderWidth As Integer
         Get
             Return _BorderWidth
         End Get
