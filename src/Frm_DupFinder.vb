@@ -27,8 +27,8 @@ Partial Public Class Frm_DupFinder
     Friend WithEvents StatusBubblePicture As PictureBox
     Friend WithEvents StartScanButton As Button
     Friend WithEvents FileTypesPanel As Panel
-    Friend WithEvents ExcludedFileTypesTextBox As TextBox
-    Friend WithEvents IncludedFileTypesTextBox As TextBox
+    Friend WithEvents ExcludedFileTypesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents IncludedFileTypesTextBox As System.Windows.Forms.TextBox
     Friend WithEvents EditIncludedFileTypesButton As Button
     Friend WithEvents EditExcludedFileTypesButton As Button
     Friend WithEvents HeaderLabelTwo As Label
