@@ -943,7 +943,7 @@ Public Class Frm_ActionCenter
     Private Sub Frm_ActionCenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadSettings()
         FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.GetSizeLabel().Text & MsgFileCounter_And &
-            My.Forms.Frm_DupFinder.GridTypeLabel.Text & ResourceStrings.DecodeString(-1519608132)
+            My.Forms.Frm_DupFinder.OrgDuplicateCountsLabel.Text & ResourceStrings.DecodeString(-1519608132)
     End Sub
 
     Private Sub LoadSettings()

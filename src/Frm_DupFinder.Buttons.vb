@@ -15,83 +15,83 @@ Partial Public Class Frm_DupFinder
         End Select
     End Sub
 
-    Private Sub OnStartScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
+    Private Sub OnStartScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles StartScanButton.Click
         StartScan()
     End Sub
 
-    Private Sub OnRemoveFoldersClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
+    Private Sub OnRemoveFoldersClick(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveSelectedButton.Click
         RemoveCheckedFolders()
     End Sub
 
-    Private Sub OnStopScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenFolderButton.Click
+    Private Sub OnStopScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles StopScanButton.Click
         ConfirmCancelWork(ScanWorker)
     End Sub
 
-    Private Sub OnPreviewClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelScanButton.Click
+    Private Sub OnPreviewClick(ByVal sender As Object, ByVal e As EventArgs) Handles PreviewFilesButton.Click
         TogglePreviewPanel()
     End Sub
 
-    Private Sub OnScanModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ByNameRadio.CheckedChanged, ByContentRadio.CheckedChanged, ByDateRadio.CheckedChanged
+    Private Sub OnScanModeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles AllFileTypesRadio.CheckedChanged, ImageFilesRadio.CheckedChanged, AudioFilesRadio.CheckedChanged
         ApplyScanMode()
     End Sub
 
-    Private Sub OnFolderTabChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MainTabControl.SelectedIndexChanged
+    Private Sub OnFolderTabChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FoldersTabControl.SelectedIndexChanged
         UpdateEmptyHint()
     End Sub
 
-    Private Sub OnResultsPageClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+    Private Sub OnResultsPageClick(ByVal sender As Object, ByVal e As EventArgs) Handles FixButton.Click
         GetRadioAll().Checked = True
     End Sub
 
-    Private Sub OnActionWindowClick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanButton.Click, MenuItem20.Click
+    Private Sub OnActionWindowClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveDuplicatesButton.Click, FileActionsMenuItem.Click
         My.Forms.Frm_ActionCenter.ShowDialog()
     End Sub
 
-    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteFilesButton.Click, HelpLinkLabel.LinkClicked
+    Private Sub OnSettingsClick(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsButton.Click, SettingsLinkLabel.LinkClicked
         ' A new dialog each time, so that it loads the stored settings afresh.
         Using settings As New Frm_AppSettings
             settings.ShowDialog(Me)
         End Using
     End Sub
 
-    Private Sub OnMenuButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles FolderBrowseButton.Click, SelectAllFilesButton.Click, MoveFilesButton.Click
+    Private Sub OnMenuButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles ManageScanResultButton.Click, DuplicateSelectionButton.Click, HelpButton2.Click
         Dim button As Control = CType(sender, Control)
-        Dim menu As ContextMenuStrip = If(sender Is FolderBrowseButton, ResultsContextMenu, If(sender Is SelectAllFilesButton, ContextMenu2, ListContextMenu))
+        Dim menu As ContextMenuStrip = If(sender Is ManageScanResultButton, ImportExportListMenu, If(sender Is DuplicateSelectionButton, DuplicateSelectionMenu, HelpMenu))
         menu.Show(button, New Point(0, button.Height))
     End Sub
 
     ' Keep the oldest or the newest file of each group, by creation or by modification date.
-    Private Sub OnKeepByDateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem32.Click, MenuItem33.Click, MenuItem35.Click, MenuItem36.Click
-        If sender Is MenuItem32 Then KeepOldestByCreated()
-        If sender Is MenuItem33 Then KeepNewestByCreated()
-        If sender Is MenuItem35 Then KeepOldestByModified()
-        If sender Is MenuItem36 Then KeepNewestByModified()
+    Private Sub OnKeepByDateClick(ByVal sender As Object, ByVal e As EventArgs) Handles KeepOldestFilesMenuItem.Click, KeepNewestFilesMenuItem.Click, KeepOldestModifiedFilesMenuItem.Click, KeepNewestModifiedFilesMenuItem.Click
+        If sender Is KeepOldestFilesMenuItem Then KeepOldestByCreated()
+        If sender Is KeepNewestFilesMenuItem Then KeepNewestByCreated()
+        If sender Is KeepOldestModifiedFilesMenuItem Then KeepOldestByModified()
+        If sender Is KeepNewestModifiedFilesMenuItem Then KeepNewestByModified()
         RecalculateSelection()
     End Sub
 
-    Private Sub OnReverseSelectionClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem37.Click
+    Private Sub OnReverseSelectionClick(ByVal sender As Object, ByVal e As EventArgs) Handles ReverseSelectionMenuItem.Click
         ResetOrInvertSelection(1)
         RecalculateSelection()
     End Sub
 
-    Private Sub OnCheckUpdateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem27.Click
-        StartWorker(CheckVersionWorker, True)
+    Private Sub OnCheckUpdateClick(ByVal sender As Object, ByVal e As EventArgs) Handles CheckForUpdateMenuItem.Click
+        StartWorker(CheckNewVersionWorker, True)
     End Sub
 
-    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem26.Click
+    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpMenuItem.Click
         My.Forms.Frm_StartHelp.ShowDialog()
     End Sub
 
     ' The title bar's own buttons: maximise and restore, minimise, close.
-    Private Sub OnMaximizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveReportButton.Click
+    Private Sub OnMaximizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreButton.Click
         ToggleWindowState()
     End Sub
 
-    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
+    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As EventArgs) Handles MinimizeButton.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenButton.Click
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
         Me.Close()
     End Sub
 

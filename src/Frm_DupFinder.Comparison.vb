@@ -12,16 +12,16 @@ Partial Public Class Frm_DupFinder
 
             ' Nothing is written unless this setting is True.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612511)) = True Then
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)) = ScanProgress.GetValue()
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)) = HashProgress.GetValue()
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255)) = AllFilesRadio.Checked
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262)) = ExactMatchRadio.Checked
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227)) = ThresholdUpDown.Value
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180)) = MinSizeUpDown.Value
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195)) = HashAlgorithmComboBox.Text
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = FolderComboBox.Text
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123)) = ToDatePicker.Value
-                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140)) = FromDatePicker.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)) = ScanFileSizeCheckBox.GetValue()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)) = ScanFileDatesCheckBox.GetValue()
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255)) = ByModifyDateRadio.Checked
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262)) = ByCreateDateRadio.Checked
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227)) = FileSizeFromNumeric.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180)) = FileSizeToNumeric.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195)) = FileSizeFromCombo.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152)) = FileSizeToCombo.Text
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123)) = FileDateFromPicker.Value
+                AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140)) = FileDateToPicker.Value
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742)) = AppHelpers.SavedUiCultureName
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602753)) = AppHelpers.SelectedScanMode
 
@@ -109,9 +109,9 @@ Partial Public Class Frm_DupFinder
 
                         'skip files modified In unwilling period
                         If AppHelpers.DateFilterOn Then
-                            If ExactMatchRadio.Checked Then
-                                ' With ExactMatchRadio checked the creation date is tested, and
-                                ' with AllFilesRadio the last-write date. Both bounds are
+                            If ByCreateDateRadio.Checked Then
+                                ' With ByCreateDateRadio checked the creation date is tested, and
+                                ' with ByModifyDateRadio the last-write date. Both bounds are
                                 ' inclusive and compared by whole day.
                                 If Date.Parse(foundFile.CreationTime).Date < AppHelpers.DateFilterFrom Then
                                     Continue For
@@ -121,7 +121,7 @@ Partial Public Class Frm_DupFinder
                                 End If
                             End If
 
-                            If AllFilesRadio.Checked Then
+                            If ByModifyDateRadio.Checked Then
                                 If Date.Parse(foundFile.LastWriteTime).Date < AppHelpers.DateFilterFrom Then
                                     Continue For
                                 End If

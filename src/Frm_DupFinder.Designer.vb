@@ -19,272 +19,272 @@ Partial Class Frm_DupFinder
         Me.ToolbarSeparator5 = New ToolStripSeparator()
         Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
         Me.ProgressTimer = New System.Windows.Forms.Timer(Me.ComponentContainer)
-        Me.ResultsContextMenu2 = New ContextMenuStrip(Me.ComponentContainer)
-        Me.MenuItem18 = New ToolStripMenuItem()
-        Me.MenuItem19 = New ToolStripMenuItem()
+        Me.FilesActionsMenu = New ContextMenuStrip(Me.ComponentContainer)
+        Me.OpenMenuItem = New ToolStripMenuItem()
+        Me.RenameThisFileMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator12 = New ToolStripSeparator()
-        Me.MenuItem1 = New ToolStripMenuItem()
-        Me.MenuItem2 = New ToolStripMenuItem()
+        Me.MarkMenuItem = New ToolStripMenuItem()
+        Me.MarkThisFileMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator11 = New ToolStripSeparator()
-        Me.MenuItem20 = New ToolStripMenuItem()
+        Me.FileActionsMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator13 = New ToolStripSeparator()
-        Me.MenuItem15 = New ToolStripMenuItem()
-        Me.MenuItem6 = New ToolStripMenuItem()
-        Me.MenuItem7 = New ToolStripMenuItem()
-        Me.MenuItem8 = New ToolStripMenuItem()
+        Me.OpenFileLocationMenuItem = New ToolStripMenuItem()
+        Me.UnmarkMenuItem = New ToolStripMenuItem()
+        Me.UnmarkThisFileMenuItem = New ToolStripMenuItem()
+        Me.UnmarkAllThisFileTypeMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator7 = New ToolStripSeparator()
-        Me.MenuItem9 = New ToolStripMenuItem()
-        Me.MenuItem10 = New ToolStripMenuItem()
-        Me.MenuItem23 = New ToolStripMenuItem()
+        Me.UnmarkAllInFolderMenuItem = New ToolStripMenuItem()
+        Me.UnmarkAllInFolderTreeMenuItem = New ToolStripMenuItem()
+        Me.UnmarkTheseFilesGroupMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator16 = New ToolStripSeparator()
-        Me.MenuItem21 = New ToolStripMenuItem()
-        Me.MenuItem3 = New ToolStripMenuItem()
+        Me.UnmarkAllMenuItem = New ToolStripMenuItem()
+        Me.MarkAllFileTypeMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator6 = New ToolStripSeparator()
-        Me.MenuItem4 = New ToolStripMenuItem()
-        Me.MenuItem5 = New ToolStripMenuItem()
+        Me.MarkAllInFolderMenuItem = New ToolStripMenuItem()
+        Me.MarkAllInFolderTreeMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator15 = New ToolStripSeparator()
-        Me.MenuItem22 = New ToolStripMenuItem()
+        Me.MarkTheseFilesGroupMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator14 = New ToolStripSeparator()
         Me.ToolbarSeparator8 = New ToolStripSeparator()
-        Me.MenuItem11 = New ToolStripMenuItem()
-        Me.MenuItem17 = New ToolStripMenuItem()
+        Me.RemoveMenuItem = New ToolStripMenuItem()
+        Me.RemoveMarkedFilesMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator9 = New ToolStripSeparator()
-        Me.MenuItem12 = New ToolStripMenuItem()
-        Me.MenuItem13 = New ToolStripMenuItem()
+        Me.RemoveThisFileFromListMenuItem = New ToolStripMenuItem()
+        Me.RemoveThisFileTypeFromListMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator10 = New ToolStripSeparator()
-        Me.MenuItem14 = New ToolStripMenuItem()
-        Me.MenuItem16 = New ToolStripMenuItem()
+        Me.RemoveAllFilesInFolderMenuItem = New ToolStripMenuItem()
+        Me.RemoveAllFilesInFolderTreeMenuItem = New ToolStripMenuItem()
         Me.ListImages = New ImageList(Me.ComponentContainer)
         Me.HelpTooltip = New ToolTip(Me.ComponentContainer)
         Me.ContentPanel2 = New Panel()
-        Me.StatusBar = New StatusStrip()
+        Me.StatusStripBar = New StatusStrip()
         Me.StatusLabel = New ToolStripStatusLabel()
         Me.OptionsDropDown = New ToolStripDropDownButton()
         Me.MenuItem24 = New ToolStripMenuItem()
         Me.MenuItem25 = New ToolStripMenuItem()
-        Me.StatusLabel22 = New ToolStripStatusLabel()
+        Me.EscCancelMessageLabel = New ToolStripStatusLabel()
         Me.StatusLabel3 = New ToolStripStatusLabel()
-        Me.ListContextMenu = New ContextMenuStrip(Me.ComponentContainer)
-        Me.MenuItem26 = New ToolStripMenuItem()
+        Me.HelpMenu = New ContextMenuStrip(Me.ComponentContainer)
+        Me.HelpMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator17 = New ToolStripSeparator()
-        Me.MenuItem27 = New ToolStripMenuItem()
+        Me.CheckForUpdateMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator18 = New ToolStripSeparator()
         Me.MenuItem28 = New ToolStripMenuItem()
         Me.MenuItem29 = New ToolStripMenuItem()
         Me.ToolbarSeparator19 = New ToolStripSeparator()
-        Me.MenuItem30 = New ToolStripMenuItem()
-        Me.ContextMenu2 = New ContextMenuStrip(Me.ComponentContainer)
-        Me.MenuItem31 = New ToolStripMenuItem()
-        Me.MenuItem32 = New ToolStripMenuItem()
-        Me.MenuItem33 = New ToolStripMenuItem()
-        Me.MenuItem34 = New ToolStripMenuItem()
-        Me.MenuItem35 = New ToolStripMenuItem()
-        Me.MenuItem36 = New ToolStripMenuItem()
+        Me.AboutMenuItem = New ToolStripMenuItem()
+        Me.DuplicateSelectionMenu = New ContextMenuStrip(Me.ComponentContainer)
+        Me.UsingCreationDateMenuItem = New ToolStripMenuItem()
+        Me.KeepOldestFilesMenuItem = New ToolStripMenuItem()
+        Me.KeepNewestFilesMenuItem = New ToolStripMenuItem()
+        Me.UsingModifyDateMenuItem = New ToolStripMenuItem()
+        Me.KeepOldestModifiedFilesMenuItem = New ToolStripMenuItem()
+        Me.KeepNewestModifiedFilesMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator20 = New ToolStripSeparator()
-        Me.MenuItem37 = New ToolStripMenuItem()
-        Me.ScanMenuItem = New ToolStripMenuItem()
-        Me.ResultsContextMenu = New ContextMenuStrip(Me.ComponentContainer)
+        Me.ReverseSelectionMenuItem = New ToolStripMenuItem()
+        Me.UnselectAllMenuItem = New ToolStripMenuItem()
+        Me.ImportExportListMenu = New ContextMenuStrip(Me.ComponentContainer)
         Me.ClearMenuItem = New ToolStripMenuItem()
         Me.ExportMenuItem = New ToolStripMenuItem()
         Me.OptionsHostPanel = New Panel()
-        Me.CheckVersionWorker = New System.ComponentModel.BackgroundWorker()
+        Me.CheckNewVersionWorker = New System.ComponentModel.BackgroundWorker()
         Me.StatusDetailLabel = New ToolStripStatusLabel()
         Me.VersionStatusLabel = New ToolStripStatusLabel()
-        Me.ScanSettings = New SilentTabControl()
-        Me.ResultsTab = New TabPage()
+        Me.ScanSwitchTabs = New SilentTabControl()
+        Me.ScanSettingsPage = New TabPage()
         Me.DetailPanel = New Panel()
         Me.OutputGroup = New GroupBox()
         Me.HeaderPanel = New Panel()
-        Me.StatusLabel2 = New Label()
-        Me.LogoPictureBox = New PictureBox()
-        Me.BrowseButton = New Button()
-        Me.OptionsPanel = New Panel()
+        Me.FilterStatusLabel = New Label()
+        Me.StatusBubblePicture = New PictureBox()
+        Me.StartScanButton = New Button()
+        Me.FileTypesPanel = New Panel()
         Me.SortGroup = New GroupBox()
-        Me.SizeLabel = New Label()
-        Me.FolderLabel = New Label()
-        Me.StopButton = New Button()
-        Me.StartButton = New Button()
-        Me.ExcludeTextBox = New TextBox()
-        Me.SearchTextBox = New TextBox()
-        Me.ScanProgress = New FilterGroupBox(Me.ComponentContainer)
-        Me.MinSizeUpDown = New NumericUpDown()
-        Me.HashAlgorithmComboBox = New ComboBox()
-        Me.FolderComboBox = New ComboBox()
-        Me.ThresholdUpDown = New NumericUpDown()
-        Me.HashProgress = New FilterGroupBox(Me.ComponentContainer)
-        Me.ExactMatchRadio = New RadioButton()
-        Me.FromDatePicker = New DateTimePicker()
-        Me.FromLabel = New Label()
-        Me.ToDatePicker = New DateTimePicker()
-        Me.AllFilesRadio = New RadioButton()
-        Me.SizeHeaderLabel = New Label()
-        Me.FilterPanel = New Panel()
+        Me.HeaderLabelTwo = New Label()
+        Me.HeaderLabelOne = New Label()
+        Me.EditExcludedFileTypesButton = New Button()
+        Me.EditIncludedFileTypesButton = New Button()
+        Me.IncludedFileTypesTextBox = New TextBox()
+        Me.ExcludedFileTypesTextBox = New TextBox()
+        Me.ScanFileSizeCheckBox = New FilterGroupBox(Me.ComponentContainer)
+        Me.FileSizeToNumeric = New NumericUpDown()
+        Me.FileSizeFromCombo = New ComboBox()
+        Me.FileSizeToCombo = New ComboBox()
+        Me.FileSizeFromNumeric = New NumericUpDown()
+        Me.ScanFileDatesCheckBox = New FilterGroupBox(Me.ComponentContainer)
+        Me.ByCreateDateRadio = New RadioButton()
+        Me.FileDateToPicker = New DateTimePicker()
+        Me.DateLabelFour = New Label()
+        Me.FileDateFromPicker = New DateTimePicker()
+        Me.ByModifyDateRadio = New RadioButton()
+        Me.DateLabelThree = New Label()
+        Me.ScanTypePanel = New Panel()
         Me.Comparer = New GradientBorderPanel(Me.ComponentContainer)
-        Me.TypeLabel = New Label()
-        Me.ByNameRadio = New RadioButton()
-        Me.ByContentRadio = New RadioButton()
-        Me.ByDateRadio = New RadioButton()
-        Me.HelpLinkLabel = New LinkLabel()
-        Me.ResultsPanel = New Panel()
+        Me.ScanTypeLabel = New Label()
+        Me.AllFileTypesRadio = New RadioButton()
+        Me.ImageFilesRadio = New RadioButton()
+        Me.AudioFilesRadio = New RadioButton()
+        Me.SettingsLinkLabel = New LinkLabel()
+        Me.FoldersPanel = New Panel()
         Me.FiltersGroup = New GroupBox()
-        Me.PreviewPanel = New Panel()
-        Me.ProgressPanel = New Panel()
-        Me.DeleteButton = New Button()
-        Me.MoveButton = New Button()
-        Me.SelectAllButton = New Button()
-        Me.MainTabControl = New TabControl()
-        Me.SettingsTab = New TabPage()
-        Me.DropZone = New DoubleBufferedListView(Me.ComponentContainer)
-        Me.NameColumn = New ColumnHeader()
-        Me.DetailsTab = New TabPage()
-        Me.DropTarget = New DoubleBufferedListView(Me.ComponentContainer)
-        Me.PathColumn = New ColumnHeader()
+        Me.DragDropMessagePanel = New Panel()
+        Me.ManageFoldersPanel = New Panel()
+        Me.RemoveSelectedButton = New Button()
+        Me.ClearAllButton = New Button()
+        Me.AddFoldersButton = New Button()
+        Me.FoldersTabControl = New TabControl()
+        Me.IncludedPage = New TabPage()
+        Me.IncludedFoldersList = New DoubleBufferedListView(Me.ComponentContainer)
+        Me.IncludedColumnHeader = New ColumnHeader()
+        Me.ExcludedPage = New TabPage()
+        Me.ExcludedFoldersList = New DoubleBufferedListView(Me.ComponentContainer)
+        Me.ExcludedColumnHeader = New ColumnHeader()
         Me.LegendCanvas = New ContainerPanel(Me.ComponentContainer)
-        Me.RescanButton = New Button()
-        Me.CloseButton2 = New Button()
-        Me.HelpButton = New Button()
-        Me.ExcludeTab = New TabPage()
+        Me.LoadProjectButton = New Button()
+        Me.NewProjectButton = New Button()
+        Me.SaveProjectButton = New Button()
+        Me.ScanProgressPage = New TabPage()
         Me.SummaryGroupBox = New GroupBox()
         Me.FilterLabel = New Label()
-        Me.ProgressLabel = New Label()
-        Me.SaveButton = New Button()
+        Me.ScanResultMessageLabel = New Label()
+        Me.FixButton = New Button()
         Me.PieChartPanel = New ContainerPanel(Me.ComponentContainer)
-        Me.DuplicatesChart = New System.Windows.Forms.DataVisualization.Charting.Chart()
-        Me.HashEngine = New GradientBorderPanel(Me.ComponentContainer)
+        Me.PieChart = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.ScanTypeMessagePanel = New GradientBorderPanel(Me.ComponentContainer)
         Me.FileList = New DoubleBufferedTablePanel(Me.ComponentContainer)
         Me.ScanStatusLabel = New Label()
-        Me.WastedLabel = New Label()
-        Me.TotalLabel = New Label()
+        Me.ProgScanFiltersLabel = New Label()
+        Me.ProgScanTypeLabel = New Label()
         Me.SortLabel = New Label()
-        Me.ElapsedTimeLabel = New Label()
+        Me.ProgScanUsingLabel = New Label()
         Me.SummaryLabel = New Label()
         Me.ThumbCanvas = New ContainerPanel(Me.ComponentContainer)
         Me.StatusTextLabel = New Label()
-        Me.TipLabel = New Label()
+        Me.ResultCaptionTwenty = New Label()
         Me.HashList = New DoubleBufferedTablePanel(Me.ComponentContainer)
-        Me.ErrorLabel = New Label()
+        Me.ResultCaptionSeven = New Label()
         Me.WarningLabel = New Label()
-        Me.InfoLabel = New Label()
-        Me.CountLabel = New Label()
-        Me.FilesFoundLabel = New Label()
-        Me.SizeValueLabel = New Label()
-        Me.BytesLabel = New Label()
-        Me.DateLabel = New Label()
-        Me.NameLabel = New Label()
-        Me.DuplicatesLabel = New Label()
+        Me.DupSizeLabel = New Label()
+        Me.FoundDuplicatesLabel = New Label()
+        Me.TotalFilesLabel = New Label()
+        Me.ProgressCaptionSeventeen = New Label()
+        Me.ProgressCaptionTwentyOne = New Label()
+        Me.ProgressCaptionTwelve = New Label()
+        Me.ProgressCaptionNineteen = New Label()
+        Me.ScannedFilesLabel = New Label()
         Me.GroupLabel = New Label()
-        Me.WastedSpaceLabel = New Label()
+        Me.ProgressCaptionEleven = New Label()
         Me.PreviewCanvas = New ContainerPanel(Me.ComponentContainer)
-        Me.ElapsedLabel = New Label()
-        Me.ChartTitleLabel = New Label()
-        Me.HashLabel = New Label()
-        Me.ProgressTracker = New GaugePanel()
+        Me.ActionLabel = New Label()
+        Me.RemainingTimeCaptionLabel = New Label()
+        Me.RemainingTimeLabel = New Label()
+        Me.ProgressIndicatorControl = New GaugePanel()
+        Me.RescanButton2 = New Button()
         Me.StopScanButton = New Button()
-        Me.OpenFolderButton = New Button()
-        Me.ChartLegendLabel = New Label()
-        Me.LogTab = New TabPage()
-        Me.ToolbarPanel = New Panel()
-        Me.MainSplitContainer = New SplitContainer()
-        Me.ResultTabControl = New TabControl()
-        Me.HistoryTab = New TabPage()
-        Me.ExclusionGrid = New DataGridView()
-        Me.ResultsGridTab = New TabPage()
-        Me.DuplicateGrid = New DataGridView()
-        Me.PreviewTab = New TabPage()
-        Me.FileGrid = New DataGridView()
-        Me.BrowsePanel = New Panel()
-        Me.LayoutPanel = New TableLayoutPanel()
+        Me.ScanTimeLabel = New Label()
+        Me.ResolveDuplicatesPage = New TabPage()
+        Me.ResultPanel = New Panel()
+        Me.FinalResultSplitContainer = New SplitContainer()
+        Me.ScanResultsTabControl = New TabControl()
+        Me.FilesListPage = New TabPage()
+        Me.ScanResultGrid = New DataGridView()
+        Me.FoldersListPage = New TabPage()
+        Me.ScanFoldersGrid = New DataGridView()
+        Me.FileTypeListPage = New TabPage()
+        Me.ResultFileTypesGrid = New DataGridView()
+        Me.ResultSidePanel = New Panel()
+        Me.ResultLayoutPanel = New TableLayoutPanel()
         Me.TitleLabel = New Label()
-        Me.GridCountLabel = New Label()
-        Me.GridSizeLabel = New Label()
+        Me.SelectedSizeLabel = New Label()
+        Me.ScannedFilesResultLabel = New Label()
         Me.PathLabel = New Label()
         Me.GridHashLabel = New Label()
-        Me.GridDateLabel = New Label()
-        Me.GridTypeLabel = New Label()
+        Me.SelectedCountsLabel = New Label()
+        Me.OrgDuplicateCountsLabel = New Label()
         Me.GridNameLabel = New Label()
         Me.StatusPanel = New Panel()
-        Me.DetailsBox = New RichTextBox()
+        Me.PreviewTextBox = New RichTextBox()
         Me.PreviewHostPanel = New Panel()
         Me.Thumbnail = New PictureBox()
         Me.InfoPanel = New Panel()
-        Me.HoverLabel = New Label()
-        Me.ActionPanel = New Panel()
+        Me.PreviewFileNameLabel = New Label()
+        Me.ResultActionPanel = New Panel()
         Me.Scanner = New GradientBorderPanel(Me.ComponentContainer)
-        Me.ScanButton = New Button()
-        Me.CancelScanButton = New Button()
-        Me.FolderCombo = New ComboBox()
-        Me.FolderCaptionLabel = New Label()
-        Me.FolderBrowseButton = New Button()
-        Me.SelectAllFilesButton = New Button()
+        Me.ResolveDuplicatesButton = New Button()
+        Me.PreviewFilesButton = New Button()
+        Me.FiltersComboBox = New ComboBox()
+        Me.ResultFilterLabel = New Label()
+        Me.ManageScanResultButton = New Button()
+        Me.DuplicateSelectionButton = New Button()
         Me.MouseCanvas = New ContainerPanel(Me.ComponentContainer)
-        Me.RadioSelected = New RadioButton()
-        Me.RadioDuplicates = New RadioButton()
-        Me.RadioAll = New RadioButton()
-        Me.NoteLabel = New Label()
+        Me.SettingsRadio = New RadioButton()
+        Me.ProgressRadio = New RadioButton()
+        Me.ResolveRadio = New RadioButton()
+        Me.HeaderCaptionEight = New Label()
         Me.LogoPicture = New PictureBox()
-        Me.ExportButton = New Button()
-        Me.SaveReportButton = New Button()
-        Me.OpenButton = New Button()
-        Me.MoveFilesButton = New Button()
-        Me.DeleteFilesButton = New Button()
-        Me.OptionsLabel = New Label()
-        Me.ResultsContextMenu2.SuspendLayout()
+        Me.MinimizeButton = New Button()
+        Me.RestoreButton = New Button()
+        Me.CloseButton = New Button()
+        Me.HelpButton2 = New Button()
+        Me.SettingsButton = New Button()
+        Me.HeaderCaptionTen = New Label()
+        Me.FilesActionsMenu.SuspendLayout()
         Me.ContentPanel2.SuspendLayout()
-        Me.StatusBar.SuspendLayout()
-        Me.ListContextMenu.SuspendLayout()
-        Me.ContextMenu2.SuspendLayout()
-        Me.ResultsContextMenu.SuspendLayout()
+        Me.StatusStripBar.SuspendLayout()
+        Me.HelpMenu.SuspendLayout()
+        Me.DuplicateSelectionMenu.SuspendLayout()
+        Me.ImportExportListMenu.SuspendLayout()
         Me.OptionsHostPanel.SuspendLayout()
-        Me.ScanSettings.SuspendLayout()
-        Me.ResultsTab.SuspendLayout()
+        Me.ScanSwitchTabs.SuspendLayout()
+        Me.ScanSettingsPage.SuspendLayout()
         Me.DetailPanel.SuspendLayout()
         Me.OutputGroup.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.OptionsPanel.SuspendLayout()
+        CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FileTypesPanel.SuspendLayout()
         Me.SortGroup.SuspendLayout()
-        Me.ScanProgress.SuspendLayout()
-        CType(Me.MinSizeUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThresholdUpDown, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.HashProgress.SuspendLayout()
-        Me.FilterPanel.SuspendLayout()
+        Me.ScanFileSizeCheckBox.SuspendLayout()
+        CType(Me.FileSizeToNumeric, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FileSizeFromNumeric, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ScanFileDatesCheckBox.SuspendLayout()
+        Me.ScanTypePanel.SuspendLayout()
         Me.Comparer.SuspendLayout()
-        Me.ResultsPanel.SuspendLayout()
+        Me.FoldersPanel.SuspendLayout()
         Me.FiltersGroup.SuspendLayout()
-        Me.ProgressPanel.SuspendLayout()
-        Me.MainTabControl.SuspendLayout()
-        Me.SettingsTab.SuspendLayout()
-        Me.DetailsTab.SuspendLayout()
+        Me.ManageFoldersPanel.SuspendLayout()
+        Me.FoldersTabControl.SuspendLayout()
+        Me.IncludedPage.SuspendLayout()
+        Me.ExcludedPage.SuspendLayout()
         Me.LegendCanvas.SuspendLayout()
-        Me.ExcludeTab.SuspendLayout()
+        Me.ScanProgressPage.SuspendLayout()
         Me.SummaryGroupBox.SuspendLayout()
         Me.PieChartPanel.SuspendLayout()
-        CType(Me.DuplicatesChart, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.HashEngine.SuspendLayout()
+        CType(Me.PieChart, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ScanTypeMessagePanel.SuspendLayout()
         Me.FileList.SuspendLayout()
         Me.ThumbCanvas.SuspendLayout()
         Me.HashList.SuspendLayout()
         Me.PreviewCanvas.SuspendLayout()
-        Me.ProgressTracker.SuspendLayout()
-        Me.LogTab.SuspendLayout()
-        Me.ToolbarPanel.SuspendLayout()
-        CType(Me.MainSplitContainer, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.MainSplitContainer.Panel1.SuspendLayout()
-        Me.MainSplitContainer.Panel2.SuspendLayout()
-        Me.MainSplitContainer.SuspendLayout()
-        Me.ResultTabControl.SuspendLayout()
-        Me.HistoryTab.SuspendLayout()
-        CType(Me.ExclusionGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ResultsGridTab.SuspendLayout()
-        CType(Me.DuplicateGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.PreviewTab.SuspendLayout()
-        CType(Me.FileGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.BrowsePanel.SuspendLayout()
-        Me.LayoutPanel.SuspendLayout()
+        Me.ProgressIndicatorControl.SuspendLayout()
+        Me.ResolveDuplicatesPage.SuspendLayout()
+        Me.ResultPanel.SuspendLayout()
+        CType(Me.FinalResultSplitContainer, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FinalResultSplitContainer.Panel1.SuspendLayout()
+        Me.FinalResultSplitContainer.Panel2.SuspendLayout()
+        Me.FinalResultSplitContainer.SuspendLayout()
+        Me.ScanResultsTabControl.SuspendLayout()
+        Me.FilesListPage.SuspendLayout()
+        CType(Me.ScanResultGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FoldersListPage.SuspendLayout()
+        CType(Me.ScanFoldersGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FileTypeListPage.SuspendLayout()
+        CType(Me.ResultFileTypesGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ResultSidePanel.SuspendLayout()
+        Me.ResultLayoutPanel.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
         CType(Me.Thumbnail, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.InfoPanel.SuspendLayout()
-        Me.ActionPanel.SuspendLayout()
+        Me.ResultActionPanel.SuspendLayout()
         Me.Scanner.SuspendLayout()
         Me.MouseCanvas.SuspendLayout()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -333,169 +333,169 @@ Partial Class Frm_DupFinder
         Me.ScanWorker.WorkerReportsProgress = True
         Me.ScanWorker.WorkerSupportsCancellation = True
         '
-        'ResultsContextMenu2
+        'FilesActionsMenu
         '
-        Me.ResultsContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem18, Me.MenuItem19, Me.ToolbarSeparator12, Me.MenuItem1, Me.MenuItem6, Me.MenuItem11, Me.ToolbarSeparator11, Me.MenuItem20, Me.ToolbarSeparator13, Me.MenuItem15})
-        Me.ResultsContextMenu2.LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow
-        Me.ResultsContextMenu2.Name = ResourceStrings.DecodeString(-1519603696)
-        Me.ResultsContextMenu2.Size = New Size(173, 132)
+        Me.FilesActionsMenu.Items.AddRange(New ToolStripItem() {Me.OpenMenuItem, Me.RenameThisFileMenuItem, Me.ToolbarSeparator12, Me.MarkMenuItem, Me.UnmarkMenuItem, Me.RemoveMenuItem, Me.ToolbarSeparator11, Me.FileActionsMenuItem, Me.ToolbarSeparator13, Me.OpenFileLocationMenuItem})
+        Me.FilesActionsMenu.LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.FilesActionsMenu.Name = ResourceStrings.DecodeString(-1519603696)
+        Me.FilesActionsMenu.Size = New Size(173, 132)
         '
-        'MenuItem18
+        'OpenMenuItem
         '
-        Me.MenuItem18.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603703)), Image)
-        Me.MenuItem18.Name = ResourceStrings.DecodeString(-1519603669)
-        Me.MenuItem18.Size = New Size(172, 22)
-        Me.MenuItem18.Text = ResourceStrings.DecodeString(-1519603633)
+        Me.OpenMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603703)), Image)
+        Me.OpenMenuItem.Name = ResourceStrings.DecodeString(-1519603669)
+        Me.OpenMenuItem.Size = New Size(172, 22)
+        Me.OpenMenuItem.Text = ResourceStrings.DecodeString(-1519603633)
         '
-        'MenuItem19
+        'RenameThisFileMenuItem
         '
-        Me.MenuItem19.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603600)), Image)
-        Me.MenuItem19.Name = ResourceStrings.DecodeString(-1519603580)
-        Me.MenuItem19.Size = New Size(172, 22)
-        Me.MenuItem19.Text = ResourceStrings.DecodeString(-1519603550)
+        Me.RenameThisFileMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603600)), Image)
+        Me.RenameThisFileMenuItem.Name = ResourceStrings.DecodeString(-1519603580)
+        Me.RenameThisFileMenuItem.Size = New Size(172, 22)
+        Me.RenameThisFileMenuItem.Text = ResourceStrings.DecodeString(-1519603550)
         '
         'ToolbarSeparator12
         '
         Me.ToolbarSeparator12.Name = ResourceStrings.DecodeString(-1519603493)
         Me.ToolbarSeparator12.Size = New Size(169, 6)
         '
-        'MenuItem1
+        'MarkMenuItem
         '
-        Me.MenuItem1.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem2, Me.MenuItem3, Me.MenuItem4, Me.MenuItem5, Me.ToolbarSeparator6, Me.MenuItem22})
-        Me.MenuItem1.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603460)), Image)
-        Me.MenuItem1.Name = ResourceStrings.DecodeString(-1519601890)
-        Me.MenuItem1.Size = New Size(172, 22)
-        Me.MenuItem1.Text = ResourceStrings.DecodeString(-1519609726)
+        Me.MarkMenuItem.DropDownItems.AddRange(New ToolStripItem() {Me.MarkThisFileMenuItem, Me.MarkAllFileTypeMenuItem, Me.MarkAllInFolderMenuItem, Me.MarkAllInFolderTreeMenuItem, Me.ToolbarSeparator6, Me.MarkTheseFilesGroupMenuItem})
+        Me.MarkMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603460)), Image)
+        Me.MarkMenuItem.Name = ResourceStrings.DecodeString(-1519601890)
+        Me.MarkMenuItem.Size = New Size(172, 22)
+        Me.MarkMenuItem.Text = ResourceStrings.DecodeString(-1519609726)
         '
-        'MenuItem2
+        'MarkThisFileMenuItem
         '
-        Me.MenuItem2.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601870)), Image)
-        Me.MenuItem2.Name = ResourceStrings.DecodeString(-1519601852)
-        Me.MenuItem2.Size = New Size(146, 22)
-        Me.MenuItem2.Text = ResourceStrings.DecodeString(-1519601824)
+        Me.MarkThisFileMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601870)), Image)
+        Me.MarkThisFileMenuItem.Name = ResourceStrings.DecodeString(-1519601852)
+        Me.MarkThisFileMenuItem.Size = New Size(146, 22)
+        Me.MarkThisFileMenuItem.Text = ResourceStrings.DecodeString(-1519601824)
         '
         'ToolbarSeparator11
         '
         Me.ToolbarSeparator11.Name = ResourceStrings.DecodeString(-1519601767)
         Me.ToolbarSeparator11.Size = New Size(169, 6)
         '
-        'MenuItem20
+        'FileActionsMenuItem
         '
-        Me.MenuItem20.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601742)), Image)
-        Me.MenuItem20.ImageAlign = ContentAlignment.MiddleRight
-        Me.MenuItem20.Name = ResourceStrings.DecodeString(-1519601723)
-        Me.MenuItem20.Size = New Size(172, 22)
-        Me.MenuItem20.Text = ResourceStrings.DecodeString(-1519601690)
+        Me.FileActionsMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601742)), Image)
+        Me.FileActionsMenuItem.ImageAlign = ContentAlignment.MiddleRight
+        Me.FileActionsMenuItem.Name = ResourceStrings.DecodeString(-1519601723)
+        Me.FileActionsMenuItem.Size = New Size(172, 22)
+        Me.FileActionsMenuItem.Text = ResourceStrings.DecodeString(-1519601690)
         '
         'ToolbarSeparator13
         '
         Me.ToolbarSeparator13.Name = ResourceStrings.DecodeString(-1519602151)
         Me.ToolbarSeparator13.Size = New Size(169, 6)
         '
-        'MenuItem15
+        'OpenFileLocationMenuItem
         '
-        Me.MenuItem15.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602126)), Image)
-        Me.MenuItem15.Name = ResourceStrings.DecodeString(-1519602112)
-        Me.MenuItem15.Size = New Size(172, 22)
-        Me.MenuItem15.Text = ResourceStrings.DecodeString(-1519602072)
+        Me.OpenFileLocationMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602126)), Image)
+        Me.OpenFileLocationMenuItem.Name = ResourceStrings.DecodeString(-1519602112)
+        Me.OpenFileLocationMenuItem.Size = New Size(172, 22)
+        Me.OpenFileLocationMenuItem.Text = ResourceStrings.DecodeString(-1519602072)
         '
-        'MenuItem6
+        'UnmarkMenuItem
         '
-        Me.MenuItem6.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem7, Me.MenuItem8, Me.ToolbarSeparator7, Me.MenuItem9, Me.MenuItem10, Me.MenuItem23, Me.ToolbarSeparator16, Me.MenuItem21})
-        Me.MenuItem6.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602047)), Image)
-        Me.MenuItem6.Name = ResourceStrings.DecodeString(-1519602003)
-        Me.MenuItem6.Size = New Size(213, 22)
-        Me.MenuItem6.Text = ResourceStrings.DecodeString(-1519601981)
+        Me.UnmarkMenuItem.DropDownItems.AddRange(New ToolStripItem() {Me.UnmarkThisFileMenuItem, Me.UnmarkAllThisFileTypeMenuItem, Me.ToolbarSeparator7, Me.UnmarkAllInFolderMenuItem, Me.UnmarkAllInFolderTreeMenuItem, Me.UnmarkTheseFilesGroupMenuItem, Me.ToolbarSeparator16, Me.UnmarkAllMenuItem})
+        Me.UnmarkMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602047)), Image)
+        Me.UnmarkMenuItem.Name = ResourceStrings.DecodeString(-1519602003)
+        Me.UnmarkMenuItem.Size = New Size(213, 22)
+        Me.UnmarkMenuItem.Text = ResourceStrings.DecodeString(-1519601981)
         '
-        'MenuItem7
+        'UnmarkThisFileMenuItem
         '
-        Me.MenuItem7.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601936)), Image)
-        Me.MenuItem7.Name = ResourceStrings.DecodeString(-1519602428)
-        Me.MenuItem7.Size = New Size(226, 22)
-        Me.MenuItem7.Text = ResourceStrings.DecodeString(-1519602398)
+        Me.UnmarkThisFileMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601936)), Image)
+        Me.UnmarkThisFileMenuItem.Name = ResourceStrings.DecodeString(-1519602428)
+        Me.UnmarkThisFileMenuItem.Size = New Size(226, 22)
+        Me.UnmarkThisFileMenuItem.Text = ResourceStrings.DecodeString(-1519602398)
         '
-        'MenuItem8
+        'UnmarkAllThisFileTypeMenuItem
         '
-        Me.MenuItem8.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602363)), Image)
-        Me.MenuItem8.Name = ResourceStrings.DecodeString(-1519602282)
-        Me.MenuItem8.Size = New Size(226, 22)
-        Me.MenuItem8.Text = ResourceStrings.DecodeString(-1519602267)
+        Me.UnmarkAllThisFileTypeMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602363)), Image)
+        Me.UnmarkAllThisFileTypeMenuItem.Name = ResourceStrings.DecodeString(-1519602282)
+        Me.UnmarkAllThisFileTypeMenuItem.Size = New Size(226, 22)
+        Me.UnmarkAllThisFileTypeMenuItem.Text = ResourceStrings.DecodeString(-1519602267)
         '
         'ToolbarSeparator7
         '
         Me.ToolbarSeparator7.Name = ResourceStrings.DecodeString(-1519602233)
         Me.ToolbarSeparator7.Size = New Size(223, 6)
         '
-        'MenuItem9
+        'UnmarkAllInFolderMenuItem
         '
-        Me.MenuItem9.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602184)), Image)
-        Me.MenuItem9.Name = ResourceStrings.DecodeString(-1519602635)
-        Me.MenuItem9.Size = New Size(226, 22)
-        Me.MenuItem9.Text = ResourceStrings.DecodeString(-1519602600)
+        Me.UnmarkAllInFolderMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602184)), Image)
+        Me.UnmarkAllInFolderMenuItem.Name = ResourceStrings.DecodeString(-1519602635)
+        Me.UnmarkAllInFolderMenuItem.Size = New Size(226, 22)
+        Me.UnmarkAllInFolderMenuItem.Text = ResourceStrings.DecodeString(-1519602600)
         '
-        'MenuItem10
+        'UnmarkAllInFolderTreeMenuItem
         '
-        Me.MenuItem10.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602566)), Image)
-        Me.MenuItem10.Name = ResourceStrings.DecodeString(-1519602509)
-        Me.MenuItem10.Size = New Size(226, 22)
-        Me.MenuItem10.Text = ResourceStrings.DecodeString(-1519602494)
+        Me.UnmarkAllInFolderTreeMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602566)), Image)
+        Me.UnmarkAllInFolderTreeMenuItem.Name = ResourceStrings.DecodeString(-1519602509)
+        Me.UnmarkAllInFolderTreeMenuItem.Size = New Size(226, 22)
+        Me.UnmarkAllInFolderTreeMenuItem.Text = ResourceStrings.DecodeString(-1519602494)
         '
-        'MenuItem23
+        'UnmarkTheseFilesGroupMenuItem
         '
-        Me.MenuItem23.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602453)), Image)
-        Me.MenuItem23.Name = ResourceStrings.DecodeString(-1519600860)
-        Me.MenuItem23.Size = New Size(226, 22)
-        Me.MenuItem23.Text = ResourceStrings.DecodeString(-1519600821)
+        Me.UnmarkTheseFilesGroupMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519602453)), Image)
+        Me.UnmarkTheseFilesGroupMenuItem.Name = ResourceStrings.DecodeString(-1519600860)
+        Me.UnmarkTheseFilesGroupMenuItem.Size = New Size(226, 22)
+        Me.UnmarkTheseFilesGroupMenuItem.Text = ResourceStrings.DecodeString(-1519600821)
         '
         'ToolbarSeparator16
         '
         Me.ToolbarSeparator16.Name = ResourceStrings.DecodeString(-1519600790)
         Me.ToolbarSeparator16.Size = New Size(223, 6)
         '
-        'MenuItem21
+        'UnmarkAllMenuItem
         '
-        Me.MenuItem21.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600753)), Image)
-        Me.MenuItem21.Name = ResourceStrings.DecodeString(-1519600684)
-        Me.MenuItem21.Size = New Size(226, 22)
-        Me.MenuItem21.Text = ResourceStrings.DecodeString(-1519600649)
+        Me.UnmarkAllMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600753)), Image)
+        Me.UnmarkAllMenuItem.Name = ResourceStrings.DecodeString(-1519600684)
+        Me.UnmarkAllMenuItem.Size = New Size(226, 22)
+        Me.UnmarkAllMenuItem.Text = ResourceStrings.DecodeString(-1519600649)
         '
-        'MenuItem3
+        'MarkAllFileTypeMenuItem
         '
-        Me.MenuItem3.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600672)), Image)
-        Me.MenuItem3.Name = ResourceStrings.DecodeString(-1519601097)
-        Me.MenuItem3.Size = New Size(213, 22)
-        Me.MenuItem3.Text = ResourceStrings.DecodeString(-1519601060)
+        Me.MarkAllFileTypeMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600672)), Image)
+        Me.MarkAllFileTypeMenuItem.Name = ResourceStrings.DecodeString(-1519601097)
+        Me.MarkAllFileTypeMenuItem.Size = New Size(213, 22)
+        Me.MarkAllFileTypeMenuItem.Text = ResourceStrings.DecodeString(-1519601060)
         '
         'ToolbarSeparator6
         '
         Me.ToolbarSeparator6.Name = ResourceStrings.DecodeString(-1519601028)
         Me.ToolbarSeparator6.Size = New Size(210, 6)
         '
-        'MenuItem4
+        'MarkAllInFolderMenuItem
         '
-        Me.MenuItem4.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601007)), Image)
-        Me.MenuItem4.Name = ResourceStrings.DecodeString(-1519600992)
-        Me.MenuItem4.Size = New Size(213, 22)
-        Me.MenuItem4.Text = ResourceStrings.DecodeString(-1519600907)
+        Me.MarkAllInFolderMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601007)), Image)
+        Me.MarkAllInFolderMenuItem.Name = ResourceStrings.DecodeString(-1519600992)
+        Me.MarkAllInFolderMenuItem.Size = New Size(213, 22)
+        Me.MarkAllInFolderMenuItem.Text = ResourceStrings.DecodeString(-1519600907)
         '
-        'MenuItem5
+        'MarkAllInFolderTreeMenuItem
         '
-        Me.MenuItem5.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601387)), Image)
-        Me.MenuItem5.Name = ResourceStrings.DecodeString(-1519601376)
-        Me.MenuItem5.Size = New Size(213, 22)
-        Me.MenuItem5.Text = ResourceStrings.DecodeString(-1519601295)
+        Me.MarkAllInFolderTreeMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601387)), Image)
+        Me.MarkAllInFolderTreeMenuItem.Name = ResourceStrings.DecodeString(-1519601376)
+        Me.MarkAllInFolderTreeMenuItem.Size = New Size(213, 22)
+        Me.MarkAllInFolderTreeMenuItem.Text = ResourceStrings.DecodeString(-1519601295)
         '
         'ToolbarSeparator15
         '
         Me.ToolbarSeparator15.Name = ResourceStrings.DecodeString(-1519601252)
         Me.ToolbarSeparator15.Size = New Size(210, 6)
         '
-        'MenuItem22
+        'MarkTheseFilesGroupMenuItem
         '
-        Me.MenuItem22.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601231)), Image)
-        Me.MenuItem22.Name = ResourceStrings.DecodeString(-1519601216)
-        Me.MenuItem22.Size = New Size(213, 22)
-        Me.MenuItem22.Text = ResourceStrings.DecodeString(-1519601643)
+        Me.MarkTheseFilesGroupMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601231)), Image)
+        Me.MarkTheseFilesGroupMenuItem.Name = ResourceStrings.DecodeString(-1519601216)
+        Me.MarkTheseFilesGroupMenuItem.Size = New Size(213, 22)
+        Me.MarkTheseFilesGroupMenuItem.Text = ResourceStrings.DecodeString(-1519601643)
         '
         'ToolbarSeparator14
         '
@@ -507,58 +507,58 @@ Partial Class Frm_DupFinder
         Me.ToolbarSeparator8.Name = ResourceStrings.DecodeString(-1519601618)
         Me.ToolbarSeparator8.Size = New Size(210, 6)
         '
-        'MenuItem11
+        'RemoveMenuItem
         '
-        Me.MenuItem11.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem17, Me.ToolbarSeparator9, Me.MenuItem12, Me.MenuItem13, Me.ToolbarSeparator10, Me.MenuItem14, Me.MenuItem16})
-        Me.MenuItem11.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601597)), Image)
-        Me.MenuItem11.Name = ResourceStrings.DecodeString(-1519601553)
-        Me.MenuItem11.Size = New Size(213, 22)
-        Me.MenuItem11.Text = ResourceStrings.DecodeString(-1519601523)
+        Me.RemoveMenuItem.DropDownItems.AddRange(New ToolStripItem() {Me.RemoveMarkedFilesMenuItem, Me.ToolbarSeparator9, Me.RemoveThisFileFromListMenuItem, Me.RemoveThisFileTypeFromListMenuItem, Me.ToolbarSeparator10, Me.RemoveAllFilesInFolderMenuItem, Me.RemoveAllFilesInFolderTreeMenuItem})
+        Me.RemoveMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601597)), Image)
+        Me.RemoveMenuItem.Name = ResourceStrings.DecodeString(-1519601553)
+        Me.RemoveMenuItem.Size = New Size(213, 22)
+        Me.RemoveMenuItem.Text = ResourceStrings.DecodeString(-1519601523)
         '
-        'MenuItem17
+        'RemoveMarkedFilesMenuItem
         '
-        Me.MenuItem17.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601478)), Image)
-        Me.MenuItem17.Name = ResourceStrings.DecodeString(-1519601461)
-        Me.MenuItem17.Size = New Size(248, 22)
-        Me.MenuItem17.Text = ResourceStrings.DecodeString(-1519599854)
+        Me.RemoveMarkedFilesMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519601478)), Image)
+        Me.RemoveMarkedFilesMenuItem.Name = ResourceStrings.DecodeString(-1519601461)
+        Me.RemoveMarkedFilesMenuItem.Size = New Size(248, 22)
+        Me.RemoveMarkedFilesMenuItem.Text = ResourceStrings.DecodeString(-1519599854)
         '
         'ToolbarSeparator9
         '
         Me.ToolbarSeparator9.Name = ResourceStrings.DecodeString(-1519599818)
         Me.ToolbarSeparator9.Size = New Size(245, 6)
         '
-        'MenuItem12
+        'RemoveThisFileFromListMenuItem
         '
-        Me.MenuItem12.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599829)), Image)
-        Me.MenuItem12.Name = ResourceStrings.DecodeString(-1519599769)
-        Me.MenuItem12.Size = New Size(248, 22)
-        Me.MenuItem12.Text = ResourceStrings.DecodeString(-1519599691)
+        Me.RemoveThisFileFromListMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599829)), Image)
+        Me.RemoveThisFileFromListMenuItem.Name = ResourceStrings.DecodeString(-1519599769)
+        Me.RemoveThisFileFromListMenuItem.Size = New Size(248, 22)
+        Me.RemoveThisFileFromListMenuItem.Text = ResourceStrings.DecodeString(-1519599691)
         '
-        'MenuItem13
+        'RemoveThisFileTypeFromListMenuItem
         '
-        Me.MenuItem13.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599710)), Image)
-        Me.MenuItem13.Name = ResourceStrings.DecodeString(-1519599622)
-        Me.MenuItem13.Size = New Size(248, 22)
-        Me.MenuItem13.Text = ResourceStrings.DecodeString(-1519600076)
+        Me.RemoveThisFileTypeFromListMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599710)), Image)
+        Me.RemoveThisFileTypeFromListMenuItem.Name = ResourceStrings.DecodeString(-1519599622)
+        Me.RemoveThisFileTypeFromListMenuItem.Size = New Size(248, 22)
+        Me.RemoveThisFileTypeFromListMenuItem.Text = ResourceStrings.DecodeString(-1519600076)
         '
         'ToolbarSeparator10
         '
         Me.ToolbarSeparator10.Name = ResourceStrings.DecodeString(-1519600044)
         Me.ToolbarSeparator10.Size = New Size(245, 6)
         '
-        'MenuItem14
+        'RemoveAllFilesInFolderMenuItem
         '
-        Me.MenuItem14.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600055)), Image)
-        Me.MenuItem14.Name = ResourceStrings.DecodeString(-1519599999)
-        Me.MenuItem14.Size = New Size(248, 22)
-        Me.MenuItem14.Text = ResourceStrings.DecodeString(-1519599917)
+        Me.RemoveAllFilesInFolderMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519600055)), Image)
+        Me.RemoveAllFilesInFolderMenuItem.Name = ResourceStrings.DecodeString(-1519599999)
+        Me.RemoveAllFilesInFolderMenuItem.Size = New Size(248, 22)
+        Me.RemoveAllFilesInFolderMenuItem.Text = ResourceStrings.DecodeString(-1519599917)
         '
-        'MenuItem16
+        'RemoveAllFilesInFolderTreeMenuItem
         '
-        Me.MenuItem16.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599879)), Image)
-        Me.MenuItem16.Name = ResourceStrings.DecodeString(-1519600323)
-        Me.MenuItem16.Size = New Size(248, 22)
-        Me.MenuItem16.Text = ResourceStrings.DecodeString(-1519600309)
+        Me.RemoveAllFilesInFolderTreeMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519599879)), Image)
+        Me.RemoveAllFilesInFolderTreeMenuItem.Name = ResourceStrings.DecodeString(-1519600323)
+        Me.RemoveAllFilesInFolderTreeMenuItem.Size = New Size(248, 22)
+        Me.RemoveAllFilesInFolderTreeMenuItem.Text = ResourceStrings.DecodeString(-1519600309)
         '
         'ListImages
         '
@@ -581,25 +581,25 @@ Partial Class Frm_DupFinder
         '
         Me.ContentPanel2.BackColor = Color.FromArgb(5, 32, 75)
         Me.ContentPanel2.BackgroundImageLayout = ImageLayout.Stretch
-        Me.ContentPanel2.Controls.Add(Me.StatusBar)
+        Me.ContentPanel2.Controls.Add(Me.StatusStripBar)
         Me.ContentPanel2.Dock = DockStyle.Bottom
         Me.ContentPanel2.Location = New Point(2, 625)
         Me.ContentPanel2.Name = ResourceStrings.DecodeString(-1519600190)
         Me.ContentPanel2.Size = New Size(896, 23)
         Me.ContentPanel2.TabIndex = 1
         '
-        'StatusBar
+        'StatusStripBar
         '
-        Me.StatusBar.AutoSize = False
-        Me.StatusBar.BackColor = Color.Transparent
-        Me.StatusBar.Items.AddRange(New ToolStripItem() {Me.StatusLabel, Me.OptionsDropDown, Me.StatusLabel22, Me.StatusLabel3, Me.StatusDetailLabel, Me.VersionStatusLabel})
-        Me.StatusBar.Location = New Point(0, 0)
-        Me.StatusBar.Name = ResourceStrings.DecodeString(-1519600131)
-        Me.StatusBar.Size = New Size(896, 23)
-        Me.StatusBar.SizingGrip = False
-        Me.StatusBar.Stretch = False
-        Me.StatusBar.TabIndex = 0
-        Me.StatusBar.Text = ResourceStrings.DecodeString(-1519600131)
+        Me.StatusStripBar.AutoSize = False
+        Me.StatusStripBar.BackColor = Color.Transparent
+        Me.StatusStripBar.Items.AddRange(New ToolStripItem() {Me.StatusLabel, Me.OptionsDropDown, Me.EscCancelMessageLabel, Me.StatusLabel3, Me.StatusDetailLabel, Me.VersionStatusLabel})
+        Me.StatusStripBar.Location = New Point(0, 0)
+        Me.StatusStripBar.Name = ResourceStrings.DecodeString(-1519600131)
+        Me.StatusStripBar.Size = New Size(896, 23)
+        Me.StatusStripBar.SizingGrip = False
+        Me.StatusStripBar.Stretch = False
+        Me.StatusStripBar.TabIndex = 0
+        Me.StatusStripBar.Text = ResourceStrings.DecodeString(-1519600131)
         '
         'StatusLabel
         '
@@ -633,13 +633,13 @@ Partial Class Frm_DupFinder
         Me.MenuItem25.Size = New Size(167, 22)
         Me.MenuItem25.Text = ResourceStrings.DecodeString(-1519600499)
         '
-        'StatusLabel22
+        'EscCancelMessageLabel
         '
-        Me.StatusLabel22.ForeColor = Color.White
-        Me.StatusLabel22.Name = ResourceStrings.DecodeString(-1519600451)
-        Me.StatusLabel22.Size = New Size(633, 18)
-        Me.StatusLabel22.Spring = True
-        Me.StatusLabel22.Text = ResourceStrings.DecodeString(-1519600426)
+        Me.EscCancelMessageLabel.ForeColor = Color.White
+        Me.EscCancelMessageLabel.Name = ResourceStrings.DecodeString(-1519600451)
+        Me.EscCancelMessageLabel.Size = New Size(633, 18)
+        Me.EscCancelMessageLabel.Spring = True
+        Me.EscCancelMessageLabel.Text = ResourceStrings.DecodeString(-1519600426)
         '
         'StatusLabel3
         '
@@ -648,28 +648,28 @@ Partial Class Frm_DupFinder
         Me.StatusLabel3.Name = ResourceStrings.DecodeString(-1519600439)
         Me.StatusLabel3.Size = New Size(0, 18)
         '
-        'ListContextMenu
+        'HelpMenu
         '
-        Me.ListContextMenu.Items.AddRange(New ToolStripItem() {Me.MenuItem26, Me.ToolbarSeparator17, Me.MenuItem27, Me.ToolbarSeparator18, Me.MenuItem28, Me.MenuItem29, Me.ToolbarSeparator19, Me.MenuItem30})
-        Me.ListContextMenu.Name = ResourceStrings.DecodeString(-1519600403)
-        Me.ListContextMenu.Size = New Size(174, 132)
+        Me.HelpMenu.Items.AddRange(New ToolStripItem() {Me.HelpMenuItem, Me.ToolbarSeparator17, Me.CheckForUpdateMenuItem, Me.ToolbarSeparator18, Me.MenuItem28, Me.MenuItem29, Me.ToolbarSeparator19, Me.AboutMenuItem})
+        Me.HelpMenu.Name = ResourceStrings.DecodeString(-1519600403)
+        Me.HelpMenu.Size = New Size(174, 132)
         '
-        'MenuItem26
+        'HelpMenuItem
         '
-        Me.MenuItem26.Name = ResourceStrings.DecodeString(-1519607021)
-        Me.MenuItem26.Size = New Size(173, 22)
-        Me.MenuItem26.Text = ResourceStrings.DecodeString(-1519607039)
+        Me.HelpMenuItem.Name = ResourceStrings.DecodeString(-1519607021)
+        Me.HelpMenuItem.Size = New Size(173, 22)
+        Me.HelpMenuItem.Text = ResourceStrings.DecodeString(-1519607039)
         '
         'ToolbarSeparator17
         '
         Me.ToolbarSeparator17.Name = ResourceStrings.DecodeString(-1519607030)
         Me.ToolbarSeparator17.Size = New Size(170, 6)
         '
-        'MenuItem27
+        'CheckForUpdateMenuItem
         '
-        Me.MenuItem27.Name = ResourceStrings.DecodeString(-1519606996)
-        Me.MenuItem27.Size = New Size(173, 22)
-        Me.MenuItem27.Text = ResourceStrings.DecodeString(-1519606972)
+        Me.CheckForUpdateMenuItem.Name = ResourceStrings.DecodeString(-1519606996)
+        Me.CheckForUpdateMenuItem.Size = New Size(173, 22)
+        Me.CheckForUpdateMenuItem.Text = ResourceStrings.DecodeString(-1519606972)
         '
         'ToolbarSeparator18
         '
@@ -693,86 +693,86 @@ Partial Class Frm_DupFinder
         Me.ToolbarSeparator19.Name = ResourceStrings.DecodeString(-1519606851)
         Me.ToolbarSeparator19.Size = New Size(170, 6)
         '
-        'MenuItem30
+        'AboutMenuItem
         '
-        Me.MenuItem30.Name = ResourceStrings.DecodeString(-1519606825)
-        Me.MenuItem30.Size = New Size(173, 22)
-        Me.MenuItem30.Text = ResourceStrings.DecodeString(-1519606844)
+        Me.AboutMenuItem.Name = ResourceStrings.DecodeString(-1519606825)
+        Me.AboutMenuItem.Size = New Size(173, 22)
+        Me.AboutMenuItem.Text = ResourceStrings.DecodeString(-1519606844)
         '
-        'ContextMenu2
+        'DuplicateSelectionMenu
         '
-        Me.ContextMenu2.Items.AddRange(New ToolStripItem() {Me.MenuItem31, Me.MenuItem34, Me.ToolbarSeparator20, Me.MenuItem37, Me.ScanMenuItem})
-        Me.ContextMenu2.Name = ResourceStrings.DecodeString(-1519606840)
-        Me.ContextMenu2.Size = New Size(214, 254)
+        Me.DuplicateSelectionMenu.Items.AddRange(New ToolStripItem() {Me.UsingCreationDateMenuItem, Me.UsingModifyDateMenuItem, Me.ToolbarSeparator20, Me.ReverseSelectionMenuItem, Me.UnselectAllMenuItem})
+        Me.DuplicateSelectionMenu.Name = ResourceStrings.DecodeString(-1519606840)
+        Me.DuplicateSelectionMenu.Size = New Size(214, 254)
         '
-        'MenuItem31
+        'UsingCreationDateMenuItem
         '
-        Me.MenuItem31.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem32, Me.MenuItem33})
-        Me.MenuItem31.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519606801)), Image)
-        Me.MenuItem31.Name = ResourceStrings.DecodeString(-1519607236)
-        Me.MenuItem31.Size = New Size(213, 22)
-        Me.MenuItem31.Text = ResourceStrings.DecodeString(-1519607225)
+        Me.UsingCreationDateMenuItem.DropDownItems.AddRange(New ToolStripItem() {Me.KeepOldestFilesMenuItem, Me.KeepNewestFilesMenuItem})
+        Me.UsingCreationDateMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519606801)), Image)
+        Me.UsingCreationDateMenuItem.Name = ResourceStrings.DecodeString(-1519607236)
+        Me.UsingCreationDateMenuItem.Size = New Size(213, 22)
+        Me.UsingCreationDateMenuItem.Text = ResourceStrings.DecodeString(-1519607225)
         '
-        'MenuItem32
+        'KeepOldestFilesMenuItem
         '
-        Me.MenuItem32.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607194)), Image)
-        Me.MenuItem32.Name = ResourceStrings.DecodeString(-1519607115)
-        Me.MenuItem32.Size = New Size(168, 22)
-        Me.MenuItem32.Text = ResourceStrings.DecodeString(-1519607086)
+        Me.KeepOldestFilesMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607194)), Image)
+        Me.KeepOldestFilesMenuItem.Name = ResourceStrings.DecodeString(-1519607115)
+        Me.KeepOldestFilesMenuItem.Size = New Size(168, 22)
+        Me.KeepOldestFilesMenuItem.Text = ResourceStrings.DecodeString(-1519607086)
         '
-        'MenuItem33
+        'KeepNewestFilesMenuItem
         '
-        Me.MenuItem33.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607094)), Image)
-        Me.MenuItem33.Name = ResourceStrings.DecodeString(-1519607527)
-        Me.MenuItem33.Size = New Size(168, 22)
-        Me.MenuItem33.Text = ResourceStrings.DecodeString(-1519607514)
+        Me.KeepNewestFilesMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607094)), Image)
+        Me.KeepNewestFilesMenuItem.Name = ResourceStrings.DecodeString(-1519607527)
+        Me.KeepNewestFilesMenuItem.Size = New Size(168, 22)
+        Me.KeepNewestFilesMenuItem.Text = ResourceStrings.DecodeString(-1519607514)
         '
-        'MenuItem34
+        'UsingModifyDateMenuItem
         '
-        Me.MenuItem34.DropDownItems.AddRange(New ToolStripItem() {Me.MenuItem35, Me.MenuItem36})
-        Me.MenuItem34.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607458)), Image)
-        Me.MenuItem34.Name = ResourceStrings.DecodeString(-1519607443)
-        Me.MenuItem34.Size = New Size(213, 22)
-        Me.MenuItem34.Text = ResourceStrings.DecodeString(-1519607414)
+        Me.UsingModifyDateMenuItem.DropDownItems.AddRange(New ToolStripItem() {Me.KeepOldestModifiedFilesMenuItem, Me.KeepNewestModifiedFilesMenuItem})
+        Me.UsingModifyDateMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607458)), Image)
+        Me.UsingModifyDateMenuItem.Name = ResourceStrings.DecodeString(-1519607443)
+        Me.UsingModifyDateMenuItem.Size = New Size(213, 22)
+        Me.UsingModifyDateMenuItem.Text = ResourceStrings.DecodeString(-1519607414)
         '
-        'MenuItem35
+        'KeepOldestModifiedFilesMenuItem
         '
-        Me.MenuItem35.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607381)), Image)
-        Me.MenuItem35.Name = ResourceStrings.DecodeString(-1519607303)
-        Me.MenuItem35.Size = New Size(168, 22)
-        Me.MenuItem35.Text = ResourceStrings.DecodeString(-1519607086)
+        Me.KeepOldestModifiedFilesMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607381)), Image)
+        Me.KeepOldestModifiedFilesMenuItem.Name = ResourceStrings.DecodeString(-1519607303)
+        Me.KeepOldestModifiedFilesMenuItem.Size = New Size(168, 22)
+        Me.KeepOldestModifiedFilesMenuItem.Text = ResourceStrings.DecodeString(-1519607086)
         '
-        'MenuItem36
+        'KeepNewestModifiedFilesMenuItem
         '
-        Me.MenuItem36.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607807)), Image)
-        Me.MenuItem36.Name = ResourceStrings.DecodeString(-1519607721)
-        Me.MenuItem36.Size = New Size(168, 22)
-        Me.MenuItem36.Text = ResourceStrings.DecodeString(-1519607514)
+        Me.KeepNewestModifiedFilesMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607807)), Image)
+        Me.KeepNewestModifiedFilesMenuItem.Name = ResourceStrings.DecodeString(-1519607721)
+        Me.KeepNewestModifiedFilesMenuItem.Size = New Size(168, 22)
+        Me.KeepNewestModifiedFilesMenuItem.Text = ResourceStrings.DecodeString(-1519607514)
         '
         'ToolbarSeparator20
         '
         Me.ToolbarSeparator20.Name = ResourceStrings.DecodeString(-1519607681)
         Me.ToolbarSeparator20.Size = New Size(210, 6)
         '
-        'MenuItem37
+        'ReverseSelectionMenuItem
         '
-        Me.MenuItem37.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607663)), Image)
-        Me.MenuItem37.Name = ResourceStrings.DecodeString(-1519607641)
-        Me.MenuItem37.Size = New Size(213, 22)
-        Me.MenuItem37.Text = ResourceStrings.DecodeString(-1519607601)
+        Me.ReverseSelectionMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607663)), Image)
+        Me.ReverseSelectionMenuItem.Name = ResourceStrings.DecodeString(-1519607641)
+        Me.ReverseSelectionMenuItem.Size = New Size(213, 22)
+        Me.ReverseSelectionMenuItem.Text = ResourceStrings.DecodeString(-1519607601)
         '
-        'ScanMenuItem
+        'UnselectAllMenuItem
         '
-        Me.ScanMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607577)), Image)
-        Me.ScanMenuItem.Name = ResourceStrings.DecodeString(-1519606002)
-        Me.ScanMenuItem.Size = New Size(213, 22)
-        Me.ScanMenuItem.Text = ResourceStrings.DecodeString(-1519605973)
+        Me.UnselectAllMenuItem.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519607577)), Image)
+        Me.UnselectAllMenuItem.Name = ResourceStrings.DecodeString(-1519606002)
+        Me.UnselectAllMenuItem.Size = New Size(213, 22)
+        Me.UnselectAllMenuItem.Text = ResourceStrings.DecodeString(-1519605973)
         '
-        'ResultsContextMenu
+        'ImportExportListMenu
         '
-        Me.ResultsContextMenu.Items.AddRange(New ToolStripItem() {Me.ClearMenuItem, Me.ExportMenuItem})
-        Me.ResultsContextMenu.Name = ResourceStrings.DecodeString(-1519605948)
-        Me.ResultsContextMenu.Size = New Size(174, 48)
+        Me.ImportExportListMenu.Items.AddRange(New ToolStripItem() {Me.ClearMenuItem, Me.ExportMenuItem})
+        Me.ImportExportListMenu.Name = ResourceStrings.DecodeString(-1519605948)
+        Me.ImportExportListMenu.Size = New Size(174, 48)
         '
         'ClearMenuItem
         '
@@ -791,7 +791,7 @@ Partial Class Frm_DupFinder
         'OptionsHostPanel
         '
         Me.OptionsHostPanel.BackColor = Color.Transparent
-        Me.OptionsHostPanel.Controls.Add(Me.ScanSettings)
+        Me.OptionsHostPanel.Controls.Add(Me.ScanSwitchTabs)
         Me.OptionsHostPanel.Dock = DockStyle.Fill
         Me.OptionsHostPanel.Location = New Point(2, 86)
         Me.OptionsHostPanel.Name = ResourceStrings.DecodeString(-1519606181)
@@ -815,33 +815,33 @@ Partial Class Frm_DupFinder
         Me.VersionStatusLabel.Text = ResourceStrings.DecodeString(-1519606132)
         Me.VersionStatusLabel.TextAlign = ContentAlignment.MiddleRight
         '
-        'ScanSettings
+        'ScanSwitchTabs
         '
-        Me.ScanSettings.Controls.Add(Me.ResultsTab)
-        Me.ScanSettings.Controls.Add(Me.ExcludeTab)
-        Me.ScanSettings.Controls.Add(Me.LogTab)
-        Me.ScanSettings.Dock = DockStyle.Fill
-        Me.ScanSettings.ItemSize = New Size(77, 1)
-        Me.ScanSettings.Location = New Point(0, 0)
-        Me.ScanSettings.Name = ResourceStrings.DecodeString(-1519606096)
-        Me.ScanSettings.Padding = New Point(15, 5)
-        Me.ScanSettings.SelectedIndex = 0
-        Me.ScanSettings.Size = New Size(896, 539)
-        Me.ScanSettings.TabIndex = 0
+        Me.ScanSwitchTabs.Controls.Add(Me.ScanSettingsPage)
+        Me.ScanSwitchTabs.Controls.Add(Me.ScanProgressPage)
+        Me.ScanSwitchTabs.Controls.Add(Me.ResolveDuplicatesPage)
+        Me.ScanSwitchTabs.Dock = DockStyle.Fill
+        Me.ScanSwitchTabs.ItemSize = New Size(77, 1)
+        Me.ScanSwitchTabs.Location = New Point(0, 0)
+        Me.ScanSwitchTabs.Name = ResourceStrings.DecodeString(-1519606096)
+        Me.ScanSwitchTabs.Padding = New Point(15, 5)
+        Me.ScanSwitchTabs.SelectedIndex = 0
+        Me.ScanSwitchTabs.Size = New Size(896, 539)
+        Me.ScanSwitchTabs.TabIndex = 0
         '
-        'ResultsTab
+        'ScanSettingsPage
         '
-        Me.ResultsTab.Controls.Add(Me.DetailPanel)
-        Me.ResultsTab.Controls.Add(Me.FilterPanel)
-        Me.ResultsTab.Controls.Add(Me.ResultsPanel)
-        Me.ResultsTab.Controls.Add(Me.LegendCanvas)
-        Me.ResultsTab.Location = New Point(4, 5)
-        Me.ResultsTab.Name = ResourceStrings.DecodeString(-1519606098)
-        Me.ResultsTab.Padding = New Padding(5, 0, 5, 0)
-        Me.ResultsTab.Size = New Size(888, 530)
-        Me.ResultsTab.TabIndex = 0
-        Me.ResultsTab.Text = ResourceStrings.DecodeString(-1519615442)
-        Me.ResultsTab.UseVisualStyleBackColor = True
+        Me.ScanSettingsPage.Controls.Add(Me.DetailPanel)
+        Me.ScanSettingsPage.Controls.Add(Me.ScanTypePanel)
+        Me.ScanSettingsPage.Controls.Add(Me.FoldersPanel)
+        Me.ScanSettingsPage.Controls.Add(Me.LegendCanvas)
+        Me.ScanSettingsPage.Location = New Point(4, 5)
+        Me.ScanSettingsPage.Name = ResourceStrings.DecodeString(-1519606098)
+        Me.ScanSettingsPage.Padding = New Padding(5, 0, 5, 0)
+        Me.ScanSettingsPage.Size = New Size(888, 530)
+        Me.ScanSettingsPage.TabIndex = 0
+        Me.ScanSettingsPage.Text = ResourceStrings.DecodeString(-1519615442)
+        Me.ScanSettingsPage.UseVisualStyleBackColor = True
         '
         'DetailPanel
         '
@@ -856,7 +856,7 @@ Partial Class Frm_DupFinder
         'OutputGroup
         '
         Me.OutputGroup.Controls.Add(Me.HeaderPanel)
-        Me.OutputGroup.Controls.Add(Me.OptionsPanel)
+        Me.OutputGroup.Controls.Add(Me.FileTypesPanel)
         Me.OutputGroup.Dock = DockStyle.Fill
         Me.OutputGroup.Location = New Point(5, 5)
         Me.OutputGroup.Name = ResourceStrings.DecodeString(-1519608988)
@@ -867,76 +867,76 @@ Partial Class Frm_DupFinder
         '
         'HeaderPanel
         '
-        Me.HeaderPanel.Controls.Add(Me.StatusLabel2)
-        Me.HeaderPanel.Controls.Add(Me.LogoPictureBox)
-        Me.HeaderPanel.Controls.Add(Me.BrowseButton)
+        Me.HeaderPanel.Controls.Add(Me.FilterStatusLabel)
+        Me.HeaderPanel.Controls.Add(Me.StatusBubblePicture)
+        Me.HeaderPanel.Controls.Add(Me.StartScanButton)
         Me.HeaderPanel.Dock = DockStyle.Fill
         Me.HeaderPanel.Location = New Point(8, 16)
         Me.HeaderPanel.Name = ResourceStrings.DecodeString(-1519606017)
         Me.HeaderPanel.Size = New Size(854, 79)
         Me.HeaderPanel.TabIndex = 0
         '
-        'StatusLabel2
+        'FilterStatusLabel
         '
-        Me.StatusLabel2.AutoSize = True
-        Me.StatusLabel2.Font = New Font(ResourceStrings.DecodeString(-1519606046), 14.0!)
-        Me.StatusLabel2.ForeColor = Color.DarkGray
-        Me.StatusLabel2.Location = New Point(409, 17)
-        Me.StatusLabel2.Name = ResourceStrings.DecodeString(-1519606497)
-        Me.StatusLabel2.Size = New Size(112, 23)
-        Me.StatusLabel2.TabIndex = 1
-        Me.StatusLabel2.Text = ResourceStrings.DecodeString(-1519606476)
+        Me.FilterStatusLabel.AutoSize = True
+        Me.FilterStatusLabel.Font = New Font(ResourceStrings.DecodeString(-1519606046), 14.0!)
+        Me.FilterStatusLabel.ForeColor = Color.DarkGray
+        Me.FilterStatusLabel.Location = New Point(409, 17)
+        Me.FilterStatusLabel.Name = ResourceStrings.DecodeString(-1519606497)
+        Me.FilterStatusLabel.Size = New Size(112, 23)
+        Me.FilterStatusLabel.TabIndex = 1
+        Me.FilterStatusLabel.Text = ResourceStrings.DecodeString(-1519606476)
         '
-        'LogoPictureBox
+        'StatusBubblePicture
         '
-        Me.LogoPictureBox.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519606483)), Image)
-        Me.LogoPictureBox.BackgroundImageLayout = ImageLayout.Stretch
-        Me.LogoPictureBox.Location = New Point(375, 19)
-        Me.LogoPictureBox.Name = ResourceStrings.DecodeString(-1519606453)
-        Me.LogoPictureBox.Size = New Size(26, 41)
-        Me.LogoPictureBox.TabIndex = 63
-        Me.LogoPictureBox.TabStop = False
+        Me.StatusBubblePicture.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519606483)), Image)
+        Me.StatusBubblePicture.BackgroundImageLayout = ImageLayout.Stretch
+        Me.StatusBubblePicture.Location = New Point(375, 19)
+        Me.StatusBubblePicture.Name = ResourceStrings.DecodeString(-1519606453)
+        Me.StatusBubblePicture.Size = New Size(26, 41)
+        Me.StatusBubblePicture.TabIndex = 63
+        Me.StatusBubblePicture.TabStop = False
         '
-        'BrowseButton
+        'StartScanButton
         '
-        Me.BrowseButton.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.BrowseButton.BackColor = Color.FromArgb(32, 65, 116)
-        Me.BrowseButton.Cursor = Cursors.Hand
-        Me.BrowseButton.FlatAppearance.BorderColor = Color.FromArgb(203, 198, 214)
-        Me.BrowseButton.FlatAppearance.BorderSize = 0
-        Me.BrowseButton.FlatAppearance.MouseDownBackColor = Color.FromArgb(203, 198, 214)
-        Me.BrowseButton.FlatAppearance.MouseOverBackColor = Color.Blue
-        Me.BrowseButton.Font = New Font(ResourceStrings.DecodeString(-1519606431), 20.25!, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowseButton.ForeColor = Color.White
-        Me.BrowseButton.Location = New Point(3, 2)
-        Me.BrowseButton.Name = ResourceStrings.DecodeString(-1519606369)
-        Me.BrowseButton.Size = New Size(312, 74)
-        Me.BrowseButton.TabIndex = 0
-        Me.BrowseButton.Text = ResourceStrings.DecodeString(-1519606389)
-        Me.BrowseButton.UseVisualStyleBackColor = False
+        Me.StartScanButton.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.StartScanButton.BackColor = Color.FromArgb(32, 65, 116)
+        Me.StartScanButton.Cursor = Cursors.Hand
+        Me.StartScanButton.FlatAppearance.BorderColor = Color.FromArgb(203, 198, 214)
+        Me.StartScanButton.FlatAppearance.BorderSize = 0
+        Me.StartScanButton.FlatAppearance.MouseDownBackColor = Color.FromArgb(203, 198, 214)
+        Me.StartScanButton.FlatAppearance.MouseOverBackColor = Color.Blue
+        Me.StartScanButton.Font = New Font(ResourceStrings.DecodeString(-1519606431), 20.25!, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
+        Me.StartScanButton.ForeColor = Color.White
+        Me.StartScanButton.Location = New Point(3, 2)
+        Me.StartScanButton.Name = ResourceStrings.DecodeString(-1519606369)
+        Me.StartScanButton.Size = New Size(312, 74)
+        Me.StartScanButton.TabIndex = 0
+        Me.StartScanButton.Text = ResourceStrings.DecodeString(-1519606389)
+        Me.StartScanButton.UseVisualStyleBackColor = False
         '
-        'OptionsPanel
+        'FileTypesPanel
         '
-        Me.OptionsPanel.Controls.Add(Me.SortGroup)
-        Me.OptionsPanel.Dock = DockStyle.Bottom
-        Me.OptionsPanel.Location = New Point(8, 95)
-        Me.OptionsPanel.Margin = New Padding(1)
-        Me.OptionsPanel.Name = ResourceStrings.DecodeString(-1519606342)
-        Me.OptionsPanel.Padding = New Padding(3)
-        Me.OptionsPanel.Size = New Size(854, 99)
-        Me.OptionsPanel.TabIndex = 1
+        Me.FileTypesPanel.Controls.Add(Me.SortGroup)
+        Me.FileTypesPanel.Dock = DockStyle.Bottom
+        Me.FileTypesPanel.Location = New Point(8, 95)
+        Me.FileTypesPanel.Margin = New Padding(1)
+        Me.FileTypesPanel.Name = ResourceStrings.DecodeString(-1519606342)
+        Me.FileTypesPanel.Padding = New Padding(3)
+        Me.FileTypesPanel.Size = New Size(854, 99)
+        Me.FileTypesPanel.TabIndex = 1
         '
         'SortGroup
         '
         Me.SortGroup.BackColor = Color.Transparent
-        Me.SortGroup.Controls.Add(Me.SizeLabel)
-        Me.SortGroup.Controls.Add(Me.FolderLabel)
-        Me.SortGroup.Controls.Add(Me.StopButton)
-        Me.SortGroup.Controls.Add(Me.StartButton)
-        Me.SortGroup.Controls.Add(Me.ExcludeTextBox)
-        Me.SortGroup.Controls.Add(Me.SearchTextBox)
-        Me.SortGroup.Controls.Add(Me.ScanProgress)
-        Me.SortGroup.Controls.Add(Me.HashProgress)
+        Me.SortGroup.Controls.Add(Me.HeaderLabelTwo)
+        Me.SortGroup.Controls.Add(Me.HeaderLabelOne)
+        Me.SortGroup.Controls.Add(Me.EditExcludedFileTypesButton)
+        Me.SortGroup.Controls.Add(Me.EditIncludedFileTypesButton)
+        Me.SortGroup.Controls.Add(Me.IncludedFileTypesTextBox)
+        Me.SortGroup.Controls.Add(Me.ExcludedFileTypesTextBox)
+        Me.SortGroup.Controls.Add(Me.ScanFileSizeCheckBox)
+        Me.SortGroup.Controls.Add(Me.ScanFileDatesCheckBox)
         Me.SortGroup.Dock = DockStyle.Fill
         Me.SortGroup.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
         Me.SortGroup.ForeColor = Color.Black
@@ -946,230 +946,230 @@ Partial Class Frm_DupFinder
         Me.SortGroup.TabIndex = 6
         Me.SortGroup.TabStop = False
         '
-        'SizeLabel
+        'HeaderLabelTwo
         '
-        Me.SizeLabel.AutoSize = True
-        Me.SizeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.SizeLabel.ImeMode = ImeMode.NoControl
-        Me.SizeLabel.Location = New Point(4, 62)
-        Me.SizeLabel.Name = ResourceStrings.DecodeString(-1519614188)
-        Me.SizeLabel.Size = New Size(98, 14)
-        Me.SizeLabel.TabIndex = 3
-        Me.SizeLabel.Text = ResourceStrings.DecodeString(-1519606308)
+        Me.HeaderLabelTwo.AutoSize = True
+        Me.HeaderLabelTwo.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.HeaderLabelTwo.ImeMode = ImeMode.NoControl
+        Me.HeaderLabelTwo.Location = New Point(4, 62)
+        Me.HeaderLabelTwo.Name = ResourceStrings.DecodeString(-1519614188)
+        Me.HeaderLabelTwo.Size = New Size(98, 14)
+        Me.HeaderLabelTwo.TabIndex = 3
+        Me.HeaderLabelTwo.Text = ResourceStrings.DecodeString(-1519606308)
         '
-        'FolderLabel
+        'HeaderLabelOne
         '
-        Me.FolderLabel.AutoSize = True
-        Me.FolderLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.FolderLabel.ImeMode = ImeMode.NoControl
-        Me.FolderLabel.Location = New Point(7, 33)
-        Me.FolderLabel.Name = ResourceStrings.DecodeString(-1519613913)
-        Me.FolderLabel.Size = New Size(94, 14)
-        Me.FolderLabel.TabIndex = 0
-        Me.FolderLabel.Text = ResourceStrings.DecodeString(-1519606282)
+        Me.HeaderLabelOne.AutoSize = True
+        Me.HeaderLabelOne.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.HeaderLabelOne.ImeMode = ImeMode.NoControl
+        Me.HeaderLabelOne.Location = New Point(7, 33)
+        Me.HeaderLabelOne.Name = ResourceStrings.DecodeString(-1519613913)
+        Me.HeaderLabelOne.Size = New Size(94, 14)
+        Me.HeaderLabelOne.TabIndex = 0
+        Me.HeaderLabelOne.Text = ResourceStrings.DecodeString(-1519606282)
         '
-        'StopButton
+        'EditExcludedFileTypesButton
         '
-        Me.StopButton.Cursor = Cursors.Hand
-        Me.StopButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold)
-        Me.StopButton.ImeMode = ImeMode.NoControl
-        Me.StopButton.Location = New Point(109, 62)
-        Me.StopButton.Name = ResourceStrings.DecodeString(-1519606296)
-        Me.StopButton.Size = New Size(20, 20)
-        Me.StopButton.TabIndex = 4
-        Me.StopButton.Text = ResourceStrings.DecodeString(-1519608748)
-        Me.StopButton.UseVisualStyleBackColor = True
+        Me.EditExcludedFileTypesButton.Cursor = Cursors.Hand
+        Me.EditExcludedFileTypesButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold)
+        Me.EditExcludedFileTypesButton.ImeMode = ImeMode.NoControl
+        Me.EditExcludedFileTypesButton.Location = New Point(109, 62)
+        Me.EditExcludedFileTypesButton.Name = ResourceStrings.DecodeString(-1519606296)
+        Me.EditExcludedFileTypesButton.Size = New Size(20, 20)
+        Me.EditExcludedFileTypesButton.TabIndex = 4
+        Me.EditExcludedFileTypesButton.Text = ResourceStrings.DecodeString(-1519608748)
+        Me.EditExcludedFileTypesButton.UseVisualStyleBackColor = True
         '
-        'StartButton
+        'EditIncludedFileTypesButton
         '
-        Me.StartButton.Cursor = Cursors.Hand
-        Me.StartButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold)
-        Me.StartButton.ImeMode = ImeMode.NoControl
-        Me.StartButton.Location = New Point(109, 30)
-        Me.StartButton.Name = ResourceStrings.DecodeString(-1519606776)
-        Me.StartButton.Size = New Size(20, 20)
-        Me.StartButton.TabIndex = 1
-        Me.StartButton.Text = ResourceStrings.DecodeString(-1519608748)
-        Me.StartButton.UseVisualStyleBackColor = True
+        Me.EditIncludedFileTypesButton.Cursor = Cursors.Hand
+        Me.EditIncludedFileTypesButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold)
+        Me.EditIncludedFileTypesButton.ImeMode = ImeMode.NoControl
+        Me.EditIncludedFileTypesButton.Location = New Point(109, 30)
+        Me.EditIncludedFileTypesButton.Name = ResourceStrings.DecodeString(-1519606776)
+        Me.EditIncludedFileTypesButton.Size = New Size(20, 20)
+        Me.EditIncludedFileTypesButton.TabIndex = 1
+        Me.EditIncludedFileTypesButton.Text = ResourceStrings.DecodeString(-1519608748)
+        Me.EditIncludedFileTypesButton.UseVisualStyleBackColor = True
         '
-        'ExcludeTextBox
+        'IncludedFileTypesTextBox
         '
-        Me.ExcludeTextBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.ExcludeTextBox.Location = New Point(131, 30)
-        Me.ExcludeTextBox.Name = ResourceStrings.DecodeString(-1519606744)
-        Me.ExcludeTextBox.Size = New Size(284, 20)
-        Me.ExcludeTextBox.TabIndex = 2
+        Me.IncludedFileTypesTextBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.IncludedFileTypesTextBox.Location = New Point(131, 30)
+        Me.IncludedFileTypesTextBox.Name = ResourceStrings.DecodeString(-1519606744)
+        Me.IncludedFileTypesTextBox.Size = New Size(284, 20)
+        Me.IncludedFileTypesTextBox.TabIndex = 2
         '
-        'SearchTextBox
+        'ExcludedFileTypesTextBox
         '
-        Me.SearchTextBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.SearchTextBox.Location = New Point(131, 62)
-        Me.SearchTextBox.Name = ResourceStrings.DecodeString(-1519606708)
-        Me.SearchTextBox.Size = New Size(284, 20)
-        Me.SearchTextBox.TabIndex = 5
+        Me.ExcludedFileTypesTextBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.ExcludedFileTypesTextBox.Location = New Point(131, 62)
+        Me.ExcludedFileTypesTextBox.Name = ResourceStrings.DecodeString(-1519606708)
+        Me.ExcludedFileTypesTextBox.Size = New Size(284, 20)
+        Me.ExcludedFileTypesTextBox.TabIndex = 5
         '
-        'ScanProgress
+        'ScanFileSizeCheckBox
         '
-        Me.ScanProgress.SetDrawBorder(False)
-        Me.ScanProgress.Controls.Add(Me.MinSizeUpDown)
-        Me.ScanProgress.Controls.Add(Me.HashAlgorithmComboBox)
-        Me.ScanProgress.Controls.Add(Me.FolderComboBox)
-        Me.ScanProgress.Controls.Add(Me.ThresholdUpDown)
-        Me.ScanProgress.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.ScanProgress.Location = New Point(421, 16)
-        Me.ScanProgress.Margin = New Padding(5)
-        Me.ScanProgress.Name = ResourceStrings.DecodeString(-1519606688)
-        Me.ScanProgress.Padding = New Padding(5)
-        Me.ScanProgress.Size = New Size(159, 69)
-        Me.ScanProgress.TabIndex = 0
-        Me.ScanProgress.TabStop = False
-        Me.ScanProgress.Text = ResourceStrings.DecodeString(-1519606632)
+        Me.ScanFileSizeCheckBox.SetDrawBorder(False)
+        Me.ScanFileSizeCheckBox.Controls.Add(Me.FileSizeToNumeric)
+        Me.ScanFileSizeCheckBox.Controls.Add(Me.FileSizeFromCombo)
+        Me.ScanFileSizeCheckBox.Controls.Add(Me.FileSizeToCombo)
+        Me.ScanFileSizeCheckBox.Controls.Add(Me.FileSizeFromNumeric)
+        Me.ScanFileSizeCheckBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.ScanFileSizeCheckBox.Location = New Point(421, 16)
+        Me.ScanFileSizeCheckBox.Margin = New Padding(5)
+        Me.ScanFileSizeCheckBox.Name = ResourceStrings.DecodeString(-1519606688)
+        Me.ScanFileSizeCheckBox.Padding = New Padding(5)
+        Me.ScanFileSizeCheckBox.Size = New Size(159, 69)
+        Me.ScanFileSizeCheckBox.TabIndex = 0
+        Me.ScanFileSizeCheckBox.TabStop = False
+        Me.ScanFileSizeCheckBox.Text = ResourceStrings.DecodeString(-1519606632)
         '
-        'MinSizeUpDown
+        'FileSizeToNumeric
         '
-        Me.MinSizeUpDown.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.MinSizeUpDown.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.MinSizeUpDown.Location = New Point(23, 44)
-        Me.MinSizeUpDown.Maximum = New Decimal(New Integer() {-1981284352, -1966660860, 0, 0})
-        Me.MinSizeUpDown.Name = ResourceStrings.DecodeString(-1519606602)
-        Me.MinSizeUpDown.Size = New Size(66, 20)
-        Me.MinSizeUpDown.TabIndex = 2
-        Me.MinSizeUpDown.TextAlign = HorizontalAlignment.Center
+        Me.FileSizeToNumeric.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.FileSizeToNumeric.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileSizeToNumeric.Location = New Point(23, 44)
+        Me.FileSizeToNumeric.Maximum = New Decimal(New Integer() {-1981284352, -1966660860, 0, 0})
+        Me.FileSizeToNumeric.Name = ResourceStrings.DecodeString(-1519606602)
+        Me.FileSizeToNumeric.Size = New Size(66, 20)
+        Me.FileSizeToNumeric.TabIndex = 2
+        Me.FileSizeToNumeric.TextAlign = HorizontalAlignment.Center
         '
-        'HashAlgorithmComboBox
+        'FileSizeFromCombo
         '
-        Me.HashAlgorithmComboBox.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.HashAlgorithmComboBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.HashAlgorithmComboBox.FormattingEnabled = True
-        Me.HashAlgorithmComboBox.Location = New Point(112, 17)
-        Me.HashAlgorithmComboBox.Name = ResourceStrings.DecodeString(-1519606611)
-        Me.HashAlgorithmComboBox.Size = New Size(44, 22)
-        Me.HashAlgorithmComboBox.TabIndex = 1
+        Me.FileSizeFromCombo.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.FileSizeFromCombo.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileSizeFromCombo.FormattingEnabled = True
+        Me.FileSizeFromCombo.Location = New Point(112, 17)
+        Me.FileSizeFromCombo.Name = ResourceStrings.DecodeString(-1519606611)
+        Me.FileSizeFromCombo.Size = New Size(44, 22)
+        Me.FileSizeFromCombo.TabIndex = 1
         '
-        'FolderComboBox
+        'FileSizeToCombo
         '
-        Me.FolderComboBox.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.FolderComboBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.FolderComboBox.FormattingEnabled = True
-        Me.FolderComboBox.Location = New Point(112, 42)
-        Me.FolderComboBox.Name = ResourceStrings.DecodeString(-1519606566)
-        Me.FolderComboBox.Size = New Size(44, 22)
-        Me.FolderComboBox.TabIndex = 3
+        Me.FileSizeToCombo.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.FileSizeToCombo.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileSizeToCombo.FormattingEnabled = True
+        Me.FileSizeToCombo.Location = New Point(112, 42)
+        Me.FileSizeToCombo.Name = ResourceStrings.DecodeString(-1519606566)
+        Me.FileSizeToCombo.Size = New Size(44, 22)
+        Me.FileSizeToCombo.TabIndex = 3
         '
-        'ThresholdUpDown
+        'FileSizeFromNumeric
         '
-        Me.ThresholdUpDown.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.ThresholdUpDown.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.ThresholdUpDown.Location = New Point(23, 18)
-        Me.ThresholdUpDown.Name = ResourceStrings.DecodeString(-1519606543)
-        Me.ThresholdUpDown.Size = New Size(66, 20)
-        Me.ThresholdUpDown.TabIndex = 0
-        Me.ThresholdUpDown.TextAlign = HorizontalAlignment.Center
+        Me.FileSizeFromNumeric.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.FileSizeFromNumeric.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileSizeFromNumeric.Location = New Point(23, 18)
+        Me.FileSizeFromNumeric.Name = ResourceStrings.DecodeString(-1519606543)
+        Me.FileSizeFromNumeric.Size = New Size(66, 20)
+        Me.FileSizeFromNumeric.TabIndex = 0
+        Me.FileSizeFromNumeric.TextAlign = HorizontalAlignment.Center
         '
-        'HashProgress
+        'ScanFileDatesCheckBox
         '
-        Me.HashProgress.SetDrawBorder(False)
-        Me.HashProgress.Controls.Add(Me.ExactMatchRadio)
-        Me.HashProgress.Controls.Add(Me.FromDatePicker)
-        Me.HashProgress.Controls.Add(Me.FromLabel)
-        Me.HashProgress.Controls.Add(Me.ToDatePicker)
-        Me.HashProgress.Controls.Add(Me.AllFilesRadio)
-        Me.HashProgress.Controls.Add(Me.SizeHeaderLabel)
-        Me.HashProgress.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.HashProgress.Location = New Point(588, 16)
-        Me.HashProgress.Name = ResourceStrings.DecodeString(-1519606546)
-        Me.HashProgress.Padding = New Padding(5)
-        Me.HashProgress.Size = New Size(257, 69)
-        Me.HashProgress.TabIndex = 0
-        Me.HashProgress.TabStop = False
-        Me.HashProgress.Text = ResourceStrings.DecodeString(-1519604991)
+        Me.ScanFileDatesCheckBox.SetDrawBorder(False)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.ByCreateDateRadio)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.FileDateToPicker)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.DateLabelFour)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.FileDateFromPicker)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.ByModifyDateRadio)
+        Me.ScanFileDatesCheckBox.Controls.Add(Me.DateLabelThree)
+        Me.ScanFileDatesCheckBox.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.ScanFileDatesCheckBox.Location = New Point(588, 16)
+        Me.ScanFileDatesCheckBox.Name = ResourceStrings.DecodeString(-1519606546)
+        Me.ScanFileDatesCheckBox.Padding = New Padding(5)
+        Me.ScanFileDatesCheckBox.Size = New Size(257, 69)
+        Me.ScanFileDatesCheckBox.TabIndex = 0
+        Me.ScanFileDatesCheckBox.TabStop = False
+        Me.ScanFileDatesCheckBox.Text = ResourceStrings.DecodeString(-1519604991)
         '
-        'ExactMatchRadio
+        'ByCreateDateRadio
         '
-        Me.ExactMatchRadio.AutoSize = True
-        Me.ExactMatchRadio.Checked = True
-        Me.ExactMatchRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.ExactMatchRadio.ImeMode = ImeMode.NoControl
-        Me.ExactMatchRadio.Location = New Point(8, 23)
-        Me.ExactMatchRadio.Name = ResourceStrings.DecodeString(-1519604929)
-        Me.ExactMatchRadio.Size = New Size(88, 18)
-        Me.ExactMatchRadio.TabIndex = 1
-        Me.ExactMatchRadio.TabStop = True
-        Me.ExactMatchRadio.Text = ResourceStrings.DecodeString(-1519604907)
-        Me.ExactMatchRadio.UseVisualStyleBackColor = True
+        Me.ByCreateDateRadio.AutoSize = True
+        Me.ByCreateDateRadio.Checked = True
+        Me.ByCreateDateRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.ByCreateDateRadio.ImeMode = ImeMode.NoControl
+        Me.ByCreateDateRadio.Location = New Point(8, 23)
+        Me.ByCreateDateRadio.Name = ResourceStrings.DecodeString(-1519604929)
+        Me.ByCreateDateRadio.Size = New Size(88, 18)
+        Me.ByCreateDateRadio.TabIndex = 1
+        Me.ByCreateDateRadio.TabStop = True
+        Me.ByCreateDateRadio.Text = ResourceStrings.DecodeString(-1519604907)
+        Me.ByCreateDateRadio.UseVisualStyleBackColor = True
         '
-        'FromDatePicker
+        'FileDateToPicker
         '
-        Me.FromDatePicker.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-        Me.FromDatePicker.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.FromDatePicker.Format = DateTimePickerFormat.[Short]
-        Me.FromDatePicker.Location = New Point(156, 46)
-        Me.FromDatePicker.Name = ResourceStrings.DecodeString(-1519604922)
-        Me.FromDatePicker.Size = New Size(93, 20)
-        Me.FromDatePicker.TabIndex = 5
+        Me.FileDateToPicker.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+        Me.FileDateToPicker.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileDateToPicker.Format = DateTimePickerFormat.[Short]
+        Me.FileDateToPicker.Location = New Point(156, 46)
+        Me.FileDateToPicker.Name = ResourceStrings.DecodeString(-1519604922)
+        Me.FileDateToPicker.Size = New Size(93, 20)
+        Me.FileDateToPicker.TabIndex = 5
         '
-        'FromLabel
+        'DateLabelFour
         '
-        Me.FromLabel.AutoSize = True
-        Me.FromLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.FromLabel.ImeMode = ImeMode.NoControl
-        Me.FromLabel.Location = New Point(128, 48)
-        Me.FromLabel.Name = ResourceStrings.DecodeString(-1519609164)
-        Me.FromLabel.Size = New Size(18, 14)
-        Me.FromLabel.TabIndex = 3
-        Me.FromLabel.Text = ResourceStrings.DecodeString(-1519604878)
+        Me.DateLabelFour.AutoSize = True
+        Me.DateLabelFour.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.DateLabelFour.ImeMode = ImeMode.NoControl
+        Me.DateLabelFour.Location = New Point(128, 48)
+        Me.DateLabelFour.Name = ResourceStrings.DecodeString(-1519609164)
+        Me.DateLabelFour.Size = New Size(18, 14)
+        Me.DateLabelFour.TabIndex = 3
+        Me.DateLabelFour.Text = ResourceStrings.DecodeString(-1519604878)
         '
-        'ToDatePicker
+        'FileDateFromPicker
         '
-        Me.ToDatePicker.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-        Me.ToDatePicker.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.ToDatePicker.Format = DateTimePickerFormat.[Short]
-        Me.ToDatePicker.Location = New Point(156, 20)
-        Me.ToDatePicker.Name = ResourceStrings.DecodeString(-1519604891)
-        Me.ToDatePicker.Size = New Size(93, 20)
-        Me.ToDatePicker.TabIndex = 2
+        Me.FileDateFromPicker.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+        Me.FileDateFromPicker.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.FileDateFromPicker.Format = DateTimePickerFormat.[Short]
+        Me.FileDateFromPicker.Location = New Point(156, 20)
+        Me.FileDateFromPicker.Name = ResourceStrings.DecodeString(-1519604891)
+        Me.FileDateFromPicker.Size = New Size(93, 20)
+        Me.FileDateFromPicker.TabIndex = 2
         '
-        'AllFilesRadio
+        'ByModifyDateRadio
         '
-        Me.AllFilesRadio.AutoSize = True
-        Me.AllFilesRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
-        Me.AllFilesRadio.ImeMode = ImeMode.NoControl
-        Me.AllFilesRadio.Location = New Point(8, 46)
-        Me.AllFilesRadio.Name = ResourceStrings.DecodeString(-1519604845)
-        Me.AllFilesRadio.Size = New Size(90, 18)
-        Me.AllFilesRadio.TabIndex = 4
-        Me.AllFilesRadio.Text = ResourceStrings.DecodeString(-1519604855)
-        Me.AllFilesRadio.UseVisualStyleBackColor = True
+        Me.ByModifyDateRadio.AutoSize = True
+        Me.ByModifyDateRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.0!)
+        Me.ByModifyDateRadio.ImeMode = ImeMode.NoControl
+        Me.ByModifyDateRadio.Location = New Point(8, 46)
+        Me.ByModifyDateRadio.Name = ResourceStrings.DecodeString(-1519604845)
+        Me.ByModifyDateRadio.Size = New Size(90, 18)
+        Me.ByModifyDateRadio.TabIndex = 4
+        Me.ByModifyDateRadio.Text = ResourceStrings.DecodeString(-1519604855)
+        Me.ByModifyDateRadio.UseVisualStyleBackColor = True
         '
-        'SizeHeaderLabel
+        'DateLabelThree
         '
-        Me.SizeHeaderLabel.AutoSize = True
-        Me.SizeHeaderLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.SizeHeaderLabel.ImeMode = ImeMode.NoControl
-        Me.SizeHeaderLabel.Location = New Point(119, 21)
-        Me.SizeHeaderLabel.Name = ResourceStrings.DecodeString(-1519613811)
-        Me.SizeHeaderLabel.Size = New Size(31, 14)
-        Me.SizeHeaderLabel.TabIndex = 0
-        Me.SizeHeaderLabel.Text = ResourceStrings.DecodeString(-1519604827)
+        Me.DateLabelThree.AutoSize = True
+        Me.DateLabelThree.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.DateLabelThree.ImeMode = ImeMode.NoControl
+        Me.DateLabelThree.Location = New Point(119, 21)
+        Me.DateLabelThree.Name = ResourceStrings.DecodeString(-1519613811)
+        Me.DateLabelThree.Size = New Size(31, 14)
+        Me.DateLabelThree.TabIndex = 0
+        Me.DateLabelThree.Text = ResourceStrings.DecodeString(-1519604827)
         '
-        'FilterPanel
+        'ScanTypePanel
         '
-        Me.FilterPanel.Controls.Add(Me.Comparer)
-        Me.FilterPanel.Dock = DockStyle.Top
-        Me.FilterPanel.Location = New Point(5, 258)
-        Me.FilterPanel.Name = ResourceStrings.DecodeString(-1519604818)
-        Me.FilterPanel.Padding = New Padding(5, 2, 3, 2)
-        Me.FilterPanel.Size = New Size(878, 65)
-        Me.FilterPanel.TabIndex = 2
+        Me.ScanTypePanel.Controls.Add(Me.Comparer)
+        Me.ScanTypePanel.Dock = DockStyle.Top
+        Me.ScanTypePanel.Location = New Point(5, 258)
+        Me.ScanTypePanel.Name = ResourceStrings.DecodeString(-1519604818)
+        Me.ScanTypePanel.Padding = New Padding(5, 2, 3, 2)
+        Me.ScanTypePanel.Size = New Size(878, 65)
+        Me.ScanTypePanel.TabIndex = 2
         '
         'Comparer
         '
         Me.Comparer.SetBorderColor(Color.Gray)
-        Me.Comparer.Controls.Add(Me.TypeLabel)
-        Me.Comparer.Controls.Add(Me.ByNameRadio)
-        Me.Comparer.Controls.Add(Me.ByContentRadio)
-        Me.Comparer.Controls.Add(Me.ByDateRadio)
-        Me.Comparer.Controls.Add(Me.HelpLinkLabel)
+        Me.Comparer.Controls.Add(Me.ScanTypeLabel)
+        Me.Comparer.Controls.Add(Me.AllFileTypesRadio)
+        Me.Comparer.Controls.Add(Me.ImageFilesRadio)
+        Me.Comparer.Controls.Add(Me.AudioFilesRadio)
+        Me.Comparer.Controls.Add(Me.SettingsLinkLabel)
         Me.Comparer.Dock = DockStyle.Fill
         Me.Comparer.SetGradientMode(System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
         Me.Comparer.SetGradientEndColor(Color.FromArgb(192, 192, 255))
@@ -1182,107 +1182,107 @@ Partial Class Frm_DupFinder
         Me.Comparer.Size = New Size(870, 61)
         Me.Comparer.TabIndex = 0
         '
-        'TypeLabel
+        'ScanTypeLabel
         '
-        Me.TypeLabel.BackColor = Color.Transparent
-        Me.TypeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.0!, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
-        Me.TypeLabel.ForeColor = Color.Firebrick
-        Me.TypeLabel.Location = New Point(3, 2)
-        Me.TypeLabel.Name = ResourceStrings.DecodeString(-1519604748)
-        Me.TypeLabel.Size = New Size(98, 30)
-        Me.TypeLabel.TabIndex = 0
-        Me.TypeLabel.Text = ResourceStrings.DecodeString(-1519615557)
-        Me.TypeLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.ScanTypeLabel.BackColor = Color.Transparent
+        Me.ScanTypeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.0!, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
+        Me.ScanTypeLabel.ForeColor = Color.Firebrick
+        Me.ScanTypeLabel.Location = New Point(3, 2)
+        Me.ScanTypeLabel.Name = ResourceStrings.DecodeString(-1519604748)
+        Me.ScanTypeLabel.Size = New Size(98, 30)
+        Me.ScanTypeLabel.TabIndex = 0
+        Me.ScanTypeLabel.Text = ResourceStrings.DecodeString(-1519615557)
+        Me.ScanTypeLabel.TextAlign = ContentAlignment.MiddleCenter
         '
-        'ByNameRadio
+        'AllFileTypesRadio
         '
-        Me.ByNameRadio.BackColor = Color.Transparent
-        Me.ByNameRadio.Checked = True
-        Me.ByNameRadio.FlatAppearance.BorderColor = Color.SteelBlue
-        Me.ByNameRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
-        Me.ByNameRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
-        Me.ByNameRadio.FlatStyle = FlatStyle.Flat
-        Me.ByNameRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
-        Me.ByNameRadio.ForeColor = Color.MidnightBlue
-        Me.ByNameRadio.ImageAlign = ContentAlignment.MiddleLeft
-        Me.ByNameRadio.Location = New Point(187, 13)
-        Me.ByNameRadio.Name = ResourceStrings.DecodeString(-1519604742)
-        Me.ByNameRadio.Padding = New Padding(5)
-        Me.ByNameRadio.Size = New Size(180, 34)
-        Me.ByNameRadio.TabIndex = 1
-        Me.ByNameRadio.TabStop = True
-        Me.ByNameRadio.Text = ResourceStrings.DecodeString(-1519605232)
-        Me.HelpTooltip.SetToolTip(Me.ByNameRadio, ResourceStrings.DecodeString(-1519605195))
-        Me.ByNameRadio.UseCompatibleTextRendering = True
-        Me.ByNameRadio.UseVisualStyleBackColor = True
+        Me.AllFileTypesRadio.BackColor = Color.Transparent
+        Me.AllFileTypesRadio.Checked = True
+        Me.AllFileTypesRadio.FlatAppearance.BorderColor = Color.SteelBlue
+        Me.AllFileTypesRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
+        Me.AllFileTypesRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
+        Me.AllFileTypesRadio.FlatStyle = FlatStyle.Flat
+        Me.AllFileTypesRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
+        Me.AllFileTypesRadio.ForeColor = Color.MidnightBlue
+        Me.AllFileTypesRadio.ImageAlign = ContentAlignment.MiddleLeft
+        Me.AllFileTypesRadio.Location = New Point(187, 13)
+        Me.AllFileTypesRadio.Name = ResourceStrings.DecodeString(-1519604742)
+        Me.AllFileTypesRadio.Padding = New Padding(5)
+        Me.AllFileTypesRadio.Size = New Size(180, 34)
+        Me.AllFileTypesRadio.TabIndex = 1
+        Me.AllFileTypesRadio.TabStop = True
+        Me.AllFileTypesRadio.Text = ResourceStrings.DecodeString(-1519605232)
+        Me.HelpTooltip.SetToolTip(Me.AllFileTypesRadio, ResourceStrings.DecodeString(-1519605195))
+        Me.AllFileTypesRadio.UseCompatibleTextRendering = True
+        Me.AllFileTypesRadio.UseVisualStyleBackColor = True
         '
-        'ByContentRadio
+        'ImageFilesRadio
         '
-        Me.ByContentRadio.BackColor = Color.Transparent
-        Me.ByContentRadio.FlatAppearance.BorderColor = Color.SteelBlue
-        Me.ByContentRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
-        Me.ByContentRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
-        Me.ByContentRadio.FlatStyle = FlatStyle.Flat
-        Me.ByContentRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
-        Me.ByContentRadio.ForeColor = Color.MidnightBlue
-        Me.ByContentRadio.ImageAlign = ContentAlignment.MiddleLeft
-        Me.ByContentRadio.Location = New Point(376, 13)
-        Me.ByContentRadio.Name = ResourceStrings.DecodeString(-1519615942)
-        Me.ByContentRadio.Padding = New Padding(5)
-        Me.ByContentRadio.Size = New Size(180, 34)
-        Me.ByContentRadio.TabIndex = 2
-        Me.ByContentRadio.Text = ResourceStrings.DecodeString(-1519605130)
-        Me.HelpTooltip.SetToolTip(Me.ByContentRadio, ResourceStrings.DecodeString(-1519605138))
-        Me.ByContentRadio.UseCompatibleTextRendering = True
-        Me.ByContentRadio.UseVisualStyleBackColor = True
+        Me.ImageFilesRadio.BackColor = Color.Transparent
+        Me.ImageFilesRadio.FlatAppearance.BorderColor = Color.SteelBlue
+        Me.ImageFilesRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
+        Me.ImageFilesRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
+        Me.ImageFilesRadio.FlatStyle = FlatStyle.Flat
+        Me.ImageFilesRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
+        Me.ImageFilesRadio.ForeColor = Color.MidnightBlue
+        Me.ImageFilesRadio.ImageAlign = ContentAlignment.MiddleLeft
+        Me.ImageFilesRadio.Location = New Point(376, 13)
+        Me.ImageFilesRadio.Name = ResourceStrings.DecodeString(-1519615942)
+        Me.ImageFilesRadio.Padding = New Padding(5)
+        Me.ImageFilesRadio.Size = New Size(180, 34)
+        Me.ImageFilesRadio.TabIndex = 2
+        Me.ImageFilesRadio.Text = ResourceStrings.DecodeString(-1519605130)
+        Me.HelpTooltip.SetToolTip(Me.ImageFilesRadio, ResourceStrings.DecodeString(-1519605138))
+        Me.ImageFilesRadio.UseCompatibleTextRendering = True
+        Me.ImageFilesRadio.UseVisualStyleBackColor = True
         '
-        'ByDateRadio
+        'AudioFilesRadio
         '
-        Me.ByDateRadio.BackColor = Color.Transparent
-        Me.ByDateRadio.FlatAppearance.BorderColor = Color.SteelBlue
-        Me.ByDateRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
-        Me.ByDateRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
-        Me.ByDateRadio.FlatStyle = FlatStyle.Flat
-        Me.ByDateRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
-        Me.ByDateRadio.ForeColor = Color.MidnightBlue
-        Me.ByDateRadio.ImageAlign = ContentAlignment.MiddleLeft
-        Me.ByDateRadio.Location = New Point(556, 13)
-        Me.ByDateRadio.Name = ResourceStrings.DecodeString(-1519615921)
-        Me.ByDateRadio.Padding = New Padding(5)
-        Me.ByDateRadio.Size = New Size(180, 34)
-        Me.ByDateRadio.TabIndex = 3
-        Me.ByDateRadio.Text = ResourceStrings.DecodeString(-1519605060)
-        Me.HelpTooltip.SetToolTip(Me.ByDateRadio, ResourceStrings.DecodeString(-1519605036))
-        Me.ByDateRadio.UseCompatibleTextRendering = True
-        Me.ByDateRadio.UseVisualStyleBackColor = True
+        Me.AudioFilesRadio.BackColor = Color.Transparent
+        Me.AudioFilesRadio.FlatAppearance.BorderColor = Color.SteelBlue
+        Me.AudioFilesRadio.FlatAppearance.CheckedBackColor = SystemColors.ActiveCaption
+        Me.AudioFilesRadio.FlatAppearance.MouseOverBackColor = Color.LightSteelBlue
+        Me.AudioFilesRadio.FlatStyle = FlatStyle.Flat
+        Me.AudioFilesRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.75!)
+        Me.AudioFilesRadio.ForeColor = Color.MidnightBlue
+        Me.AudioFilesRadio.ImageAlign = ContentAlignment.MiddleLeft
+        Me.AudioFilesRadio.Location = New Point(556, 13)
+        Me.AudioFilesRadio.Name = ResourceStrings.DecodeString(-1519615921)
+        Me.AudioFilesRadio.Padding = New Padding(5)
+        Me.AudioFilesRadio.Size = New Size(180, 34)
+        Me.AudioFilesRadio.TabIndex = 3
+        Me.AudioFilesRadio.Text = ResourceStrings.DecodeString(-1519605060)
+        Me.HelpTooltip.SetToolTip(Me.AudioFilesRadio, ResourceStrings.DecodeString(-1519605036))
+        Me.AudioFilesRadio.UseCompatibleTextRendering = True
+        Me.AudioFilesRadio.UseVisualStyleBackColor = True
         '
-        'HelpLinkLabel
+        'SettingsLinkLabel
         '
-        Me.HelpLinkLabel.AutoSize = True
-        Me.HelpLinkLabel.Cursor = Cursors.Hand
-        Me.HelpLinkLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.HelpLinkLabel.Location = New Point(757, 34)
-        Me.HelpLinkLabel.Name = ResourceStrings.DecodeString(-1519605018)
-        Me.HelpLinkLabel.Size = New Size(101, 14)
-        Me.HelpLinkLabel.TabIndex = 4
-        Me.HelpLinkLabel.TabStop = True
-        Me.HelpLinkLabel.Text = ResourceStrings.DecodeString(-1519605485)
+        Me.SettingsLinkLabel.AutoSize = True
+        Me.SettingsLinkLabel.Cursor = Cursors.Hand
+        Me.SettingsLinkLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.SettingsLinkLabel.Location = New Point(757, 34)
+        Me.SettingsLinkLabel.Name = ResourceStrings.DecodeString(-1519605018)
+        Me.SettingsLinkLabel.Size = New Size(101, 14)
+        Me.SettingsLinkLabel.TabIndex = 4
+        Me.SettingsLinkLabel.TabStop = True
+        Me.SettingsLinkLabel.Text = ResourceStrings.DecodeString(-1519605485)
         '
-        'ResultsPanel
+        'FoldersPanel
         '
-        Me.ResultsPanel.Controls.Add(Me.FiltersGroup)
-        Me.ResultsPanel.Dock = DockStyle.Top
-        Me.ResultsPanel.Location = New Point(5, 33)
-        Me.ResultsPanel.Name = ResourceStrings.DecodeString(-1519605494)
-        Me.ResultsPanel.Padding = New Padding(5, 5, 0, 5)
-        Me.ResultsPanel.Size = New Size(878, 225)
-        Me.ResultsPanel.TabIndex = 1
+        Me.FoldersPanel.Controls.Add(Me.FiltersGroup)
+        Me.FoldersPanel.Dock = DockStyle.Top
+        Me.FoldersPanel.Location = New Point(5, 33)
+        Me.FoldersPanel.Name = ResourceStrings.DecodeString(-1519605494)
+        Me.FoldersPanel.Padding = New Padding(5, 5, 0, 5)
+        Me.FoldersPanel.Size = New Size(878, 225)
+        Me.FoldersPanel.TabIndex = 1
         '
         'FiltersGroup
         '
-        Me.FiltersGroup.Controls.Add(Me.PreviewPanel)
-        Me.FiltersGroup.Controls.Add(Me.ProgressPanel)
-        Me.FiltersGroup.Controls.Add(Me.MainTabControl)
+        Me.FiltersGroup.Controls.Add(Me.DragDropMessagePanel)
+        Me.FiltersGroup.Controls.Add(Me.ManageFoldersPanel)
+        Me.FiltersGroup.Controls.Add(Me.FoldersTabControl)
         Me.FiltersGroup.Dock = DockStyle.Fill
         Me.FiltersGroup.Location = New Point(5, 5)
         Me.FiltersGroup.Name = ResourceStrings.DecodeString(-1519608862)
@@ -1291,261 +1291,261 @@ Partial Class Frm_DupFinder
         Me.FiltersGroup.TabIndex = 3
         Me.FiltersGroup.TabStop = False
         '
-        'PreviewPanel
+        'DragDropMessagePanel
         '
-        Me.PreviewPanel.BackColor = Color.White
-        Me.PreviewPanel.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605468)), Image)
-        Me.PreviewPanel.BackgroundImageLayout = ImageLayout.Center
-        Me.PreviewPanel.Cursor = Cursors.Hand
-        Me.PreviewPanel.Location = New Point(254, 52)
-        Me.PreviewPanel.Name = ResourceStrings.DecodeString(-1519605426)
-        Me.PreviewPanel.Size = New Size(438, 39)
-        Me.PreviewPanel.TabIndex = 1
+        Me.DragDropMessagePanel.BackColor = Color.White
+        Me.DragDropMessagePanel.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605468)), Image)
+        Me.DragDropMessagePanel.BackgroundImageLayout = ImageLayout.Center
+        Me.DragDropMessagePanel.Cursor = Cursors.Hand
+        Me.DragDropMessagePanel.Location = New Point(254, 52)
+        Me.DragDropMessagePanel.Name = ResourceStrings.DecodeString(-1519605426)
+        Me.DragDropMessagePanel.Size = New Size(438, 39)
+        Me.DragDropMessagePanel.TabIndex = 1
         '
-        'ProgressPanel
+        'ManageFoldersPanel
         '
-        Me.ProgressPanel.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.ProgressPanel.BackColor = Color.White
-        Me.ProgressPanel.Controls.Add(Me.DeleteButton)
-        Me.ProgressPanel.Controls.Add(Me.MoveButton)
-        Me.ProgressPanel.Controls.Add(Me.SelectAllButton)
-        Me.ProgressPanel.Location = New Point(15, 68)
-        Me.ProgressPanel.Name = ResourceStrings.DecodeString(-1519605408)
-        Me.ProgressPanel.Size = New Size(148, 137)
-        Me.ProgressPanel.TabIndex = 2
+        Me.ManageFoldersPanel.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.ManageFoldersPanel.BackColor = Color.White
+        Me.ManageFoldersPanel.Controls.Add(Me.RemoveSelectedButton)
+        Me.ManageFoldersPanel.Controls.Add(Me.ClearAllButton)
+        Me.ManageFoldersPanel.Controls.Add(Me.AddFoldersButton)
+        Me.ManageFoldersPanel.Location = New Point(15, 68)
+        Me.ManageFoldersPanel.Name = ResourceStrings.DecodeString(-1519605408)
+        Me.ManageFoldersPanel.Size = New Size(148, 137)
+        Me.ManageFoldersPanel.TabIndex = 2
         '
-        'DeleteButton
+        'RemoveSelectedButton
         '
-        Me.DeleteButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.DeleteButton.BackColor = Color.Transparent
-        Me.DeleteButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605352)), Image)
-        Me.DeleteButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.DeleteButton.Cursor = Cursors.Hand
-        Me.DeleteButton.FlatAppearance.BorderColor = Color.White
-        Me.DeleteButton.FlatAppearance.BorderSize = 0
-        Me.DeleteButton.FlatAppearance.MouseDownBackColor = Color.White
-        Me.DeleteButton.FlatAppearance.MouseOverBackColor = Color.White
-        Me.DeleteButton.FlatStyle = FlatStyle.Flat
-        Me.DeleteButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
-        Me.DeleteButton.ForeColor = Color.Maroon
-        Me.DeleteButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.DeleteButton.Location = New Point(12, 82)
-        Me.DeleteButton.Name = ResourceStrings.DecodeString(-1519605341)
-        Me.DeleteButton.Size = New Size(16, 12)
-        Me.DeleteButton.TabIndex = 1
-        Me.DeleteButton.TextAlign = ContentAlignment.MiddleRight
-        Me.HelpTooltip.SetToolTip(Me.DeleteButton, ResourceStrings.DecodeString(-1519605286))
-        Me.DeleteButton.UseCompatibleTextRendering = True
-        Me.DeleteButton.UseVisualStyleBackColor = False
+        Me.RemoveSelectedButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.RemoveSelectedButton.BackColor = Color.Transparent
+        Me.RemoveSelectedButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605352)), Image)
+        Me.RemoveSelectedButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.RemoveSelectedButton.Cursor = Cursors.Hand
+        Me.RemoveSelectedButton.FlatAppearance.BorderColor = Color.White
+        Me.RemoveSelectedButton.FlatAppearance.BorderSize = 0
+        Me.RemoveSelectedButton.FlatAppearance.MouseDownBackColor = Color.White
+        Me.RemoveSelectedButton.FlatAppearance.MouseOverBackColor = Color.White
+        Me.RemoveSelectedButton.FlatStyle = FlatStyle.Flat
+        Me.RemoveSelectedButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
+        Me.RemoveSelectedButton.ForeColor = Color.Maroon
+        Me.RemoveSelectedButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.RemoveSelectedButton.Location = New Point(12, 82)
+        Me.RemoveSelectedButton.Name = ResourceStrings.DecodeString(-1519605341)
+        Me.RemoveSelectedButton.Size = New Size(16, 12)
+        Me.RemoveSelectedButton.TabIndex = 1
+        Me.RemoveSelectedButton.TextAlign = ContentAlignment.MiddleRight
+        Me.HelpTooltip.SetToolTip(Me.RemoveSelectedButton, ResourceStrings.DecodeString(-1519605286))
+        Me.RemoveSelectedButton.UseCompatibleTextRendering = True
+        Me.RemoveSelectedButton.UseVisualStyleBackColor = False
         '
-        'MoveButton
+        'ClearAllButton
         '
-        Me.MoveButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.MoveButton.BackColor = Color.Transparent
-        Me.MoveButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605254)), Image)
-        Me.MoveButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.MoveButton.Cursor = Cursors.Hand
-        Me.MoveButton.FlatAppearance.BorderColor = Color.White
-        Me.MoveButton.FlatAppearance.BorderSize = 0
-        Me.MoveButton.FlatAppearance.MouseDownBackColor = Color.White
-        Me.MoveButton.FlatAppearance.MouseOverBackColor = Color.White
-        Me.MoveButton.FlatStyle = FlatStyle.Flat
-        Me.MoveButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
-        Me.MoveButton.ForeColor = Color.DarkRed
-        Me.MoveButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.MoveButton.Location = New Point(8, 103)
-        Me.MoveButton.Name = ResourceStrings.DecodeString(-1519605753)
-        Me.MoveButton.Size = New Size(22, 15)
-        Me.MoveButton.TabIndex = 2
-        Me.HelpTooltip.SetToolTip(Me.MoveButton, ResourceStrings.DecodeString(-1519605712))
-        Me.MoveButton.UseVisualStyleBackColor = False
+        Me.ClearAllButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.ClearAllButton.BackColor = Color.Transparent
+        Me.ClearAllButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605254)), Image)
+        Me.ClearAllButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.ClearAllButton.Cursor = Cursors.Hand
+        Me.ClearAllButton.FlatAppearance.BorderColor = Color.White
+        Me.ClearAllButton.FlatAppearance.BorderSize = 0
+        Me.ClearAllButton.FlatAppearance.MouseDownBackColor = Color.White
+        Me.ClearAllButton.FlatAppearance.MouseOverBackColor = Color.White
+        Me.ClearAllButton.FlatStyle = FlatStyle.Flat
+        Me.ClearAllButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
+        Me.ClearAllButton.ForeColor = Color.DarkRed
+        Me.ClearAllButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.ClearAllButton.Location = New Point(8, 103)
+        Me.ClearAllButton.Name = ResourceStrings.DecodeString(-1519605753)
+        Me.ClearAllButton.Size = New Size(22, 15)
+        Me.ClearAllButton.TabIndex = 2
+        Me.HelpTooltip.SetToolTip(Me.ClearAllButton, ResourceStrings.DecodeString(-1519605712))
+        Me.ClearAllButton.UseVisualStyleBackColor = False
         '
-        'SelectAllButton
+        'AddFoldersButton
         '
-        Me.SelectAllButton.BackColor = Color.Transparent
-        Me.SelectAllButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.SelectAllButton.Cursor = Cursors.Hand
-        Me.SelectAllButton.FlatAppearance.BorderColor = Color.White
-        Me.SelectAllButton.FlatAppearance.BorderSize = 0
-        Me.SelectAllButton.FlatAppearance.MouseDownBackColor = Color.White
-        Me.SelectAllButton.FlatAppearance.MouseOverBackColor = Color.White
-        Me.SelectAllButton.FlatStyle = FlatStyle.Flat
-        Me.SelectAllButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
-        Me.SelectAllButton.ForeColor = Color.Green
-        Me.SelectAllButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605725)), Image)
-        Me.SelectAllButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.SelectAllButton.Location = New Point(6, 11)
-        Me.SelectAllButton.Name = ResourceStrings.DecodeString(-1519605692)
-        Me.SelectAllButton.Size = New Size(105, 26)
-        Me.SelectAllButton.TabIndex = 0
-        Me.SelectAllButton.Text = ResourceStrings.DecodeString(-1519605645)
-        Me.SelectAllButton.TextAlign = ContentAlignment.MiddleRight
-        Me.SelectAllButton.TextImageRelation = TextImageRelation.ImageAboveText
-        Me.HelpTooltip.SetToolTip(Me.SelectAllButton, ResourceStrings.DecodeString(-1519605645))
-        Me.SelectAllButton.UseVisualStyleBackColor = True
+        Me.AddFoldersButton.BackColor = Color.Transparent
+        Me.AddFoldersButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.AddFoldersButton.Cursor = Cursors.Hand
+        Me.AddFoldersButton.FlatAppearance.BorderColor = Color.White
+        Me.AddFoldersButton.FlatAppearance.BorderSize = 0
+        Me.AddFoldersButton.FlatAppearance.MouseDownBackColor = Color.White
+        Me.AddFoldersButton.FlatAppearance.MouseOverBackColor = Color.White
+        Me.AddFoldersButton.FlatStyle = FlatStyle.Flat
+        Me.AddFoldersButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
+        Me.AddFoldersButton.ForeColor = Color.Green
+        Me.AddFoldersButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519605725)), Image)
+        Me.AddFoldersButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.AddFoldersButton.Location = New Point(6, 11)
+        Me.AddFoldersButton.Name = ResourceStrings.DecodeString(-1519605692)
+        Me.AddFoldersButton.Size = New Size(105, 26)
+        Me.AddFoldersButton.TabIndex = 0
+        Me.AddFoldersButton.Text = ResourceStrings.DecodeString(-1519605645)
+        Me.AddFoldersButton.TextAlign = ContentAlignment.MiddleRight
+        Me.AddFoldersButton.TextImageRelation = TextImageRelation.ImageAboveText
+        Me.HelpTooltip.SetToolTip(Me.AddFoldersButton, ResourceStrings.DecodeString(-1519605645))
+        Me.AddFoldersButton.UseVisualStyleBackColor = True
         '
-        'MainTabControl
+        'FoldersTabControl
         '
-        Me.MainTabControl.Controls.Add(Me.SettingsTab)
-        Me.MainTabControl.Controls.Add(Me.DetailsTab)
-        Me.MainTabControl.Dock = DockStyle.Fill
-        Me.MainTabControl.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.MainTabControl.ImageList = Me.ToolbarImages
-        Me.MainTabControl.ItemSize = New Size(200, 28)
-        Me.MainTabControl.Location = New Point(8, 16)
-        Me.MainTabControl.Margin = New Padding(3, 3, 3, 0)
-        Me.MainTabControl.Name = ResourceStrings.DecodeString(-1519605651)
-        Me.MainTabControl.SelectedIndex = 0
-        Me.MainTabControl.Size = New Size(857, 194)
-        Me.MainTabControl.TabIndex = 0
+        Me.FoldersTabControl.Controls.Add(Me.IncludedPage)
+        Me.FoldersTabControl.Controls.Add(Me.ExcludedPage)
+        Me.FoldersTabControl.Dock = DockStyle.Fill
+        Me.FoldersTabControl.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.FoldersTabControl.ImageList = Me.ToolbarImages
+        Me.FoldersTabControl.ItemSize = New Size(200, 28)
+        Me.FoldersTabControl.Location = New Point(8, 16)
+        Me.FoldersTabControl.Margin = New Padding(3, 3, 3, 0)
+        Me.FoldersTabControl.Name = ResourceStrings.DecodeString(-1519605651)
+        Me.FoldersTabControl.SelectedIndex = 0
+        Me.FoldersTabControl.Size = New Size(857, 194)
+        Me.FoldersTabControl.TabIndex = 0
         '
-        'SettingsTab
+        'IncludedPage
         '
-        Me.SettingsTab.BackColor = Color.White
-        Me.SettingsTab.Controls.Add(Me.DropZone)
-        Me.SettingsTab.ImageIndex = 3
-        Me.SettingsTab.Location = New Point(4, 32)
-        Me.SettingsTab.Name = ResourceStrings.DecodeString(-1519605601)
-        Me.SettingsTab.Padding = New Padding(150, 20, 2, 0)
-        Me.SettingsTab.Size = New Size(849, 158)
-        Me.SettingsTab.TabIndex = 0
-        Me.SettingsTab.Text = ResourceStrings.DecodeString(-1519605621)
+        Me.IncludedPage.BackColor = Color.White
+        Me.IncludedPage.Controls.Add(Me.IncludedFoldersList)
+        Me.IncludedPage.ImageIndex = 3
+        Me.IncludedPage.Location = New Point(4, 32)
+        Me.IncludedPage.Name = ResourceStrings.DecodeString(-1519605601)
+        Me.IncludedPage.Padding = New Padding(150, 20, 2, 0)
+        Me.IncludedPage.Size = New Size(849, 158)
+        Me.IncludedPage.TabIndex = 0
+        Me.IncludedPage.Text = ResourceStrings.DecodeString(-1519605621)
         '
-        'DropZone
+        'IncludedFoldersList
         '
-        Me.DropZone.AllowDrop = True
-        Me.DropZone.BackColor = Color.White
-        Me.DropZone.BackgroundImageTiled = True
-        Me.DropZone.BorderStyle = BorderStyle.None
-        Me.DropZone.CheckBoxes = True
-        Me.DropZone.Columns.AddRange(New ColumnHeader() {Me.NameColumn})
-        Me.DropZone.Dock = DockStyle.Fill
-        Me.DropZone.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
-        Me.DropZone.ForeColor = Color.DarkSlateGray
-        Me.DropZone.FullRowSelect = True
-        Me.DropZone.HeaderStyle = ColumnHeaderStyle.None
-        Me.DropZone.Location = New Point(150, 20)
-        Me.DropZone.Margin = New Padding(3, 20, 3, 3)
-        Me.DropZone.Name = ResourceStrings.DecodeString(-1519605586)
-        Me.DropZone.Size = New Size(697, 138)
-        Me.DropZone.TabIndex = 0
-        Me.DropZone.UseCompatibleStateImageBehavior = False
-        Me.DropZone.View = View.Details
+        Me.IncludedFoldersList.AllowDrop = True
+        Me.IncludedFoldersList.BackColor = Color.White
+        Me.IncludedFoldersList.BackgroundImageTiled = True
+        Me.IncludedFoldersList.BorderStyle = BorderStyle.None
+        Me.IncludedFoldersList.CheckBoxes = True
+        Me.IncludedFoldersList.Columns.AddRange(New ColumnHeader() {Me.IncludedColumnHeader})
+        Me.IncludedFoldersList.Dock = DockStyle.Fill
+        Me.IncludedFoldersList.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
+        Me.IncludedFoldersList.ForeColor = Color.DarkSlateGray
+        Me.IncludedFoldersList.FullRowSelect = True
+        Me.IncludedFoldersList.HeaderStyle = ColumnHeaderStyle.None
+        Me.IncludedFoldersList.Location = New Point(150, 20)
+        Me.IncludedFoldersList.Margin = New Padding(3, 20, 3, 3)
+        Me.IncludedFoldersList.Name = ResourceStrings.DecodeString(-1519605586)
+        Me.IncludedFoldersList.Size = New Size(697, 138)
+        Me.IncludedFoldersList.TabIndex = 0
+        Me.IncludedFoldersList.UseCompatibleStateImageBehavior = False
+        Me.IncludedFoldersList.View = View.Details
         '
-        'NameColumn
+        'IncludedColumnHeader
         '
-        Me.NameColumn.Width = 680
+        Me.IncludedColumnHeader.Width = 680
         '
-        'DetailsTab
+        'ExcludedPage
         '
-        Me.DetailsTab.Controls.Add(Me.DropTarget)
-        Me.DetailsTab.ImageIndex = 4
-        Me.DetailsTab.Location = New Point(4, 32)
-        Me.DetailsTab.Name = ResourceStrings.DecodeString(-1519605568)
-        Me.DetailsTab.Padding = New Padding(150, 20, 2, 0)
-        Me.DetailsTab.Size = New Size(849, 158)
-        Me.DetailsTab.TabIndex = 1
-        Me.DetailsTab.Text = ResourceStrings.DecodeString(-1519605508)
-        Me.DetailsTab.UseVisualStyleBackColor = True
+        Me.ExcludedPage.Controls.Add(Me.ExcludedFoldersList)
+        Me.ExcludedPage.ImageIndex = 4
+        Me.ExcludedPage.Location = New Point(4, 32)
+        Me.ExcludedPage.Name = ResourceStrings.DecodeString(-1519605568)
+        Me.ExcludedPage.Padding = New Padding(150, 20, 2, 0)
+        Me.ExcludedPage.Size = New Size(849, 158)
+        Me.ExcludedPage.TabIndex = 1
+        Me.ExcludedPage.Text = ResourceStrings.DecodeString(-1519605508)
+        Me.ExcludedPage.UseVisualStyleBackColor = True
         '
-        'DropTarget
+        'ExcludedFoldersList
         '
-        Me.DropTarget.AllowDrop = True
-        Me.DropTarget.BackgroundImageTiled = True
-        Me.DropTarget.BorderStyle = BorderStyle.None
-        Me.DropTarget.CheckBoxes = True
-        Me.DropTarget.Columns.AddRange(New ColumnHeader() {Me.PathColumn})
-        Me.DropTarget.Dock = DockStyle.Fill
-        Me.DropTarget.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
-        Me.DropTarget.ForeColor = Color.Maroon
-        Me.DropTarget.FullRowSelect = True
-        Me.DropTarget.HeaderStyle = ColumnHeaderStyle.None
-        Me.DropTarget.Location = New Point(150, 20)
-        Me.DropTarget.Name = ResourceStrings.DecodeString(-1519603949)
-        Me.DropTarget.Size = New Size(1, 138)
-        Me.DropTarget.TabIndex = 0
-        Me.DropTarget.UseCompatibleStateImageBehavior = False
-        Me.DropTarget.View = View.Details
+        Me.ExcludedFoldersList.AllowDrop = True
+        Me.ExcludedFoldersList.BackgroundImageTiled = True
+        Me.ExcludedFoldersList.BorderStyle = BorderStyle.None
+        Me.ExcludedFoldersList.CheckBoxes = True
+        Me.ExcludedFoldersList.Columns.AddRange(New ColumnHeader() {Me.ExcludedColumnHeader})
+        Me.ExcludedFoldersList.Dock = DockStyle.Fill
+        Me.ExcludedFoldersList.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
+        Me.ExcludedFoldersList.ForeColor = Color.Maroon
+        Me.ExcludedFoldersList.FullRowSelect = True
+        Me.ExcludedFoldersList.HeaderStyle = ColumnHeaderStyle.None
+        Me.ExcludedFoldersList.Location = New Point(150, 20)
+        Me.ExcludedFoldersList.Name = ResourceStrings.DecodeString(-1519603949)
+        Me.ExcludedFoldersList.Size = New Size(1, 138)
+        Me.ExcludedFoldersList.TabIndex = 0
+        Me.ExcludedFoldersList.UseCompatibleStateImageBehavior = False
+        Me.ExcludedFoldersList.View = View.Details
         '
-        'PathColumn
+        'ExcludedColumnHeader
         '
-        Me.PathColumn.Width = 680
+        Me.ExcludedColumnHeader.Width = 680
         '
         'LegendCanvas
         '
         Me.LegendCanvas.BackColor = Color.Transparent
-        Me.LegendCanvas.Controls.Add(Me.RescanButton)
-        Me.LegendCanvas.Controls.Add(Me.CloseButton2)
-        Me.LegendCanvas.Controls.Add(Me.HelpButton)
+        Me.LegendCanvas.Controls.Add(Me.LoadProjectButton)
+        Me.LegendCanvas.Controls.Add(Me.NewProjectButton)
+        Me.LegendCanvas.Controls.Add(Me.SaveProjectButton)
         Me.LegendCanvas.Dock = DockStyle.Top
         Me.LegendCanvas.Location = New Point(5, 0)
         Me.LegendCanvas.Name = ResourceStrings.DecodeString(-1519603915)
         Me.LegendCanvas.Size = New Size(878, 33)
         Me.LegendCanvas.TabIndex = 0
         '
-        'RescanButton
+        'LoadProjectButton
         '
-        Me.RescanButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.RescanButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603931)), Image)
-        Me.RescanButton.BackgroundImageLayout = ImageLayout.Stretch
-        Me.RescanButton.Cursor = Cursors.Hand
-        Me.RescanButton.FlatAppearance.BorderSize = 0
-        Me.RescanButton.FlatStyle = FlatStyle.Flat
-        Me.RescanButton.Location = New Point(837, 4)
-        Me.RescanButton.Name = ResourceStrings.DecodeString(-1519603901)
-        Me.RescanButton.Size = New Size(24, 28)
-        Me.RescanButton.TabIndex = 2
-        Me.HelpTooltip.SetToolTip(Me.RescanButton, ResourceStrings.DecodeString(-1519603847))
-        Me.RescanButton.UseVisualStyleBackColor = True
+        Me.LoadProjectButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.LoadProjectButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603931)), Image)
+        Me.LoadProjectButton.BackgroundImageLayout = ImageLayout.Stretch
+        Me.LoadProjectButton.Cursor = Cursors.Hand
+        Me.LoadProjectButton.FlatAppearance.BorderSize = 0
+        Me.LoadProjectButton.FlatStyle = FlatStyle.Flat
+        Me.LoadProjectButton.Location = New Point(837, 4)
+        Me.LoadProjectButton.Name = ResourceStrings.DecodeString(-1519603901)
+        Me.LoadProjectButton.Size = New Size(24, 28)
+        Me.LoadProjectButton.TabIndex = 2
+        Me.HelpTooltip.SetToolTip(Me.LoadProjectButton, ResourceStrings.DecodeString(-1519603847))
+        Me.LoadProjectButton.UseVisualStyleBackColor = True
         '
-        'CloseButton2
+        'NewProjectButton
         '
-        Me.CloseButton2.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.CloseButton2.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603821)), Image)
-        Me.CloseButton2.BackgroundImageLayout = ImageLayout.Stretch
-        Me.CloseButton2.Cursor = Cursors.Hand
-        Me.CloseButton2.FlatAppearance.BorderSize = 0
-        Me.CloseButton2.FlatStyle = FlatStyle.Flat
-        Me.CloseButton2.Location = New Point(771, 9)
-        Me.CloseButton2.Name = ResourceStrings.DecodeString(-1519603778)
-        Me.CloseButton2.Size = New Size(24, 23)
-        Me.CloseButton2.TabIndex = 0
-        Me.HelpTooltip.SetToolTip(Me.CloseButton2, ResourceStrings.DecodeString(-1519603755))
-        Me.CloseButton2.UseVisualStyleBackColor = True
+        Me.NewProjectButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.NewProjectButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603821)), Image)
+        Me.NewProjectButton.BackgroundImageLayout = ImageLayout.Stretch
+        Me.NewProjectButton.Cursor = Cursors.Hand
+        Me.NewProjectButton.FlatAppearance.BorderSize = 0
+        Me.NewProjectButton.FlatStyle = FlatStyle.Flat
+        Me.NewProjectButton.Location = New Point(771, 9)
+        Me.NewProjectButton.Name = ResourceStrings.DecodeString(-1519603778)
+        Me.NewProjectButton.Size = New Size(24, 23)
+        Me.NewProjectButton.TabIndex = 0
+        Me.HelpTooltip.SetToolTip(Me.NewProjectButton, ResourceStrings.DecodeString(-1519603755))
+        Me.NewProjectButton.UseVisualStyleBackColor = True
         '
-        'HelpButton
+        'SaveProjectButton
         '
-        Me.HelpButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.HelpButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603770)), Image)
-        Me.HelpButton.BackgroundImageLayout = ImageLayout.Stretch
-        Me.HelpButton.Cursor = Cursors.Hand
-        Me.HelpButton.FlatAppearance.BorderSize = 0
-        Me.HelpButton.FlatStyle = FlatStyle.Flat
-        Me.HelpButton.Location = New Point(804, 9)
-        Me.HelpButton.Name = ResourceStrings.DecodeString(-1519603732)
-        Me.HelpButton.Size = New Size(24, 23)
-        Me.HelpButton.TabIndex = 1
-        Me.HelpTooltip.SetToolTip(Me.HelpButton, ResourceStrings.DecodeString(-1519604198))
-        Me.HelpButton.UseVisualStyleBackColor = True
+        Me.SaveProjectButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.SaveProjectButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519603770)), Image)
+        Me.SaveProjectButton.BackgroundImageLayout = ImageLayout.Stretch
+        Me.SaveProjectButton.Cursor = Cursors.Hand
+        Me.SaveProjectButton.FlatAppearance.BorderSize = 0
+        Me.SaveProjectButton.FlatStyle = FlatStyle.Flat
+        Me.SaveProjectButton.Location = New Point(804, 9)
+        Me.SaveProjectButton.Name = ResourceStrings.DecodeString(-1519603732)
+        Me.SaveProjectButton.Size = New Size(24, 23)
+        Me.SaveProjectButton.TabIndex = 1
+        Me.HelpTooltip.SetToolTip(Me.SaveProjectButton, ResourceStrings.DecodeString(-1519604198))
+        Me.SaveProjectButton.UseVisualStyleBackColor = True
         '
-        'ExcludeTab
+        'ScanProgressPage
         '
-        Me.ExcludeTab.Controls.Add(Me.SummaryGroupBox)
-        Me.ExcludeTab.Location = New Point(4, 5)
-        Me.ExcludeTab.Name = ResourceStrings.DecodeString(-1519604161)
-        Me.ExcludeTab.Padding = New Padding(10)
-        Me.ExcludeTab.Size = New Size(888, 530)
-        Me.ExcludeTab.TabIndex = 1
-        Me.ExcludeTab.Text = ResourceStrings.DecodeString(-1519604137)
-        Me.ExcludeTab.UseVisualStyleBackColor = True
+        Me.ScanProgressPage.Controls.Add(Me.SummaryGroupBox)
+        Me.ScanProgressPage.Location = New Point(4, 5)
+        Me.ScanProgressPage.Name = ResourceStrings.DecodeString(-1519604161)
+        Me.ScanProgressPage.Padding = New Padding(10)
+        Me.ScanProgressPage.Size = New Size(888, 530)
+        Me.ScanProgressPage.TabIndex = 1
+        Me.ScanProgressPage.Text = ResourceStrings.DecodeString(-1519604137)
+        Me.ScanProgressPage.UseVisualStyleBackColor = True
         '
         'SummaryGroupBox
         '
         Me.SummaryGroupBox.Controls.Add(Me.FilterLabel)
-        Me.SummaryGroupBox.Controls.Add(Me.ProgressLabel)
-        Me.SummaryGroupBox.Controls.Add(Me.SaveButton)
+        Me.SummaryGroupBox.Controls.Add(Me.ScanResultMessageLabel)
+        Me.SummaryGroupBox.Controls.Add(Me.FixButton)
         Me.SummaryGroupBox.Controls.Add(Me.PieChartPanel)
-        Me.SummaryGroupBox.Controls.Add(Me.HashEngine)
+        Me.SummaryGroupBox.Controls.Add(Me.ScanTypeMessagePanel)
         Me.SummaryGroupBox.Controls.Add(Me.ThumbCanvas)
         Me.SummaryGroupBox.Controls.Add(Me.PreviewCanvas)
         Me.SummaryGroupBox.Dock = DockStyle.Fill
@@ -1568,49 +1568,49 @@ Partial Class Frm_DupFinder
         Me.FilterLabel.Text = ResourceStrings.DecodeString(-1519604104)
         Me.FilterLabel.Visible = False
         '
-        'ProgressLabel
+        'ScanResultMessageLabel
         '
-        Me.ProgressLabel.AutoSize = True
-        Me.ProgressLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
-        Me.ProgressLabel.ForeColor = Color.IndianRed
-        Me.ProgressLabel.Location = New Point(556, 439)
-        Me.ProgressLabel.MaximumSize = New Size(300, 0)
-        Me.ProgressLabel.Name = ResourceStrings.DecodeString(-1519604074)
-        Me.ProgressLabel.Size = New Size(55, 19)
-        Me.ProgressLabel.TabIndex = 20
-        Me.ProgressLabel.Text = ResourceStrings.DecodeString(-1519609157)
-        Me.ProgressLabel.Visible = False
+        Me.ScanResultMessageLabel.AutoSize = True
+        Me.ScanResultMessageLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
+        Me.ScanResultMessageLabel.ForeColor = Color.IndianRed
+        Me.ScanResultMessageLabel.Location = New Point(556, 439)
+        Me.ScanResultMessageLabel.MaximumSize = New Size(300, 0)
+        Me.ScanResultMessageLabel.Name = ResourceStrings.DecodeString(-1519604074)
+        Me.ScanResultMessageLabel.Size = New Size(55, 19)
+        Me.ScanResultMessageLabel.TabIndex = 20
+        Me.ScanResultMessageLabel.Text = ResourceStrings.DecodeString(-1519609157)
+        Me.ScanResultMessageLabel.Visible = False
         '
-        'SaveButton
+        'FixButton
         '
-        Me.SaveButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-        Me.SaveButton.BackColor = Color.FromArgb(15, 96, 15)
-        Me.SaveButton.Cursor = Cursors.Hand
-        Me.SaveButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 16.0!)
-        Me.SaveButton.ForeColor = Color.WhiteSmoke
-        Me.SaveButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519604086)), Image)
-        Me.SaveButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.SaveButton.Location = New Point(-161, -22)
-        Me.SaveButton.Name = ResourceStrings.DecodeString(-1519604058)
-        Me.SaveButton.Padding = New Padding(15, 0, 0, 0)
-        Me.SaveButton.Size = New Size(273, 70)
-        Me.SaveButton.TabIndex = 22
-        Me.SaveButton.Text = ResourceStrings.DecodeString(-1519604012)
-        Me.SaveButton.UseVisualStyleBackColor = False
-        Me.SaveButton.Visible = False
+        Me.FixButton.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+        Me.FixButton.BackColor = Color.FromArgb(15, 96, 15)
+        Me.FixButton.Cursor = Cursors.Hand
+        Me.FixButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 16.0!)
+        Me.FixButton.ForeColor = Color.WhiteSmoke
+        Me.FixButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519604086)), Image)
+        Me.FixButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.FixButton.Location = New Point(-161, -22)
+        Me.FixButton.Name = ResourceStrings.DecodeString(-1519604058)
+        Me.FixButton.Padding = New Padding(15, 0, 0, 0)
+        Me.FixButton.Size = New Size(273, 70)
+        Me.FixButton.TabIndex = 22
+        Me.FixButton.Text = ResourceStrings.DecodeString(-1519604012)
+        Me.FixButton.UseVisualStyleBackColor = False
+        Me.FixButton.Visible = False
         '
         'PieChartPanel
         '
-        Me.PieChartPanel.Controls.Add(Me.DuplicatesChart)
+        Me.PieChartPanel.Controls.Add(Me.PieChart)
         Me.PieChartPanel.Location = New Point(0, 0)
         Me.PieChartPanel.Name = ResourceStrings.DecodeString(-1519604025)
         Me.PieChartPanel.Size = New Size(454, 141)
         Me.PieChartPanel.TabIndex = 21
         '
-        'DuplicatesChart
+        'PieChart
         '
-        Me.DuplicatesChart.BackColor = Color.Transparent
-        Me.DuplicatesChart.BackSecondaryColor = Color.Transparent
+        Me.PieChart.BackColor = Color.Transparent
+        Me.PieChart.BackSecondaryColor = Color.Transparent
         ChartArea1.Area3DStyle.Enable3D = True
         ChartArea1.Area3DStyle.PointDepth = 15
         ChartArea1.Area3DStyle.PointGapDepth = 20
@@ -1623,15 +1623,15 @@ Partial Class Frm_DupFinder
         ChartArea1.BackColor = Color.Transparent
         ChartArea1.BorderWidth = 0
         ChartArea1.Name = ResourceStrings.DecodeString(-1519603984)
-        Me.DuplicatesChart.ChartAreas.Add(ChartArea1)
-        Me.DuplicatesChart.Dock = DockStyle.Fill
+        Me.PieChart.ChartAreas.Add(ChartArea1)
+        Me.PieChart.Dock = DockStyle.Fill
         Legend1.BackColor = Color.Transparent
         Legend1.Name = ResourceStrings.DecodeString(-1519603997)
         Legend1.TextWrapThreshold = 40
-        Me.DuplicatesChart.Legends.Add(Legend1)
-        Me.DuplicatesChart.Location = New Point(0, 0)
-        Me.DuplicatesChart.Name = ResourceStrings.DecodeString(-1519604463)
-        Me.DuplicatesChart.PaletteCustomColors = New Color() {Color.FromArgb(255, 128, 0), Color.Yellow, Color.Lime, Color.Blue, Color.Magenta, Color.DarkSalmon, Color.LightGreen, Color.SkyBlue}
+        Me.PieChart.Legends.Add(Legend1)
+        Me.PieChart.Location = New Point(0, 0)
+        Me.PieChart.Name = ResourceStrings.DecodeString(-1519604463)
+        Me.PieChart.PaletteCustomColors = New Color() {Color.FromArgb(255, 128, 0), Color.Yellow, Color.Lime, Color.Blue, Color.Magenta, Color.DarkSalmon, Color.LightGreen, Color.SkyBlue}
         Series1.BorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dot
         Series1.ChartArea = ResourceStrings.DecodeString(-1519603984)
         Series1.IsValueShownAsLabel = True
@@ -1639,24 +1639,24 @@ Partial Class Frm_DupFinder
         Series1.Legend = ResourceStrings.DecodeString(-1519603997)
         Series1.Name = ResourceStrings.DecodeString(-1519604474)
         Series1.Palette = System.Windows.Forms.DataVisualization.Charting.ChartColorPalette.BrightPastel
-        Me.DuplicatesChart.Series.Add(Series1)
-        Me.DuplicatesChart.Size = New Size(454, 141)
-        Me.DuplicatesChart.TabIndex = 0
-        Me.DuplicatesChart.Text = ResourceStrings.DecodeString(-1519604428)
+        Me.PieChart.Series.Add(Series1)
+        Me.PieChart.Size = New Size(454, 141)
+        Me.PieChart.TabIndex = 0
+        Me.PieChart.Text = ResourceStrings.DecodeString(-1519604428)
         '
-        'HashEngine
+        'ScanTypeMessagePanel
         '
-        Me.HashEngine.SetBorderColor(Color.Gray)
-        Me.HashEngine.Controls.Add(Me.FileList)
-        Me.HashEngine.SetGradientEndColor(Color.Gainsboro)
-        Me.HashEngine.SetGradientStartColor(Color.White)
-        Me.HashEngine.SetImage(Nothing)
-        Me.HashEngine.SetImageLocation(New Point(4, 4))
-        Me.HashEngine.Location = New Point(474, 15)
-        Me.HashEngine.Name = ResourceStrings.DecodeString(-1519604421)
-        Me.HashEngine.Padding = New Padding(5)
-        Me.HashEngine.Size = New Size(385, 149)
-        Me.HashEngine.TabIndex = 26
+        Me.ScanTypeMessagePanel.SetBorderColor(Color.Gray)
+        Me.ScanTypeMessagePanel.Controls.Add(Me.FileList)
+        Me.ScanTypeMessagePanel.SetGradientEndColor(Color.Gainsboro)
+        Me.ScanTypeMessagePanel.SetGradientStartColor(Color.White)
+        Me.ScanTypeMessagePanel.SetImage(Nothing)
+        Me.ScanTypeMessagePanel.SetImageLocation(New Point(4, 4))
+        Me.ScanTypeMessagePanel.Location = New Point(474, 15)
+        Me.ScanTypeMessagePanel.Name = ResourceStrings.DecodeString(-1519604421)
+        Me.ScanTypeMessagePanel.Padding = New Padding(5)
+        Me.ScanTypeMessagePanel.Size = New Size(385, 149)
+        Me.ScanTypeMessagePanel.TabIndex = 26
         '
         'FileList
         '
@@ -1665,10 +1665,10 @@ Partial Class Frm_DupFinder
         Me.FileList.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 89.0!))
         Me.FileList.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
         Me.FileList.Controls.Add(Me.ScanStatusLabel, 0, 0)
-        Me.FileList.Controls.Add(Me.WastedLabel, 1, 2)
-        Me.FileList.Controls.Add(Me.TotalLabel, 1, 0)
+        Me.FileList.Controls.Add(Me.ProgScanFiltersLabel, 1, 2)
+        Me.FileList.Controls.Add(Me.ProgScanTypeLabel, 1, 0)
         Me.FileList.Controls.Add(Me.SortLabel, 0, 2)
-        Me.FileList.Controls.Add(Me.ElapsedTimeLabel, 1, 1)
+        Me.FileList.Controls.Add(Me.ProgScanUsingLabel, 1, 1)
         Me.FileList.Controls.Add(Me.SummaryLabel, 0, 1)
         Me.FileList.Dock = DockStyle.Fill
         Me.FileList.Location = New Point(5, 5)
@@ -1693,31 +1693,31 @@ Partial Class Frm_DupFinder
         Me.ScanStatusLabel.TabIndex = 0
         Me.ScanStatusLabel.Text = ResourceStrings.DecodeString(-1519604353)
         '
-        'WastedLabel
+        'ProgScanFiltersLabel
         '
-        Me.WastedLabel.AutoSize = True
-        Me.WastedLabel.Dock = DockStyle.Fill
-        Me.WastedLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.WastedLabel.ForeColor = Color.DimGray
-        Me.WastedLabel.Location = New Point(97, 51)
-        Me.WastedLabel.Name = ResourceStrings.DecodeString(-1519604375)
-        Me.WastedLabel.Padding = New Padding(8, 3, 0, 3)
-        Me.WastedLabel.Size = New Size(270, 83)
-        Me.WastedLabel.TabIndex = 5
-        Me.WastedLabel.Text = ResourceStrings.DecodeString(-1519604349)
+        Me.ProgScanFiltersLabel.AutoSize = True
+        Me.ProgScanFiltersLabel.Dock = DockStyle.Fill
+        Me.ProgScanFiltersLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.ProgScanFiltersLabel.ForeColor = Color.DimGray
+        Me.ProgScanFiltersLabel.Location = New Point(97, 51)
+        Me.ProgScanFiltersLabel.Name = ResourceStrings.DecodeString(-1519604375)
+        Me.ProgScanFiltersLabel.Padding = New Padding(8, 3, 0, 3)
+        Me.ProgScanFiltersLabel.Size = New Size(270, 83)
+        Me.ProgScanFiltersLabel.TabIndex = 5
+        Me.ProgScanFiltersLabel.Text = ResourceStrings.DecodeString(-1519604349)
         '
-        'TotalLabel
+        'ProgScanTypeLabel
         '
-        Me.TotalLabel.AutoSize = True
-        Me.TotalLabel.Dock = DockStyle.Fill
-        Me.TotalLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.TotalLabel.ForeColor = Color.DimGray
-        Me.TotalLabel.Location = New Point(97, 5)
-        Me.TotalLabel.Name = ResourceStrings.DecodeString(-1519604301)
-        Me.TotalLabel.Padding = New Padding(8, 3, 0, 3)
-        Me.TotalLabel.Size = New Size(270, 23)
-        Me.TotalLabel.TabIndex = 3
-        Me.TotalLabel.Text = ResourceStrings.DecodeString(-1519604349)
+        Me.ProgScanTypeLabel.AutoSize = True
+        Me.ProgScanTypeLabel.Dock = DockStyle.Fill
+        Me.ProgScanTypeLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.ProgScanTypeLabel.ForeColor = Color.DimGray
+        Me.ProgScanTypeLabel.Location = New Point(97, 5)
+        Me.ProgScanTypeLabel.Name = ResourceStrings.DecodeString(-1519604301)
+        Me.ProgScanTypeLabel.Padding = New Padding(8, 3, 0, 3)
+        Me.ProgScanTypeLabel.Size = New Size(270, 23)
+        Me.ProgScanTypeLabel.TabIndex = 3
+        Me.ProgScanTypeLabel.Text = ResourceStrings.DecodeString(-1519604349)
         '
         'SortLabel
         '
@@ -1731,18 +1731,18 @@ Partial Class Frm_DupFinder
         Me.SortLabel.TabIndex = 2
         Me.SortLabel.Text = ResourceStrings.DecodeString(-1519604258)
         '
-        'ElapsedTimeLabel
+        'ProgScanUsingLabel
         '
-        Me.ElapsedTimeLabel.AutoSize = True
-        Me.ElapsedTimeLabel.Dock = DockStyle.Fill
-        Me.ElapsedTimeLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.ElapsedTimeLabel.ForeColor = Color.DimGray
-        Me.ElapsedTimeLabel.Location = New Point(97, 28)
-        Me.ElapsedTimeLabel.Name = ResourceStrings.DecodeString(-1519604235)
-        Me.ElapsedTimeLabel.Padding = New Padding(8, 3, 0, 3)
-        Me.ElapsedTimeLabel.Size = New Size(270, 23)
-        Me.ElapsedTimeLabel.TabIndex = 4
-        Me.ElapsedTimeLabel.Text = ResourceStrings.DecodeString(-1519604349)
+        Me.ProgScanUsingLabel.AutoSize = True
+        Me.ProgScanUsingLabel.Dock = DockStyle.Fill
+        Me.ProgScanUsingLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.ProgScanUsingLabel.ForeColor = Color.DimGray
+        Me.ProgScanUsingLabel.Location = New Point(97, 28)
+        Me.ProgScanUsingLabel.Name = ResourceStrings.DecodeString(-1519604235)
+        Me.ProgScanUsingLabel.Padding = New Padding(8, 3, 0, 3)
+        Me.ProgScanUsingLabel.Size = New Size(270, 23)
+        Me.ProgScanUsingLabel.TabIndex = 4
+        Me.ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519604349)
         '
         'SummaryLabel
         '
@@ -1759,17 +1759,17 @@ Partial Class Frm_DupFinder
         'ThumbCanvas
         '
         Me.ThumbCanvas.Controls.Add(Me.StatusTextLabel)
-        Me.ThumbCanvas.Controls.Add(Me.TipLabel)
+        Me.ThumbCanvas.Controls.Add(Me.ResultCaptionTwenty)
         Me.ThumbCanvas.Controls.Add(Me.HashList)
-        Me.ThumbCanvas.Controls.Add(Me.CountLabel)
-        Me.ThumbCanvas.Controls.Add(Me.FilesFoundLabel)
-        Me.ThumbCanvas.Controls.Add(Me.SizeValueLabel)
-        Me.ThumbCanvas.Controls.Add(Me.BytesLabel)
-        Me.ThumbCanvas.Controls.Add(Me.DateLabel)
-        Me.ThumbCanvas.Controls.Add(Me.NameLabel)
-        Me.ThumbCanvas.Controls.Add(Me.DuplicatesLabel)
+        Me.ThumbCanvas.Controls.Add(Me.FoundDuplicatesLabel)
+        Me.ThumbCanvas.Controls.Add(Me.TotalFilesLabel)
+        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionSeventeen)
+        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionTwentyOne)
+        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionTwelve)
+        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionNineteen)
+        Me.ThumbCanvas.Controls.Add(Me.ScannedFilesLabel)
         Me.ThumbCanvas.Controls.Add(Me.GroupLabel)
-        Me.ThumbCanvas.Controls.Add(Me.WastedSpaceLabel)
+        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionEleven)
         Me.ThumbCanvas.Location = New Point(492, 170)
         Me.ThumbCanvas.Name = ResourceStrings.DecodeString(-1519604724)
         Me.ThumbCanvas.Size = New Size(361, 238)
@@ -1786,16 +1786,16 @@ Partial Class Frm_DupFinder
         Me.StatusTextLabel.TabIndex = 9
         Me.StatusTextLabel.Text = ResourceStrings.DecodeString(-1519604703)
         '
-        'TipLabel
+        'ResultCaptionTwenty
         '
-        Me.TipLabel.AutoSize = True
-        Me.TipLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
-        Me.TipLabel.ForeColor = Color.Gray
-        Me.TipLabel.Location = New Point(185, 208)
-        Me.TipLabel.Name = ResourceStrings.DecodeString(-1519604667)
-        Me.TipLabel.Size = New Size(17, 23)
-        Me.TipLabel.TabIndex = 18
-        Me.TipLabel.Text = ResourceStrings.DecodeString(-1519604661)
+        Me.ResultCaptionTwenty.AutoSize = True
+        Me.ResultCaptionTwenty.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
+        Me.ResultCaptionTwenty.ForeColor = Color.Gray
+        Me.ResultCaptionTwenty.Location = New Point(185, 208)
+        Me.ResultCaptionTwenty.Name = ResourceStrings.DecodeString(-1519604667)
+        Me.ResultCaptionTwenty.Size = New Size(17, 23)
+        Me.ResultCaptionTwenty.TabIndex = 18
+        Me.ResultCaptionTwenty.Text = ResourceStrings.DecodeString(-1519604661)
         '
         'HashList
         '
@@ -1803,9 +1803,9 @@ Partial Class Frm_DupFinder
         Me.HashList.ColumnStyles.Add(New ColumnStyle())
         Me.HashList.ColumnStyles.Add(New ColumnStyle())
         Me.HashList.ColumnStyles.Add(New ColumnStyle())
-        Me.HashList.Controls.Add(Me.ErrorLabel, 2, 0)
+        Me.HashList.Controls.Add(Me.ResultCaptionSeven, 2, 0)
         Me.HashList.Controls.Add(Me.WarningLabel, 0, 0)
-        Me.HashList.Controls.Add(Me.InfoLabel, 1, 0)
+        Me.HashList.Controls.Add(Me.DupSizeLabel, 1, 0)
         Me.HashList.Location = New Point(43, 108)
         Me.HashList.Name = ResourceStrings.DecodeString(-1519604621)
         Me.HashList.RowCount = 1
@@ -1813,17 +1813,17 @@ Partial Class Frm_DupFinder
         Me.HashList.Size = New Size(294, 26)
         Me.HashList.TabIndex = 10
         '
-        'ErrorLabel
+        'ResultCaptionSeven
         '
-        Me.ErrorLabel.AutoSize = True
-        Me.ErrorLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
-        Me.ErrorLabel.ForeColor = Color.Gray
-        Me.ErrorLabel.Location = New Point(107, 0)
-        Me.ErrorLabel.Name = ResourceStrings.DecodeString(-1519615806)
-        Me.ErrorLabel.Size = New Size(85, 19)
-        Me.ErrorLabel.TabIndex = 2
-        Me.ErrorLabel.Text = ResourceStrings.DecodeString(-1519604629)
-        Me.ErrorLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.ResultCaptionSeven.AutoSize = True
+        Me.ResultCaptionSeven.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
+        Me.ResultCaptionSeven.ForeColor = Color.Gray
+        Me.ResultCaptionSeven.Location = New Point(107, 0)
+        Me.ResultCaptionSeven.Name = ResourceStrings.DecodeString(-1519615806)
+        Me.ResultCaptionSeven.Size = New Size(85, 19)
+        Me.ResultCaptionSeven.TabIndex = 2
+        Me.ResultCaptionSeven.Text = ResourceStrings.DecodeString(-1519604629)
+        Me.ResultCaptionSeven.TextAlign = ContentAlignment.MiddleCenter
         '
         'WarningLabel
         '
@@ -1837,94 +1837,94 @@ Partial Class Frm_DupFinder
         Me.WarningLabel.Text = ResourceStrings.DecodeString(-1519604582)
         Me.WarningLabel.TextAlign = ContentAlignment.MiddleCenter
         '
-        'InfoLabel
+        'DupSizeLabel
         '
-        Me.InfoLabel.AutoSize = True
-        Me.InfoLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 14.0!, FontStyle.Bold)
-        Me.InfoLabel.ForeColor = Color.FromArgb(192, 0, 0)
-        Me.InfoLabel.Location = New Point(81, 0)
-        Me.InfoLabel.Name = ResourceStrings.DecodeString(-1519604597)
-        Me.InfoLabel.Size = New Size(20, 22)
-        Me.InfoLabel.TabIndex = 1
-        Me.InfoLabel.Text = ResourceStrings.DecodeString(-1519602965)
-        Me.InfoLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.DupSizeLabel.AutoSize = True
+        Me.DupSizeLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 14.0!, FontStyle.Bold)
+        Me.DupSizeLabel.ForeColor = Color.FromArgb(192, 0, 0)
+        Me.DupSizeLabel.Location = New Point(81, 0)
+        Me.DupSizeLabel.Name = ResourceStrings.DecodeString(-1519604597)
+        Me.DupSizeLabel.Size = New Size(20, 22)
+        Me.DupSizeLabel.TabIndex = 1
+        Me.DupSizeLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.DupSizeLabel.TextAlign = ContentAlignment.MiddleCenter
         '
-        'CountLabel
+        'FoundDuplicatesLabel
         '
-        Me.CountLabel.AutoSize = True
-        Me.CountLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 26.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.CountLabel.ForeColor = Color.FromArgb(192, 0, 0)
-        Me.CountLabel.Location = New Point(154, 27)
-        Me.CountLabel.Name = ResourceStrings.DecodeString(-1519604571)
-        Me.CountLabel.Size = New Size(35, 40)
-        Me.CountLabel.TabIndex = 8
-        Me.CountLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.FoundDuplicatesLabel.AutoSize = True
+        Me.FoundDuplicatesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 26.25!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.FoundDuplicatesLabel.ForeColor = Color.FromArgb(192, 0, 0)
+        Me.FoundDuplicatesLabel.Location = New Point(154, 27)
+        Me.FoundDuplicatesLabel.Name = ResourceStrings.DecodeString(-1519604571)
+        Me.FoundDuplicatesLabel.Size = New Size(35, 40)
+        Me.FoundDuplicatesLabel.TabIndex = 8
+        Me.FoundDuplicatesLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
-        'FilesFoundLabel
+        'TotalFilesLabel
         '
-        Me.FilesFoundLabel.AutoSize = True
-        Me.FilesFoundLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.FilesFoundLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.FilesFoundLabel.Location = New Point(219, 156)
-        Me.FilesFoundLabel.Name = ResourceStrings.DecodeString(-1519604513)
-        Me.FilesFoundLabel.Size = New Size(17, 19)
-        Me.FilesFoundLabel.TabIndex = 12
-        Me.FilesFoundLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.TotalFilesLabel.AutoSize = True
+        Me.TotalFilesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.TotalFilesLabel.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.TotalFilesLabel.Location = New Point(219, 156)
+        Me.TotalFilesLabel.Name = ResourceStrings.DecodeString(-1519604513)
+        Me.TotalFilesLabel.Size = New Size(17, 19)
+        Me.TotalFilesLabel.TabIndex = 12
+        Me.TotalFilesLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
-        'SizeValueLabel
+        'ProgressCaptionSeventeen
         '
-        Me.SizeValueLabel.AutoSize = True
-        Me.SizeValueLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
-        Me.SizeValueLabel.ForeColor = Color.Gray
-        Me.SizeValueLabel.Location = New Point(82, 209)
-        Me.SizeValueLabel.Name = ResourceStrings.DecodeString(-1519604534)
-        Me.SizeValueLabel.Size = New Size(86, 18)
-        Me.SizeValueLabel.TabIndex = 17
-        Me.SizeValueLabel.Text = ResourceStrings.DecodeString(-1519604488)
+        Me.ProgressCaptionSeventeen.AutoSize = True
+        Me.ProgressCaptionSeventeen.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
+        Me.ProgressCaptionSeventeen.ForeColor = Color.Gray
+        Me.ProgressCaptionSeventeen.Location = New Point(82, 209)
+        Me.ProgressCaptionSeventeen.Name = ResourceStrings.DecodeString(-1519604534)
+        Me.ProgressCaptionSeventeen.Size = New Size(86, 18)
+        Me.ProgressCaptionSeventeen.TabIndex = 17
+        Me.ProgressCaptionSeventeen.Text = ResourceStrings.DecodeString(-1519604488)
         '
-        'BytesLabel
+        'ProgressCaptionTwentyOne
         '
-        Me.BytesLabel.AutoSize = True
-        Me.BytesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
-        Me.BytesLabel.ForeColor = Color.Gray
-        Me.BytesLabel.Location = New Point(185, 180)
-        Me.BytesLabel.Name = ResourceStrings.DecodeString(-1519594729)
-        Me.BytesLabel.Size = New Size(17, 23)
-        Me.BytesLabel.TabIndex = 15
-        Me.BytesLabel.Text = ResourceStrings.DecodeString(-1519604661)
+        Me.ProgressCaptionTwentyOne.AutoSize = True
+        Me.ProgressCaptionTwentyOne.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
+        Me.ProgressCaptionTwentyOne.ForeColor = Color.Gray
+        Me.ProgressCaptionTwentyOne.Location = New Point(185, 180)
+        Me.ProgressCaptionTwentyOne.Name = ResourceStrings.DecodeString(-1519594729)
+        Me.ProgressCaptionTwentyOne.Size = New Size(17, 23)
+        Me.ProgressCaptionTwentyOne.TabIndex = 15
+        Me.ProgressCaptionTwentyOne.Text = ResourceStrings.DecodeString(-1519604661)
         '
-        'DateLabel
+        'ProgressCaptionTwelve
         '
-        Me.DateLabel.AutoSize = True
-        Me.DateLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
-        Me.DateLabel.ForeColor = Color.Gray
-        Me.DateLabel.Location = New Point(82, 185)
-        Me.DateLabel.Name = ResourceStrings.DecodeString(-1519594747)
-        Me.DateLabel.Size = New Size(95, 18)
-        Me.DateLabel.TabIndex = 14
-        Me.DateLabel.Text = ResourceStrings.DecodeString(-1519594741)
+        Me.ProgressCaptionTwelve.AutoSize = True
+        Me.ProgressCaptionTwelve.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
+        Me.ProgressCaptionTwelve.ForeColor = Color.Gray
+        Me.ProgressCaptionTwelve.Location = New Point(82, 185)
+        Me.ProgressCaptionTwelve.Name = ResourceStrings.DecodeString(-1519594747)
+        Me.ProgressCaptionTwelve.Size = New Size(95, 18)
+        Me.ProgressCaptionTwelve.TabIndex = 14
+        Me.ProgressCaptionTwelve.Text = ResourceStrings.DecodeString(-1519594741)
         '
-        'NameLabel
+        'ProgressCaptionNineteen
         '
-        Me.NameLabel.AutoSize = True
-        Me.NameLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
-        Me.NameLabel.ForeColor = Color.Gray
-        Me.NameLabel.Location = New Point(185, 154)
-        Me.NameLabel.Name = ResourceStrings.DecodeString(-1519594713)
-        Me.NameLabel.Size = New Size(17, 23)
-        Me.NameLabel.TabIndex = 11
-        Me.NameLabel.Text = ResourceStrings.DecodeString(-1519604661)
+        Me.ProgressCaptionNineteen.AutoSize = True
+        Me.ProgressCaptionNineteen.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
+        Me.ProgressCaptionNineteen.ForeColor = Color.Gray
+        Me.ProgressCaptionNineteen.Location = New Point(185, 154)
+        Me.ProgressCaptionNineteen.Name = ResourceStrings.DecodeString(-1519594713)
+        Me.ProgressCaptionNineteen.Size = New Size(17, 23)
+        Me.ProgressCaptionNineteen.TabIndex = 11
+        Me.ProgressCaptionNineteen.Text = ResourceStrings.DecodeString(-1519604661)
         '
-        'DuplicatesLabel
+        'ScannedFilesLabel
         '
-        Me.DuplicatesLabel.AutoSize = True
-        Me.DuplicatesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.DuplicatesLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.DuplicatesLabel.Location = New Point(219, 184)
-        Me.DuplicatesLabel.Name = ResourceStrings.DecodeString(-1519594667)
-        Me.DuplicatesLabel.Size = New Size(17, 19)
-        Me.DuplicatesLabel.TabIndex = 16
-        Me.DuplicatesLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.ScannedFilesLabel.AutoSize = True
+        Me.ScannedFilesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.ScannedFilesLabel.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.ScannedFilesLabel.Location = New Point(219, 184)
+        Me.ScannedFilesLabel.Name = ResourceStrings.DecodeString(-1519594667)
+        Me.ScannedFilesLabel.Size = New Size(17, 19)
+        Me.ScannedFilesLabel.TabIndex = 16
+        Me.ScannedFilesLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
         'GroupLabel
         '
@@ -1937,83 +1937,102 @@ Partial Class Frm_DupFinder
         Me.GroupLabel.TabIndex = 19
         Me.GroupLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
-        'WastedSpaceLabel
+        'ProgressCaptionEleven
         '
-        Me.WastedSpaceLabel.AutoSize = True
-        Me.WastedSpaceLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
-        Me.WastedSpaceLabel.ForeColor = Color.Gray
-        Me.WastedSpaceLabel.Location = New Point(81, 163)
-        Me.WastedSpaceLabel.Name = ResourceStrings.DecodeString(-1519594630)
-        Me.WastedSpaceLabel.Size = New Size(78, 18)
-        Me.WastedSpaceLabel.TabIndex = 13
-        Me.WastedSpaceLabel.Text = ResourceStrings.DecodeString(-1519594648)
+        Me.ProgressCaptionEleven.AutoSize = True
+        Me.ProgressCaptionEleven.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
+        Me.ProgressCaptionEleven.ForeColor = Color.Gray
+        Me.ProgressCaptionEleven.Location = New Point(81, 163)
+        Me.ProgressCaptionEleven.Name = ResourceStrings.DecodeString(-1519594630)
+        Me.ProgressCaptionEleven.Size = New Size(78, 18)
+        Me.ProgressCaptionEleven.TabIndex = 13
+        Me.ProgressCaptionEleven.Text = ResourceStrings.DecodeString(-1519594648)
         '
         'PreviewCanvas
         '
         Me.PreviewCanvas.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.PreviewCanvas.Controls.Add(Me.ElapsedLabel)
-        Me.PreviewCanvas.Controls.Add(Me.ChartTitleLabel)
-        Me.PreviewCanvas.Controls.Add(Me.HashLabel)
-        Me.PreviewCanvas.Controls.Add(Me.ProgressTracker)
+        Me.PreviewCanvas.Controls.Add(Me.ActionLabel)
+        Me.PreviewCanvas.Controls.Add(Me.RemainingTimeCaptionLabel)
+        Me.PreviewCanvas.Controls.Add(Me.RemainingTimeLabel)
+        Me.PreviewCanvas.Controls.Add(Me.ProgressIndicatorControl)
         Me.PreviewCanvas.Location = New Point(29, -290)
         Me.PreviewCanvas.Name = ResourceStrings.DecodeString(-1519594619)
         Me.PreviewCanvas.Size = New Size(457, 336)
         Me.PreviewCanvas.TabIndex = 27
         '
-        'ElapsedLabel
+        'ActionLabel
         '
-        Me.ElapsedLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
-        Me.ElapsedLabel.ForeColor = Color.DarkSlateBlue
-        Me.ElapsedLabel.Location = New Point(8, 306)
-        Me.ElapsedLabel.Name = ResourceStrings.DecodeString(-1519594616)
-        Me.ElapsedLabel.Size = New Size(399, 24)
-        Me.ElapsedLabel.TabIndex = 0
-        Me.ElapsedLabel.Text = ResourceStrings.DecodeString(-1519594565)
-        Me.ElapsedLabel.TextAlign = ContentAlignment.MiddleCenter
-        Me.ElapsedLabel.Visible = False
+        Me.ActionLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 14.0!)
+        Me.ActionLabel.ForeColor = Color.DarkSlateBlue
+        Me.ActionLabel.Location = New Point(8, 306)
+        Me.ActionLabel.Name = ResourceStrings.DecodeString(-1519594616)
+        Me.ActionLabel.Size = New Size(399, 24)
+        Me.ActionLabel.TabIndex = 0
+        Me.ActionLabel.Text = ResourceStrings.DecodeString(-1519594565)
+        Me.ActionLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.ActionLabel.Visible = False
         '
-        'ChartTitleLabel
+        'RemainingTimeCaptionLabel
         '
-        Me.ChartTitleLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.25!)
-        Me.ChartTitleLabel.ForeColor = Color.DimGray
-        Me.ChartTitleLabel.Location = New Point(133, 289)
-        Me.ChartTitleLabel.Name = ResourceStrings.DecodeString(-1519594578)
-        Me.ChartTitleLabel.Size = New Size(108, 18)
-        Me.ChartTitleLabel.TabIndex = 3
-        Me.ChartTitleLabel.Text = ResourceStrings.DecodeString(-1519594560)
-        Me.ChartTitleLabel.Visible = False
+        Me.RemainingTimeCaptionLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.25!)
+        Me.RemainingTimeCaptionLabel.ForeColor = Color.DimGray
+        Me.RemainingTimeCaptionLabel.Location = New Point(133, 289)
+        Me.RemainingTimeCaptionLabel.Name = ResourceStrings.DecodeString(-1519594578)
+        Me.RemainingTimeCaptionLabel.Size = New Size(108, 18)
+        Me.RemainingTimeCaptionLabel.TabIndex = 3
+        Me.RemainingTimeCaptionLabel.Text = ResourceStrings.DecodeString(-1519594560)
+        Me.RemainingTimeCaptionLabel.Visible = False
         '
-        'HashLabel
+        'RemainingTimeLabel
         '
-        Me.HashLabel.AutoSize = True
-        Me.HashLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.HashLabel.ForeColor = Color.DimGray
-        Me.HashLabel.Location = New Point(238, 290)
-        Me.HashLabel.Name = ResourceStrings.DecodeString(-1519594498)
-        Me.HashLabel.Size = New Size(57, 14)
-        Me.HashLabel.TabIndex = 4
-        Me.HashLabel.Text = ResourceStrings.DecodeString(-1519594988)
-        Me.HashLabel.Visible = False
+        Me.RemainingTimeLabel.AutoSize = True
+        Me.RemainingTimeLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.RemainingTimeLabel.ForeColor = Color.DimGray
+        Me.RemainingTimeLabel.Location = New Point(238, 290)
+        Me.RemainingTimeLabel.Name = ResourceStrings.DecodeString(-1519594498)
+        Me.RemainingTimeLabel.Size = New Size(57, 14)
+        Me.RemainingTimeLabel.TabIndex = 4
+        Me.RemainingTimeLabel.Text = ResourceStrings.DecodeString(-1519594988)
+        Me.RemainingTimeLabel.Visible = False
         '
-        'ProgressTracker
+        'ProgressIndicatorControl
         '
-        Me.ProgressTracker.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519595003)), Image)
-        Me.ProgressTracker.BackgroundImageLayout = ImageLayout.Stretch
-        Me.ProgressTracker.SetCenterColor(Color.White)
-        Me.ProgressTracker.SetRingScale(0.7!)
-        Me.ProgressTracker.Controls.Add(Me.StopScanButton)
-        Me.ProgressTracker.Controls.Add(Me.OpenFolderButton)
-        Me.ProgressTracker.Controls.Add(Me.ChartLegendLabel)
-        Me.ProgressTracker.Font = New Font(ResourceStrings.DecodeString(-1519608572), 30.0!, FontStyle.Bold)
-        Me.ProgressTracker.ForeColor = Color.LightSlateGray
-        Me.ProgressTracker.Location = New Point(71, 4)
-        Me.ProgressTracker.MinimumSize = New Size(100, 75)
-        Me.ProgressTracker.Name = ResourceStrings.DecodeString(-1519594964)
-        Me.ProgressTracker.SetAnimationMode(1)
-        Me.ProgressTracker.Size = New Size(280, 280)
-        Me.ProgressTracker.TabIndex = 30
-        Me.ProgressTracker.SetOverlayColor(Color.Transparent)
-        Me.ProgressTracker.SetLevel(0.0!)
+        Me.ProgressIndicatorControl.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519595003)), Image)
+        Me.ProgressIndicatorControl.BackgroundImageLayout = ImageLayout.Stretch
+        Me.ProgressIndicatorControl.SetCenterColor(Color.White)
+        Me.ProgressIndicatorControl.SetRingScale(0.7!)
+        Me.ProgressIndicatorControl.Controls.Add(Me.RescanButton2)
+        Me.ProgressIndicatorControl.Controls.Add(Me.StopScanButton)
+        Me.ProgressIndicatorControl.Controls.Add(Me.ScanTimeLabel)
+        Me.ProgressIndicatorControl.Font = New Font(ResourceStrings.DecodeString(-1519608572), 30.0!, FontStyle.Bold)
+        Me.ProgressIndicatorControl.ForeColor = Color.LightSlateGray
+        Me.ProgressIndicatorControl.Location = New Point(71, 4)
+        Me.ProgressIndicatorControl.MinimumSize = New Size(100, 75)
+        Me.ProgressIndicatorControl.Name = ResourceStrings.DecodeString(-1519594964)
+        Me.ProgressIndicatorControl.SetAnimationMode(1)
+        Me.ProgressIndicatorControl.Size = New Size(280, 280)
+        Me.ProgressIndicatorControl.TabIndex = 30
+        Me.ProgressIndicatorControl.SetOverlayColor(Color.Transparent)
+        Me.ProgressIndicatorControl.SetLevel(0.0!)
+        '
+        'RescanButton2
+        '
+        Me.RescanButton2.BackColor = Color.Transparent
+        Me.RescanButton2.Cursor = Cursors.Hand
+        Me.RescanButton2.FlatAppearance.BorderColor = Color.FromArgb(203, 198, 214)
+        Me.RescanButton2.FlatAppearance.BorderSize = 0
+        Me.RescanButton2.FlatAppearance.MouseDownBackColor = Color.FromArgb(203, 198, 214)
+        Me.RescanButton2.FlatAppearance.MouseOverBackColor = Color.Transparent
+        Me.RescanButton2.FlatStyle = FlatStyle.Flat
+        Me.RescanButton2.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.0!, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
+        Me.RescanButton2.ForeColor = Color.MidnightBlue
+        Me.RescanButton2.Location = New Point(89, 223)
+        Me.RescanButton2.Margin = New Padding(1)
+        Me.RescanButton2.Name = ResourceStrings.DecodeString(-1519594937)
+        Me.RescanButton2.Size = New Size(105, 35)
+        Me.RescanButton2.TabIndex = 25
+        Me.RescanButton2.Text = ResourceStrings.DecodeString(-1519594890)
+        Me.RescanButton2.UseVisualStyleBackColor = False
         '
         'StopScanButton
         '
@@ -2024,217 +2043,198 @@ Partial Class Frm_DupFinder
         Me.StopScanButton.FlatAppearance.MouseDownBackColor = Color.FromArgb(203, 198, 214)
         Me.StopScanButton.FlatAppearance.MouseOverBackColor = Color.Transparent
         Me.StopScanButton.FlatStyle = FlatStyle.Flat
-        Me.StopScanButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.0!, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
-        Me.StopScanButton.ForeColor = Color.MidnightBlue
+        Me.StopScanButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.25!)
+        Me.StopScanButton.ForeColor = Color.Maroon
         Me.StopScanButton.Location = New Point(89, 223)
         Me.StopScanButton.Margin = New Padding(1)
-        Me.StopScanButton.Name = ResourceStrings.DecodeString(-1519594937)
+        Me.StopScanButton.Name = ResourceStrings.DecodeString(-1519594885)
         Me.StopScanButton.Size = New Size(105, 35)
-        Me.StopScanButton.TabIndex = 25
-        Me.StopScanButton.Text = ResourceStrings.DecodeString(-1519594890)
+        Me.StopScanButton.TabIndex = 24
+        Me.StopScanButton.Text = ResourceStrings.DecodeString(-1519594860)
         Me.StopScanButton.UseVisualStyleBackColor = False
         '
-        'OpenFolderButton
+        'ScanTimeLabel
         '
-        Me.OpenFolderButton.BackColor = Color.Transparent
-        Me.OpenFolderButton.Cursor = Cursors.Hand
-        Me.OpenFolderButton.FlatAppearance.BorderColor = Color.FromArgb(203, 198, 214)
-        Me.OpenFolderButton.FlatAppearance.BorderSize = 0
-        Me.OpenFolderButton.FlatAppearance.MouseDownBackColor = Color.FromArgb(203, 198, 214)
-        Me.OpenFolderButton.FlatAppearance.MouseOverBackColor = Color.Transparent
-        Me.OpenFolderButton.FlatStyle = FlatStyle.Flat
-        Me.OpenFolderButton.Font = New Font(ResourceStrings.DecodeString(-1519608572), 12.25!)
-        Me.OpenFolderButton.ForeColor = Color.Maroon
-        Me.OpenFolderButton.Location = New Point(89, 223)
-        Me.OpenFolderButton.Margin = New Padding(1)
-        Me.OpenFolderButton.Name = ResourceStrings.DecodeString(-1519594885)
-        Me.OpenFolderButton.Size = New Size(105, 35)
-        Me.OpenFolderButton.TabIndex = 24
-        Me.OpenFolderButton.Text = ResourceStrings.DecodeString(-1519594860)
-        Me.OpenFolderButton.UseVisualStyleBackColor = False
+        Me.ScanTimeLabel.AutoSize = True
+        Me.ScanTimeLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
+        Me.ScanTimeLabel.ForeColor = Color.DimGray
+        Me.ScanTimeLabel.Location = New Point(108, 193)
+        Me.ScanTimeLabel.Name = ResourceStrings.DecodeString(-1519594876)
+        Me.ScanTimeLabel.Size = New Size(66, 18)
+        Me.ScanTimeLabel.TabIndex = 6
+        Me.ScanTimeLabel.Text = ResourceStrings.DecodeString(-1519594988)
         '
-        'ChartLegendLabel
+        'ResolveDuplicatesPage
         '
-        Me.ChartLegendLabel.AutoSize = True
-        Me.ChartLegendLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 11.0!)
-        Me.ChartLegendLabel.ForeColor = Color.DimGray
-        Me.ChartLegendLabel.Location = New Point(108, 193)
-        Me.ChartLegendLabel.Name = ResourceStrings.DecodeString(-1519594876)
-        Me.ChartLegendLabel.Size = New Size(66, 18)
-        Me.ChartLegendLabel.TabIndex = 6
-        Me.ChartLegendLabel.Text = ResourceStrings.DecodeString(-1519594988)
+        Me.ResolveDuplicatesPage.Controls.Add(Me.ResultPanel)
+        Me.ResolveDuplicatesPage.Controls.Add(Me.ResultActionPanel)
+        Me.ResolveDuplicatesPage.Location = New Point(4, 5)
+        Me.ResolveDuplicatesPage.Name = ResourceStrings.DecodeString(-1519594831)
+        Me.ResolveDuplicatesPage.Padding = New Padding(5, 10, 3, 3)
+        Me.ResolveDuplicatesPage.Size = New Size(888, 530)
+        Me.ResolveDuplicatesPage.TabIndex = 2
+        Me.ResolveDuplicatesPage.Text = ResourceStrings.DecodeString(-1519594796)
+        Me.ResolveDuplicatesPage.UseVisualStyleBackColor = True
         '
-        'LogTab
+        'ResultPanel
         '
-        Me.LogTab.Controls.Add(Me.ToolbarPanel)
-        Me.LogTab.Controls.Add(Me.ActionPanel)
-        Me.LogTab.Location = New Point(4, 5)
-        Me.LogTab.Name = ResourceStrings.DecodeString(-1519594831)
-        Me.LogTab.Padding = New Padding(5, 10, 3, 3)
-        Me.LogTab.Size = New Size(888, 530)
-        Me.LogTab.TabIndex = 2
-        Me.LogTab.Text = ResourceStrings.DecodeString(-1519594796)
-        Me.LogTab.UseVisualStyleBackColor = True
+        Me.ResultPanel.BackColor = Color.White
+        Me.ResultPanel.Controls.Add(Me.FinalResultSplitContainer)
+        Me.ResultPanel.Dock = DockStyle.Fill
+        Me.ResultPanel.Location = New Point(5, 76)
+        Me.ResultPanel.Name = ResourceStrings.DecodeString(-1519594804)
+        Me.ResultPanel.Padding = New Padding(2)
+        Me.ResultPanel.Size = New Size(184, 12)
+        Me.ResultPanel.TabIndex = 1
         '
-        'ToolbarPanel
+        'FinalResultSplitContainer
         '
-        Me.ToolbarPanel.BackColor = Color.White
-        Me.ToolbarPanel.Controls.Add(Me.MainSplitContainer)
-        Me.ToolbarPanel.Dock = DockStyle.Fill
-        Me.ToolbarPanel.Location = New Point(5, 76)
-        Me.ToolbarPanel.Name = ResourceStrings.DecodeString(-1519594804)
-        Me.ToolbarPanel.Padding = New Padding(2)
-        Me.ToolbarPanel.Size = New Size(184, 12)
-        Me.ToolbarPanel.TabIndex = 1
+        Me.FinalResultSplitContainer.BackColor = Color.White
+        Me.FinalResultSplitContainer.Dock = DockStyle.Fill
+        Me.FinalResultSplitContainer.Location = New Point(2, 2)
+        Me.FinalResultSplitContainer.Name = ResourceStrings.DecodeString(-1519594753)
         '
-        'MainSplitContainer
+        'FinalResultSplitContainer.Panel1
         '
-        Me.MainSplitContainer.BackColor = Color.White
-        Me.MainSplitContainer.Dock = DockStyle.Fill
-        Me.MainSplitContainer.Location = New Point(2, 2)
-        Me.MainSplitContainer.Name = ResourceStrings.DecodeString(-1519594753)
+        Me.FinalResultSplitContainer.Panel1.Controls.Add(Me.ScanResultsTabControl)
+        Me.FinalResultSplitContainer.Panel1.Controls.Add(Me.ResultSidePanel)
         '
-        'MainSplitContainer.Panel1
+        'FinalResultSplitContainer.Panel2
         '
-        Me.MainSplitContainer.Panel1.Controls.Add(Me.ResultTabControl)
-        Me.MainSplitContainer.Panel1.Controls.Add(Me.BrowsePanel)
+        Me.FinalResultSplitContainer.Panel2.Controls.Add(Me.StatusPanel)
+        Me.FinalResultSplitContainer.Panel2.Controls.Add(Me.InfoPanel)
+        Me.FinalResultSplitContainer.Size = New Size(180, 8)
+        Me.FinalResultSplitContainer.SplitterDistance = 122
+        Me.FinalResultSplitContainer.TabIndex = 0
         '
-        'MainSplitContainer.Panel2
+        'ScanResultsTabControl
         '
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.StatusPanel)
-        Me.MainSplitContainer.Panel2.Controls.Add(Me.InfoPanel)
-        Me.MainSplitContainer.Size = New Size(180, 8)
-        Me.MainSplitContainer.SplitterDistance = 122
-        Me.MainSplitContainer.TabIndex = 0
+        Me.ScanResultsTabControl.Controls.Add(Me.FilesListPage)
+        Me.ScanResultsTabControl.Controls.Add(Me.FoldersListPage)
+        Me.ScanResultsTabControl.Controls.Add(Me.FileTypeListPage)
+        Me.ScanResultsTabControl.Dock = DockStyle.Fill
+        Me.ScanResultsTabControl.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
+        Me.ScanResultsTabControl.ItemSize = New Size(120, 30)
+        Me.ScanResultsTabControl.Location = New Point(0, 0)
+        Me.ScanResultsTabControl.Name = ResourceStrings.DecodeString(-1519594774)
+        Me.ScanResultsTabControl.SelectedIndex = 0
+        Me.ScanResultsTabControl.Size = New Size(122, 0)
+        Me.ScanResultsTabControl.SizeMode = TabSizeMode.Fixed
+        Me.ScanResultsTabControl.TabIndex = 0
         '
-        'ResultTabControl
+        'FilesListPage
         '
-        Me.ResultTabControl.Controls.Add(Me.HistoryTab)
-        Me.ResultTabControl.Controls.Add(Me.ResultsGridTab)
-        Me.ResultTabControl.Controls.Add(Me.PreviewTab)
-        Me.ResultTabControl.Dock = DockStyle.Fill
-        Me.ResultTabControl.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Bold)
-        Me.ResultTabControl.ItemSize = New Size(120, 30)
-        Me.ResultTabControl.Location = New Point(0, 0)
-        Me.ResultTabControl.Name = ResourceStrings.DecodeString(-1519594774)
-        Me.ResultTabControl.SelectedIndex = 0
-        Me.ResultTabControl.Size = New Size(122, 0)
-        Me.ResultTabControl.SizeMode = TabSizeMode.Fixed
-        Me.ResultTabControl.TabIndex = 0
+        Me.FilesListPage.Controls.Add(Me.ScanResultGrid)
+        Me.FilesListPage.Location = New Point(4, 34)
+        Me.FilesListPage.Name = ResourceStrings.DecodeString(-1519595264)
+        Me.FilesListPage.Padding = New Padding(3)
+        Me.FilesListPage.Size = New Size(114, 0)
+        Me.FilesListPage.TabIndex = 0
+        Me.FilesListPage.Text = ResourceStrings.DecodeString(-1519595201)
+        Me.FilesListPage.UseVisualStyleBackColor = True
         '
-        'HistoryTab
+        'ScanResultGrid
         '
-        Me.HistoryTab.Controls.Add(Me.ExclusionGrid)
-        Me.HistoryTab.Location = New Point(4, 34)
-        Me.HistoryTab.Name = ResourceStrings.DecodeString(-1519595264)
-        Me.HistoryTab.Padding = New Padding(3)
-        Me.HistoryTab.Size = New Size(114, 0)
-        Me.HistoryTab.TabIndex = 0
-        Me.HistoryTab.Text = ResourceStrings.DecodeString(-1519595201)
-        Me.HistoryTab.UseVisualStyleBackColor = True
+        Me.ScanResultGrid.AllowUserToAddRows = False
+        Me.ScanResultGrid.AllowUserToDeleteRows = False
+        Me.ScanResultGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ScanResultGrid.Dock = DockStyle.Fill
+        Me.ScanResultGrid.Location = New Point(3, 3)
+        Me.ScanResultGrid.MultiSelect = False
+        Me.ScanResultGrid.Name = ResourceStrings.DecodeString(-1519595179)
+        Me.ScanResultGrid.RowHeadersVisible = False
+        Me.ScanResultGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.ScanResultGrid.Size = New Size(108, 0)
+        Me.ScanResultGrid.TabIndex = 0
         '
-        'ExclusionGrid
+        'FoldersListPage
         '
-        Me.ExclusionGrid.AllowUserToAddRows = False
-        Me.ExclusionGrid.AllowUserToDeleteRows = False
-        Me.ExclusionGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ExclusionGrid.Dock = DockStyle.Fill
-        Me.ExclusionGrid.Location = New Point(3, 3)
-        Me.ExclusionGrid.MultiSelect = False
-        Me.ExclusionGrid.Name = ResourceStrings.DecodeString(-1519595179)
-        Me.ExclusionGrid.RowHeadersVisible = False
-        Me.ExclusionGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        Me.ExclusionGrid.Size = New Size(108, 0)
-        Me.ExclusionGrid.TabIndex = 0
+        Me.FoldersListPage.Controls.Add(Me.ScanFoldersGrid)
+        Me.FoldersListPage.Location = New Point(4, 34)
+        Me.FoldersListPage.Name = ResourceStrings.DecodeString(-1519595200)
+        Me.FoldersListPage.Padding = New Padding(3)
+        Me.FoldersListPage.Size = New Size(114, 0)
+        Me.FoldersListPage.TabIndex = 1
+        Me.FoldersListPage.Text = ResourceStrings.DecodeString(-1519595143)
+        Me.FoldersListPage.UseVisualStyleBackColor = True
         '
-        'ResultsGridTab
+        'ScanFoldersGrid
         '
-        Me.ResultsGridTab.Controls.Add(Me.DuplicateGrid)
-        Me.ResultsGridTab.Location = New Point(4, 34)
-        Me.ResultsGridTab.Name = ResourceStrings.DecodeString(-1519595200)
-        Me.ResultsGridTab.Padding = New Padding(3)
-        Me.ResultsGridTab.Size = New Size(114, 0)
-        Me.ResultsGridTab.TabIndex = 1
-        Me.ResultsGridTab.Text = ResourceStrings.DecodeString(-1519595143)
-        Me.ResultsGridTab.UseVisualStyleBackColor = True
+        Me.ScanFoldersGrid.AllowUserToAddRows = False
+        Me.ScanFoldersGrid.AllowUserToDeleteRows = False
+        Me.ScanFoldersGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ScanFoldersGrid.Dock = DockStyle.Fill
+        Me.ScanFoldersGrid.Location = New Point(3, 3)
+        Me.ScanFoldersGrid.MultiSelect = False
+        Me.ScanFoldersGrid.Name = ResourceStrings.DecodeString(-1519595153)
+        Me.ScanFoldersGrid.RowHeadersVisible = False
+        Me.ScanFoldersGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.ScanFoldersGrid.Size = New Size(108, 0)
+        Me.ScanFoldersGrid.TabIndex = 0
         '
-        'DuplicateGrid
+        'FileTypeListPage
         '
-        Me.DuplicateGrid.AllowUserToAddRows = False
-        Me.DuplicateGrid.AllowUserToDeleteRows = False
-        Me.DuplicateGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DuplicateGrid.Dock = DockStyle.Fill
-        Me.DuplicateGrid.Location = New Point(3, 3)
-        Me.DuplicateGrid.MultiSelect = False
-        Me.DuplicateGrid.Name = ResourceStrings.DecodeString(-1519595153)
-        Me.DuplicateGrid.RowHeadersVisible = False
-        Me.DuplicateGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        Me.DuplicateGrid.Size = New Size(108, 0)
-        Me.DuplicateGrid.TabIndex = 0
+        Me.FileTypeListPage.Controls.Add(Me.ResultFileTypesGrid)
+        Me.FileTypeListPage.Location = New Point(4, 34)
+        Me.FileTypeListPage.Name = ResourceStrings.DecodeString(-1519595135)
+        Me.FileTypeListPage.Padding = New Padding(3)
+        Me.FileTypeListPage.Size = New Size(114, 0)
+        Me.FileTypeListPage.TabIndex = 2
+        Me.FileTypeListPage.Text = ResourceStrings.DecodeString(-1519595079)
+        Me.FileTypeListPage.UseVisualStyleBackColor = True
         '
-        'PreviewTab
+        'ResultFileTypesGrid
         '
-        Me.PreviewTab.Controls.Add(Me.FileGrid)
-        Me.PreviewTab.Location = New Point(4, 34)
-        Me.PreviewTab.Name = ResourceStrings.DecodeString(-1519595135)
-        Me.PreviewTab.Padding = New Padding(3)
-        Me.PreviewTab.Size = New Size(114, 0)
-        Me.PreviewTab.TabIndex = 2
-        Me.PreviewTab.Text = ResourceStrings.DecodeString(-1519595079)
-        Me.PreviewTab.UseVisualStyleBackColor = True
+        Me.ResultFileTypesGrid.AllowUserToAddRows = False
+        Me.ResultFileTypesGrid.AllowUserToDeleteRows = False
+        Me.ResultFileTypesGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ResultFileTypesGrid.Dock = DockStyle.Fill
+        Me.ResultFileTypesGrid.Location = New Point(3, 3)
+        Me.ResultFileTypesGrid.Name = ResourceStrings.DecodeString(-1519595096)
+        Me.ResultFileTypesGrid.RowHeadersVisible = False
+        Me.ResultFileTypesGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.ResultFileTypesGrid.Size = New Size(108, 0)
+        Me.ResultFileTypesGrid.TabIndex = 0
         '
-        'FileGrid
+        'ResultSidePanel
         '
-        Me.FileGrid.AllowUserToAddRows = False
-        Me.FileGrid.AllowUserToDeleteRows = False
-        Me.FileGrid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.FileGrid.Dock = DockStyle.Fill
-        Me.FileGrid.Location = New Point(3, 3)
-        Me.FileGrid.Name = ResourceStrings.DecodeString(-1519595096)
-        Me.FileGrid.RowHeadersVisible = False
-        Me.FileGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        Me.FileGrid.Size = New Size(108, 0)
-        Me.FileGrid.TabIndex = 0
+        Me.ResultSidePanel.Controls.Add(Me.ResultLayoutPanel)
+        Me.ResultSidePanel.Dock = DockStyle.Bottom
+        Me.ResultSidePanel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ResultSidePanel.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.ResultSidePanel.Location = New Point(0, -22)
+        Me.ResultSidePanel.Margin = New Padding(1, 3, 3, 3)
+        Me.ResultSidePanel.Name = ResourceStrings.DecodeString(-1519595070)
+        Me.ResultSidePanel.Size = New Size(122, 30)
+        Me.ResultSidePanel.TabIndex = 1
         '
-        'BrowsePanel
+        'ResultLayoutPanel
         '
-        Me.BrowsePanel.Controls.Add(Me.LayoutPanel)
-        Me.BrowsePanel.Dock = DockStyle.Bottom
-        Me.BrowsePanel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowsePanel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.BrowsePanel.Location = New Point(0, -22)
-        Me.BrowsePanel.Margin = New Padding(1, 3, 3, 3)
-        Me.BrowsePanel.Name = ResourceStrings.DecodeString(-1519595070)
-        Me.BrowsePanel.Size = New Size(122, 30)
-        Me.BrowsePanel.TabIndex = 1
-        '
-        'LayoutPanel
-        '
-        Me.LayoutPanel.ColumnCount = 8
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle())
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 120.0!))
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle())
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle())
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
-        Me.LayoutPanel.ColumnStyles.Add(New ColumnStyle())
-        Me.LayoutPanel.Controls.Add(Me.TitleLabel, 0, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridCountLabel, 7, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridSizeLabel, 1, 0)
-        Me.LayoutPanel.Controls.Add(Me.PathLabel, 6, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridHashLabel, 2, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridDateLabel, 5, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridTypeLabel, 3, 0)
-        Me.LayoutPanel.Controls.Add(Me.GridNameLabel, 4, 0)
-        Me.LayoutPanel.Dock = DockStyle.Fill
-        Me.LayoutPanel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
-        Me.LayoutPanel.Location = New Point(0, 0)
-        Me.LayoutPanel.Name = ResourceStrings.DecodeString(-1519608825)
-        Me.LayoutPanel.RowCount = 1
-        Me.LayoutPanel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.LayoutPanel.Size = New Size(122, 30)
-        Me.LayoutPanel.TabIndex = 0
+        Me.ResultLayoutPanel.ColumnCount = 8
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 120.0!))
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
+        Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ResultLayoutPanel.Controls.Add(Me.TitleLabel, 0, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.SelectedSizeLabel, 7, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.ScannedFilesResultLabel, 1, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.PathLabel, 6, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.GridHashLabel, 2, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.SelectedCountsLabel, 5, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.OrgDuplicateCountsLabel, 3, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.GridNameLabel, 4, 0)
+        Me.ResultLayoutPanel.Dock = DockStyle.Fill
+        Me.ResultLayoutPanel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
+        Me.ResultLayoutPanel.Location = New Point(0, 0)
+        Me.ResultLayoutPanel.Name = ResourceStrings.DecodeString(-1519608825)
+        Me.ResultLayoutPanel.RowCount = 1
+        Me.ResultLayoutPanel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.ResultLayoutPanel.Size = New Size(122, 30)
+        Me.ResultLayoutPanel.TabIndex = 0
         '
         'TitleLabel
         '
@@ -2250,33 +2250,33 @@ Partial Class Frm_DupFinder
         Me.TitleLabel.Text = ResourceStrings.DecodeString(-1519594741)
         Me.TitleLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridCountLabel
+        'SelectedSizeLabel
         '
-        Me.GridCountLabel.AutoSize = True
-        Me.GridCountLabel.Dock = DockStyle.Left
-        Me.GridCountLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridCountLabel.ForeColor = Color.MediumBlue
-        Me.GridCountLabel.Location = New Point(433, 1)
-        Me.GridCountLabel.Margin = New Padding(1)
-        Me.GridCountLabel.Name = ResourceStrings.DecodeString(-1519595034)
-        Me.GridCountLabel.Size = New Size(14, 28)
-        Me.GridCountLabel.TabIndex = 7
-        Me.GridCountLabel.Text = ResourceStrings.DecodeString(-1519602965)
-        Me.GridCountLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.SelectedSizeLabel.AutoSize = True
+        Me.SelectedSizeLabel.Dock = DockStyle.Left
+        Me.SelectedSizeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.SelectedSizeLabel.ForeColor = Color.MediumBlue
+        Me.SelectedSizeLabel.Location = New Point(433, 1)
+        Me.SelectedSizeLabel.Margin = New Padding(1)
+        Me.SelectedSizeLabel.Name = ResourceStrings.DecodeString(-1519595034)
+        Me.SelectedSizeLabel.Size = New Size(14, 28)
+        Me.SelectedSizeLabel.TabIndex = 7
+        Me.SelectedSizeLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.SelectedSizeLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridSizeLabel
+        'ScannedFilesResultLabel
         '
-        Me.GridSizeLabel.AutoSize = True
-        Me.GridSizeLabel.Dock = DockStyle.Left
-        Me.GridSizeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridSizeLabel.ForeColor = Color.MediumBlue
-        Me.GridSizeLabel.Location = New Point(89, 1)
-        Me.GridSizeLabel.Margin = New Padding(1)
-        Me.GridSizeLabel.Name = ResourceStrings.DecodeString(-1519595489)
-        Me.GridSizeLabel.Size = New Size(14, 28)
-        Me.GridSizeLabel.TabIndex = 1
-        Me.GridSizeLabel.Text = ResourceStrings.DecodeString(-1519602965)
-        Me.GridSizeLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.ScannedFilesResultLabel.AutoSize = True
+        Me.ScannedFilesResultLabel.Dock = DockStyle.Left
+        Me.ScannedFilesResultLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.ScannedFilesResultLabel.ForeColor = Color.MediumBlue
+        Me.ScannedFilesResultLabel.Location = New Point(89, 1)
+        Me.ScannedFilesResultLabel.Margin = New Padding(1)
+        Me.ScannedFilesResultLabel.Name = ResourceStrings.DecodeString(-1519595489)
+        Me.ScannedFilesResultLabel.Size = New Size(14, 28)
+        Me.ScannedFilesResultLabel.TabIndex = 1
+        Me.ScannedFilesResultLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.ScannedFilesResultLabel.TextAlign = ContentAlignment.MiddleLeft
         '
         'PathLabel
         '
@@ -2306,33 +2306,33 @@ Partial Class Frm_DupFinder
         Me.GridHashLabel.Text = ResourceStrings.DecodeString(-1519595454)
         Me.GridHashLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridDateLabel
+        'SelectedCountsLabel
         '
-        Me.GridDateLabel.AutoSize = True
-        Me.GridDateLabel.Dock = DockStyle.Left
-        Me.GridDateLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridDateLabel.ForeColor = Color.MediumBlue
-        Me.GridDateLabel.Location = New Point(329, 1)
-        Me.GridDateLabel.Margin = New Padding(1)
-        Me.GridDateLabel.Name = ResourceStrings.DecodeString(-1519595418)
-        Me.GridDateLabel.Size = New Size(14, 28)
-        Me.GridDateLabel.TabIndex = 5
-        Me.GridDateLabel.Text = ResourceStrings.DecodeString(-1519602965)
-        Me.GridDateLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.SelectedCountsLabel.AutoSize = True
+        Me.SelectedCountsLabel.Dock = DockStyle.Left
+        Me.SelectedCountsLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.SelectedCountsLabel.ForeColor = Color.MediumBlue
+        Me.SelectedCountsLabel.Location = New Point(329, 1)
+        Me.SelectedCountsLabel.Margin = New Padding(1)
+        Me.SelectedCountsLabel.Name = ResourceStrings.DecodeString(-1519595418)
+        Me.SelectedCountsLabel.Size = New Size(14, 28)
+        Me.SelectedCountsLabel.TabIndex = 5
+        Me.SelectedCountsLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.SelectedCountsLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridTypeLabel
+        'OrgDuplicateCountsLabel
         '
-        Me.GridTypeLabel.AutoSize = True
-        Me.GridTypeLabel.Dock = DockStyle.Left
-        Me.GridTypeLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridTypeLabel.ForeColor = Color.MediumBlue
-        Me.GridTypeLabel.Location = New Point(225, 1)
-        Me.GridTypeLabel.Margin = New Padding(1)
-        Me.GridTypeLabel.Name = ResourceStrings.DecodeString(-1519595367)
-        Me.GridTypeLabel.Size = New Size(14, 28)
-        Me.GridTypeLabel.TabIndex = 3
-        Me.GridTypeLabel.Text = ResourceStrings.DecodeString(-1519602965)
-        Me.GridTypeLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.OrgDuplicateCountsLabel.AutoSize = True
+        Me.OrgDuplicateCountsLabel.Dock = DockStyle.Left
+        Me.OrgDuplicateCountsLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.OrgDuplicateCountsLabel.ForeColor = Color.MediumBlue
+        Me.OrgDuplicateCountsLabel.Location = New Point(225, 1)
+        Me.OrgDuplicateCountsLabel.Margin = New Padding(1)
+        Me.OrgDuplicateCountsLabel.Name = ResourceStrings.DecodeString(-1519595367)
+        Me.OrgDuplicateCountsLabel.Size = New Size(14, 28)
+        Me.OrgDuplicateCountsLabel.TabIndex = 3
+        Me.OrgDuplicateCountsLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.OrgDuplicateCountsLabel.TextAlign = ContentAlignment.MiddleLeft
         '
         'GridNameLabel
         '
@@ -2350,7 +2350,7 @@ Partial Class Frm_DupFinder
         '
         'StatusPanel
         '
-        Me.StatusPanel.Controls.Add(Me.DetailsBox)
+        Me.StatusPanel.Controls.Add(Me.PreviewTextBox)
         Me.StatusPanel.Controls.Add(Me.PreviewHostPanel)
         Me.StatusPanel.Controls.Add(Me.Thumbnail)
         Me.StatusPanel.Dock = DockStyle.Fill
@@ -2360,15 +2360,15 @@ Partial Class Frm_DupFinder
         Me.StatusPanel.Size = New Size(54, 0)
         Me.StatusPanel.TabIndex = 0
         '
-        'DetailsBox
+        'PreviewTextBox
         '
-        Me.DetailsBox.Location = New Point(17, 12)
-        Me.DetailsBox.Name = ResourceStrings.DecodeString(-1519595299)
-        Me.DetailsBox.ReadOnly = True
-        Me.DetailsBox.Size = New Size(74, 63)
-        Me.DetailsBox.TabIndex = 0
-        Me.DetailsBox.Text = ""
-        Me.DetailsBox.Visible = False
+        Me.PreviewTextBox.Location = New Point(17, 12)
+        Me.PreviewTextBox.Name = ResourceStrings.DecodeString(-1519595299)
+        Me.PreviewTextBox.ReadOnly = True
+        Me.PreviewTextBox.Size = New Size(74, 63)
+        Me.PreviewTextBox.TabIndex = 0
+        Me.PreviewTextBox.Text = ""
+        Me.PreviewTextBox.Visible = False
         '
         'PreviewHostPanel
         '
@@ -2392,46 +2392,46 @@ Partial Class Frm_DupFinder
         'InfoPanel
         '
         Me.InfoPanel.BackColor = Color.Transparent
-        Me.InfoPanel.Controls.Add(Me.HoverLabel)
+        Me.InfoPanel.Controls.Add(Me.PreviewFileNameLabel)
         Me.InfoPanel.Dock = DockStyle.Bottom
         Me.InfoPanel.Location = New Point(0, -29)
         Me.InfoPanel.Name = ResourceStrings.DecodeString(-1519595288)
         Me.InfoPanel.Size = New Size(54, 37)
         Me.InfoPanel.TabIndex = 1
         '
-        'HoverLabel
+        'PreviewFileNameLabel
         '
-        Me.HoverLabel.Dock = DockStyle.Fill
-        Me.HoverLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 8.25!, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
-        Me.HoverLabel.ForeColor = Color.FromArgb(0, 0, 192)
-        Me.HoverLabel.Location = New Point(0, 0)
-        Me.HoverLabel.Name = ResourceStrings.DecodeString(-1519593697)
-        Me.HoverLabel.Size = New Size(54, 37)
-        Me.HoverLabel.TabIndex = 0
-        Me.HoverLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.PreviewFileNameLabel.Dock = DockStyle.Fill
+        Me.PreviewFileNameLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 8.25!, FontStyle.Underline, GraphicsUnit.Point, CType(0, Byte))
+        Me.PreviewFileNameLabel.ForeColor = Color.FromArgb(0, 0, 192)
+        Me.PreviewFileNameLabel.Location = New Point(0, 0)
+        Me.PreviewFileNameLabel.Name = ResourceStrings.DecodeString(-1519593697)
+        Me.PreviewFileNameLabel.Size = New Size(54, 37)
+        Me.PreviewFileNameLabel.TabIndex = 0
+        Me.PreviewFileNameLabel.TextAlign = ContentAlignment.MiddleCenter
         '
-        'ActionPanel
+        'ResultActionPanel
         '
-        Me.ActionPanel.AutoSizeMode = AutoSizeMode.GrowAndShrink
-        Me.ActionPanel.BackColor = Color.White
-        Me.ActionPanel.Controls.Add(Me.Scanner)
-        Me.ActionPanel.Dock = DockStyle.Top
-        Me.ActionPanel.ForeColor = Color.Black
-        Me.ActionPanel.Location = New Point(5, 10)
-        Me.ActionPanel.Name = ResourceStrings.DecodeString(-1519593679)
-        Me.ActionPanel.Padding = New Padding(0, 10, 0, 10)
-        Me.ActionPanel.Size = New Size(184, 66)
-        Me.ActionPanel.TabIndex = 0
+        Me.ResultActionPanel.AutoSizeMode = AutoSizeMode.GrowAndShrink
+        Me.ResultActionPanel.BackColor = Color.White
+        Me.ResultActionPanel.Controls.Add(Me.Scanner)
+        Me.ResultActionPanel.Dock = DockStyle.Top
+        Me.ResultActionPanel.ForeColor = Color.Black
+        Me.ResultActionPanel.Location = New Point(5, 10)
+        Me.ResultActionPanel.Name = ResourceStrings.DecodeString(-1519593679)
+        Me.ResultActionPanel.Padding = New Padding(0, 10, 0, 10)
+        Me.ResultActionPanel.Size = New Size(184, 66)
+        Me.ResultActionPanel.TabIndex = 0
         '
         'Scanner
         '
         Me.Scanner.SetBorderColor(Color.Gray)
-        Me.Scanner.Controls.Add(Me.ScanButton)
-        Me.Scanner.Controls.Add(Me.CancelScanButton)
-        Me.Scanner.Controls.Add(Me.FolderCombo)
-        Me.Scanner.Controls.Add(Me.FolderCaptionLabel)
-        Me.Scanner.Controls.Add(Me.FolderBrowseButton)
-        Me.Scanner.Controls.Add(Me.SelectAllFilesButton)
+        Me.Scanner.Controls.Add(Me.ResolveDuplicatesButton)
+        Me.Scanner.Controls.Add(Me.PreviewFilesButton)
+        Me.Scanner.Controls.Add(Me.FiltersComboBox)
+        Me.Scanner.Controls.Add(Me.ResultFilterLabel)
+        Me.Scanner.Controls.Add(Me.ManageScanResultButton)
+        Me.Scanner.Controls.Add(Me.DuplicateSelectionButton)
         Me.Scanner.Dock = DockStyle.Fill
         Me.Scanner.SetGradientEndColor(Color.LightSteelBlue)
         Me.Scanner.SetGradientStartColor(Color.Snow)
@@ -2444,207 +2444,207 @@ Partial Class Frm_DupFinder
         Me.Scanner.Size = New Size(184, 46)
         Me.Scanner.TabIndex = 0
         '
-        'ScanButton
+        'ResolveDuplicatesButton
         '
-        Me.ScanButton.BackColor = Color.Transparent
-        Me.ScanButton.Cursor = Cursors.Hand
-        Me.ScanButton.FlatAppearance.BorderSize = 0
-        Me.ScanButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
-        Me.ScanButton.FlatStyle = FlatStyle.Flat
-        Me.ScanButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.ScanButton.ForeColor = Color.FromArgb(144, 126, 18)
-        Me.ScanButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593648)), Image)
-        Me.ScanButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.ScanButton.Location = New Point(633, 8)
-        Me.ScanButton.Name = ResourceStrings.DecodeString(-1519593614)
-        Me.ScanButton.Padding = New Padding(5, 0, 5, 0)
-        Me.ScanButton.Size = New Size(169, 27)
-        Me.ScanButton.TabIndex = 4
-        Me.ScanButton.Text = ResourceStrings.DecodeString(-1519593578)
-        Me.ScanButton.TextAlign = ContentAlignment.MiddleRight
-        Me.ScanButton.UseVisualStyleBackColor = False
+        Me.ResolveDuplicatesButton.BackColor = Color.Transparent
+        Me.ResolveDuplicatesButton.Cursor = Cursors.Hand
+        Me.ResolveDuplicatesButton.FlatAppearance.BorderSize = 0
+        Me.ResolveDuplicatesButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
+        Me.ResolveDuplicatesButton.FlatStyle = FlatStyle.Flat
+        Me.ResolveDuplicatesButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.ResolveDuplicatesButton.ForeColor = Color.FromArgb(144, 126, 18)
+        Me.ResolveDuplicatesButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593648)), Image)
+        Me.ResolveDuplicatesButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.ResolveDuplicatesButton.Location = New Point(633, 8)
+        Me.ResolveDuplicatesButton.Name = ResourceStrings.DecodeString(-1519593614)
+        Me.ResolveDuplicatesButton.Padding = New Padding(5, 0, 5, 0)
+        Me.ResolveDuplicatesButton.Size = New Size(169, 27)
+        Me.ResolveDuplicatesButton.TabIndex = 4
+        Me.ResolveDuplicatesButton.Text = ResourceStrings.DecodeString(-1519593578)
+        Me.ResolveDuplicatesButton.TextAlign = ContentAlignment.MiddleRight
+        Me.ResolveDuplicatesButton.UseVisualStyleBackColor = False
         '
-        'CancelScanButton
+        'PreviewFilesButton
         '
-        Me.CancelScanButton.BackColor = Color.Transparent
-        Me.CancelScanButton.Cursor = Cursors.Hand
-        Me.CancelScanButton.FlatAppearance.BorderSize = 0
-        Me.CancelScanButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
-        Me.CancelScanButton.FlatStyle = FlatStyle.Flat
-        Me.CancelScanButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593586)), Image)
-        Me.CancelScanButton.Location = New Point(817, 8)
-        Me.CancelScanButton.Name = ResourceStrings.DecodeString(-1519593555)
-        Me.CancelScanButton.Size = New Size(45, 23)
-        Me.CancelScanButton.TabIndex = 5
-        Me.CancelScanButton.UseVisualStyleBackColor = False
+        Me.PreviewFilesButton.BackColor = Color.Transparent
+        Me.PreviewFilesButton.Cursor = Cursors.Hand
+        Me.PreviewFilesButton.FlatAppearance.BorderSize = 0
+        Me.PreviewFilesButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
+        Me.PreviewFilesButton.FlatStyle = FlatStyle.Flat
+        Me.PreviewFilesButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593586)), Image)
+        Me.PreviewFilesButton.Location = New Point(817, 8)
+        Me.PreviewFilesButton.Name = ResourceStrings.DecodeString(-1519593555)
+        Me.PreviewFilesButton.Size = New Size(45, 23)
+        Me.PreviewFilesButton.TabIndex = 5
+        Me.PreviewFilesButton.UseVisualStyleBackColor = False
         '
-        'FolderCombo
+        'FiltersComboBox
         '
-        Me.FolderCombo.DropDownStyle = ComboBoxStyle.DropDownList
-        Me.FolderCombo.FlatStyle = FlatStyle.Popup
-        Me.FolderCombo.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.FolderCombo.ForeColor = Color.Navy
-        Me.FolderCombo.FormattingEnabled = True
-        Me.FolderCombo.Location = New Point(79, 10)
-        Me.FolderCombo.Name = ResourceStrings.DecodeString(-1519593510)
-        Me.FolderCombo.Size = New Size(149, 22)
-        Me.FolderCombo.TabIndex = 1
+        Me.FiltersComboBox.DropDownStyle = ComboBoxStyle.DropDownList
+        Me.FiltersComboBox.FlatStyle = FlatStyle.Popup
+        Me.FiltersComboBox.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.FiltersComboBox.ForeColor = Color.Navy
+        Me.FiltersComboBox.FormattingEnabled = True
+        Me.FiltersComboBox.Location = New Point(79, 10)
+        Me.FiltersComboBox.Name = ResourceStrings.DecodeString(-1519593510)
+        Me.FiltersComboBox.Size = New Size(149, 22)
+        Me.FiltersComboBox.TabIndex = 1
         '
-        'FolderCaptionLabel
+        'ResultFilterLabel
         '
-        Me.FolderCaptionLabel.AutoSize = True
-        Me.FolderCaptionLabel.BackColor = Color.Transparent
-        Me.FolderCaptionLabel.ForeColor = Color.Navy
-        Me.FolderCaptionLabel.Location = New Point(6, 14)
-        Me.FolderCaptionLabel.Name = ResourceStrings.DecodeString(-1519593484)
-        Me.FolderCaptionLabel.Size = New Size(71, 13)
-        Me.FolderCaptionLabel.TabIndex = 0
-        Me.FolderCaptionLabel.Text = ResourceStrings.DecodeString(-1519593496)
+        Me.ResultFilterLabel.AutoSize = True
+        Me.ResultFilterLabel.BackColor = Color.Transparent
+        Me.ResultFilterLabel.ForeColor = Color.Navy
+        Me.ResultFilterLabel.Location = New Point(6, 14)
+        Me.ResultFilterLabel.Name = ResourceStrings.DecodeString(-1519593484)
+        Me.ResultFilterLabel.Size = New Size(71, 13)
+        Me.ResultFilterLabel.TabIndex = 0
+        Me.ResultFilterLabel.Text = ResourceStrings.DecodeString(-1519593496)
         '
-        'FolderBrowseButton
+        'ManageScanResultButton
         '
-        Me.FolderBrowseButton.BackColor = Color.Transparent
-        Me.FolderBrowseButton.Cursor = Cursors.Hand
-        Me.FolderBrowseButton.FlatAppearance.BorderSize = 0
-        Me.FolderBrowseButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
-        Me.FolderBrowseButton.FlatStyle = FlatStyle.Flat
-        Me.FolderBrowseButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
-        Me.FolderBrowseButton.ForeColor = Color.Navy
-        Me.FolderBrowseButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593977)), Image)
-        Me.FolderBrowseButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.FolderBrowseButton.Location = New Point(237, 8)
-        Me.FolderBrowseButton.Name = ResourceStrings.DecodeString(-1519593946)
-        Me.FolderBrowseButton.Padding = New Padding(11, 0, 11, 0)
-        Me.FolderBrowseButton.Size = New Size(169, 27)
-        Me.FolderBrowseButton.TabIndex = 2
-        Me.FolderBrowseButton.Text = ResourceStrings.DecodeString(-1519593893)
-        Me.FolderBrowseButton.TextAlign = ContentAlignment.MiddleRight
-        Me.FolderBrowseButton.UseVisualStyleBackColor = False
+        Me.ManageScanResultButton.BackColor = Color.Transparent
+        Me.ManageScanResultButton.Cursor = Cursors.Hand
+        Me.ManageScanResultButton.FlatAppearance.BorderSize = 0
+        Me.ManageScanResultButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
+        Me.ManageScanResultButton.FlatStyle = FlatStyle.Flat
+        Me.ManageScanResultButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!)
+        Me.ManageScanResultButton.ForeColor = Color.Navy
+        Me.ManageScanResultButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593977)), Image)
+        Me.ManageScanResultButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.ManageScanResultButton.Location = New Point(237, 8)
+        Me.ManageScanResultButton.Name = ResourceStrings.DecodeString(-1519593946)
+        Me.ManageScanResultButton.Padding = New Padding(11, 0, 11, 0)
+        Me.ManageScanResultButton.Size = New Size(169, 27)
+        Me.ManageScanResultButton.TabIndex = 2
+        Me.ManageScanResultButton.Text = ResourceStrings.DecodeString(-1519593893)
+        Me.ManageScanResultButton.TextAlign = ContentAlignment.MiddleRight
+        Me.ManageScanResultButton.UseVisualStyleBackColor = False
         '
-        'SelectAllFilesButton
+        'DuplicateSelectionButton
         '
-        Me.SelectAllFilesButton.BackColor = Color.Transparent
-        Me.SelectAllFilesButton.Cursor = Cursors.Hand
-        Me.SelectAllFilesButton.FlatAppearance.BorderColor = Color.Gainsboro
-        Me.SelectAllFilesButton.FlatAppearance.BorderSize = 0
-        Me.SelectAllFilesButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
-        Me.SelectAllFilesButton.FlatStyle = FlatStyle.Flat
-        Me.SelectAllFilesButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-        Me.SelectAllFilesButton.ForeColor = Color.ForestGreen
-        Me.SelectAllFilesButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593870)), Image)
-        Me.SelectAllFilesButton.ImageAlign = ContentAlignment.MiddleLeft
-        Me.SelectAllFilesButton.Location = New Point(450, 8)
-        Me.SelectAllFilesButton.Name = ResourceStrings.DecodeString(-1519593825)
-        Me.SelectAllFilesButton.Padding = New Padding(5, 0, 5, 0)
-        Me.SelectAllFilesButton.Size = New Size(169, 27)
-        Me.SelectAllFilesButton.TabIndex = 3
-        Me.SelectAllFilesButton.Text = ResourceStrings.DecodeString(-1519593806)
-        Me.SelectAllFilesButton.TextAlign = ContentAlignment.MiddleRight
-        Me.SelectAllFilesButton.UseVisualStyleBackColor = False
+        Me.DuplicateSelectionButton.BackColor = Color.Transparent
+        Me.DuplicateSelectionButton.Cursor = Cursors.Hand
+        Me.DuplicateSelectionButton.FlatAppearance.BorderColor = Color.Gainsboro
+        Me.DuplicateSelectionButton.FlatAppearance.BorderSize = 0
+        Me.DuplicateSelectionButton.FlatAppearance.MouseOverBackColor = Color.PowderBlue
+        Me.DuplicateSelectionButton.FlatStyle = FlatStyle.Flat
+        Me.DuplicateSelectionButton.Font = New Font(ResourceStrings.DecodeString(-1519606359), 9.0!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+        Me.DuplicateSelectionButton.ForeColor = Color.ForestGreen
+        Me.DuplicateSelectionButton.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593870)), Image)
+        Me.DuplicateSelectionButton.ImageAlign = ContentAlignment.MiddleLeft
+        Me.DuplicateSelectionButton.Location = New Point(450, 8)
+        Me.DuplicateSelectionButton.Name = ResourceStrings.DecodeString(-1519593825)
+        Me.DuplicateSelectionButton.Padding = New Padding(5, 0, 5, 0)
+        Me.DuplicateSelectionButton.Size = New Size(169, 27)
+        Me.DuplicateSelectionButton.TabIndex = 3
+        Me.DuplicateSelectionButton.Text = ResourceStrings.DecodeString(-1519593806)
+        Me.DuplicateSelectionButton.TextAlign = ContentAlignment.MiddleRight
+        Me.DuplicateSelectionButton.UseVisualStyleBackColor = False
         '
         'MouseCanvas
         '
         Me.MouseCanvas.BackColor = Color.LightSteelBlue
         Me.MouseCanvas.BackgroundImage = ImageResources.GetHeaderBackground()
         Me.MouseCanvas.BackgroundImageLayout = ImageLayout.Stretch
-        Me.MouseCanvas.Controls.Add(Me.RadioSelected)
-        Me.MouseCanvas.Controls.Add(Me.RadioDuplicates)
-        Me.MouseCanvas.Controls.Add(Me.RadioAll)
-        Me.MouseCanvas.Controls.Add(Me.NoteLabel)
+        Me.MouseCanvas.Controls.Add(Me.SettingsRadio)
+        Me.MouseCanvas.Controls.Add(Me.ProgressRadio)
+        Me.MouseCanvas.Controls.Add(Me.ResolveRadio)
+        Me.MouseCanvas.Controls.Add(Me.HeaderCaptionEight)
         Me.MouseCanvas.Controls.Add(Me.LogoPicture)
-        Me.MouseCanvas.Controls.Add(Me.ExportButton)
-        Me.MouseCanvas.Controls.Add(Me.SaveReportButton)
-        Me.MouseCanvas.Controls.Add(Me.OpenButton)
-        Me.MouseCanvas.Controls.Add(Me.MoveFilesButton)
-        Me.MouseCanvas.Controls.Add(Me.DeleteFilesButton)
-        Me.MouseCanvas.Controls.Add(Me.OptionsLabel)
+        Me.MouseCanvas.Controls.Add(Me.MinimizeButton)
+        Me.MouseCanvas.Controls.Add(Me.RestoreButton)
+        Me.MouseCanvas.Controls.Add(Me.CloseButton)
+        Me.MouseCanvas.Controls.Add(Me.HelpButton2)
+        Me.MouseCanvas.Controls.Add(Me.SettingsButton)
+        Me.MouseCanvas.Controls.Add(Me.HeaderCaptionTen)
         Me.MouseCanvas.Dock = DockStyle.Top
         Me.MouseCanvas.Location = New Point(2, 2)
         Me.MouseCanvas.Name = ResourceStrings.DecodeString(-1519593776)
         Me.MouseCanvas.Size = New Size(896, 84)
         Me.MouseCanvas.TabIndex = 0
         '
-        'RadioSelected
+        'SettingsRadio
         '
-        Me.RadioSelected.Appearance = Appearance.Button
-        Me.RadioSelected.BackColor = Color.Transparent
-        Me.RadioSelected.BackgroundImageLayout = ImageLayout.Stretch
-        Me.RadioSelected.Checked = True
-        Me.RadioSelected.Cursor = Cursors.Hand
-        Me.RadioSelected.FlatAppearance.BorderSize = 0
-        Me.RadioSelected.FlatAppearance.MouseOverBackColor = Color.Lavender
-        Me.RadioSelected.FlatStyle = FlatStyle.Flat
-        Me.RadioSelected.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.RadioSelected.ForeColor = Color.Black
-        Me.RadioSelected.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593778)), Image)
-        Me.RadioSelected.ImageAlign = ContentAlignment.TopCenter
-        Me.RadioSelected.Location = New Point(318, 23)
-        Me.RadioSelected.Name = ResourceStrings.DecodeString(-1519593758)
-        Me.RadioSelected.Padding = New Padding(0, 0, 0, 1)
-        Me.RadioSelected.Size = New Size(119, 65)
-        Me.RadioSelected.TabIndex = 0
-        Me.RadioSelected.TabStop = True
-        Me.RadioSelected.Text = ResourceStrings.DecodeString(-1519615442)
-        Me.RadioSelected.TextAlign = ContentAlignment.BottomCenter
-        Me.RadioSelected.UseVisualStyleBackColor = False
+        Me.SettingsRadio.Appearance = Appearance.Button
+        Me.SettingsRadio.BackColor = Color.Transparent
+        Me.SettingsRadio.BackgroundImageLayout = ImageLayout.Stretch
+        Me.SettingsRadio.Checked = True
+        Me.SettingsRadio.Cursor = Cursors.Hand
+        Me.SettingsRadio.FlatAppearance.BorderSize = 0
+        Me.SettingsRadio.FlatAppearance.MouseOverBackColor = Color.Lavender
+        Me.SettingsRadio.FlatStyle = FlatStyle.Flat
+        Me.SettingsRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.SettingsRadio.ForeColor = Color.Black
+        Me.SettingsRadio.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519593778)), Image)
+        Me.SettingsRadio.ImageAlign = ContentAlignment.TopCenter
+        Me.SettingsRadio.Location = New Point(318, 23)
+        Me.SettingsRadio.Name = ResourceStrings.DecodeString(-1519593758)
+        Me.SettingsRadio.Padding = New Padding(0, 0, 0, 1)
+        Me.SettingsRadio.Size = New Size(119, 65)
+        Me.SettingsRadio.TabIndex = 0
+        Me.SettingsRadio.TabStop = True
+        Me.SettingsRadio.Text = ResourceStrings.DecodeString(-1519615442)
+        Me.SettingsRadio.TextAlign = ContentAlignment.BottomCenter
+        Me.SettingsRadio.UseVisualStyleBackColor = False
         '
-        'RadioDuplicates
+        'ProgressRadio
         '
-        Me.RadioDuplicates.Appearance = Appearance.Button
-        Me.RadioDuplicates.BackColor = Color.Transparent
-        Me.RadioDuplicates.BackgroundImageLayout = ImageLayout.Stretch
-        Me.RadioDuplicates.Cursor = Cursors.Hand
-        Me.RadioDuplicates.FlatAppearance.BorderSize = 0
-        Me.RadioDuplicates.FlatAppearance.MouseOverBackColor = Color.Lavender
-        Me.RadioDuplicates.FlatStyle = FlatStyle.Flat
-        Me.RadioDuplicates.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.RadioDuplicates.ForeColor = Color.White
-        Me.RadioDuplicates.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594216)), Image)
-        Me.RadioDuplicates.ImageAlign = ContentAlignment.TopCenter
-        Me.RadioDuplicates.Location = New Point(468, 23)
-        Me.RadioDuplicates.Name = ResourceStrings.DecodeString(-1519594180)
-        Me.RadioDuplicates.Padding = New Padding(0, 0, 0, 1)
-        Me.RadioDuplicates.Size = New Size(119, 65)
-        Me.RadioDuplicates.TabIndex = 0
-        Me.RadioDuplicates.TabStop = True
-        Me.RadioDuplicates.Text = ResourceStrings.DecodeString(-1519604137)
-        Me.RadioDuplicates.TextAlign = ContentAlignment.BottomCenter
-        Me.RadioDuplicates.UseVisualStyleBackColor = False
+        Me.ProgressRadio.Appearance = Appearance.Button
+        Me.ProgressRadio.BackColor = Color.Transparent
+        Me.ProgressRadio.BackgroundImageLayout = ImageLayout.Stretch
+        Me.ProgressRadio.Cursor = Cursors.Hand
+        Me.ProgressRadio.FlatAppearance.BorderSize = 0
+        Me.ProgressRadio.FlatAppearance.MouseOverBackColor = Color.Lavender
+        Me.ProgressRadio.FlatStyle = FlatStyle.Flat
+        Me.ProgressRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.ProgressRadio.ForeColor = Color.White
+        Me.ProgressRadio.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594216)), Image)
+        Me.ProgressRadio.ImageAlign = ContentAlignment.TopCenter
+        Me.ProgressRadio.Location = New Point(468, 23)
+        Me.ProgressRadio.Name = ResourceStrings.DecodeString(-1519594180)
+        Me.ProgressRadio.Padding = New Padding(0, 0, 0, 1)
+        Me.ProgressRadio.Size = New Size(119, 65)
+        Me.ProgressRadio.TabIndex = 0
+        Me.ProgressRadio.TabStop = True
+        Me.ProgressRadio.Text = ResourceStrings.DecodeString(-1519604137)
+        Me.ProgressRadio.TextAlign = ContentAlignment.BottomCenter
+        Me.ProgressRadio.UseVisualStyleBackColor = False
         '
-        'RadioAll
+        'ResolveRadio
         '
-        Me.RadioAll.Appearance = Appearance.Button
-        Me.RadioAll.BackColor = Color.Transparent
-        Me.RadioAll.BackgroundImageLayout = ImageLayout.Stretch
-        Me.RadioAll.Cursor = Cursors.Hand
-        Me.RadioAll.FlatAppearance.BorderSize = 0
-        Me.RadioAll.FlatAppearance.MouseOverBackColor = Color.Lavender
-        Me.RadioAll.FlatStyle = FlatStyle.Flat
-        Me.RadioAll.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
-        Me.RadioAll.ForeColor = Color.White
-        Me.RadioAll.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594198)), Image)
-        Me.RadioAll.ImageAlign = ContentAlignment.TopCenter
-        Me.RadioAll.Location = New Point(617, 23)
-        Me.RadioAll.Name = ResourceStrings.DecodeString(-1519594161)
-        Me.RadioAll.Padding = New Padding(0, 0, 0, 1)
-        Me.RadioAll.Size = New Size(119, 65)
-        Me.RadioAll.TabIndex = 0
-        Me.RadioAll.TabStop = True
-        Me.RadioAll.Text = ResourceStrings.DecodeString(-1519601690)
-        Me.RadioAll.TextAlign = ContentAlignment.BottomCenter
-        Me.RadioAll.UseVisualStyleBackColor = False
+        Me.ResolveRadio.Appearance = Appearance.Button
+        Me.ResolveRadio.BackColor = Color.Transparent
+        Me.ResolveRadio.BackgroundImageLayout = ImageLayout.Stretch
+        Me.ResolveRadio.Cursor = Cursors.Hand
+        Me.ResolveRadio.FlatAppearance.BorderSize = 0
+        Me.ResolveRadio.FlatAppearance.MouseOverBackColor = Color.Lavender
+        Me.ResolveRadio.FlatStyle = FlatStyle.Flat
+        Me.ResolveRadio.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.25!)
+        Me.ResolveRadio.ForeColor = Color.White
+        Me.ResolveRadio.Image = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594198)), Image)
+        Me.ResolveRadio.ImageAlign = ContentAlignment.TopCenter
+        Me.ResolveRadio.Location = New Point(617, 23)
+        Me.ResolveRadio.Name = ResourceStrings.DecodeString(-1519594161)
+        Me.ResolveRadio.Padding = New Padding(0, 0, 0, 1)
+        Me.ResolveRadio.Size = New Size(119, 65)
+        Me.ResolveRadio.TabIndex = 0
+        Me.ResolveRadio.TabStop = True
+        Me.ResolveRadio.Text = ResourceStrings.DecodeString(-1519601690)
+        Me.ResolveRadio.TextAlign = ContentAlignment.BottomCenter
+        Me.ResolveRadio.UseVisualStyleBackColor = False
         '
-        'NoteLabel
+        'HeaderCaptionEight
         '
-        Me.NoteLabel.AutoSize = True
-        Me.NoteLabel.BackColor = Color.Transparent
-        Me.NoteLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!)
-        Me.NoteLabel.ForeColor = Color.WhiteSmoke
-        Me.NoteLabel.Location = New Point(100, 48)
-        Me.NoteLabel.Name = ResourceStrings.DecodeString(-1519615550)
-        Me.NoteLabel.Size = New Size(109, 19)
-        Me.NoteLabel.TabIndex = 5
-        Me.NoteLabel.Text = ResourceStrings.DecodeString(-1519594118)
+        Me.HeaderCaptionEight.AutoSize = True
+        Me.HeaderCaptionEight.BackColor = Color.Transparent
+        Me.HeaderCaptionEight.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!)
+        Me.HeaderCaptionEight.ForeColor = Color.WhiteSmoke
+        Me.HeaderCaptionEight.Location = New Point(100, 48)
+        Me.HeaderCaptionEight.Name = ResourceStrings.DecodeString(-1519615550)
+        Me.HeaderCaptionEight.Size = New Size(109, 19)
+        Me.HeaderCaptionEight.TabIndex = 5
+        Me.HeaderCaptionEight.Text = ResourceStrings.DecodeString(-1519594118)
         '
         'LogoPicture
         '
@@ -2657,97 +2657,97 @@ Partial Class Frm_DupFinder
         Me.LogoPicture.TabIndex = 23
         Me.LogoPicture.TabStop = False
         '
-        'ExportButton
+        'MinimizeButton
         '
-        Me.ExportButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.ExportButton.BackColor = Color.Transparent
-        Me.ExportButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594065)), Image)
-        Me.ExportButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.ExportButton.Cursor = Cursors.Hand
-        Me.ExportButton.FlatAppearance.BorderSize = 0
-        Me.ExportButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
-        Me.ExportButton.FlatStyle = FlatStyle.Flat
-        Me.ExportButton.Location = New Point(833, 5)
-        Me.ExportButton.Name = ResourceStrings.DecodeString(-1519594040)
-        Me.ExportButton.Size = New Size(17, 14)
-        Me.ExportButton.TabIndex = 0
-        Me.ExportButton.UseVisualStyleBackColor = False
+        Me.MinimizeButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.MinimizeButton.BackColor = Color.Transparent
+        Me.MinimizeButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594065)), Image)
+        Me.MinimizeButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.MinimizeButton.Cursor = Cursors.Hand
+        Me.MinimizeButton.FlatAppearance.BorderSize = 0
+        Me.MinimizeButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
+        Me.MinimizeButton.FlatStyle = FlatStyle.Flat
+        Me.MinimizeButton.Location = New Point(833, 5)
+        Me.MinimizeButton.Name = ResourceStrings.DecodeString(-1519594040)
+        Me.MinimizeButton.Size = New Size(17, 14)
+        Me.MinimizeButton.TabIndex = 0
+        Me.MinimizeButton.UseVisualStyleBackColor = False
         '
-        'SaveReportButton
+        'RestoreButton
         '
-        Me.SaveReportButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.SaveReportButton.BackColor = Color.Transparent
-        Me.SaveReportButton.BackgroundImage = ImageResources.GetSaveIcon()
-        Me.SaveReportButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.SaveReportButton.Cursor = Cursors.Hand
-        Me.SaveReportButton.FlatAppearance.BorderSize = 0
-        Me.SaveReportButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
-        Me.SaveReportButton.FlatStyle = FlatStyle.Flat
-        Me.SaveReportButton.Location = New Point(853, 6)
-        Me.SaveReportButton.Name = ResourceStrings.DecodeString(-1519594011)
-        Me.SaveReportButton.Size = New Size(17, 14)
-        Me.SaveReportButton.TabIndex = 1
-        Me.SaveReportButton.UseVisualStyleBackColor = False
+        Me.RestoreButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.RestoreButton.BackColor = Color.Transparent
+        Me.RestoreButton.BackgroundImage = ImageResources.GetSaveIcon()
+        Me.RestoreButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.RestoreButton.Cursor = Cursors.Hand
+        Me.RestoreButton.FlatAppearance.BorderSize = 0
+        Me.RestoreButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
+        Me.RestoreButton.FlatStyle = FlatStyle.Flat
+        Me.RestoreButton.Location = New Point(853, 6)
+        Me.RestoreButton.Name = ResourceStrings.DecodeString(-1519594011)
+        Me.RestoreButton.Size = New Size(17, 14)
+        Me.RestoreButton.TabIndex = 1
+        Me.RestoreButton.UseVisualStyleBackColor = False
         '
-        'OpenButton
+        'CloseButton
         '
-        Me.OpenButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.OpenButton.BackColor = Color.LightCoral
-        Me.OpenButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594473)), Image)
-        Me.OpenButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.OpenButton.Cursor = Cursors.Hand
-        Me.OpenButton.FlatAppearance.BorderSize = 0
-        Me.OpenButton.FlatAppearance.MouseOverBackColor = Color.LightCoral
-        Me.OpenButton.FlatStyle = FlatStyle.Flat
-        Me.OpenButton.Location = New Point(873, 4)
-        Me.OpenButton.Name = ResourceStrings.DecodeString(-1519608940)
-        Me.OpenButton.Size = New Size(17, 16)
-        Me.OpenButton.TabIndex = 2
-        Me.OpenButton.UseVisualStyleBackColor = False
+        Me.CloseButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.CloseButton.BackColor = Color.LightCoral
+        Me.CloseButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594473)), Image)
+        Me.CloseButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.CloseButton.Cursor = Cursors.Hand
+        Me.CloseButton.FlatAppearance.BorderSize = 0
+        Me.CloseButton.FlatAppearance.MouseOverBackColor = Color.LightCoral
+        Me.CloseButton.FlatStyle = FlatStyle.Flat
+        Me.CloseButton.Location = New Point(873, 4)
+        Me.CloseButton.Name = ResourceStrings.DecodeString(-1519608940)
+        Me.CloseButton.Size = New Size(17, 16)
+        Me.CloseButton.TabIndex = 2
+        Me.CloseButton.UseVisualStyleBackColor = False
         '
-        'MoveFilesButton
+        'HelpButton2
         '
-        Me.MoveFilesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.MoveFilesButton.BackColor = Color.Transparent
-        Me.MoveFilesButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594441)), Image)
-        Me.MoveFilesButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.MoveFilesButton.Cursor = Cursors.Hand
-        Me.MoveFilesButton.FlatAppearance.BorderSize = 0
-        Me.MoveFilesButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
-        Me.MoveFilesButton.FlatStyle = FlatStyle.Flat
-        Me.MoveFilesButton.Location = New Point(843, 57)
-        Me.MoveFilesButton.Name = ResourceStrings.DecodeString(-1519594412)
-        Me.MoveFilesButton.Size = New Size(19, 20)
-        Me.MoveFilesButton.TabIndex = 9
-        Me.MoveFilesButton.UseVisualStyleBackColor = False
+        Me.HelpButton2.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.HelpButton2.BackColor = Color.Transparent
+        Me.HelpButton2.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594441)), Image)
+        Me.HelpButton2.BackgroundImageLayout = ImageLayout.Zoom
+        Me.HelpButton2.Cursor = Cursors.Hand
+        Me.HelpButton2.FlatAppearance.BorderSize = 0
+        Me.HelpButton2.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
+        Me.HelpButton2.FlatStyle = FlatStyle.Flat
+        Me.HelpButton2.Location = New Point(843, 57)
+        Me.HelpButton2.Name = ResourceStrings.DecodeString(-1519594412)
+        Me.HelpButton2.Size = New Size(19, 20)
+        Me.HelpButton2.TabIndex = 9
+        Me.HelpButton2.UseVisualStyleBackColor = False
         '
-        'DeleteFilesButton
+        'SettingsButton
         '
-        Me.DeleteFilesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        Me.DeleteFilesButton.BackColor = Color.Transparent
-        Me.DeleteFilesButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594427)), Image)
-        Me.DeleteFilesButton.BackgroundImageLayout = ImageLayout.Zoom
-        Me.DeleteFilesButton.Cursor = Cursors.Hand
-        Me.DeleteFilesButton.FlatAppearance.BorderSize = 0
-        Me.DeleteFilesButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
-        Me.DeleteFilesButton.FlatStyle = FlatStyle.Flat
-        Me.DeleteFilesButton.Location = New Point(870, 58)
-        Me.DeleteFilesButton.Name = ResourceStrings.DecodeString(-1519594394)
-        Me.DeleteFilesButton.Size = New Size(20, 17)
-        Me.DeleteFilesButton.TabIndex = 10
-        Me.DeleteFilesButton.UseVisualStyleBackColor = False
+        Me.SettingsButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+        Me.SettingsButton.BackColor = Color.Transparent
+        Me.SettingsButton.BackgroundImage = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594427)), Image)
+        Me.SettingsButton.BackgroundImageLayout = ImageLayout.Zoom
+        Me.SettingsButton.Cursor = Cursors.Hand
+        Me.SettingsButton.FlatAppearance.BorderSize = 0
+        Me.SettingsButton.FlatAppearance.MouseOverBackColor = Color.RoyalBlue
+        Me.SettingsButton.FlatStyle = FlatStyle.Flat
+        Me.SettingsButton.Location = New Point(870, 58)
+        Me.SettingsButton.Name = ResourceStrings.DecodeString(-1519594394)
+        Me.SettingsButton.Size = New Size(20, 17)
+        Me.SettingsButton.TabIndex = 10
+        Me.SettingsButton.UseVisualStyleBackColor = False
         '
-        'OptionsLabel
+        'HeaderCaptionTen
         '
-        Me.OptionsLabel.AutoSize = True
-        Me.OptionsLabel.BackColor = Color.Transparent
-        Me.OptionsLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 16.0!)
-        Me.OptionsLabel.ForeColor = Color.Linen
-        Me.OptionsLabel.Location = New Point(116, 21)
-        Me.OptionsLabel.Name = ResourceStrings.DecodeString(-1519594349)
-        Me.OptionsLabel.Size = New Size(73, 25)
-        Me.OptionsLabel.TabIndex = 3
-        Me.OptionsLabel.Text = ResourceStrings.DecodeString(-1519594367)
+        Me.HeaderCaptionTen.AutoSize = True
+        Me.HeaderCaptionTen.BackColor = Color.Transparent
+        Me.HeaderCaptionTen.Font = New Font(ResourceStrings.DecodeString(-1519606431), 16.0!)
+        Me.HeaderCaptionTen.ForeColor = Color.Linen
+        Me.HeaderCaptionTen.Location = New Point(116, 21)
+        Me.HeaderCaptionTen.Name = ResourceStrings.DecodeString(-1519594349)
+        Me.HeaderCaptionTen.Size = New Size(73, 25)
+        Me.HeaderCaptionTen.TabIndex = 3
+        Me.HeaderCaptionTen.Text = ResourceStrings.DecodeString(-1519594367)
         '
         'Frm_DupFinder
         '
@@ -2767,47 +2767,47 @@ Partial Class Frm_DupFinder
         Me.Padding = New Padding(2)
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.Text = ResourceStrings.DecodeString(-1519610545)
-        Me.ResultsContextMenu2.ResumeLayout(False)
+        Me.FilesActionsMenu.ResumeLayout(False)
         Me.ContentPanel2.ResumeLayout(False)
-        Me.StatusBar.ResumeLayout(False)
-        Me.StatusBar.PerformLayout()
-        Me.ListContextMenu.ResumeLayout(False)
-        Me.ContextMenu2.ResumeLayout(False)
-        Me.ResultsContextMenu.ResumeLayout(False)
+        Me.StatusStripBar.ResumeLayout(False)
+        Me.StatusStripBar.PerformLayout()
+        Me.HelpMenu.ResumeLayout(False)
+        Me.DuplicateSelectionMenu.ResumeLayout(False)
+        Me.ImportExportListMenu.ResumeLayout(False)
         Me.OptionsHostPanel.ResumeLayout(False)
-        Me.ScanSettings.ResumeLayout(False)
-        Me.ResultsTab.ResumeLayout(False)
+        Me.ScanSwitchTabs.ResumeLayout(False)
+        Me.ScanSettingsPage.ResumeLayout(False)
         Me.DetailPanel.ResumeLayout(False)
         Me.OutputGroup.ResumeLayout(False)
         Me.HeaderPanel.ResumeLayout(False)
         Me.HeaderPanel.PerformLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.OptionsPanel.ResumeLayout(False)
+        CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FileTypesPanel.ResumeLayout(False)
         Me.SortGroup.ResumeLayout(False)
         Me.SortGroup.PerformLayout()
-        Me.ScanProgress.ResumeLayout(False)
-        Me.ScanProgress.PerformLayout()
-        CType(Me.MinSizeUpDown, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThresholdUpDown, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.HashProgress.ResumeLayout(False)
-        Me.HashProgress.PerformLayout()
-        Me.FilterPanel.ResumeLayout(False)
+        Me.ScanFileSizeCheckBox.ResumeLayout(False)
+        Me.ScanFileSizeCheckBox.PerformLayout()
+        CType(Me.FileSizeToNumeric, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FileSizeFromNumeric, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ScanFileDatesCheckBox.ResumeLayout(False)
+        Me.ScanFileDatesCheckBox.PerformLayout()
+        Me.ScanTypePanel.ResumeLayout(False)
         Me.Comparer.ResumeLayout(False)
         Me.Comparer.PerformLayout()
-        Me.ResultsPanel.ResumeLayout(False)
+        Me.FoldersPanel.ResumeLayout(False)
         Me.FiltersGroup.ResumeLayout(False)
-        Me.ProgressPanel.ResumeLayout(False)
-        Me.MainTabControl.ResumeLayout(False)
-        Me.SettingsTab.ResumeLayout(False)
-        Me.DetailsTab.ResumeLayout(False)
+        Me.ManageFoldersPanel.ResumeLayout(False)
+        Me.FoldersTabControl.ResumeLayout(False)
+        Me.IncludedPage.ResumeLayout(False)
+        Me.ExcludedPage.ResumeLayout(False)
         Me.LegendCanvas.ResumeLayout(False)
-        Me.ExcludeTab.ResumeLayout(False)
+        Me.ScanProgressPage.ResumeLayout(False)
         Me.SummaryGroupBox.ResumeLayout(False)
         Me.SummaryGroupBox.PerformLayout()
         Me.PieChartPanel.ResumeLayout(False)
-        CType(Me.DuplicatesChart, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.HashEngine.ResumeLayout(False)
-        Me.HashEngine.PerformLayout()
+        CType(Me.PieChart, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ScanTypeMessagePanel.ResumeLayout(False)
+        Me.ScanTypeMessagePanel.PerformLayout()
         Me.FileList.ResumeLayout(False)
         Me.FileList.PerformLayout()
         Me.ThumbCanvas.ResumeLayout(False)
@@ -2816,28 +2816,28 @@ Partial Class Frm_DupFinder
         Me.HashList.PerformLayout()
         Me.PreviewCanvas.ResumeLayout(False)
         Me.PreviewCanvas.PerformLayout()
-        Me.ProgressTracker.ResumeLayout(False)
-        Me.ProgressTracker.PerformLayout()
-        Me.LogTab.ResumeLayout(False)
-        Me.ToolbarPanel.ResumeLayout(False)
-        Me.MainSplitContainer.Panel1.ResumeLayout(False)
-        Me.MainSplitContainer.Panel2.ResumeLayout(False)
-        CType(Me.MainSplitContainer, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.MainSplitContainer.ResumeLayout(False)
-        Me.ResultTabControl.ResumeLayout(False)
-        Me.HistoryTab.ResumeLayout(False)
-        CType(Me.ExclusionGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ResultsGridTab.ResumeLayout(False)
-        CType(Me.DuplicateGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.PreviewTab.ResumeLayout(False)
-        CType(Me.FileGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.BrowsePanel.ResumeLayout(False)
-        Me.LayoutPanel.ResumeLayout(False)
-        Me.LayoutPanel.PerformLayout()
+        Me.ProgressIndicatorControl.ResumeLayout(False)
+        Me.ProgressIndicatorControl.PerformLayout()
+        Me.ResolveDuplicatesPage.ResumeLayout(False)
+        Me.ResultPanel.ResumeLayout(False)
+        Me.FinalResultSplitContainer.Panel1.ResumeLayout(False)
+        Me.FinalResultSplitContainer.Panel2.ResumeLayout(False)
+        CType(Me.FinalResultSplitContainer, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FinalResultSplitContainer.ResumeLayout(False)
+        Me.ScanResultsTabControl.ResumeLayout(False)
+        Me.FilesListPage.ResumeLayout(False)
+        CType(Me.ScanResultGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FoldersListPage.ResumeLayout(False)
+        CType(Me.ScanFoldersGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FileTypeListPage.ResumeLayout(False)
+        CType(Me.ResultFileTypesGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResultSidePanel.ResumeLayout(False)
+        Me.ResultLayoutPanel.ResumeLayout(False)
+        Me.ResultLayoutPanel.PerformLayout()
         Me.StatusPanel.ResumeLayout(False)
         CType(Me.Thumbnail, System.ComponentModel.ISupportInitialize).EndInit()
         Me.InfoPanel.ResumeLayout(False)
-        Me.ActionPanel.ResumeLayout(False)
+        Me.ResultActionPanel.ResumeLayout(False)
         Me.Scanner.ResumeLayout(False)
         Me.Scanner.PerformLayout()
         Me.MouseCanvas.ResumeLayout(False)
@@ -2856,96 +2856,45 @@ Partial Class Frm_DupFinder
     Friend WithEvents ToolbarSeparator5 As ToolStripSeparator
     Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents ProgressTimer As System.Windows.Forms.Timer
-    Friend WithEvents ResultsContextMenu2 As ContextMenuStrip
-    Friend WithEvents MenuItem18 As ToolStripMenuItem
-    Friend WithEvents MenuItem19 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator12 As ToolStripSeparator
-    Friend WithEvents MenuItem1 As ToolStripMenuItem
-    Friend WithEvents MenuItem2 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator11 As ToolStripSeparator
-    Friend WithEvents MenuItem20 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator13 As ToolStripSeparator
-    Friend WithEvents MenuItem15 As ToolStripMenuItem
-    Friend WithEvents MenuItem6 As ToolStripMenuItem
-    Friend WithEvents MenuItem7 As ToolStripMenuItem
-    Friend WithEvents MenuItem8 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator7 As ToolStripSeparator
-    Friend WithEvents MenuItem9 As ToolStripMenuItem
-    Friend WithEvents MenuItem10 As ToolStripMenuItem
-    Friend WithEvents MenuItem23 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator16 As ToolStripSeparator
-    Friend WithEvents MenuItem21 As ToolStripMenuItem
-    Friend WithEvents MenuItem3 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator6 As ToolStripSeparator
-    Friend WithEvents MenuItem4 As ToolStripMenuItem
-    Friend WithEvents MenuItem5 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator15 As ToolStripSeparator
-    Friend WithEvents MenuItem22 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator14 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator8 As ToolStripSeparator
-    Friend WithEvents MenuItem11 As ToolStripMenuItem
-    Friend WithEvents MenuItem17 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator9 As ToolStripSeparator
-    Friend WithEvents MenuItem12 As ToolStripMenuItem
-    Friend WithEvents MenuItem13 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator10 As ToolStripSeparator
-    Friend WithEvents MenuItem14 As ToolStripMenuItem
-    Friend WithEvents MenuItem16 As ToolStripMenuItem
     Friend WithEvents ListImages As ImageList
     Friend WithEvents HelpTooltip As ToolTip
     Friend WithEvents ContentPanel2 As Panel
-    Friend WithEvents StatusBar As StatusStrip
     Friend WithEvents StatusLabel As ToolStripStatusLabel
     Friend WithEvents OptionsDropDown As ToolStripDropDownButton
     Friend WithEvents MenuItem24 As ToolStripMenuItem
     Friend WithEvents MenuItem25 As ToolStripMenuItem
-    Friend WithEvents StatusLabel22 As ToolStripStatusLabel
     Friend WithEvents StatusLabel3 As ToolStripStatusLabel
-    Friend WithEvents ListContextMenu As ContextMenuStrip
-    Friend WithEvents MenuItem26 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator17 As ToolStripSeparator
-    Friend WithEvents MenuItem27 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator18 As ToolStripSeparator
     Friend WithEvents MenuItem28 As ToolStripMenuItem
     Friend WithEvents MenuItem29 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator19 As ToolStripSeparator
-    Friend WithEvents MenuItem30 As ToolStripMenuItem
-    Friend WithEvents ContextMenu2 As ContextMenuStrip
-    Friend WithEvents MenuItem31 As ToolStripMenuItem
-    Friend WithEvents MenuItem32 As ToolStripMenuItem
-    Friend WithEvents MenuItem33 As ToolStripMenuItem
-    Friend WithEvents MenuItem34 As ToolStripMenuItem
-    Friend WithEvents MenuItem35 As ToolStripMenuItem
-    Friend WithEvents MenuItem36 As ToolStripMenuItem
     Friend WithEvents ToolbarSeparator20 As ToolStripSeparator
-    Friend WithEvents MenuItem37 As ToolStripMenuItem
     Friend WithEvents OptionsHostPanel As Panel
-    Friend WithEvents CheckVersionWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents StatusDetailLabel As ToolStripStatusLabel
     Friend WithEvents DetailPanel As Panel
     Friend WithEvents OutputGroup As GroupBox
     Friend WithEvents HeaderPanel As Panel
     Friend WithEvents SortGroup As GroupBox
-    Friend WithEvents FolderLabel As Label
-    Friend WithEvents FolderComboBox As ComboBox
-    Friend WithEvents ThresholdUpDown As NumericUpDown
-    Friend WithEvents FromLabel As Label
     Friend WithEvents Comparer As GradientBorderPanel
-    Friend WithEvents ByContentRadio As RadioButton
     Friend WithEvents FiltersGroup As GroupBox
-    Friend WithEvents DropZone As DoubleBufferedListView
-    Friend WithEvents DropTarget As DoubleBufferedListView
     Friend WithEvents LegendCanvas As ContainerPanel
-    Friend WithEvents CloseButton2 As Button
     Friend WithEvents SummaryGroupBox As GroupBox
     Friend WithEvents FilterLabel As Label
-    Friend WithEvents HashEngine As GradientBorderPanel
     Friend WithEvents FileList As DoubleBufferedTablePanel
     Friend WithEvents ScanStatusLabel As Label
-    Friend WithEvents WastedLabel As Label
-    Friend WithEvents TotalLabel As Label
     Friend WithEvents SortLabel As Label
-    Friend WithEvents ElapsedTimeLabel As Label
     Friend WithEvents SummaryLabel As Label
     Friend WithEvents ThumbCanvas As ContainerPanel
     Friend WithEvents StatusTextLabel As Label
@@ -2953,44 +2902,13 @@ Partial Class Frm_DupFinder
     Friend WithEvents WarningLabel As Label
     Friend WithEvents GroupLabel As Label
     Friend WithEvents PreviewCanvas As ContainerPanel
-    Friend WithEvents ProgressTracker As GaugePanel
-    Friend WithEvents ExclusionGrid As DataGridView
-    Friend WithEvents ResultsGridTab As TabPage
-    Friend WithEvents DuplicateGrid As DataGridView
-    Friend WithEvents PreviewTab As TabPage
-    Friend WithEvents FileGrid As DataGridView
-    Friend WithEvents BrowsePanel As Panel
-    Friend WithEvents LayoutPanel As TableLayoutPanel
     Friend WithEvents TitleLabel As Label
-    Friend WithEvents GridCountLabel As Label
-    Friend WithEvents GridSizeLabel As Label
     Friend WithEvents PathLabel As Label
     Friend WithEvents GridHashLabel As Label
-    Friend WithEvents GridDateLabel As Label
-    Friend WithEvents GridTypeLabel As Label
     Friend WithEvents GridNameLabel As Label
-    Friend WithEvents DetailsBox As RichTextBox
     Friend WithEvents Thumbnail As PictureBox
     Friend WithEvents InfoPanel As Panel
-    Friend WithEvents HoverLabel As Label
-    Friend WithEvents ActionPanel As Panel
     Friend WithEvents Scanner As GradientBorderPanel
-    Friend WithEvents ScanButton As Button
-    Friend WithEvents CancelScanButton As Button
-    Friend WithEvents FolderCombo As ComboBox
-    Friend WithEvents FolderCaptionLabel As Label
-    Friend WithEvents FolderBrowseButton As Button
-    Friend WithEvents SelectAllFilesButton As Button
     Friend WithEvents MouseCanvas As ContainerPanel
-    Friend WithEvents RadioSelected As RadioButton
-    Friend WithEvents RadioDuplicates As RadioButton
-    Friend WithEvents RadioAll As RadioButton
-    Friend WithEvents NoteLabel As Label
-    Friend WithEvents ExportButton As Button
-    Friend WithEvents SaveReportButton As Button
-    Friend WithEvents OpenButton As Button
-    Friend WithEvents MoveFilesButton As Button
-    Friend WithEvents DeleteFilesButton As Button
-    Friend WithEvents OptionsLabel As Label
 
 End Class

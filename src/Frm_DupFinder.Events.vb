@@ -29,7 +29,7 @@ Partial Public Class Frm_DupFinder
                 ' chart-title labels. Any other code above 100 is ignored.
                 Select Case e.ProgressPercentage
                     Case 666
-                        ElapsedLabel().Text = CurrentAction
+                        ActionLabel().Text = CurrentAction
                     Case 999
                         RefreshSummaryLabels(False, False)
                         GetFilterLabel().Text = CurrentPath
@@ -37,12 +37,12 @@ Partial Public Class Frm_DupFinder
                         RefreshSummaryLabels(False, False)
                     Case 444
                         GetProgressTracker().SetAnimationMode(2)
-                        HashLabel().Visible = True
-                        ChartTitleLabel().Visible = True
+                        RemainingTimeLabel().Visible = True
+                        RemainingTimeCaptionLabel().Visible = True
                     Case 555
                         GetProgressTracker().SetAnimationMode(1)
-                        HashLabel().Visible = False
-                        ChartTitleLabel().Visible = False
+                        RemainingTimeLabel().Visible = False
+                        RemainingTimeCaptionLabel().Visible = False
                 End Select
             End If
         Catch ex As Exception
@@ -56,9 +56,9 @@ Partial Public Class Frm_DupFinder
             ' the cancel and error branches exit early.
             VProcessInProgress = False
 
-            StatusLabel22().Text = String.Empty
-            HashLabel().Visible = False
-            ChartTitleLabel().Visible = False
+            EscCancelMessageLabel().Text = String.Empty
+            RemainingTimeLabel().Visible = False
+            RemainingTimeCaptionLabel().Visible = False
 
             SetControlsEnabled(True)
             ProgressTimer().Stop()
@@ -72,8 +72,8 @@ Partial Public Class Frm_DupFinder
                     TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Cancel, ImageResources.ProcessCanceled)
                     TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress)
                 End If
-                ElapsedLabel().Text = "Canceled"
-                ElapsedLabel().ForeColor = Color.DarkOrange
+                ActionLabel().Text = "Canceled"
+                ActionLabel().ForeColor = Color.DarkOrange
                 LogScanSummary(ImageResources.ProcessCanceled)
                 RefreshChartWithLabels(True)
                 Exit Sub
@@ -86,16 +86,16 @@ Partial Public Class Frm_DupFinder
                     TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Error48, "Error")
                     TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.Error)
                 End If
-                ElapsedLabel().Text = "Error"
-                ElapsedLabel().ForeColor = Color.Red
+                ActionLabel().Text = "Error"
+                ActionLabel().ForeColor = Color.Red
                 LogScanSummary(ResourceStrings.DecodeString(-1519596150))
                 RefreshChartWithLabels(True)
                 Exit Sub
             End If
 
-            ElapsedLabel().Text = "Gathering Data...1/13"
-            ElapsedLabel().ForeColor = Color.Green
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...1/13"
+            ActionLabel().ForeColor = Color.Green
+            RefreshControl(ActionLabel())
             Me.GetFilterLabel().Text = String.Empty
             Me.GetProgressTracker().SetLevel(100)
             If FileTable IsNot Nothing Then
@@ -107,15 +107,15 @@ Partial Public Class Frm_DupFinder
                 UpdateSummary()
             End If
 
-            ElapsedLabel().Text = "Gathering Data...2/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...2/13"
+            RefreshControl(ActionLabel())
             ' The chart is refreshed here only in the mode where SelectedScanMode is 1.
             If SelectedScanMode = 1 Then
                 RefreshChartWithLabels(False)
             End If
 
-            ElapsedLabel().Text = "Gathering Data...3/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...3/13"
+            RefreshControl(ActionLabel())
             If TaskbarManager.IsPlatformSupported Then
                 TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress)
                 TaskbarManager.Instance.SetOverlayIcon(Me.Handle, ImageResources.Ok48, ImageResources.DoneText)
@@ -125,22 +125,22 @@ Partial Public Class Frm_DupFinder
             ' this line.
             IsCanceled = False
 
-            ElapsedLabel().Text = "Gathering Data...4/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...4/13"
+            RefreshControl(ActionLabel())
             BindResultsAndShowFirstTab()
 
-            ElapsedLabel().Text = "Gathering Data...5/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...5/13"
+            RefreshControl(ActionLabel())
             KeepNewestByModified()
             FillFolderSummaryTable(True)
             FillFileTypeSummaryTable(True)
 
-            ElapsedLabel().Text = "Gathering Data...6/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...6/13"
+            RefreshControl(ActionLabel())
             RecalculateSelection()
 
-            ElapsedLabel().Text = "Gathering Data...7/13"
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Gathering Data...7/13"
+            RefreshControl(ActionLabel())
             RefreshSummaryLabels(True, False)
             LogScanSummary(ImageResources.ResultsReady)
 
@@ -149,9 +149,9 @@ Partial Public Class Frm_DupFinder
                 Me.WindowState = FormWindowState.Maximized
             End If
 
-            ElapsedLabel().Text = "Displaying Results...11/13"
-            ElapsedLabel().ForeColor = Color.Green
-            RefreshControl(ElapsedLabel())
+            ActionLabel().Text = "Displaying Results...11/13"
+            ActionLabel().ForeColor = Color.Green
+            RefreshControl(ActionLabel())
 
         Catch ex As Exception
             ' Any failure in the result steps is shown to the user with the error text. The steps
@@ -165,7 +165,7 @@ Partial Public Class Frm_DupFinder
             ' RunWorkerAsync throws if the worker is already running, so a busy worker is left
             ' alone. The gate is still set below, which releases a waiting worker either way.
             If Not worker.IsBusy() Then
-                If Not silent Then StatusLabel22().Text = "Searching files... please wait..."
+                If Not silent Then EscCancelMessageLabel().Text = "Searching files... please wait..."
                 worker.RunWorkerAsync()
             End If
             _pauseGate.Set()
@@ -186,7 +186,7 @@ Partial Public Class Frm_DupFinder
             ' IsBusy is checked again because the worker can finish while the modal question is
             ' open, and CancelAsync needs a running worker.
             If worker.IsBusy Then
-                ElapsedLabel().Text = ImageResources.CancellingText
+                ActionLabel().Text = ImageResources.CancellingText
                 worker.CancelAsync()
                 ' CancelAsync only raises a flag. Setting the gate also releases any thread
                 ' blocked on it.
@@ -204,56 +204,56 @@ Partial Public Class Frm_DupFinder
 
             ' All three buttons are reset to the plain style first, so only the checked one ends
             ' up bold.
-            ByDateRadio().Font = plainFont
-            ByNameRadio().Font = plainFont
-            ByContentRadio().Font = plainFont
+            AudioFilesRadio().Font = plainFont
+            AllFileTypesRadio().Font = plainFont
+            ImageFilesRadio().Font = plainFont
 
-            ByDateRadio().ForeColor = Color.DarkSlateGray
-            ByNameRadio().ForeColor = Color.DarkSlateGray
-            ByContentRadio().ForeColor = Color.DarkSlateGray
+            AudioFilesRadio().ForeColor = Color.DarkSlateGray
+            AllFileTypesRadio().ForeColor = Color.DarkSlateGray
+            ImageFilesRadio().ForeColor = Color.DarkSlateGray
 
-            ByDateRadio().FlatAppearance.BorderSize = 1
-            ByNameRadio().FlatAppearance.BorderSize = 1
-            ByContentRadio().FlatAppearance.BorderSize = 1
+            AudioFilesRadio().FlatAppearance.BorderSize = 1
+            AllFileTypesRadio().FlatAppearance.BorderSize = 1
+            ImageFilesRadio().FlatAppearance.BorderSize = 1
 
-            ' Only this mode enables Start and the exclude box. The other two modes disable both.
-            If ByNameRadio().Checked Then
+            ' Only this mode enables the included-types box and its edit button. The other two modes disable both.
+            If AllFileTypesRadio().Checked Then
                 SelectedScanMode = 1
                 ' Builds a space-separated list of every Log value whose isLog is True. The list
                 ' ends with a trailing space.
                 For Each row In AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
                     If row(ResourceStrings.DecodeString(-1519597876)) = True Then extensionList = extensionList & row(ResourceStrings.DecodeString(-1519597831)) & " "
                 Next
-                ExcludeTextBox().Text = extensionList
-                ExcludeTextBox().Enabled = True
+                IncludedFileTypesTextBox().Text = extensionList
+                IncludedFileTypesTextBox().Enabled = True
 
-                StartButton().Enabled = True
+                EditIncludedFileTypesButton().Enabled = True
 
-                ByNameRadio().Font = checkedFont
-                ByNameRadio().ForeColor = checkedForeColor
-                ByNameRadio().FlatAppearance.BorderSize = 2
+                AllFileTypesRadio().Font = checkedFont
+                AllFileTypesRadio().ForeColor = checkedForeColor
+                AllFileTypesRadio().FlatAppearance.BorderSize = 2
             End If
 
-            If ByDateRadio().Checked Then
+            If AudioFilesRadio().Checked Then
                 SelectedScanMode = 2
-                ExcludeTextBox().Text = UCase(_musicExtensions)
-                ExcludeTextBox().Enabled = False
-                StartButton().Enabled = False
+                IncludedFileTypesTextBox().Text = UCase(_musicExtensions)
+                IncludedFileTypesTextBox().Enabled = False
+                EditIncludedFileTypesButton().Enabled = False
 
-                ByDateRadio().Font = checkedFont
-                ByDateRadio().ForeColor = checkedForeColor
-                ByDateRadio().FlatAppearance.BorderSize = 2
+                AudioFilesRadio().Font = checkedFont
+                AudioFilesRadio().ForeColor = checkedForeColor
+                AudioFilesRadio().FlatAppearance.BorderSize = 2
             End If
 
-            If ByContentRadio().Checked Then
+            If ImageFilesRadio().Checked Then
                 SelectedScanMode = 3
-                ExcludeTextBox().Text = UCase(_imageExtensions)
-                ExcludeTextBox().Enabled = False
-                StartButton().Enabled = False
+                IncludedFileTypesTextBox().Text = UCase(_imageExtensions)
+                IncludedFileTypesTextBox().Enabled = False
+                EditIncludedFileTypesButton().Enabled = False
 
-                ByContentRadio().Font = checkedFont
-                ByContentRadio().ForeColor = checkedForeColor
-                ByContentRadio().FlatAppearance.BorderSize = 2
+                ImageFilesRadio().Font = checkedFont
+                ImageFilesRadio().ForeColor = checkedForeColor
+                ImageFilesRadio().FlatAppearance.BorderSize = 2
             End If
 
             ' While the form is loading, the mode is applied to the controls but not written back.
@@ -285,9 +285,9 @@ Partial Public Class Frm_DupFinder
             ' Drawing of the four panels stays suspended until the settings are loaded, so
             ' intermediate layouts are not painted.
             DrawingSuspender.SuspendDrawing(GetMouseCanvas())
-            DrawingSuspender.SuspendDrawing(ResultsPanel())
-            DrawingSuspender.SuspendDrawing(OptionsPanel())
-            DrawingSuspender.SuspendDrawing(FilterPanel())
+            DrawingSuspender.SuspendDrawing(FoldersPanel())
+            DrawingSuspender.SuspendDrawing(FileTypesPanel())
+            DrawingSuspender.SuspendDrawing(ScanTypePanel())
             Me.ControlBox = False
             Me.MinimizeBox = False
             Me.MaximizeBox = False
@@ -296,19 +296,19 @@ Partial Public Class Frm_DupFinder
             ' height.
             Me.MaximumSize = New Size(My.Computer.Screen.WorkingArea.Size.Width, My.Computer.Screen.WorkingArea.Size.Height - 1)
             GetPieChartPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-            ProgressLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-            SaveButton().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            ScanResultMessageLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            FixButton().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             GetThumbCanvas().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             GetHashEngine().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             GetCancelButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             GetScanButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             GetSelectAllButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            ExcludeTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-            SearchTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-            ScanProgress().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            HashProgress().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            HelpLinkLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-            PreviewPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            IncludedFileTypesTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            ExcludedFileTypesTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            ScanFileSizeCheckBox().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ScanFileDatesCheckBox().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            SettingsLinkLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            DragDropMessagePanel().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             If AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = True Then
                 Me.WindowState = FormWindowState.Maximized
                 GetSaveButton().BackgroundImage = ImageResources.RestoreImage
@@ -319,18 +319,18 @@ Partial Public Class Frm_DupFinder
             args = Environment.GetCommandLineArgs()
             VersionStatusLabel().Text = My.Application.Info.Version.ToString()
             ' Decimal.MaxValue removes the upper limit on both size inputs.
-            MinSizeUpDown().Maximum = Decimal.MaxValue
-            ThresholdUpDown().Maximum = Decimal.MaxValue
-            HashAlgorithmComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
-            FolderComboBox().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
+            FileSizeToNumeric().Maximum = Decimal.MaxValue
+            FileSizeFromNumeric().Maximum = Decimal.MaxValue
+            FileSizeFromCombo().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
+            FileSizeToCombo().DataSource = [Enum].GetValues(GetType(EnumFileSizes))
             ShowCheckedMasks()
             RefreshOptionControls()
             UpdateStatusText()
             LoadSettingsIntoControls()
             DrawingSuspender.ResumeDrawing(GetMouseCanvas())
-            DrawingSuspender.ResumeDrawing(ResultsPanel())
-            DrawingSuspender.ResumeDrawing(OptionsPanel())
-            DrawingSuspender.ResumeDrawing(FilterPanel())
+            DrawingSuspender.ResumeDrawing(FoldersPanel())
+            DrawingSuspender.ResumeDrawing(FileTypesPanel())
+            DrawingSuspender.ResumeDrawing(ScanTypePanel())
             ' args(0) is the program's own path, so Length > 1 means at least one real argument
             ' was passed. Only arguments that are existing directories are added, and duplicates
             ' are kept.
@@ -351,7 +351,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub EditIncludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click
+    Private Sub EditIncludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles EditIncludedFileTypesButton.Click
         Try
             ' Both entry handlers show the same dialog. The EditedMaskList value set first (1 here,
             ' 0 for edit) is the only difference between them.
@@ -362,7 +362,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub EditExcludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
+    Private Sub EditExcludedMasks(ByVal sender As Object, ByVal e As EventArgs) Handles EditExcludedFileTypesButton.Click
         Try
             EditedMaskList = 0
             My.Forms.Frm_FileMask.ShowDialog()
@@ -371,23 +371,23 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnSizeFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanProgress.CheckedChanged
+    Private Sub OnSizeFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanFileSizeCheckBox.CheckedChanged
         Try
-            SizeFilterOn = ScanProgress().GetChecked()
+            SizeFilterOn = ScanFileSizeCheckBox().GetChecked()
             UpdateStatusText()
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
-    Private Sub OnDateFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles HashProgress.CheckedChanged
+    Private Sub OnDateFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanFileDatesCheckBox.CheckedChanged
         Try
-            DateFilterOn = HashProgress().GetChecked()
+            DateFilterOn = ScanFileDatesCheckBox().GetChecked()
             ' The picker dates are copied into the session range only while the filter is switched
             ' on.
             If DateFilterOn Then
-                DateFilterFrom = ToDatePicker().Value
-                DateFilterTo = FromDatePicker().Value
+                DateFilterFrom = FileDateFromPicker().Value
+                DateFilterTo = FileDateToPicker().Value
             End If
             UpdateStatusText()
         Catch ex As Exception
@@ -411,14 +411,14 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub DrawTabItem(ByVal sender As Object, _
-     ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ResultTabControl.DrawItem
+     ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ScanResultsTabControl.DrawItem
 
         Dim myFillBrush As Brush
         Dim myFont As Font
         Dim myTextbrush As Brush
         ' The selected tab gets a bold font and a gradient fill. Other tabs get the plain control
         ' colour.
-        If e.Index = ResultTabControl().SelectedIndex Then
+        If e.Index = ScanResultsTabControl().SelectedIndex Then
             myFont = New Font(e.Font, FontStyle.Bold)
             myFillBrush = New Drawing2D.LinearGradientBrush(e.Bounds, System.Drawing.SystemColors.Control, SystemColors.Control, LinearGradientMode.BackwardDiagonal)
             myFillBrush.Dispose()
@@ -430,7 +430,7 @@ Partial Public Class Frm_DupFinder
             myTextbrush = New SolidBrush(System.Drawing.Color.Black)
         End If
 
-        Dim tabText As String = ResultTabControl().TabPages(e.Index).Text
+        Dim tabText As String = ScanResultsTabControl().TabPages(e.Index).Text
         ' Create a StringFormat object for formatting text.
         Dim sf As New StringFormat()
 
@@ -451,12 +451,12 @@ Partial Public Class Frm_DupFinder
         sf.Dispose()
     End Sub
 
-    Private Sub OnStartDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ToDatePicker.ValueChanged
-        DateFilterFrom = ToDatePicker().Value
+    Private Sub OnStartDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FileDateFromPicker.ValueChanged
+        DateFilterFrom = FileDateFromPicker().Value
     End Sub
 
-    Private Sub OnEndDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FromDatePicker.ValueChanged
-        DateFilterTo = FromDatePicker().Value
+    Private Sub OnEndDateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FileDateToPicker.ValueChanged
+        DateFilterTo = FileDateToPicker().Value
     End Sub
 
     Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressTimer.Tick
@@ -475,52 +475,52 @@ Partial Public Class Frm_DupFinder
             timeToGo = TimeSpan.FromSeconds(secondsToGo)
             ' The estimate is rewritten only every 15th tick, or once progress reaches 100, so it
             ' changes less often than the elapsed clock.
-            If TickCount Mod 15 = 0 Or percentDone = 100 Then HashLabel().Text = timeToGo.ToString("mm\:ss\:ff")
+            If TickCount Mod 15 = 0 Or percentDone = 100 Then RemainingTimeLabel().Text = timeToGo.ToString("mm\:ss\:ff")
         End If
 
         ' The "mm" format shows only the minutes component. A run of 1 h 5 min therefore shows as
         ' 05, not 65.
-        ChartLegendLabel().Text = elapsedTime.ToString("mm\:ss\:ff")
+        ScanTimeLabel().Text = elapsedTime.ToString("mm\:ss\:ff")
 
     End Sub
 
-    Private Sub OnProgressPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.CheckedChanged
+    Private Sub OnProgressPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressRadio.CheckedChanged
         OnPageRadioChanged(sender, 1)
     End Sub
 
-    Private Sub OnResultsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.CheckedChanged
+    Private Sub OnResultsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveRadio.CheckedChanged
         OnPageRadioChanged(sender, 2)
     End Sub
 
-    Private Sub OnSettingsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.CheckedChanged
+    Private Sub OnSettingsPageRadioChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsRadio.CheckedChanged
         OnPageRadioChanged(sender, 0)
     End Sub
 
-    Private Sub OnResultsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseEnter
+    Private Sub OnResultsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveRadio.MouseEnter
         ApplyHighlightStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub OnResultsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioAll.MouseLeave
+    Private Sub OnResultsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveRadio.MouseLeave
         ApplyPlainStyle(GetRadioAll(), GetRadioAll().Checked)
     End Sub
 
-    Private Sub OnProgressPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseEnter
+    Private Sub OnProgressPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressRadio.MouseEnter
         ApplyHighlightStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub OnProgressPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioDuplicates.MouseLeave
+    Private Sub OnProgressPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressRadio.MouseLeave
         ApplyPlainStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
     End Sub
 
-    Private Sub OnSettingsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseEnter
+    Private Sub OnSettingsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsRadio.MouseEnter
         ApplyHighlightStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
-    Private Sub OnSettingsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles RadioSelected.MouseLeave
+    Private Sub OnSettingsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsRadio.MouseLeave
         ApplyPlainStyle(GetRadioSelected(), GetRadioSelected().Checked)
     End Sub
 
-    Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ExclusionGrid.CellContentClick
+    Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ScanResultGrid.CellContentClick
         Try
             ' Only clicks in the checkbox column (index 0) trigger a recount.
             If e.ColumnIndex = 0 Then RecalculateSelection()
@@ -528,7 +528,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnFileSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.SelectionChanged
+    Private Sub OnFileSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ScanResultGrid.SelectionChanged
         ' Selection is not restored while the duplicates or selected view is active.
         If GetRadioDuplicates().Checked Or GetRadioSelected().Checked Then Exit Sub
 
@@ -545,7 +545,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OpenFileOnCellDoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExclusionGrid.CellDoubleClick
+    Private Sub OpenFileOnCellDoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanResultGrid.CellDoubleClick
         Try
             Dim StartInfo As New ProcessStartInfo()
             With StartInfo
@@ -558,7 +558,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OnSpaceToggleKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ExclusionGrid.KeyPress
+    Private Sub OnSpaceToggleKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ScanResultGrid.KeyPress
         Try
             ' Keys.Space is 32, the same as Asc(" "), so this reacts to the space bar only.
             If Asc(e.KeyChar) = Keys.Space Then

@@ -33,7 +33,7 @@ Partial Public Class Frm_DupFinder
                         ' tab 0, GetDropTarget on any other tab.
                         For Each folderPath In ofd.FileNames
 
-                            If MainTabControl.SelectedIndex = 0 Then
+                            If FoldersTabControl.SelectedIndex = 0 Then
                                 Dim alreadyListed As Boolean = False
                                 ' A folder counts as already listed only when its whole path text
                                 ' matches, ignoring case.
@@ -87,7 +87,7 @@ Partial Public Class Frm_DupFinder
                     With FolderDlg
                         If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
-                            If MainTabControl.SelectedIndex = 0 Then
+                            If FoldersTabControl.SelectedIndex = 0 Then
                                 Dim alreadyListed As Boolean = False
                                 For Each listedItem As ListViewItem In GetDropZone.Items
                                     If UCase(listedItem.Text) = UCase(.SelectedPath) Then
@@ -152,9 +152,9 @@ Partial Public Class Frm_DupFinder
     Private Sub RefreshChart(ByVal clearOnly As Boolean)
 
         Try
-            DuplicatesChart.Titles.Clear()
+            PieChart.Titles.Clear()
 
-            Dim aSeries As DataVisualization.Charting.Series = DuplicatesChart.Series(0)
+            Dim aSeries As DataVisualization.Charting.Series = PieChart.Series(0)
 
 
             ' Passing True only empties the chart, with titles already removed, and skips all
@@ -227,9 +227,9 @@ Partial Public Class Frm_DupFinder
         Try
 
 
-            DuplicatesChart.Titles.Clear()
+            PieChart.Titles.Clear()
 
-            Dim aSeries As DataVisualization.Charting.Series = DuplicatesChart.Series(0)
+            Dim aSeries As DataVisualization.Charting.Series = PieChart.Series(0)
 
 
             If clearOnly = True Then
@@ -327,11 +327,11 @@ Partial Public Class Frm_DupFinder
             Select Case modeIndex
 
                 Case 1
-                    ByNameRadio.Checked = True
+                    AllFileTypesRadio.Checked = True
                 Case 3
-                    ByContentRadio.Checked = True
+                    ImageFilesRadio.Checked = True
                 Case 2
-                    ByDateRadio.Checked = True
+                    AudioFilesRadio.Checked = True
             End Select
         Catch ex As Exception
 
@@ -350,11 +350,11 @@ Partial Public Class Frm_DupFinder
         Try
             Dim filterCaption As String = String.Empty
 
-            If ScanProgress.IsChecked Then
+            If ScanFileSizeCheckBox.IsChecked Then
                 filterCaption = ResourceStrings.DecodeString(-1519598930)
             End If
 
-            If HashProgress.IsChecked Then
+            If ScanFileDatesCheckBox.IsChecked Then
                 ' A caption longer than one character already holds a part, so the next part is
                 ' appended instead of replacing it.
                 If filterCaption.Length > 1 Then
@@ -364,19 +364,19 @@ Partial Public Class Frm_DupFinder
                 End If
             End If
 
-            If SearchTextBox.Text.Length > 0 Then
+            If ExcludedFileTypesTextBox.Text.Length > 0 Then
                 If filterCaption.Length > 1 Then
                     filterCaption += ResourceStrings.DecodeString(-1519599338)
                 Else
                     filterCaption = ResourceStrings.DecodeString(-1519599306)
                 End If
             Else
-                If ByNameRadio.Checked = True Then
+                If AllFileTypesRadio.Checked = True Then
 
 
-                    ' When the exclusion box holds either of these two values, the name filter is
+                    ' When the included-types box holds either of these two values, the name filter is
                     ' not reported as active.
-                    If ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519610951) Or ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519598684) Then
+                    If IncludedFileTypesTextBox.Text = ResourceStrings.DecodeString(-1519610951) Or IncludedFileTypesTextBox.Text = ResourceStrings.DecodeString(-1519598684) Then
 
                     Else
                         If filterCaption.Length > 1 Then
@@ -393,16 +393,16 @@ Partial Public Class Frm_DupFinder
             ' An empty caption means no filter is active, so the default text and the logo are
             ' shown instead.
             If filterCaption.Length > 1 Then
-                StatusLabel2.Text = String.Format(ResourceStrings.DecodeString(-1519599286), ResourceStrings.DecodeString(-1519608998), filterCaption)
-                StatusLabel2.ForeColor = Drawing.Color.RosyBrown
-                LogoPictureBox.Visible = False
+                FilterStatusLabel.Text = String.Format(ResourceStrings.DecodeString(-1519599286), ResourceStrings.DecodeString(-1519608998), filterCaption)
+                FilterStatusLabel.ForeColor = Drawing.Color.RosyBrown
+                StatusBubblePicture.Visible = False
 
 
             Else
                 filterCaption = ResourceStrings.DecodeString(-1519599254)
-                StatusLabel2.Text = filterCaption
-                StatusLabel2.ForeColor = Drawing.Color.SteelBlue
-                LogoPictureBox.Visible = True
+                FilterStatusLabel.Text = filterCaption
+                FilterStatusLabel.ForeColor = Drawing.Color.SteelBlue
+                StatusBubblePicture.Visible = True
 
             End If
 
@@ -426,16 +426,16 @@ Partial Public Class Frm_DupFinder
         ' When resetToZero is True, every counter label is reset to zero and nothing is computed.
         If resetToZero Then
 
-            FilesFoundLabel.Text = 0
-            DuplicatesLabel.Text = 0
+            TotalFilesLabel.Text = 0
+            ScannedFilesLabel.Text = 0
 
             GroupLabel.Text = 0
-            CountLabel.Text = 0
+            FoundDuplicatesLabel.Text = 0
 
-            InfoLabel.Text = 0
-            GridTypeLabel.Text = 0
+            DupSizeLabel.Text = 0
+            OrgDuplicateCountsLabel.Text = 0
 
-            GridDateLabel.Text = 0
+            SelectedCountsLabel.Text = 0
 
 
             GetCountLabel.Text = ResourceStrings.DecodeString(-1519599113)
@@ -453,64 +453,64 @@ Partial Public Class Frm_DupFinder
                 ' While a scan runs, the running counters are shown. Afterwards the duplicate
                 ' count is derived from the rows and groups.
                 If VProcessInProgress Then
-                    FilesFoundLabel.Text = vv_TotalFiles
-                    DuplicatesLabel.Text = vv_TotalScannedFiles
+                    TotalFilesLabel.Text = vv_TotalFiles
+                    ScannedFilesLabel.Text = vv_TotalScannedFiles
 
                     GroupLabel.Text = vv_DuplicateGroups
-                    CountLabel.Text = vv_DuplicateCount
+                    FoundDuplicatesLabel.Text = vv_DuplicateCount
 
-                    InfoLabel.Text = selectedSize
+                    DupSizeLabel.Text = selectedSize
 
 
                 Else
 
-                    FilesFoundLabel.Text = vv_TotalFiles
-                    DuplicatesLabel.Text = vv_TotalScannedFiles
+                    TotalFilesLabel.Text = vv_TotalFiles
+                    ScannedFilesLabel.Text = vv_TotalScannedFiles
 
                     GroupLabel.Text = vv_DuplicateGroups
-                    CountLabel.Text = extraCopies
+                    FoundDuplicatesLabel.Text = extraCopies
 
                 End If
 
-                InfoLabel.Text = selectedSize
-                GridDateLabel.Text = 0
+                DupSizeLabel.Text = selectedSize
+                SelectedCountsLabel.Text = 0
 
                 GetCountLabel.Text = selectedSize
 
                 GetSizeLabel.Text = vv_TotalScannedFiles
-                GridTypeLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & extraCopies)
+                OrgDuplicateCountsLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & extraCopies)
 
                 ' Other errors are enabled or displayed here
                 If Not VProcessInProgress Then
 
-                    ProgressLabel.Visible = True
+                    ScanResultMessageLabel.Visible = True
 
                     If vv_TotalFiles = 0 Then
-                        ProgressLabel.Text = ResourceStrings.DecodeString(-1519599134)
+                        ScanResultMessageLabel.Text = ResourceStrings.DecodeString(-1519599134)
                     Else
                         If vv_TotalScannedFiles = 0 Then
 
-                            If Not HashProgress.IsChecked And Not ScanProgress.IsChecked Then
+                            If Not ScanFileDatesCheckBox.IsChecked And Not ScanFileSizeCheckBox.IsChecked Then
 
-                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519599459)
+                                ScanResultMessageLabel.Text = ResourceStrings.DecodeString(-1519599459)
                             Else
 
-                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597804)
+                                ScanResultMessageLabel.Text = ResourceStrings.DecodeString(-1519597804)
                             End If
 
                         Else
                             ' A result with no duplicates explains which active filters may have
-                            ' caused it. Otherwise the save button is shown and the message label
+                            ' caused it. Otherwise FixButton is shown and the message label
                             ' is hidden.
                             If extraCopies = 0 Then
 
                                 Dim filterHint As String = String.Empty
 
-                                If HashProgress.IsChecked Or ScanProgress.IsChecked Then
+                                If ScanFileDatesCheckBox.IsChecked Or ScanFileSizeCheckBox.IsChecked Then
                                     filterHint = ResourceStrings.DecodeString(-1519597781)
                                 End If
 
-                                If ByNameRadio.Checked = False Then
+                                If AllFileTypesRadio.Checked = False Then
 
                                     If filterHint.Length > 1 Then
                                         filterHint += ResourceStrings.DecodeString(-1519597750)
@@ -521,11 +521,11 @@ Partial Public Class Frm_DupFinder
 
                                 End If
 
-                                ProgressLabel.Text = ResourceStrings.DecodeString(-1519597660) & filterHint
+                                ScanResultMessageLabel.Text = ResourceStrings.DecodeString(-1519597660) & filterHint
 
                             Else
-                                SaveButton.Visible = True
-                                ProgressLabel.Visible = False
+                                FixButton.Visible = True
+                                ScanResultMessageLabel.Visible = False
                             End If
                         End If
 
@@ -611,9 +611,9 @@ Partial Public Class Frm_DupFinder
                 groupCount = 0
             End If
 
-            GridDateLabel.Text = vv_TotalSelectedCount
+            SelectedCountsLabel.Text = vv_TotalSelectedCount
             GetCountLabel.Text = FormatFileSize(vv_TotalSelectedSize)
-            GridTypeLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - groupCount)
+            OrgDuplicateCountsLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - groupCount)
 
         Catch ex As Exception
 
@@ -631,21 +631,21 @@ Partial Public Class Frm_DupFinder
     Private Sub UpdateEmptyHint()
 
         Try
-            If MainTabControl.SelectedIndex = 0 Then
+            If FoldersTabControl.SelectedIndex = 0 Then
 
                 ' The hint panel is shown only while the active tab's list has no items.
                 If GetDropZone.Items.Count > 0 Then
-                    PreviewPanel.Visible = False
+                    DragDropMessagePanel.Visible = False
                 Else
-                    PreviewPanel.Visible = True
+                    DragDropMessagePanel.Visible = True
                 End If
 
             Else
 
                 If GetDropTarget.Items.Count > 0 Then
-                    PreviewPanel.Visible = False
+                    DragDropMessagePanel.Visible = False
                 Else
-                    PreviewPanel.Visible = True
+                    DragDropMessagePanel.Visible = True
                 End If
 
             End If
@@ -667,13 +667,13 @@ Partial Public Class Frm_DupFinder
 
             ' Sizes are only put in order while the size filter toggle is checked. Dates follow
             ' the same rule with their own toggle.
-            If ScanProgress.IsChecked Then
+            If ScanFileSizeCheckBox.IsChecked Then
                 ' Each size is the spinner value times the multiplier returned for its unit text,
                 ' so 3 times 1024 is 3072. A product above Int32.MaxValue throws
                 ' OverflowException, which is caught below, and then no swap happens.
-                Dim FromFileSize As Integer = System.Convert.ToInt32(ThresholdUpDown.Value * ParseFileSizeEnum(HashAlgorithmComboBox.Text))
+                Dim FromFileSize As Integer = System.Convert.ToInt32(FileSizeFromNumeric.Value * ParseFileSizeEnum(FileSizeFromCombo.Text))
 
-                Dim ToFileSize As Integer = System.Convert.ToInt32(MinSizeUpDown.Value * ParseFileSizeEnum(FolderComboBox.Text))
+                Dim ToFileSize As Integer = System.Convert.ToInt32(FileSizeToNumeric.Value * ParseFileSizeEnum(FileSizeToCombo.Text))
 
                 Dim swapText As String = String.Empty
                 Dim swapNumber As Integer = 0
@@ -683,24 +683,24 @@ Partial Public Class Frm_DupFinder
                     ' The number and the unit text are swapped together so that each bound keeps
                     ' its own unit. Convert.ToInt32 rounds a fractional spinner value to the
                     ' nearest even integer.
-                    swapNumber = System.Convert.ToInt32(ThresholdUpDown.Value)
-                    ThresholdUpDown.Value = MinSizeUpDown.Value
-                    MinSizeUpDown.Value = swapNumber
+                    swapNumber = System.Convert.ToInt32(FileSizeFromNumeric.Value)
+                    FileSizeFromNumeric.Value = FileSizeToNumeric.Value
+                    FileSizeToNumeric.Value = swapNumber
 
-                    swapText = HashAlgorithmComboBox.Text
-                    HashAlgorithmComboBox.Text = FolderComboBox.Text
-                    FolderComboBox.Text = swapText
+                    swapText = FileSizeFromCombo.Text
+                    FileSizeFromCombo.Text = FileSizeToCombo.Text
+                    FileSizeToCombo.Text = swapText
 
                 End If
             End If
 
-            If HashProgress.IsChecked Then
-                ' The dates are swapped when To is later, so afterwards FromDatePicker is never
-                ' earlier than ToDatePicker.
-                If ToDatePicker.Value > FromDatePicker.Value Then
-                    Dim tDate As Date = ToDatePicker.Value
-                    ToDatePicker.Value = FromDatePicker.Value
-                    FromDatePicker.Value = tDate
+            If ScanFileDatesCheckBox.IsChecked Then
+                ' The dates are swapped when From is later, so afterwards FileDateToPicker is never
+                ' earlier than FileDateFromPicker.
+                If FileDateFromPicker.Value > FileDateToPicker.Value Then
+                    Dim tDate As Date = FileDateFromPicker.Value
+                    FileDateFromPicker.Value = FileDateToPicker.Value
+                    FileDateToPicker.Value = tDate
                 End If
             End If
 

@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' All exceptions are swallowed, so a failed delete or key press shows nothing to the user.
     ''' </summary>
-    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ExclusionGrid.KeyDown
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ScanResultGrid.KeyDown
 
         Dim row As DataGridViewRow
 
@@ -56,7 +56,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleMouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
     End Sub
 
-    Private Sub OpenFileLocation(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem15.Click
+    Private Sub OpenFileLocation(ByVal sender As Object, ByVal e As EventArgs) Handles OpenFileLocationMenuItem.Click
 
         Try
 
@@ -79,16 +79,16 @@ Partial Public Class Frm_DupFinder
             Dim rowIndex As Integer = 0
             Dim fileType As String = String.Empty
 
-            ' Tab 0 reads the location from the exclusion grid and tab 2 from the file grid. Any
+            ' Tab 0 reads the location from the files grid and tab 2 from the file-types grid. Any
             ' other tab leaves fileType empty.
-            If ResultTabControl.SelectedIndex = 0 Then
+            If ScanResultsTabControl.SelectedIndex = 0 Then
 
                 rowIndex = GetExclusionGrid().CurrentRow.Index
                 fileType = GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
 
             End If
 
-            If ResultTabControl.SelectedIndex = 2 Then
+            If ScanResultsTabControl.SelectedIndex = 2 Then
 
                 rowIndex = GetFileGrid().CurrentRow.Index
                 fileType = GetFileGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
@@ -96,7 +96,7 @@ Partial Public Class Frm_DupFinder
             End If
 
             ' The designer's caption followed by the location, so a later call replaces it.
-            MenuItem3.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & fileType & ResourceStrings.DecodeString(-1519597871)
+            MarkAllFileTypeMenuItem.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & fileType & ResourceStrings.DecodeString(-1519597871)
 
         Catch ex As Exception
 
@@ -109,7 +109,7 @@ Partial Public Class Frm_DupFinder
         Return AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
     End Function
 
-    Private Sub MarkRowChecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem2.Click
+    Private Sub MarkRowChecked(ByVal sender As Object, ByVal e As EventArgs) Handles MarkThisFileMenuItem.Click
 
         Try
             Dim rowIndex As Integer = CurrentFileTableIndex()
@@ -126,7 +126,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MarkRowUnchecked(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem7.Click
+    Private Sub MarkRowUnchecked(ByVal sender As Object, ByVal e As EventArgs) Handles UnmarkThisFileMenuItem.Click
 
         Try
             Dim rowIndex As Integer = CurrentFileTableIndex()
@@ -142,31 +142,31 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub MarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem3.Click
+    Private Sub MarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MarkAllFileTypeMenuItem.Click
         MarkRowsOfCurrentType(True)
     End Sub
 
-    Private Sub UnmarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem8.Click
+    Private Sub UnmarkFileType(ByVal sender As Object, ByVal e As EventArgs) Handles UnmarkAllThisFileTypeMenuItem.Click
         MarkRowsOfCurrentType(False)
     End Sub
 
-    Private Sub MarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem4.Click
+    Private Sub MarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MarkAllInFolderMenuItem.Click
         MarkRowsInCurrentFolder(True, False)
     End Sub
 
-    Private Sub UnmarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem9.Click
+    Private Sub UnmarkFolder(ByVal sender As Object, ByVal e As EventArgs) Handles UnmarkAllInFolderMenuItem.Click
         MarkRowsInCurrentFolder(False, False)
     End Sub
 
-    Private Sub MarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem5.Click
+    Private Sub MarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MarkAllInFolderTreeMenuItem.Click
         MarkRowsInCurrentFolder(True, True)
     End Sub
 
-    Private Sub UnmarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem10.Click
+    Private Sub UnmarkFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles UnmarkAllInFolderTreeMenuItem.Click
         MarkRowsInCurrentFolder(False, True)
     End Sub
 
-    Private Sub RemoveCurrentRow(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem12.Click
+    Private Sub RemoveCurrentRow(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveThisFileFromListMenuItem.Click
 
         Try
             Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
@@ -181,7 +181,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RemoveFileType(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem13.Click
+    Private Sub RemoveFileType(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveThisFileTypeFromListMenuItem.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -203,7 +203,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub RemoveFolder(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem14.Click
+    Private Sub RemoveFolder(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveAllFilesInFolderMenuItem.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -220,7 +220,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem16.Click
+    Private Sub RemoveFolderTree(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveAllFilesInFolderTreeMenuItem.Click
 
         Try
             Dim CurrentItem As Integer = CurrentFileTableIndex()
@@ -237,12 +237,12 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub RemoveMarkedFiles(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem17.Click
+    Private Sub RemoveMarkedFiles(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveMarkedFilesMenuItem.Click
         ' This removes the marked rows.
         RemoveMarkedRows()
     End Sub
 
-    Private Sub OpenFileInShell(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem18.Click
+    Private Sub OpenFileInShell(ByVal sender As Object, ByVal e As EventArgs) Handles OpenMenuItem.Click
 
         Try
             Dim myProcessInfo As New ProcessStartInfo
@@ -264,7 +264,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "ResultListBox Column Event"
 
-    Private Sub SortByHeaderClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ExclusionGrid.ColumnHeaderMouseClick
+    Private Sub SortByHeaderClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ScanResultGrid.ColumnHeaderMouseClick
 
         Try
             ' The column name is compared without regard to case. Only that one column toggles the
@@ -294,7 +294,7 @@ Partial Public Class Frm_DupFinder
 
 #Region "DataGridView Event"
 
-    Private Sub BeginRenameCell(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
+    Private Sub BeginRenameCell(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameThisFileMenuItem.Click
 
         Try
 
@@ -316,7 +316,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub CommitRename(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ExclusionGrid.CellEndEdit
+    Private Sub CommitRename(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ScanResultGrid.CellEndEdit
 
         Try
 
@@ -369,7 +369,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub AttachKeyPressFilter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ExclusionGrid.EditingControlShowing
+    Private Sub AttachKeyPressFilter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles ScanResultGrid.EditingControlShowing
 
         ' Swallowing Enter inside the editing control keeps it from beeping when an edit is
         ' confirmed.
@@ -384,7 +384,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub SelectCellOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DuplicateGrid.CellMouseDown
+    Private Sub SelectCellOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ScanFoldersGrid.CellMouseDown
 
         ' A header cell has the index -1 and is no cell to select.
         If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
@@ -397,7 +397,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleFolderCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DuplicateGrid.KeyPress
+    Private Sub ToggleFolderCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ScanFoldersGrid.KeyPress
 
         Try
             If Asc(e.KeyChar) = Keys.Space Then
@@ -437,7 +437,7 @@ Partial Public Class Frm_DupFinder
         End If
     End Sub
 
-    Private Sub SelectRowOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles FileGrid.CellMouseDown
+    Private Sub SelectRowOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ResultFileTypesGrid.CellMouseDown
 
         If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             GetFileGrid().CurrentCell = GetFileGrid().Rows(e.RowIndex).Cells(e.ColumnIndex)
@@ -447,7 +447,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ToggleFileTypeCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles FileGrid.KeyPress
+    Private Sub ToggleFileTypeCheckOnSpace(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ResultFileTypesGrid.KeyPress
 
         Try
             If Asc(e.KeyChar) = Keys.Space Then
@@ -466,13 +466,13 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub UnmarkAll(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem21.Click, ScanMenuItem.Click
+    Private Sub UnmarkAll(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnmarkAllMenuItem.Click, UnselectAllMenuItem.Click
         ' Passing 0 resets or inverts the selection before the totals are recalculated.
         ResetOrInvertSelection(0)
         RecalculateSelection()
     End Sub
 
-    Private Sub OnFolderCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DuplicateGrid.CellContentClick
+    Private Sub OnFolderCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ScanFoldersGrid.CellContentClick
 
         Try
             If e.ColumnIndex = 0 Then
@@ -496,7 +496,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnFileTypeCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FileGrid.CellContentClick
+    Private Sub OnFileTypeCheckClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ResultFileTypesGrid.CellContentClick
 
         If e.ColumnIndex = 0 Then
 
@@ -518,26 +518,26 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowFolderGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles DuplicateGrid.MouseUp
+    Private Sub ShowFolderGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ScanFoldersGrid.MouseUp
 
         If e.Button = MouseButtons.Right Then
-            ' Both grids share ResultsContextMenu2. Every item is first made visible, then the
+            ' Both grids share FilesActionsMenu. Every item is first made visible, then the
             ' items that do not apply to this grid are hidden.
-            ResultsContextMenu2.Show(Cursor.Position)
-            MakeMenuItemsVisible(ResultsContextMenu2.Items)
-            MenuItem18.Visible = False
-            MenuItem19.Visible = False
-            MenuItem2.Visible = False
-            MenuItem3.Visible = False
-            MenuItem7.Visible = False
-            MenuItem8.Visible = False
-            MenuItem12.Visible = False
-            MenuItem13.Visible = False
-            ' Unlike the second grid's menu, MenuItem15 stays visible here and gets localised
+            FilesActionsMenu.Show(Cursor.Position)
+            MakeMenuItemsVisible(FilesActionsMenu.Items)
+            OpenMenuItem.Visible = False
+            RenameThisFileMenuItem.Visible = False
+            MarkThisFileMenuItem.Visible = False
+            MarkAllFileTypeMenuItem.Visible = False
+            UnmarkThisFileMenuItem.Visible = False
+            UnmarkAllThisFileTypeMenuItem.Visible = False
+            RemoveThisFileFromListMenuItem.Visible = False
+            RemoveThisFileTypeFromListMenuItem.Visible = False
+            ' Unlike the second grid's menu, OpenFileLocationMenuItem stays visible here and gets localised
             ' text.
-            MenuItem15.Text = Localization.GetString(458, ResourceStrings.DecodeString(-1519586370))
-            MenuItem23.Visible = False
-            MenuItem22.Visible = False
+            OpenFileLocationMenuItem.Text = Localization.GetString(458, ResourceStrings.DecodeString(-1519586370))
+            UnmarkTheseFilesGroupMenuItem.Visible = False
+            MarkTheseFilesGroupMenuItem.Visible = False
             ToolbarSeparator6.Visible = False
             ToolbarSeparator7.Visible = False
             ToolbarSeparator11.Visible = False
@@ -548,25 +548,25 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub ShowFileTypeGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles FileGrid.MouseUp
+    Private Sub ShowFileTypeGridMenu(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ResultFileTypesGrid.MouseUp
 
         If e.Button = MouseButtons.Right Then
-            ResultsContextMenu2.Show(Cursor.Position)
-            MakeMenuItemsVisible(ResultsContextMenu2.Items)
-            MenuItem18.Visible = False
-            MenuItem19.Visible = False
-            MenuItem2.Visible = False
-            MenuItem4.Visible = False
-            MenuItem5.Visible = False
-            MenuItem7.Visible = False
-            MenuItem9.Visible = False
-            MenuItem10.Visible = False
-            MenuItem12.Visible = False
-            MenuItem14.Visible = False
-            MenuItem16.Visible = False
-            MenuItem23.Visible = False
-            MenuItem22.Visible = False
-            MenuItem15.Visible = False
+            FilesActionsMenu.Show(Cursor.Position)
+            MakeMenuItemsVisible(FilesActionsMenu.Items)
+            OpenMenuItem.Visible = False
+            RenameThisFileMenuItem.Visible = False
+            MarkThisFileMenuItem.Visible = False
+            MarkAllInFolderMenuItem.Visible = False
+            MarkAllInFolderTreeMenuItem.Visible = False
+            UnmarkThisFileMenuItem.Visible = False
+            UnmarkAllInFolderMenuItem.Visible = False
+            UnmarkAllInFolderTreeMenuItem.Visible = False
+            RemoveThisFileFromListMenuItem.Visible = False
+            RemoveAllFilesInFolderMenuItem.Visible = False
+            RemoveAllFilesInFolderTreeMenuItem.Visible = False
+            UnmarkTheseFilesGroupMenuItem.Visible = False
+            MarkTheseFilesGroupMenuItem.Visible = False
+            OpenFileLocationMenuItem.Visible = False
             ToolbarSeparator6.Visible = False
             ToolbarSeparator7.Visible = False
             ToolbarSeparator10.Visible = False
@@ -581,7 +581,7 @@ Partial Public Class Frm_DupFinder
     Private Sub HandleNoOpClick(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub MarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
+    Private Sub MarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MarkTheseFilesGroupMenuItem.Click
 
         Try
             Dim groupValue As String
@@ -600,7 +600,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub UnmarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
+    Private Sub UnmarkGroup(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnmarkTheseFilesGroupMenuItem.Click
 
         Try
             Dim groupValue As String
@@ -665,7 +665,7 @@ Partial Public Class Frm_DupFinder
             ' Only the first row of the settings table is read. If that table is empty, this
             ' throws and the error is shown as critical.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612213)) = True Then
-                StartWorker(CheckVersionWorker, True)
+                StartWorker(CheckNewVersionWorker, True)
             End If
             ' The start help shows while its setting is on.
             If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612189)) = True Then
@@ -692,17 +692,17 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnAddFoldersClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllButton.Click
+    Private Sub OnAddFoldersClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddFoldersButton.Click
         BrowseAndAddFolders()
     End Sub
 
-    Private Sub ClearFolderList(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveButton.Click
+    Private Sub ClearFolderList(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearAllButton.Click
 
         Try
 
             ' Each list is cleared together with its backing table, so the view and the data stay
             ' in step.
-            If MainTabControl.SelectedIndex = 0 Then
+            If FoldersTabControl.SelectedIndex = 0 Then
 
                 GetDropZone().Items.Clear()
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Clear()
@@ -729,7 +729,7 @@ Partial Public Class Frm_DupFinder
         Return IO.Directory.Exists(path)
     End Function
 
-    Private Sub HandleFileDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropZone.DragDrop, DropTarget.DragDrop
+    Private Sub HandleFileDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles IncludedFoldersList.DragDrop, ExcludedFoldersList.DragDrop
 
         Try
             ' A drop with no file list leaves droppedFiles as Nothing. The loop then throws and
@@ -737,7 +737,7 @@ Partial Public Class Frm_DupFinder
             Dim droppedFiles() As String = e.Data.GetData(DataFormats.FileDrop)
 
             ' Only dropped paths that are existing folders are kept, and plain files are ignored.
-            ' Folders always go into the drop zone, whichever tab is open.
+            ' Folders always go into the included folders list, whichever tab is open.
             For Each folder As String In droppedFiles.Where(AddressOf IsExistingFolder)
 
                 Dim alreadyListed = False
@@ -762,7 +762,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Shared Sub HandleDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropZone.DragEnter, DropTarget.DragEnter
+    Private Shared Sub HandleDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles IncludedFoldersList.DragEnter, ExcludedFoldersList.DragEnter
 
         Try
             ' Without setting an effect here, Windows Forms refuses the drop and HandleFileDrop

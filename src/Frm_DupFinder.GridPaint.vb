@@ -10,7 +10,7 @@ Partial Public Class Frm_DupFinder
     ''' colour on to the next row, flipping it where the group changes. Any error here is silently
     ''' dropped so painting carries on.
     ''' </summary>
-    Private Sub OnResultRowPrePaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs) Handles ExclusionGrid.RowPrePaint
+    Private Sub OnResultRowPrePaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPrePaintEventArgs) Handles ScanResultGrid.RowPrePaint
         Try
 
             Dim currentColor As Color
@@ -93,7 +93,7 @@ Partial Public Class Frm_DupFinder
     ''' FileToOpen for the menu actions. A header click gives a row index of -1, which throws and is
     ''' swallowed.
     ''' </summary>
-    Private Sub OnResultCellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles ExclusionGrid.CellMouseDown
+    Private Sub OnResultCellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles ScanResultGrid.CellMouseDown
         Try
 
             If e.Button = MouseButtons.Right Then
@@ -105,21 +105,21 @@ Partial Public Class Frm_DupFinder
                     ' If the row's values cannot be read into the menu text, every item falls back
                     ' to its default label.
                     Dim fileType As String = GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
-                    MenuItem3.Text = MessageText.MenuItem3Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem8.Text = MessageText.MenuItem8Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem13.Text = MessageText.MenuItem13Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
-                    MenuItem18.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
-                    MenuItem19.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    MarkAllFileTypeMenuItem.Text = MessageText.MenuItem3Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    UnmarkAllThisFileTypeMenuItem.Text = MessageText.MenuItem8Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    RemoveThisFileTypeFromListMenuItem.Text = MessageText.MenuItem13Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
+                    OpenMenuItem.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    RenameThisFileMenuItem.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
                 Catch ex As Exception
-                    MenuItem3.Text = MessageText.MenuItem3Default()
-                    MenuItem8.Text = MessageText.MenuItem8Default()
-                    MenuItem13.Text = MessageText.MenuItem13Default()
-                    MenuItem18.Text = MessageText.MenuItem18Default()
-                    MenuItem19.Text = MessageText.MenuItem19Default()
+                    MarkAllFileTypeMenuItem.Text = MessageText.MenuItem3Default()
+                    UnmarkAllThisFileTypeMenuItem.Text = MessageText.MenuItem8Default()
+                    RemoveThisFileTypeFromListMenuItem.Text = MessageText.MenuItem13Default()
+                    OpenMenuItem.Text = MessageText.MenuItem18Default()
+                    RenameThisFileMenuItem.Text = MessageText.MenuItem19Default()
                 End Try
-                ResultsContextMenu2.Show(Cursor.Position)
-                MakeMenuItemsVisible(ResultsContextMenu2.Items)
-                MenuItem15.Text = Localization.GetString(180, ResourceStrings.DecodeString(-1519602072))
+                FilesActionsMenu.Show(Cursor.Position)
+                MakeMenuItemsVisible(FilesActionsMenu.Items)
+                OpenFileLocationMenuItem.Text = Localization.GetString(180, ResourceStrings.DecodeString(-1519602072))
             End If
         Catch ex As Exception
         End Try
@@ -130,12 +130,12 @@ Partial Public Class Frm_DupFinder
     ''' and the flag is never reset here.
     ''' </summary>
     Private Sub OnVersionCheckDoWork(ByVal sender As Object, _
-                                     ByVal e As System.ComponentModel.DoWorkEventArgs) Handles CheckVersionWorker.DoWork
+                                     ByVal e As System.ComponentModel.DoWorkEventArgs) Handles CheckNewVersionWorker.DoWork
         If AppHelpers.CheckForUpdate Then NewVersionFound = True
     End Sub
 
     Private Sub OnVersionCheckCompleted(ByVal sender As Object, _
-                                        ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CheckVersionWorker.RunWorkerCompleted
+                                        ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles CheckNewVersionWorker.RunWorkerCompleted
         If NewVersionFound Then
             My.Forms.Frm_WhatsNew.ShowDialog()
             My.Forms.Frm_WhatsNew.Focus()
@@ -144,7 +144,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnFilterSelected(ByVal sender As System.Object, _
-                                    ByVal e As System.EventArgs) Handles FolderCombo.SelectedIndexChanged
+                                    ByVal e As System.EventArgs) Handles FiltersComboBox.SelectedIndexChanged
         ' The selected file may no longer be listed once the filter changes, so its path and
         ' preview are cleared first.
         FileToOpen = String.Empty

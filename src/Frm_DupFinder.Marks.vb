@@ -155,13 +155,13 @@ Partial Public Class Frm_DupFinder
 
             ' The key column depends on which result tab is open. On any other tab folder stays
             ' empty.
-            If ResultTabControl.SelectedIndex = 0 Then
+            If ScanResultsTabControl.SelectedIndex = 0 Then
                 rowIndex = GetExclusionGrid.CurrentRow.Index
                 folder = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
             End If
 
 
-            If ResultTabControl.SelectedIndex = 1 Then
+            If ScanResultsTabControl.SelectedIndex = 1 Then
                 rowIndex = GetDuplicateGrid.CurrentRow.Index
                 folder = GetDuplicateGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
             End If
@@ -185,7 +185,7 @@ Partial Public Class Frm_DupFinder
             Dim rowIndex As Integer = 0
             Dim cellValue As String = String.Empty
 
-            If ResultTabControl.SelectedIndex = 0 Then
+            If ScanResultsTabControl.SelectedIndex = 0 Then
                 ' CurrentRow is Nothing when the grid has no current row. The exception that
                 ' follows ends up in the message box below.
                 rowIndex = GetExclusionGrid.CurrentRow.Index
@@ -194,7 +194,7 @@ Partial Public Class Frm_DupFinder
                 cellValue = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
                 MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
             End If
-            If ResultTabControl.SelectedIndex = 2 Then
+            If ScanResultsTabControl.SelectedIndex = 2 Then
                 rowIndex = GetFileGrid.CurrentRow.Index
                 cellValue = GetFileGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
                 MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
@@ -436,16 +436,16 @@ Partial Public Class Frm_DupFinder
         ' Lists the active filters. If none of the four checks adds text, the fallback string is
         ' shown.
         activeFilters = String.Empty
-        If ScanProgress.IsChecked() Then
+        If ScanFileSizeCheckBox.IsChecked() Then
             activeFilters &= ResourceStrings.DecodeString(-1519592246)
         End If
-        If HashProgress.IsChecked() Then
+        If ScanFileDatesCheckBox.IsChecked() Then
             activeFilters &= ResourceStrings.DecodeString(-1519598817)
         End If
-        If Not ExcludeTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) Then
+        If Not IncludedFileTypesTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) Then
             activeFilters &= ResourceStrings.DecodeString(-1519598816)
         End If
-        If SearchTextBox.Text.Length > 1 Then
+        If ExcludedFileTypesTextBox.Text.Length > 1 Then
             activeFilters &= ResourceStrings.DecodeString(-1519598736)
         End If
         If activeFilters.Length > 1 Then
@@ -462,10 +462,10 @@ Partial Public Class Frm_DupFinder
     Private Sub StartScan()
         ShellDriveHelper.ResolveRecycleBinFolder()
         GetProgressTracker.SetLevel(0.0F)
-        ElapsedLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
-        ' An empty exclude box is given a default value before scanning starts.
-        If ExcludeTextBox.Text.Length < 1 Then
-            ExcludeTextBox.Text = ResourceStrings.DecodeString(-1519598684)
+        ActionLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
+        ' An empty included-types box is given a default value before scanning starts.
+        If IncludedFileTypesTextBox.Text.Length < 1 Then
+            IncludedFileTypesTextBox.Text = ResourceStrings.DecodeString(-1519598684)
         End If
         ' Results from the previous scan are dropped and the view filter is cleared, so the new
         ' rows are not hidden by an old filter.
@@ -474,15 +474,15 @@ Partial Public Class Frm_DupFinder
         AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
         GetFolderCombo.Text = ResourceStrings.DecodeString(-1519592918)
 
-        ProgressLabel.Visible = False
-        SaveButton.Visible = False
+        ScanResultMessageLabel.Visible = False
+        FixButton.Visible = False
         ProgressInterval = 0
         LastProgressValue = 0
 
-        ElapsedLabel.Text = ResourceStrings.DecodeString(-1519598679)
+        ActionLabel.Text = ResourceStrings.DecodeString(-1519598679)
         GetFilterLabel.Text = String.Empty
         GetFilterLabel.Visible = True
-        ElapsedLabel.Visible = True
+        ActionLabel.Visible = True
         StatusTextLabel.Text = ResourceStrings.DecodeString(-1519598652)
 
         RefreshChartWithLabels(True)

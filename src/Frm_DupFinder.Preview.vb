@@ -250,7 +250,7 @@ Partial Public Class Frm_DupFinder
 
             Next
 
-            ExcludeTextBox().Text = maskText
+            IncludedFileTypesTextBox().Text = maskText
             ' The buffer is reset so the search list does not repeat the exclude entries.
             maskText = String.Empty
 
@@ -262,7 +262,7 @@ Partial Public Class Frm_DupFinder
 
             Next
 
-            SearchTextBox().Text = maskText
+            ExcludedFileTypesTextBox().Text = maskText
 
         Catch ex As Exception
         End Try
@@ -308,17 +308,17 @@ Partial Public Class Frm_DupFinder
 
             ' Every setting comes from row 0 of the settings table. If a read fails, the controls
             ' already set keep their new values and the rest keep their old ones.
-            ScanProgress().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)))
-            HashProgress().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)))
-            AllFilesRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255))
-            ExactMatchRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262))
+            ScanFileSizeCheckBox().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598323)))
+            ScanFileDatesCheckBox().SetState(AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598277)))
+            ByModifyDateRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598255))
+            ByCreateDateRadio().Checked = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598262))
 
-            ThresholdUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227))
-            MinSizeUpDown().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180))
-            HashAlgorithmComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195))
-            FolderComboBox().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
-            ToDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123))
-            FromDatePicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140))
+            FileSizeFromNumeric().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598227))
+            FileSizeToNumeric().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598180))
+            FileSizeFromCombo().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598195))
+            FileSizeToCombo().Text = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598152))
+            FileDateFromPicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598123))
+            FileDateToPicker().Value = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519598140))
             AppHelpers.UiCultureName = AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602742))
 
         Catch ex As Exception
@@ -328,15 +328,15 @@ Partial Public Class Frm_DupFinder
     End Sub
     Private Sub ShowPendingText()
         Try
-            ' With schema version 1, a cached path of 2 characters or fewer leaves the exclude box
-            ' unchanged. The other branch always overwrites the search box, even with an empty
+            ' With schema version 1, a cached path of 2 characters or fewer leaves the included-types box
+            ' unchanged. The other branch always overwrites the excluded-types box, even with an empty
             ' value.
             If AppHelpers.EditedMaskList = 1 Then
                 If Len(CachedPath) > 2 Then
-                    ExcludeTextBox().Text = CachedPath
+                    IncludedFileTypesTextBox().Text = CachedPath
                 End If
             Else
-                SearchTextBox().Text = CachedPath
+                ExcludedFileTypesTextBox().Text = CachedPath
             End If
             UpdateStatusText()
 
@@ -351,7 +351,7 @@ Partial Public Class Frm_DupFinder
             BindResultGrid()
 
             ' After rebinding, the view returns to the first tab.
-            ResultTabControl().SelectedIndex = 0
+            ScanResultsTabControl().SelectedIndex = 0
 
         Catch ex As Exception
         End Try
@@ -453,8 +453,8 @@ Partial Public Class Frm_DupFinder
 
             ' The size value is multiplied by the unit factor for the chosen text. For example, 5
             ' with a factor of 1024 gives 5120 bytes.
-            AppHelpers.SizeFilterMin = ThresholdUpDown().Value * AppHelpers.ParseFileSizeEnum(HashAlgorithmComboBox().Text)
-            AppHelpers.SizeFilterMax = MinSizeUpDown().Value * AppHelpers.ParseFileSizeEnum(FolderComboBox().Text)
+            AppHelpers.SizeFilterMin = FileSizeFromNumeric().Value * AppHelpers.ParseFileSizeEnum(FileSizeFromCombo().Text)
+            AppHelpers.SizeFilterMax = FileSizeToNumeric().Value * AppHelpers.ParseFileSizeEnum(FileSizeToCombo().Text)
 
             ' The grid is unbound before FileTable is cleared, so the grid does not react to rows
             ' being removed.
@@ -484,7 +484,7 @@ Partial Public Class Frm_DupFinder
             Me.GetThumbnail().Visible = False
             Me.GetHoverLabel().Text = String.Empty
 
-            Me.ChartLegendLabel().Text = ResourceStrings.DecodeString(-1519594988)
+            Me.ScanTimeLabel().Text = ResourceStrings.DecodeString(-1519594988)
 
             'update the form text
             Me.Text = ResourceStrings.DecodeString(-1519610545) + MessageText.GetTitleSuffix()

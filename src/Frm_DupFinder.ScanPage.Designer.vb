@@ -1,81 +1,16 @@
 Partial Class Frm_DupFinder
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ScanMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ResultsContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ClearMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ScanSettings As SilentTabControl
-    Friend WithEvents ResultsTab As System.Windows.Forms.TabPage
-    Friend WithEvents StatusLabel2 As System.Windows.Forms.Label
-    Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
-    Friend WithEvents BrowseButton As System.Windows.Forms.Button
-    Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
-    Friend WithEvents SearchTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ExcludeTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents StartButton As System.Windows.Forms.Button
-    Friend WithEvents StopButton As System.Windows.Forms.Button
     Friend WithEvents HeaderLabelOne As System.Windows.Forms.Label
-    Friend WithEvents SizeLabel As System.Windows.Forms.Label
-    Friend WithEvents ScanProgress As FilterGroupBox
-    Friend WithEvents MinSizeUpDown As System.Windows.Forms.NumericUpDown
-    Friend WithEvents HashAlgorithmComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents FileSizeToCombo As System.Windows.Forms.ComboBox
     Friend WithEvents FileSizeFromNumeric As System.Windows.Forms.NumericUpDown
-    Friend WithEvents HashProgress As FilterGroupBox
-    Friend WithEvents ExactMatchRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents FromDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateLabelFour As System.Windows.Forms.Label
-    Friend WithEvents ToDatePicker As System.Windows.Forms.DateTimePicker
-    Friend WithEvents AllFilesRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents SizeHeaderLabel As System.Windows.Forms.Label
-    Friend WithEvents FilterPanel As System.Windows.Forms.Panel
-    Friend WithEvents TypeLabel As System.Windows.Forms.Label
-    Friend WithEvents ByNameRadio As System.Windows.Forms.RadioButton
     Friend WithEvents ImageFilesRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents ByDateRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents HelpLinkLabel As System.Windows.Forms.LinkLabel
-    Friend WithEvents ResultsPanel As System.Windows.Forms.Panel
-    Friend WithEvents ProgressPanel As System.Windows.Forms.Panel
-    Friend WithEvents DeleteButton As System.Windows.Forms.Button
-    Friend WithEvents MoveButton As System.Windows.Forms.Button
-    Friend WithEvents SelectAllButton As System.Windows.Forms.Button
-    Friend WithEvents PreviewPanel As System.Windows.Forms.Panel
-    Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
-    Friend WithEvents SettingsTab As System.Windows.Forms.TabPage
-    Friend WithEvents NameColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents DetailsTab As System.Windows.Forms.TabPage
-    Friend WithEvents PathColumn As System.Windows.Forms.ColumnHeader
-    Friend WithEvents RescanButton As System.Windows.Forms.Button
     Friend WithEvents NewProjectButton As System.Windows.Forms.Button
-    Friend WithEvents HelpButton As System.Windows.Forms.Button
-    Friend WithEvents ExcludeTab As System.Windows.Forms.TabPage
-    Friend WithEvents ElapsedLabel As System.Windows.Forms.Label
-    Friend WithEvents FilesFoundLabel As System.Windows.Forms.Label
-    Friend WithEvents BytesLabel As System.Windows.Forms.Label
-    Friend WithEvents DuplicatesLabel As System.Windows.Forms.Label
-    Friend WithEvents OpenFolderButton As System.Windows.Forms.Button
-    Friend WithEvents WastedSpaceLabel As System.Windows.Forms.Label
     Friend WithEvents OriginalFilesLabel As System.Windows.Forms.Label
-    Friend WithEvents HashLabel As System.Windows.Forms.Label
-    Friend WithEvents NameLabel As System.Windows.Forms.Label
-    Friend WithEvents DateLabel As System.Windows.Forms.Label
-    Friend WithEvents SizeValueLabel As System.Windows.Forms.Label
-    Friend WithEvents CountLabel As System.Windows.Forms.Label
-    Friend WithEvents DuplicatesChart As System.Windows.Forms.DataVisualization.Charting.Chart
-    Friend WithEvents ChartTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents ChartLegendLabel As System.Windows.Forms.Label
     Friend WithEvents ResultCaptionFive As System.Windows.Forms.Label
-    Friend WithEvents ProgressLabel As System.Windows.Forms.Label
-    Friend WithEvents SaveButton As System.Windows.Forms.Button
-    Friend WithEvents ErrorLabel As System.Windows.Forms.Label
     Friend WithEvents ResultCaptionSix As System.Windows.Forms.Label
-    Friend WithEvents InfoLabel As System.Windows.Forms.Label
-    Friend WithEvents TipLabel As System.Windows.Forms.Label
-    Friend WithEvents LogTab As System.Windows.Forms.TabPage
-    Friend WithEvents ToolbarPanel As System.Windows.Forms.Panel
-    Friend WithEvents MainSplitContainer As System.Windows.Forms.SplitContainer
-    Friend WithEvents ResultTabControl As System.Windows.Forms.TabControl
-    Friend WithEvents HistoryTab As System.Windows.Forms.TabPage
 
 End Class

@@ -38,31 +38,31 @@ Partial Public Class Frm_DupFinder
             Exit Sub
         End If
 
-        If SearchTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
+        If ExcludedFileTypesTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
             If MsgBox(MessageText.SearchStringInvalid & ResourceStrings.DecodeString(-1519608998) & MessageText.Replace,
                       MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question) =
                 MsgBoxResult.Yes Then
 
-                SearchTextBox.Text = SearchTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
+                ExcludedFileTypesTextBox.Text = ExcludedFileTypesTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
             Else
                 Exit Sub
             End If
         End If
 
         ' To Check Duplicate String
-        If UCase(ExcludeTextBox.Text) = UCase(SearchTextBox.Text) Then
+        If UCase(IncludedFileTypesTextBox.Text) = UCase(ExcludedFileTypesTextBox.Text) Then
             MsgBox(MessageText.FileCriteria & ResourceStrings.DecodeString(-1519608998) & MessageText.Duplicate, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
         Try
             Dim separators As Char() = {";"c}
-            AppHelpers.FileScanMasks = ExcludeTextBox.Text.Split(separators)
+            AppHelpers.FileScanMasks = IncludedFileTypesTextBox.Text.Split(separators)
             ResetScanState()
 
             ' A False result ends the scan before any control is disabled, so the form stays
             ' usable.
-            Dim filtersOk As Boolean = ParseExtensionFilters(ExcludeTextBox.Text, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(IncludedFileTypesTextBox.Text, ExcludedFileTypesTextBox.Text,
                                                              AppHelpers.FileScanMasks)
             If filtersOk = False Then Exit Sub
 
@@ -176,12 +176,12 @@ Partial Public Class Frm_DupFinder
             End If
         End If
 
-        If SearchTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
+        If ExcludedFileTypesTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
             If MsgBox(MessageText.SearchStringInvalid & ResourceStrings.DecodeString(-1519608998) & MessageText.Replace,
                       MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question) =
                 MsgBoxResult.Yes Then
 
-                SearchTextBox.Text = SearchTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
+                ExcludedFileTypesTextBox.Text = ExcludedFileTypesTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
             Else
                 Exit Sub
 
@@ -194,7 +194,7 @@ Partial Public Class Frm_DupFinder
             ' text box.
             AppHelpers.MusicScanMasks = AppConstants._musicExtensions.Split(separators)
             ResetScanState()
-            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._musicExtensions, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._musicExtensions, ExcludedFileTypesTextBox.Text,
                                                              AppHelpers.MusicScanMasks)
             If filtersOk = False Then Exit Sub
 
@@ -261,12 +261,12 @@ Partial Public Class Frm_DupFinder
         If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519602810)) = True Then
             ImageScanType = ImageScanType + 8
         End If
-        If SearchTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
+        If ExcludedFileTypesTextBox.Text.Contains(ResourceStrings.DecodeString(-1519610951)) = True Then
             If MsgBox(MessageText.SearchStringInvalid & ResourceStrings.DecodeString(-1519608998) & MessageText.Replace,
                       MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question) =
                 MsgBoxResult.Yes Then
 
-                SearchTextBox.Text = SearchTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
+                ExcludedFileTypesTextBox.Text = ExcludedFileTypesTextBox.Text.Replace(ResourceStrings.DecodeString(-1519610951), String.Empty)
             Else
                 Exit Sub
             End If
@@ -278,7 +278,7 @@ Partial Public Class Frm_DupFinder
             ' text box.
             AppHelpers.ImageScanMasks = AppConstants._imageExtensions.Split(separators)
             ResetScanState()
-            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._imageExtensions, SearchTextBox.Text,
+            Dim filtersOk As Boolean = ParseExtensionFilters(AppConstants._imageExtensions, ExcludedFileTypesTextBox.Text,
                                                              AppHelpers.ImageScanMasks)
             If filtersOk = False Then Exit Sub
 
@@ -381,11 +381,11 @@ Partial Public Class Frm_DupFinder
         If PreviewState = False Then
             ' Collapsing the panel and hiding it are both done so the splitter gives all the space
             ' to Panel1.
-            MainSplitContainer.Panel2Collapsed = True
-            MainSplitContainer.Panel2.Hide()
+            FinalResultSplitContainer.Panel2Collapsed = True
+            FinalResultSplitContainer.Panel2.Hide()
         Else
-            MainSplitContainer.Panel2Collapsed = False
-            MainSplitContainer.Panel2.Show()
+            FinalResultSplitContainer.Panel2Collapsed = False
+            FinalResultSplitContainer.Panel2.Show()
         End If
     End Sub
 
@@ -397,7 +397,7 @@ Partial Public Class Frm_DupFinder
             If CurrentFolder.Exists = True Then
                 ' Tab 0 feeds the scan folder list; any other tab feeds the excluded folder list.
                 ' The list and its table are added to together.
-                If MainTabControl.SelectedIndex = 0 Then
+                If FoldersTabControl.SelectedIndex = 0 Then
                     If GetDropZone.Items.ContainsKey(FolderName) = False Then
                         GetDropZone.Items.Add(FolderName, FolderName, -1)
                         AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(FolderName)
@@ -416,7 +416,7 @@ Partial Public Class Frm_DupFinder
     ' =========================================================================
     Private Sub RemoveCheckedFolders()
         Try
-            If MainTabControl.SelectedIndex = 0 Then
+            If FoldersTabControl.SelectedIndex = 0 Then
 
                 ' The loop runs backwards so removing an item does not shift the indices still to
                 ' be visited.

@@ -133,24 +133,24 @@ Partial Public Class Frm_DupFinder
 
     ''' <summary>
     ''' Locks or unlocks the form around a scan. With newStatus False, browse and start are hidden
-    ''' and OpenFolderButton is shown; True does the reverse.
+    ''' and StopScanButton is shown; True does the reverse.
     ''' </summary>
     Private Sub SetControlsEnabled(ByVal newStatus As Boolean)
 
         Try
-            Me.MainTabControl.Enabled = newStatus
+            Me.FoldersTabControl.Enabled = newStatus
 
-            Me.ResultTabControl.Enabled = newStatus
-            Me.ProgressPanel.Enabled = newStatus
-            Me.BrowseButton.Visible = newStatus
+            Me.ScanResultsTabControl.Enabled = newStatus
+            Me.ManageFoldersPanel.Enabled = newStatus
+            Me.StartScanButton.Visible = newStatus
 
-            ' BrowseButton stays enabled in both states; only its visibility follows newStatus.
-            Me.BrowseButton.Enabled = True
+            ' StartScanButton stays enabled in both states; only its visibility follows newStatus.
+            Me.StartScanButton.Enabled = True
             Me.GetRadioAll.Enabled = newStatus
 
             Me.GetRadioSelected.Enabled = newStatus
-            Me.StopScanButton.Visible = newStatus
-            Me.OpenFolderButton.Visible = Not newStatus
+            Me.RescanButton2.Visible = newStatus
+            Me.StopScanButton.Visible = Not newStatus
 
             ' RefreshOptionControls runs last so it applies on top of these settings. Any error
             ' here is ignored.

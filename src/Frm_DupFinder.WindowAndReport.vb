@@ -84,7 +84,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MouseCanvas.MouseDown, LogoPicture.MouseDown, NoteLabel.MouseDown, OptionsLabel.MouseDown
+    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MouseCanvas.MouseDown, LogoPicture.MouseDown, HeaderCaptionEight.MouseDown, HeaderCaptionTen.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The control that got the mouse-down holds the capture. Releasing it first lets the
             ' system take over the drag.
@@ -103,11 +103,11 @@ Partial Public Class Frm_DupFinder
 
     Private _dragOffset As Size? = Nothing
 
-    Private Sub FollowMouseOnDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseMove, LogoPicture.MouseMove, NoteLabel.MouseMove, OptionsLabel.MouseMove
+    Private Sub FollowMouseOnDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseMove, LogoPicture.MouseMove, HeaderCaptionEight.MouseMove, HeaderCaptionTen.MouseMove
         If _dragOffset.HasValue AndAlso e.Button = MouseButtons.Left Then Location = MousePosition - _dragOffset.Value
     End Sub
 
-    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseUp, LogoPicture.MouseUp, NoteLabel.MouseUp, OptionsLabel.MouseUp
+    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseUp, LogoPicture.MouseUp, HeaderCaptionEight.MouseUp, HeaderCaptionTen.MouseUp
         _dragOffset = Nothing
     End Sub
 
@@ -194,7 +194,7 @@ Partial Public Class Frm_DupFinder
             ' other buttons are unchecked.
             DrawingSuspender.SuspendDrawing(GetOptionsPanel)
             radio.ForeColor = System.Drawing.Color.Black
-            ScanSettings.SelectedIndex = page
+            ScanSwitchTabs.SelectedIndex = page
 
             If page = 1 Then UpdateStatusLabels()
 
@@ -330,26 +330,26 @@ Partial Public Class Frm_DupFinder
             End If
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ScanFileTypesHeader & ResourceStrings.DecodeString(-1519608998))
 
-            summary.Append(ResourceStrings.DecodeString(-1519592672) & ExcludeTextBox.Text & ResourceStrings.DecodeString(-1519592620))
+            summary.Append(ResourceStrings.DecodeString(-1519592672) & IncludedFileTypesTextBox.Text & ResourceStrings.DecodeString(-1519592620))
             '---  Save Criteria 
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SkippedFileTypesHeader & ResourceStrings.DecodeString(-1519608998))
 
-            summary.Append(ResourceStrings.DecodeString(-1519592672) & SearchTextBox.Text & ResourceStrings.DecodeString(-1519592620))
+            summary.Append(ResourceStrings.DecodeString(-1519592672) & ExcludedFileTypesTextBox.Text & ResourceStrings.DecodeString(-1519592620))
 
             '---  Save  Advanced Options for ?
-            If ScanProgress.IsChecked() Then
+            If ScanFileSizeCheckBox.IsChecked() Then
                 summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.SizeRangeHeader & ResourceStrings.DecodeString(-1519608998))
-                summary.Append(MessageText.MinSizePrefix & CStr(ThresholdUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & HashAlgorithmComboBox.Text & ResourceStrings.DecodeString(-1519592620))
-                summary.Append(MessageText.MaxSizePrefix & CStr(MinSizeUpDown.Value) & ResourceStrings.DecodeString(-1519592616) & FolderComboBox.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(MessageText.MinSizePrefix & CStr(FileSizeFromNumeric.Value) & ResourceStrings.DecodeString(-1519592616) & FileSizeFromCombo.Text & ResourceStrings.DecodeString(-1519592620))
+                summary.Append(MessageText.MaxSizePrefix & CStr(FileSizeToNumeric.Value) & ResourceStrings.DecodeString(-1519592616) & FileSizeToCombo.Text & ResourceStrings.DecodeString(-1519592620))
             End If
-            If HashProgress.IsChecked() Then
-                If ExactMatchRadio.Checked Then
+            If ScanFileDatesCheckBox.IsChecked() Then
+                If ByCreateDateRadio.Checked Then
                     summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.CreationDateRangeHeader & ResourceStrings.DecodeString(-1519608998))
                 Else
                     summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ModifiedDateRangeHeader & ResourceStrings.DecodeString(-1519608998))
                 End If
-                summary.Append(String.Format(MessageText.StartDateFormat, ResourceStrings.DecodeString(-1519608998), ToDatePicker.Value))
-                summary.Append(String.Format(MessageText.EndDateFormat, ResourceStrings.DecodeString(-1519608998), FromDatePicker.Value))
+                summary.Append(String.Format(MessageText.StartDateFormat, ResourceStrings.DecodeString(-1519608998), FileDateFromPicker.Value))
+                summary.Append(String.Format(MessageText.EndDateFormat, ResourceStrings.DecodeString(-1519608998), FileDateToPicker.Value))
             End If
 
             ' The totals come from the vv_ fields as they stand when this runs. Any exception

@@ -160,49 +160,49 @@ Partial Public Class Frm_DupFinder
 #Region "Control accessors"
     ' Each accessor returns the designer control that its callers use.
     Friend Function GetExclusionGrid() As DataGridView
-        Return ExclusionGrid
+        Return ScanResultGrid
     End Function
     Friend Function GetDuplicateGrid() As DataGridView
-        Return DuplicateGrid
+        Return ScanFoldersGrid
     End Function
     Friend Function GetFileGrid() As DataGridView
-        Return FileGrid
+        Return ResultFileTypesGrid
     End Function
     Friend Function GetDropZone() As DoubleBufferedListView
-        Return DropZone
+        Return IncludedFoldersList
     End Function
     Friend Function GetDropTarget() As DoubleBufferedListView
-        Return DropTarget
+        Return ExcludedFoldersList
     End Function
     Friend Function GetElapsedLabel() As Label
-        Return ElapsedTimeLabel
+        Return ProgScanUsingLabel
     End Function
     Friend Function GetFilterLabel() As Label
         Return FilterLabel
     End Function
     Friend Function GetTotalLabel() As Label
-        Return TotalLabel
+        Return ProgScanTypeLabel
     End Function
     Friend Function GetCountLabel() As Label
-        Return GridCountLabel
+        Return SelectedSizeLabel
     End Function
     Friend Function GetWastedLabel() As Label
-        Return WastedLabel
+        Return ProgScanFiltersLabel
     End Function
     Friend Function GetSizeLabel() As Label
-        Return GridSizeLabel
+        Return ScannedFilesResultLabel
     End Function
     Friend Function GetHoverLabel() As Label
-        Return HoverLabel
+        Return PreviewFileNameLabel
     End Function
     Friend Function GetRadioDuplicates() As RadioButton
-        Return RadioDuplicates
+        Return ProgressRadio
     End Function
     Friend Function GetRadioSelected() As RadioButton
-        Return RadioSelected
+        Return SettingsRadio
     End Function
     Friend Function GetRadioAll() As RadioButton
-        Return RadioAll
+        Return ResolveRadio
     End Function
     Friend Function GetPreviewPanel() As Panel
         Return PreviewHostPanel
@@ -220,28 +220,28 @@ Partial Public Class Frm_DupFinder
         Return PieChartPanel
     End Function
     Friend Function GetProgressTracker() As GaugePanel
-        Return ProgressTracker
+        Return ProgressIndicatorControl
     End Function
     Friend Function GetFolderCombo() As ComboBox
-        Return FolderCombo
+        Return FiltersComboBox
     End Function
     Friend Function GetSaveButton() As Button
-        Return SaveReportButton
+        Return RestoreButton
     End Function
     Friend Function GetDetailsBox() As RichTextBox
-        Return DetailsBox
+        Return PreviewTextBox
     End Function
     Friend Function GetHashEngine() As GradientBorderPanel
-        Return HashEngine
+        Return ScanTypeMessagePanel
     End Function
     Friend Function GetCancelButton() As Button
-        Return CancelScanButton
+        Return PreviewFilesButton
     End Function
     Friend Function GetScanButton() As Button
-        Return ScanButton
+        Return ResolveDuplicatesButton
     End Function
     Friend Function GetSelectAllButton() As Button
-        Return SelectAllFilesButton
+        Return DuplicateSelectionButton
     End Function
     Friend Function GetThumbnail() As PictureBox
         Return Thumbnail

@@ -21,7 +21,7 @@ Public Class MaskTests
               End Sub)
         Assert.Contains(AppConstants.FileTypeMasks.ArchivesMask(1), main.PrIncludedExtList)
         Assert.DoesNotContain(AppConstants.FileTypeMasks.AllFilesMask(1), main.PrIncludedExtList)
-        Assert.Equal(main.PrIncludedExtList, main.ExcludeTextBox.Text)
+        Assert.Equal(main.PrIncludedExtList, main.IncludedFileTypesTextBox.Text)
         ' The check marks are written back to the include table, row for row.
         Dim checks = AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(MaskNames.StrChkOk)))
         Assert.Equal({False, False, True, False, False, False, False, False, False}, checks.ToArray())
@@ -39,9 +39,9 @@ Public Class MaskTests
                   Masks().LstFileMask.SetItemChecked(3, True)
                   Handler(Masks(), "Btn_OkMask_Click")
               End Sub)
-        Assert.Contains(AppConstants.FileTypeMasks.DocumentsMask(1), main.SearchTextBox.Text)
-        Assert.Contains(AppConstants.FileTypeMasks.TextFilesMask(1), main.SearchTextBox.Text)
-        Assert.DoesNotContain(AppConstants.FileTypeMasks.ArchivesMask(1), main.SearchTextBox.Text)
+        Assert.Contains(AppConstants.FileTypeMasks.DocumentsMask(1), main.ExcludedFileTypesTextBox.Text)
+        Assert.Contains(AppConstants.FileTypeMasks.TextFilesMask(1), main.ExcludedFileTypesTextBox.Text)
+        Assert.DoesNotContain(AppConstants.FileTypeMasks.ArchivesMask(1), main.ExcludedFileTypesTextBox.Text)
         Assert.Equal(2, AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Select().Count(Function(r) CBool(r(MaskNames.StrChkOk))))
         main.Close()
     End Sub

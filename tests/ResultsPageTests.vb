@@ -12,7 +12,7 @@ Public Class ResultsPageTests
             Assert.Equal(5, form.GetExclusionGrid().Rows.Count)
             Assert.Equal({1, 1, 1, 2, 2}, AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(ResourceStrings.DecodeString(-1519609491)))))
             Assert.Equal("2", form.GroupLabel.Text)
-            Assert.Equal("3", form.CountLabel.Text)
+            Assert.Equal("3", form.FoundDuplicatesLabel.Text)
         End Using
     End Sub
 
@@ -24,14 +24,14 @@ Public Class ResultsPageTests
             Assert.Equal("FTTTF", Marks())
             CallPrivate(form, "OnSpaceToggleKey", grid, New KeyPressEventArgs(" "c))
             Assert.Equal("FFTTF", Marks())
-            form.MenuItem2.PerformClick()
+            form.MarkThisFileMenuItem.PerformClick()
             Assert.Equal("FTTTF", Marks())
-            form.MenuItem7.PerformClick()
+            form.UnmarkThisFileMenuItem.PerformClick()
             Assert.Equal("FFTTF", Marks())
         End Using
     End Sub
 
-    ' Each keeps the newest file of each group unmarked: MenuItem33 by creation, MenuItem36 by
+    ' Each keeps the newest file of each group unmarked: KeepNewestFilesMenuItem by creation, KeepNewestModifiedFilesMenuItem by
     ' modification date (the dates of ShowScanResults order the two differently).
     ' Sorted by size, the grid's first row shows another FileTable row than the first.
     <Fact>
@@ -41,7 +41,7 @@ Public Class ResultsPageTests
             grid.Sort(grid.Columns(ResourceStrings.DecodeString(-1519607971)), ComponentModel.ListSortDirection.Descending)
             Try
                 grid.CurrentCell = grid.Rows(0).Cells(0)
-                form.MenuItem2.PerformClick()
+                form.MarkThisFileMenuItem.PerformClick()
                 Assert.True(CBool(CType(grid.Rows(0).DataBoundItem, DataRowView)(ResourceStrings.DecodeString(-1519609726))))
                 Assert.Equal("F"c, Marks()(0))
             Finally
@@ -62,9 +62,9 @@ Public Class ResultsPageTests
     <Fact>
     Public Sub KeepByDateMenusLeaveTheNewestOfEachGroupUnmarked()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
-            form.MenuItem33.PerformClick()
+            form.KeepNewestFilesMenuItem.PerformClick()
             Assert.Equal("TTFTF", Marks())
-            form.MenuItem36.PerformClick()
+            form.KeepNewestModifiedFilesMenuItem.PerformClick()
             Assert.Equal("FTTTF", Marks())
         End Using
     End Sub
@@ -72,7 +72,7 @@ Public Class ResultsPageTests
     <Fact>
     Public Sub ReverseSelectionInvertsEveryMark()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
-            form.MenuItem37.PerformClick()
+            form.ReverseSelectionMenuItem.PerformClick()
             Assert.Equal("TFFFT", Marks())
         End Using
     End Sub
@@ -80,7 +80,7 @@ Public Class ResultsPageTests
     <Fact>
     Public Sub ExportThenImportGivesTheSameRows()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
-            form.MenuItem37.PerformClick()
+            form.ReverseSelectionMenuItem.PerformClick()
             Dim saved As String = Path.Combine(Environment.CurrentDirectory, "results.xml")
             Dim before = AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToList()
             form.ExportResults(saved)
@@ -132,7 +132,7 @@ Public Class ResultsPageTests
             Application.DoEvents()
         End While
         Assert.True(done)
-        form.SaveButton.PerformClick()
+        form.FixButton.PerformClick()
         Return form
     End Function
 

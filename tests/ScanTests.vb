@@ -58,8 +58,8 @@ Public Class ScanTests
             Dim done As Boolean = False
             AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
             form.GetDropZone().Items.Add(NewFolder("a.txt"))
-            form.ExcludeTextBox.Text = "*.txt;*.doc"
-            form.SearchTextBox.Text = "*.doc"
+            form.IncludedFileTypesTextBox.Text = "*.txt;*.doc"
+            form.ExcludedFileTypesTextBox.Text = "*.doc"
             GetType(Frm_DupFinder).GetMethod("RunFileScan", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
             Dim deadline As Date = Date.Now.AddSeconds(30)
             Do While form.ScanWorker.IsBusy AndAlso Not done AndAlso Date.Now < deadline
@@ -138,7 +138,7 @@ Public Class ScanTests
                 go.Set()
             End Sub)
             Assert.True(Completed.Cancelled)
-            Assert.Equal("Canceled", form.ElapsedLabel.Text)
+            Assert.Equal("Canceled", form.ActionLabel.Text)
         End Using
     End Sub
 

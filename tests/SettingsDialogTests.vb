@@ -154,7 +154,7 @@ Public Class SettingsDialogTests
         main.Show()
         Application.DoEvents()
         Try
-            Assert.True(main.ByNameRadio.Checked)
+            Assert.True(main.AllFileTypesRadio.Checked)
             ' OK with nothing changed closes without saving.
             Settings()(ResourceStrings.DecodeString(-1519602753)) = 2
             Using dialog As Frm_AppSettings = OpenDialog()
@@ -170,7 +170,7 @@ Public Class SettingsDialogTests
             End Using
             Assert.Equal(3, CInt(Settings()(ResourceStrings.DecodeString(-1519602753))))
             Assert.Equal(3, AppHelpers.SelectedScanMode)
-            Assert.True(main.ByContentRadio.Checked)
+            Assert.True(main.ImageFilesRadio.Checked)
         Finally
             SimpleDuplicateFinder.My.MyProject.Forms.Frm_DupFinder = Nothing
         End Try

@@ -51,7 +51,7 @@ Public Class WindowTests
             For Each saving As Boolean In {False, True}
                 Dim main As Frm_DupFinder = TestHelpers.ShowMainForm()
                 AppHelpers.AppDataSet.Tables(MaskNames.SettingsTableName).Rows(0)(ResourceStrings.DecodeString(-1519612511)) = saving
-                main.MinSizeUpDown.Value = 7
+                main.FileSizeToNumeric.Value = 7
                 File.Delete(AppHelpers.DataFilePath)
                 main.Close()
                 Assert.Equal(saving, File.Exists(AppHelpers.DataFilePath))
