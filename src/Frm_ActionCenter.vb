@@ -18,10 +18,10 @@ Public Class Frm_ActionCenter
     'Remove the rows that have no duplicate from the list
     Private Sub RemoveNonDuplicateRows()
         Dim GroupCount As Integer = 1
-        If My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount < 1 Then Exit Sub
+        If My.Forms.Frm_DupFinder.ScanResultGrid.RowCount < 1 Then Exit Sub
         ' A single row cannot have a duplicate, so it is removed outright.
-        If My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount = 1 Then
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(0)
+        If My.Forms.Frm_DupFinder.ScanResultGrid.RowCount = 1 Then
+            My.Forms.Frm_DupFinder.ScanResultGrid.Rows.RemoveAt(0)
             Exit Sub
         End If
 
@@ -29,11 +29,11 @@ Public Class Frm_ActionCenter
         ' length of the run of equal values ending at RowIndex. When the row above differs and
         ' that run is 1, RowIndex has no partner and is removed. Rows must already be sorted so
         ' that equal values sit next to each other. Example: A, A, B, C, C loses only B.
-        For RowIndex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
+        For RowIndex = My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1 To 0 Step -1
             If RowIndex = 0 Then Exit For
-            If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex).Cells(Col_GroupNumber).Value <>
-                My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(RowIndex - 1).Cells(Col_GroupNumber).Value Then
-                If GroupCount = 1 Then My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(RowIndex)
+            If My.Forms.Frm_DupFinder.ScanResultGrid.Rows(RowIndex).Cells(Col_GroupNumber).Value <>
+                My.Forms.Frm_DupFinder.ScanResultGrid.Rows(RowIndex - 1).Cells(Col_GroupNumber).Value Then
+                If GroupCount = 1 Then My.Forms.Frm_DupFinder.ScanResultGrid.Rows.RemoveAt(RowIndex)
                 GroupCount = 1
             Else
                 GroupCount += 1
@@ -41,7 +41,7 @@ Public Class Frm_ActionCenter
         Next
         ' Row 0 is never the current row in the loop. GroupCount still being 1 here means row 1
         ' differed from it, so row 0 stands alone.
-        If GroupCount = 1 Then My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(0)
+        If GroupCount = 1 Then My.Forms.Frm_DupFinder.ScanResultGrid.Rows.RemoveAt(0)
     End Sub
 
     ''' <summary>
@@ -168,7 +168,7 @@ Public Class Frm_ActionCenter
             sbWriteLog.Append(MessageText.MoveFilesLogTitle & LogLineEnd)
             ' Hidden while rows are removed. It is made visible again after the loop and in the
             ' Catch.
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = False
 
             ' Unlicensed runs stop after ten successful moves. Licensed runs use the row count,
             ' which the loop never exceeds.
@@ -247,8 +247,8 @@ Public Class Frm_ActionCenter
                 AppHelpers.FileTable = GetOnlyDuplicateRecords_CompareCol(AppHelpers.FileTable)
             End If
 
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
 
             If DisCount > 0 Then
                 If Not LicenseManager._isLicensed Then
@@ -266,7 +266,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch Ex As Exception
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
             MsgBox(Err.Description)
 
         Finally
@@ -309,7 +309,7 @@ Public Class Frm_ActionCenter
             End If
 
             sbWriteLog.Append(MessageText.MoveFilesLogTitle & LogLineEnd)
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = False
 
             If LicenseManager._isLicensed Then
                 FilesCount = AppHelpers.FileTable.Rows.Count
@@ -317,20 +317,20 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1)
                 ' A moved row leaves the grid and the index steps back, so the loop ends early by
                 ' the count of rows moved.
-                If FileIndex > My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then Exit For
+                If FileIndex > My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1 Then Exit For
                 DestinationPath = DestinationFolder
                 DeleteFolderOnProgress = False
                 ' Percent of rows passed, e.g. row 50 of 200 gives 25. The last index keeps it
                 ' below 100.
-                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.ScanResultGrid.RowCount) * 100
 
                 ' EditedFormattedValue reflects a checkbox still in edit mode. Upper-casing makes
                 ' the comparison independent of case.
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    ExistFile = My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Full_Path).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     CurrentFolder = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -341,7 +341,7 @@ Public Class Frm_ActionCenter
                         Continue For
                     End If
 
-                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1 Then
                         DeleteFolderOnProgress = True
                     End If
                     PreviousFolder = CurrentFolder
@@ -356,7 +356,7 @@ Public Class Frm_ActionCenter
                             IO.Directory.CreateDirectory(DestinationPath)
                         End If
                     End If
-                    NewBackupFileNamePath = DestinationPath & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
+                    NewBackupFileNamePath = DestinationPath & "\" & My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_FileName).Value
 
                     Try
                         IO.File.Move(ExistFile, NewBackupFileNamePath)
@@ -364,7 +364,7 @@ Public Class Frm_ActionCenter
                         sbWriteLog.Append(String.Format(MessageText.MsgFile_SuccessMovingFile, ExistFile, NewBackupFileNamePath, LogLineEnd))
                         ' The grid row's own FileTable row is removed, whatever order the grid
                         ' shows; the next grid row moves up into this index.
-                        AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DataBoundItem, DataRowView).Row)
+                        AppHelpers.FileTable.Rows.Remove(CType(My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).DataBoundItem, DataRowView).Row)
                         FileIndex -= 1
                         FilesCount -= 1
                         If FilesCount <= 0 Then Exit For
@@ -380,8 +380,8 @@ Public Class Frm_ActionCenter
             'Remove non-duplicated
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
 
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
             ActionProgressBar.Visible = False
 
             If DisCount > 0 Then
@@ -398,7 +398,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch ex As Exception
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
             MsgBox(Err.Description)
         Finally
             sbWriteLog.Append(String.Format(MessageText.MsgFile_CountOfSuccessItem, SelectedCount, LogLineEnd))
@@ -472,7 +472,7 @@ Public Class Frm_ActionCenter
                 End Try
 
             Next
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
             If ActionSuccessCount + ActionFailedCount > 0 Then
 
                 If ActionFailedCount > 0 Then
@@ -529,13 +529,13 @@ Public Class Frm_ActionCenter
 
 
             ActionProgressBar.Visible = True
-            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1)
 
                 strDestinationFolder = DestinationFolder
-                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.ScanResultGrid.RowCount) * 100
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    strSourceFileName = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
+                    strSourceFileName = My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Full_Path).Value
                     SelectedCount += 1
                     If AppHelpers.AppDataSet.Tables(DtTable_Settings).Rows(0)(Col_MaintainFoldersStructur) = True Then
                         FileObject = My.Computer.FileSystem.GetFileInfo(strSourceFileName)
@@ -548,7 +548,7 @@ Public Class Frm_ActionCenter
                         End If
                     End If
 
-                    strDestinationFile = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value
+                    strDestinationFile = strDestinationFolder & "\" & My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_FileName).Value
                     Try
                         IO.File.Copy(strSourceFileName, strDestinationFile)
                         ActionSuccessCount += 1
@@ -562,7 +562,7 @@ Public Class Frm_ActionCenter
                 End If
 
             Next
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
             ActionProgressBar.Visible = False
             If ActionSuccessCount + ActionFailedCount > 0 Then
 
@@ -616,23 +616,23 @@ Public Class Frm_ActionCenter
 
         ' Unlicensed runs stop after ten deletions.
         If LicenseManager._isLicensed Then
-            disComplete = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount
+            disComplete = My.Forms.Frm_DupFinder.ScanResultGrid.RowCount
         Else : disComplete = 10
         End If
         Try
 
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = False
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = False
             ActionProgressBar.Visible = True
 
             ' Runs bottom-up so removing a grid row does not shift rows still to be visited.
-            For FileIndex = My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 To 0 Step -1
+            For FileIndex = My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1 To 0 Step -1
                 ' Counts up as the index falls. With 200 rows, index 199 gives 0.5, shown as 0,
                 ' and index 0 gives 100.
-                ActionProgressBar.Value = 100 - (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+                ActionProgressBar.Value = 100 - (FileIndex / My.Forms.Frm_DupFinder.ScanResultGrid.RowCount) * 100
 
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
-                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
+                    ExistFile = My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Full_Path).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     ' Counted before the system-file check, so skipped system files are included
                     ' in the logged total.
@@ -645,7 +645,7 @@ Public Class Frm_ActionCenter
                     End If
 
                     CurrentFolder = FileObject.DirectoryName
-                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1 Then
+                    If PreviousFolder <> CurrentFolder And FileIndex <> My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1 Then
                         DeleteFolderOnProgress = True
                     End If
                     PreviousFolder = CurrentFolder
@@ -666,7 +666,7 @@ Public Class Frm_ActionCenter
                         deletFiles_Count += 1
                         ' The row is removed only after the file is gone, so failed deletes stay
                         ' listed.
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows.RemoveAt(FileIndex)
+                        My.Forms.Frm_DupFinder.ScanResultGrid.Rows.RemoveAt(FileIndex)
                         disComplete -= 1
                         If disComplete <= 0 Then Exit For
                     Catch ex As Exception
@@ -684,9 +684,9 @@ Public Class Frm_ActionCenter
             If RemoveNonDuplicatesCheck.Checked Then RemoveNonDuplicateRows()
 
             ' Rebinds the grid to FileTable after the pass.
-            My.Forms.Frm_DupFinder.GetExclusionGrid().DataSource = AppHelpers.FileTable
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.DataSource = AppHelpers.FileTable
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
             ActionProgressBar.Visible = False
 
             If deletFiles_Count > 0 Then
@@ -843,16 +843,16 @@ Public Class Frm_ActionCenter
             End If
 
             ActionProgressBar.Visible = True
-            For FileIndex = 0 To (My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount - 1)
-                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.GetExclusionGrid().RowCount) * 100
+            For FileIndex = 0 To (My.Forms.Frm_DupFinder.ScanResultGrid.RowCount - 1)
+                ActionProgressBar.Value = (FileIndex / My.Forms.Frm_DupFinder.ScanResultGrid.RowCount) * 100
 
                 ' A row whose check cell holds DBNull is skipped before its formatted value is
                 ' read.
-                If My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
-                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_SelecetedToDelete).Value Is DBNull.Value Then Continue For
+                If UCase(Convert.ToString(My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_SelecetedToDelete).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
                     SelectedCount += 1
-                    ExistFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value
-                    RenamedFile = My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value
+                    ExistFile = My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Full_Path).Value
+                    RenamedFile = My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_NameWithoutExtension).Value
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
                     PathFile = FileObject.DirectoryName
                     FileObject = My.Computer.FileSystem.GetFileInfo(ExistFile)
@@ -868,7 +868,7 @@ Public Class Frm_ActionCenter
                     ' the same folder.
                     RenamedFile = AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) & RenamedFile &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Extension).Value
+                        My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Extension).Value
                     Try
                         My.Computer.FileSystem.RenameFile(ExistFile, RenamedFile)
 
@@ -881,24 +881,24 @@ Public Class Frm_ActionCenter
                     End Try
 
                     ' The full path is rebuilt from the folder read before renaming.
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
+                    My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_Full_Path).Value = PathFile & "\" & RenamedFile
 
                     'Adjust the new name
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value =
+                    My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_NameWithoutExtension).Value =
                         AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_NameWithoutExtension).Value &
+                        My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_NameWithoutExtension).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix
 
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value =
+                    My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_FileName).Value =
                         AppConstants._renamePrefix & ResourceStrings.DecodeString(-1519611767) &
-                        My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).Cells(Col_FileName).Value &
+                        My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).Cells(Col_FileName).Value &
                         ResourceStrings.DecodeString(-1519611767) & AppConstants._renameSuffix
 
                     ' Tints the row so renamed rows stand out.
-                    My.Forms.Frm_DupFinder.GetExclusionGrid().Rows(FileIndex).DefaultCellStyle.BackColor = Color.MistyRose
+                    My.Forms.Frm_DupFinder.ScanResultGrid.Rows(FileIndex).DefaultCellStyle.BackColor = Color.MistyRose
                 End If
             Next
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Refresh()
+            My.Forms.Frm_DupFinder.ScanResultGrid.Refresh()
             ActionProgressBar.Visible = False
 
             If ActionSuccessCount > 0 Then
@@ -908,7 +908,7 @@ Public Class Frm_ActionCenter
             End If
 
         Catch ex As Exception
-            My.Forms.Frm_DupFinder.GetExclusionGrid().Visible = True
+            My.Forms.Frm_DupFinder.ScanResultGrid.Visible = True
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         Finally
 
@@ -942,7 +942,7 @@ Public Class Frm_ActionCenter
 
     Private Sub Frm_ActionCenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadSettings()
-        FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.GetSizeLabel().Text & MsgFileCounter_And &
+        FilesInfoLabel.Text = MsgFileCounter_Prefix & My.Forms.Frm_DupFinder.ScannedFilesResultLabel.Text & MsgFileCounter_And &
             My.Forms.Frm_DupFinder.OrgDuplicateCountsLabel.Text & ResourceStrings.DecodeString(-1519608132)
     End Sub
 

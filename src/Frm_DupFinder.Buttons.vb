@@ -40,7 +40,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnResultsPageClick(ByVal sender As Object, ByVal e As EventArgs) Handles FixButton.Click
-        GetRadioAll().Checked = True
+        ResolveRadio.Checked = True
     End Sub
 
     Private Sub OnActionWindowClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveDuplicatesButton.Click, FileActionsMenuItem.Click

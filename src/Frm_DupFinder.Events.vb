@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
             ' Values up to 100 are percentages. Larger values are codes that switch UI state
             ' instead of moving the bar.
             If e.ProgressPercentage <= 100 Then
-                Me.GetFilterLabel().Text = "Please wait... Hashing " & CurrentPath
+                Me.FilterLabel.Text = "Please wait... Hashing " & CurrentPath
 
                 ' The filter label above is refreshed on every report, but the taskbar and
                 ' progress bar are only touched when the percentage actually changes.
@@ -22,7 +22,7 @@ Partial Public Class Frm_DupFinder
                     TaskbarManager.Instance.SetProgressValue(e.ProgressPercentage, 100)
                 End If
 
-                GetProgressTracker().SetLevel(e.ProgressPercentage)
+                ProgressIndicatorControl.SetLevel(e.ProgressPercentage)
             Else
                 ' 666 shows CurrentAction, 999 and 888 refresh the summary (999 also shows CurrentPath),
                 ' and 444 and 555 switch the tracker state and show or hide the hash and
@@ -32,15 +32,15 @@ Partial Public Class Frm_DupFinder
                         ActionLabel().Text = CurrentAction
                     Case 999
                         RefreshSummaryLabels(False, False)
-                        GetFilterLabel().Text = CurrentPath
+                        FilterLabel.Text = CurrentPath
                     Case 888
                         RefreshSummaryLabels(False, False)
                     Case 444
-                        GetProgressTracker().SetAnimationMode(2)
+                        ProgressIndicatorControl.SetAnimationMode(2)
                         RemainingTimeLabel().Visible = True
                         RemainingTimeCaptionLabel().Visible = True
                     Case 555
-                        GetProgressTracker().SetAnimationMode(1)
+                        ProgressIndicatorControl.SetAnimationMode(1)
                         RemainingTimeLabel().Visible = False
                         RemainingTimeCaptionLabel().Visible = False
                 End Select
@@ -96,8 +96,8 @@ Partial Public Class Frm_DupFinder
             ActionLabel().Text = "Gathering Data...1/13"
             ActionLabel().ForeColor = Color.Green
             RefreshControl(ActionLabel())
-            Me.GetFilterLabel().Text = String.Empty
-            Me.GetProgressTracker().SetLevel(100)
+            Me.FilterLabel.Text = String.Empty
+            Me.ProgressIndicatorControl.SetLevel(100)
             If FileTable IsNot Nothing Then
                 ' Walks backwards because RemoveAt shifts every later row down one index, so a
                 ' forward loop would skip the row after each removal.
@@ -284,7 +284,7 @@ Partial Public Class Frm_DupFinder
         Try
             ' Drawing of the four panels stays suspended until the settings are loaded, so
             ' intermediate layouts are not painted.
-            DrawingSuspender.SuspendDrawing(GetMouseCanvas())
+            DrawingSuspender.SuspendDrawing(MouseCanvas)
             DrawingSuspender.SuspendDrawing(FoldersPanel())
             DrawingSuspender.SuspendDrawing(FileTypesPanel())
             DrawingSuspender.SuspendDrawing(ScanTypePanel())
@@ -295,14 +295,14 @@ Partial Public Class Frm_DupFinder
             ' A borderless form is limited to the screen's working area, minus one pixel in
             ' height.
             Me.MaximumSize = New Size(My.Computer.Screen.WorkingArea.Size.Width, My.Computer.Screen.WorkingArea.Size.Height - 1)
-            GetPieChartPanel().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+            PieChartPanel.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             ScanResultMessageLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             FixButton().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-            GetThumbCanvas().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            GetHashEngine().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            GetCancelButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            GetScanButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
-            GetSelectAllButton().Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ThumbCanvas.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ScanTypeMessagePanel.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            PreviewFilesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ResolveDuplicatesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            DuplicateSelectionButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
             IncludedFileTypesTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             ExcludedFileTypesTextBox().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             ScanFileSizeCheckBox().Anchor = AnchorStyles.Top Or AnchorStyles.Right
@@ -311,10 +311,10 @@ Partial Public Class Frm_DupFinder
             DragDropMessagePanel().Anchor = AnchorStyles.Top Or AnchorStyles.Right
             If AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0)(ResourceStrings.DecodeString(-1519612566)) = True Then
                 Me.WindowState = FormWindowState.Maximized
-                GetSaveButton().BackgroundImage = ImageResources.RestoreImage
+                RestoreButton.BackgroundImage = ImageResources.RestoreImage
             Else
                 Me.WindowState = FormWindowState.Normal
-                GetSaveButton().BackgroundImage = ImageResources.MaximizeImage
+                RestoreButton.BackgroundImage = ImageResources.MaximizeImage
             End If
             args = Environment.GetCommandLineArgs()
             VersionStatusLabel().Text = My.Application.Info.Version.ToString()
@@ -327,7 +327,7 @@ Partial Public Class Frm_DupFinder
             RefreshOptionControls()
             UpdateStatusText()
             LoadSettingsIntoControls()
-            DrawingSuspender.ResumeDrawing(GetMouseCanvas())
+            DrawingSuspender.ResumeDrawing(MouseCanvas)
             DrawingSuspender.ResumeDrawing(FoldersPanel())
             DrawingSuspender.ResumeDrawing(FileTypesPanel())
             DrawingSuspender.ResumeDrawing(ScanTypePanel())
@@ -335,11 +335,11 @@ Partial Public Class Frm_DupFinder
             ' was passed. Only arguments that are existing directories are added, and duplicates
             ' are kept.
             If args IsNot Nothing AndAlso args.Length > 1 Then
-                GetDropTarget().Items.Clear()
-                GetDropZone().Items.Clear()
+                ExcludedFoldersList.Items.Clear()
+                IncludedFoldersList.Items.Clear()
                 For Each arg As String In args
                     If Directory.Exists(arg) Then
-                        GetDropZone().Items.Add(arg)
+                        IncludedFoldersList.Items.Add(arg)
                     End If
                 Next
             End If
@@ -466,7 +466,7 @@ Partial Public Class Frm_DupFinder
         Dim secondsToGo As Single
         Dim timeToGo As TimeSpan
         Dim elapsedTime As TimeSpan = TimeSpan.FromSeconds(elapsedSeconds)
-        percentDone = CInt(GetProgressTracker().GetLevel())
+        percentDone = CInt(ProgressIndicatorControl.GetLevel())
         If percentDone > 0 Then
             ' Remaining time is elapsed divided by percent done, times percent left. For example,
             ' 30 s at 25% gives 30 / 25 * 75 = 90 s. At 0% there is no estimate, which avoids
@@ -497,27 +497,27 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnResultsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveRadio.MouseEnter
-        ApplyHighlightStyle(GetRadioAll(), GetRadioAll().Checked)
+        ApplyHighlightStyle(ResolveRadio, ResolveRadio.Checked)
     End Sub
 
     Private Sub OnResultsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles ResolveRadio.MouseLeave
-        ApplyPlainStyle(GetRadioAll(), GetRadioAll().Checked)
+        ApplyPlainStyle(ResolveRadio, ResolveRadio.Checked)
     End Sub
 
     Private Sub OnProgressPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressRadio.MouseEnter
-        ApplyHighlightStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
+        ApplyHighlightStyle(ProgressRadio, ProgressRadio.Checked)
     End Sub
 
     Private Sub OnProgressPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressRadio.MouseLeave
-        ApplyPlainStyle(GetRadioDuplicates(), GetRadioDuplicates().Checked)
+        ApplyPlainStyle(ProgressRadio, ProgressRadio.Checked)
     End Sub
 
     Private Sub OnSettingsPageRadioMouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsRadio.MouseEnter
-        ApplyHighlightStyle(GetRadioSelected(), GetRadioSelected().Checked)
+        ApplyHighlightStyle(SettingsRadio, SettingsRadio.Checked)
     End Sub
 
     Private Sub OnSettingsPageRadioMouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsRadio.MouseLeave
-        ApplyPlainStyle(GetRadioSelected(), GetRadioSelected().Checked)
+        ApplyPlainStyle(SettingsRadio, SettingsRadio.Checked)
     End Sub
 
     Private Sub OnCheckColumnClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ScanResultGrid.CellContentClick
@@ -530,13 +530,13 @@ Partial Public Class Frm_DupFinder
 
     Private Sub OnFileSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ScanResultGrid.SelectionChanged
         ' Selection is not restored while the duplicates or selected view is active.
-        If GetRadioDuplicates().Checked Or GetRadioSelected().Checked Then Exit Sub
+        If ProgressRadio.Checked Or SettingsRadio.Checked Then Exit Sub
 
         Try
             ' ResetRow is a one-shot flag. It reselects CurrRowIndex once, clears itself, and
             ' skips the preview update for that event.
             If Me.ResetRow Then
-                Me.GetExclusionGrid().Rows(Me.CurrRowIndex).Selected = True
+                Me.ScanResultGrid.Rows(Me.CurrRowIndex).Selected = True
                 Me.ResetRow = False
                 Exit Sub
             End If
@@ -564,9 +564,9 @@ Partial Public Class Frm_DupFinder
             If Asc(e.KeyChar) = Keys.Space Then
                 ' If the grid has no current row, this throws and the empty Catch silently ends
                 ' the handler.
-                Dim rowIndex As Integer = Me.GetExclusionGrid().CurrentRow.Index
+                Dim rowIndex As Integer = Me.ScanResultGrid.CurrentRow.Index
 
-                If Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not Me.GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                If Not Me.ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then Me.ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not Me.ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 RecalculateSelection()
             End If
 

@@ -29,15 +29,15 @@ Partial Public Class Frm_DupFinder
 
 
                     If ofd.ShowDialog() = CommonFileDialogResult.Ok Then
-                        ' Every chosen folder goes to the list of the active tab: GetDropZone on
-                        ' tab 0, GetDropTarget on any other tab.
+                        ' Every chosen folder goes to the list of the active tab: IncludedFoldersList on
+                        ' tab 0, ExcludedFoldersList on any other tab.
                         For Each folderPath In ofd.FileNames
 
                             If FoldersTabControl.SelectedIndex = 0 Then
                                 Dim alreadyListed As Boolean = False
                                 ' A folder counts as already listed only when its whole path text
                                 ' matches, ignoring case.
-                                For Each listedItem As ListViewItem In GetDropZone.Items
+                                For Each listedItem As ListViewItem In IncludedFoldersList.Items
                                     If UCase(listedItem.Text) = UCase(folderPath) Then
                                         alreadyListed = True
                                     End If
@@ -47,7 +47,7 @@ Partial Public Class Frm_DupFinder
                                 ' hold the same folders.
                                 If Not alreadyListed Then
                                     ' Add item
-                                    GetDropZone.Items.Add(folderPath)
+                                    IncludedFoldersList.Items.Add(folderPath)
 
                                     ' Save into data table
                                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(folderPath)
@@ -56,7 +56,7 @@ Partial Public Class Frm_DupFinder
 
                             Else
                                 Dim alreadyListed As Boolean = False
-                                For Each listedItem As ListViewItem In GetDropTarget.Items
+                                For Each listedItem As ListViewItem In ExcludedFoldersList.Items
                                     If UCase(listedItem.Text) = UCase(folderPath) Then
                                         alreadyListed = True
                                     End If
@@ -64,7 +64,7 @@ Partial Public Class Frm_DupFinder
 
                                 If Not alreadyListed Then
                                     ' Add item
-                                    GetDropTarget.Items.Add(folderPath)
+                                    ExcludedFoldersList.Items.Add(folderPath)
 
                                     ' Save into data table
                                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(folderPath)
@@ -89,7 +89,7 @@ Partial Public Class Frm_DupFinder
 
                             If FoldersTabControl.SelectedIndex = 0 Then
                                 Dim alreadyListed As Boolean = False
-                                For Each listedItem As ListViewItem In GetDropZone.Items
+                                For Each listedItem As ListViewItem In IncludedFoldersList.Items
                                     If UCase(listedItem.Text) = UCase(.SelectedPath) Then
                                         alreadyListed = True
                                     End If
@@ -97,7 +97,7 @@ Partial Public Class Frm_DupFinder
 
                                 If Not alreadyListed Then
                                     ' Add item
-                                    GetDropZone.Items.Add(.SelectedPath)
+                                    IncludedFoldersList.Items.Add(.SelectedPath)
 
                                     ' Save into data table
                                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(.SelectedPath)
@@ -106,7 +106,7 @@ Partial Public Class Frm_DupFinder
 
                             Else
                                 Dim alreadyListed As Boolean = False
-                                For Each listedItem As ListViewItem In GetDropTarget.Items
+                                For Each listedItem As ListViewItem In ExcludedFoldersList.Items
                                     If UCase(listedItem.Text) = UCase(.SelectedPath) Then
                                         alreadyListed = True
                                     End If
@@ -114,7 +114,7 @@ Partial Public Class Frm_DupFinder
 
                                 If Not alreadyListed Then
                                     ' Add item
-                                    GetDropTarget.Items.Add(.SelectedPath)
+                                    ExcludedFoldersList.Items.Add(.SelectedPath)
 
                                     ' Save into data table
                                     AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(.SelectedPath)
@@ -302,10 +302,10 @@ Partial Public Class Frm_DupFinder
             WindowState = FormWindowState.Normal
             ' The button image reflects the state just set: maximize01 for normal, maximize02 for
             ' maximized.
-            GetSaveButton.BackgroundImage = ImageResources.maximize01
+            RestoreButton.BackgroundImage = ImageResources.maximize01
         Else
             WindowState = FormWindowState.Maximized
-            GetSaveButton.BackgroundImage = ImageResources.maximize02
+            RestoreButton.BackgroundImage = ImageResources.maximize02
         End If
 
         Me.ResumeLayout()
@@ -438,7 +438,7 @@ Partial Public Class Frm_DupFinder
             SelectedCountsLabel.Text = 0
 
 
-            GetCountLabel.Text = ResourceStrings.DecodeString(-1519599113)
+            SelectedSizeLabel.Text = ResourceStrings.DecodeString(-1519599113)
 
         Else
             Try
@@ -475,9 +475,9 @@ Partial Public Class Frm_DupFinder
                 DupSizeLabel.Text = selectedSize
                 SelectedCountsLabel.Text = 0
 
-                GetCountLabel.Text = selectedSize
+                SelectedSizeLabel.Text = selectedSize
 
-                GetSizeLabel.Text = vv_TotalScannedFiles
+                ScannedFilesResultLabel.Text = vv_TotalScannedFiles
                 OrgDuplicateCountsLabel.Text = (vv_DuplicateGroups & ResourceStrings.DecodeString(-1519599112) & extraCopies)
 
                 ' Other errors are enabled or displayed here
@@ -577,11 +577,11 @@ Partial Public Class Frm_DupFinder
             ' groupCount starts at 1 and goes up each time the group value changes between
             ' neighbouring rows, so the count is only right when rows of one group sit together.
             ' Group values 5,5,7,7,7 give 2 groups and 3 extra copies.
-            For i As Integer = 0 To GetExclusionGrid.Rows.Count - 1
+            For i As Integer = 0 To ScanResultGrid.Rows.Count - 1
 
                 ' EditedFormattedValue is read so that a tick still being edited in the cell is
                 ' already counted.
-                checkText = Convert.ToString(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
+                checkText = Convert.ToString(ScanResultGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)
 
                 If (UCase(checkText) = ResourceStrings.DecodeString(-1519608036)) Then
                     rowMarked = True
@@ -589,7 +589,7 @@ Partial Public Class Frm_DupFinder
                     rowMarked = False
                 End If
 
-                If i < GetExclusionGrid.Rows.Count - 1 AndAlso Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value) <> Val(GetExclusionGrid.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value) Then
+                If i < ScanResultGrid.Rows.Count - 1 AndAlso Val(ScanResultGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519609491)).Value) <> Val(ScanResultGrid.Rows(i + 1).Cells(ResourceStrings.DecodeString(-1519609491)).Value) Then
 
                     groupCount += 1
 
@@ -600,20 +600,20 @@ Partial Public Class Frm_DupFinder
                     vv_TotalSelectedCount += 1
                     ' Val turns a missing or non-numeric size cell into 0, so such a row adds
                     ' nothing.
-                    vv_TotalSelectedSize = (vv_TotalSelectedSize + Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value))
+                    vv_TotalSelectedSize = (vv_TotalSelectedSize + Val(ScanResultGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value))
 
                 End If
 
             Next
 
             ' An empty grid would otherwise report the starting value of 1 group.
-            If GetExclusionGrid.RowCount = 0 Then
+            If ScanResultGrid.RowCount = 0 Then
                 groupCount = 0
             End If
 
             SelectedCountsLabel.Text = vv_TotalSelectedCount
-            GetCountLabel.Text = FormatFileSize(vv_TotalSelectedSize)
-            OrgDuplicateCountsLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (GetExclusionGrid.RowCount - groupCount)
+            SelectedSizeLabel.Text = FormatFileSize(vv_TotalSelectedSize)
+            OrgDuplicateCountsLabel.Text = groupCount & ResourceStrings.DecodeString(-1519599112) & (ScanResultGrid.RowCount - groupCount)
 
         Catch ex As Exception
 
@@ -634,7 +634,7 @@ Partial Public Class Frm_DupFinder
             If FoldersTabControl.SelectedIndex = 0 Then
 
                 ' The hint panel is shown only while the active tab's list has no items.
-                If GetDropZone.Items.Count > 0 Then
+                If IncludedFoldersList.Items.Count > 0 Then
                     DragDropMessagePanel.Visible = False
                 Else
                     DragDropMessagePanel.Visible = True
@@ -642,7 +642,7 @@ Partial Public Class Frm_DupFinder
 
             Else
 
-                If GetDropTarget.Items.Count > 0 Then
+                If ExcludedFoldersList.Items.Count > 0 Then
                     DragDropMessagePanel.Visible = False
                 Else
                     DragDropMessagePanel.Visible = True

@@ -19,7 +19,7 @@ Partial Public Class Frm_DupFinder
             ' Key code 46 is Delete, and it only acts when at least one row is selected. Each
             ' selected row adds its path and its grid index to the table.
             If e.KeyCode = Keys.Delete Then
-                If GetExclusionGrid().SelectedRows.Count = 0 Then
+                If ScanResultGrid.SelectedRows.Count = 0 Then
 
                     MsgBox(MessageText.SelectFilesToDeleteFirst(), MsgBoxStyle.Information)
 
@@ -32,7 +32,7 @@ Partial Public Class Frm_DupFinder
                     selectedFiles.Columns.Add(ResourceStrings.DecodeString(-1519609677), GetType(String))
                     selectedFiles.Columns.Add(ResourceStrings.DecodeString(-1519586477), GetType(Integer))
 
-                    For Each row In GetExclusionGrid().SelectedRows
+                    For Each row In ScanResultGrid.SelectedRows
 
                         selectedFiles.Rows.Add(row.Cells(ResourceStrings.DecodeString(-1519609677)).Value, row.Index)
 
@@ -60,8 +60,8 @@ Partial Public Class Frm_DupFinder
 
         Try
 
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
-            FileToOpen = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
+            FileToOpen = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
 
             ' The program name and an argument prefix come from resource strings, and the file
             ' path is appended to that prefix.
@@ -83,15 +83,15 @@ Partial Public Class Frm_DupFinder
             ' other tab leaves fileType empty.
             If ScanResultsTabControl.SelectedIndex = 0 Then
 
-                rowIndex = GetExclusionGrid().CurrentRow.Index
-                fileType = GetExclusionGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                rowIndex = ScanResultGrid.CurrentRow.Index
+                fileType = ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
 
             End If
 
             If ScanResultsTabControl.SelectedIndex = 2 Then
 
-                rowIndex = GetFileGrid().CurrentRow.Index
-                fileType = GetFileGrid().Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
+                rowIndex = ResultFileTypesGrid.CurrentRow.Index
+                fileType = ResultFileTypesGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value
 
             End If
 
@@ -106,7 +106,7 @@ Partial Public Class Frm_DupFinder
     ' The index in FileTable of the row shown in the grid's current row, whatever order the grid
     ' shows.
     Private Function CurrentFileTableIndex() As Integer
-        Return AppHelpers.FileTable.Rows.IndexOf(CType(GetExclusionGrid().CurrentRow.DataBoundItem, DataRowView).Row)
+        Return AppHelpers.FileTable.Rows.IndexOf(CType(ScanResultGrid.CurrentRow.DataBoundItem, DataRowView).Row)
     End Function
 
     Private Sub MarkRowChecked(ByVal sender As Object, ByVal e As EventArgs) Handles MarkThisFileMenuItem.Click
@@ -169,9 +169,9 @@ Partial Public Class Frm_DupFinder
     Private Sub RemoveCurrentRow(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveThisFileFromListMenuItem.Click
 
         Try
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
             ' The row is removed from the grid only, not from FileTable.
-            GetExclusionGrid().Rows.RemoveAt(CurrentItem)
+            ScanResultGrid.Rows.RemoveAt(CurrentItem)
             RecalculateSelection()
         Catch ex As Exception
 
@@ -269,7 +269,7 @@ Partial Public Class Frm_DupFinder
         Try
             ' The column name is compared without regard to case. Only that one column toggles the
             ' sort.
-            If UCase(GetExclusionGrid().Columns(e.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
+            If UCase(ScanResultGrid.Columns(e.ColumnIndex).Name) = UCase(ResourceStrings.DecodeString(-1519607948)) Then
 
                 ' SizeSortDirection alternates between 0 and 1. The first click applies the first
                 ' sort string, the next click applies the other, and so on.
@@ -298,18 +298,18 @@ Partial Public Class Frm_DupFinder
 
         Try
 
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
             ' FileToOpen must hold the full path before editing starts, because CommitRename reads
             ' the old name from it and renames that file.
-            FileToOpen = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+            FileToOpen = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value
 
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = False
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = False
             ' The cell is editable only for this edit, and CommitRename exits early while it is
             ' read-only, so an edit not started here is never applied as a rename. The light green
             ' back colour shows which cell is being edited.
-            GetExclusionGrid().CurrentCell = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612))
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = Color.FromArgb(204, 255, 204)
-            GetExclusionGrid().BeginEdit(False)
+            ScanResultGrid.CurrentCell = ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612))
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = Color.FromArgb(204, 255, 204)
+            ScanResultGrid.BeginEdit(False)
 
         Catch ex As Exception
 
@@ -320,25 +320,25 @@ Partial Public Class Frm_DupFinder
 
         Try
 
-            If GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True Then
+            If ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True Then
                 Exit Sub
             End If
 
             Dim OldFileName As String
 
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
             ' CurrRowIndex and ResetRow are set before the unchanged-name check, so they are set
             ' even when no rename happens.
             CurrRowIndex = CurrentItem
             ResetRow = True
 
-            Dim NewFileName As Object = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
+            Dim NewFileName As Object = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
             OldFileName = My.Computer.FileSystem.GetFileInfo(FileToOpen).Name
 
             ' The cell goes back to read-only with its normal colour before the name comparison,
             ' so an unchanged name also leaves the cell locked.
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
 
             If NewFileName = OldFileName Then
                 Exit Sub
@@ -350,18 +350,18 @@ Partial Public Class Frm_DupFinder
                 My.Computer.FileSystem.RenameFile(FileToOpen, NewFileName)
                 ' The path cell is rebuilt from the folder cell, a separator and the new name, so
                 ' later opens and renames use the renamed file.
-                GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609449)).Value & ResourceStrings.DecodeString(-1519609652) & GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
+                ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609677)).Value = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609449)).Value & ResourceStrings.DecodeString(-1519609652) & ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value
             Catch renameError As Exception
 
                 MsgBox(Err.Description, MsgBoxStyle.Critical)
                 ' When the rename fails, the typed name is replaced by the old one, so the grid
                 ' still shows the file as it is on disk.
-                GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value = OldFileName
+                ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609612)).Value = OldFileName
 
             End Try
 
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
-            GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = GetExclusionGrid().Rows(GetExclusionGrid().CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).ReadOnly = True
+            ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609612)).Style.BackColor = ScanResultGrid.Rows(ScanResultGrid.CurrentRow.Index).Cells(ResourceStrings.DecodeString(-1519609491)).Style.BackColor
 
         Catch ex As Exception
 
@@ -390,9 +390,9 @@ Partial Public Class Frm_DupFinder
         If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             ' Setting the current cell on a right-click means the context menu handlers, which
             ' read CurrentRow, act on the row that was clicked.
-            GetDuplicateGrid().CurrentCell = GetDuplicateGrid().Rows(e.RowIndex).Cells(e.ColumnIndex)
-            GetDuplicateGrid().Rows(e.RowIndex).Selected = True
-            GetDuplicateGrid().Focus()
+            ScanFoldersGrid.CurrentCell = ScanFoldersGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            ScanFoldersGrid.Rows(e.RowIndex).Selected = True
+            ScanFoldersGrid.Focus()
         End If
 
     End Sub
@@ -402,15 +402,15 @@ Partial Public Class Frm_DupFinder
         Try
             If Asc(e.KeyChar) = Keys.Space Then
 
-                Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
+                Dim CurrentItem As Integer = ScanFoldersGrid.CurrentRow.Index
 
-                If Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
-                    GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                If Not ScanFoldersGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
+                    ScanFoldersGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not ScanFoldersGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 End If
 
                 ' EditedFormattedValue gives the checkbox state as it is being edited, before the
                 ' change is committed to the cell.
-                If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(Convert.ToString(ScanFoldersGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
                     ' Checking and unchecking both go through MarkRowsInCurrentFolder with
                     ' False, unlike the reset menu variants.
@@ -440,9 +440,9 @@ Partial Public Class Frm_DupFinder
     Private Sub SelectRowOnRightClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ResultFileTypesGrid.CellMouseDown
 
         If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
-            GetFileGrid().CurrentCell = GetFileGrid().Rows(e.RowIndex).Cells(e.ColumnIndex)
-            GetFileGrid().Rows(e.RowIndex).Selected = True
-            GetFileGrid().Focus()
+            ResultFileTypesGrid.CurrentCell = ResultFileTypesGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            ResultFileTypesGrid.Rows(e.RowIndex).Selected = True
+            ResultFileTypesGrid.Focus()
         End If
 
     End Sub
@@ -452,10 +452,10 @@ Partial Public Class Frm_DupFinder
         Try
             If Asc(e.KeyChar) = Keys.Space Then
 
-                Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
+                Dim CurrentItem As Integer = ResultFileTypesGrid.CurrentRow.Index
 
-                If Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
-                    GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
+                If Not ResultFileTypesGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value Is DBNull.Value Then
+                    ResultFileTypesGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value = Not ResultFileTypesGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).Value
                 End If
 
             End If
@@ -477,9 +477,9 @@ Partial Public Class Frm_DupFinder
         Try
             If e.ColumnIndex = 0 Then
 
-                Dim CurrentItem As Integer = GetDuplicateGrid().CurrentRow.Index
+                Dim CurrentItem As Integer = ScanFoldersGrid.CurrentRow.Index
 
-                If UCase(Convert.ToString(GetDuplicateGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                If UCase(Convert.ToString(ScanFoldersGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
                     MarkRowsInCurrentFolder(True, False)
 
@@ -500,11 +500,11 @@ Partial Public Class Frm_DupFinder
 
         If e.ColumnIndex = 0 Then
 
-            Dim CurrentItem As Integer = GetFileGrid().CurrentRow.Index
+            Dim CurrentItem As Integer = ResultFileTypesGrid.CurrentRow.Index
 
             ' This grid passes the check state to MarkRowsOfCurrentType, not to
             ' MarkRowsInCurrentFolder.
-            If UCase(Convert.ToString(GetFileGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+            If UCase(Convert.ToString(ResultFileTypesGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
 
                 MarkRowsOfCurrentType(True)
 
@@ -585,8 +585,8 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim groupValue As String
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
-            groupValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
+            groupValue = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
 
             ' Every FileTable row whose value in this column equals the current cell's value is
             ' marked; the remove variant passes False.
@@ -604,8 +604,8 @@ Partial Public Class Frm_DupFinder
 
         Try
             Dim groupValue As String
-            Dim CurrentItem As Integer = GetExclusionGrid().CurrentRow.Index
-            groupValue = GetExclusionGrid().Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
+            Dim CurrentItem As Integer = ScanResultGrid.CurrentRow.Index
+            groupValue = ScanResultGrid.Rows(CurrentItem).Cells(ResourceStrings.DecodeString(-1519609491)).Value.ToString()
 
             MarkRowsMatchingValue(AppHelpers.FileTable, groupValue, ResourceStrings.DecodeString(-1519609491), False, False)
             RecalculateSelection()
@@ -618,7 +618,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub RefreshPreviewOnResize(ByVal sender As Object, ByVal e As System.EventArgs) Handles PreviewHostPanel.Resize
-        PreviewHost.RefreshPreview(GetPreviewPanel())
+        PreviewHost.RefreshPreview(PreviewHostPanel)
     End Sub
 
 #End Region
@@ -645,9 +645,9 @@ Partial Public Class Frm_DupFinder
 
             ' PageRadioButtons must already exist before Shown fires. The buttons are added in the
             ' order selected, all, duplicates.
-            PageRadioButtons.Add(GetRadioSelected())
-            PageRadioButtons.Add(GetRadioAll())
-            PageRadioButtons.Add(GetRadioDuplicates())
+            PageRadioButtons.Add(SettingsRadio)
+            PageRadioButtons.Add(ResolveRadio)
+            PageRadioButtons.Add(ProgressRadio)
 
             CheckModeOption(AppHelpers.SelectedScanMode)
 
@@ -704,15 +704,15 @@ Partial Public Class Frm_DupFinder
             ' in step.
             If FoldersTabControl.SelectedIndex = 0 Then
 
-                GetDropZone().Items.Clear()
+                IncludedFoldersList.Items.Clear()
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Clear()
-                GetDropZone().Refresh()
+                IncludedFoldersList.Refresh()
 
             Else
 
-                GetDropTarget().Items.Clear()
+                ExcludedFoldersList.Items.Clear()
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Clear()
-                GetDropTarget().Refresh()
+                ExcludedFoldersList.Refresh()
 
             End If
 
@@ -741,7 +741,7 @@ Partial Public Class Frm_DupFinder
             For Each folder As String In droppedFiles.Where(AddressOf IsExistingFolder)
 
                 Dim alreadyListed = False
-                For Each item As ListViewItem In GetDropZone().Items
+                For Each item As ListViewItem In IncludedFoldersList.Items
 
                     ' The duplicate check is an exact, case-sensitive text match, so the same
                     ' folder written with different case is added twice.
@@ -751,7 +751,7 @@ Partial Public Class Frm_DupFinder
 
                 Next
 
-                If Not alreadyListed Then GetDropZone().Items.Add(folder)
+                If Not alreadyListed Then IncludedFoldersList.Items.Add(folder)
 
             Next
 

@@ -29,15 +29,15 @@ Partial Public Class Frm_DupFinder
 
             ' Row 0 has no row above it, so it seeds the alternation with the odd colour.
             If e.RowIndex = 0 Then
-                currRow = GetExclusionGrid.Rows(e.RowIndex)
+                currRow = ScanResultGrid.Rows(e.RowIndex)
                 currRow.DefaultCellStyle.BackColor = oddcolor
             End If
 
             ' Every row but the last also colours the row below it. The last row has no next row,
             ' so only its font and text colour are set.
-            If e.RowIndex < GetExclusionGrid.RowCount - 1 Then
-                currRow = GetExclusionGrid.Rows(e.RowIndex)
-                nextRow = GetExclusionGrid.Rows(e.RowIndex + 1)
+            If e.RowIndex < ScanResultGrid.RowCount - 1 Then
+                currRow = ScanResultGrid.Rows(e.RowIndex)
+                nextRow = ScanResultGrid.Rows(e.RowIndex + 1)
 
                 currentColor = currRow.DefaultCellStyle.BackColor
 
@@ -72,7 +72,7 @@ Partial Public Class Frm_DupFinder
                 End If
 
             Else
-                currRow = GetExclusionGrid.Rows(e.RowIndex)
+                currRow = ScanResultGrid.Rows(e.RowIndex)
                 If UCase(Convert.ToString(currRow.Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
                     currRow.DefaultCellStyle.Font = markedRowFont
                     currRow.DefaultCellStyle.ForeColor = markedRowForeColor
@@ -97,19 +97,19 @@ Partial Public Class Frm_DupFinder
         Try
 
             If e.Button = MouseButtons.Right Then
-                GetExclusionGrid.CurrentCell = GetExclusionGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
-                GetExclusionGrid.Rows(e.RowIndex).Selected = True
-                FileToOpen = CType(GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609677)).Value, String)
-                GetExclusionGrid.Focus()
+                ScanResultGrid.CurrentCell = ScanResultGrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                ScanResultGrid.Rows(e.RowIndex).Selected = True
+                FileToOpen = CType(ScanResultGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609677)).Value, String)
+                ScanResultGrid.Focus()
                 Try
                     ' If the row's values cannot be read into the menu text, every item falls back
                     ' to its default label.
-                    Dim fileType As String = GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
+                    Dim fileType As String = ScanResultGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value
                     MarkAllFileTypeMenuItem.Text = MessageText.MenuItem3Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
                     UnmarkAllThisFileTypeMenuItem.Text = MessageText.MenuItem8Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
                     RemoveThisFileTypeFromListMenuItem.Text = MessageText.MenuItem13Prefix() & fileType & ResourceStrings.DecodeString(-1519597871)
-                    OpenMenuItem.Text = MessageText.MenuItem18Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
-                    RenameThisFileMenuItem.Text = MessageText.MenuItem19Prefix() & GetExclusionGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    OpenMenuItem.Text = MessageText.MenuItem18Prefix() & ScanResultGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
+                    RenameThisFileMenuItem.Text = MessageText.MenuItem19Prefix() & ScanResultGrid.Rows(e.RowIndex).Cells(ResourceStrings.DecodeString(-1519609612)).Value & ResourceStrings.DecodeString(-1519599063)
                 Catch ex As Exception
                     MarkAllFileTypeMenuItem.Text = MessageText.MenuItem3Default()
                     UnmarkAllThisFileTypeMenuItem.Text = MessageText.MenuItem8Default()
@@ -148,16 +148,16 @@ Partial Public Class Frm_DupFinder
         ' The selected file may no longer be listed once the filter changes, so its path and
         ' preview are cleared first.
         FileToOpen = String.Empty
-        GetHoverLabel.Text = String.Empty
-        GetThumbnail.Visible = False
-        GetPreviewPanel.Visible = False
-        GetDetailsBox.Visible = False
+        PreviewFileNameLabel.Text = String.Empty
+        Thumbnail.Visible = False
+        PreviewHostPanel.Visible = False
+        PreviewTextBox.Visible = False
         Try
             ' Combo text containing this token clears the filter and shows every row.
-            If UCase(GetFolderCombo.Text).Contains(ResourceStrings.DecodeString(-1519586610)) Then
+            If UCase(FiltersComboBox.Text).Contains(ResourceStrings.DecodeString(-1519586610)) Then
                 AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
             Else
-                AppHelpers.FileTable.DefaultView.RowFilter = BuildRowFilter(GetFolderCombo.Text)
+                AppHelpers.FileTable.DefaultView.RowFilter = BuildRowFilter(FiltersComboBox.Text)
             End If
             ' Disk usage is recomputed only after the new filter is in place.
             vv_DuplicateDiskUsage = AppHelpers.FormatFileSize(CLng(SumGridFileSizes()))

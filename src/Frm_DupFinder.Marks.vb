@@ -156,14 +156,14 @@ Partial Public Class Frm_DupFinder
             ' The key column depends on which result tab is open. On any other tab folder stays
             ' empty.
             If ScanResultsTabControl.SelectedIndex = 0 Then
-                rowIndex = GetExclusionGrid.CurrentRow.Index
-                folder = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
+                rowIndex = ScanResultGrid.CurrentRow.Index
+                folder = ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609449)).Value.ToString
             End If
 
 
             If ScanResultsTabControl.SelectedIndex = 1 Then
-                rowIndex = GetDuplicateGrid.CurrentRow.Index
-                folder = GetDuplicateGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
+                rowIndex = ScanFoldersGrid.CurrentRow.Index
+                folder = ScanFoldersGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609471)).Value.ToString
             End If
             ' The same value is matched against a different column in each table. With an empty
             ' folder and a substring match, every row with a non-null mark matches, because every
@@ -188,15 +188,15 @@ Partial Public Class Frm_DupFinder
             If ScanResultsTabControl.SelectedIndex = 0 Then
                 ' CurrentRow is Nothing when the grid has no current row. The exception that
                 ' follows ends up in the message box below.
-                rowIndex = GetExclusionGrid.CurrentRow.Index
-                cellValue = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value.ToString
+                rowIndex = ScanResultGrid.CurrentRow.Index
+                cellValue = ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519607918)).Value.ToString
                 MarkRowsMatchingValue(AppHelpers.FileTable, cellValue, ResourceStrings.DecodeString(-1519607918), markValue, False)
-                cellValue = GetExclusionGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                cellValue = ScanResultGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
                 MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
             End If
             If ScanResultsTabControl.SelectedIndex = 2 Then
-                rowIndex = GetFileGrid.CurrentRow.Index
-                cellValue = GetFileGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
+                rowIndex = ResultFileTypesGrid.CurrentRow.Index
+                cellValue = ResultFileTypesGrid.Rows(rowIndex).Cells(ResourceStrings.DecodeString(-1519609389)).Value.ToString
                 MarkRowsMatchingValue(AppHelpers.HistoryTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
                 MarkRowsMatchingValue(AppHelpers.FileTable, cellValue, ResourceStrings.DecodeString(-1519609389), markValue, False)
             End If
@@ -270,7 +270,7 @@ Partial Public Class Frm_DupFinder
     ''' <summary>
     ''' Each scan mode adds up four option flags from row 0 of the settings table as 1, 2, 4 and 8
     ''' and picks a label for the total. For example, only the second and fourth flags set gives 2 +
-    ''' 8 = 10. Totals with no Case, such as 0, leave GetElapsedLabel with its previous text. A
+    ''' 8 = 10. Totals with no Case, such as 0, leave ProgScanUsingLabel with its previous text. A
     ''' SelectedScanMode other than 1, 2 or 3 leaves both labels unchanged.
     ''' </summary>
     Private Sub UpdateStatusLabels()
@@ -278,7 +278,7 @@ Partial Public Class Frm_DupFinder
         Dim flagTotal As Integer = 0
         Select Case AppHelpers.SelectedScanMode
             Case 1
-                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519592918)
+                ProgScanTypeLabel.Text = ResourceStrings.DecodeString(-1519592918)
                 ' Row 0 of the settings table must exist; there is no handler in this method.
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612790)) = True Then
                     flagTotal = flagTotal + 1
@@ -294,36 +294,36 @@ Partial Public Class Frm_DupFinder
                 End If
                 Select Case flagTotal
                     Case 1
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592870)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592870)
                     Case 2
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592844)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592844)
                     Case 10
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592862)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592862)
                     Case 6
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592822)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592822)
                     Case 14
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592757)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592757)
                     Case 4
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593193)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593193)
                     Case 12
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593180)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593180)
                     Case 3
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593135)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593135)
                     Case 11
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593098)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593098)
                     Case 7
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593081)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593081)
                     Case 15
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592997)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592997)
                     Case 9
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592979)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592979)
                     Case 5
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593461)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593461)
                     Case 13
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593403)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593403)
                 End Select
             Case 3
-                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519593372)
+                ProgScanTypeLabel.Text = ResourceStrings.DecodeString(-1519593372)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519602877)) = True Then
                     flagTotal = flagTotal + 1
                 End If
@@ -340,47 +340,47 @@ Partial Public Class Frm_DupFinder
                 ' must set that field before calling this method.
                 Select Case flagTotal
                     Case 4
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593316)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593316)
                     Case 12
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593333)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593333)
                     Case 14
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593260)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593260)
                     Case 15
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519593243)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519593243)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 13
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591603)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591603)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 8
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591528)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591528)
                     Case 2
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591542)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591542)
                     Case 6
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591513)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591513)
                     Case 10
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591485)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591485)
                     Case 1
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591454)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591454)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 5
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591931)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591931)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 9
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591889)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591889)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 3
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591820)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591820)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 7
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591780)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591780)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                     Case 11
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591766)
-                        GetElapsedLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591766)
+                        ProgScanUsingLabel.Text &= ResourceStrings.DecodeString(-1519591643) & ImageSimilarityRatio & ResourceStrings.DecodeString(-1519591590)
                 End Select
             Case 2
                 'audio attributes
-                GetTotalLabel.Text = ResourceStrings.DecodeString(-1519591705)
+                ProgScanTypeLabel.Text = ResourceStrings.DecodeString(-1519591705)
                 If AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519609405)).Rows(0).Item(ResourceStrings.DecodeString(-1519612686)) = True Then
                     flagTotal = flagTotal + 1
                 End If
@@ -399,37 +399,37 @@ Partial Public Class Frm_DupFinder
                 End If
                 Select Case flagTotal
                     Case 1
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592164)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592164)
                     Case 5
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592183)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592183)
                     Case 9
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592145)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592145)
                     Case 3
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592125)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592125)
                     Case 7
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592090)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592090)
                     Case 15
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592051)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592051)
                     Case 13
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591978)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591978)
                     Case 12
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591950)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591950)
                     Case 14
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592431)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592431)
                     Case 4
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592387)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592387)
                     Case 2
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592407)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592407)
                     Case 8
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519591528)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519591528)
                     Case 11
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592358)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592358)
                     Case 6
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592345)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592345)
                     Case 10
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592315)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592315)
                     Case 99
-                        GetElapsedLabel.Text = ResourceStrings.DecodeString(-1519592263)
+                        ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519592263)
 
                 End Select
         End Select
@@ -449,9 +449,9 @@ Partial Public Class Frm_DupFinder
             activeFilters &= ResourceStrings.DecodeString(-1519598736)
         End If
         If activeFilters.Length > 1 Then
-            GetWastedLabel.Text = activeFilters
+            ProgScanFiltersLabel.Text = activeFilters
         Else
-            GetWastedLabel.Text = ResourceStrings.DecodeString(-1519598718)
+            ProgScanFiltersLabel.Text = ResourceStrings.DecodeString(-1519598718)
         End If
     End Sub
     ''' <summary>
@@ -461,7 +461,7 @@ Partial Public Class Frm_DupFinder
     ''' </summary>
     Private Sub StartScan()
         ShellDriveHelper.ResolveRecycleBinFolder()
-        GetProgressTracker.SetLevel(0.0F)
+        ProgressIndicatorControl.SetLevel(0.0F)
         ActionLabel.ForeColor = System.Drawing.Color.DarkSlateBlue
         ' An empty included-types box is given a default value before scanning starts.
         If IncludedFileTypesTextBox.Text.Length < 1 Then
@@ -472,7 +472,7 @@ Partial Public Class Frm_DupFinder
         AppHelpers.FileTable.Rows.Clear()
 
         AppHelpers.FileTable.DefaultView.RowFilter = String.Empty
-        GetFolderCombo.Text = ResourceStrings.DecodeString(-1519592918)
+        FiltersComboBox.Text = ResourceStrings.DecodeString(-1519592918)
 
         ScanResultMessageLabel.Visible = False
         FixButton.Visible = False
@@ -480,8 +480,8 @@ Partial Public Class Frm_DupFinder
         LastProgressValue = 0
 
         ActionLabel.Text = ResourceStrings.DecodeString(-1519598679)
-        GetFilterLabel.Text = String.Empty
-        GetFilterLabel.Visible = True
+        FilterLabel.Text = String.Empty
+        FilterLabel.Visible = True
         ActionLabel.Visible = True
         StatusTextLabel.Text = ResourceStrings.DecodeString(-1519598652)
 

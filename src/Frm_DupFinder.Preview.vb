@@ -14,19 +14,19 @@ Partial Public Class Frm_DupFinder
         Try
             ' Clearing DataSource first forces the grid to rebuild its columns, even when the same
             ' table is bound again.
-            GetFileGrid().DataSource = Nothing
-            GetFileGrid().DataSource = AppHelpers.HistoryTable
-            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609389)).Width = 400
-            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
+            ResultFileTypesGrid.DataSource = Nothing
+            ResultFileTypesGrid.DataSource = AppHelpers.HistoryTable
+            ResultFileTypesGrid.Columns(ResourceStrings.DecodeString(-1519609389)).Width = 400
+            ResultFileTypesGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
 
             ' Every column is locked first. The one editable column is unlocked only after the
             ' loop, otherwise the loop would lock it again.
-            For index = 0 To GetFileGrid().Columns.Count - 1
-                GetFileGrid().Columns(index).ReadOnly = True
+            For index = 0 To ResultFileTypesGrid.Columns.Count - 1
+                ResultFileTypesGrid.Columns(index).ReadOnly = True
             Next
 
-            GetFileGrid().Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
-            GetFileGrid().Refresh()
+            ResultFileTypesGrid.Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
+            ResultFileTypesGrid.Refresh()
 
         Catch ex As Exception
             MessageBox.Show(ResourceStrings.DecodeString(-1519597981) + Err.Description, ResourceStrings.DecodeString(-1519610545), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -36,22 +36,22 @@ Partial Public Class Frm_DupFinder
         Try
             ' The first attempt asks for a 256x256 shell thumbnail. The icon fallback below is
             ' used only when that entry point does not exist on this system.
-            Me.GetThumbnail().Image = ShellIcons.GetThumbnail(FileToOpen, 256, 256)
-            Me.GetThumbnail().Visible = True
-            Me.GetThumbnail().Dock = DockStyle.Fill
-            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+            Me.Thumbnail.Image = ShellIcons.GetThumbnail(FileToOpen, 256, 256)
+            Me.Thumbnail.Visible = True
+            Me.Thumbnail.Dock = DockStyle.Fill
+            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
         Catch ex As System.EntryPointNotFoundException
             ' Not supported - use the associated icon
-            Me.GetThumbnail().Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
-            Me.GetThumbnail().Visible = True
-            Me.GetThumbnail().Dock = DockStyle.Fill
-            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+            Me.Thumbnail.Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
+            Me.Thumbnail.Visible = True
+            Me.Thumbnail.Dock = DockStyle.Fill
+            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
         Catch ex As Exception
             'show an error image here.
-            Me.GetThumbnail().Image = MessageText.GetErrorImage()
-            Me.GetThumbnail().Visible = True
-            Me.GetThumbnail().Dock = DockStyle.Fill
-            Me.GetThumbnail().SizeMode = PictureBoxSizeMode.CenterImage
+            Me.Thumbnail.Image = MessageText.GetErrorImage()
+            Me.Thumbnail.Visible = True
+            Me.Thumbnail.Dock = DockStyle.Fill
+            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
         End Try
 
     End Sub
@@ -83,11 +83,11 @@ Partial Public Class Frm_DupFinder
     End Sub
     Private Sub UpdateFilePreview()
         Try
-            If GetExclusionGrid().Rows.Count = 0 Then Exit Sub
+            If ScanResultGrid.Rows.Count = 0 Then Exit Sub
             ' No preview is built while previewing is switched off, even when a row is selected.
             If PreviewState = False Then Exit Sub
-            Dim SelectedRowindex As Integer = GetExclusionGrid().CurrentRow.Index
-            FileToOpen = GetExclusionGrid().Rows(SelectedRowindex).Cells(ResourceStrings.DecodeString(-1519609677)).Value
+            Dim SelectedRowindex As Integer = ScanResultGrid.CurrentRow.Index
+            FileToOpen = ScanResultGrid.Rows(SelectedRowindex).Cells(ResourceStrings.DecodeString(-1519609677)).Value
             ' An empty path cell leaves the previous preview in place.
             If FileToOpen.Length = 0 Then Exit Sub
 
@@ -96,13 +96,13 @@ Partial Public Class Frm_DupFinder
             fileKind = AppHelpers.DetectFileCategory(FileToOpen)
 
             Dim finfo As New IO.FileInfo(FileToOpen)
-            Me.GetHoverLabel().Text = FileToOpen & ResourceStrings.DecodeString(-1519597890) & AppHelpers.FormatFileSize(finfo.Length) & ResourceStrings.DecodeString(-1519597871)
+            Me.PreviewFileNameLabel.Text = FileToOpen & ResourceStrings.DecodeString(-1519597890) & AppHelpers.FormatFileSize(finfo.Length) & ResourceStrings.DecodeString(-1519597871)
 
             ' All three preview surfaces are hidden before one of them is shown, so only the
             ' current file's preview stays visible.
-            GetThumbnail().Visible = False
-            Me.GetDetailsBox().Visible = False
-            Me.GetPreviewPanel().Visible = False
+            Thumbnail.Visible = False
+            Me.PreviewTextBox.Visible = False
+            Me.PreviewHostPanel.Visible = False
 
             Select Case fileKind
                 Case AppConstants.PreviewKind.Graphic
@@ -121,20 +121,20 @@ Partial Public Class Frm_DupFinder
 
                             Dim icn As Icon = New Icon(fs)
                             Dim bmp As Image = icn.ToBitmap()
-                            GetThumbnail().Image = bmp
+                            Thumbnail.Image = bmp
 
                         Else
                             ' A copy, as the decoded image reads from its stream until it is
                             ' released, and the stream closes below.
                             Using img As Image = Bitmap.FromStream(fs)
-                                GetThumbnail().Image = New Bitmap(img)
+                                Thumbnail.Image = New Bitmap(img)
                             End Using
 
                         End If
                         fs.Close()
-                        GetThumbnail().Visible = True
-                        GetThumbnail().Dock = DockStyle.Fill
-                        GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+                        Thumbnail.Visible = True
+                        Thumbnail.Dock = DockStyle.Fill
+                        Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
 
                         fs.Dispose()
 
@@ -144,33 +144,33 @@ Partial Public Class Frm_DupFinder
                     End Try
                 Case AppConstants.PreviewKind.TextFile
                     Try
-                        GetDetailsBox().Text = File.ReadAllText(FileToOpen)
-                        GetDetailsBox().Visible = True
-                        GetDetailsBox().Dock = DockStyle.Fill
+                        PreviewTextBox.Text = File.ReadAllText(FileToOpen)
+                        PreviewTextBox.Visible = True
+                        PreviewTextBox.Dock = DockStyle.Fill
                     Catch ex As Exception
                         ShowIconFallbackPreview()
                     End Try
                 Case AppConstants.PreviewKind.Video
 
                     Try
-                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                        If PreviewHost.ShowPreview(FileToOpen, Me.PreviewHostPanel) = False Then
 
                             ' This check gates the shell thumbnail. Without it, only the
                             ' associated icon is shown.
                             If TaskbarManager.IsPlatformSupported Then
                                 Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
-                                    GetThumbnail().Image = sFileVid.Thumbnail.ExtraLargeBitmap
-                                    GetThumbnail().Visible = True
-                                    GetThumbnail().Dock = DockStyle.Fill
-                                    GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+                                    Thumbnail.Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    Thumbnail.Visible = True
+                                    Thumbnail.Dock = DockStyle.Fill
+                                    Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
                                 End Using
                             Else
                                 ShowIconFallbackPreview()
                             End If
 
                         Else
-                            GetPreviewPanel().Dock = DockStyle.Fill
-                            GetPreviewPanel().Visible = True
+                            PreviewHostPanel.Dock = DockStyle.Fill
+                            PreviewHostPanel.Visible = True
                         End If
 
                     Catch ex As Exception
@@ -178,23 +178,23 @@ Partial Public Class Frm_DupFinder
                 Case AppConstants.PreviewKind.Unknown
 
                     Try
-                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                        If PreviewHost.ShowPreview(FileToOpen, Me.PreviewHostPanel) = False Then
                             'Try to show a preview if available
 
                             If TaskbarManager.IsPlatformSupported Then
                                 Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
-                                    GetThumbnail().Image = sFileVid.Thumbnail.ExtraLargeBitmap
-                                    GetThumbnail().Visible = True
-                                    GetThumbnail().Dock = DockStyle.Fill
-                                    GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+                                    Thumbnail.Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    Thumbnail.Visible = True
+                                    Thumbnail.Dock = DockStyle.Fill
+                                    Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
                                 End Using
                             Else
                                 ShowIconFallbackPreview()
                             End If
 
                         Else
-                            GetPreviewPanel().Dock = DockStyle.Fill
-                            GetPreviewPanel().Visible = True
+                            PreviewHostPanel.Dock = DockStyle.Fill
+                            PreviewHostPanel.Visible = True
                         End If
 
                     Catch ex As Exception
@@ -202,22 +202,22 @@ Partial Public Class Frm_DupFinder
                 Case AppConstants.PreviewKind.Music
 
                     Try
-                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                        If PreviewHost.ShowPreview(FileToOpen, Me.PreviewHostPanel) = False Then
                             ShowIconFallbackPreview()
                         Else
-                            GetPreviewPanel().Dock = DockStyle.Fill
-                            GetPreviewPanel().Visible = True
+                            PreviewHostPanel.Dock = DockStyle.Fill
+                            PreviewHostPanel.Visible = True
                         End If
 
                     Catch ex As Exception
                     End Try
                 Case Else
                     Try
-                        If PreviewHost.ShowPreview(FileToOpen, Me.GetPreviewPanel()) = False Then
+                        If PreviewHost.ShowPreview(FileToOpen, Me.PreviewHostPanel) = False Then
                             ShowIconFallbackPreview()
                         Else
-                            GetPreviewPanel().Dock = DockStyle.Fill
-                            GetPreviewPanel().Visible = True
+                            PreviewHostPanel.Dock = DockStyle.Fill
+                            PreviewHostPanel.Visible = True
                         End If
 
                     Catch ex As Exception
@@ -227,11 +227,11 @@ Partial Public Class Frm_DupFinder
             End Select
 
         Catch ex As Exception
-            GetThumbnail().Image = MessageText.GetErrorImage()
-            GetThumbnail().Visible = True
+            Thumbnail.Image = MessageText.GetErrorImage()
+            Thumbnail.Visible = True
             ' Unlike the other paths, the error image is not docked to fill the panel.
-            GetThumbnail().Dock = DockStyle.None
-            GetThumbnail().SizeMode = PictureBoxSizeMode.Zoom
+            Thumbnail.Dock = DockStyle.None
+            Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -286,19 +286,19 @@ Partial Public Class Frm_DupFinder
 
         Try
 
-            GetDropZone().Items.Clear()
-            GetDropTarget().Items.Clear()
+            IncludedFoldersList.Items.Clear()
+            ExcludedFoldersList.Items.Clear()
 
             For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows
                 ' Only the first column of each row is used as the item text.
-                If Not GetDropZone().Items.ContainsKey(dr(0).ToString) Then
-                    GetDropZone().Items.Add(dr(0).ToString, dr(0).ToString, -1)
+                If Not IncludedFoldersList.Items.ContainsKey(dr(0).ToString) Then
+                    IncludedFoldersList.Items.Add(dr(0).ToString, dr(0).ToString, -1)
                 End If
             Next
 
             For Each dr As DataRow In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows
-                If Not GetDropTarget().Items.ContainsKey(dr(0).ToString) Then
-                    GetDropTarget().Items.Add(dr(0).ToString, dr(0).ToString, -1)
+                If Not ExcludedFoldersList.Items.ContainsKey(dr(0).ToString) Then
+                    ExcludedFoldersList.Items.Add(dr(0).ToString, dr(0).ToString, -1)
                 End If
             Next
 
@@ -458,7 +458,7 @@ Partial Public Class Frm_DupFinder
 
             ' The grid is unbound before FileTable is cleared, so the grid does not react to rows
             ' being removed.
-            GetExclusionGrid().DataSource = Nothing
+            ScanResultGrid.DataSource = Nothing
 
             'Reset scan variables
             If AppHelpers.FileTable IsNot Nothing Then
@@ -481,8 +481,8 @@ Partial Public Class Frm_DupFinder
             vv_TotalSelectedSize = 0
             vv_TotalSelectedCount = 0
 
-            Me.GetThumbnail().Visible = False
-            Me.GetHoverLabel().Text = String.Empty
+            Me.Thumbnail.Visible = False
+            Me.PreviewFileNameLabel.Text = String.Empty
 
             Me.ScanTimeLabel().Text = ResourceStrings.DecodeString(-1519594988)
 

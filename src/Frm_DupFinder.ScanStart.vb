@@ -8,7 +8,7 @@ Partial Public Class Frm_DupFinder
     ' =========================================================================
     Private Sub RunFileScan()
 
-        If GetDropZone.Items.Count = 0 Then
+        If IncludedFoldersList.Items.Count = 0 Then
             MsgBox(MessageText.NoScanFolder, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -69,19 +69,19 @@ Partial Public Class Frm_DupFinder
 
             ' ReDim with Count gives Count + 1 slots, e.g. 3 folders give indices 0 to 3, and the
             ' last slot stays Nothing.
-            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(IncludedFoldersList.Items.Count)
 
             Dim folderIndex As Integer
-            For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
+            For folderIndex = 0 To IncludedFoldersList.Items.Count - 1
+                AppHelpers.IncludedScanFolders(folderIndex) = IncludedFoldersList.Items(folderIndex).Text
             Next
 
             ' Same sizing as above: one more slot than there are items in the list.
-            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(ExcludedFoldersList.Items.Count)
 
             Dim excludedIndex As Integer
-            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+            For excludedIndex = 0 To ExcludedFoldersList.Items.Count - 1
+                AppHelpers.ExcludedScanFolders(excludedIndex) = ExcludedFoldersList.Items(excludedIndex).Text
             Next
 
             ' From here on the scan is being started; an exception below is swallowed by the empty
@@ -98,12 +98,12 @@ Partial Public Class Frm_DupFinder
                 WindowState = FormWindowState.Minimized
             End If
 
-            GetExclusionGrid.Visible = False
-            GetRadioDuplicates.Checked = True
+            ScanResultGrid.Visible = False
+            ProgressRadio.Checked = True
 
             ' Called directly because setting Checked to a value it already has raises no
             ' CheckedChanged event.
-            OnPageRadioChanged(GetRadioDuplicates, 1)
+            OnPageRadioChanged(ProgressRadio, 1)
 
             ProgressTimer.Enabled = True
             ' The stopwatch starts right before the worker so it times the scan itself and not the
@@ -148,7 +148,7 @@ Partial Public Class Frm_DupFinder
     ' =========================================================================
     Private Sub RunMusicScan()
 
-        If GetDropZone.Items.Count = 0 Then
+        If IncludedFoldersList.Items.Count = 0 Then
             MsgBox(MessageText.NoScanFolder, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -198,18 +198,18 @@ Partial Public Class Frm_DupFinder
                                                              AppHelpers.MusicScanMasks)
             If filtersOk = False Then Exit Sub
 
-            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(IncludedFoldersList.Items.Count)
 
             Dim folderIndex As Integer
-            For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
+            For folderIndex = 0 To IncludedFoldersList.Items.Count - 1
+                AppHelpers.IncludedScanFolders(folderIndex) = IncludedFoldersList.Items(folderIndex).Text
             Next
 
-            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(ExcludedFoldersList.Items.Count)
 
             Dim excludedIndex As Integer
-            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+            For excludedIndex = 0 To ExcludedFoldersList.Items.Count - 1
+                AppHelpers.ExcludedScanFolders(excludedIndex) = ExcludedFoldersList.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -224,14 +224,14 @@ Partial Public Class Frm_DupFinder
                 WindowState = FormWindowState.Minimized
             End If
 
-            GetExclusionGrid.Visible = False
+            ScanResultGrid.Visible = False
             ProgressTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew
             ' As in the other scans, the handler is called directly after Checked is set, since
             ' the event may not fire.
-            GetRadioDuplicates.Checked = True
-            OnPageRadioChanged(GetRadioDuplicates, 1)
+            ProgressRadio.Checked = True
+            OnPageRadioChanged(ProgressRadio, 1)
             StartWorker(ScanWorker, False)
 
         Catch ex As Exception
@@ -239,7 +239,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub RunImageScan()
-        If GetDropZone.Items.Count = 0 Then
+        If IncludedFoldersList.Items.Count = 0 Then
             MsgBox(MessageText.NoScanFolder, MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -282,18 +282,18 @@ Partial Public Class Frm_DupFinder
                                                              AppHelpers.ImageScanMasks)
             If filtersOk = False Then Exit Sub
 
-            ReDim AppHelpers.IncludedScanFolders(GetDropZone.Items.Count)
+            ReDim AppHelpers.IncludedScanFolders(IncludedFoldersList.Items.Count)
 
             Dim folderIndex As Integer
-            For folderIndex = 0 To GetDropZone.Items.Count - 1
-                AppHelpers.IncludedScanFolders(folderIndex) = GetDropZone.Items(folderIndex).Text
+            For folderIndex = 0 To IncludedFoldersList.Items.Count - 1
+                AppHelpers.IncludedScanFolders(folderIndex) = IncludedFoldersList.Items(folderIndex).Text
             Next
 
-            ReDim AppHelpers.ExcludedScanFolders(GetDropTarget.Items.Count)
+            ReDim AppHelpers.ExcludedScanFolders(ExcludedFoldersList.Items.Count)
 
             Dim excludedIndex As Integer
-            For excludedIndex = 0 To GetDropTarget.Items.Count - 1
-                AppHelpers.ExcludedScanFolders(excludedIndex) = GetDropTarget.Items(excludedIndex).Text
+            For excludedIndex = 0 To ExcludedFoldersList.Items.Count - 1
+                AppHelpers.ExcludedScanFolders(excludedIndex) = ExcludedFoldersList.Items(excludedIndex).Text
             Next
 
             SetControlsEnabled(False)
@@ -308,10 +308,10 @@ Partial Public Class Frm_DupFinder
                 WindowState = FormWindowState.Minimized
             End If
 
-            GetExclusionGrid.Visible = False
-            GetRadioDuplicates.Checked = True
+            ScanResultGrid.Visible = False
+            ProgressRadio.Checked = True
 
-            OnPageRadioChanged(GetRadioDuplicates, 1)
+            OnPageRadioChanged(ProgressRadio, 1)
             ProgressTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew
@@ -366,11 +366,11 @@ Partial Public Class Frm_DupFinder
     Private Sub LoadFolderCombo()
         Try
             For Each drow As Object In AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519599024)).Rows
-                GetFolderCombo.Items.Add(drow(ResourceStrings.DecodeString(-1519598982)))
+                FiltersComboBox.Items.Add(drow(ResourceStrings.DecodeString(-1519598982)))
             Next
             ' The fixed entry is added after the table rows, so it is always the last item in the
             ' list.
-            GetFolderCombo.Items.Add(ResourceStrings.DecodeString(-1519598918))
+            FiltersComboBox.Items.Add(ResourceStrings.DecodeString(-1519598918))
         Catch ex As Exception
         End Try
     End Sub
@@ -398,14 +398,14 @@ Partial Public Class Frm_DupFinder
                 ' Tab 0 feeds the scan folder list; any other tab feeds the excluded folder list.
                 ' The list and its table are added to together.
                 If FoldersTabControl.SelectedIndex = 0 Then
-                    If GetDropZone.Items.ContainsKey(FolderName) = False Then
-                        GetDropZone.Items.Add(FolderName, FolderName, -1)
+                    If IncludedFoldersList.Items.ContainsKey(FolderName) = False Then
+                        IncludedFoldersList.Items.Add(FolderName, FolderName, -1)
                         AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(FolderName)
                     End If
                     Exit Sub
                 End If
-                If GetDropTarget.Items.ContainsKey(FolderName) = False Then
-                    GetDropTarget.Items.Add(FolderName, FolderName, -1)
+                If ExcludedFoldersList.Items.ContainsKey(FolderName) = False Then
+                    ExcludedFoldersList.Items.Add(FolderName, FolderName, -1)
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(FolderName)
                 End If
             End If
@@ -420,26 +420,26 @@ Partial Public Class Frm_DupFinder
 
                 ' The loop runs backwards so removing an item does not shift the indices still to
                 ' be visited.
-                For i As Integer = GetDropZone.Items.Count - 1 To 0 Step -1
-                    If GetDropZone.Items(i).Checked = True Then
-                        GetDropZone.Items(i).Remove()
+                For i As Integer = IncludedFoldersList.Items.Count - 1 To 0 Step -1
+                    If IncludedFoldersList.Items(i).Checked = True Then
+                        IncludedFoldersList.Items(i).Remove()
                     End If
                 Next
 
                 ' The table is rebuilt from what is left in the list, so it mirrors the list's
                 ' content and order after the removal.
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Clear()
-                For Each item As ListViewItem In GetDropZone.Items
+                For Each item As ListViewItem In IncludedFoldersList.Items
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(item.Text)
                 Next
             Else
-                For i As Integer = GetDropTarget.Items.Count - 1 To 0 Step -1
-                    If GetDropTarget.Items(i).Checked = True Then
-                        GetDropTarget.Items(i).Remove()
+                For i As Integer = ExcludedFoldersList.Items.Count - 1 To 0 Step -1
+                    If ExcludedFoldersList.Items(i).Checked = True Then
+                        ExcludedFoldersList.Items(i).Remove()
                     End If
                 Next
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Clear()
-                For Each item As ListViewItem In GetDropTarget.Items
+                For Each item As ListViewItem In ExcludedFoldersList.Items
                     AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598598)).Rows.Add(item.Text)
                 Next
             End If
@@ -458,10 +458,10 @@ Partial Public Class Frm_DupFinder
         Try
             Dim totalSize As Long = 0
             Dim i As Integer
-            For i = 0 To GetExclusionGrid.Rows.Count - 1
+            For i = 0 To ScanResultGrid.Rows.Count - 1
                 ' Val reads only a leading number, e.g. "1024" gives 1024, "12kb" gives 12 and
                 ' "abc" gives 0.
-                totalSize += Val(GetExclusionGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value)
+                totalSize += Val(ScanResultGrid.Rows(i).Cells(ResourceStrings.DecodeString(-1519607971)).Value)
             Next
             Return totalSize
         Catch ex As Exception
@@ -476,52 +476,52 @@ Partial Public Class Frm_DupFinder
 
             ' Every column starts hidden and read-only; only the columns named below are shown
             ' again.
-            For Each col As DataGridViewColumn In GetExclusionGrid.Columns
+            For Each col As DataGridViewColumn In ScanResultGrid.Columns
                 col.Visible = False
                 col.ReadOnly = True
             Next
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Visible = True
             ' This is the only result column the user can edit, so marking files works while all
             ' other data stays fixed.
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609491)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609491)).Visible = True
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607948)).Visible = True
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609612)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607948)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609612)).Visible = True
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609449)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609449)).Visible = True
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607964)).Visible = True
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607899)).Visible = True
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609389)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607964)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607899)).Visible = True
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609389)).Visible = True
 
             ' SelectedScanMode 3 and 2 each add their own extra columns; any other value shows only the
             ' base set above.
             Select Case AppHelpers.SelectedScanMode
                 Case 3
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607831)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608296)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519594283)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607831)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519608296)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519594283)).Visible = True
                 Case 2
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607870)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607818)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519607835)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608287)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608234)).Visible = True
-                    GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519608252)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607870)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607818)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519607835)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519608287)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519608234)).Visible = True
+                    ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519608252)).Visible = True
             End Select
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609612)).Width = 180
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609449)).Width = 300
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609491)).Width = 30
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609612)).Width = 180
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609449)).Width = 300
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609491)).Width = 30
 
-            GetExclusionGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
+            ScanResultGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
 
-            GetExclusionGrid.Visible = True
+            ScanResultGrid.Visible = True
             ' The grid's first two child controls are enabled again after the columns are set up.
-            GetExclusionGrid.Controls(0).Enabled = True
-            GetExclusionGrid.Controls(1).Enabled = True
+            ScanResultGrid.Controls(0).Enabled = True
+            ScanResultGrid.Controls(1).Enabled = True
 
         Catch ex As Exception
             MessageBox.Show(ResourceStrings.DecodeString(-1519598080) & Err.Description, ResourceStrings.DecodeString(-1519610545),
@@ -537,7 +537,7 @@ Partial Public Class Frm_DupFinder
 
             ' The data source is set first because the columns configured next are generated from
             ' this table.
-            GetExclusionGrid.DataSource = AppHelpers.FileTable
+            ScanResultGrid.DataSource = AppHelpers.FileTable
             ConfigureResultColumns()
             BindDetailGrid()
             BindFileTypeGrid()
@@ -554,20 +554,20 @@ Partial Public Class Frm_DupFinder
         Try
             ' Clearing the source first makes the grid rebuild its columns even when the same
             ' table is assigned again.
-            GetDuplicateGrid.DataSource = Nothing
-            GetDuplicateGrid.DataSource = AppHelpers.ArchiveTable
+            ScanFoldersGrid.DataSource = Nothing
+            ScanFoldersGrid.DataSource = AppHelpers.ArchiveTable
 
-            GetDuplicateGrid.Columns(ResourceStrings.DecodeString(-1519609471)).Width = 400
-            GetDuplicateGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
+            ScanFoldersGrid.Columns(ResourceStrings.DecodeString(-1519609471)).Width = 400
+            ScanFoldersGrid.Columns(ResourceStrings.DecodeString(-1519609726)).Width = 50
 
             Dim c As Integer
             ' All columns are locked first, then the one editable column is opened again, so
             ' columns added to the table later stay read-only.
-            For c = 0 To GetDuplicateGrid.Columns.Count - 1
-                GetDuplicateGrid.Columns(c).ReadOnly = True
+            For c = 0 To ScanFoldersGrid.Columns.Count - 1
+                ScanFoldersGrid.Columns(c).ReadOnly = True
             Next
 
-            GetDuplicateGrid.Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
+            ScanFoldersGrid.Columns(ResourceStrings.DecodeString(-1519609726)).ReadOnly = False
 
         Catch ex As Exception
             MessageBox.Show(ResourceStrings.DecodeString(-1519598037) & Err.Description, ResourceStrings.DecodeString(-1519610545),

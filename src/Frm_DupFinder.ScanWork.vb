@@ -146,9 +146,9 @@ Partial Public Class Frm_DupFinder
 
             ' StartScanButton stays enabled in both states; only its visibility follows newStatus.
             Me.StartScanButton.Enabled = True
-            Me.GetRadioAll.Enabled = newStatus
+            Me.ResolveRadio.Enabled = newStatus
 
-            Me.GetRadioSelected.Enabled = newStatus
+            Me.SettingsRadio.Enabled = newStatus
             Me.RescanButton2.Visible = newStatus
             Me.StopScanButton.Visible = Not newStatus
 

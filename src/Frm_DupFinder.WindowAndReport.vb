@@ -192,13 +192,13 @@ Partial Public Class Frm_DupFinder
         If radio.Checked Then
             ' Drawing stays suspended while the settings page changes, and resumes before the
             ' other buttons are unchecked.
-            DrawingSuspender.SuspendDrawing(GetOptionsPanel)
+            DrawingSuspender.SuspendDrawing(OptionsHostPanel)
             radio.ForeColor = System.Drawing.Color.Black
             ScanSwitchTabs.SelectedIndex = page
 
             If page = 1 Then UpdateStatusLabels()
 
-            DrawingSuspender.ResumeDrawing(GetOptionsPanel)
+            DrawingSuspender.ResumeDrawing(OptionsHostPanel)
 
             ' Every button in the list except the sender is unchecked by hand, so only one mode
             ' stays selected.
@@ -316,16 +316,16 @@ Partial Public Class Frm_DupFinder
 
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ScanFoldersHeader & ResourceStrings.DecodeString(-1519608998))
             '---  Save if user chose to Scan for ?
-            For i As Integer = 0 To GetDropZone.Items.Count - 1
-                summary.Append(MessageText.ItemPrefix & GetDropZone.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
+            For i As Integer = 0 To IncludedFoldersList.Items.Count - 1
+                summary.Append(MessageText.ItemPrefix & IncludedFoldersList.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
             Next
             '---  Save if user chose to scan which folders(included)
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExcludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
-            If GetDropTarget.Items.Count = 0 Then
+            If ExcludedFoldersList.Items.Count = 0 Then
                 summary.Append(MessageText.EmptyItem & ResourceStrings.DecodeString(-1519608998))
             Else
-                For k As Integer = 0 To GetDropTarget.Items.Count - 1
-                    summary.Append(MessageText.ItemPrefix & GetDropTarget.Items.Item(k).ToString & ResourceStrings.DecodeString(-1519608998))
+                For k As Integer = 0 To ExcludedFoldersList.Items.Count - 1
+                    summary.Append(MessageText.ItemPrefix & ExcludedFoldersList.Items.Item(k).ToString & ResourceStrings.DecodeString(-1519608998))
                 Next
             End If
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ScanFileTypesHeader & ResourceStrings.DecodeString(-1519608998))
@@ -448,12 +448,12 @@ Partial Public Class Frm_DupFinder
     Private Sub RemoveMarkedRows()
         Try
 
-            For row As Integer = GetExclusionGrid.Rows.Count - 1 To 0 Step -1
+            For row As Integer = ScanResultGrid.Rows.Count - 1 To 0 Step -1
 
                 ' EditedFormattedValue also sees a value still being edited and not yet committed
                 ' to the cell.
-                If UCase(Convert.ToString(GetExclusionGrid.Rows(row).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
-                    GetExclusionGrid.Rows.RemoveAt(row)
+                If UCase(Convert.ToString(ScanResultGrid.Rows(row).Cells(ResourceStrings.DecodeString(-1519609726)).EditedFormattedValue)) = ResourceStrings.DecodeString(-1519608036) Then
+                    ScanResultGrid.Rows.RemoveAt(row)
                 End If
 
             Next

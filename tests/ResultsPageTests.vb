@@ -9,7 +9,7 @@ Public Class ResultsPageTests
     Public Sub ScanCompletionListsTheGroupsWithTheirCounts()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
             ' The single 7-byte file is no duplicate; the 3-byte and 5-byte files make two groups.
-            Assert.Equal(5, form.GetExclusionGrid().Rows.Count)
+            Assert.Equal(5, form.ScanResultGrid.Rows.Count)
             Assert.Equal({1, 1, 1, 2, 2}, AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(ResourceStrings.DecodeString(-1519609491)))))
             Assert.Equal("2", form.GroupLabel.Text)
             Assert.Equal("3", form.FoundDuplicatesLabel.Text)
@@ -19,7 +19,7 @@ Public Class ResultsPageTests
     <Fact>
     Public Sub SpaceAndRowMenusMarkAndUnmarkTheCurrentRow()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
-            Dim grid As DataGridView = form.GetExclusionGrid()
+            Dim grid As DataGridView = form.ScanResultGrid
             grid.CurrentCell = grid.Rows(1).Cells(0)
             Assert.Equal("FTTTF", Marks())
             CallPrivate(form, "OnSpaceToggleKey", grid, New KeyPressEventArgs(" "c))
@@ -37,7 +37,7 @@ Public Class ResultsPageTests
     <Fact>
     Public Sub RowMenusMarkTheRowShownInASortedGrid()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
-            Dim grid As DataGridView = form.GetExclusionGrid()
+            Dim grid As DataGridView = form.ScanResultGrid
             grid.Sort(grid.Columns(ResourceStrings.DecodeString(-1519607971)), ComponentModel.ListSortDirection.Descending)
             Try
                 grid.CurrentCell = grid.Rows(0).Cells(0)
@@ -54,8 +54,8 @@ Public Class ResultsPageTests
     Public Sub RightClickOnAColumnHeaderSelectsNoRow()
         Using boxes As Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = ShowScanResults()
             Dim header As New DataGridViewCellMouseEventArgs(0, -1, 0, 0, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
-            CallPrivate(form, "SelectCellOnRightClick", form.GetDuplicateGrid(), header)
-            CallPrivate(form, "SelectRowOnRightClick", form.GetFileGrid(), header)
+            CallPrivate(form, "SelectCellOnRightClick", form.ScanFoldersGrid, header)
+            CallPrivate(form, "SelectRowOnRightClick", form.ResultFileTypesGrid, header)
         End Using
     End Sub
 
@@ -87,7 +87,7 @@ Public Class ResultsPageTests
             AppHelpers.FileTable.Rows.Clear()
             form.ImportResults(saved)
             Assert.Equal(before, AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToList())
-            Assert.Equal(5, form.GetExclusionGrid().Rows.Count)
+            Assert.Equal(5, form.ScanResultGrid.Rows.Count)
         End Using
     End Sub
 
@@ -125,7 +125,7 @@ Public Class ResultsPageTests
                                            End Sub
         Dim done As Boolean = False
         AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
-        form.GetRadioDuplicates().Checked = True
+        form.ProgressRadio.Checked = True
         CallPrivate(form, "StartWorker", form.ScanWorker, False)
         Dim waited As Stopwatch = Stopwatch.StartNew()
         While Not done AndAlso waited.ElapsedMilliseconds < 20000

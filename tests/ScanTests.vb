@@ -16,7 +16,7 @@ Public Class ScanTests
         File.WriteAllText(Path.Combine(folder, "c.txt"), "content of another size")
         Using form As Frm_DupFinder = RunScan(folder, False, AddressOf FileScanByContent)
             Assert.Equal({"a.txt b.txt"}, Groups())
-            Assert.Equal(2, form.GetExclusionGrid().Rows.Count) ' the results page lists them
+            Assert.Equal(2, form.ScanResultGrid.Rows.Count) ' the results page lists them
         End Using
     End Sub
 
@@ -57,7 +57,7 @@ Public Class ScanTests
         Using boxes As Windows.Forms.Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = TestHelpers.ShowMainForm()
             Dim done As Boolean = False
             AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
-            form.GetDropZone().Items.Add(NewFolder("a.txt"))
+            form.IncludedFoldersList.Items.Add(NewFolder("a.txt"))
             form.IncludedFileTypesTextBox.Text = "*.txt;*.doc"
             form.ExcludedFileTypesTextBox.Text = "*.doc"
             GetType(Frm_DupFinder).GetMethod("RunFileScan", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)

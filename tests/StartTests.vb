@@ -27,14 +27,14 @@ Public Class StartTests
         Using form As Frm_DupFinder = TestHelpers.ShowMainForm()
             Assert.True(form.Visible)
             Assert.Equal(1, AppHelpers.SelectedScanMode)
-            Assert.Equal(0, form.GetExclusionGrid().Rows.Count)
+            Assert.Equal(0, form.ScanResultGrid.Rows.Count)
             ' The stored folders, read again as the load does (the runner's own arguments clear the
             ' list at load): a folder stored twice is listed once.
             For Each stored As String In {Path.GetTempPath(), Path.GetTempPath()}
                 AppHelpers.AppDataSet.Tables(ResourceStrings.DecodeString(-1519598645)).Rows.Add(stored)
             Next
             CallPrivate(form, "LoadSettingsIntoControls")
-            Assert.Equal(1, form.GetDropZone().Items.Count)
+            Assert.Equal(1, form.IncludedFoldersList.Items.Count)
         End Using
     End Sub
 

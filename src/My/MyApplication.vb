@@ -47,7 +47,7 @@ Namespace My
         Private Sub MyApplication_StartupNextInstance(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
             For Each arg As String In e.CommandLine
                 If IO.Directory.Exists(arg.ToString) Then
-                    My.Forms.Frm_DupFinder.GetDropZone().Items.Add(arg.ToString)
+                    My.Forms.Frm_DupFinder.IncludedFoldersList.Items.Add(arg.ToString)
                 End If
             Next
         End Sub
