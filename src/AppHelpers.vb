@@ -497,7 +497,7 @@ Module AppHelpers
             SettingsTable.Columns(ResourceStrings.DecodeString(-1519602742)).DefaultValue = DefaultUiCultureName
 
             ' The Boolean settings that the program reads and writes under these keys, with the
-            ' defaults of the settings dialog's presets (False where it has none).
+            ' defaults of the settings dialog's restore-defaults routines (False where it has none).
             For Each key As Integer In {-1519609834, -1519608149, -1519612643, -1519612475, -1519612636, -1519612910, -1519612919, -1519612430, -1519612584, -1519612213, -1519612189, -1519612511, -1519612558, -1519612714, -1519602877, -1519602887, -1519612686, -1519602928}
                 SettingsTable.Columns.Add(ResourceStrings.DecodeString(key), GetType(Boolean)).DefaultValue = True
             Next

@@ -145,7 +145,7 @@ Partial Public Class Frm_AppSettings
     End Sub
 
     ''' <summary>
-    ''' A missing output folder is created only if the user says Yes. Answering No, or a failed
+    ''' A missing backup folder is created only if the user says Yes. Answering No, or a failed
     ''' create, clears the text box, so it never keeps a path to a folder that does not exist.
     ''' </summary>
     Private Sub CreateBackupFolder(sender As System.Object, e As System.EventArgs) Handles Txt_BackupFolder.Leave
@@ -363,8 +363,8 @@ Partial Public Class Frm_AppSettings
     End Sub
 
     ''' <summary>
-    ''' The checked radio is drawn blue and an unchecked one black, then the tab highlight is
-    ''' reapplied to match.
+    ''' The checked radio is drawn blue and an unchecked one black, then the scan-type group
+    ''' highlight is reapplied to match.
     ''' </summary>
     Private Sub OnAllFilesScanChanged(sender As System.Object, e As System.EventArgs) Handles Rb_AllFilesScan.CheckedChanged
         If Rb_AllFilesScan.Checked Then

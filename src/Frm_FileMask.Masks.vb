@@ -29,13 +29,13 @@ Partial Public Class Frm_FileMask
             For Each Eintrag In LstFileMask.CheckedItems
                 StrCollectExtList = StrCollectExtList & AppHelpers.ParseFieldValue(Eintrag.ToString, 1) & ", "
             Next
-            ' Schema 1 writes the list back to the default mask table, any other schema to the
-            ' user mask table. This must run before the list is cleared below, because both
-            ' routines read the list items.
+            ' The include list (EditedMaskList 1) is written back to the include mask table, the
+            ' exclude list to the exclude mask table. This must run before the list is cleared
+            ' below, because both routines read the list items.
             If AppHelpers.EditedMaskList = 1 Then
-                SaveListToDefaultMasks()
+                SaveListToIncludeMasks()
             Else
-                SaveListToUserMasks()
+                SaveListToExcludeMasks()
             End If
             My.Forms.Frm_DupFinder.PrIncludedExtList = StrCollectExtList
             LstFileMask.Items.Clear()
@@ -52,7 +52,7 @@ Partial Public Class Frm_FileMask
             MsgBox(SelectMaskToEdit, MsgBoxStyle.Information)
             Exit Sub
         End If
-        ' In schema 1 the first entry is fixed and cannot be edited.
+        ' In the include list the first entry is fixed and cannot be edited.
         If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
             MsgBox(FirstMaskNotEditable, MsgBoxStyle.Information)
             Exit Sub
@@ -80,7 +80,7 @@ Partial Public Class Frm_FileMask
             MsgBox(SelectMaskToDelete, MsgBoxStyle.Information)
             Exit Sub
         End If
-        ' In schema 1 the first entry cannot be deleted.
+        ' In the include list the first entry cannot be deleted.
         If LstFileMask.SelectedIndex = 0 And AppHelpers.EditedMaskList = 1 Then
             MsgBox(FirstMaskNotDeletable, MsgBoxStyle.Information)
             Exit Sub
@@ -106,8 +106,8 @@ Partial Public Class Frm_FileMask
         Dim Entry As Object
         Dim Spc As Integer
         Dim StrAusgabe As String
-        ' Outside schema 1, only default rows marked as checked are listed.
-        For Each Entry In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
+        ' Outside the include list, only include-table rows marked as checked are listed.
+        For Each Entry In AppHelpers.AppDataSet.Tables(TblName_IncludeMasks).Rows
             ' The name is padded to 20 characters so the extensions line up: "Images" gets 14
             ' spaces. Names of 20 characters or more get none.
             Spc = Math.Max(20 - Len(Entry(StrName)), 0)
@@ -132,10 +132,10 @@ Partial Public Class Frm_FileMask
                 Me.Text = ExcludeMasksTitle
             End If
             Dim Eintrag As Object
-            ' Inside this branch schema is 1, so every default row is added with its stored check
-            ' state.
-            If AppHelpers.EditedMaskList = 1 And AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Count > 0 Then
-                For Each Eintrag In AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows
+            ' Inside this branch the include list is edited, so every row is added with its stored
+            ' check state.
+            If AppHelpers.EditedMaskList = 1 And AppHelpers.AppDataSet.Tables(Tbl_IncludeMasks).Rows.Count > 0 Then
+                For Each Eintrag In AppHelpers.AppDataSet.Tables(Tbl_IncludeMasks).Rows
                     Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                     Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                     If Eintrag(StrChkOk) = True Or AppHelpers.EditedMaskList = 1 Then
@@ -143,18 +143,18 @@ Partial Public Class Frm_FileMask
                     End If
                 Next
             Else
-                ' This is reached when schema is not 1 or the default table is empty. A non-empty
-                ' user table in schema 0 takes precedence over the defaults.
-                If AppHelpers.EditedMaskList = 0 And AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Count > 0 Then
-                    For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows
+                ' This is reached for the exclude list or when the include table is empty. A non-empty
+                ' exclude table takes precedence over the include table's rows.
+                If AppHelpers.EditedMaskList = 0 And AppHelpers.AppDataSet.Tables(TblName_ExcludeMasks).Rows.Count > 0 Then
+                    For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_ExcludeMasks).Rows
                         Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                         LstFileMask.Items.Add(StrNewItem, Eintrag(StrChkOk))
                     Next
                 Else
-                    ' The fallback shows only checked default rows, except in schema 1, where this
-                    ' table is empty anyway.
-                    For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_DefaultMasks).Rows
+                    ' The fallback shows only checked include-table rows, except for the include list,
+                    ' where this table is empty anyway.
+                    For Each Eintrag In AppHelpers.AppDataSet.Tables(TblName_IncludeMasks).Rows
                         Dim PadLength As Integer = Math.Max(20 - Len(Eintrag(StrName)), 0)
                         Dim StrNewItem As String = Eintrag(StrName) & Space(PadLength) & ", " & Eintrag(StrEndung)
                         If Eintrag(StrChkOk) = True Or AppHelpers.EditedMaskList = 1 Then
@@ -182,9 +182,9 @@ Partial Public Class Frm_FileMask
             If LstFileMask.Items.Count < 2 Then
                 Exit Sub
             End If
-            ' In schema 1 the first entry excludes all others. Changing it unchecks the rest, and
-            ' changing any other entry unchecks the first. Each SetItemChecked call can raise this
-            ' handler again.
+            ' In the include list the first entry excludes all others. Changing it unchecks the rest,
+            ' and changing any other entry unchecks the first. Each SetItemChecked call can raise
+            ' this handler again.
             If AppHelpers.EditedMaskList = 1 Then
                 If e.Index = 0 Then
                     Dim StartItem As Integer = 1
@@ -209,11 +209,11 @@ Partial Public Class Frm_FileMask
     ' -------------------------------------------------------
     ' Hole S/W Typ Classic
     ' -------------------------------------------------------
-    Private Sub SaveListToDefaultMasks()
+    Private Sub SaveListToIncludeMasks()
         Try
             ' The table is rebuilt from scratch in list order, so entries deleted from the list
             ' disappear here.
-            AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Clear()
+            AppHelpers.AppDataSet.Tables(Tbl_IncludeMasks).Rows.Clear()
             Dim MaskName, MaskExt As String
             MaskName = String.Empty
             MaskExt = String.Empty
@@ -232,7 +232,7 @@ Partial Public Class Frm_FileMask
                 End If
                 ' The argument order must match the table's column order: classic flag, checked,
                 ' name, extension.
-                AppHelpers.AppDataSet.Tables(Tbl_DefaultMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
+                AppHelpers.AppDataSet.Tables(Tbl_IncludeMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
             Next
         Catch ex As Exception
         End Try
@@ -240,11 +240,11 @@ Partial Public Class Frm_FileMask
     ' ----------------------------------------------------------
     ' Hole S/W Typ White List
     ' ----------------------------------------------------------
-    Private Sub SaveListToUserMasks()
+    Private Sub SaveListToExcludeMasks()
         Try
             ' The table is rebuilt from scratch in list order, so entries deleted from the list
             ' disappear here.
-            AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Clear()
+            AppHelpers.AppDataSet.Tables(TblName_ExcludeMasks).Rows.Clear()
             Dim MaskName, MaskExt As String
             MaskName = String.Empty
             MaskExt = String.Empty
@@ -262,7 +262,7 @@ Partial Public Class Frm_FileMask
                 End If
                 ' The argument order must match the table's column order. As above, only the
                 ' classic entry's row is flagged.
-                AppHelpers.AppDataSet.Tables(TblName_UserMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
+                AppHelpers.AppDataSet.Tables(TblName_ExcludeMasks).Rows.Add(boolClassicHit, BoolChkOk, MaskName, MaskExt)
             Next
         Catch ex As Exception
         End Try

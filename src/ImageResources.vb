@@ -21,7 +21,7 @@ Friend NotInheritable Class ImageResources
     Public Shared ReadOnly Property maximize01 As Image = New Bitmap(16, 16)
     Public Shared ReadOnly Property maximize02 As Image = New Bitmap(16, 16)
 
-    ' Title bar background and the save button picture.
+    ' Title bar background and the maximise/restore button picture.
     Public Shared ReadOnly Property GetHeaderBackground As Image = New Bitmap(16, 16)
     Public Shared ReadOnly Property GetSaveIcon As Image = New Bitmap(16, 16)
 

@@ -6,12 +6,12 @@
 ''' </summary>
 Module MaskNames
 
-    ' Include list (schema 1), the table the main window's include box and the scan read:
+    ' Include list (EditedMaskList 1), the table the main window's include box and the scan read:
     ' AppHelpers.IncludeMasksTable, under both names.
-    Public ReadOnly Tbl_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
-    Public ReadOnly TblName_DefaultMasks As String = ResourceStrings.DecodeString(-1519599024)
-    ' Exclude list (schema 0): AppHelpers.ExcludeMasksTable.
-    Public ReadOnly TblName_UserMasks As String = ResourceStrings.DecodeString(-1519598313)
+    Public ReadOnly Tbl_IncludeMasks As String = ResourceStrings.DecodeString(-1519599024)
+    Public ReadOnly TblName_IncludeMasks As String = ResourceStrings.DecodeString(-1519599024)
+    ' Exclude list (EditedMaskList 0): AppHelpers.ExcludeMasksTable.
+    Public ReadOnly TblName_ExcludeMasks As String = ResourceStrings.DecodeString(-1519598313)
 
     Public ReadOnly StrChkOk As String = ResourceStrings.DecodeString(-1519597876)
     Public ReadOnly StrName As String = ResourceStrings.DecodeString(-1519598982)

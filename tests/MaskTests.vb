@@ -1,10 +1,10 @@
 Imports System.Reflection
 Imports Prog = SimpleDuplicateFinder.My.MyProject
 
-' The masks dialog (Frm_FileMask) as the main window opens it for the include box (schema 1) and
-' the exclude box (schema 0), and its add/edit dialog (Pm_FileMask). The run is unlicensed, so the
-' list and its add and edit buttons are disabled: the tests reach them through the list itself and
-' the forms' own handlers.
+' The masks dialog (Frm_FileMask) as the main window opens it for the include box (EditedMaskList 1)
+' and the exclude box (EditedMaskList 0), and its add/edit dialog (Pm_FileMask). The run is
+' unlicensed, so the list and its add and edit buttons are disabled: the tests reach them through
+' the list itself and the forms' own handlers.
 <Collection("Program")>
 Public Class MaskTests
 
@@ -15,7 +15,7 @@ Public Class MaskTests
               Sub()
                   Assert.False(Masks().LstFileMask.Enabled)
                   Assert.Equal(9, Masks().LstFileMask.Items.Count)
-                  ' In schema 1 checking another mask unchecks the first one.
+                  ' In the include list checking another mask unchecks the first one.
                   Masks().LstFileMask.SetItemChecked(2, True)
                   Handler(Masks(), "Btn_OkMask_Click")
               End Sub)
@@ -23,7 +23,7 @@ Public Class MaskTests
         Assert.DoesNotContain(AppConstants.FileTypeMasks.AllFilesMask(1), main.PrIncludedExtList)
         Assert.Equal(main.PrIncludedExtList, main.IncludedFileTypesTextBox.Text)
         ' The check marks are written back to the include table, row for row.
-        Dim checks = AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(MaskNames.StrChkOk)))
+        Dim checks = AppHelpers.AppDataSet.Tables(MaskNames.Tbl_IncludeMasks).Rows.Cast(Of DataRow)().Select(Function(r) CBool(r(MaskNames.StrChkOk)))
         Assert.Equal({False, False, True, False, False, False, False, False, False}, checks.ToArray())
         main.Close()
     End Sub
@@ -42,7 +42,7 @@ Public Class MaskTests
         Assert.Contains(AppConstants.FileTypeMasks.DocumentsMask(1), main.ExcludedFileTypesTextBox.Text)
         Assert.Contains(AppConstants.FileTypeMasks.TextFilesMask(1), main.ExcludedFileTypesTextBox.Text)
         Assert.DoesNotContain(AppConstants.FileTypeMasks.ArchivesMask(1), main.ExcludedFileTypesTextBox.Text)
-        Assert.Equal(2, AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Select().Count(Function(r) CBool(r(MaskNames.StrChkOk))))
+        Assert.Equal(2, AppHelpers.AppDataSet.Tables(MaskNames.TblName_ExcludeMasks).Select().Count(Function(r) CBool(r(MaskNames.StrChkOk))))
         main.Close()
     End Sub
 
@@ -50,7 +50,7 @@ Public Class MaskTests
     <Fact>
     Public Sub ExcludeDialogListsAMaskWithALongName()
         Dim main As Frm_DupFinder = MainWindow()
-        AppHelpers.AppDataSet.Tables(MaskNames.TblName_UserMasks).Rows.Add(False, True, "A mask with a long name", "*.log")
+        AppHelpers.AppDataSet.Tables(MaskNames.TblName_ExcludeMasks).Rows.Add(False, True, "A mask with a long name", "*.log")
         Drive(Sub() Handler(main, "EditExcludedMasks"),
               Sub() Assert.Equal("A mask with a long name, *.log", Masks().LstFileMask.Items(Masks().LstFileMask.Items.Count - 1)))
         main.Close()
@@ -64,10 +64,10 @@ Public Class MaskTests
               Sub()
                   list = Masks().LstFileMask
                   list.Items.Clear()
-                  AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Clear()
+                  AppHelpers.AppDataSet.Tables(MaskNames.Tbl_IncludeMasks).Rows.Clear()
                   Handler(Masks(), "Btn_RestoreDefaultMasks_Click")
               End Sub)
-        Assert.Equal(9, AppHelpers.AppDataSet.Tables(MaskNames.Tbl_DefaultMasks).Rows.Count)
+        Assert.Equal(9, AppHelpers.AppDataSet.Tables(MaskNames.Tbl_IncludeMasks).Rows.Count)
         Assert.Equal(9, list.Items.Count)
         Assert.StartsWith(AppConstants.FileTypeMasks.AllFilesMask(0), list.Items(0).ToString())
         Assert.EndsWith(", " & AppConstants.FileTypeMasks.VideoFilesMask(1), list.Items(8).ToString())
