@@ -93,13 +93,13 @@ Partial Class Frm_DupFinder
         Me.ScanSwitchTabs = New SilentTabControl()
         Me.ScanSettingsPage = New TabPage()
         Me.DetailPanel = New Panel()
-        Me.OutputGroup = New GroupBox()
+        Me.FirstGroupBox = New GroupBox()
         Me.HeaderPanel = New Panel()
         Me.FilterStatusLabel = New Label()
         Me.StatusBubblePicture = New PictureBox()
         Me.StartScanButton = New Button()
         Me.FileTypesPanel = New Panel()
-        Me.SortGroup = New GroupBox()
+        Me.SecondGroupBox = New GroupBox()
         Me.HeaderLabelTwo = New Label()
         Me.HeaderLabelOne = New Label()
         Me.EditExcludedFileTypesButton = New Button()
@@ -119,14 +119,14 @@ Partial Class Frm_DupFinder
         Me.ByModifyDateRadio = New RadioButton()
         Me.DateLabelThree = New Label()
         Me.ScanTypePanel = New Panel()
-        Me.Comparer = New GradientBorderPanel(Me.ComponentContainer)
+        Me.HeaderCustomPanel = New GradientBorderPanel(Me.ComponentContainer)
         Me.ScanTypeLabel = New Label()
         Me.AllFileTypesRadio = New RadioButton()
         Me.ImageFilesRadio = New RadioButton()
         Me.AudioFilesRadio = New RadioButton()
         Me.SettingsLinkLabel = New LinkLabel()
         Me.FoldersPanel = New Panel()
-        Me.FiltersGroup = New GroupBox()
+        Me.ThirdGroupBox = New GroupBox()
         Me.DragDropMessagePanel = New Panel()
         Me.ManageFoldersPanel = New Panel()
         Me.RemoveSelectedButton = New Button()
@@ -139,7 +139,7 @@ Partial Class Frm_DupFinder
         Me.ExcludedPage = New TabPage()
         Me.ExcludedFoldersList = New DoubleBufferedListView(Me.ComponentContainer)
         Me.ExcludedColumnHeader = New ColumnHeader()
-        Me.LegendCanvas = New ContainerPanel(Me.ComponentContainer)
+        Me.ToolsPanel = New ContainerPanel(Me.ComponentContainer)
         Me.LoadProjectButton = New Button()
         Me.NewProjectButton = New Button()
         Me.SaveProjectButton = New Button()
@@ -238,24 +238,24 @@ Partial Class Frm_DupFinder
         Me.ScanSwitchTabs.SuspendLayout()
         Me.ScanSettingsPage.SuspendLayout()
         Me.DetailPanel.SuspendLayout()
-        Me.OutputGroup.SuspendLayout()
+        Me.FirstGroupBox.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
         CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FileTypesPanel.SuspendLayout()
-        Me.SortGroup.SuspendLayout()
+        Me.SecondGroupBox.SuspendLayout()
         Me.ScanFileSizeCheckBox.SuspendLayout()
         CType(Me.FileSizeToNumeric, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FileSizeFromNumeric, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ScanFileDatesCheckBox.SuspendLayout()
         Me.ScanTypePanel.SuspendLayout()
-        Me.Comparer.SuspendLayout()
+        Me.HeaderCustomPanel.SuspendLayout()
         Me.FoldersPanel.SuspendLayout()
-        Me.FiltersGroup.SuspendLayout()
+        Me.ThirdGroupBox.SuspendLayout()
         Me.ManageFoldersPanel.SuspendLayout()
         Me.FoldersTabControl.SuspendLayout()
         Me.IncludedPage.SuspendLayout()
         Me.ExcludedPage.SuspendLayout()
-        Me.LegendCanvas.SuspendLayout()
+        Me.ToolsPanel.SuspendLayout()
         Me.ScanProgressPage.SuspendLayout()
         Me.SummaryGroupBox.SuspendLayout()
         Me.PieChartPanel.SuspendLayout()
@@ -834,7 +834,7 @@ Partial Class Frm_DupFinder
         Me.ScanSettingsPage.Controls.Add(Me.DetailPanel)
         Me.ScanSettingsPage.Controls.Add(Me.ScanTypePanel)
         Me.ScanSettingsPage.Controls.Add(Me.FoldersPanel)
-        Me.ScanSettingsPage.Controls.Add(Me.LegendCanvas)
+        Me.ScanSettingsPage.Controls.Add(Me.ToolsPanel)
         Me.ScanSettingsPage.Location = New Point(4, 5)
         Me.ScanSettingsPage.Name = ResourceStrings.DecodeString(-1519606098)
         Me.ScanSettingsPage.Padding = New Padding(5, 0, 5, 0)
@@ -845,7 +845,7 @@ Partial Class Frm_DupFinder
         '
         'DetailPanel
         '
-        Me.DetailPanel.Controls.Add(Me.OutputGroup)
+        Me.DetailPanel.Controls.Add(Me.FirstGroupBox)
         Me.DetailPanel.Dock = DockStyle.Fill
         Me.DetailPanel.Location = New Point(5, 323)
         Me.DetailPanel.Name = ResourceStrings.DecodeString(-1519606074)
@@ -853,17 +853,17 @@ Partial Class Frm_DupFinder
         Me.DetailPanel.Size = New Size(878, 207)
         Me.DetailPanel.TabIndex = 3
         '
-        'OutputGroup
+        'FirstGroupBox
         '
-        Me.OutputGroup.Controls.Add(Me.HeaderPanel)
-        Me.OutputGroup.Controls.Add(Me.FileTypesPanel)
-        Me.OutputGroup.Dock = DockStyle.Fill
-        Me.OutputGroup.Location = New Point(5, 5)
-        Me.OutputGroup.Name = ResourceStrings.DecodeString(-1519608988)
-        Me.OutputGroup.Padding = New Padding(8, 3, 8, 3)
-        Me.OutputGroup.Size = New Size(870, 197)
-        Me.OutputGroup.TabIndex = 64
-        Me.OutputGroup.TabStop = False
+        Me.FirstGroupBox.Controls.Add(Me.HeaderPanel)
+        Me.FirstGroupBox.Controls.Add(Me.FileTypesPanel)
+        Me.FirstGroupBox.Dock = DockStyle.Fill
+        Me.FirstGroupBox.Location = New Point(5, 5)
+        Me.FirstGroupBox.Name = ResourceStrings.DecodeString(-1519608988)
+        Me.FirstGroupBox.Padding = New Padding(8, 3, 8, 3)
+        Me.FirstGroupBox.Size = New Size(870, 197)
+        Me.FirstGroupBox.TabIndex = 64
+        Me.FirstGroupBox.TabStop = False
         '
         'HeaderPanel
         '
@@ -917,7 +917,7 @@ Partial Class Frm_DupFinder
         '
         'FileTypesPanel
         '
-        Me.FileTypesPanel.Controls.Add(Me.SortGroup)
+        Me.FileTypesPanel.Controls.Add(Me.SecondGroupBox)
         Me.FileTypesPanel.Dock = DockStyle.Bottom
         Me.FileTypesPanel.Location = New Point(8, 95)
         Me.FileTypesPanel.Margin = New Padding(1)
@@ -926,25 +926,25 @@ Partial Class Frm_DupFinder
         Me.FileTypesPanel.Size = New Size(854, 99)
         Me.FileTypesPanel.TabIndex = 1
         '
-        'SortGroup
+        'SecondGroupBox
         '
-        Me.SortGroup.BackColor = Color.Transparent
-        Me.SortGroup.Controls.Add(Me.HeaderLabelTwo)
-        Me.SortGroup.Controls.Add(Me.HeaderLabelOne)
-        Me.SortGroup.Controls.Add(Me.EditExcludedFileTypesButton)
-        Me.SortGroup.Controls.Add(Me.EditIncludedFileTypesButton)
-        Me.SortGroup.Controls.Add(Me.IncludedFileTypesTextBox)
-        Me.SortGroup.Controls.Add(Me.ExcludedFileTypesTextBox)
-        Me.SortGroup.Controls.Add(Me.ScanFileSizeCheckBox)
-        Me.SortGroup.Controls.Add(Me.ScanFileDatesCheckBox)
-        Me.SortGroup.Dock = DockStyle.Fill
-        Me.SortGroup.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
-        Me.SortGroup.ForeColor = Color.Black
-        Me.SortGroup.Location = New Point(3, 3)
-        Me.SortGroup.Name = ResourceStrings.DecodeString(-1519609268)
-        Me.SortGroup.Size = New Size(848, 93)
-        Me.SortGroup.TabIndex = 6
-        Me.SortGroup.TabStop = False
+        Me.SecondGroupBox.BackColor = Color.Transparent
+        Me.SecondGroupBox.Controls.Add(Me.HeaderLabelTwo)
+        Me.SecondGroupBox.Controls.Add(Me.HeaderLabelOne)
+        Me.SecondGroupBox.Controls.Add(Me.EditExcludedFileTypesButton)
+        Me.SecondGroupBox.Controls.Add(Me.EditIncludedFileTypesButton)
+        Me.SecondGroupBox.Controls.Add(Me.IncludedFileTypesTextBox)
+        Me.SecondGroupBox.Controls.Add(Me.ExcludedFileTypesTextBox)
+        Me.SecondGroupBox.Controls.Add(Me.ScanFileSizeCheckBox)
+        Me.SecondGroupBox.Controls.Add(Me.ScanFileDatesCheckBox)
+        Me.SecondGroupBox.Dock = DockStyle.Fill
+        Me.SecondGroupBox.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
+        Me.SecondGroupBox.ForeColor = Color.Black
+        Me.SecondGroupBox.Location = New Point(3, 3)
+        Me.SecondGroupBox.Name = ResourceStrings.DecodeString(-1519609268)
+        Me.SecondGroupBox.Size = New Size(848, 93)
+        Me.SecondGroupBox.TabIndex = 6
+        Me.SecondGroupBox.TabStop = False
         '
         'HeaderLabelTwo
         '
@@ -1154,7 +1154,7 @@ Partial Class Frm_DupFinder
         '
         'ScanTypePanel
         '
-        Me.ScanTypePanel.Controls.Add(Me.Comparer)
+        Me.ScanTypePanel.Controls.Add(Me.HeaderCustomPanel)
         Me.ScanTypePanel.Dock = DockStyle.Top
         Me.ScanTypePanel.Location = New Point(5, 258)
         Me.ScanTypePanel.Name = ResourceStrings.DecodeString(-1519604818)
@@ -1162,25 +1162,25 @@ Partial Class Frm_DupFinder
         Me.ScanTypePanel.Size = New Size(878, 65)
         Me.ScanTypePanel.TabIndex = 2
         '
-        'Comparer
+        'HeaderCustomPanel
         '
-        Me.Comparer.SetBorderColor(Color.Gray)
-        Me.Comparer.Controls.Add(Me.ScanTypeLabel)
-        Me.Comparer.Controls.Add(Me.AllFileTypesRadio)
-        Me.Comparer.Controls.Add(Me.ImageFilesRadio)
-        Me.Comparer.Controls.Add(Me.AudioFilesRadio)
-        Me.Comparer.Controls.Add(Me.SettingsLinkLabel)
-        Me.Comparer.Dock = DockStyle.Fill
-        Me.Comparer.SetGradientMode(System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
-        Me.Comparer.SetGradientEndColor(Color.FromArgb(192, 192, 255))
-        Me.Comparer.SetGradientStartColor(Color.WhiteSmoke)
-        Me.Comparer.SetImage(Nothing)
-        Me.Comparer.SetImageLocation(New Point(4, 4))
-        Me.Comparer.Location = New Point(5, 2)
-        Me.Comparer.Name = ResourceStrings.DecodeString(-1519604773)
-        Me.Comparer.SetShadowOffset(6)
-        Me.Comparer.Size = New Size(870, 61)
-        Me.Comparer.TabIndex = 0
+        Me.HeaderCustomPanel.SetBorderColor(Color.Gray)
+        Me.HeaderCustomPanel.Controls.Add(Me.ScanTypeLabel)
+        Me.HeaderCustomPanel.Controls.Add(Me.AllFileTypesRadio)
+        Me.HeaderCustomPanel.Controls.Add(Me.ImageFilesRadio)
+        Me.HeaderCustomPanel.Controls.Add(Me.AudioFilesRadio)
+        Me.HeaderCustomPanel.Controls.Add(Me.SettingsLinkLabel)
+        Me.HeaderCustomPanel.Dock = DockStyle.Fill
+        Me.HeaderCustomPanel.SetGradientMode(System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal)
+        Me.HeaderCustomPanel.SetGradientEndColor(Color.FromArgb(192, 192, 255))
+        Me.HeaderCustomPanel.SetGradientStartColor(Color.WhiteSmoke)
+        Me.HeaderCustomPanel.SetImage(Nothing)
+        Me.HeaderCustomPanel.SetImageLocation(New Point(4, 4))
+        Me.HeaderCustomPanel.Location = New Point(5, 2)
+        Me.HeaderCustomPanel.Name = ResourceStrings.DecodeString(-1519604773)
+        Me.HeaderCustomPanel.SetShadowOffset(6)
+        Me.HeaderCustomPanel.Size = New Size(870, 61)
+        Me.HeaderCustomPanel.TabIndex = 0
         '
         'ScanTypeLabel
         '
@@ -1270,7 +1270,7 @@ Partial Class Frm_DupFinder
         '
         'FoldersPanel
         '
-        Me.FoldersPanel.Controls.Add(Me.FiltersGroup)
+        Me.FoldersPanel.Controls.Add(Me.ThirdGroupBox)
         Me.FoldersPanel.Dock = DockStyle.Top
         Me.FoldersPanel.Location = New Point(5, 33)
         Me.FoldersPanel.Name = ResourceStrings.DecodeString(-1519605494)
@@ -1278,18 +1278,18 @@ Partial Class Frm_DupFinder
         Me.FoldersPanel.Size = New Size(878, 225)
         Me.FoldersPanel.TabIndex = 1
         '
-        'FiltersGroup
+        'ThirdGroupBox
         '
-        Me.FiltersGroup.Controls.Add(Me.DragDropMessagePanel)
-        Me.FiltersGroup.Controls.Add(Me.ManageFoldersPanel)
-        Me.FiltersGroup.Controls.Add(Me.FoldersTabControl)
-        Me.FiltersGroup.Dock = DockStyle.Fill
-        Me.FiltersGroup.Location = New Point(5, 5)
-        Me.FiltersGroup.Name = ResourceStrings.DecodeString(-1519608862)
-        Me.FiltersGroup.Padding = New Padding(8, 3, 8, 5)
-        Me.FiltersGroup.Size = New Size(873, 215)
-        Me.FiltersGroup.TabIndex = 3
-        Me.FiltersGroup.TabStop = False
+        Me.ThirdGroupBox.Controls.Add(Me.DragDropMessagePanel)
+        Me.ThirdGroupBox.Controls.Add(Me.ManageFoldersPanel)
+        Me.ThirdGroupBox.Controls.Add(Me.FoldersTabControl)
+        Me.ThirdGroupBox.Dock = DockStyle.Fill
+        Me.ThirdGroupBox.Location = New Point(5, 5)
+        Me.ThirdGroupBox.Name = ResourceStrings.DecodeString(-1519608862)
+        Me.ThirdGroupBox.Padding = New Padding(8, 3, 8, 5)
+        Me.ThirdGroupBox.Size = New Size(873, 215)
+        Me.ThirdGroupBox.TabIndex = 3
+        Me.ThirdGroupBox.TabStop = False
         '
         'DragDropMessagePanel
         '
@@ -1471,17 +1471,17 @@ Partial Class Frm_DupFinder
         '
         Me.ExcludedColumnHeader.Width = 680
         '
-        'LegendCanvas
+        'ToolsPanel
         '
-        Me.LegendCanvas.BackColor = Color.Transparent
-        Me.LegendCanvas.Controls.Add(Me.LoadProjectButton)
-        Me.LegendCanvas.Controls.Add(Me.NewProjectButton)
-        Me.LegendCanvas.Controls.Add(Me.SaveProjectButton)
-        Me.LegendCanvas.Dock = DockStyle.Top
-        Me.LegendCanvas.Location = New Point(5, 0)
-        Me.LegendCanvas.Name = ResourceStrings.DecodeString(-1519603915)
-        Me.LegendCanvas.Size = New Size(878, 33)
-        Me.LegendCanvas.TabIndex = 0
+        Me.ToolsPanel.BackColor = Color.Transparent
+        Me.ToolsPanel.Controls.Add(Me.LoadProjectButton)
+        Me.ToolsPanel.Controls.Add(Me.NewProjectButton)
+        Me.ToolsPanel.Controls.Add(Me.SaveProjectButton)
+        Me.ToolsPanel.Dock = DockStyle.Top
+        Me.ToolsPanel.Location = New Point(5, 0)
+        Me.ToolsPanel.Name = ResourceStrings.DecodeString(-1519603915)
+        Me.ToolsPanel.Size = New Size(878, 33)
+        Me.ToolsPanel.TabIndex = 0
         '
         'LoadProjectButton
         '
@@ -2778,13 +2778,13 @@ Partial Class Frm_DupFinder
         Me.ScanSwitchTabs.ResumeLayout(False)
         Me.ScanSettingsPage.ResumeLayout(False)
         Me.DetailPanel.ResumeLayout(False)
-        Me.OutputGroup.ResumeLayout(False)
+        Me.FirstGroupBox.ResumeLayout(False)
         Me.HeaderPanel.ResumeLayout(False)
         Me.HeaderPanel.PerformLayout()
         CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FileTypesPanel.ResumeLayout(False)
-        Me.SortGroup.ResumeLayout(False)
-        Me.SortGroup.PerformLayout()
+        Me.SecondGroupBox.ResumeLayout(False)
+        Me.SecondGroupBox.PerformLayout()
         Me.ScanFileSizeCheckBox.ResumeLayout(False)
         Me.ScanFileSizeCheckBox.PerformLayout()
         CType(Me.FileSizeToNumeric, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2792,15 +2792,15 @@ Partial Class Frm_DupFinder
         Me.ScanFileDatesCheckBox.ResumeLayout(False)
         Me.ScanFileDatesCheckBox.PerformLayout()
         Me.ScanTypePanel.ResumeLayout(False)
-        Me.Comparer.ResumeLayout(False)
-        Me.Comparer.PerformLayout()
+        Me.HeaderCustomPanel.ResumeLayout(False)
+        Me.HeaderCustomPanel.PerformLayout()
         Me.FoldersPanel.ResumeLayout(False)
-        Me.FiltersGroup.ResumeLayout(False)
+        Me.ThirdGroupBox.ResumeLayout(False)
         Me.ManageFoldersPanel.ResumeLayout(False)
         Me.FoldersTabControl.ResumeLayout(False)
         Me.IncludedPage.ResumeLayout(False)
         Me.ExcludedPage.ResumeLayout(False)
-        Me.LegendCanvas.ResumeLayout(False)
+        Me.ToolsPanel.ResumeLayout(False)
         Me.ScanProgressPage.ResumeLayout(False)
         Me.SummaryGroupBox.ResumeLayout(False)
         Me.SummaryGroupBox.PerformLayout()
@@ -2884,12 +2884,7 @@ Partial Class Frm_DupFinder
     Friend WithEvents OptionsHostPanel As Panel
     Friend WithEvents StatusDetailLabel As ToolStripStatusLabel
     Friend WithEvents DetailPanel As Panel
-    Friend WithEvents OutputGroup As GroupBox
     Friend WithEvents HeaderPanel As Panel
-    Friend WithEvents SortGroup As GroupBox
-    Friend WithEvents Comparer As GradientBorderPanel
-    Friend WithEvents FiltersGroup As GroupBox
-    Friend WithEvents LegendCanvas As ContainerPanel
     Friend WithEvents SummaryGroupBox As GroupBox
     Friend WithEvents FilterLabel As Label
     Friend WithEvents FileList As DoubleBufferedTablePanel
