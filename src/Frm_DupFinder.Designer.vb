@@ -144,26 +144,26 @@ Partial Class Frm_DupFinder
         Me.NewProjectButton = New Button()
         Me.SaveProjectButton = New Button()
         Me.ScanProgressPage = New TabPage()
-        Me.SummaryGroupBox = New GroupBox()
-        Me.FilterLabel = New Label()
+        Me.FourthGroupBox = New GroupBox()
+        Me.FoldersFilesLabel = New Label()
         Me.ScanResultMessageLabel = New Label()
         Me.FixButton = New Button()
         Me.PieChartPanel = New ContainerPanel(Me.ComponentContainer)
         Me.PieChart = New System.Windows.Forms.DataVisualization.Charting.Chart()
         Me.ScanTypeMessagePanel = New GradientBorderPanel(Me.ComponentContainer)
         Me.FileList = New DoubleBufferedTablePanel(Me.ComponentContainer)
-        Me.ScanStatusLabel = New Label()
+        Me.CaptionTwentyFive = New Label()
         Me.ProgScanFiltersLabel = New Label()
         Me.ProgScanTypeLabel = New Label()
-        Me.SortLabel = New Label()
+        Me.CaptionTwentyFour = New Label()
         Me.ProgScanUsingLabel = New Label()
-        Me.SummaryLabel = New Label()
-        Me.ThumbCanvas = New ContainerPanel(Me.ComponentContainer)
-        Me.StatusTextLabel = New Label()
+        Me.CaptionNine = New Label()
+        Me.ScanResultCountsPanel = New ContainerPanel(Me.ComponentContainer)
+        Me.ResultCaptionFive = New Label()
         Me.ResultCaptionTwenty = New Label()
-        Me.HashList = New DoubleBufferedTablePanel(Me.ComponentContainer)
+        Me.ScanResultLayoutPanel = New DoubleBufferedTablePanel(Me.ComponentContainer)
         Me.ResultCaptionSeven = New Label()
-        Me.WarningLabel = New Label()
+        Me.ResultCaptionSix = New Label()
         Me.DupSizeLabel = New Label()
         Me.FoundDuplicatesLabel = New Label()
         Me.TotalFilesLabel = New Label()
@@ -172,9 +172,9 @@ Partial Class Frm_DupFinder
         Me.ProgressCaptionTwelve = New Label()
         Me.ProgressCaptionNineteen = New Label()
         Me.ScannedFilesLabel = New Label()
-        Me.GroupLabel = New Label()
+        Me.OriginalFilesLabel = New Label()
         Me.ProgressCaptionEleven = New Label()
-        Me.PreviewCanvas = New ContainerPanel(Me.ComponentContainer)
+        Me.ScanStatsPanel = New ContainerPanel(Me.ComponentContainer)
         Me.ActionLabel = New Label()
         Me.RemainingTimeCaptionLabel = New Label()
         Me.RemainingTimeLabel = New Label()
@@ -257,14 +257,14 @@ Partial Class Frm_DupFinder
         Me.ExcludedPage.SuspendLayout()
         Me.ToolsPanel.SuspendLayout()
         Me.ScanProgressPage.SuspendLayout()
-        Me.SummaryGroupBox.SuspendLayout()
+        Me.FourthGroupBox.SuspendLayout()
         Me.PieChartPanel.SuspendLayout()
         CType(Me.PieChart, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ScanTypeMessagePanel.SuspendLayout()
         Me.FileList.SuspendLayout()
-        Me.ThumbCanvas.SuspendLayout()
-        Me.HashList.SuspendLayout()
-        Me.PreviewCanvas.SuspendLayout()
+        Me.ScanResultCountsPanel.SuspendLayout()
+        Me.ScanResultLayoutPanel.SuspendLayout()
+        Me.ScanStatsPanel.SuspendLayout()
         Me.ProgressIndicatorControl.SuspendLayout()
         Me.ResolveDuplicatesPage.SuspendLayout()
         Me.ResultPanel.SuspendLayout()
@@ -1530,7 +1530,7 @@ Partial Class Frm_DupFinder
         '
         'ScanProgressPage
         '
-        Me.ScanProgressPage.Controls.Add(Me.SummaryGroupBox)
+        Me.ScanProgressPage.Controls.Add(Me.FourthGroupBox)
         Me.ScanProgressPage.Location = New Point(4, 5)
         Me.ScanProgressPage.Name = ResourceStrings.DecodeString(-1519604161)
         Me.ScanProgressPage.Padding = New Padding(10)
@@ -1539,34 +1539,34 @@ Partial Class Frm_DupFinder
         Me.ScanProgressPage.Text = ResourceStrings.DecodeString(-1519604137)
         Me.ScanProgressPage.UseVisualStyleBackColor = True
         '
-        'SummaryGroupBox
+        'FourthGroupBox
         '
-        Me.SummaryGroupBox.Controls.Add(Me.FilterLabel)
-        Me.SummaryGroupBox.Controls.Add(Me.ScanResultMessageLabel)
-        Me.SummaryGroupBox.Controls.Add(Me.FixButton)
-        Me.SummaryGroupBox.Controls.Add(Me.PieChartPanel)
-        Me.SummaryGroupBox.Controls.Add(Me.ScanTypeMessagePanel)
-        Me.SummaryGroupBox.Controls.Add(Me.ThumbCanvas)
-        Me.SummaryGroupBox.Controls.Add(Me.PreviewCanvas)
-        Me.SummaryGroupBox.Dock = DockStyle.Fill
-        Me.SummaryGroupBox.Location = New Point(10, 10)
-        Me.SummaryGroupBox.Name = ResourceStrings.DecodeString(-1519609121)
-        Me.SummaryGroupBox.Size = New Size(172, 71)
-        Me.SummaryGroupBox.TabIndex = 29
-        Me.SummaryGroupBox.TabStop = False
+        Me.FourthGroupBox.Controls.Add(Me.FoldersFilesLabel)
+        Me.FourthGroupBox.Controls.Add(Me.ScanResultMessageLabel)
+        Me.FourthGroupBox.Controls.Add(Me.FixButton)
+        Me.FourthGroupBox.Controls.Add(Me.PieChartPanel)
+        Me.FourthGroupBox.Controls.Add(Me.ScanTypeMessagePanel)
+        Me.FourthGroupBox.Controls.Add(Me.ScanResultCountsPanel)
+        Me.FourthGroupBox.Controls.Add(Me.ScanStatsPanel)
+        Me.FourthGroupBox.Dock = DockStyle.Fill
+        Me.FourthGroupBox.Location = New Point(10, 10)
+        Me.FourthGroupBox.Name = ResourceStrings.DecodeString(-1519609121)
+        Me.FourthGroupBox.Size = New Size(172, 71)
+        Me.FourthGroupBox.TabIndex = 29
+        Me.FourthGroupBox.TabStop = False
         '
-        'FilterLabel
+        'FoldersFilesLabel
         '
-        Me.FilterLabel.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.FilterLabel.AutoSize = True
-        Me.FilterLabel.ForeColor = Color.DimGray
-        Me.FilterLabel.Location = New Point(52, 49)
-        Me.FilterLabel.MaximumSize = New Size(630, 0)
-        Me.FilterLabel.Name = ResourceStrings.DecodeString(-1519604157)
-        Me.FilterLabel.Size = New Size(73, 13)
-        Me.FilterLabel.TabIndex = 7
-        Me.FilterLabel.Text = ResourceStrings.DecodeString(-1519604104)
-        Me.FilterLabel.Visible = False
+        Me.FoldersFilesLabel.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.FoldersFilesLabel.AutoSize = True
+        Me.FoldersFilesLabel.ForeColor = Color.DimGray
+        Me.FoldersFilesLabel.Location = New Point(52, 49)
+        Me.FoldersFilesLabel.MaximumSize = New Size(630, 0)
+        Me.FoldersFilesLabel.Name = ResourceStrings.DecodeString(-1519604157)
+        Me.FoldersFilesLabel.Size = New Size(73, 13)
+        Me.FoldersFilesLabel.TabIndex = 7
+        Me.FoldersFilesLabel.Text = ResourceStrings.DecodeString(-1519604104)
+        Me.FoldersFilesLabel.Visible = False
         '
         'ScanResultMessageLabel
         '
@@ -1664,12 +1664,12 @@ Partial Class Frm_DupFinder
         Me.FileList.ColumnCount = 2
         Me.FileList.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 89.0!))
         Me.FileList.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.FileList.Controls.Add(Me.ScanStatusLabel, 0, 0)
+        Me.FileList.Controls.Add(Me.CaptionTwentyFive, 0, 0)
         Me.FileList.Controls.Add(Me.ProgScanFiltersLabel, 1, 2)
         Me.FileList.Controls.Add(Me.ProgScanTypeLabel, 1, 0)
-        Me.FileList.Controls.Add(Me.SortLabel, 0, 2)
+        Me.FileList.Controls.Add(Me.CaptionTwentyFour, 0, 2)
         Me.FileList.Controls.Add(Me.ProgScanUsingLabel, 1, 1)
-        Me.FileList.Controls.Add(Me.SummaryLabel, 0, 1)
+        Me.FileList.Controls.Add(Me.CaptionNine, 0, 1)
         Me.FileList.Dock = DockStyle.Fill
         Me.FileList.Location = New Point(5, 5)
         Me.FileList.Name = ResourceStrings.DecodeString(-1519604400)
@@ -1681,17 +1681,17 @@ Partial Class Frm_DupFinder
         Me.FileList.Size = New Size(375, 139)
         Me.FileList.TabIndex = 6
         '
-        'ScanStatusLabel
+        'CaptionTwentyFive
         '
-        Me.ScanStatusLabel.AutoSize = True
-        Me.ScanStatusLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
-        Me.ScanStatusLabel.ForeColor = Color.DimGray
-        Me.ScanStatusLabel.Location = New Point(8, 5)
-        Me.ScanStatusLabel.Name = ResourceStrings.DecodeString(-1519604408)
-        Me.ScanStatusLabel.Padding = New Padding(0, 3, 0, 3)
-        Me.ScanStatusLabel.Size = New Size(82, 23)
-        Me.ScanStatusLabel.TabIndex = 0
-        Me.ScanStatusLabel.Text = ResourceStrings.DecodeString(-1519604353)
+        Me.CaptionTwentyFive.AutoSize = True
+        Me.CaptionTwentyFive.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
+        Me.CaptionTwentyFive.ForeColor = Color.DimGray
+        Me.CaptionTwentyFive.Location = New Point(8, 5)
+        Me.CaptionTwentyFive.Name = ResourceStrings.DecodeString(-1519604408)
+        Me.CaptionTwentyFive.Padding = New Padding(0, 3, 0, 3)
+        Me.CaptionTwentyFive.Size = New Size(82, 23)
+        Me.CaptionTwentyFive.TabIndex = 0
+        Me.CaptionTwentyFive.Text = ResourceStrings.DecodeString(-1519604353)
         '
         'ProgScanFiltersLabel
         '
@@ -1719,17 +1719,17 @@ Partial Class Frm_DupFinder
         Me.ProgScanTypeLabel.TabIndex = 3
         Me.ProgScanTypeLabel.Text = ResourceStrings.DecodeString(-1519604349)
         '
-        'SortLabel
+        'CaptionTwentyFour
         '
-        Me.SortLabel.AutoSize = True
-        Me.SortLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
-        Me.SortLabel.ForeColor = Color.DimGray
-        Me.SortLabel.Location = New Point(8, 51)
-        Me.SortLabel.Name = ResourceStrings.DecodeString(-1519604312)
-        Me.SortLabel.Padding = New Padding(0, 3, 0, 3)
-        Me.SortLabel.Size = New Size(82, 23)
-        Me.SortLabel.TabIndex = 2
-        Me.SortLabel.Text = ResourceStrings.DecodeString(-1519604258)
+        Me.CaptionTwentyFour.AutoSize = True
+        Me.CaptionTwentyFour.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
+        Me.CaptionTwentyFour.ForeColor = Color.DimGray
+        Me.CaptionTwentyFour.Location = New Point(8, 51)
+        Me.CaptionTwentyFour.Name = ResourceStrings.DecodeString(-1519604312)
+        Me.CaptionTwentyFour.Padding = New Padding(0, 3, 0, 3)
+        Me.CaptionTwentyFour.Size = New Size(82, 23)
+        Me.CaptionTwentyFour.TabIndex = 2
+        Me.CaptionTwentyFour.Text = ResourceStrings.DecodeString(-1519604258)
         '
         'ProgScanUsingLabel
         '
@@ -1744,47 +1744,47 @@ Partial Class Frm_DupFinder
         Me.ProgScanUsingLabel.TabIndex = 4
         Me.ProgScanUsingLabel.Text = ResourceStrings.DecodeString(-1519604349)
         '
-        'SummaryLabel
+        'CaptionNine
         '
-        Me.SummaryLabel.AutoSize = True
-        Me.SummaryLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
-        Me.SummaryLabel.ForeColor = Color.DimGray
-        Me.SummaryLabel.Location = New Point(8, 28)
-        Me.SummaryLabel.Name = ResourceStrings.DecodeString(-1519604243)
-        Me.SummaryLabel.Padding = New Padding(0, 3, 0, 3)
-        Me.SummaryLabel.Size = New Size(83, 23)
-        Me.SummaryLabel.TabIndex = 1
-        Me.SummaryLabel.Text = ResourceStrings.DecodeString(-1519604717)
+        Me.CaptionNine.AutoSize = True
+        Me.CaptionNine.Font = New Font(ResourceStrings.DecodeString(-1519606359), 10.0!)
+        Me.CaptionNine.ForeColor = Color.DimGray
+        Me.CaptionNine.Location = New Point(8, 28)
+        Me.CaptionNine.Name = ResourceStrings.DecodeString(-1519604243)
+        Me.CaptionNine.Padding = New Padding(0, 3, 0, 3)
+        Me.CaptionNine.Size = New Size(83, 23)
+        Me.CaptionNine.TabIndex = 1
+        Me.CaptionNine.Text = ResourceStrings.DecodeString(-1519604717)
         '
-        'ThumbCanvas
+        'ScanResultCountsPanel
         '
-        Me.ThumbCanvas.Controls.Add(Me.StatusTextLabel)
-        Me.ThumbCanvas.Controls.Add(Me.ResultCaptionTwenty)
-        Me.ThumbCanvas.Controls.Add(Me.HashList)
-        Me.ThumbCanvas.Controls.Add(Me.FoundDuplicatesLabel)
-        Me.ThumbCanvas.Controls.Add(Me.TotalFilesLabel)
-        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionSeventeen)
-        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionTwentyOne)
-        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionTwelve)
-        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionNineteen)
-        Me.ThumbCanvas.Controls.Add(Me.ScannedFilesLabel)
-        Me.ThumbCanvas.Controls.Add(Me.GroupLabel)
-        Me.ThumbCanvas.Controls.Add(Me.ProgressCaptionEleven)
-        Me.ThumbCanvas.Location = New Point(492, 170)
-        Me.ThumbCanvas.Name = ResourceStrings.DecodeString(-1519604724)
-        Me.ThumbCanvas.Size = New Size(361, 238)
-        Me.ThumbCanvas.TabIndex = 28
+        Me.ScanResultCountsPanel.Controls.Add(Me.ResultCaptionFive)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ResultCaptionTwenty)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ScanResultLayoutPanel)
+        Me.ScanResultCountsPanel.Controls.Add(Me.FoundDuplicatesLabel)
+        Me.ScanResultCountsPanel.Controls.Add(Me.TotalFilesLabel)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ProgressCaptionSeventeen)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ProgressCaptionTwentyOne)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ProgressCaptionTwelve)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ProgressCaptionNineteen)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ScannedFilesLabel)
+        Me.ScanResultCountsPanel.Controls.Add(Me.OriginalFilesLabel)
+        Me.ScanResultCountsPanel.Controls.Add(Me.ProgressCaptionEleven)
+        Me.ScanResultCountsPanel.Location = New Point(492, 170)
+        Me.ScanResultCountsPanel.Name = ResourceStrings.DecodeString(-1519604724)
+        Me.ScanResultCountsPanel.Size = New Size(361, 238)
+        Me.ScanResultCountsPanel.TabIndex = 28
         '
-        'StatusTextLabel
+        'ResultCaptionFive
         '
-        Me.StatusTextLabel.AutoSize = True
-        Me.StatusTextLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 18.0!)
-        Me.StatusTextLabel.ForeColor = Color.DimGray
-        Me.StatusTextLabel.Location = New Point(48, 71)
-        Me.StatusTextLabel.Name = ResourceStrings.DecodeString(-1519609157)
-        Me.StatusTextLabel.Size = New Size(238, 29)
-        Me.StatusTextLabel.TabIndex = 9
-        Me.StatusTextLabel.Text = ResourceStrings.DecodeString(-1519604703)
+        Me.ResultCaptionFive.AutoSize = True
+        Me.ResultCaptionFive.Font = New Font(ResourceStrings.DecodeString(-1519606359), 18.0!)
+        Me.ResultCaptionFive.ForeColor = Color.DimGray
+        Me.ResultCaptionFive.Location = New Point(48, 71)
+        Me.ResultCaptionFive.Name = ResourceStrings.DecodeString(-1519609157)
+        Me.ResultCaptionFive.Size = New Size(238, 29)
+        Me.ResultCaptionFive.TabIndex = 9
+        Me.ResultCaptionFive.Text = ResourceStrings.DecodeString(-1519604703)
         '
         'ResultCaptionTwenty
         '
@@ -1797,21 +1797,21 @@ Partial Class Frm_DupFinder
         Me.ResultCaptionTwenty.TabIndex = 18
         Me.ResultCaptionTwenty.Text = ResourceStrings.DecodeString(-1519604661)
         '
-        'HashList
+        'ScanResultLayoutPanel
         '
-        Me.HashList.ColumnCount = 3
-        Me.HashList.ColumnStyles.Add(New ColumnStyle())
-        Me.HashList.ColumnStyles.Add(New ColumnStyle())
-        Me.HashList.ColumnStyles.Add(New ColumnStyle())
-        Me.HashList.Controls.Add(Me.ResultCaptionSeven, 2, 0)
-        Me.HashList.Controls.Add(Me.WarningLabel, 0, 0)
-        Me.HashList.Controls.Add(Me.DupSizeLabel, 1, 0)
-        Me.HashList.Location = New Point(43, 108)
-        Me.HashList.Name = ResourceStrings.DecodeString(-1519604621)
-        Me.HashList.RowCount = 1
-        Me.HashList.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
-        Me.HashList.Size = New Size(294, 26)
-        Me.HashList.TabIndex = 10
+        Me.ScanResultLayoutPanel.ColumnCount = 3
+        Me.ScanResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ScanResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ScanResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
+        Me.ScanResultLayoutPanel.Controls.Add(Me.ResultCaptionSeven, 2, 0)
+        Me.ScanResultLayoutPanel.Controls.Add(Me.ResultCaptionSix, 0, 0)
+        Me.ScanResultLayoutPanel.Controls.Add(Me.DupSizeLabel, 1, 0)
+        Me.ScanResultLayoutPanel.Location = New Point(43, 108)
+        Me.ScanResultLayoutPanel.Name = ResourceStrings.DecodeString(-1519604621)
+        Me.ScanResultLayoutPanel.RowCount = 1
+        Me.ScanResultLayoutPanel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.ScanResultLayoutPanel.Size = New Size(294, 26)
+        Me.ScanResultLayoutPanel.TabIndex = 10
         '
         'ResultCaptionSeven
         '
@@ -1825,17 +1825,17 @@ Partial Class Frm_DupFinder
         Me.ResultCaptionSeven.Text = ResourceStrings.DecodeString(-1519604629)
         Me.ResultCaptionSeven.TextAlign = ContentAlignment.MiddleCenter
         '
-        'WarningLabel
+        'ResultCaptionSix
         '
-        Me.WarningLabel.AutoSize = True
-        Me.WarningLabel.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
-        Me.WarningLabel.ForeColor = Color.Gray
-        Me.WarningLabel.Location = New Point(3, 0)
-        Me.WarningLabel.Name = ResourceStrings.DecodeString(-1519609092)
-        Me.WarningLabel.Size = New Size(72, 19)
-        Me.WarningLabel.TabIndex = 0
-        Me.WarningLabel.Text = ResourceStrings.DecodeString(-1519604582)
-        Me.WarningLabel.TextAlign = ContentAlignment.MiddleCenter
+        Me.ResultCaptionSix.AutoSize = True
+        Me.ResultCaptionSix.Font = New Font(ResourceStrings.DecodeString(-1519606359), 12.0!)
+        Me.ResultCaptionSix.ForeColor = Color.Gray
+        Me.ResultCaptionSix.Location = New Point(3, 0)
+        Me.ResultCaptionSix.Name = ResourceStrings.DecodeString(-1519609092)
+        Me.ResultCaptionSix.Size = New Size(72, 19)
+        Me.ResultCaptionSix.TabIndex = 0
+        Me.ResultCaptionSix.Text = ResourceStrings.DecodeString(-1519604582)
+        Me.ResultCaptionSix.TextAlign = ContentAlignment.MiddleCenter
         '
         'DupSizeLabel
         '
@@ -1926,16 +1926,16 @@ Partial Class Frm_DupFinder
         Me.ScannedFilesLabel.TabIndex = 16
         Me.ScannedFilesLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
-        'GroupLabel
+        'OriginalFilesLabel
         '
-        Me.GroupLabel.AutoSize = True
-        Me.GroupLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.GroupLabel.Location = New Point(219, 211)
-        Me.GroupLabel.Name = ResourceStrings.DecodeString(-1519594686)
-        Me.GroupLabel.Size = New Size(17, 19)
-        Me.GroupLabel.TabIndex = 19
-        Me.GroupLabel.Text = ResourceStrings.DecodeString(-1519602965)
+        Me.OriginalFilesLabel.AutoSize = True
+        Me.OriginalFilesLabel.Font = New Font(ResourceStrings.DecodeString(-1519606431), 12.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Me.OriginalFilesLabel.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.OriginalFilesLabel.Location = New Point(219, 211)
+        Me.OriginalFilesLabel.Name = ResourceStrings.DecodeString(-1519594686)
+        Me.OriginalFilesLabel.Size = New Size(17, 19)
+        Me.OriginalFilesLabel.TabIndex = 19
+        Me.OriginalFilesLabel.Text = ResourceStrings.DecodeString(-1519602965)
         '
         'ProgressCaptionEleven
         '
@@ -1948,17 +1948,17 @@ Partial Class Frm_DupFinder
         Me.ProgressCaptionEleven.TabIndex = 13
         Me.ProgressCaptionEleven.Text = ResourceStrings.DecodeString(-1519594648)
         '
-        'PreviewCanvas
+        'ScanStatsPanel
         '
-        Me.PreviewCanvas.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
-        Me.PreviewCanvas.Controls.Add(Me.ActionLabel)
-        Me.PreviewCanvas.Controls.Add(Me.RemainingTimeCaptionLabel)
-        Me.PreviewCanvas.Controls.Add(Me.RemainingTimeLabel)
-        Me.PreviewCanvas.Controls.Add(Me.ProgressIndicatorControl)
-        Me.PreviewCanvas.Location = New Point(29, -290)
-        Me.PreviewCanvas.Name = ResourceStrings.DecodeString(-1519594619)
-        Me.PreviewCanvas.Size = New Size(457, 336)
-        Me.PreviewCanvas.TabIndex = 27
+        Me.ScanStatsPanel.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
+        Me.ScanStatsPanel.Controls.Add(Me.ActionLabel)
+        Me.ScanStatsPanel.Controls.Add(Me.RemainingTimeCaptionLabel)
+        Me.ScanStatsPanel.Controls.Add(Me.RemainingTimeLabel)
+        Me.ScanStatsPanel.Controls.Add(Me.ProgressIndicatorControl)
+        Me.ScanStatsPanel.Location = New Point(29, -290)
+        Me.ScanStatsPanel.Name = ResourceStrings.DecodeString(-1519594619)
+        Me.ScanStatsPanel.Size = New Size(457, 336)
+        Me.ScanStatsPanel.TabIndex = 27
         '
         'ActionLabel
         '
@@ -2802,20 +2802,20 @@ Partial Class Frm_DupFinder
         Me.ExcludedPage.ResumeLayout(False)
         Me.ToolsPanel.ResumeLayout(False)
         Me.ScanProgressPage.ResumeLayout(False)
-        Me.SummaryGroupBox.ResumeLayout(False)
-        Me.SummaryGroupBox.PerformLayout()
+        Me.FourthGroupBox.ResumeLayout(False)
+        Me.FourthGroupBox.PerformLayout()
         Me.PieChartPanel.ResumeLayout(False)
         CType(Me.PieChart, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ScanTypeMessagePanel.ResumeLayout(False)
         Me.ScanTypeMessagePanel.PerformLayout()
         Me.FileList.ResumeLayout(False)
         Me.FileList.PerformLayout()
-        Me.ThumbCanvas.ResumeLayout(False)
-        Me.ThumbCanvas.PerformLayout()
-        Me.HashList.ResumeLayout(False)
-        Me.HashList.PerformLayout()
-        Me.PreviewCanvas.ResumeLayout(False)
-        Me.PreviewCanvas.PerformLayout()
+        Me.ScanResultCountsPanel.ResumeLayout(False)
+        Me.ScanResultCountsPanel.PerformLayout()
+        Me.ScanResultLayoutPanel.ResumeLayout(False)
+        Me.ScanResultLayoutPanel.PerformLayout()
+        Me.ScanStatsPanel.ResumeLayout(False)
+        Me.ScanStatsPanel.PerformLayout()
         Me.ProgressIndicatorControl.ResumeLayout(False)
         Me.ProgressIndicatorControl.PerformLayout()
         Me.ResolveDuplicatesPage.ResumeLayout(False)
@@ -2885,18 +2885,7 @@ Partial Class Frm_DupFinder
     Friend WithEvents StatusDetailLabel As ToolStripStatusLabel
     Friend WithEvents DetailPanel As Panel
     Friend WithEvents HeaderPanel As Panel
-    Friend WithEvents SummaryGroupBox As GroupBox
-    Friend WithEvents FilterLabel As Label
     Friend WithEvents FileList As DoubleBufferedTablePanel
-    Friend WithEvents ScanStatusLabel As Label
-    Friend WithEvents SortLabel As Label
-    Friend WithEvents SummaryLabel As Label
-    Friend WithEvents ThumbCanvas As ContainerPanel
-    Friend WithEvents StatusTextLabel As Label
-    Friend WithEvents HashList As DoubleBufferedTablePanel
-    Friend WithEvents WarningLabel As Label
-    Friend WithEvents GroupLabel As Label
-    Friend WithEvents PreviewCanvas As ContainerPanel
     Friend WithEvents TitleLabel As Label
     Friend WithEvents PathLabel As Label
     Friend WithEvents GridHashLabel As Label

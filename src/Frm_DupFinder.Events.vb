@@ -11,7 +11,7 @@ Partial Public Class Frm_DupFinder
             ' Values up to 100 are percentages. Larger values are codes that switch UI state
             ' instead of moving the bar.
             If e.ProgressPercentage <= 100 Then
-                Me.FilterLabel.Text = "Please wait... Hashing " & CurrentPath
+                Me.FoldersFilesLabel.Text = "Please wait... Hashing " & CurrentPath
 
                 ' The filter label above is refreshed on every report, but the taskbar and
                 ' progress bar are only touched when the percentage actually changes.
@@ -32,7 +32,7 @@ Partial Public Class Frm_DupFinder
                         ActionLabel().Text = CurrentAction
                     Case 999
                         RefreshSummaryLabels(False, False)
-                        FilterLabel.Text = CurrentPath
+                        FoldersFilesLabel.Text = CurrentPath
                     Case 888
                         RefreshSummaryLabels(False, False)
                     Case 444
@@ -96,7 +96,7 @@ Partial Public Class Frm_DupFinder
             ActionLabel().Text = "Gathering Data...1/13"
             ActionLabel().ForeColor = Color.Green
             RefreshControl(ActionLabel())
-            Me.FilterLabel.Text = String.Empty
+            Me.FoldersFilesLabel.Text = String.Empty
             Me.ProgressIndicatorControl.SetLevel(100)
             If FileTable IsNot Nothing Then
                 ' Walks backwards because RemoveAt shifts every later row down one index, so a
@@ -298,7 +298,7 @@ Partial Public Class Frm_DupFinder
             PieChartPanel.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             ScanResultMessageLabel().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             FixButton().Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
-            ThumbCanvas.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ScanResultCountsPanel.Anchor = AnchorStyles.Top Or AnchorStyles.Right
             ScanTypeMessagePanel.Anchor = AnchorStyles.Top Or AnchorStyles.Right
             PreviewFilesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
             ResolveDuplicatesButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right

@@ -429,7 +429,7 @@ Partial Public Class Frm_DupFinder
             TotalFilesLabel.Text = 0
             ScannedFilesLabel.Text = 0
 
-            GroupLabel.Text = 0
+            OriginalFilesLabel.Text = 0
             FoundDuplicatesLabel.Text = 0
 
             DupSizeLabel.Text = 0
@@ -456,7 +456,7 @@ Partial Public Class Frm_DupFinder
                     TotalFilesLabel.Text = vv_TotalFiles
                     ScannedFilesLabel.Text = vv_TotalScannedFiles
 
-                    GroupLabel.Text = vv_DuplicateGroups
+                    OriginalFilesLabel.Text = vv_DuplicateGroups
                     FoundDuplicatesLabel.Text = vv_DuplicateCount
 
                     DupSizeLabel.Text = selectedSize
@@ -467,7 +467,7 @@ Partial Public Class Frm_DupFinder
                     TotalFilesLabel.Text = vv_TotalFiles
                     ScannedFilesLabel.Text = vv_TotalScannedFiles
 
-                    GroupLabel.Text = vv_DuplicateGroups
+                    OriginalFilesLabel.Text = vv_DuplicateGroups
                     FoundDuplicatesLabel.Text = extraCopies
 
                 End If

@@ -480,10 +480,10 @@ Partial Public Class Frm_DupFinder
         LastProgressValue = 0
 
         ActionLabel.Text = ResourceStrings.DecodeString(-1519598679)
-        FilterLabel.Text = String.Empty
-        FilterLabel.Visible = True
+        FoldersFilesLabel.Text = String.Empty
+        FoldersFilesLabel.Visible = True
         ActionLabel.Visible = True
-        StatusTextLabel.Text = ResourceStrings.DecodeString(-1519598652)
+        ResultCaptionFive.Text = ResourceStrings.DecodeString(-1519598652)
 
         RefreshChartWithLabels(True)
         VProcessInProgress = True

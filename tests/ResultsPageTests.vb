@@ -11,7 +11,7 @@ Public Class ResultsPageTests
             ' The single 7-byte file is no duplicate; the 3-byte and 5-byte files make two groups.
             Assert.Equal(5, form.ScanResultGrid.Rows.Count)
             Assert.Equal({1, 1, 1, 2, 2}, AppHelpers.FileTable.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(ResourceStrings.DecodeString(-1519609491)))))
-            Assert.Equal("2", form.GroupLabel.Text)
+            Assert.Equal("2", form.OriginalFilesLabel.Text)
             Assert.Equal("3", form.FoundDuplicatesLabel.Text)
         End Using
     End Sub
