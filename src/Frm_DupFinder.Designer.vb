@@ -194,22 +194,22 @@ Partial Class Frm_DupFinder
         Me.ResultFileTypesGrid = New DataGridView()
         Me.ResultSidePanel = New Panel()
         Me.ResultLayoutPanel = New TableLayoutPanel()
-        Me.TitleLabel = New Label()
+        Me.ScannedCaptionTwentyThree = New Label()
         Me.SelectedSizeLabel = New Label()
         Me.ScannedFilesResultLabel = New Label()
-        Me.PathLabel = New Label()
-        Me.GridHashLabel = New Label()
+        Me.SelectedSizeCaption = New Label()
+        Me.ResultCaptionFifteen = New Label()
         Me.SelectedCountsLabel = New Label()
         Me.OrgDuplicateCountsLabel = New Label()
-        Me.GridNameLabel = New Label()
+        Me.ResultCaptionEighteen = New Label()
         Me.StatusPanel = New Panel()
         Me.PreviewTextBox = New RichTextBox()
         Me.PreviewHostPanel = New Panel()
-        Me.Thumbnail = New PictureBox()
-        Me.InfoPanel = New Panel()
+        Me.PreviewPicture = New PictureBox()
+        Me.PreviewPanel2 = New Panel()
         Me.PreviewFileNameLabel = New Label()
         Me.ResultActionPanel = New Panel()
-        Me.Scanner = New GradientBorderPanel(Me.ComponentContainer)
+        Me.PreviewCustomPanel = New GradientBorderPanel(Me.ComponentContainer)
         Me.ResolveDuplicatesButton = New Button()
         Me.PreviewFilesButton = New Button()
         Me.FiltersComboBox = New ComboBox()
@@ -282,10 +282,10 @@ Partial Class Frm_DupFinder
         Me.ResultSidePanel.SuspendLayout()
         Me.ResultLayoutPanel.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
-        CType(Me.Thumbnail, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.InfoPanel.SuspendLayout()
+        CType(Me.PreviewPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PreviewPanel2.SuspendLayout()
         Me.ResultActionPanel.SuspendLayout()
-        Me.Scanner.SuspendLayout()
+        Me.PreviewCustomPanel.SuspendLayout()
         Me.MouseCanvas.SuspendLayout()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -2102,7 +2102,7 @@ Partial Class Frm_DupFinder
         'FinalResultSplitContainer.Panel2
         '
         Me.FinalResultSplitContainer.Panel2.Controls.Add(Me.StatusPanel)
-        Me.FinalResultSplitContainer.Panel2.Controls.Add(Me.InfoPanel)
+        Me.FinalResultSplitContainer.Panel2.Controls.Add(Me.PreviewPanel2)
         Me.FinalResultSplitContainer.Size = New Size(180, 8)
         Me.FinalResultSplitContainer.SplitterDistance = 122
         Me.FinalResultSplitContainer.TabIndex = 0
@@ -2219,14 +2219,14 @@ Partial Class Frm_DupFinder
         Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
         Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 88.0!))
         Me.ResultLayoutPanel.ColumnStyles.Add(New ColumnStyle())
-        Me.ResultLayoutPanel.Controls.Add(Me.TitleLabel, 0, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.ScannedCaptionTwentyThree, 0, 0)
         Me.ResultLayoutPanel.Controls.Add(Me.SelectedSizeLabel, 7, 0)
         Me.ResultLayoutPanel.Controls.Add(Me.ScannedFilesResultLabel, 1, 0)
-        Me.ResultLayoutPanel.Controls.Add(Me.PathLabel, 6, 0)
-        Me.ResultLayoutPanel.Controls.Add(Me.GridHashLabel, 2, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.SelectedSizeCaption, 6, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.ResultCaptionFifteen, 2, 0)
         Me.ResultLayoutPanel.Controls.Add(Me.SelectedCountsLabel, 5, 0)
         Me.ResultLayoutPanel.Controls.Add(Me.OrgDuplicateCountsLabel, 3, 0)
-        Me.ResultLayoutPanel.Controls.Add(Me.GridNameLabel, 4, 0)
+        Me.ResultLayoutPanel.Controls.Add(Me.ResultCaptionEighteen, 4, 0)
         Me.ResultLayoutPanel.Dock = DockStyle.Fill
         Me.ResultLayoutPanel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 9.0!)
         Me.ResultLayoutPanel.Location = New Point(0, 0)
@@ -2236,19 +2236,19 @@ Partial Class Frm_DupFinder
         Me.ResultLayoutPanel.Size = New Size(122, 30)
         Me.ResultLayoutPanel.TabIndex = 0
         '
-        'TitleLabel
+        'ScannedCaptionTwentyThree
         '
-        Me.TitleLabel.AutoSize = True
-        Me.TitleLabel.Dock = DockStyle.Left
-        Me.TitleLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.TitleLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.TitleLabel.Location = New Point(0, 0)
-        Me.TitleLabel.Margin = New Padding(0)
-        Me.TitleLabel.Name = ResourceStrings.DecodeString(-1519595024)
-        Me.TitleLabel.Size = New Size(86, 30)
-        Me.TitleLabel.TabIndex = 0
-        Me.TitleLabel.Text = ResourceStrings.DecodeString(-1519594741)
-        Me.TitleLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.ScannedCaptionTwentyThree.AutoSize = True
+        Me.ScannedCaptionTwentyThree.Dock = DockStyle.Left
+        Me.ScannedCaptionTwentyThree.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.ScannedCaptionTwentyThree.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.ScannedCaptionTwentyThree.Location = New Point(0, 0)
+        Me.ScannedCaptionTwentyThree.Margin = New Padding(0)
+        Me.ScannedCaptionTwentyThree.Name = ResourceStrings.DecodeString(-1519595024)
+        Me.ScannedCaptionTwentyThree.Size = New Size(86, 30)
+        Me.ScannedCaptionTwentyThree.TabIndex = 0
+        Me.ScannedCaptionTwentyThree.Text = ResourceStrings.DecodeString(-1519594741)
+        Me.ScannedCaptionTwentyThree.TextAlign = ContentAlignment.MiddleLeft
         '
         'SelectedSizeLabel
         '
@@ -2278,33 +2278,33 @@ Partial Class Frm_DupFinder
         Me.ScannedFilesResultLabel.Text = ResourceStrings.DecodeString(-1519602965)
         Me.ScannedFilesResultLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'PathLabel
+        'SelectedSizeCaption
         '
-        Me.PathLabel.AutoSize = True
-        Me.PathLabel.Dock = DockStyle.Right
-        Me.PathLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.PathLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.PathLabel.Location = New Point(351, 0)
-        Me.PathLabel.Margin = New Padding(0)
-        Me.PathLabel.Name = ResourceStrings.DecodeString(-1519595470)
-        Me.PathLabel.Size = New Size(81, 30)
-        Me.PathLabel.TabIndex = 6
-        Me.PathLabel.Text = ResourceStrings.DecodeString(-1519595488)
-        Me.PathLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.SelectedSizeCaption.AutoSize = True
+        Me.SelectedSizeCaption.Dock = DockStyle.Right
+        Me.SelectedSizeCaption.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.SelectedSizeCaption.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.SelectedSizeCaption.Location = New Point(351, 0)
+        Me.SelectedSizeCaption.Margin = New Padding(0)
+        Me.SelectedSizeCaption.Name = ResourceStrings.DecodeString(-1519595470)
+        Me.SelectedSizeCaption.Size = New Size(81, 30)
+        Me.SelectedSizeCaption.TabIndex = 6
+        Me.SelectedSizeCaption.Text = ResourceStrings.DecodeString(-1519595488)
+        Me.SelectedSizeCaption.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridHashLabel
+        'ResultCaptionFifteen
         '
-        Me.GridHashLabel.AutoSize = True
-        Me.GridHashLabel.Dock = DockStyle.Right
-        Me.GridHashLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridHashLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.GridHashLabel.Location = New Point(106, 0)
-        Me.GridHashLabel.Margin = New Padding(0)
-        Me.GridHashLabel.Name = ResourceStrings.DecodeString(-1519595428)
-        Me.GridHashLabel.Size = New Size(118, 30)
-        Me.GridHashLabel.TabIndex = 2
-        Me.GridHashLabel.Text = ResourceStrings.DecodeString(-1519595454)
-        Me.GridHashLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.ResultCaptionFifteen.AutoSize = True
+        Me.ResultCaptionFifteen.Dock = DockStyle.Right
+        Me.ResultCaptionFifteen.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.ResultCaptionFifteen.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.ResultCaptionFifteen.Location = New Point(106, 0)
+        Me.ResultCaptionFifteen.Margin = New Padding(0)
+        Me.ResultCaptionFifteen.Name = ResourceStrings.DecodeString(-1519595428)
+        Me.ResultCaptionFifteen.Size = New Size(118, 30)
+        Me.ResultCaptionFifteen.TabIndex = 2
+        Me.ResultCaptionFifteen.Text = ResourceStrings.DecodeString(-1519595454)
+        Me.ResultCaptionFifteen.TextAlign = ContentAlignment.MiddleLeft
         '
         'SelectedCountsLabel
         '
@@ -2334,25 +2334,25 @@ Partial Class Frm_DupFinder
         Me.OrgDuplicateCountsLabel.Text = ResourceStrings.DecodeString(-1519602965)
         Me.OrgDuplicateCountsLabel.TextAlign = ContentAlignment.MiddleLeft
         '
-        'GridNameLabel
+        'ResultCaptionEighteen
         '
-        Me.GridNameLabel.AutoSize = True
-        Me.GridNameLabel.Dock = DockStyle.Right
-        Me.GridNameLabel.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
-        Me.GridNameLabel.ForeColor = Color.FromArgb(64, 64, 64)
-        Me.GridNameLabel.Location = New Point(243, 0)
-        Me.GridNameLabel.Margin = New Padding(0)
-        Me.GridNameLabel.Name = ResourceStrings.DecodeString(-1519595344)
-        Me.GridNameLabel.Size = New Size(85, 30)
-        Me.GridNameLabel.TabIndex = 4
-        Me.GridNameLabel.Text = ResourceStrings.DecodeString(-1519595354)
-        Me.GridNameLabel.TextAlign = ContentAlignment.MiddleLeft
+        Me.ResultCaptionEighteen.AutoSize = True
+        Me.ResultCaptionEighteen.Dock = DockStyle.Right
+        Me.ResultCaptionEighteen.Font = New Font(ResourceStrings.DecodeString(-1519608572), 8.5!)
+        Me.ResultCaptionEighteen.ForeColor = Color.FromArgb(64, 64, 64)
+        Me.ResultCaptionEighteen.Location = New Point(243, 0)
+        Me.ResultCaptionEighteen.Margin = New Padding(0)
+        Me.ResultCaptionEighteen.Name = ResourceStrings.DecodeString(-1519595344)
+        Me.ResultCaptionEighteen.Size = New Size(85, 30)
+        Me.ResultCaptionEighteen.TabIndex = 4
+        Me.ResultCaptionEighteen.Text = ResourceStrings.DecodeString(-1519595354)
+        Me.ResultCaptionEighteen.TextAlign = ContentAlignment.MiddleLeft
         '
         'StatusPanel
         '
         Me.StatusPanel.Controls.Add(Me.PreviewTextBox)
         Me.StatusPanel.Controls.Add(Me.PreviewHostPanel)
-        Me.StatusPanel.Controls.Add(Me.Thumbnail)
+        Me.StatusPanel.Controls.Add(Me.PreviewPicture)
         Me.StatusPanel.Dock = DockStyle.Fill
         Me.StatusPanel.Location = New Point(0, 0)
         Me.StatusPanel.Name = ResourceStrings.DecodeString(-1519609515)
@@ -2377,27 +2377,27 @@ Partial Class Frm_DupFinder
         Me.PreviewHostPanel.Size = New Size(91, 42)
         Me.PreviewHostPanel.TabIndex = 1
         '
-        'Thumbnail
+        'PreviewPicture
         '
-        Me.Thumbnail.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
-        Me.Thumbnail.ImeMode = ImeMode.NoControl
-        Me.Thumbnail.Location = New Point(116, 63)
-        Me.Thumbnail.Name = ResourceStrings.DecodeString(-1519595266)
-        Me.Thumbnail.Size = New Size(3, 0)
-        Me.Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
-        Me.Thumbnail.TabIndex = 1
-        Me.Thumbnail.TabStop = False
-        Me.Thumbnail.Visible = False
+        Me.PreviewPicture.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
+        Me.PreviewPicture.ImeMode = ImeMode.NoControl
+        Me.PreviewPicture.Location = New Point(116, 63)
+        Me.PreviewPicture.Name = ResourceStrings.DecodeString(-1519595266)
+        Me.PreviewPicture.Size = New Size(3, 0)
+        Me.PreviewPicture.SizeMode = PictureBoxSizeMode.Zoom
+        Me.PreviewPicture.TabIndex = 1
+        Me.PreviewPicture.TabStop = False
+        Me.PreviewPicture.Visible = False
         '
-        'InfoPanel
+        'PreviewPanel2
         '
-        Me.InfoPanel.BackColor = Color.Transparent
-        Me.InfoPanel.Controls.Add(Me.PreviewFileNameLabel)
-        Me.InfoPanel.Dock = DockStyle.Bottom
-        Me.InfoPanel.Location = New Point(0, -29)
-        Me.InfoPanel.Name = ResourceStrings.DecodeString(-1519595288)
-        Me.InfoPanel.Size = New Size(54, 37)
-        Me.InfoPanel.TabIndex = 1
+        Me.PreviewPanel2.BackColor = Color.Transparent
+        Me.PreviewPanel2.Controls.Add(Me.PreviewFileNameLabel)
+        Me.PreviewPanel2.Dock = DockStyle.Bottom
+        Me.PreviewPanel2.Location = New Point(0, -29)
+        Me.PreviewPanel2.Name = ResourceStrings.DecodeString(-1519595288)
+        Me.PreviewPanel2.Size = New Size(54, 37)
+        Me.PreviewPanel2.TabIndex = 1
         '
         'PreviewFileNameLabel
         '
@@ -2414,7 +2414,7 @@ Partial Class Frm_DupFinder
         '
         Me.ResultActionPanel.AutoSizeMode = AutoSizeMode.GrowAndShrink
         Me.ResultActionPanel.BackColor = Color.White
-        Me.ResultActionPanel.Controls.Add(Me.Scanner)
+        Me.ResultActionPanel.Controls.Add(Me.PreviewCustomPanel)
         Me.ResultActionPanel.Dock = DockStyle.Top
         Me.ResultActionPanel.ForeColor = Color.Black
         Me.ResultActionPanel.Location = New Point(5, 10)
@@ -2423,26 +2423,26 @@ Partial Class Frm_DupFinder
         Me.ResultActionPanel.Size = New Size(184, 66)
         Me.ResultActionPanel.TabIndex = 0
         '
-        'Scanner
+        'PreviewCustomPanel
         '
-        Me.Scanner.SetBorderColor(Color.Gray)
-        Me.Scanner.Controls.Add(Me.ResolveDuplicatesButton)
-        Me.Scanner.Controls.Add(Me.PreviewFilesButton)
-        Me.Scanner.Controls.Add(Me.FiltersComboBox)
-        Me.Scanner.Controls.Add(Me.ResultFilterLabel)
-        Me.Scanner.Controls.Add(Me.ManageScanResultButton)
-        Me.Scanner.Controls.Add(Me.DuplicateSelectionButton)
-        Me.Scanner.Dock = DockStyle.Fill
-        Me.Scanner.SetGradientEndColor(Color.LightSteelBlue)
-        Me.Scanner.SetGradientStartColor(Color.Snow)
-        Me.Scanner.SetImage(Nothing)
-        Me.Scanner.SetImageLocation(New Point(4, 4))
-        Me.Scanner.Location = New Point(0, 10)
-        Me.Scanner.Name = ResourceStrings.DecodeString(-1519593689)
-        Me.Scanner.SetShadowOffset(6)
-        Me.Scanner.SetCornerRadius(4)
-        Me.Scanner.Size = New Size(184, 46)
-        Me.Scanner.TabIndex = 0
+        Me.PreviewCustomPanel.SetBorderColor(Color.Gray)
+        Me.PreviewCustomPanel.Controls.Add(Me.ResolveDuplicatesButton)
+        Me.PreviewCustomPanel.Controls.Add(Me.PreviewFilesButton)
+        Me.PreviewCustomPanel.Controls.Add(Me.FiltersComboBox)
+        Me.PreviewCustomPanel.Controls.Add(Me.ResultFilterLabel)
+        Me.PreviewCustomPanel.Controls.Add(Me.ManageScanResultButton)
+        Me.PreviewCustomPanel.Controls.Add(Me.DuplicateSelectionButton)
+        Me.PreviewCustomPanel.Dock = DockStyle.Fill
+        Me.PreviewCustomPanel.SetGradientEndColor(Color.LightSteelBlue)
+        Me.PreviewCustomPanel.SetGradientStartColor(Color.Snow)
+        Me.PreviewCustomPanel.SetImage(Nothing)
+        Me.PreviewCustomPanel.SetImageLocation(New Point(4, 4))
+        Me.PreviewCustomPanel.Location = New Point(0, 10)
+        Me.PreviewCustomPanel.Name = ResourceStrings.DecodeString(-1519593689)
+        Me.PreviewCustomPanel.SetShadowOffset(6)
+        Me.PreviewCustomPanel.SetCornerRadius(4)
+        Me.PreviewCustomPanel.Size = New Size(184, 46)
+        Me.PreviewCustomPanel.TabIndex = 0
         '
         'ResolveDuplicatesButton
         '
@@ -2835,11 +2835,11 @@ Partial Class Frm_DupFinder
         Me.ResultLayoutPanel.ResumeLayout(False)
         Me.ResultLayoutPanel.PerformLayout()
         Me.StatusPanel.ResumeLayout(False)
-        CType(Me.Thumbnail, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.InfoPanel.ResumeLayout(False)
+        CType(Me.PreviewPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PreviewPanel2.ResumeLayout(False)
         Me.ResultActionPanel.ResumeLayout(False)
-        Me.Scanner.ResumeLayout(False)
-        Me.Scanner.PerformLayout()
+        Me.PreviewCustomPanel.ResumeLayout(False)
+        Me.PreviewCustomPanel.PerformLayout()
         Me.MouseCanvas.ResumeLayout(False)
         Me.MouseCanvas.PerformLayout()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2886,13 +2886,6 @@ Partial Class Frm_DupFinder
     Friend WithEvents DetailPanel As Panel
     Friend WithEvents HeaderPanel As Panel
     Friend WithEvents FileList As DoubleBufferedTablePanel
-    Friend WithEvents TitleLabel As Label
-    Friend WithEvents PathLabel As Label
-    Friend WithEvents GridHashLabel As Label
-    Friend WithEvents GridNameLabel As Label
-    Friend WithEvents Thumbnail As PictureBox
-    Friend WithEvents InfoPanel As Panel
-    Friend WithEvents Scanner As GradientBorderPanel
     Friend WithEvents MouseCanvas As ContainerPanel
 
 End Class

@@ -395,7 +395,7 @@ Partial Public Class Frm_DupFinder
         End Try
     End Sub
 
-    Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs) Handles Thumbnail.DoubleClick
+    Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs) Handles PreviewPicture.DoubleClick
         Try
             Dim StartInfo As New ProcessStartInfo()
             With StartInfo

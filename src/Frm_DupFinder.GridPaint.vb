@@ -149,7 +149,7 @@ Partial Public Class Frm_DupFinder
         ' preview are cleared first.
         FileToOpen = String.Empty
         PreviewFileNameLabel.Text = String.Empty
-        Thumbnail.Visible = False
+        PreviewPicture.Visible = False
         PreviewHostPanel.Visible = False
         PreviewTextBox.Visible = False
         Try

@@ -36,22 +36,22 @@ Partial Public Class Frm_DupFinder
         Try
             ' The first attempt asks for a 256x256 shell thumbnail. The icon fallback below is
             ' used only when that entry point does not exist on this system.
-            Me.Thumbnail.Image = ShellIcons.GetThumbnail(FileToOpen, 256, 256)
-            Me.Thumbnail.Visible = True
-            Me.Thumbnail.Dock = DockStyle.Fill
-            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
+            Me.PreviewPicture.Image = ShellIcons.GetThumbnail(FileToOpen, 256, 256)
+            Me.PreviewPicture.Visible = True
+            Me.PreviewPicture.Dock = DockStyle.Fill
+            Me.PreviewPicture.SizeMode = PictureBoxSizeMode.CenterImage
         Catch ex As System.EntryPointNotFoundException
             ' Not supported - use the associated icon
-            Me.Thumbnail.Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
-            Me.Thumbnail.Visible = True
-            Me.Thumbnail.Dock = DockStyle.Fill
-            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
+            Me.PreviewPicture.Image = AppHelpers.ResizeImage(Drawing.Icon.ExtractAssociatedIcon(FileToOpen).ToBitmap, 128, 128)
+            Me.PreviewPicture.Visible = True
+            Me.PreviewPicture.Dock = DockStyle.Fill
+            Me.PreviewPicture.SizeMode = PictureBoxSizeMode.CenterImage
         Catch ex As Exception
             'show an error image here.
-            Me.Thumbnail.Image = MessageText.GetErrorImage()
-            Me.Thumbnail.Visible = True
-            Me.Thumbnail.Dock = DockStyle.Fill
-            Me.Thumbnail.SizeMode = PictureBoxSizeMode.CenterImage
+            Me.PreviewPicture.Image = MessageText.GetErrorImage()
+            Me.PreviewPicture.Visible = True
+            Me.PreviewPicture.Dock = DockStyle.Fill
+            Me.PreviewPicture.SizeMode = PictureBoxSizeMode.CenterImage
         End Try
 
     End Sub
@@ -100,7 +100,7 @@ Partial Public Class Frm_DupFinder
 
             ' All three preview surfaces are hidden before one of them is shown, so only the
             ' current file's preview stays visible.
-            Thumbnail.Visible = False
+            PreviewPicture.Visible = False
             Me.PreviewTextBox.Visible = False
             Me.PreviewHostPanel.Visible = False
 
@@ -121,20 +121,20 @@ Partial Public Class Frm_DupFinder
 
                             Dim icn As Icon = New Icon(fs)
                             Dim bmp As Image = icn.ToBitmap()
-                            Thumbnail.Image = bmp
+                            PreviewPicture.Image = bmp
 
                         Else
                             ' A copy, as the decoded image reads from its stream until it is
                             ' released, and the stream closes below.
                             Using img As Image = Bitmap.FromStream(fs)
-                                Thumbnail.Image = New Bitmap(img)
+                                PreviewPicture.Image = New Bitmap(img)
                             End Using
 
                         End If
                         fs.Close()
-                        Thumbnail.Visible = True
-                        Thumbnail.Dock = DockStyle.Fill
-                        Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
+                        PreviewPicture.Visible = True
+                        PreviewPicture.Dock = DockStyle.Fill
+                        PreviewPicture.SizeMode = PictureBoxSizeMode.Zoom
 
                         fs.Dispose()
 
@@ -159,10 +159,10 @@ Partial Public Class Frm_DupFinder
                             ' associated icon is shown.
                             If TaskbarManager.IsPlatformSupported Then
                                 Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
-                                    Thumbnail.Image = sFileVid.Thumbnail.ExtraLargeBitmap
-                                    Thumbnail.Visible = True
-                                    Thumbnail.Dock = DockStyle.Fill
-                                    Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
+                                    PreviewPicture.Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    PreviewPicture.Visible = True
+                                    PreviewPicture.Dock = DockStyle.Fill
+                                    PreviewPicture.SizeMode = PictureBoxSizeMode.Zoom
                                 End Using
                             Else
                                 ShowIconFallbackPreview()
@@ -183,10 +183,10 @@ Partial Public Class Frm_DupFinder
 
                             If TaskbarManager.IsPlatformSupported Then
                                 Using sFileVid As ShellFile = ShellFile.FromFilePath(FileToOpen)
-                                    Thumbnail.Image = sFileVid.Thumbnail.ExtraLargeBitmap
-                                    Thumbnail.Visible = True
-                                    Thumbnail.Dock = DockStyle.Fill
-                                    Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
+                                    PreviewPicture.Image = sFileVid.Thumbnail.ExtraLargeBitmap
+                                    PreviewPicture.Visible = True
+                                    PreviewPicture.Dock = DockStyle.Fill
+                                    PreviewPicture.SizeMode = PictureBoxSizeMode.Zoom
                                 End Using
                             Else
                                 ShowIconFallbackPreview()
@@ -227,11 +227,11 @@ Partial Public Class Frm_DupFinder
             End Select
 
         Catch ex As Exception
-            Thumbnail.Image = MessageText.GetErrorImage()
-            Thumbnail.Visible = True
+            PreviewPicture.Image = MessageText.GetErrorImage()
+            PreviewPicture.Visible = True
             ' Unlike the other paths, the error image is not docked to fill the panel.
-            Thumbnail.Dock = DockStyle.None
-            Thumbnail.SizeMode = PictureBoxSizeMode.Zoom
+            PreviewPicture.Dock = DockStyle.None
+            PreviewPicture.SizeMode = PictureBoxSizeMode.Zoom
             MsgBox(Err.Description, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -481,7 +481,7 @@ Partial Public Class Frm_DupFinder
             vv_TotalSelectedSize = 0
             vv_TotalSelectedCount = 0
 
-            Me.Thumbnail.Visible = False
+            Me.PreviewPicture.Visible = False
             Me.PreviewFileNameLabel.Text = String.Empty
 
             Me.ScanTimeLabel().Text = ResourceStrings.DecodeString(-1519594988)
