@@ -63,7 +63,7 @@ Partial Class Frm_DupFinder
         Me.MenuItem24 = New ToolStripMenuItem()
         Me.MenuItem25 = New ToolStripMenuItem()
         Me.EscCancelMessageLabel = New ToolStripStatusLabel()
-        Me.StatusLabel3 = New ToolStripStatusLabel()
+        Me.StatusLabelOne = New ToolStripStatusLabel()
         Me.HelpMenu = New ContextMenuStrip(Me.ComponentContainer)
         Me.HelpMenuItem = New ToolStripMenuItem()
         Me.ToolbarSeparator17 = New ToolStripSeparator()
@@ -88,7 +88,7 @@ Partial Class Frm_DupFinder
         Me.ExportMenuItem = New ToolStripMenuItem()
         Me.OptionsHostPanel = New Panel()
         Me.CheckNewVersionWorker = New System.ComponentModel.BackgroundWorker()
-        Me.StatusDetailLabel = New ToolStripStatusLabel()
+        Me.VersionLabel = New ToolStripStatusLabel()
         Me.VersionStatusLabel = New ToolStripStatusLabel()
         Me.ScanSwitchTabs = New SilentTabControl()
         Me.ScanSettingsPage = New TabPage()
@@ -216,7 +216,7 @@ Partial Class Frm_DupFinder
         Me.ResultFilterLabel = New Label()
         Me.ManageScanResultButton = New Button()
         Me.DuplicateSelectionButton = New Button()
-        Me.MouseCanvas = New ContainerPanel(Me.ComponentContainer)
+        Me.UpperHeaderPanel = New ContainerPanel(Me.ComponentContainer)
         Me.SettingsRadio = New RadioButton()
         Me.ProgressRadio = New RadioButton()
         Me.ResolveRadio = New RadioButton()
@@ -286,7 +286,7 @@ Partial Class Frm_DupFinder
         Me.PreviewPanel2.SuspendLayout()
         Me.ResultActionPanel.SuspendLayout()
         Me.PreviewCustomPanel.SuspendLayout()
-        Me.MouseCanvas.SuspendLayout()
+        Me.UpperHeaderPanel.SuspendLayout()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -592,7 +592,7 @@ Partial Class Frm_DupFinder
         '
         Me.StatusStripBar.AutoSize = False
         Me.StatusStripBar.BackColor = Color.Transparent
-        Me.StatusStripBar.Items.AddRange(New ToolStripItem() {Me.StatusLabel, Me.OptionsDropDown, Me.EscCancelMessageLabel, Me.StatusLabel3, Me.StatusDetailLabel, Me.VersionStatusLabel})
+        Me.StatusStripBar.Items.AddRange(New ToolStripItem() {Me.StatusLabel, Me.OptionsDropDown, Me.EscCancelMessageLabel, Me.StatusLabelOne, Me.VersionLabel, Me.VersionStatusLabel})
         Me.StatusStripBar.Location = New Point(0, 0)
         Me.StatusStripBar.Name = ResourceStrings.DecodeString(-1519600131)
         Me.StatusStripBar.Size = New Size(896, 23)
@@ -641,12 +641,12 @@ Partial Class Frm_DupFinder
         Me.EscCancelMessageLabel.Spring = True
         Me.EscCancelMessageLabel.Text = ResourceStrings.DecodeString(-1519600426)
         '
-        'StatusLabel3
+        'StatusLabelOne
         '
-        Me.StatusLabel3.Font = New Font(ResourceStrings.DecodeString(-1519600424), 8.0!, FontStyle.Italic)
-        Me.StatusLabel3.ForeColor = Color.WhiteSmoke
-        Me.StatusLabel3.Name = ResourceStrings.DecodeString(-1519600439)
-        Me.StatusLabel3.Size = New Size(0, 18)
+        Me.StatusLabelOne.Font = New Font(ResourceStrings.DecodeString(-1519600424), 8.0!, FontStyle.Italic)
+        Me.StatusLabelOne.ForeColor = Color.WhiteSmoke
+        Me.StatusLabelOne.Name = ResourceStrings.DecodeString(-1519600439)
+        Me.StatusLabelOne.Size = New Size(0, 18)
         '
         'HelpMenu
         '
@@ -798,12 +798,12 @@ Partial Class Frm_DupFinder
         Me.OptionsHostPanel.Size = New Size(896, 539)
         Me.OptionsHostPanel.TabIndex = 0
         '
-        'StatusDetailLabel
+        'VersionLabel
         '
-        Me.StatusDetailLabel.ForeColor = Color.White
-        Me.StatusDetailLabel.Name = ResourceStrings.DecodeString(-1519606200)
-        Me.StatusDetailLabel.Size = New Size(58, 18)
-        Me.StatusDetailLabel.Text = ResourceStrings.DecodeString(-1519606164)
+        Me.VersionLabel.ForeColor = Color.White
+        Me.VersionLabel.Name = ResourceStrings.DecodeString(-1519606200)
+        Me.VersionLabel.Size = New Size(58, 18)
+        Me.VersionLabel.Text = ResourceStrings.DecodeString(-1519606164)
         '
         'VersionStatusLabel
         '
@@ -2542,27 +2542,27 @@ Partial Class Frm_DupFinder
         Me.DuplicateSelectionButton.TextAlign = ContentAlignment.MiddleRight
         Me.DuplicateSelectionButton.UseVisualStyleBackColor = False
         '
-        'MouseCanvas
+        'UpperHeaderPanel
         '
-        Me.MouseCanvas.BackColor = Color.LightSteelBlue
-        Me.MouseCanvas.BackgroundImage = ImageResources.GetHeaderBackground()
-        Me.MouseCanvas.BackgroundImageLayout = ImageLayout.Stretch
-        Me.MouseCanvas.Controls.Add(Me.SettingsRadio)
-        Me.MouseCanvas.Controls.Add(Me.ProgressRadio)
-        Me.MouseCanvas.Controls.Add(Me.ResolveRadio)
-        Me.MouseCanvas.Controls.Add(Me.HeaderCaptionEight)
-        Me.MouseCanvas.Controls.Add(Me.LogoPicture)
-        Me.MouseCanvas.Controls.Add(Me.MinimizeButton)
-        Me.MouseCanvas.Controls.Add(Me.RestoreButton)
-        Me.MouseCanvas.Controls.Add(Me.CloseButton)
-        Me.MouseCanvas.Controls.Add(Me.HelpButton2)
-        Me.MouseCanvas.Controls.Add(Me.SettingsButton)
-        Me.MouseCanvas.Controls.Add(Me.HeaderCaptionTen)
-        Me.MouseCanvas.Dock = DockStyle.Top
-        Me.MouseCanvas.Location = New Point(2, 2)
-        Me.MouseCanvas.Name = ResourceStrings.DecodeString(-1519593776)
-        Me.MouseCanvas.Size = New Size(896, 84)
-        Me.MouseCanvas.TabIndex = 0
+        Me.UpperHeaderPanel.BackColor = Color.LightSteelBlue
+        Me.UpperHeaderPanel.BackgroundImage = ImageResources.GetHeaderBackground()
+        Me.UpperHeaderPanel.BackgroundImageLayout = ImageLayout.Stretch
+        Me.UpperHeaderPanel.Controls.Add(Me.SettingsRadio)
+        Me.UpperHeaderPanel.Controls.Add(Me.ProgressRadio)
+        Me.UpperHeaderPanel.Controls.Add(Me.ResolveRadio)
+        Me.UpperHeaderPanel.Controls.Add(Me.HeaderCaptionEight)
+        Me.UpperHeaderPanel.Controls.Add(Me.LogoPicture)
+        Me.UpperHeaderPanel.Controls.Add(Me.MinimizeButton)
+        Me.UpperHeaderPanel.Controls.Add(Me.RestoreButton)
+        Me.UpperHeaderPanel.Controls.Add(Me.CloseButton)
+        Me.UpperHeaderPanel.Controls.Add(Me.HelpButton2)
+        Me.UpperHeaderPanel.Controls.Add(Me.SettingsButton)
+        Me.UpperHeaderPanel.Controls.Add(Me.HeaderCaptionTen)
+        Me.UpperHeaderPanel.Dock = DockStyle.Top
+        Me.UpperHeaderPanel.Location = New Point(2, 2)
+        Me.UpperHeaderPanel.Name = ResourceStrings.DecodeString(-1519593776)
+        Me.UpperHeaderPanel.Size = New Size(896, 84)
+        Me.UpperHeaderPanel.TabIndex = 0
         '
         'SettingsRadio
         '
@@ -2758,7 +2758,7 @@ Partial Class Frm_DupFinder
         Me.ClientSize = New Size(900, 650)
         Me.Controls.Add(Me.OptionsHostPanel)
         Me.Controls.Add(Me.ContentPanel2)
-        Me.Controls.Add(Me.MouseCanvas)
+        Me.Controls.Add(Me.UpperHeaderPanel)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = FormBorderStyle.None
         Me.Icon = CType(resources.GetObject(ResourceStrings.DecodeString(-1519594316)), Icon)
@@ -2840,8 +2840,8 @@ Partial Class Frm_DupFinder
         Me.ResultActionPanel.ResumeLayout(False)
         Me.PreviewCustomPanel.ResumeLayout(False)
         Me.PreviewCustomPanel.PerformLayout()
-        Me.MouseCanvas.ResumeLayout(False)
-        Me.MouseCanvas.PerformLayout()
+        Me.UpperHeaderPanel.ResumeLayout(False)
+        Me.UpperHeaderPanel.PerformLayout()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
@@ -2874,7 +2874,6 @@ Partial Class Frm_DupFinder
     Friend WithEvents OptionsDropDown As ToolStripDropDownButton
     Friend WithEvents MenuItem24 As ToolStripMenuItem
     Friend WithEvents MenuItem25 As ToolStripMenuItem
-    Friend WithEvents StatusLabel3 As ToolStripStatusLabel
     Friend WithEvents ToolbarSeparator17 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator18 As ToolStripSeparator
     Friend WithEvents MenuItem28 As ToolStripMenuItem
@@ -2882,10 +2881,8 @@ Partial Class Frm_DupFinder
     Friend WithEvents ToolbarSeparator19 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator20 As ToolStripSeparator
     Friend WithEvents OptionsHostPanel As Panel
-    Friend WithEvents StatusDetailLabel As ToolStripStatusLabel
     Friend WithEvents DetailPanel As Panel
     Friend WithEvents HeaderPanel As Panel
     Friend WithEvents FileList As DoubleBufferedTablePanel
-    Friend WithEvents MouseCanvas As ContainerPanel
 
 End Class

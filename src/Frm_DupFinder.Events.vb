@@ -284,7 +284,7 @@ Partial Public Class Frm_DupFinder
         Try
             ' Drawing of the four panels stays suspended until the settings are loaded, so
             ' intermediate layouts are not painted.
-            DrawingSuspender.SuspendDrawing(MouseCanvas)
+            DrawingSuspender.SuspendDrawing(UpperHeaderPanel)
             DrawingSuspender.SuspendDrawing(FoldersPanel())
             DrawingSuspender.SuspendDrawing(FileTypesPanel())
             DrawingSuspender.SuspendDrawing(ScanTypePanel())
@@ -327,7 +327,7 @@ Partial Public Class Frm_DupFinder
             RefreshOptionControls()
             UpdateStatusText()
             LoadSettingsIntoControls()
-            DrawingSuspender.ResumeDrawing(MouseCanvas)
+            DrawingSuspender.ResumeDrawing(UpperHeaderPanel)
             DrawingSuspender.ResumeDrawing(FoldersPanel())
             DrawingSuspender.ResumeDrawing(FileTypesPanel())
             DrawingSuspender.ResumeDrawing(ScanTypePanel())

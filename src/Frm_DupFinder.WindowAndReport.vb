@@ -84,7 +84,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MouseCanvas.MouseDown, LogoPicture.MouseDown, HeaderCaptionEight.MouseDown, HeaderCaptionTen.MouseDown
+    Private Sub DragWindowOnMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UpperHeaderPanel.MouseDown, LogoPicture.MouseDown, HeaderCaptionEight.MouseDown, HeaderCaptionTen.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             ' The control that got the mouse-down holds the capture. Releasing it first lets the
             ' system take over the drag.
@@ -103,11 +103,11 @@ Partial Public Class Frm_DupFinder
 
     Private _dragOffset As Size? = Nothing
 
-    Private Sub FollowMouseOnDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseMove, LogoPicture.MouseMove, HeaderCaptionEight.MouseMove, HeaderCaptionTen.MouseMove
+    Private Sub FollowMouseOnDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles UpperHeaderPanel.MouseMove, LogoPicture.MouseMove, HeaderCaptionEight.MouseMove, HeaderCaptionTen.MouseMove
         If _dragOffset.HasValue AndAlso e.Button = MouseButtons.Left Then Location = MousePosition - _dragOffset.Value
     End Sub
 
-    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MouseCanvas.MouseUp, LogoPicture.MouseUp, HeaderCaptionEight.MouseUp, HeaderCaptionTen.MouseUp
+    Private Sub EndDrag(ByVal sender As Object, ByVal e As MouseEventArgs) Handles UpperHeaderPanel.MouseUp, LogoPicture.MouseUp, HeaderCaptionEight.MouseUp, HeaderCaptionTen.MouseUp
         _dragOffset = Nothing
     End Sub
 
