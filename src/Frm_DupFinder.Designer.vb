@@ -92,9 +92,9 @@ Partial Class Frm_DupFinder
         Me.VersionStatusLabel = New ToolStripStatusLabel()
         Me.ScanSwitchTabs = New SilentTabControl()
         Me.ScanSettingsPage = New TabPage()
-        Me.DetailPanel = New Panel()
+        Me.ScanFiltersPanel = New Panel()
         Me.FirstGroupBox = New GroupBox()
-        Me.HeaderPanel = New Panel()
+        Me.HeaderBarPanel = New Panel()
         Me.FilterStatusLabel = New Label()
         Me.StatusBubblePicture = New PictureBox()
         Me.StartScanButton = New Button()
@@ -237,9 +237,9 @@ Partial Class Frm_DupFinder
         Me.OptionsHostPanel.SuspendLayout()
         Me.ScanSwitchTabs.SuspendLayout()
         Me.ScanSettingsPage.SuspendLayout()
-        Me.DetailPanel.SuspendLayout()
+        Me.ScanFiltersPanel.SuspendLayout()
         Me.FirstGroupBox.SuspendLayout()
-        Me.HeaderPanel.SuspendLayout()
+        Me.HeaderBarPanel.SuspendLayout()
         CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FileTypesPanel.SuspendLayout()
         Me.SecondGroupBox.SuspendLayout()
@@ -831,7 +831,7 @@ Partial Class Frm_DupFinder
         '
         'ScanSettingsPage
         '
-        Me.ScanSettingsPage.Controls.Add(Me.DetailPanel)
+        Me.ScanSettingsPage.Controls.Add(Me.ScanFiltersPanel)
         Me.ScanSettingsPage.Controls.Add(Me.ScanTypePanel)
         Me.ScanSettingsPage.Controls.Add(Me.FoldersPanel)
         Me.ScanSettingsPage.Controls.Add(Me.ToolsPanel)
@@ -843,19 +843,19 @@ Partial Class Frm_DupFinder
         Me.ScanSettingsPage.Text = ResourceStrings.DecodeString(-1519615442)
         Me.ScanSettingsPage.UseVisualStyleBackColor = True
         '
-        'DetailPanel
+        'ScanFiltersPanel
         '
-        Me.DetailPanel.Controls.Add(Me.FirstGroupBox)
-        Me.DetailPanel.Dock = DockStyle.Fill
-        Me.DetailPanel.Location = New Point(5, 323)
-        Me.DetailPanel.Name = ResourceStrings.DecodeString(-1519606074)
-        Me.DetailPanel.Padding = New Padding(5, 5, 3, 5)
-        Me.DetailPanel.Size = New Size(878, 207)
-        Me.DetailPanel.TabIndex = 3
+        Me.ScanFiltersPanel.Controls.Add(Me.FirstGroupBox)
+        Me.ScanFiltersPanel.Dock = DockStyle.Fill
+        Me.ScanFiltersPanel.Location = New Point(5, 323)
+        Me.ScanFiltersPanel.Name = ResourceStrings.DecodeString(-1519606074)
+        Me.ScanFiltersPanel.Padding = New Padding(5, 5, 3, 5)
+        Me.ScanFiltersPanel.Size = New Size(878, 207)
+        Me.ScanFiltersPanel.TabIndex = 3
         '
         'FirstGroupBox
         '
-        Me.FirstGroupBox.Controls.Add(Me.HeaderPanel)
+        Me.FirstGroupBox.Controls.Add(Me.HeaderBarPanel)
         Me.FirstGroupBox.Controls.Add(Me.FileTypesPanel)
         Me.FirstGroupBox.Dock = DockStyle.Fill
         Me.FirstGroupBox.Location = New Point(5, 5)
@@ -865,16 +865,16 @@ Partial Class Frm_DupFinder
         Me.FirstGroupBox.TabIndex = 64
         Me.FirstGroupBox.TabStop = False
         '
-        'HeaderPanel
+        'HeaderBarPanel
         '
-        Me.HeaderPanel.Controls.Add(Me.FilterStatusLabel)
-        Me.HeaderPanel.Controls.Add(Me.StatusBubblePicture)
-        Me.HeaderPanel.Controls.Add(Me.StartScanButton)
-        Me.HeaderPanel.Dock = DockStyle.Fill
-        Me.HeaderPanel.Location = New Point(8, 16)
-        Me.HeaderPanel.Name = ResourceStrings.DecodeString(-1519606017)
-        Me.HeaderPanel.Size = New Size(854, 79)
-        Me.HeaderPanel.TabIndex = 0
+        Me.HeaderBarPanel.Controls.Add(Me.FilterStatusLabel)
+        Me.HeaderBarPanel.Controls.Add(Me.StatusBubblePicture)
+        Me.HeaderBarPanel.Controls.Add(Me.StartScanButton)
+        Me.HeaderBarPanel.Dock = DockStyle.Fill
+        Me.HeaderBarPanel.Location = New Point(8, 16)
+        Me.HeaderBarPanel.Name = ResourceStrings.DecodeString(-1519606017)
+        Me.HeaderBarPanel.Size = New Size(854, 79)
+        Me.HeaderBarPanel.TabIndex = 0
         '
         'FilterStatusLabel
         '
@@ -2777,10 +2777,10 @@ Partial Class Frm_DupFinder
         Me.OptionsHostPanel.ResumeLayout(False)
         Me.ScanSwitchTabs.ResumeLayout(False)
         Me.ScanSettingsPage.ResumeLayout(False)
-        Me.DetailPanel.ResumeLayout(False)
+        Me.ScanFiltersPanel.ResumeLayout(False)
         Me.FirstGroupBox.ResumeLayout(False)
-        Me.HeaderPanel.ResumeLayout(False)
-        Me.HeaderPanel.PerformLayout()
+        Me.HeaderBarPanel.ResumeLayout(False)
+        Me.HeaderBarPanel.PerformLayout()
         CType(Me.StatusBubblePicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FileTypesPanel.ResumeLayout(False)
         Me.SecondGroupBox.ResumeLayout(False)
@@ -2881,8 +2881,6 @@ Partial Class Frm_DupFinder
     Friend WithEvents ToolbarSeparator19 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator20 As ToolStripSeparator
     Friend WithEvents OptionsHostPanel As Panel
-    Friend WithEvents DetailPanel As Panel
-    Friend WithEvents HeaderPanel As Panel
     Friend WithEvents FileList As DoubleBufferedTablePanel
 
 End Class
