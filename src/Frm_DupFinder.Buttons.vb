@@ -4,7 +4,7 @@ Partial Public Class Frm_DupFinder
     ' The controls whose job an existing routine does, joined to it.
 
     ' One worker serves the three scans: only the chosen mode's body runs.
-    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ScanWorker.DoWork
+    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SingleScanWorker.DoWork
         Select Case AppHelpers.RunningScanMode
             Case 1
                 DoFileScanWork(sender, e)
@@ -24,7 +24,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     Private Sub OnStopScanClick(ByVal sender As Object, ByVal e As EventArgs) Handles StopScanButton.Click
-        ConfirmCancelWork(ScanWorker)
+        ConfirmCancelWork(SingleScanWorker)
     End Sub
 
     Private Sub OnPreviewClick(ByVal sender As Object, ByVal e As EventArgs) Handles PreviewFilesButton.Click

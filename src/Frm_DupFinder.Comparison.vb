@@ -81,7 +81,7 @@ Partial Public Class Frm_DupFinder
                         ' is used in every loop below.
                         _pauseGate.WaitOne() 'for pausing 
 
-                        If ScanWorker.CancellationPending = True Then
+                        If SingleScanWorker.CancellationPending = True Then
                             'First set the cancel property to true
                             IsCanceled = True
                             Exit Sub ' cancel the loop. 
@@ -259,7 +259,7 @@ Partial Public Class Frm_DupFinder
 
                     ' Reported once per pattern, after all its files. 999 is passed in place of a
                     ' percentage, and CurrentPath carries the path.
-                    ScanWorker.ReportProgress(999)
+                    SingleScanWorker.ReportProgress(999)
                 End If
             Next 'end of for each in pattern
         Catch ex As Exception
@@ -355,7 +355,7 @@ Partial Public Class Frm_DupFinder
             For i As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1
                 _pauseGate.WaitOne() 'for pausing 
                 'On cancel
-                If ScanWorker.CancellationPending = True Then
+                If SingleScanWorker.CancellationPending = True Then
                     ' Cancel returns True, and both normal completion and an error return False.
                     ' The table is left as it was at that point, with the temporary column still
                     ' present.
@@ -364,7 +364,7 @@ Partial Public Class Frm_DupFinder
 
                 ' Example: at i = 49 of 200 rows, CInt(50 / 200 * 100) = 25.
                 percent = CInt(((i + 1) / AppHelpers.FileTable.Rows.Count) * 100)
-                ScanWorker.ReportProgress(percent)
+                SingleScanWorker.ReportProgress(percent)
 
                 ' Rows are compared only within a contiguous run sharing the same key value in
                 ' this column, so the table must already be sorted by it. runStart marks where

@@ -17,8 +17,8 @@ Partial Class Frm_DupFinder
         Me.ToolbarSeparator3 = New ToolStripSeparator()
         Me.ToolbarSeparator4 = New ToolStripSeparator()
         Me.ToolbarSeparator5 = New ToolStripSeparator()
-        Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
-        Me.ProgressTimer = New System.Windows.Forms.Timer(Me.ComponentContainer)
+        Me.SingleScanWorker = New System.ComponentModel.BackgroundWorker()
+        Me.UpdateTimer = New System.Windows.Forms.Timer(Me.ComponentContainer)
         Me.FilesActionsMenu = New ContextMenuStrip(Me.ComponentContainer)
         Me.OpenMenuItem = New ToolStripMenuItem()
         Me.RenameThisFileMenuItem = New ToolStripMenuItem()
@@ -55,7 +55,7 @@ Partial Class Frm_DupFinder
         Me.RemoveAllFilesInFolderMenuItem = New ToolStripMenuItem()
         Me.RemoveAllFilesInFolderTreeMenuItem = New ToolStripMenuItem()
         Me.ListImages = New ImageList(Me.ComponentContainer)
-        Me.HelpTooltip = New ToolTip(Me.ComponentContainer)
+        Me.ToolTipHelper = New ToolTip(Me.ComponentContainer)
         Me.ContentPanel2 = New Panel()
         Me.StatusStripBar = New StatusStrip()
         Me.StatusLabel = New ToolStripStatusLabel()
@@ -328,10 +328,10 @@ Partial Class Frm_DupFinder
         Me.ToolbarSeparator5.Name = ResourceStrings.DecodeString(-1519603202)
         Me.ToolbarSeparator5.Size = New Size(6, 58)
         '
-        'ScanWorker
+        'SingleScanWorker
         '
-        Me.ScanWorker.WorkerReportsProgress = True
-        Me.ScanWorker.WorkerSupportsCancellation = True
+        Me.SingleScanWorker.WorkerReportsProgress = True
+        Me.SingleScanWorker.WorkerSupportsCancellation = True
         '
         'FilesActionsMenu
         '
@@ -569,13 +569,13 @@ Partial Class Frm_DupFinder
         Me.ListImages.Images.SetKeyName(0, ResourceStrings.DecodeString(-1519600194))
         Me.ListImages.Images.SetKeyName(1, ResourceStrings.DecodeString(-1519600169))
         '
-        'HelpTooltip
+        'ToolTipHelper
         '
-        Me.HelpTooltip.AutomaticDelay = 200
-        Me.HelpTooltip.AutoPopDelay = 4000
-        Me.HelpTooltip.BackColor = Color.Khaki
-        Me.HelpTooltip.InitialDelay = 200
-        Me.HelpTooltip.ReshowDelay = 40
+        Me.ToolTipHelper.AutomaticDelay = 200
+        Me.ToolTipHelper.AutoPopDelay = 4000
+        Me.ToolTipHelper.BackColor = Color.Khaki
+        Me.ToolTipHelper.InitialDelay = 200
+        Me.ToolTipHelper.ReshowDelay = 40
         '
         'ContentPanel2
         '
@@ -1212,7 +1212,7 @@ Partial Class Frm_DupFinder
         Me.AllFileTypesRadio.TabIndex = 1
         Me.AllFileTypesRadio.TabStop = True
         Me.AllFileTypesRadio.Text = ResourceStrings.DecodeString(-1519605232)
-        Me.HelpTooltip.SetToolTip(Me.AllFileTypesRadio, ResourceStrings.DecodeString(-1519605195))
+        Me.ToolTipHelper.SetToolTip(Me.AllFileTypesRadio, ResourceStrings.DecodeString(-1519605195))
         Me.AllFileTypesRadio.UseCompatibleTextRendering = True
         Me.AllFileTypesRadio.UseVisualStyleBackColor = True
         '
@@ -1232,7 +1232,7 @@ Partial Class Frm_DupFinder
         Me.ImageFilesRadio.Size = New Size(180, 34)
         Me.ImageFilesRadio.TabIndex = 2
         Me.ImageFilesRadio.Text = ResourceStrings.DecodeString(-1519605130)
-        Me.HelpTooltip.SetToolTip(Me.ImageFilesRadio, ResourceStrings.DecodeString(-1519605138))
+        Me.ToolTipHelper.SetToolTip(Me.ImageFilesRadio, ResourceStrings.DecodeString(-1519605138))
         Me.ImageFilesRadio.UseCompatibleTextRendering = True
         Me.ImageFilesRadio.UseVisualStyleBackColor = True
         '
@@ -1252,7 +1252,7 @@ Partial Class Frm_DupFinder
         Me.AudioFilesRadio.Size = New Size(180, 34)
         Me.AudioFilesRadio.TabIndex = 3
         Me.AudioFilesRadio.Text = ResourceStrings.DecodeString(-1519605060)
-        Me.HelpTooltip.SetToolTip(Me.AudioFilesRadio, ResourceStrings.DecodeString(-1519605036))
+        Me.ToolTipHelper.SetToolTip(Me.AudioFilesRadio, ResourceStrings.DecodeString(-1519605036))
         Me.AudioFilesRadio.UseCompatibleTextRendering = True
         Me.AudioFilesRadio.UseVisualStyleBackColor = True
         '
@@ -1334,7 +1334,7 @@ Partial Class Frm_DupFinder
         Me.RemoveSelectedButton.Size = New Size(16, 12)
         Me.RemoveSelectedButton.TabIndex = 1
         Me.RemoveSelectedButton.TextAlign = ContentAlignment.MiddleRight
-        Me.HelpTooltip.SetToolTip(Me.RemoveSelectedButton, ResourceStrings.DecodeString(-1519605286))
+        Me.ToolTipHelper.SetToolTip(Me.RemoveSelectedButton, ResourceStrings.DecodeString(-1519605286))
         Me.RemoveSelectedButton.UseCompatibleTextRendering = True
         Me.RemoveSelectedButton.UseVisualStyleBackColor = False
         '
@@ -1357,7 +1357,7 @@ Partial Class Frm_DupFinder
         Me.ClearAllButton.Name = ResourceStrings.DecodeString(-1519605753)
         Me.ClearAllButton.Size = New Size(22, 15)
         Me.ClearAllButton.TabIndex = 2
-        Me.HelpTooltip.SetToolTip(Me.ClearAllButton, ResourceStrings.DecodeString(-1519605712))
+        Me.ToolTipHelper.SetToolTip(Me.ClearAllButton, ResourceStrings.DecodeString(-1519605712))
         Me.ClearAllButton.UseVisualStyleBackColor = False
         '
         'AddFoldersButton
@@ -1381,7 +1381,7 @@ Partial Class Frm_DupFinder
         Me.AddFoldersButton.Text = ResourceStrings.DecodeString(-1519605645)
         Me.AddFoldersButton.TextAlign = ContentAlignment.MiddleRight
         Me.AddFoldersButton.TextImageRelation = TextImageRelation.ImageAboveText
-        Me.HelpTooltip.SetToolTip(Me.AddFoldersButton, ResourceStrings.DecodeString(-1519605645))
+        Me.ToolTipHelper.SetToolTip(Me.AddFoldersButton, ResourceStrings.DecodeString(-1519605645))
         Me.AddFoldersButton.UseVisualStyleBackColor = True
         '
         'FoldersTabControl
@@ -1495,7 +1495,7 @@ Partial Class Frm_DupFinder
         Me.LoadProjectButton.Name = ResourceStrings.DecodeString(-1519603901)
         Me.LoadProjectButton.Size = New Size(24, 28)
         Me.LoadProjectButton.TabIndex = 2
-        Me.HelpTooltip.SetToolTip(Me.LoadProjectButton, ResourceStrings.DecodeString(-1519603847))
+        Me.ToolTipHelper.SetToolTip(Me.LoadProjectButton, ResourceStrings.DecodeString(-1519603847))
         Me.LoadProjectButton.UseVisualStyleBackColor = True
         '
         'NewProjectButton
@@ -1510,7 +1510,7 @@ Partial Class Frm_DupFinder
         Me.NewProjectButton.Name = ResourceStrings.DecodeString(-1519603778)
         Me.NewProjectButton.Size = New Size(24, 23)
         Me.NewProjectButton.TabIndex = 0
-        Me.HelpTooltip.SetToolTip(Me.NewProjectButton, ResourceStrings.DecodeString(-1519603755))
+        Me.ToolTipHelper.SetToolTip(Me.NewProjectButton, ResourceStrings.DecodeString(-1519603755))
         Me.NewProjectButton.UseVisualStyleBackColor = True
         '
         'SaveProjectButton
@@ -1525,7 +1525,7 @@ Partial Class Frm_DupFinder
         Me.SaveProjectButton.Name = ResourceStrings.DecodeString(-1519603732)
         Me.SaveProjectButton.Size = New Size(24, 23)
         Me.SaveProjectButton.TabIndex = 1
-        Me.HelpTooltip.SetToolTip(Me.SaveProjectButton, ResourceStrings.DecodeString(-1519604198))
+        Me.ToolTipHelper.SetToolTip(Me.SaveProjectButton, ResourceStrings.DecodeString(-1519604198))
         Me.SaveProjectButton.UseVisualStyleBackColor = True
         '
         'ScanProgressPage
@@ -2854,8 +2854,6 @@ Partial Class Frm_DupFinder
     Friend WithEvents ToolbarSeparator3 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator4 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator5 As ToolStripSeparator
-    Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents ProgressTimer As System.Windows.Forms.Timer
     Friend WithEvents ToolbarSeparator12 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator11 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator13 As ToolStripSeparator
@@ -2868,7 +2866,6 @@ Partial Class Frm_DupFinder
     Friend WithEvents ToolbarSeparator9 As ToolStripSeparator
     Friend WithEvents ToolbarSeparator10 As ToolStripSeparator
     Friend WithEvents ListImages As ImageList
-    Friend WithEvents HelpTooltip As ToolTip
     Friend WithEvents ContentPanel2 As Panel
     Friend WithEvents StatusLabel As ToolStripStatusLabel
     Friend WithEvents OptionsDropDown As ToolStripDropDownButton

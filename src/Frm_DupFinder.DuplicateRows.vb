@@ -30,7 +30,7 @@ Partial Public Class Frm_DupFinder
                 Dim groupId As Integer = 0
                 For i As Integer = 0 To duplicateKeys.Count - 1
                     _pauseGate.WaitOne()
-                    If ScanWorker.CancellationPending Then
+                    If SingleScanWorker.CancellationPending Then
                         IsCanceled = True
                         AppHelpers.FileTable.Clear()
                         Return AppHelpers.FileTable
@@ -38,7 +38,7 @@ Partial Public Class Frm_DupFinder
 
                     ' Example: with 4 keys, i = 0 reports 25 and the last key reports 100.
                     Dim percentage As Integer = CInt((i + 1) / duplicateKeys.Count * 100)
-                    ScanWorker.ReportProgress(percentage)
+                    SingleScanWorker.ReportProgress(percentage)
 
                     ' In VB, comparing a String with Nothing also matches an empty string, so
                     ' blank key values never form a group.
@@ -65,7 +65,7 @@ Partial Public Class Frm_DupFinder
                                         nRow(ResourceStrings.DecodeString(-1519584808)) = groupRows.Length
                                     Next
                                     vv_DuplicateGroups = groupId
-                                    ScanWorker.ReportProgress(888)
+                                    SingleScanWorker.ReportProgress(888)
                                 End If
                             Catch ex1 As Exception
                             End Try
@@ -144,7 +144,7 @@ Partial Public Class Frm_DupFinder
 
                 While table.Rows.Count > 1
                     _pauseGate.WaitOne()
-                    If ScanWorker.CancellationPending Then
+                    If SingleScanWorker.CancellationPending Then
                         IsCanceled = True
                         ' Unlike the other scans, cancellation here returns Nothing, so callers
                         ' must test for it.
@@ -156,7 +156,7 @@ Partial Public Class Frm_DupFinder
                     ' from running on a table with fewer than two rows, so nbrOfRecords is never
                     ' zero here.
                     Dim percentage As Integer = CInt((nbrOfRecords - rowsLeft) / nbrOfRecords * 100)
-                    ScanWorker.ReportProgress(percentage)
+                    SingleScanWorker.ReportProgress(percentage)
 
                     Dim isduplicated As Boolean
 
@@ -168,7 +168,7 @@ Partial Public Class Frm_DupFinder
                     ' visited and never touches the pivot at index 0.
                     For i As Integer = table.Rows.Count - 1 To 1 Step -1
                         _pauseGate.WaitOne()
-                        If ScanWorker.CancellationPending Then
+                        If SingleScanWorker.CancellationPending Then
                             IsCanceled = True
                             Return Nothing
                         End If
@@ -198,7 +198,7 @@ Partial Public Class Frm_DupFinder
                                 vv_DuplicateFiles += 1
 
                             End If
-                            ScanWorker.ReportProgress(888)
+                            SingleScanWorker.ReportProgress(888)
                         End If
                     Next
                     table.AcceptChanges()
@@ -211,7 +211,7 @@ Partial Public Class Frm_DupFinder
                         ' The last group number assigned equals the number of groups found so far.
                         vv_DuplicateGroups = groupId
                         groupId += 1
-                        ScanWorker.ReportProgress(888)
+                        SingleScanWorker.ReportProgress(888)
                     Else
                         table.Rows.RemoveAt(0)
 
@@ -248,7 +248,7 @@ Partial Public Class Frm_DupFinder
                 Dim searchFilter As String = String.Empty
                 For i As Long = 0 To duplicateSizes.Count - 1
                     _pauseGate.WaitOne()
-                    If ScanWorker.CancellationPending Then
+                    If SingleScanWorker.CancellationPending Then
                         IsCanceled = True
                         AppHelpers.FileTable.Clear()
                         Return AppHelpers.FileTable
@@ -302,7 +302,7 @@ Partial Public Class Frm_DupFinder
         Try
             CurrentAction = "Calculating Crc_32"
 
-            ScanWorker.ReportProgress(666)
+            SingleScanWorker.ReportProgress(666)
             AppHelpers.FileTable = GetOnlyDuplicatRecords_BySize(AppHelpers.FileTable)
             If IsCanceled Then
                 Return True
@@ -311,20 +311,20 @@ Partial Public Class Frm_DupFinder
 
             For j As Integer = 0 To AppHelpers.FileTable.Rows.Count - 1 Step 1
                 _pauseGate.WaitOne()
-                If ScanWorker.CancellationPending Then
+                If SingleScanWorker.CancellationPending Then
                     Return True
                 End If
 
                 ' Example: with 10 rows, j = 4 reports 50.
                 percentage = CInt((j + 1) / AppHelpers.FileTable.Rows.Count * 100)
                 CurrentPath = AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677))
-                ScanWorker.ReportProgress(percentage)
+                SingleScanWorker.ReportProgress(percentage)
 
                 AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519607998)) = AppHelpers.ComputeFileMd5(AppHelpers.FileTable.Rows(j)(ResourceStrings.DecodeString(-1519609677)))
 
             Next
             percentage = 100
-            ScanWorker.ReportProgress(percentage)
+            SingleScanWorker.ReportProgress(percentage)
 
             Return False
         Catch ex As Exception

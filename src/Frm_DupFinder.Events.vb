@@ -6,7 +6,7 @@ Imports Microsoft.WindowsAPICodePack.Taskbar
 Partial Public Class Frm_DupFinder
     Inherits Form
 
-    Private Sub UpdateProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles ScanWorker.ProgressChanged
+    Private Sub UpdateProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles SingleScanWorker.ProgressChanged
         Try
             ' Values up to 100 are percentages. Larger values are codes that switch UI state
             ' instead of moving the bar.
@@ -50,7 +50,7 @@ Partial Public Class Frm_DupFinder
 
     End Sub
 
-    Private Sub OnWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ScanWorker.RunWorkerCompleted
+    Private Sub OnWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SingleScanWorker.RunWorkerCompleted
         Try
             ' The in-progress flag is cleared before anything else, so it is already false when
             ' the cancel and error branches exit early.
@@ -61,7 +61,7 @@ Partial Public Class Frm_DupFinder
             RemainingTimeCaptionLabel().Visible = False
 
             SetControlsEnabled(True)
-            ProgressTimer().Stop()
+            UpdateTimer().Stop()
             ScanStopwatch.Stop()
 
             ' Cancellation is checked before Error, so a cancelled run always takes this branch
@@ -459,7 +459,7 @@ Partial Public Class Frm_DupFinder
         DateFilterTo = FileDateToPicker().Value
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles ProgressTimer.Tick
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateTimer.Tick
         TickCount += 1
         Dim elapsedSeconds As Single = ScanStopwatch.ElapsedMilliseconds / 1000.0F
         Dim percentDone As Integer

@@ -105,11 +105,11 @@ Partial Public Class Frm_DupFinder
             ' CheckedChanged event.
             OnPageRadioChanged(ProgressRadio, 1)
 
-            ProgressTimer.Enabled = True
+            UpdateTimer.Enabled = True
             ' The stopwatch starts right before the worker so it times the scan itself and not the
             ' checks above.
             ScanStopwatch = Stopwatch.StartNew
-            StartWorker(ScanWorker, False)
+            StartWorker(SingleScanWorker, False)
         Catch ex As Exception
         End Try
 
@@ -225,14 +225,14 @@ Partial Public Class Frm_DupFinder
             End If
 
             ScanResultGrid.Visible = False
-            ProgressTimer.Enabled = True
+            UpdateTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew
             ' As in the other scans, the handler is called directly after Checked is set, since
             ' the event may not fire.
             ProgressRadio.Checked = True
             OnPageRadioChanged(ProgressRadio, 1)
-            StartWorker(ScanWorker, False)
+            StartWorker(SingleScanWorker, False)
 
         Catch ex As Exception
         End Try
@@ -312,10 +312,10 @@ Partial Public Class Frm_DupFinder
             ProgressRadio.Checked = True
 
             OnPageRadioChanged(ProgressRadio, 1)
-            ProgressTimer.Enabled = True
+            UpdateTimer.Enabled = True
 
             ScanStopwatch = Stopwatch.StartNew
-            StartWorker(ScanWorker, False)
+            StartWorker(SingleScanWorker, False)
         Catch ex As Exception
         End Try
     End Sub
@@ -326,15 +326,15 @@ Partial Public Class Frm_DupFinder
             ' IsBusy is False and the taskbar is reset.
             Dim worker As New BackgroundWorker
             If AppHelpers.SelectedScanMode = 1 Then
-                worker = ScanWorker
+                worker = SingleScanWorker
             End If
 
             If AppHelpers.SelectedScanMode = 3 Then
-                worker = ScanWorker
+                worker = SingleScanWorker
             End If
 
             If AppHelpers.SelectedScanMode = 2 Then
-                worker = ScanWorker
+                worker = SingleScanWorker
             End If
 
             ' The taskbar is cleared only when no scan is running, so a running scan keeps its

@@ -271,9 +271,9 @@ Partial Public Class Frm_DupFinder
         CurrentAction = ResourceStrings.DecodeString(-1519598469)
         ' CurrentAction is set before ReportProgress so the progress handler can show the new action
         ' text.
-        ScanWorker.ReportProgress(666)
+        SingleScanWorker.ReportProgress(666)
 
-        folderTable = Me.BuildScanFolderList(AppHelpers.IncludedScanFolders, AppHelpers.ExcludedScanFolders, ScanWorker)
+        folderTable = Me.BuildScanFolderList(AppHelpers.IncludedScanFolders, AppHelpers.ExcludedScanFolders, SingleScanWorker)
         ' Nothing from the folder list means a failure or a cancel while reading subfolders; both
         ' end the scan with e.Cancel.
         If folderTable Is Nothing Or IsCanceled Then
@@ -282,13 +282,13 @@ Partial Public Class Frm_DupFinder
         End If
 
         CurrentPath = String.Empty
-        ScanWorker.ReportProgress(999)
+        SingleScanWorker.ReportProgress(999)
         '-----------------loop on every unique folder -------------------
         AppHelpers.FileTable.Rows.Clear()
         ' FileTable has just been cleared, after the folder list was built, so rows from an
         ' earlier scan are gone before files are read.
         CurrentAction = ResourceStrings.DecodeString(-1519598435)
-        ScanWorker.ReportProgress(666)
+        SingleScanWorker.ReportProgress(666)
 
         Dim fileCount As Integer
         For i As Integer = 0 To folderTable.Rows.Count - 1
@@ -304,7 +304,7 @@ Partial Public Class Frm_DupFinder
 
             ' vv_TotalFiles is only added to here and is never reset in this method.
             vv_TotalFiles += fileCount
-            ScanWorker.ReportProgress(999)
+            SingleScanWorker.ReportProgress(999)
             ' In a single-line If, everything after Then belongs to it. So e.Cancel is set and the
             ' method returns only when IsCanceled is True; otherwise the loop moves on to the next
             ' folder.
@@ -319,7 +319,7 @@ Partial Public Class Frm_DupFinder
 
         CurrentPath = String.Empty
 
-        ScanWorker.ReportProgress(999)
+        SingleScanWorker.ReportProgress(999)
 
     End Sub
 
@@ -333,11 +333,11 @@ Partial Public Class Frm_DupFinder
 
         Dim Mask_Query As New List(Of String)
 
-        ScanWorker.ReportProgress(555)
+        SingleScanWorker.ReportProgress(555)
 
         PrepareFolderScan(e, AppHelpers.FileScanMasks)
 
-        ScanWorker.ReportProgress(444)
+        SingleScanWorker.ReportProgress(444)
 
         ' A FileScanType value that matches no Case runs no search, and FileTable keeps every
         ' collected row.
@@ -345,7 +345,7 @@ Partial Public Class Frm_DupFinder
 
             Case 1
                 CurrentAction = ResourceStrings.DecodeString(-1519598416)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 Mask_Query.Add(ResourceStrings.DecodeString(-1519607971))
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607971))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -353,28 +353,28 @@ Partial Public Class Frm_DupFinder
             ' Case 2 differs from case 3 only by passing False to FindDuplicateRows.
             Case 2
                 CurrentAction = ResourceStrings.DecodeString(-1519598376)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, False)
 
             Case 3
                 CurrentAction = ResourceStrings.DecodeString(-1519598366)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
                 CurrentAction = ResourceStrings.DecodeString(-1519596739)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607922))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 5
                 CurrentAction = ResourceStrings.DecodeString(-1519596731)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596694))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -382,7 +382,7 @@ Partial Public Class Frm_DupFinder
             Case 6
 
                 CurrentAction = ResourceStrings.DecodeString(-1519596624)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -390,7 +390,7 @@ Partial Public Class Frm_DupFinder
             ' Cases 6 and 7 run identical steps, as do 10 and 11, and 14 and 15.
             Case 7
                 CurrentAction = ResourceStrings.DecodeString(-1519596624)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
 
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596600))  'add new expressions col to datatable
@@ -402,20 +402,20 @@ Partial Public Class Frm_DupFinder
 
             Case 9
                 CurrentAction = ResourceStrings.DecodeString(-1519596985)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596912))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 10
                 CurrentAction = ResourceStrings.DecodeString(-1519596865)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
                 CurrentAction = ResourceStrings.DecodeString(-1519596865)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596814))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -423,27 +423,27 @@ Partial Public Class Frm_DupFinder
             Case 12
 
                 CurrentAction = ResourceStrings.DecodeString(-1519597294)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
                 CurrentAction = ResourceStrings.DecodeString(-1519597200)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597174))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 14
 
                 CurrentAction = ResourceStrings.DecodeString(-1519597106)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
                 CurrentAction = ResourceStrings.DecodeString(-1519597106)
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 If CalcMd5() Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597558))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
@@ -467,11 +467,11 @@ Partial Public Class Frm_DupFinder
 
     Private Sub DoMusicScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
-        ScanWorker.ReportProgress(555)
+        SingleScanWorker.ReportProgress(555)
 
         PrepareFolderScan(e, AppHelpers.MusicScanMasks)
 
-        ScanWorker.ReportProgress(444)
+        SingleScanWorker.ReportProgress(444)
 
         ' Cases are not in numeric order; only the value of MusicScanType decides the branch.
         Select Case MusicScanType
@@ -479,70 +479,70 @@ Partial Public Class Frm_DupFinder
             Case 1
 
                 CurrentAction = MessageText.MusicSearchText1()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607870))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
                 CurrentAction = MessageText.MusicSearchText4()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 2
 
                 CurrentAction = MessageText.MusicSearchText2()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607835))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 8
                 CurrentAction = MessageText.MusicSearchText8()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597265))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 3
 
                 CurrentAction = MessageText.MusicSearchText3()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597501))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 5
                 CurrentAction = MessageText.MusicSearchText5()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597467))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 6
                 CurrentAction = MessageText.MusicSearchText6()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597410))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 7
 
                 CurrentAction = MessageText.MusicSearchText7()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597389))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 9
                 CurrentAction = MessageText.MusicSearchText9()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519597350))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 10
                 CurrentAction = MessageText.MusicSearchText10()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595747))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
                 CurrentAction = MessageText.MusicSearchText11()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595692))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -550,26 +550,26 @@ Partial Public Class Frm_DupFinder
             ' runs.
             Case 12
                 CurrentAction = MessageText.MusicSearchText12()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595619))
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607818))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
                 CurrentAction = MessageText.MusicSearchText13()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595561))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 14
                 CurrentAction = MessageText.MusicSearchText14()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596001))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
                 CurrentAction = MessageText.MusicSearchText15()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595961))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -578,8 +578,8 @@ Partial Public Class Frm_DupFinder
             Case 99
 
                 CurrentAction = MessageText.MusicHashSearchText()
-                ScanWorker.ReportProgress(666)
-                If CalcMusicMd5(ScanWorker) Then e.Cancel = True
+                SingleScanWorker.ReportProgress(666)
+                If CalcMusicMd5(SingleScanWorker) Then e.Cancel = True
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))  'add new expressions col to datatable
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
         End Select
@@ -598,11 +598,11 @@ Partial Public Class Frm_DupFinder
 
     Private Sub DoImageScanWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
 
-        ScanWorker.ReportProgress(555)
+        SingleScanWorker.ReportProgress(555)
 
         PrepareFolderScan(e, AppHelpers.ImageScanMasks)
 
-        ScanWorker.ReportProgress(444)
+        SingleScanWorker.ReportProgress(444)
 
         ' Signature cases check IsCanceled right after ComputeImageSignatures, so a cancel there skips
         ' the later steps.
@@ -612,31 +612,31 @@ Partial Public Class Frm_DupFinder
             Case 1
 
                 CurrentAction = MessageText.SignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SimilarImageSearchText()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageByDiffCount(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageByDiffCount(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 2
                 CurrentAction = MessageText.AspectRatioCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.AspectRatioSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 4
                 CurrentAction = MessageText.ResolutionCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.ResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
@@ -645,163 +645,163 @@ Partial Public Class Frm_DupFinder
             Case 8
                 CurrentAction = ResourceStrings.DecodeString(-1519595843)
 
-                ScanWorker.ReportProgress(666)
-                AppHelpers.FileTable = GetDuplicateFileNameOneByOne(AppHelpers.FileTable, FileNamesSimilarityRatio, ScanWorker, ResourceStrings.DecodeString(-1519609612))
+                SingleScanWorker.ReportProgress(666)
+                AppHelpers.FileTable = GetDuplicateFileNameOneByOne(AppHelpers.FileTable, FileNamesSimilarityRatio, SingleScanWorker, ResourceStrings.DecodeString(-1519609612))
 
             ' FileTable is narrowed by the expression column first, and the one-by-one comparison
             ' runs after that. Cases 5, 7, 9, 11, 13 and 15 follow the same order.
             Case 3
 
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureAspectRatioSearchText()
 
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519607831))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 5
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519608296))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 6
 
                 CurrentAction = MessageText.AspectResolutionCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.AspectResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 7
 
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureAspectResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595827))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText2()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 9
 
                 CurrentAction = MessageText.SignatureFileNameCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureFileNameSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519609612))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageFileNameCompareText()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 10
                 CurrentAction = MessageText.SizeCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.SizeSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 11
 
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureSizeSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519595800))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 12
 
                 CurrentAction = MessageText.ResolutionCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.SameResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 13
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureSameResolutionSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596235))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText2()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
             Case 14
                 CurrentAction = MessageText.AspectRatioOnlyCalcText()
-                ScanWorker.ReportProgress(666)
-                CalcResolutionAspectRatio(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                CalcResolutionAspectRatio(SingleScanWorker)
 
                 CurrentAction = MessageText.SameAspectRatioSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
             Case 15
 
                 CurrentAction = MessageText.ImageSignatureCalcText()
-                ScanWorker.ReportProgress(666)
-                ComputeImageSignatures(ScanWorker)
+                SingleScanWorker.ReportProgress(666)
+                ComputeImageSignatures(SingleScanWorker)
                 If IsCanceled Then e.Cancel = True : Exit Sub
 
                 CurrentAction = MessageText.SignatureSameAspectRatioSearchText()
-                ScanWorker.ReportProgress(666)
+                SingleScanWorker.ReportProgress(666)
                 AddNewExpressionCol(ResourceStrings.DecodeString(-1519596207))
                 AppHelpers.FileTable = FindDuplicateRows(AppHelpers.FileTable, True)
 
                 CurrentAction = MessageText.SimilarImageCompareText2()
-                ScanWorker.ReportProgress(666)
-                GetDuplicateImageOneByOne(ImageSimilarityRatio, ScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
+                SingleScanWorker.ReportProgress(666)
+                GetDuplicateImageOneByOne(ImageSimilarityRatio, SingleScanWorker) : If IsCanceled Then e.Cancel = True : Exit Sub
 
         End Select
 

@@ -272,7 +272,7 @@ Partial Public Class Frm_DupFinder
 
                     ' Exit Try falls through to the final Return, so Escape still reaches the base
                     ' handler after the cancel prompt.
-                    ConfirmCancelWork(ScanWorker)
+                    ConfirmCancelWork(SingleScanWorker)
                     Exit Try
             End Select
             Return MyBase.ProcessCmdKey(msg, keyData)
@@ -498,7 +498,7 @@ Partial Public Class Frm_DupFinder
                 For i As Integer = 0 To tempTable.Rows.Count - 1
                     ' This blocks here while the scan is paused.
                     _pauseGate.WaitOne()
-                    If ScanWorker.CancellationPending Then
+                    If SingleScanWorker.CancellationPending Then
                         IsCanceled = True
                         ' On cancel, FileTable is emptied and returned in place of the groups.
                         AppHelpers.FileTable.Clear()
@@ -506,7 +506,7 @@ Partial Public Class Frm_DupFinder
                     End If
 
                     Dim percent As Integer = CInt((i + 1) / tempTable.Rows.Count * 100)
-                    ScanWorker.ReportProgress(percent)
+                    SingleScanWorker.ReportProgress(percent)
 
                     ' The filter is built by concatenating the value, with its single quotes
                     ' doubled so that it stays a valid string literal. If the expression is still
@@ -542,7 +542,7 @@ Partial Public Class Frm_DupFinder
                             Next
 
                             vv_DuplicateGroups = groupNo
-                            ScanWorker.ReportProgress(888)
+                            SingleScanWorker.ReportProgress(888)
 
                         End If
 

@@ -117,16 +117,16 @@ Public Class ResultsPageTests
         ' No mode's DoWork body runs (PrepareFolderScan would clear the rows); this one runs in its
         ' place and sets the file counts as PrepareFolderScan does.
         AppHelpers.RunningScanMode = 0
-        AddHandler form.ScanWorker.DoWork, Sub(sender, e)
+        AddHandler form.SingleScanWorker.DoWork, Sub(sender, e)
                                                form.vv_TotalFiles = AppHelpers.FileTable.Rows.Count
                                                form.vv_TotalScannedFiles = AppHelpers.FileTable.Rows.Count
                                                form.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607971))
                                                AppHelpers.FileTable = CallPrivate(form, "FindDuplicateRows", AppHelpers.FileTable, True)
                                            End Sub
         Dim done As Boolean = False
-        AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
+        AddHandler form.SingleScanWorker.RunWorkerCompleted, Sub() done = True
         form.ProgressRadio.Checked = True
-        CallPrivate(form, "StartWorker", form.ScanWorker, False)
+        CallPrivate(form, "StartWorker", form.SingleScanWorker, False)
         Dim waited As Stopwatch = Stopwatch.StartNew()
         While Not done AndAlso waited.ElapsedMilliseconds < 20000
             Application.DoEvents()

@@ -5,7 +5,7 @@ Imports System.Threading
 
 ' The three scans from the rows the file listing adds onwards (the listing itself finds no file here: the
 ' stored masks are hidden-string tokens). Each test runs one DoWork case's steps in the form's own
-' ScanWorker, so the form's progress and completion handlers run too. Every content hash is alike here
+' SingleScanWorker, so the form's progress and completion handlers run too. Every content hash is alike here
 ' (its hex format is a hidden string), so the data are chosen so that the groups don't hang on it.
 <Collection("Program")>
 Public Class ScanTests
@@ -56,13 +56,13 @@ Public Class ScanTests
         TestHelpers.FreshStart()
         Using boxes As Windows.Forms.Timer = TestHelpers.DismissMessageBoxes(), form As Frm_DupFinder = TestHelpers.ShowMainForm()
             Dim done As Boolean = False
-            AddHandler form.ScanWorker.RunWorkerCompleted, Sub() done = True
+            AddHandler form.SingleScanWorker.RunWorkerCompleted, Sub() done = True
             form.IncludedFoldersList.Items.Add(NewFolder("a.txt"))
             form.IncludedFileTypesTextBox.Text = "*.txt;*.doc"
             form.ExcludedFileTypesTextBox.Text = "*.doc"
             GetType(Frm_DupFinder).GetMethod("RunFileScan", BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
             Dim deadline As Date = Date.Now.AddSeconds(30)
-            Do While form.ScanWorker.IsBusy AndAlso Not done AndAlso Date.Now < deadline
+            Do While form.SingleScanWorker.IsBusy AndAlso Not done AndAlso Date.Now < deadline
                 Application.DoEvents()
                 Thread.Sleep(10)
             Loop
@@ -84,7 +84,7 @@ Public Class ScanTests
         Next
         ' DoMusicScanWork, case 99: the hash of the audio with the tags stripped (NamedStream, StreamFileAbstraction).
         Using form As Frm_DupFinder = RunScan(folder, True, Sub(f, e)
-                                                                If f.CalcMusicMd5(f.ScanWorker) Then e.Cancel = True
+                                                                If f.CalcMusicMd5(f.SingleScanWorker) Then e.Cancel = True
                                                                 f.AddNewExpressionCol(ResourceStrings.DecodeString(-1519607998))
                                                                 AppHelpers.FileTable = FindDuplicateRows(f)
                                                             End Sub)
@@ -104,9 +104,9 @@ Public Class ScanTests
         File.Copy(Path.Combine(folder, "dark1.png"), Path.Combine(folder, "dark2.png"))
         ' DoImageScanWork, case 1: image signatures (ImageHelper), then the similar images.
         Using form As Frm_DupFinder = RunScan(folder, False, Sub(f, e)
-                                                                 f.ComputeImageSignatures(f.ScanWorker)
+                                                                 f.ComputeImageSignatures(f.SingleScanWorker)
                                                                  If f.IsCanceled Then e.Cancel = True : Exit Sub
-                                                                 f.GetDuplicateImageByDiffCount(f.ImageSimilarityRatio, f.ScanWorker)
+                                                                 f.GetDuplicateImageByDiffCount(f.ImageSimilarityRatio, f.SingleScanWorker)
                                                              End Sub)
             Assert.Equal({"dark1.png dark2.png"}, Groups())
             ' The signature step leaves the file name column as it was.
@@ -121,7 +121,7 @@ Public Class ScanTests
         Using picture As New Bitmap(40, 20)
             picture.Save(Path.Combine(folder, "b.png"), Imaging.ImageFormat.Png)
         End Using
-        Using form As Frm_DupFinder = RunScan(folder, False, Sub(f, e) f.CalcResolutionAspectRatio(f.ScanWorker))
+        Using form As Frm_DupFinder = RunScan(folder, False, Sub(f, e) f.CalcResolutionAspectRatio(f.SingleScanWorker))
             Assert.Equal({String.Empty, "96"}, AppHelpers.FileTable.AsEnumerable().Select(Function(r) CStr(r(ResourceStrings.DecodeString(-1519607831)))))
         End Using
     End Sub
@@ -134,7 +134,7 @@ Public Class ScanTests
             Sub(f, e) If go.WaitOne() AndAlso f.CalcMd5() Then e.Cancel = True,
             Sub(f)
                 CallPrivate(f, "ResetPauseGate")
-                CallPrivate(f, "ConfirmCancelWork", f.ScanWorker)
+                CallPrivate(f, "ConfirmCancelWork", f.SingleScanWorker)
                 go.Set()
             End Sub)
             Assert.True(Completed.Cancelled)
@@ -145,7 +145,7 @@ Public Class ScanTests
     Private Shared Completed As RunWorkerCompletedEventArgs
 
     ' Lists the folder's files into FileTable as ReadFolderFilesList does (scan type 2 for music, else 1),
-    ' runs the body in the form's ScanWorker as the form starts it, and pumps messages until it has completed.
+    ' runs the body in the form's SingleScanWorker as the form starts it, and pumps messages until it has completed.
     Private Shared Function RunScan(folder As String, music As Boolean, body As Action(Of Frm_DupFinder, DoWorkEventArgs),
                                     Optional whileRunning As Action(Of Frm_DupFinder) = Nothing) As Frm_DupFinder
         TestHelpers.FreshStart()
@@ -165,10 +165,10 @@ Public Class ScanTests
         Next
         AppHelpers.RunningScanMode = 0 ' the form's own DoWork dispatcher runs none of its scans
         Completed = Nothing
-        AddHandler form.ScanWorker.DoWork, Sub(s, e) body(form, e)
-        AddHandler form.ScanWorker.RunWorkerCompleted, Sub(s, e) Completed = e
+        AddHandler form.SingleScanWorker.DoWork, Sub(s, e) body(form, e)
+        AddHandler form.SingleScanWorker.RunWorkerCompleted, Sub(s, e) Completed = e
         Dim boxes As Windows.Forms.Timer = TestHelpers.DismissMessageBoxes()
-        CallPrivate(form, "StartWorker", form.ScanWorker, True)
+        CallPrivate(form, "StartWorker", form.SingleScanWorker, True)
         If whileRunning IsNot Nothing Then whileRunning(form)
         Dim deadline As Date = Date.Now.AddSeconds(30)
         Do While Completed Is Nothing AndAlso Date.Now < deadline
