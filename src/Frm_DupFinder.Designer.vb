@@ -66,12 +66,12 @@ Partial Class Frm_DupFinder
         Me.StatusLabelOne = New ToolStripStatusLabel()
         Me.HelpMenu = New ContextMenuStrip(Me.ComponentContainer)
         Me.HelpMenuItem = New ToolStripMenuItem()
-        Me.ToolbarSeparator17 = New ToolStripSeparator()
+        Me.ToolbarSeparatorEight = New ToolStripSeparator()
         Me.CheckForUpdateMenuItem = New ToolStripMenuItem()
-        Me.ToolbarSeparator18 = New ToolStripSeparator()
+        Me.ToolbarSeparatorFive = New ToolStripSeparator()
         Me.MenuItem28 = New ToolStripMenuItem()
         Me.MenuItem29 = New ToolStripMenuItem()
-        Me.ToolbarSeparator19 = New ToolStripSeparator()
+        Me.ToolbarSeparatorSeven = New ToolStripSeparator()
         Me.AboutMenuItem = New ToolStripMenuItem()
         Me.DuplicateSelectionMenu = New ContextMenuStrip(Me.ComponentContainer)
         Me.UsingCreationDateMenuItem = New ToolStripMenuItem()
@@ -80,7 +80,7 @@ Partial Class Frm_DupFinder
         Me.UsingModifyDateMenuItem = New ToolStripMenuItem()
         Me.KeepOldestModifiedFilesMenuItem = New ToolStripMenuItem()
         Me.KeepNewestModifiedFilesMenuItem = New ToolStripMenuItem()
-        Me.ToolbarSeparator20 = New ToolStripSeparator()
+        Me.ToolbarSeparatorNine = New ToolStripSeparator()
         Me.ReverseSelectionMenuItem = New ToolStripMenuItem()
         Me.UnselectAllMenuItem = New ToolStripMenuItem()
         Me.ImportExportListMenu = New ContextMenuStrip(Me.ComponentContainer)
@@ -650,7 +650,7 @@ Partial Class Frm_DupFinder
         '
         'HelpMenu
         '
-        Me.HelpMenu.Items.AddRange(New ToolStripItem() {Me.HelpMenuItem, Me.ToolbarSeparator17, Me.CheckForUpdateMenuItem, Me.ToolbarSeparator18, Me.MenuItem28, Me.MenuItem29, Me.ToolbarSeparator19, Me.AboutMenuItem})
+        Me.HelpMenu.Items.AddRange(New ToolStripItem() {Me.HelpMenuItem, Me.ToolbarSeparatorEight, Me.CheckForUpdateMenuItem, Me.ToolbarSeparatorFive, Me.MenuItem28, Me.MenuItem29, Me.ToolbarSeparatorSeven, Me.AboutMenuItem})
         Me.HelpMenu.Name = ResourceStrings.DecodeString(-1519600403)
         Me.HelpMenu.Size = New Size(174, 132)
         '
@@ -660,10 +660,10 @@ Partial Class Frm_DupFinder
         Me.HelpMenuItem.Size = New Size(173, 22)
         Me.HelpMenuItem.Text = ResourceStrings.DecodeString(-1519607039)
         '
-        'ToolbarSeparator17
+        'ToolbarSeparatorEight
         '
-        Me.ToolbarSeparator17.Name = ResourceStrings.DecodeString(-1519607030)
-        Me.ToolbarSeparator17.Size = New Size(170, 6)
+        Me.ToolbarSeparatorEight.Name = ResourceStrings.DecodeString(-1519607030)
+        Me.ToolbarSeparatorEight.Size = New Size(170, 6)
         '
         'CheckForUpdateMenuItem
         '
@@ -671,10 +671,10 @@ Partial Class Frm_DupFinder
         Me.CheckForUpdateMenuItem.Size = New Size(173, 22)
         Me.CheckForUpdateMenuItem.Text = ResourceStrings.DecodeString(-1519606972)
         '
-        'ToolbarSeparator18
+        'ToolbarSeparatorFive
         '
-        Me.ToolbarSeparator18.Name = ResourceStrings.DecodeString(-1519606916)
-        Me.ToolbarSeparator18.Size = New Size(170, 6)
+        Me.ToolbarSeparatorFive.Name = ResourceStrings.DecodeString(-1519606916)
+        Me.ToolbarSeparatorFive.Size = New Size(170, 6)
         '
         'MenuItem28
         '
@@ -688,10 +688,10 @@ Partial Class Frm_DupFinder
         Me.MenuItem29.Size = New Size(173, 22)
         Me.MenuItem29.Text = ResourceStrings.DecodeString(-1519600517)
         '
-        'ToolbarSeparator19
+        'ToolbarSeparatorSeven
         '
-        Me.ToolbarSeparator19.Name = ResourceStrings.DecodeString(-1519606851)
-        Me.ToolbarSeparator19.Size = New Size(170, 6)
+        Me.ToolbarSeparatorSeven.Name = ResourceStrings.DecodeString(-1519606851)
+        Me.ToolbarSeparatorSeven.Size = New Size(170, 6)
         '
         'AboutMenuItem
         '
@@ -701,7 +701,7 @@ Partial Class Frm_DupFinder
         '
         'DuplicateSelectionMenu
         '
-        Me.DuplicateSelectionMenu.Items.AddRange(New ToolStripItem() {Me.UsingCreationDateMenuItem, Me.UsingModifyDateMenuItem, Me.ToolbarSeparator20, Me.ReverseSelectionMenuItem, Me.UnselectAllMenuItem})
+        Me.DuplicateSelectionMenu.Items.AddRange(New ToolStripItem() {Me.UsingCreationDateMenuItem, Me.UsingModifyDateMenuItem, Me.ToolbarSeparatorNine, Me.ReverseSelectionMenuItem, Me.UnselectAllMenuItem})
         Me.DuplicateSelectionMenu.Name = ResourceStrings.DecodeString(-1519606840)
         Me.DuplicateSelectionMenu.Size = New Size(214, 254)
         '
@@ -749,10 +749,10 @@ Partial Class Frm_DupFinder
         Me.KeepNewestModifiedFilesMenuItem.Size = New Size(168, 22)
         Me.KeepNewestModifiedFilesMenuItem.Text = ResourceStrings.DecodeString(-1519607514)
         '
-        'ToolbarSeparator20
+        'ToolbarSeparatorNine
         '
-        Me.ToolbarSeparator20.Name = ResourceStrings.DecodeString(-1519607681)
-        Me.ToolbarSeparator20.Size = New Size(210, 6)
+        Me.ToolbarSeparatorNine.Name = ResourceStrings.DecodeString(-1519607681)
+        Me.ToolbarSeparatorNine.Size = New Size(210, 6)
         '
         'ReverseSelectionMenuItem
         '
@@ -2871,12 +2871,8 @@ Partial Class Frm_DupFinder
     Friend WithEvents OptionsDropDown As ToolStripDropDownButton
     Friend WithEvents MenuItem24 As ToolStripMenuItem
     Friend WithEvents MenuItem25 As ToolStripMenuItem
-    Friend WithEvents ToolbarSeparator17 As ToolStripSeparator
-    Friend WithEvents ToolbarSeparator18 As ToolStripSeparator
     Friend WithEvents MenuItem28 As ToolStripMenuItem
     Friend WithEvents MenuItem29 As ToolStripMenuItem
-    Friend WithEvents ToolbarSeparator19 As ToolStripSeparator
-    Friend WithEvents ToolbarSeparator20 As ToolStripSeparator
     Friend WithEvents OptionsHostPanel As Panel
     Friend WithEvents FileList As DoubleBufferedTablePanel
 
