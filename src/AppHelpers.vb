@@ -116,7 +116,7 @@ Module AppHelpers
 
     Public ExcludeMasksTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598313))
 
-    Public ScanFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598645))
+    Public IncludedFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598645))
 
     Public ExcludedFoldersTable As DataTable = New DataTable(ResourceStrings.DecodeString(-1519598598))
 
@@ -396,7 +396,7 @@ Module AppHelpers
 
         Try
 
-            ScanFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584983), GetType(String))
+            IncludedFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584983), GetType(String))
 
             ExcludedFoldersTable.Columns.Add(ResourceStrings.DecodeString(-1519584953), GetType(String))
 
@@ -557,7 +557,7 @@ Module AppHelpers
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598645)) = False Then
-                AppDataSet.Tables.Add(ScanFoldersTable)
+                AppDataSet.Tables.Add(IncludedFoldersTable)
             End If
 
             If AppDataSet.Tables.Contains(ResourceStrings.DecodeString(-1519598598)) = False Then

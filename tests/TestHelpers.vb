@@ -13,7 +13,7 @@ Friend Module TestHelpers
     End Sub
 
     Public Sub StartApplication()
-        For Each table As DataTable In {AppHelpers.DefaultMasksTable, AppHelpers.IncludeMasksTable, AppHelpers.ExcludeMasksTable, AppHelpers.ScanFoldersTable, AppHelpers.ExcludedFoldersTable, AppHelpers.SettingsTable, AppHelpers.ProtectedFoldersTable, AppHelpers.FileTable, AppHelpers.ArchiveTable, AppHelpers.HistoryTable}
+        For Each table As DataTable In {AppHelpers.DefaultMasksTable, AppHelpers.IncludeMasksTable, AppHelpers.ExcludeMasksTable, AppHelpers.IncludedFoldersTable, AppHelpers.ExcludedFoldersTable, AppHelpers.SettingsTable, AppHelpers.ProtectedFoldersTable, AppHelpers.FileTable, AppHelpers.ArchiveTable, AppHelpers.HistoryTable}
             If table.DataSet IsNot Nothing Then table.DataSet.Tables.Remove(table)
             table.Rows.Clear()
             table.Columns.Clear()
