@@ -539,7 +539,7 @@ Partial Public Class Frm_DupFinder
             ' this table.
             ScanResultGrid.DataSource = AppHelpers.FileTable
             ConfigureResultColumns()
-            BindDetailGrid()
+            BindFolderGrid()
             BindFileTypeGrid()
 
         Catch ex As Exception
@@ -550,7 +550,7 @@ Partial Public Class Frm_DupFinder
     End Sub
 
     ' =========================================================================
-    Private Sub BindDetailGrid()
+    Private Sub BindFolderGrid()
         Try
             ' Clearing the source first makes the grid rebuild its columns even when the same
             ' table is assigned again.

@@ -132,8 +132,8 @@ Partial Public Class Frm_DupFinder
 #Region "Control Panel"
 
     ''' <summary>
-    ''' Locks or unlocks the form around a scan. With newStatus False, browse and start are hidden
-    ''' and StopScanButton is shown; True does the reverse.
+    ''' Locks or unlocks the form around a scan. With newStatus False, StartScanButton and
+    ''' RescanButton2 are hidden and StopScanButton is shown; True does the reverse.
     ''' </summary>
     Private Sub SetControlsEnabled(ByVal newStatus As Boolean)
 
@@ -181,12 +181,12 @@ Partial Public Class Frm_DupFinder
             Next
 
             ' SortTable's result replaces AppHelpers.ArchiveTable, so grids bound to the old table
-            ' do not see the sorted rows until rebound. BindDetailGrid runs only when bindGrid is
+            ' do not see the sorted rows until rebound. BindFolderGrid runs only when bindGrid is
             ' True.
             AppHelpers.ArchiveTable = AppHelpers.SortTable(AppHelpers.ArchiveTable, ResourceStrings.DecodeString(-1519609471), ResourceStrings.DecodeString(-1519609431))
 
             If bindGrid Then
-                BindDetailGrid()
+                BindFolderGrid()
             End If
 
         Catch ex As Exception
