@@ -2677,7 +2677,7 @@ Partial Class Frm_DupFinder
         '
         Me.RestoreButton.Anchor = AnchorStyles.Top Or AnchorStyles.Right
         Me.RestoreButton.BackColor = Color.Transparent
-        Me.RestoreButton.BackgroundImage = ImageResources.GetSaveIcon()
+        Me.RestoreButton.BackgroundImage = ImageResources.GetRestoreIcon()
         Me.RestoreButton.BackgroundImageLayout = ImageLayout.Zoom
         Me.RestoreButton.Cursor = Cursors.Hand
         Me.RestoreButton.FlatAppearance.BorderSize = 0

@@ -23,6 +23,6 @@ Friend NotInheritable Class ImageResources
 
     ' Title bar background and the maximise/restore button picture.
     Public Shared ReadOnly Property GetHeaderBackground As Image = New Bitmap(16, 16)
-    Public Shared ReadOnly Property GetSaveIcon As Image = New Bitmap(16, 16)
+    Public Shared ReadOnly Property GetRestoreIcon As Image = New Bitmap(16, 16)
 
 End Class
