@@ -383,7 +383,7 @@ Partial Public Class Frm_DupFinder
     Private Sub OnDateFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles ScanFileDatesCheckBox.CheckedChanged
         Try
             DateFilterOn = ScanFileDatesCheckBox().GetChecked()
-            ' The picker dates are copied into the session range only while the filter is switched
+            ' The picker dates are copied into the date filter range only while the filter is switched
             ' on.
             If DateFilterOn Then
                 DateFilterFrom = FileDateFromPicker().Value

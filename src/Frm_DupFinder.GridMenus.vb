@@ -79,7 +79,7 @@ Partial Public Class Frm_DupFinder
             Dim rowIndex As Integer = 0
             Dim fileType As String = String.Empty
 
-            ' Tab 0 reads the location from the files grid and tab 2 from the file-types grid. Any
+            ' Tab 0 reads the file type from the files grid and tab 2 from the file-types grid. Any
             ' other tab leaves fileType empty.
             If ScanResultsTabControl.SelectedIndex = 0 Then
 
@@ -95,7 +95,7 @@ Partial Public Class Frm_DupFinder
 
             End If
 
-            ' The designer's caption followed by the location, so a later call replaces it.
+            ' The designer's caption followed by the file type, so a later call replaces it.
             MarkAllFileTypeMenuItem.Text = ResourceStrings.DecodeString(-1519601060) & ResourceStrings.DecodeString(-1519586450) & fileType & ResourceStrings.DecodeString(-1519597871)
 
         Catch ex As Exception
@@ -533,7 +533,7 @@ Partial Public Class Frm_DupFinder
             UnmarkAllThisFileTypeMenuItem.Visible = False
             RemoveThisFileFromListMenuItem.Visible = False
             RemoveThisFileTypeFromListMenuItem.Visible = False
-            ' Unlike the second grid's menu, OpenFileLocationMenuItem stays visible here and gets localised
+            ' Unlike the file-types grid's menu, OpenFileLocationMenuItem stays visible here and gets localised
             ' text.
             OpenFileLocationMenuItem.Text = Localization.GetString(458, ResourceStrings.DecodeString(-1519586370))
             UnmarkTheseFilesGroupMenuItem.Visible = False
@@ -644,7 +644,7 @@ Partial Public Class Frm_DupFinder
             End If
 
             ' PageRadioButtons must already exist before Shown fires. The buttons are added in the
-            ' order selected, all, duplicates.
+            ' order settings, results, progress.
             PageRadioButtons.Add(SettingsRadio)
             PageRadioButtons.Add(ResolveRadio)
             PageRadioButtons.Add(ProgressRadio)

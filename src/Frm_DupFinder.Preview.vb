@@ -328,8 +328,8 @@ Partial Public Class Frm_DupFinder
     End Sub
     Private Sub ShowPendingText()
         Try
-            ' With schema version 1, a cached path of 2 characters or fewer leaves the included-types box
-            ' unchanged. The other branch always overwrites the excluded-types box, even with an empty
+            ' With EditedMaskList 1 (the include list), a cached path of 2 characters or fewer leaves
+            ' the included-types box unchanged. The other branch always overwrites the excluded-types box, even with an empty
             ' value.
             If AppHelpers.EditedMaskList = 1 Then
                 If Len(CachedPath) > 2 Then

@@ -200,7 +200,7 @@ Partial Public Class Frm_DupFinder
 
             DrawingSuspender.ResumeDrawing(OptionsHostPanel)
 
-            ' Every button in the list except the sender is unchecked by hand, so only one mode
+            ' Every button in the list except the sender is unchecked by hand, so only one page
             ' stays selected.
             For Each item As RadioButton In PageRadioButtons
                 If item.Name = radio.Name Then
@@ -213,7 +213,7 @@ Partial Public Class Frm_DupFinder
             radio.ForeColor = Color.White
         End If
 
-        ' This runs for mode 2 on both check and uncheck.
+        ' This runs for page 2 on both check and uncheck.
         If page = 2 Then
             RecalculateSelection()
             UpdateFilePreview()
@@ -243,7 +243,7 @@ Partial Public Class Frm_DupFinder
         End Get
         Set(ByVal value As Boolean)
             Me.IsRefreshPending = value
-            ' Only setting True triggers a reset; setting False just stores the flag.
+            ' Only setting True reloads the scan settings; setting False just stores the flag.
             If Me.IsRefreshPending Then ReloadScanSettings()
         End Set
     End Property
@@ -319,7 +319,7 @@ Partial Public Class Frm_DupFinder
             For i As Integer = 0 To IncludedFoldersList.Items.Count - 1
                 summary.Append(MessageText.ItemPrefix & IncludedFoldersList.Items.Item(i).ToString & ResourceStrings.DecodeString(-1519608998))
             Next
-            '---  Save if user chose to scan which folders(included)
+            '---  Save if user chose to scan which folders(excluded)
             summary.Append(ResourceStrings.DecodeString(-1519608998) & MessageText.ExcludedFoldersHeader & ResourceStrings.DecodeString(-1519608998))
             If ExcludedFoldersList.Items.Count = 0 Then
                 summary.Append(MessageText.EmptyItem & ResourceStrings.DecodeString(-1519608998))
